@@ -1,0 +1,4 @@
+Partial Public Class BalanceShow
+    Inherits AccWin.AccTools.BaseFormRad
+
+End Class

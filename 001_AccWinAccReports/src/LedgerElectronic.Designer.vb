@@ -1,0 +1,72 @@
+Imports Telerik.WinControls.UI
+
+Partial Class LedgerElectronic
+    Inherits AccWin.AccTools.BaseFormRad
+
+    Friend WithEvents btnReload As RadButton
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents lblShift As Label
+    Friend WithEvents btnTaxExportExcel As RadButton
+    Friend WithEvents pnlKeys As RadPanel
+    Friend WithEvents miTaxExcelExport As ToolStripMenuItem
+    Friend WithEvents lblSelCreditItem As DorraTia.AccRialLabel
+    Friend WithEvents lblSelDebitItem As DorraTia.AccRialLabel
+    Friend WithEvents pnlSum As Panel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents lblSelTotalItem As DorraTia.AccRialLabel
+    Friend WithEvents lblTotalItem As Label
+    Friend WithEvents lblSumCreditPrev As DorraTia.AccRialLabel
+    Friend WithEvents pnlByDateFrom As Panel
+    Public WithEvents txtDateTo As AccWin.AccTools.AccDateFull
+    Friend WithEvents Label1 As Label
+    Public WithEvents txtDateFrom As AccWin.AccTools.AccDateFull
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents rbMah As RadRadioButton
+    Friend WithEvents rbZemestan As RadRadioButton
+    Friend WithEvents rbPaeez As RadRadioButton
+    Friend WithEvents rbTabestan As RadRadioButton
+    Friend WithEvents rbBahar As RadRadioButton
+    Friend WithEvents rbAll As RadRadioButton
+    Friend WithEvents cbMah As DorraTia.AzCombobox
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents Label2 As Label
+    Friend WithEvents btnTaxExportCSV As RadButton
+    Friend WithEvents Label3 As Label
+    Friend WithEvents RadCollapsiblePanel1 As RadCollapsiblePanel
+    Friend WithEvents RadCollapsiblePanel5 As RadCollapsiblePanel
+    Friend WithEvents RadCollapsiblePanel4 As RadCollapsiblePanel
+    Friend WithEvents RadCollapsiblePanel3 As RadCollapsiblePanel
+    Friend WithEvents RadCollapsiblePanel2 As RadCollapsiblePanel
+    Friend WithEvents RadListControl1 As RadListControl
+    Friend WithEvents RadListView1 As RadListView
+    Friend WithEvents RadLabel1 As RadLabel
+    Friend WithEvents RadPopupContainer1 As RadPopupContainer
+    Friend WithEvents DocItemTableAdapter1 As AccWinData.dsLogsTableAdapters.DocItemTableAdapter
+    Friend WithEvents RadCalculatorDropDown1 As RadCalculatorDropDown
+    Friend WithEvents RadLabel4 As RadLabel
+    Friend WithEvents RadLabel3 As RadLabel
+    Friend WithEvents RadLabel2 As RadLabel
+    Friend WithEvents RadDataLayout1 As RadDataLayout
+    Friend WithEvents RadLabel10 As RadLabel
+    Friend WithEvents RadLabel9 As RadLabel
+    Friend WithEvents RadLabel8 As RadLabel
+    Friend WithEvents RadLabel7 As RadLabel
+    Friend WithEvents RadLabel6 As RadLabel
+    Friend WithEvents RadLabel5 As RadLabel
+    Friend WithEvents LayoutControlItem1 As LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As LayoutControlItem
+    Friend WithEvents LayoutControlItem4 As LayoutControlItem
+    Friend WithEvents LayoutControlItem5 As LayoutControlItem
+    Friend WithEvents LayoutControlItem6 As LayoutControlItem
+    Friend WithEvents dgcNumber As DataGridViewTextBoxColumn
+    Friend WithEvents dgcDate As DataGridViewTextBoxColumn
+End Class

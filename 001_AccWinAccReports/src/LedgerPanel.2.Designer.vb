@@ -1,0 +1,65 @@
+Imports Telerik.WinControls.UI
+Partial Class LedgerPanel
+    Inherits AccWin.AccTools.BaseFormRad
+
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Panel7 As Panel
+    Friend WithEvents Panel6 As Panel
+    Friend WithEvents cbColapseFactors As RadCheckBox
+    Friend WithEvents tcMain As TabControl
+    Friend WithEvents tpMain As TabPage
+    Friend WithEvents Label13 As Label
+    Friend WithEvents pnlByDocNoFrom As Panel
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents pnlByDateFrom As Panel
+    Friend WithEvents Label16 As Label
+    Friend WithEvents tpUnit As TabPage
+    Friend WithEvents Label17 As Label
+    Friend WithEvents tpCostCenter As TabPage
+    Friend WithEvents pnlProjectTo As Panel
+    Friend WithEvents lblProjectTo As Label
+    Friend WithEvents pnlProjectFrom As Panel
+    Friend WithEvents lblProjectFrom As Label
+    Friend WithEvents pnlCostCenterTo As Panel
+    Friend WithEvents lblCostCenterTo As Label
+    Friend WithEvents pnlCostCenterFrom As Panel
+    Friend WithEvents lblCostCenterFrom As Label
+    Friend WithEvents Label18 As Label
+    Friend WithEvents pnlByEnddate As Panel
+    Friend WithEvents Label19 As Label
+    Public WithEvents rbByEndDate As RadRadioButton
+    Public WithEvents rbByDocNo As RadRadioButton
+    Public WithEvents rbByDate As RadRadioButton
+    Public WithEvents rbByAll As RadRadioButton
+    Friend WithEvents pnlKeys As Panel
+    Friend WithEvents btnPrint As RadButton
+    Public WithEvents btnShow As RadButton
+    Friend WithEvents btnCancel As RadButton
+    Public WithEvents acCostCenterFrom As AccTools.AccAccountFull
+    Public WithEvents acCostCenterTo As AccTools.AccAccountFull
+    Public WithEvents acProjectFrom As AccTools.AccAccountFull
+    Public WithEvents acProjectTo As AccTools.AccAccountFull
+    Friend WithEvents pnlProjectOption As Panel
+    Public WithEvents rbProjectNaDar As RadRadioButton
+    Public WithEvents rbProjectDar As RadRadioButton
+    Public WithEvents rbProjectRange As RadRadioButton
+    Friend WithEvents pnlCostCenterOption As Panel
+    Public WithEvents rbCostCenterNaDar As RadRadioButton
+    Public WithEvents rbCostCenterDar As RadRadioButton
+    Public WithEvents rbCostCenterRange As RadRadioButton
+    Public WithEvents cbStandardBooks As RadCheckBox
+    Friend WithEvents pnlBriefByDate As Panel
+    Friend WithEvents Label2 As Label
+    Public WithEvents txtBriefByDateDays As DorraTia.azNumericUpDown
+    Friend WithEvents Label1 As Label
+    Friend WithEvents pnlBy As Panel
+    Friend WithEvents pnlByAll As Panel
+    Friend WithEvents pnlTop As Panel
+    Friend WithEvents cbFullAccount As RadCheckBox
+    Friend WithEvents btnToday As RadButton
+    Friend WithEvents cbOthers As DorraTia.AzCombobox
+    Friend WithEvents btnThisWeek As RadButton
+    Friend WithEvents btnThisYear As RadButton
+End Class

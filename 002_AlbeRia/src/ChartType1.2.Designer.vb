@@ -1,0 +1,56 @@
+Partial Class ChartType1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dsoChart As dsChart
+    Friend WithEvents ChartValuesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents mi3DShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ddPrint As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents miPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miPrintPreview As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miPrintOptions As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSaveImage As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ddTitle As Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ddChart As Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents mi3DOptions As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorPalette As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleFont As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorNone As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorBerry As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorBright As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorBrightPastel As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorChocolate As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorEarth As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorExcel As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorFire As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorGray As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorSemitransparent As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorLight As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorPastel As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miColorSeaGreen As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontDialog1 As Windows.Forms.FontDialog
+    Friend WithEvents miTitleFontSelect As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleFontShadow As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleFontEmboss As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleFontEmbed As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleFontFrame As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBackColor As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBackColorFirst As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBackColorSecond As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBackColorType As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorder As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderColor As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleShadow As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleShadowColor As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleTextAlign As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleTextAlignRight As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleTextAlignCenter As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleTextAlignLeft As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleLoc As Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleLocTop As Windows.Forms.ToolStripMenuItem
+End Class

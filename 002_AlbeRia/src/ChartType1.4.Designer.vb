@@ -1,0 +1,50 @@
+Partial Class ChartType1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents miGradiantDiagonalRight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miGradiantHorizontalCenter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miGradiantVerticalCenter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnSeriesChartType As System.Windows.Forms.Button
+    Friend WithEvents cmChartType As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents نقطهايToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypePoint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خطمستقيمToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents نوارافقيToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ستونيToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents پيوستهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents كيكگردToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStock As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeCandlestick As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents محدودهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeFastPoint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeBubble As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeLine As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeSpline As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStepLine As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeBar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStackedBar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStackedBar100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeColumn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStackedColumn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStackedColumn100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeArea As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeSplineArea As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStackedArea As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeStackedArea100 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypePie As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeDoughnut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeRange As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeSplineRange As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeRangeBar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeRangeColumn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeRadar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypePolar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeErrorBar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeBoxPlot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeRenko As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeTreeLineBreak As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeKagi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypePointAndFigure As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypeFunnel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miChartTypePyramid As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,54 @@
+Partial Class ChartType1
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents miChartTypeFastLine As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lblOptionTitle As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents txtSeriesText As System.Windows.Forms.TextBox
+    Friend WithEvents cbSeriesChangeName As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents miLegendShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendFont As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendFontEmboss As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendLoc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendLocTop As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendLocRight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendLocLeft As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendLocBottom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendShadow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendShadowColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBackColor As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBackColorFirst As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBackColorSecond As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBackColorType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendTextAlign As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendTextAlignRight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendTextAlignCenter As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendTextAlignLeft As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleShadowDist As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleShadowDistValue As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents miLegendShadowDist As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendShadowDistValue As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents miTitleBorderType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderTypeNotSet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderTypeSolid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderTypeDash As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderTypeDashDot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderTypeDashDotDot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderTypeDot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderWidth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miTitleBorderWidthValue As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents miLegendTitle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendTitleText As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendTitleFont As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderType As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderTypeNotSet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderTypeSolid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderTypeDash As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderTypeDashDot As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents miLegendBorderTypeDashDotDot As System.Windows.Forms.ToolStripMenuItem
+End Class

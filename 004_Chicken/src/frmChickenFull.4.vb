@@ -1,0 +1,4 @@
+Partial Public Class frmChickenFull
+    Inherits AccWin.AccTools.BaseForm
+
+End Class

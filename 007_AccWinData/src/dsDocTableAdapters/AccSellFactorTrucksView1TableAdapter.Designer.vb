@@ -1,0 +1,7 @@
+Namespace dsDocTableAdapters
+
+    Friend Class AccSellFactorTrucksView1TableAdapter
+
+    End Class
+
+End Namespace

@@ -1,0 +1,11 @@
+Partial Class AccDataGridViw
+    Inherits System.Windows.Forms.DataGridView
+
+    Private Sub InitializeComponent()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+End Class

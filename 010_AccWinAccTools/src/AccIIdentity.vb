@@ -1,0 +1,198 @@
+Imports System.Security.Principal
+Imports System.Security.Cryptography
+Imports System.Text
+Imports System.Windows.Forms
+Imports System.ComponentModel
+Public Class AccIIdentity
+Implements System.Security.Principal.IIdentity
+
+    ' name and role of the Identity object
+    Private NameValue As String
+    Private UserValue As String
+    Private FamilyValue As String
+    Private authenticatedValue As Boolean
+    Private roleValue As Microsoft.VisualBasic.ApplicationServices.BuiltInRole
+  Private UserAccess As Security.AccessType
+  Private RegDate As Security.AccessType
+
+    Private DataObj As New Security
+    Private UserRow As AccWinData.dsUser.SecUserRow
+
+    Sub New(ByVal name As String, ByVal Password As String)
+        If IsValidNameAndPassword(name, Password) Then
+            With UserRow
+                UserValue = .UserName
+                NameValue = .Name
+                FamilyValue = .Family
+                If .IsAdminUser Then
+                    UserAccess.Account = Security.AccountAccessType.All
+                    UserAccess.AccountNotViewFilter = ""
+                    UserAccess.AccountNotViewValueFilter = ""
+                    UserAccess.Document = Security.DocumentAccessType.All
+                    UserAccess.MenuSystem = Security.MenuSystemAccessType.All
+                    UserAccess.Reports = Security.ReportAccessType.All
+                    UserAccess.SellAndBuy = Security.SellAndBuyAccessType.All
+                    UserAccess.Warehouse = Security.WarehouseAccessType.All
+                    UserAccess.AccessDocumentsEditByDay = -1
+                    UserAccess.DocsCannotView = ""
+                    UserAccess.Cheque = Security.ChequeAccessType.All
+                    UserAccess.Factor = Security.FactorAccessType.All
+                    UserAccess.Kharid = Security.FactorAccessType.All
+                    UserAccess.Payroll = Security.PayrollAccessType.All
+                    UserAccess.Warehouses = ""
+                Else
+                    UserAccess.Account = CType(.AccessAccount, Security.AccountAccessType)
+                    UserAccess.AccountNotViewFilter = .AccessAccountNotView
+                    UserAccess.AccountNotViewValueFilter = .AccessAccountView
+                    UserAccess.Document = CType(.AccessDocument, Security.DocumentAccessType)
+                    UserAccess.MenuSystem = CType(.AccessMenuSystem, Security.MenuSystemAccessType)
+                    UserAccess.Reports = CType(.AccessReports, Security.ReportAccessType)
+                    UserAccess.SellAndBuy = CType(.AccessSellAndBuy, Security.SellAndBuyAccessType)
+                    UserAccess.Warehouse = CType(.AccessWarehouse, Security.WarehouseAccessType)
+                    UserAccess.AccessDocumentsEditByDay = .AccessDocumentsEditByDay
+
+                    If .IsDocsCannotViewNull Then .DocsCannotView = ""
+                    UserAccess.DocsCannotView = .DocsCannotView
+
+                    If .IsAccessChequeNull Then .AccessCheque = 0
+                    UserAccess.Cheque = CType(.AccessCheque, Security.ChequeAccessType)
+
+                    If .IsAccessFactorNull Then .AccessFactor = 0
+                    UserAccess.Factor = CType(.AccessFactor, Security.FactorAccessType)
+
+                    If .IsAccessKharidNull Then .AccessKharid = 0
+                    UserAccess.Kharid = CType(.AccessKharid, Security.FactorAccessType)
+
+                    If .IsAccessPayrollNull Then .AccessPayroll = 0
+                    UserAccess.Payroll = CType(.AccessPayroll, Security.PayrollAccessType)
+
+                    If .IsWarehousesNull Then .Warehouses = ""
+                    UserAccess.Warehouses = .Warehouses
+                End If
+                If .IsAdminUser Then
+                    roleValue = Microsoft.VisualBasic.ApplicationServices.BuiltInRole.Administrator
+                Else
+                    roleValue = Microsoft.VisualBasic.ApplicationServices.BuiltInRole.User
+                End If
+            End With
+            authenticatedValue = True
+        Else
+            UserValue = ""
+            authenticatedValue = False
+            roleValue = Microsoft.VisualBasic.ApplicationServices.BuiltInRole.Guest
+        End If
+    End Sub
+
+    Private Function IsValidNameAndPassword(ByVal UserName As String, ByVal Password As String) As Boolean
+        'Compare the derived key with the value stored for the user.
+        'If the values match, then the password is correct.
+
+        UserRow = DataObj.FindByUserName(UserName)
+        If UserRow Is Nothing Then Return False
+
+        If Not DataObj.Transaction Is Nothing Then _
+            DataObj.Transaction.Commit()
+
+        Dim s As Byte() = Encoding.UTF7.GetBytes(UserRow.OldPassword)
+        Dim S1 As String
+        Dim des As New TripleDESCryptoServiceProvider()
+
+        Try
+            Dim derivedPassword As New PasswordDeriveBytes(Password, s)
+            des.Key = derivedPassword.CryptDeriveKey("TripleDES", "SHA1", 192, des.IV)
+            S1 = Encoding.UTF7.GetString(des.Key)
+            If S1 = UserRow.Password Then
+                Return True
+            Else
+                Return False
+            End If
+        Finally
+            'Zero out the salt and the computed key.
+
+            Common.ClearBytes(s)
+            des.Clear()
+        End Try
+
+    End Function
+
+    Private Function GetHashedPassword(ByVal UserName As String) As String
+        'In general, the hash value shouldn't be stored in source code,
+        'but rather should be kept in a secure location.
+        If Trim(UserName).ToLower = "testuser" Then
+            Return "ZFFzgfsGjgtmExzWBRmZI5S4w6o="
+        Else
+            Return ""
+        End If
+    End Function
+
+    Private Function GetSalt(ByVal UserName As String) As String
+        'Something unique to each user, such as username.
+        If Trim(UserName).ToLower = "testuser" Then
+            Return "Should be a different random value for each user"
+        Else
+            Return ""
+        End If
+    End Function
+
+    ReadOnly Property AuthenticationType() As String _
+    Implements System.Security.Principal.IIdentity.AuthenticationType
+        Get
+            Return "Custom Authentication"
+        End Get
+    End Property
+
+    ReadOnly Property IsAuthenticated() As Boolean _
+    Implements System.Security.Principal.IIdentity.IsAuthenticated
+        Get
+            Return authenticatedValue
+        End Get
+    End Property
+
+    ReadOnly Property Name() As String _
+    Implements System.Security.Principal.IIdentity.Name
+        Get
+            Return NameValue
+        End Get
+    End Property
+
+    ReadOnly Property UserName() As String
+        Get
+            Return UserValue
+        End Get
+    End Property
+
+    ReadOnly Property Family() As String
+        Get
+            Return FamilyValue
+        End Get
+    End Property
+
+    ReadOnly Property DisplayName() As String
+        Get
+            Return NameValue & " " & FamilyValue
+        End Get
+    End Property
+
+    ReadOnly Property Access() As Security.AccessType
+        Get
+            Return UserAccess
+        End Get
+    End Property
+
+    ReadOnly Property Role() As Microsoft.VisualBasic.ApplicationServices.BuiltInRole
+        Get
+            Return roleValue
+        End Get
+    End Property
+
+    Public ReadOnly Property UserID() As Long
+        Get
+            Return UserRow.ID
+        End Get
+    End Property
+
+    Sub Reset()
+        authenticatedValue = False
+    End Sub
+
+End Class

@@ -1,0 +1,290 @@
+<AttributeUsage(AttributeTargets.All, Inherited:=True, AllowMultiple:=False), CLSCompliant(True)> Public Class AccTypes
+    ''' <summary>
+    ''' These are SQL IN lists of WarehouseType codes. The input and output lists together cover
+    ''' every WarehouseType value exactly once; for example, 120 (MoveTo) is an output and 121
+    ''' (SellReturn) is an input.
+    ''' </summary>
+    Public Shared ReadOnly Property WareTypeInputs() As String
+        Get
+            Return "(0,2,4,6,7,10,13,121)"
+        End Get
+    End Property
+    ''' <summary>
+    ''' The quotes are doubled, so this text is valid only once placed inside another SQL string
+    ''' literal. It holds eight names, while the output list holds seven.
+    ''' </summary>
+    Public Shared ReadOnly Property WareStrTypeInputs() As String
+        Get
+            Return "(N''رسيد'',N''اول دوره'',N''انتقالی به'',N''ب مصرف'',N''ب اماني ما'',N''اماني ديگران'',N''ب توليد'',N''ب فروش'')"
+        End Get
+    End Property
+    Public Shared ReadOnly Property WareTypeOutputs() As String
+        Get
+            Return "(1,3,5,8,9,11,12,120)"
+        End Get
+    End Property
+    Public Shared ReadOnly Property WareStrTypeOutputs() As String
+        Get
+            Return "(N''حواله'',N''ب خريد'', N''اماني ما'',N''ب اماني ديگران'', N''توليد'',N''حواله فروش'',N''انتقالی از'')"
+        End Get
+    End Property
+    ''' <summary>
+    ''' A member without an explicit value takes the previous value plus one, so Units = 1 makes
+    ''' ProdPacking 11. Inserting a member before it shifts every later implicit value.
+    ''' </summary>
+    Public Enum SmallListTypes
+        Units = 1
+        OrderTypes
+        Other
+        DocItemDescrption
+        City
+        Country
+        ProdOperation
+        ProdTypes
+        ProdPhysic
+        ProdBase
+        ProdPacking
+        PishFactor = 20
+        Factor = 21
+        FactorOther = 24
+        SellFactor = 25
+        FactorA5 = 27
+        FactorOtherA5 = 30
+        TaxUnits = 101
+        Arz = 202
+    End Enum
+    Public Enum ChequeStatus
+        Normal
+        Cashed
+        WaitToCash
+        Returned
+        CashedReturned
+        ''' <summary>
+        ''' 255 lies outside the 0 to 4 used by the other statuses.
+        ''' </summary>
+        All = 255
+    End Enum
+    Public Enum BookType
+        ''' <summary>
+        ''' None takes -1 so that Ledger starts at 0.
+        ''' </summary>
+        None = -1
+        Ledger
+        Control
+        Detail1
+        Detail2
+        Journal
+    End Enum
+    Public Enum AccSellectType
+        Full
+        Control
+        Detail1
+        Detail2
+    End Enum
+    Public Enum AccType
+        AccTypePayable
+        AccTypeReceivable
+        AccTypePerson
+        AccTypeCompany
+        AccTypeWarehouse
+        AccTypePayment
+    End Enum
+    Public Enum ChickenReportType
+        List
+        Address
+        CancelList
+        Barnameh
+        Trucks
+        Documented
+        List2
+        Form1
+        Form2
+        Dirkard
+        ByOrder
+    End Enum
+    ''' <summary>
+    ''' The first eleven members match ChickenReportType by name and value (ByOrder = 10). Daily
+    ''' onwards are 11 to 14.
+    ''' </summary>
+    Public Enum SellFactorReportType
+        List
+        Address
+        CancelList
+        Barnameh
+        Trucks
+        Documented
+        List2
+        Form1
+        Form2
+        Dirkard
+        ByOrder
+        Daily
+        Vizitor
+        FormMore
+        List3
+    End Enum
+    Public Enum FactorReportType
+        FactorList
+        ReturnList
+        PishList
+        FactorByOrder
+        FactorByPerson
+        ReturnByOrder
+        ReturnByPerson
+        PishByOrder
+        PishByPerson
+        FactorSummary
+        ReturnSummary
+        PishSummary
+        ByPersonOrder
+        Address
+        List
+        CancelList
+        Barnameh
+        Trucks
+        KharidList
+        KharidByOrder
+        KharidByPerson
+        KharidSummary
+        KharidReturnList
+        KharidReturnByOrder
+        KharidReturnByPerson
+        KharidReturnSummary
+        KharidGheirRasmiList
+        KharidGheirRasmiByOrder
+        KharidGheirRasmiByPerson
+        KharidGheirRasmiSummary
+        FactorOrderList
+    End Enum
+    Public Enum SellFactorStatisticType
+        List
+    End Enum
+    Public Enum SellFactorBenefitType
+        List
+    End Enum
+    Public Enum SellFactorSummaryType
+        fstSeller
+        fstBuyer
+        fstOrder
+        fstSource
+        fstAllSeller
+        fstAllBuyer
+        fstAllOrder
+        fstAllSource
+    End Enum
+    Public Enum ChequeAccountType
+        InCredit
+        InOwner
+        OutDebit
+    End Enum
+    Public Enum CodeTypes
+        AccCode
+        IranCode
+        BarCode
+        StandardCode
+    End Enum
+    Public Enum CommitteeType1
+        ctNone
+        ctCredit
+        ctDebit
+        ctIncome
+        ctOutcome
+        ctSpecial
+        ctAgreement
+        ctWarehouser
+        ctFound
+    End Enum
+    Public Enum CommitteeType2
+        ctNone
+        ctDaraeeJari
+        ctDaraeeSabetMashhood
+        ctDaraeeNamashhood
+        ctDaraeeSarmayeBoland
+        ctDaraeeSayer
+        ctBedehiJari
+        ctBedehiBoland
+        ctHoghooghSahamdaran
+        ctForoshVaDaramad
+        ctHazinehTolid
+        ctHazinehKhadamat
+        ctHazinehEdari
+        ctHazinehTozi
+        ctHazinehMali
+        ctHazinehSayer
+        ctEntezami
+        ctEntezamiTaraf
+        ctGaradadha
+        ctGeymatTamamShodeh
+    End Enum
+    Public Enum WarehouseType
+        Input
+        Output
+        Initial
+        InReturn
+        OutReturn
+        AmaniOur
+        AmaniOurReturn
+        AmaniOther
+        AmaniOtherReturn
+        InTolid
+        InTolidReturn
+        SellOut
+        MoveFrom
+        SellReturnOld
+        ''' <summary>
+        ''' MoveTo jumps to 120, which makes SellReturn 121. These are the codes used in
+        ''' WareTypeInputs and WareTypeOutputs.
+        ''' </summary>
+        MoveTo = 120
+        SellReturn
+    End Enum
+    ''' <summary>
+    ''' These values do not line up with WarehouseType: Input is 2 here but 0 there, so a value cast
+    ''' from one enum to the other names a different movement.
+    ''' </summary>
+    Public Enum WarehouseReport
+        Book
+        Balance
+        Input
+        Output
+        Initial
+        InReturn
+        OutReturn
+        AmaniOur
+        AmaniOurReturn
+        AmaniOther
+        AmaniOtherReturn
+        InTolid
+        InTolidReturn
+        SellOut
+        Move
+        SellReturn
+        Balance8Col
+    End Enum
+    Public Enum FactorType
+        PishFactor
+        Factor
+        FactorReturn
+        PishFrosh
+        GheirRasmi
+        SellAndBuy
+        SellAndBuyPish
+        SellAndBuyGheir
+        Kharid
+        KharidReturn
+        KharidGheirRasmi
+        ''' <summary>
+        ''' Ebtal is 1000, set apart from the running values 0 to 10.
+        ''' </summary>
+        Ebtal = 1000
+    End Enum
+    ''' <summary>
+    ''' Returns False only for SellAndBuy, SellAndBuyPish and SellAndBuyGheir (5 to 7). Every other
+    ''' value, Ebtal included, counts as saveable.
+    ''' </summary>
+    Public Shared ReadOnly Property SaveableFactorType(Type As AccTypes.FactorType) As Boolean
+        Get
+            Return (Type <> AccTypes.FactorType.SellAndBuy AndAlso Type <> AccTypes.FactorType.SellAndBuyGheir AndAlso Type <> AccTypes.FactorType.SellAndBuyPish)
+        End Get
+    End Property
+End Class
