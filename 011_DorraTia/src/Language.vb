@@ -423,6 +423,14 @@ Public Class Language
     End Function
 
     ''' <summary>
+    ''' StandardText with Persian digits, for text shown in the ledger lists ("Create farsi number"):
+    ''' letters are folded as everywhere else, so the list's search still matches.
+    ''' </summary>
+    Public Shared Function StandardTextPer(ByVal sValue As String, ByVal ForSelect As Boolean) As String
+        Return StandardText(sValue, ForSelect, True)
+    End Function
+
+    ''' <summary>
     ''' Not an exact inverse of StandardText. All yeh forms folded to 1610 come back as 1740, and
     ''' bracket escapes and the Arabic percent sign stay as they are.
     ''' </summary>

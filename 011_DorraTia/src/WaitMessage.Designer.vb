@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Public Class WaitMessage
+Partial Public Class WaitMessage
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.

@@ -1,4 +1,4 @@
-Public Class WaitMessage
+Partial Public Class WaitMessage
 
     Private Shared f As New WaitMessage()
 
