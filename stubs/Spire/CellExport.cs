@@ -34,26 +34,26 @@ namespace Spire.DataExport.XLS
         public VerticalAlignment Vertical { get; set; }
     }
 
-    public class CellFormat
+    public class XlsCellFormat
     {
         public XlsFont Font { get; } = new XlsFont();
         public XlsAlignment Alignment { get; } = new XlsAlignment();
     }
 
-    public class SheetOptions
+    public class XlsSheetOptions
     {
-        public CellFormat AggregateFormat { get; } = new CellFormat();
-        public CellFormat CustomDataFormat { get; } = new CellFormat();
+        public XlsCellFormat AggregateFormat { get; } = new XlsCellFormat();
+        public XlsCellFormat CustomDataFormat { get; } = new XlsCellFormat();
         public XlsFont DefaultFont { get; } = new XlsFont();
-        public CellFormat FooterFormat { get; } = new CellFormat();
-        public CellFormat HeaderFormat { get; } = new CellFormat();
-        public CellFormat HyperlinkFormat { get; } = new CellFormat();
-        public CellFormat NoteFormat { get; } = new CellFormat();
-        public CellFormat TitlesFormat { get; } = new CellFormat();
+        public XlsCellFormat FooterFormat { get; } = new XlsCellFormat();
+        public XlsCellFormat HeaderFormat { get; } = new XlsCellFormat();
+        public XlsCellFormat HyperlinkFormat { get; } = new XlsCellFormat();
+        public XlsCellFormat NoteFormat { get; } = new XlsCellFormat();
+        public XlsCellFormat TitlesFormat { get; } = new XlsCellFormat();
     }
 
     /// <summary>Excel number formats for each kind of column.</summary>
-    public class DataFormats
+    public class XlsDataFormats
     {
         public string CultureName { get; set; }
         public string Currency { get; set; }
@@ -63,7 +63,7 @@ namespace Spire.DataExport.XLS
         public string Time { get; set; }
     }
 
-    public class ExportOptions
+    public class XlsExportOptions
     {
         public bool DisableControls { get; set; }
         public bool WaitCursor { get; set; }
@@ -75,13 +75,13 @@ namespace Spire.DataExport.XLS
         public bool AutoFitColWidth { get; set; }
         public bool AutoFitTitleWidth { get; set; }
         public CultureInfo Culture { get; set; }
-        public DataFormats DataFormats { get; } = new DataFormats();
+        public XlsDataFormats DataFormats { get; } = new XlsDataFormats();
         public ExportSource DataSource { get; set; }
         public DataTable DataTable { get; set; }
         public string FileName { get; set; }
-        public ExportOptions Options { get; } = new ExportOptions();
+        public XlsExportOptions Options { get; } = new XlsExportOptions();
         public string SheetName { get; set; }
-        public SheetOptions SheetOptions { get; } = new SheetOptions();
+        public XlsSheetOptions SheetOptions { get; } = new XlsSheetOptions();
 
         /// <summary>Writes DataTable to FileName: a title row of the column captions, then one row per data row.</summary>
         public void SaveToFile()

@@ -12,7 +12,6 @@ namespace Telerik.WinControls.UI
 
     public partial class RadButton : Button, ISupportInitialize
     {
-        public string ThemeName { get; set; }
         /// <summary>Which of text and image the button shows; the stand-in keeps the WinForms look.</summary>
         public DisplayStyle DisplayStyle { get; set; } = DisplayStyle.ImageAndText;
         public ContentAlignment TextAlignment { get { return TextAlign; } set { TextAlign = value; } }
@@ -22,7 +21,7 @@ namespace Telerik.WinControls.UI
         public void EndInit() { }
     }
 
-    public class StateChangedEventArgs : EventArgs
+    public partial class StateChangedEventArgs : EventArgs
     {
         public StateChangedEventArgs(ToggleState toggleState) { ToggleState = toggleState; }
         public ToggleState ToggleState { get; private set; }
@@ -44,8 +43,20 @@ namespace Telerik.WinControls.UI
             set { CheckState = value == ToggleState.On ? CheckState.Checked : value == ToggleState.Indeterminate ? CheckState.Indeterminate : CheckState.Unchecked; }
         }
 
+        private CheckState raisedState = CheckState.Unchecked;
+
+        protected override void OnCheckedChanged(EventArgs e)
+        {
+            base.OnCheckedChanged(e);
+            // Mono's CheckBox raises CheckedChanged alone when Checked is set; the state change is
+            // raised here then, once.
+            if (CheckState != raisedState) OnCheckStateChanged(e);
+        }
+
         protected override void OnCheckStateChanged(EventArgs e)
         {
+            if (CheckState == raisedState) return;
+            raisedState = CheckState;
             base.OnCheckStateChanged(e);
             StateChangedEventHandler handler = ToggleStateChanged;
             if (handler != null) handler(this, new StateChangedEventArgs(ToggleState));
@@ -74,6 +85,20 @@ namespace Telerik.WinControls.UI
         {
             if (!Checked) Checked = true;
             base.OnClick(e);
+        }
+
+        /// <summary>Draws a round glyph instead of the check box's square.</summary>
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            e.Graphics.Clear(BackColor);
+            bool rtl = RightToLeft == RightToLeft.Yes;
+            const int glyph = 13;
+            int top = (ClientSize.Height - glyph) / 2;
+            Rectangle box = new Rectangle(rtl ? ClientSize.Width - glyph - 1 : 1, top, glyph, glyph);
+            ControlPaint.DrawRadioButton(e.Graphics, box, (Checked ? ButtonState.Checked : ButtonState.Normal) | (Enabled ? 0 : ButtonState.Inactive));
+            Rectangle text = new Rectangle(rtl ? 0 : glyph + 4, 0, ClientSize.Width - glyph - 4, ClientSize.Height);
+            TextFormatFlags flags = TextFormatFlags.VerticalCenter | (rtl ? TextFormatFlags.Right | TextFormatFlags.RightToLeft : TextFormatFlags.Left);
+            TextRenderer.DrawText(e.Graphics, Text, Font, text, Enabled ? ForeColor : SystemColors.GrayText, flags);
         }
 
         protected override void OnCheckedChanged(EventArgs e)

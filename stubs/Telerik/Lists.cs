@@ -10,7 +10,7 @@ using Telerik.WinControls.UI.Data;
 
 namespace Telerik.WinControls.UI.Data
 {
-    public class PositionChangedEventArgs : EventArgs
+    public partial class PositionChangedEventArgs : EventArgs
     {
         public PositionChangedEventArgs(int position) { Position = position; }
         public int Position { get; private set; }
@@ -36,7 +36,7 @@ namespace Telerik.WinControls.UI
     {
         private readonly ListBox.ObjectCollection shown;
 
-        public RadListDataItemCollection(ListBox.ObjectCollection shown) { this.shown = shown; }
+        internal RadListDataItemCollection(ListBox.ObjectCollection shown) { this.shown = shown; }
 
         public RadListDataItem Add(string text)
         {
@@ -94,7 +94,6 @@ namespace Telerik.WinControls.UI
         public new RadListDataItem SelectedItem
         {
             get { return SelectedIndex >= 0 && SelectedIndex < items.Count ? items[SelectedIndex] : null; }
-            set { SelectedIndex = items.IndexOf(value); }
         }
 
         public string ThemeName { get; set; }
@@ -136,7 +135,7 @@ namespace Telerik.WinControls.UI
 
         public ListViewDataItemGroup(string text) { group = new ListViewGroup(text); }
 
-        public ListViewGroup Group { get { return group; } }
+        internal ListViewGroup Group { get { return group; } }
         public string Text { get { return group.Header; } set { group.Header = value; } }
     }
 
@@ -144,7 +143,7 @@ namespace Telerik.WinControls.UI
     {
         private readonly ListViewGroupCollection shown;
 
-        public ListViewDataItemGroupCollection(ListViewGroupCollection shown) { this.shown = shown; }
+        internal ListViewDataItemGroupCollection(ListViewGroupCollection shown) { this.shown = shown; }
 
         public void AddRange(ListViewDataItemGroup[] groups)
         {

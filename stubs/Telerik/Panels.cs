@@ -59,9 +59,9 @@ namespace Telerik.WinControls.UI
         public RadEasingType AnimationEasingType { get; set; }
         public Rectangle OwnerBoundsCache { get; set; }
         public bool AutoScroll { get { return panelContainer.AutoScroll; } set { panelContainer.AutoScroll = value; } }
-        public bool IsExpanded { get; private set; } = true;
+        private bool IsExpanded = true;
 
-        public void Collapse()
+        private void Collapse()
         {
             if (!IsExpanded) return;
             expandedHeight = Height;
@@ -70,7 +70,7 @@ namespace Telerik.WinControls.UI
             Height = header.Height;
         }
 
-        public void Expand()
+        private void Expand()
         {
             if (IsExpanded) return;
             panelContainer.Visible = true;

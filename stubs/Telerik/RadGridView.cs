@@ -18,7 +18,7 @@ namespace Telerik.WinControls.UI
         private readonly RadGridView grid;
         private bool enableAlternatingRowColor;
 
-        public GridViewTemplate(RadGridView grid) { this.grid = grid; }
+        internal GridViewTemplate(RadGridView grid) { this.grid = grid; }
 
         public bool AllowAddNewRow { get { return grid.AllowUserToAddRows; } set { grid.AllowUserToAddRows = value; } }
         public bool AllowDeleteRow { get { return grid.AllowUserToDeleteRows; } set { grid.AllowUserToDeleteRows = value; } }
