@@ -7,10 +7,10 @@ Imports AccWin.AccTools.AccTypes
 Imports AccWin.AccData.TableDefinitions
 Imports System.ComponentModel
 Imports AccWin.FenletorTools
-Imports AccWin.AccWinData.dsReports
+Imports AccWinData.dsReports
 Imports AccWin.AccTools.SharedData
 Imports Telerik.WinControls.UI
-Imports AccWin.AccWinData
+Imports AccWinData
 Imports System.Data.SqlClient
 Imports AccWin.AccData.TableDef
 Public Class BalanceCostCenterPanel
@@ -74,9 +74,9 @@ Public Class BalanceCostCenterPanel
         cbCurYear_CheckedChanged(Nothing, Nothing)
         _IsCostCenter = IsCostCenter
         If IsCostCenter Then
-            Me.Text = "تراز به تفکیک " & AppConfig.DefDocument.CostCenterText
+            Me.Text = "تراز به تفکیک " & AppConfig.DefDocument.CostCenter
         Else
-            Me.Text = "تراز به تفکیک " & AppConfig.DefDocument.ProjectText
+            Me.Text = "تراز به تفکیک " & AppConfig.DefDocument.Project
         End If
     End Sub
     Private Sub BalancePanelRev_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -143,63 +143,15 @@ Public Class BalanceCostCenterPanel
         Description = Desc
         btnPrint_Click(sender, Nothing)
     End Sub
-    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim frm As New PrinterOptions
-        ' Six-column output cannot use A4 portrait. With orientation setting 1 it switches to
-        ' landscape instead.
-        If cb6Col.Checked Then frm.rbA4Portrait.Enabled = False
-
-        Select Case AccToolsSettings.ReportPaperOrient
-            Case 1
-                If cb6Col.Checked Then
-                    frm.rbA4Landscape.IsChecked = True
-                Else
-                    frm.rbA4Portrait.IsChecked = True
-                End If
-            Case 2 : frm.rbA4Landscape.IsChecked = True
-            Case 3 : frm.rbA3Portrait.IsChecked = True
-        End Select
-        ' sender is late-bound here. When printing starts from BalanceCostCenterShow, the print
-        ' region is offered, and a visible selection-sum panel preselects "print selected".
-        If sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
-            frm.gbPrintRegion.Enabled = True
-            If CType(sender.FindForm, BalanceCostCenterShow).pnlSelectionSum.Visible Then
-                frm.rbPrintSelected.IsChecked = True
-            Else
-                frm.rbPrintAll.IsChecked = True
-            End If
-        End If
-        frm.cbUseAlternate.Enabled = True
-        frm.cbMultiLine.Enabled = True
-
-        If frm.ShowDialog <> DialogResult.OK Then Exit Sub
-        Dim rpt As New BalancePrint
-        Dim WhereStr As String = ""
-        Dim AccTitle As String
-        Dim CodeStr As String
-        If Me.acAccount.SelectedRow IsNot Nothing Then
-            AccTitle = acAccount.SelectedRow("Title")
-            CodeStr = acAccount.SelectedRow("Code")
-        Else
-            AccTitle = String.Empty
-            CodeStr = String.Empty
-        End If
-        Dim sFrom As String
-        Dim sTo As String
-        ' "All" takes the date path. The date panel is disabled then, so the range stays the
-        ' first-to-last document dates loaded in Ledger_Load.
-        If rbByDate.Checked OrElse rbByAll.Checked Then
-            sFrom = "از تاریخ: " & txtDateFrom.DateValue.Value(AppConfig.Company.TarikhShamsi,, Not AppConfig.Company.TarikhBaGharn)
-            sTo = "تا تاریخ: " & txtDateTo.DateValue.Value(AppConfig.Company.TarikhShamsi,, Not AppConfig.Company.TarikhBaGharn)
-            Me.daBalanceCostCenterReport.SelectCommand.Parameters("@ByDate").Value = 1
-            Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@ByDate").Value = 1
-        Else
-            sFrom = "از سند:" & txtDocFrom.Value
-            sTo = "تا سند:" & txtDocTo.Value
-            Me.daBalanceCostCenterReport.SelectCommand.Parameters("@ByDate").Value = 0
-            Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@ByDate").Value = 0
-        End If
-
+    ''' <summary>
+    ''' Fills dsMain with the balance by cost center (or project) of the range and account chosen
+    ''' here, with the opening columns merged in for the six-column form. The show window loads
+    ''' its list the same way.
+    ''' </summary>
+    Friend Sub FillBalance(ByVal dsMain As dsReports.AccBalanceReportDataTable)
+        Dim ByDate As Integer = If(rbByDate.Checked OrElse rbByAll.Checked, 1, 0)
+        Me.daBalanceCostCenterReport.SelectCommand.Parameters("@ByDate").Value = ByDate
+        Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@ByDate").Value = ByDate
         ' Dates and document numbers are always both sent. @ByDate decides which pair the
         ' procedures use.
         Me.daBalanceCostCenterReport.SelectCommand.Parameters("@StartDate").Value = txtDateFrom.DateValue.GeorgianValue
@@ -249,26 +201,80 @@ Public Class BalanceCostCenterPanel
             If acAccount.SelectedAcc.DetailID2 > 0 Then w &= " AND Docs.DetailID2=" & acAccount.SelectedAcc.DetailID2
             daBalanceCostCenterReport.SelectCommand.Parameters("@WhereStr").Value = w
         End If
-
-
-        Dim dsMain As New dsReports.AccBalanceReportDataTable
         Dim dsInitial As New dsReports.AccBalanceReportDataTable
-        Dim pageNum As Integer = 1
         ' Both adapters are pointed at MainConnection before filling, so the designer connection
         ' string is not used here.
         daBalanceCostCenterReport.SelectCommand.Connection = MainConnection
         daBalanceCostCenterReportInitial.SelectCommand.Connection = MainConnection
+        Me.daBalanceCostCenterReport.Fill(dsMain)
+        If cb6Col.Checked Then
+            daBalanceCostCenterReportInitial.Fill(dsInitial)
+            CombineTables(dsMain, dsInitial)
+        End If
+    End Sub
+
+    Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        Dim frm As New PrinterOptions
+        ' Six-column output cannot use A4 portrait. With orientation setting 1 it switches to
+        ' landscape instead.
+        If cb6Col.Checked Then frm.rbA4Portrait.Enabled = False
+
+        Select Case AccToolsSettings.ReportPaperOrient
+            Case 1
+                If cb6Col.Checked Then
+                    frm.rbA4Landscape.IsChecked = True
+                Else
+                    frm.rbA4Portrait.IsChecked = True
+                End If
+            Case 2 : frm.rbA4Landscape.IsChecked = True
+            Case 3 : frm.rbA3Portrait.IsChecked = True
+        End Select
+        ' sender is late-bound here. When printing starts from BalanceCostCenterShow, the print
+        ' region is offered, and a visible selection-sum panel preselects "print selected".
+        If sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
+            frm.gbPrintRegion.Enabled = True
+            If CType(sender.FindForm, BalanceCostCenterShow).pnlSelectionSum.Visible Then
+                frm.rbPrintSelected.IsChecked = True
+            Else
+                frm.rbPrintAll.IsChecked = True
+            End If
+        End If
+        frm.cbUseAlternate.Enabled = True
+        frm.cbMultiLine.Enabled = True
+
+        If frm.ShowDialog <> DialogResult.OK Then Exit Sub
+        Dim rpt As New BalancePrint
+        Dim WhereStr As String = ""
+        Dim AccTitle As String
+        Dim CodeStr As String
+        If Me.acAccount.SelectedRow IsNot Nothing Then
+            AccTitle = acAccount.SelectedRow("Title")
+            CodeStr = acAccount.SelectedRow("Code")
+        Else
+            AccTitle = String.Empty
+            CodeStr = String.Empty
+        End If
+        Dim sFrom As String
+        Dim sTo As String
+        ' "All" takes the date path. The date panel is disabled then, so the range stays the
+        ' first-to-last document dates loaded in Ledger_Load.
+        If rbByDate.Checked OrElse rbByAll.Checked Then
+            sFrom = "از تاریخ: " & txtDateFrom.DateValue.Value(AppConfig.Company.TarikhShamsi,, Not AppConfig.Company.TarikhBaGharn)
+            sTo = "تا تاریخ: " & txtDateTo.DateValue.Value(AppConfig.Company.TarikhShamsi,, Not AppConfig.Company.TarikhBaGharn)
+        Else
+            sFrom = "از سند:" & txtDocFrom.Value
+            sTo = "تا سند:" & txtDocTo.Value
+        End If
+
+
+
+        Dim dsMain As New dsReports.AccBalanceReportDataTable
+        Dim pageNum As Integer = 1
         Dim dsMainSel As New dsReports.AccBalanceReportDataTable
         Dim dsMainUnSel As New dsReports.AccBalanceReportDataTable
         Dim dsInitialSel As New dsReports.AccBalanceReportDataTable
         Dim dsInitialUnSel As New dsReports.AccBalanceReportDataTable
-        Me.daBalanceCostCenterReport.Fill(dsMain)
-
-        If cb6Col.Checked Then
-            dsInitial.Clear()
-            daBalanceCostCenterReportInitial.Fill(dsInitial)
-            CombineTables(dsMain, dsInitial)
-        End If
+        FillBalance(dsMain)
         dsMain.DefaultView.Sort = "AccCode"
         If sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
             If CType(sender.FindForm, BalanceCostCenterShow).grdMainNoAutoSize.IsAnySelected Then

@@ -133,7 +133,7 @@ Partial Public Class BalancePanel
     ''' <summary>
     ''' When rbByAll is checked, both range panels are disabled.
     ''' </summary>
-    Private Sub rbByDate_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbByDocNo.CheckStateChanged, rbByDate.CheckStateChanged, rbByAll.CheckStateChanged
+    Private Sub rbByDate_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbByDocNo.CheckStateChanged, rbByDate.CheckStateChanged, rbByAll.CheckStateChanged, rbByDocNo.ToggleStateChanged, rbByDate.ToggleStateChanged, rbByAll.ToggleStateChanged
         pnlByDate.Enabled = rbByDate.IsChecked
         pnlByDocNo.Enabled = rbByDocNo.IsChecked
     End Sub

@@ -154,7 +154,7 @@ Partial Public Class BalancePanel
                             daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                             daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                             daBalanceReportInitial.Fill(dtInitial)
-                            CombineTables(dt, dtInitial)
+                            BalanceShow.CombineTables(dt, dtInitial)
                         End If
                     Else
                         ' currReportCount numbers the groups within this company and starts
@@ -183,7 +183,7 @@ Partial Public Class BalancePanel
                                     daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                     daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                     daBalanceReportInitial.Fill(dtInitial)
-                                    CombineTables(InitialTbl, dtInitial)
+                                    BalanceShow.CombineTables(InitialTbl, dtInitial)
                                 End If
                                 ' Only total accounts (ControlID 0) open a group here. Each
                                 ' one adds its header and then fills that account's children
@@ -230,7 +230,7 @@ Partial Public Class BalancePanel
                                             daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                             daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                             daBalanceReportInitial.Fill(dtInitial)
-                                            CombineTables(dt, dtInitial)
+                                            BalanceShow.CombineTables(dt, dtInitial)
                                         End If
                                         For Each balanceRow As dsReports.AccBalanceReportRow In dt
                                             ' A row whose ReportCount is still zero or less has
@@ -281,7 +281,7 @@ Partial Public Class BalancePanel
                                     daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                     daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                     daBalanceReportInitial.Fill(dtInitial)
-                                    CombineTables(InitialTbl, dtInitial)
+                                    BalanceShow.CombineTables(InitialTbl, dtInitial)
                                 End If
                                 For Each accRow As dsAccounts.AccListRow In dsAcc.AccList
                                     If accRow.ControlID = 0 Then
@@ -306,7 +306,7 @@ Partial Public Class BalancePanel
                                             daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                             daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                             daBalanceReportInitial.Fill(dtInitial)
-                                            CombineTables(InitialTbl, dtInitial)
+                                            BalanceShow.CombineTables(InitialTbl, dtInitial)
                                         End If
                                     End If
                                 Next
@@ -395,7 +395,7 @@ Partial Public Class BalancePanel
                                             daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                             daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                             daBalanceReportInitial.Fill(dtInitial)
-                                            CombineTables(dt, dtInitial)
+                                            BalanceShow.CombineTables(dt, dtInitial)
                                         End If
                                         For Each balanceRow As dsReports.AccBalanceReportRow In dt
                                             If balanceRow.ReportCount <= 0 Then
@@ -459,7 +459,7 @@ Partial Public Class BalancePanel
                                             daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                             daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                             daBalanceReportInitial.Fill(dtInitial)
-                                            CombineTables(InitialTbl, dtInitial)
+                                            BalanceShow.CombineTables(InitialTbl, dtInitial)
                                         End If
 
 
@@ -507,7 +507,7 @@ Partial Public Class BalancePanel
                                             daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = CostCenterFilter
                                             daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = ProjectFilter
                                             daBalanceReportInitial.Fill(dtInitial)
-                                            CombineTables(dt, dtInitial)
+                                            BalanceShow.CombineTables(dt, dtInitial)
                                         End If
                                         For Each balanceRow As dsReports.AccBalanceReportRow In dt
                                             If balanceRow.ReportCount <= 0 Then

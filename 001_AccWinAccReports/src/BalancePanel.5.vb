@@ -272,7 +272,7 @@ Partial Public Class BalancePanel
                         daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                         daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                         daBalanceReportInitial.Fill(qE)
-                        CombineTables(qS, qE)
+                        BalanceShow.CombineTables(qS, qE)
                     End If
                 ElseIf _Type = 1 Then
                     ' qCount is an Int16, so this level can number at most 32767 groups.
@@ -298,7 +298,7 @@ Partial Public Class BalancePanel
                         daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                         daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                         daBalanceReportInitial.Fill(qE)
-                        CombineTables(dtD, qE)
+                        BalanceShow.CombineTables(dtD, qE)
                     End If
 
                     ' Headings get Level 1 (qDepth - 1), and fetched children get Level 2.
@@ -372,7 +372,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(qS, qE)
+                                BalanceShow.CombineTables(qS, qE)
                             End If
                             ' The loop treats a ReportCount at or below zero as not yet
                             ' stamped. Heading rows added above already carry qCount, so only
@@ -426,7 +426,7 @@ Partial Public Class BalancePanel
                         daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                         daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                         daBalanceReportInitial.Fill(qE)
-                        CombineTables(dtD, qE)
+                        BalanceShow.CombineTables(dtD, qE)
                     End If
 
                     ' Each total account's children are appended to dtD after the top-level
@@ -451,7 +451,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(dtD, qE)
+                                BalanceShow.CombineTables(dtD, qE)
                             End If
                         End If
                     Next
@@ -595,7 +595,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(qS, qE)
+                                BalanceShow.CombineTables(qS, qE)
                             End If
                             For Each qRow As dsReports.AccBalanceReportRow In qS
                                 If qRow.ReportCount <= 0 Then
@@ -639,7 +639,7 @@ Partial Public Class BalancePanel
                         daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                         daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                         daBalanceReportInitial.Fill(qE)
-                        CombineTables(dtD, qE)
+                        BalanceShow.CombineTables(dtD, qE)
                     End If
 
                     For Each qAcc As AccWinData.dsAccounts.AccListRow In SharedData.dsoAccounts.AccList
@@ -661,7 +661,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(dtD, qE)
+                                BalanceShow.CombineTables(dtD, qE)
                             End If
                         End If
                     Next
@@ -804,7 +804,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(dtC, qE)
+                                BalanceShow.CombineTables(dtC, qE)
                             End If
                             For Each qRow As dsReports.AccBalanceReportRow In qS
                                 If qRow.ReportCount <= 0 Then
@@ -875,7 +875,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(dtA, qE)
+                                BalanceShow.CombineTables(dtA, qE)
                             End If
                             If qParentRow IsNot Nothing Then
                                 ' An empty dtA means the detail account has no children under
@@ -941,7 +941,7 @@ Partial Public Class BalancePanel
                                 daBalanceReportInitial.SelectCommand.Parameters("@CostCenterFilter").Value = qCostFilter
                                 daBalanceReportInitial.SelectCommand.Parameters("@ProjectFilter").Value = qProjectFilter
                                 daBalanceReportInitial.Fill(qE)
-                                CombineTables(qS, qE)
+                                BalanceShow.CombineTables(qS, qE)
                             End If
                             ' At this level new rows are only stamped. No leaf is moved down
                             ' to qDepth.

@@ -28,7 +28,7 @@ Partial Public Class BalancePanel
             tcMain.TabPages.Remove(tpCostCenter)
         Else
             If AccTools.SharedData.AppConfig.DefDocument.ShowCostCenter AndAlso AccTools.SharedData.AppConfig.DefDocument.ShowProject Then
-                tpCostCenter.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenterText & " / " & AccTools.SharedData.AppConfig.DefDocument.Project
+                tpCostCenter.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenter & " / " & AccTools.SharedData.AppConfig.DefDocument.Project
             ElseIf AccTools.SharedData.AppConfig.DefDocument.ShowCostCenter Then
                 tpCostCenter.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenter
             ElseIf AccTools.SharedData.AppConfig.DefDocument.ShowProject Then
@@ -61,7 +61,7 @@ Partial Public Class BalancePanel
         ' The bare company term is set first and copied to the "to" label. The radio captions are
         ' built from it before the " از:" / " تا:" suffixes are added. For example, with term T
         ' the range option reads "محدوده T مشخص شده" and the label ends as "T از:".
-        lblCostCenterFrom.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenterText
+        lblCostCenterFrom.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenter
         lblCostCenterTo.Text = lblCostCenterFrom.Text
         rbCostCenterRange.Text = "محدوده " & lblCostCenterFrom.Text & " مشخص شده"
         rbCostCenterDar.Text = "دارای " & lblCostCenterFrom.Text
@@ -73,7 +73,7 @@ Partial Public Class BalancePanel
 
         ' Same order as for cost centers: the term is copied, the captions are built, and only
         ' then are the suffixes added.
-        lblProjectFrom.Text = AccTools.SharedData.AppConfig.DefDocument.ProjectText
+        lblProjectFrom.Text = AccTools.SharedData.AppConfig.DefDocument.Project
         lblProjectTo.Text = lblProjectFrom.Text
         rbProjectRange.Text = "محدوده " & lblProjectFrom.Text & " مشخص شده"
         rbProjectDar.Text = "دارای " & lblProjectFrom.Text

@@ -7,7 +7,6 @@ Imports AccWin.AccTools.Tools
 
 Partial Public Class BalanceShow
     Inherits AccTools.BaseFormRad
-    Dim MySearch As AccData.balance_search_values
     Dim dsMainInitial As New dsReports
     Dim dtTemp As New dsReports.AccBalanceReportDataTable
     Dim dtTemp2 As New dsReports.AccBalanceReportDataTable

@@ -7,7 +7,7 @@ Public Class ChequeIn
     Implements IDisposable
 
     Private LockTrans As SqlTransaction = Nothing
-    Private Const MyIsolation = IsolationLevel.ReadCommitted
+    Private Const MyIsolation As IsolationLevel = IsolationLevel.ReadCommitted
     Private ConnIsMine As Boolean = False
     Protected disposed As Boolean = False
     Protected Overridable Overloads Sub Dispose(ByVal disposing As Boolean)

@@ -78,7 +78,7 @@ Public Class ChequePanel
             Height = 370
         Else
             If AppConfig.DefDocument.ShowCostCenter AndAlso AppConfig.DefDocument.ShowProject Then
-                ccPanel.HeaderText = AppConfig.DefDocument.CostCenterText & " / " & AppConfig.DefDocument.Project
+                ccPanel.HeaderText = AppConfig.DefDocument.CostCenter & " / " & AppConfig.DefDocument.Project
                 Height = 650
             ElseIf AppConfig.DefDocument.ShowCostCenter Then
                 ccPanel.Text = AppConfig.DefDocument.CostCenter
@@ -101,7 +101,7 @@ Public Class ChequePanel
         ' with only its own " از:" or " تا:".
         lblCostCenterFrom.Text = AppConfig.DefDocument.CostCenter
         lblCostCenterTo.Text = lblCostCenterFrom.Text
-        rbCostCenterRange.Text = "محدوده " & AppConfig.DefDocument.CostCenterText & " مشخص شده"
+        rbCostCenterRange.Text = "محدوده " & AppConfig.DefDocument.CostCenter & " مشخص شده"
         rbCostCenterDar.Text = "دارای " & AppConfig.DefDocument.CostCenter
         rbCostCenterNaDar.Text = "بدون " & AppConfig.DefDocument.CostCenter
 
@@ -110,7 +110,7 @@ Public Class ChequePanel
 
         lblProjectFrom.Text = AppConfig.DefDocument.Project
         lblProjectTo.Text = lblProjectFrom.Text
-        rbProjectRange.Text = "محدوده " & AppConfig.DefDocument.ProjectText & " مشخص شده"
+        rbProjectRange.Text = "محدوده " & AppConfig.DefDocument.Project & " مشخص شده"
         rbProjectDar.Text = "دارای " & AppConfig.DefDocument.Project
         rbProjectNaDar.Text = "بدون " & AppConfig.DefDocument.Project
 

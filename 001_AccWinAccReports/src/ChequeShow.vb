@@ -271,14 +271,14 @@ Public Class ChequeShow
             grdMain.DataSource = Nothing
 
             If AppConfig.DefDocument.ShowCostCenter Then
-                dgcCostCenterTitle.HeaderText = AppConfig.DefDocument.CostCenterText
+                dgcCostCenterTitle.HeaderText = AppConfig.DefDocument.CostCenter
                 dgcCostCenterTitle.Visible = True
             Else
                 dgcCostCenterTitle.Visible = False
             End If
 
             If AppConfig.DefDocument.ShowProject Then
-                dgcProjectTitle.HeaderText = AppConfig.DefDocument.ProjectText
+                dgcProjectTitle.HeaderText = AppConfig.DefDocument.Project
                 dgcProjectTitle.Visible = True
             Else
                 dgcProjectTitle.Visible = False

@@ -6,7 +6,7 @@ Imports AccWin.AccTools
 Imports AccWin.AccTools.Common
 Imports AccWinData
 Imports DorraTia
-Imports AccWin.AccReports.Doc.ChequeOut
+Imports AccWin.AccReports.ChequeOut
 Imports System.ComponentModel
 Imports AccWin.AccReports.Reports
 Partial Public Class Document

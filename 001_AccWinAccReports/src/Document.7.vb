@@ -8,7 +8,7 @@ Imports AccWin.AccTools.UserManager
 Imports AccWin.AccTools.SecLog
 Imports AccWin.AccTools.SharedData
 Imports AccWin.AccTools.AccTypes
-Imports AccWin.AccWinData.dsAccounts
+Imports AccWinData.dsAccounts
 Imports DorraTia
 
 Partial Public Class Document
@@ -20,7 +20,7 @@ Partial Public Class Document
     ''' This fills AccChequeFree, AccDocHeader and AccDocItem in ds for one cheque number. With no
     ''' match the three tables get no new rows.
     ''' </summary>
-    Public Sub FindChequeFree(ByVal ds As AccWin.AccWinData.dsDoc, _
+    Public Sub FindChequeFree(ByVal ds As AccWinData.dsDoc, _
                             ByVal ChequeNo As Decimal)
         Using cmd As New SqlClient.SqlCommand("", myConnection)
             With cmd
@@ -185,7 +185,7 @@ Partial Public Class Document
     ''' means a row was chosen.
     ''' </summary>
     Public Function FindForCash(ByVal InOutType As Integer, _
-                            ByVal PersonRow As AccWin.AccWinData.dsAccounts.AccListRow, _
+                            ByVal PersonRow As AccWinData.dsAccounts.AccListRow, _
                             ByRef ForType As Integer, ByRef ForID As Long, ByRef Num As Integer, ByRef Warehouse As Integer, _
                             ByRef RemValue As Decimal) As Boolean
 
@@ -270,10 +270,10 @@ Partial Public Class Document
                             ' The ForType passed in by the caller is put on every row unchanged.
                             fm.dsoTemp.ForChequeSelect.AddForChequeSelectRow( _
                                                                          If(fromform = 0, "رسید", "اول دوره"), _
-                                                                         ID, _
+                                                                         Number, _
                                                                          pDate.Value(AppConfig.Company.TarikhShamsi, False, Not AppConfig.Company.TarikhBaGharn, "/"), _
-                                                                         Number, TotalValue, CStr(CashValue), Remainder, _
-                                                                         WarehouseID, CType(ForType, Short))
+                                                                         WarehouseID, TotalValue, CStr(CashValue), Remainder, _
+                                                                         ID, CType(ForType, Short))
                         End If
                     End While
                     r.Close()
@@ -356,7 +356,7 @@ Partial Public Class Document
     ''' This works like FindForCash but for bank-transfer (Paya) payments.
     ''' </summary>
     Public Function FindForPaya(ByVal InOutType As Integer, _
-                            ByVal PersonRow As AccWin.AccWinData.dsAccounts.AccListRow, _
+                            ByVal PersonRow As AccWinData.dsAccounts.AccListRow, _
                             ByRef ForType As Integer, ByRef ForID As Long, ByRef Num As Integer, ByRef Warehouse As Integer, _
                             ByRef RemValue As Decimal) As Boolean
         Using cmd As New SqlClient.SqlCommand("", myConnection)
@@ -424,10 +424,10 @@ Partial Public Class Document
 
                             fm.dsoTemp.ForChequeSelect.AddForChequeSelectRow( _
                                                                          If(fromform = 0, "رسید", "اول دوره"), _
-                                                                         ID, _
+                                                                         Number, _
                                                                          pDate.Value(AppConfig.Company.TarikhShamsi, False, Not AppConfig.Company.TarikhBaGharn, "/"), _
-                                                                         Number, TotalValue, CStr(PayaValue), Remainder, _
-                                                                         WarehouseID, CType(ForType, Short))
+                                                                         WarehouseID, TotalValue, CStr(PayaValue), Remainder, _
+                                                                         ID, CType(ForType, Short))
                         End If
                     End While
                     r.Close()

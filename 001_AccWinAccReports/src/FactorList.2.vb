@@ -4,10 +4,9 @@ Partial Public Class FactorList
     Private ReadOnly DataObj As New Factor
     Private ReadOnly dsoMain As New AccWinData.dsFactor
     ''' <summary>
-    ''' ReadOnly and set here, so every instance of this form lists sale invoices. The type cannot
-    ''' be changed after construction.
+    ''' Sale invoices until Show sets the type to list.
     ''' </summary>
-    Private ReadOnly _Type As AccTools.AccTypes.FactorType = AccTools.AccTypes.FactorType.Sale
+    Private _Type As AccTools.AccTypes.FactorType = AccTools.AccTypes.FactorType.Sale
 
     ''' <summary>
     ''' InitializeComponent must run first. txtDateTo and txtDateFrom are declared without New, so

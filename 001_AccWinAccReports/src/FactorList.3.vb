@@ -51,7 +51,7 @@ Partial Public Class FactorList
                     SumTakhfif += Row.Discont
                 Else
                     Select Case Row.TaxIns
-                        Case Tax.InsStatus.Edited
+                        Case Tax.InsStatus.اصلاحی
                             SumPaied += Row.PaiedPrice
                             SumTotal += Row.TotalPrice
                             SumAvarez += Row.Avarez
@@ -66,7 +66,7 @@ Partial Public Class FactorList
                                 SumHaml -= OldER.Haml
                                 SumTakhfif -= OldER.Discont
                             End If
-                        Case Tax.InsStatus.Cancel
+                        Case Tax.InsStatus.ابطالی
                             Dim OldER = dsoMain.AccFactor.FindByID(Row.IrID)
                             If OldER IsNot Nothing Then
                                 SumPaied -= OldER.PaiedPrice
@@ -75,7 +75,7 @@ Partial Public Class FactorList
                                 SumHaml -= OldER.Haml
                                 SumTakhfif -= OldER.Discont
                             End If
-                        Case Tax.InsStatus.ReturnfromSale
+                        Case Tax.InsStatus.برگشتی
                             SumPaied += Row.PaiedPrice
                             SumTotal += Row.TotalPrice
                             SumAvarez += Row.Avarez
@@ -293,11 +293,11 @@ Partial Public Class FactorList
         For Each Row As dsFactor.AccFactorRow In dsoMain.AccFactor
             Row.SellTypeName = IIf(Row.SellType = 1, "فروش داخلی", "صادراتی")
             Select Case Row.TaxIns
-                Case Tax.InsStatus.Edited
+                Case Tax.InsStatus.اصلاحی
                     Row.SellTypeName &= "- اصلاحی"
-                Case Tax.InsStatus.Cancel
+                Case Tax.InsStatus.ابطالی
                     Row.SellTypeName &= "- ابطالی"
-                Case Tax.InsStatus.ReturnfromSale
+                Case Tax.InsStatus.برگشتی
                     Row.SellTypeName &= "- برگشت از فروش"
                     ' Return rows are negated so they reduce the totals. PaiedPrice is computed
                     ' from these columns, so it turns negative too. The table is cleared on every
@@ -333,7 +333,7 @@ Partial Public Class FactorList
                 ' 1000 + 1200 - 1000 = 1200. With a cancel it is 1000 - 1000 = 0. Nothing is
                 ' subtracted when the original is not among the loaded rows.
                 Select Case Row.TaxIns
-                    Case Tax.InsStatus.Edited
+                    Case Tax.InsStatus.اصلاحی
                         SumPaied += Row.PaiedPrice
                         SumTotal += Row.TotalPrice
                         SumAvarez += Row.Avarez
@@ -347,7 +347,7 @@ Partial Public Class FactorList
                             SumHaml -= OldER.Haml
                             SumTakhfif -= OldER.Discont
                         End If
-                    Case Tax.InsStatus.Cancel
+                    Case Tax.InsStatus.ابطالی
                         Dim OldER = dsoMain.AccFactor.FindByID(Row.IrID)
                         If OldER IsNot Nothing Then
                             SumPaied -= OldER.PaiedPrice
@@ -356,7 +356,7 @@ Partial Public Class FactorList
                             SumHaml -= OldER.Haml
                             SumTakhfif -= OldER.Discont
                         End If
-                    Case Tax.InsStatus.ReturnfromSale
+                    Case Tax.InsStatus.برگشتی
                         SumPaied += Row.PaiedPrice
                         SumTotal += Row.TotalPrice
                         SumAvarez += Row.Avarez

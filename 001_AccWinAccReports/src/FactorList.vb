@@ -84,5 +84,29 @@ Partial Public Class FactorList
     ''' the ShowFactorHandler signature. Raising it with no subscribers does nothing.
     ''' </summary>
     Public Event ShowForm As ShowFactorHandler
+    Public Delegate Sub ShowFactorHandler(ByVal sender As Object, ByVal e As ShowFactorEvent)
+
+    ''' <summary>
+    ''' Asks the host to open invoice ID (0 for a new one) of the given type.
+    ''' </summary>
+    Public Class ShowFactorEvent
+        Inherits EventArgs
+        Public Sub New(ByVal ID As Long, ByVal Type As AccTypes.FactorType)
+            _ID = ID
+            _Type = Type
+        End Sub
+        Private _ID As Long
+        Public ReadOnly Property ID() As Long
+            Get
+                Return _ID
+            End Get
+        End Property
+        Private _Type As AccTypes.FactorType
+        Public ReadOnly Property Type() As AccTypes.FactorType
+            Get
+                Return _Type
+            End Get
+        End Property
+    End Class
 
 End Class

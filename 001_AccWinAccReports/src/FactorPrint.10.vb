@@ -463,7 +463,7 @@ Partial Public Class FactorPrint
                             Continue While
                         End If
 
-                        objFactor.FillByID(ID, dsMain)
+                        objFactor.FillByID(ID, dsMain, False)
                         ' MainRow is replaced only if the fill actually produced the row, so a
                         ' failed load keeps the previous sample.
                         If dsMain.AccFactor.FindByID(ID) IsNot Nothing Then

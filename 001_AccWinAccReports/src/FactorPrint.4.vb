@@ -4,7 +4,6 @@ Imports AccWin.AccTools.SharedData
 Partial Public Class FactorPrint
     Inherits AccWin.AccTools.BaseFormRad
 
-    Private dt As Integer
 
 
     Function DrawText45(gr As Graphics, IsActive As Boolean, ItemFont As Font, Loc As Rectangle, Text As String) As Boolean

@@ -17,14 +17,14 @@ Partial Public Class FactorPrint
         ' Outside define mode this form takes no key, so the layout cannot change.
         If Not DefineFactor Then Return
 
-        ' IsNewTax only changes which lines Ctrl stepping skips. A5 follows the configured
-        ' setting. The A4 formats and Fasfesi5Rghai never show the new tax lines, and every other
-        ' format always does.
+        ' IsNewTax only changes which lines Ctrl stepping skips. OldFormat follows the configured
+        ' setting. The Radif formats never show the new tax lines, and every other format always
+        ' does.
         Dim IsNewTax As Boolean
         Select Case ActiveFactor.PrintFormat
-            Case PrintFormats.A5
+            Case PrintFormats.OldFormat
                 IsNewTax = SharedData.AppConfig.Factor.UseNewTax
-            Case PrintFormats.A4Long, PrintFormats.A4Short, PrintFormats.Fasfesi5Rghai
+            Case PrintFormats.BigRadif, PrintFormats.SmallRadif, PrintFormats.SmallRadifNoZowj
                 IsNewTax = False
             Case Else
                 IsNewTax = True

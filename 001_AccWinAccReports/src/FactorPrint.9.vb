@@ -4,6 +4,18 @@ Imports Telerik.WinControls
 Partial Public Class FactorPrint
     Inherits AccWin.AccTools.BaseFormRad
 
+    ''' <summary>
+    ''' ActiveFactor.PrintFormat, the index of PaperMargins.cbPrintFormat: 0 takes the layout and
+    ''' the tax columns from the settings; 1 and 2 (one and two columns) and 5 (two columns with row
+    ''' numbers) never show the new tax columns, the rest (3, 4, 6) always do.
+    ''' </summary>
+    Public Enum PrintFormats
+        OldFormat = 0
+        BigRadif = 1
+        SmallRadif = 2
+        SmallRadifNoZowj = 5
+    End Enum
+
     Private Sub pnlPaper_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pnlPaper.MouseMove
         Dim NewTaxFormat As Boolean
         ' Only the old format follows the app setting. The Radif formats never lead the detail

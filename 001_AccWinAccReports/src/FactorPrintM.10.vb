@@ -13,11 +13,11 @@ Partial Public Class FactorPrintM
         Handles pnlPaper.MouseMove
 
         ' When True, the four new-tax columns (GrandTotal, MaliatAvarez, DiscontTotal, Discont)
-        ' come ahead of TotalPrice in every divider sum below that tests this flag. EmptyFactor
-        ' follows the UseNewTax setting. Every other format is True except OneColumn, oneColumn2
-        ' and PishFactor.
-        Dim NewTaxStatus As Boolean = If(ActiveFactor.PrintFormat = FactorPrintFormat.EmptyFactor, SharedData.AppConfig.Factor.UseNewTax, Not (ActiveFactor.PrintFormat = FactorPrintFormat.OneColumn OrElse ActiveFactor.PrintFormat = FactorPrintFormat.oneColumn2 OrElse
-            ActiveFactor.PrintFormat = FactorPrintFormat.PishFactor))
+        ' come ahead of TotalPrice in every divider sum below that tests this flag.
+        ' SarlovhaBeHameMaliatat follows the UseNewTax setting. Every other format is True except
+        ' StandardeMotevaseteRiyal, StandardeArzeShKh and StandardA4.
+        Dim NewTaxStatus As Boolean = If(ActiveFactor.PrintFormat = PrintFormatE.SarlovhaBeHameMaliatat, SharedData.AppConfig.Factor.UseNewTax, Not (ActiveFactor.PrintFormat = PrintFormatE.StandardeMotevaseteRiyal OrElse ActiveFactor.PrintFormat = PrintFormatE.StandardeArzeShKh OrElse
+            ActiveFactor.PrintFormat = PrintFormatE.StandardA4))
 
         ' An X of 0 means no press is recorded, so a press on the panel's leftmost pixel column
         ' also reads as no drag.

@@ -444,7 +444,7 @@ Partial Public Class FactorPrintM
             miOptions.DropDownItems.RemoveAt(6)
         End While
 
-        For Each def In dsDefinition
+        For Each def As AccWinData.dsApplication.SmallListsRow In dsDefinition
             miNewDef = New ToolStripMenuItem()
             miNewDef.Text = def.Title
             ' The row ID is kept in Tag so the click handler can look the row up again.
@@ -474,7 +474,7 @@ Partial Public Class FactorPrintM
         Dim ListOfFiles() As String
         ListOfFiles = Directory.GetFiles(DefFilePath, "*.pdef")
 
-        For Each def In ListOfFiles
+        For Each def As String In ListOfFiles
             miNewDef = New ToolStripMenuItem()
             ' The folder path, its separator and the five-character ".pdef" extension are cut
             ' off. For example, with a folder path of 7 characters, a full path of 17

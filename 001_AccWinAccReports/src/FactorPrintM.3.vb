@@ -10,6 +10,22 @@ Partial Public Class FactorPrintM
     Inherits AccWin.AccTools.BaseFormRad
 
     ''' <summary>
+    ''' ActiveFactor.PrintFormat, the index of PaperMargins.cbPrintFormat: 0 takes the layout and
+    ''' the tax columns from the settings; 1 and 3 are the one-column (Iranian) layout, the rest
+    ''' two-column (Darman); 1, 2 and 5 never show the new tax columns, 3, 4 and 6 always do; of the
+    ''' two-column ones only 5 and 6 show the province name.
+    ''' </summary>
+    Public Enum PrintFormatE
+        SarlovhaBeHameMaliatat = 0
+        StandardeMotevaseteRiyal = 1
+        StandardeArzeShKh = 2
+        Standard2 = 3
+        Standard3 = 4
+        StandardA4 = 5
+        Standard4 = 6
+    End Enum
+
+    ''' <summary>
     ''' Sizes ActiveFactor's detail area for one invoice, using the room left between BuyerLoc and
     ''' the sections below it, then narrows the columns to fit DetailLoc.Width.
     ''' </summary>

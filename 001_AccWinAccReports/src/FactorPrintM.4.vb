@@ -28,23 +28,23 @@ Partial Public Class FactorPrintM
         Decimals = 0
         UseOstanName = True
 
-        ' The Arabic format follows the saved configuration. FarsiRial and FarsiToman always
-        ' use the Iranian layout, with the new tax columns only for Toman. Every other format
-        ' is a Darman layout, where the new tax columns and the row numbers depend on the
-        ' specific variant.
-        If ActiveFactor.PrintFormat = PrintFormatType.Arabic Then
+        ' SarlovhaBeHameMaliatat follows the saved configuration. StandardeMotevaseteRiyal and
+        ' Standard2 always use the Iranian layout, with the new tax columns only for Standard2.
+        ' Every other format is a Darman layout, where the new tax columns and the row numbers
+        ' depend on the specific variant.
+        If ActiveFactor.PrintFormat = PrintFormatE.SarlovhaBeHameMaliatat Then
             FormatType = SharedData.AppConfig.Factor.FactorFormat
             UseNewTax = SharedData.AppConfig.Factor.UseNewTax
             UseOstanName = True
         Else
-            If ActiveFactor.PrintFormat = PrintFormatType.FarsiRial OrElse ActiveFactor.PrintFormat = PrintFormatType.FarsiToman Then
+            If ActiveFactor.PrintFormat = PrintFormatE.StandardeMotevaseteRiyal OrElse ActiveFactor.PrintFormat = PrintFormatE.Standard2 Then
                 FormatType = AccTools.AccConfigurationValues.FactorFormatType.Iranian
                 UseOstanName = True
-                UseNewTax = ActiveFactor.PrintFormat = PrintFormatType.FarsiToman
+                UseNewTax = ActiveFactor.PrintFormat = PrintFormatE.Standard2
             Else
                 FormatType = AccTools.AccConfigurationValues.FactorFormatType.Darman
-                UseNewTax = (ActiveFactor.PrintFormat = PrintFormatType.Darman_NewTax) Or (ActiveFactor.PrintFormat = PrintFormatType.Darman_ForThirdLevel)
-                UseOstanName = (ActiveFactor.PrintFormat = PrintFormatType.Darman_NotRounded) Or (ActiveFactor.PrintFormat = PrintFormatType.Darman_ForThirdLevel)
+                UseNewTax = (ActiveFactor.PrintFormat = PrintFormatE.Standard3) Or (ActiveFactor.PrintFormat = PrintFormatE.Standard4)
+                UseOstanName = (ActiveFactor.PrintFormat = PrintFormatE.StandardA4) Or (ActiveFactor.PrintFormat = PrintFormatE.Standard4)
             End If
         End If
 

@@ -72,7 +72,7 @@ Partial Public Class FactorPrintM
                           ItemFont As Drawing.Font,
                           Loc As Rectangle,
                           ByVal Text As String,
-                          Container As Rectangle) As Boolean
+                          Optional Container As Rectangle = Nothing) As Boolean
         If Text IsNot Nothing Then Text = Text.Trim
         dt += 1
         ' A zero or negative height becomes 3, which passes the height check below, so a

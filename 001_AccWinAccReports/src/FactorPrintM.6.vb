@@ -438,6 +438,28 @@ Partial Public Class FactorPrintM
         If e.Handled Then tspHelp.Text ="فلش چپ و راست = حركت به چپ و راست"
         tspInfo.Text = Loc.ToString
     End Sub
+
+    ''' <summary>
+    ''' Mouse-wheel form of MoveLocation, one step per notch: the wheel moves Loc up or down, with
+    ''' Ctrl sideways, with Shift (when Resize) it changes the width and with Alt the height.
+    ''' </summary>
+    Private Sub MoveLocation(ByRef Loc As Rectangle, ByVal e As MouseEventArgs, Optional ByVal Resize As Boolean = True)
+        If Not DefineFactor OrElse e.Delta = 0 Then Return
+        Dim Steps As Integer = If(Math.Abs(e.Delta) >= 120, e.Delta \ 120, Math.Sign(e.Delta))
+        Select Case Control.ModifierKeys
+            Case Keys.Control : Loc.X = Math.Max(0, Math.Min(ActiveFactor.Margin.Width, Loc.X - Steps))
+            Case Keys.Shift : If Resize Then Loc.Width = Math.Max(5, Math.Min(ActiveFactor.Margin.Width, Loc.Width + Steps))
+            Case Keys.Alt : If Resize Then Loc.Height = Math.Max(2, Math.Min(ActiveFactor.Margin.Height, Loc.Height + Steps))
+            Case Else : Loc.Y = Math.Max(0, Math.Min(ActiveFactor.Margin.Height, Loc.Y - Steps))
+        End Select
+        tspInfo.Text = RectToStr(Loc)
+    End Sub
+
+    Private Sub MoveLocation(ByRef Loc As Integer, ByVal e As MouseEventArgs)
+        If Not DefineFactor OrElse e.Delta = 0 Then Return
+        Loc = Math.Max(1, Math.Min(ActiveFactor.Margin.Width, Loc - Math.Sign(e.Delta)))
+        tspInfo.Text = Loc.ToString
+    End Sub
 #End Region
 
 End Class

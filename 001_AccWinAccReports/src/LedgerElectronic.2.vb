@@ -15,7 +15,7 @@ Partial Public Class LedgerElectronic
     ''' <summary>
     ''' A single document object is created with the form and shared by all its handlers.
     ''' </summary>
-    Dim docObj As New CompanyDoc.Document
+    Dim docObj As New Document
 
     Public Sub New()
         ' This is set before InitializeComponent, so it is already in place while the designer

@@ -24,7 +24,7 @@ Partial Class LedgerPanel
             tcMain.TabPages.Remove(tpCostCenter)
         Else
             If AccTools.SharedData.AppConfig.DefDocument.ShowCostCenter AndAlso AccTools.SharedData.AppConfig.DefDocument.ShowProject Then
-                tpCostCenter.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenterText & " / " & AccTools.SharedData.AppConfig.DefDocument.Project
+                tpCostCenter.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenter & " / " & AccTools.SharedData.AppConfig.DefDocument.Project
             ElseIf AccTools.SharedData.AppConfig.DefDocument.ShowCostCenter Then
                 tpCostCenter.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenter
             ElseIf AccTools.SharedData.AppConfig.DefDocument.ShowProject Then
@@ -37,14 +37,14 @@ Partial Class LedgerPanel
         pnlProjectFrom.Visible = AccTools.SharedData.AppConfig.DefDocument.ShowProject
         pnlProjectTo.Visible = AccTools.SharedData.AppConfig.DefDocument.ShowProject
         pnlProjectOption.Visible = AccTools.SharedData.AppConfig.DefDocument.ShowProject
-        lblCostCenterFrom.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenterText
+        lblCostCenterFrom.Text = AccTools.SharedData.AppConfig.DefDocument.CostCenter
         lblCostCenterTo.Text = lblCostCenterFrom.Text
         rbCostCenterRange.Text = String.Format("محدوده {0} مشخص شده", lblCostCenterFrom.Text)
         rbCostCenterDar.Text = String.Format("دارای {0}", lblCostCenterFrom.Text)
         rbCostCenterNaDar.Text = String.Format("بدون {0}", lblCostCenterFrom.Text)
         lblCostCenterFrom.Text &= " از:"
         lblCostCenterTo.Text &= " تا:"
-        lblProjectFrom.Text = AccTools.SharedData.AppConfig.DefDocument.ProjectText
+        lblProjectFrom.Text = AccTools.SharedData.AppConfig.DefDocument.Project
         lblProjectTo.Text = lblProjectFrom.Text
         rbProjectRange.Text = "محدوده " & lblProjectFrom.Text & " مشخص شده"
         rbProjectDar.Text = "دارای " & lblProjectFrom.Text

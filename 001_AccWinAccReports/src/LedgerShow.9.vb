@@ -7,6 +7,16 @@ Partial Public Class LedgerShow
     Inherits BaseFormRad
 
     Private Sub btnWeightedMean_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnWeightedMean.Click
+        ShowWeightedMean(If(grdMainNoAutoSize.IsAnySelected, dsMain.AccDocumentGoods.Select("Selected"), dsMain.AccDocumentGoods.Select()), MdiParent)
+    End Sub
+
+    ''' <summary>
+    ''' The weighted mean (راس گیری) of the cheques and factors behind Rows, shown in a
+    ''' ChequeWeightedMean window; LedgerElectronic uses it too. The rows were the marked ones, and
+    ''' every row when none was marked: the unmarked branch had lost its loop body, so it now runs
+    ''' the same loop over all rows.
+    ''' </summary>
+    Friend Shared Sub ShowWeightedMean(ByVal Rows As DataRow(), ByVal MdiParent As Form)
         ' This is Static, so the date-type dialog and its choice survive between clicks. When
         ' RepeatSelection is set, the dialog is shown once and the choice is reused for every
         ' later sell factor row and every later click.
@@ -27,7 +37,7 @@ Partial Public Class LedgerShow
 
         Dim SellFactorInd As Integer = 0
 
-        Dim SelectedsCount As Integer = dsMain.AccDocumentGoods.Select("Selected").Length
+        Dim SelectedsCount As Integer = Rows.Length
 
         ' Above 1000 selected rows the calculation is refused. Above 300 rows the user must
         ' confirm the wait.
@@ -47,8 +57,8 @@ Partial Public Class LedgerShow
         ' result form below stays open as an MDI child and is not disposed here.
         Using frmDocument As New Document, frmSellFactor As New SellFactor, frmChicken As New Chicken
 
-            If grdMainNoAutoSize.IsAnySelected Then
-                For Each dr As dsReports.AccDocumentGoodsRow In dsMain.AccDocumentGoods.Select("Selected")
+            If Rows.Length > 0 Then
+                For Each dr As dsReports.AccDocumentGoodsRow In Rows
                     ' DoEvents keeps the wait message painted during the per-row lookups, but it
                     ' also lets other UI events run mid-loop.
                     Application.DoEvents()
@@ -223,15 +233,12 @@ Partial Public Class LedgerShow
                     newChequeWeightedMeans.SetForeColorNull()
                     newChequeWeightedMeans.SetBackColorNull()
                 Next
-            Else
-                For Each dr As dsReports.AccDocumentGoodsRow In dsMain.AccDocumentGoods
-                Next
             End If
 
             WaitMessage.Show("در حال نمایش", "")
 
             Dim frmChequeWeightedMean As New ChequeWeightedMean
-            frmChequeWeightedMean.MdiParent = Me.MdiParent
+            frmChequeWeightedMean.MdiParent = MdiParent
             frmChequeWeightedMean.Show(ChequeWeightedMeans)
 
             WaitMessage.Hide()

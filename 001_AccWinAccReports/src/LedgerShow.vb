@@ -83,10 +83,10 @@ Partial Public Class LedgerShow
     Private BypassKey As Boolean
 
     ''' <summary>
-    ''' Only this class can raise or handle a Private event. RaiseEvent with no handler attached
-    ''' does nothing and throws nothing.
+    ''' The panels that open this form AddHandler it to pass the request on. RaiseEvent with no
+    ''' handler attached does nothing and throws nothing.
     ''' </summary>
-    Private Event ShowDocument As ShowDocHandler
+    Public Event ShowDocument As ShowDocHandler
 
     ''' <summary>
     ''' This field is not declared WithEvents, so a Handles clause cannot bind its events and

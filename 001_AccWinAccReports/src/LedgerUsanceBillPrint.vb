@@ -16,9 +16,9 @@ Public Class LedgerUsanceBillPrint
     ''' <summary>
     ''' Fills rptLedgerUsanceBill from AccDt and applies the sort, filter, fonts and margins. It
     ''' then either prints straight to the chosen printer, leaving this form hidden, or previews the
-    ''' report in this form.
+    ''' report in this form. The Usance table is the one dsTemp, AccWinData's (it was AccTools.dsTemp).
     ''' </summary>
-    Public Sub ShowReport(ByVal Title As String, ByVal AccDt As AccTools.dsTemp.UsanceDataTable, ByRef Options As AccTools.PrinterOptions _
+    Public Sub ShowReport(ByVal Title As String, ByVal AccDt As AccWinData.dsTemp.UsanceDataTable, ByRef Options As AccTools.PrinterOptions _
             , ByRef MainForm As LedgerUsanceBill, ByVal Description As String)
         Dim Rpt As New rptLedgerUsanceBill
 

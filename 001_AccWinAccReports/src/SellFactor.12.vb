@@ -96,7 +96,7 @@ Partial Public Class SellFactor
             Dim rBuyerAcc As dsAccounts.AccListRow
 
             If GenBuy Then
-                Narration = GenerateDocDescription(OrderRow, CommandType.BuySide)
+                Narration = GenerateDocDescription(OrderRow, FactorPrices.SellerSale)
                 ItemRow = ItemTbl.NewAccDocItemRow
                 ItemRow.TotalID = .OrderTotalID : ItemRow.ControlID = .OrderControlID
                 ItemRow.DetailID1 = .OrderDetailID1 : ItemRow.DetailID2 = .OrderDetailID2
@@ -166,7 +166,7 @@ Partial Public Class SellFactor
                 ' The secondary buy price pair debits the loss account when one is configured,
                 ' and otherwise the order-side account. It credits the seller.
                 If BuyPrice > 0 Then
-                    Narration = GenerateDocDescription(OrderRow, CommandType.BuySide2)
+                    Narration = GenerateDocDescription(OrderRow, FactorPrices.BuySide2)
                     ItemRow = ItemTbl.NewAccDocItemRow
                     Dim Buy2Account As dsAccounts.AccListRow
                     If DocBuyAccount.IsEmpty Then
@@ -242,7 +242,7 @@ Partial Public Class SellFactor
                 If SharedData.AppConfig.Company.SellFactor.Avarez Then 'صدور سند حواله برای کارگزاری
                     ' A null, zero or negative seller levy produces no levy lines.
                     If Not .IsAvarezSellerNull AndAlso .AvarezSeller > 0 Then
-                        Narration = GenerateDocDescription(OrderRow, CommandType.AvarezSeller)
+                        Narration = GenerateDocDescription(OrderRow, FactorPrices.AvarezSeller)
                         ItemRow = ItemTbl.NewAccDocItemRow
                         ' The levy debit goes to the global seller levy account, and the
                         ' matching credit goes to the seller.
@@ -321,7 +321,7 @@ Partial Public Class SellFactor
             ' Sell side: debit the buyer and credit the order-side account with the same
             ' TotalSell.
             If GenSell Then
-                Narration = GenerateDocDescription(OrderRow, CommandType.SellSide)
+                Narration = GenerateDocDescription(OrderRow, FactorPrices.BuyerPurchase)
                 ItemRow = ItemTbl.NewAccDocItemRow
                 ItemRow.TotalID = .BuyerTotalID : ItemRow.ControlID = .BuyerControlID
                 ItemRow.DetailID1 = .BuyerDetailID1 : ItemRow.DetailID2 = .BuyerDetailID2
@@ -389,7 +389,7 @@ Partial Public Class SellFactor
                 ' also positive. The pair debits the buyer and credits the configured
                 ' deferred-sale profit account.
                 If BuyProfit > 0 Then
-                    Narration = GenerateDocDescription(OrderRow, CommandType.SellSideProfit)
+                    Narration = GenerateDocDescription(OrderRow, FactorPrices.SellSideProfit)
                     ItemRow = ItemTbl.NewAccDocItemRow
                     ItemRow.TotalID = .BuyerTotalID : ItemRow.ControlID = .BuyerControlID
                     ItemRow.DetailID1 = .BuyerDetailID1 : ItemRow.DetailID2 = .BuyerDetailID2
@@ -443,7 +443,7 @@ Partial Public Class SellFactor
                     ' The secondary sell price pair debits the buyer, or a secondary account
                     ' found for the buyer. It credits the profit account when one is
                     ' configured, and otherwise the order-side account.
-                    Narration = GenerateDocDescription(OrderRow, CommandType.SellSide2)
+                    Narration = GenerateDocDescription(OrderRow, FactorPrices.SellSide2)
                     ItemRow = ItemTbl.NewAccDocItemRow
                     ItemRow.TotalID = .BuyerTotalID : ItemRow.ControlID = .BuyerControlID
                     ItemRow.DetailID1 = .BuyerDetailID1 : ItemRow.DetailID2 = .BuyerDetailID2
@@ -516,7 +516,7 @@ Partial Public Class SellFactor
                     ' A null, zero or negative buyer levy produces no levy lines.
                     If Not .IsAvarezBuyerNull AndAlso .AvarezBuyer > 0 Then
                         'صدور سند حواله برای کارگزاری
-                        Narration = GenerateDocDescription(OrderRow, CommandType.AvarezBuySide)
+                        Narration = GenerateDocDescription(OrderRow, FactorPrices.AvarezBuySide)
                         ItemRow = ItemTbl.NewAccDocItemRow
                         ItemRow.TotalID = .BuyerTotalID : ItemRow.ControlID = .BuyerControlID
                         ItemRow.DetailID1 = .BuyerDetailID1 : ItemRow.DetailID2 = .BuyerDetailID2

@@ -155,7 +155,7 @@ Partial Public Class SellFactor
 
     End Function
 
-    Public Function FillAnbarSelect(ByRef dt As dsTemp.AnbarSelectDataTable, ByVal Order As dsAccounts.AccListRow,
+    Public Function FillAnbarSelect(ByRef dt As AccWinData.dsTemp.AnbarSelectDataTable, ByVal Order As dsAccounts.AccListRow,
                                     ByVal DateFrom As Date, ByVal DateTo As Date, ByVal WarehouseID As Integer, ByVal ShowAll As Boolean) As Boolean
 
 
@@ -309,7 +309,7 @@ Partial Public Class SellFactor
 
                             ' FirstWeight 1 selects the first label and any other value the
                             ' second. The last argument is true only for values above 2.
-                            Dim newRow As dsTemp.AnbarSelectRow = dt.AddAnbarSelectRow(Farsh, Jens.Trim, 0, 0, Anbar, RealSold, IdentityCode, FarshCode, Exec, ShamsiDate.Value(SharedData.AppConfig.Company.TarikhShamsi, IIf(SharedData.AppConfig.Global.ChangeDigitShapes, SharedData.AppConfig.Global.RevDate, Not SharedData.AppConfig.Global.RevDate), Not SharedData.AppConfig.Company.TarikhBaGharn, "/"), ShamsiDate2.Value(SharedData.AppConfig.Company.TarikhShamsi, IIf(SharedData.AppConfig.Global.ChangeDigitShapes, SharedData.AppConfig.Global.RevDate, Not SharedData.AppConfig.Global.RevDate), Not SharedData.AppConfig.Company.TarikhBaGharn, "/"), UserDate.Value(SharedData.AppConfig.Company.TarikhShamsi, IIf(SharedData.AppConfig.Global.ChangeDigitShapes, SharedData.AppConfig.Global.RevDate, Not SharedData.AppConfig.Global.RevDate), Not SharedData.AppConfig.Company.TarikhBaGharn, "/"), OstAsli, SarkAnbarLimit, IIf(FirstWeight = 1, "آسانسوری", "پلکانی"), Taghir, WareID, TimeNumber, BackNumber, OrderTitle, False, Satr, CurrentCaption, FirstWeight > 2)
+                            Dim newRow As AccWinData.dsTemp.AnbarSelectRow = dt.AddAnbarSelectRow(Farsh, Jens.Trim, 0, 0, Anbar, RealSold, IdentityCode, FarshCode, Exec, ShamsiDate.Value(SharedData.AppConfig.Company.TarikhShamsi, IIf(SharedData.AppConfig.Global.ChangeDigitShapes, SharedData.AppConfig.Global.RevDate, Not SharedData.AppConfig.Global.RevDate), Not SharedData.AppConfig.Company.TarikhBaGharn, "/"), ShamsiDate2.Value(SharedData.AppConfig.Company.TarikhShamsi, IIf(SharedData.AppConfig.Global.ChangeDigitShapes, SharedData.AppConfig.Global.RevDate, Not SharedData.AppConfig.Global.RevDate), Not SharedData.AppConfig.Company.TarikhBaGharn, "/"), UserDate.Value(SharedData.AppConfig.Company.TarikhShamsi, IIf(SharedData.AppConfig.Global.ChangeDigitShapes, SharedData.AppConfig.Global.RevDate, Not SharedData.AppConfig.Global.RevDate), Not SharedData.AppConfig.Company.TarikhBaGharn, "/"), OstAsli, SarkAnbarLimit, IIf(FirstWeight = 1, "آسانسوری", "پلکانی"), Taghir, WareID, TimeNumber, BackNumber, OrderTitle, False, Satr, CurrentCaption, FirstWeight > 2)
                             newRow.SetBackColorNull()
 
                             ' Rows under ValueTo get the highlight colour. With ValueTo 50, a

@@ -6,6 +6,23 @@ Partial Public Class SellFactor
     Implements IDisposable
 
     ''' <summary>
+    ''' Description types of GenerateDocDescription: the seller's side of a line is the purchase
+    ''' text (1), the buyer's side the sale text (2), then profit (3), loss (4), deferred-sale profit
+    ''' (7), the second buy and sell prices (8, 9) and the buyer's and seller's duties (10, 11).
+    ''' </summary>
+    Public Enum FactorPrices
+        SellerSale = 1
+        BuyerPurchase = 2
+        Profit = 3
+        Loss = 4
+        SellSideProfit = 7
+        BuySide2 = 8
+        SellSide2 = 9
+        AvarezBuySide = 10
+        AvarezSeller = 11
+    End Enum
+
+    ''' <summary>
     ''' Builds the voucher rows for one truck line: a buyer debit at the sell amount, a seller
     ''' credit at the buy amount, and a profit or loss row for the difference, so the first group
     ''' always balances. An optional second group does the same with the second price pair. The rows

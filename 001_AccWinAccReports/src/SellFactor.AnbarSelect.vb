@@ -125,7 +125,7 @@ Partial Public Class SellFactor
 
                                 ' AfzayeshType 1 gets the first label and any other value the
                                 ' second. The last argument flags types above 2.
-                                Dim FoundSelect As dsTemp.AnbarSelectRow = SelectForm.dsoTemp.AnbarSelect.AddAnbarSelectRow(Keshti, Mojavez.Trim, 0, 0, Tonaj, Remainder, _
+                                Dim FoundSelect As AccWinData.dsTemp.AnbarSelectRow = SelectForm.dsoTemp.AnbarSelect.AddAnbarSelectRow(Keshti, Mojavez.Trim, 0, 0, Tonaj, Remainder, _
                                                                                                                             Barbari, Mabda, Commision, _
                                                                                                                             AnbarStart.Value(.TarikhShamsi, IIf(AppConfig.Global.ChangeDigitShapes, AppConfig.Global.RevDate, Not AppConfig.Global.RevDate), Not .TarikhBaGharn, "/"), _
                                                                                                                             AnbarEnd1.Value(.TarikhShamsi, IIf(AppConfig.Global.ChangeDigitShapes, AppConfig.Global.RevDate, Not AppConfig.Global.RevDate), Not .TarikhBaGharn, "/"), _

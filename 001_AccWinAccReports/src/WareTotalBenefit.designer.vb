@@ -891,7 +891,6 @@ Partial Class WareTotalBenefit
         Me.WareTotalBenefitBindingSource.DataMember = "WareTotalBenefit"
         Me.WareTotalBenefitBindingSource.DataSource = Me.dsoTemp
         Me.WareTotalBenefitBindingSource.Filter = ""
-        Me.WareTotalBenefitBindingSource.Sort = "Code"
         '
         'dsoTemp
         '

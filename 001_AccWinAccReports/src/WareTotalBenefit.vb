@@ -20,6 +20,9 @@ Public Class WareTotalBenefit
 
 	Public Sub New()
 		InitializeComponent()
+		' Sorted by code once dsoTemp has finished initializing: set inside InitializeComponent the
+		' sort threw under Mono, whose BindingSource has no list yet while the data set initializes.
+		WareTotalBenefitBindingSource.Sort = "Code"
 		' The designer leaves a fixed "00/00/00" mask, so both date boxes take the company's mask
 		' and calendar when the mask differs.
 		If txtDateTo.Mask <> SharedData.AppConfig.Company.TarikhMask Then
@@ -145,7 +148,7 @@ Public Class WareTotalBenefit
 				OnCmd.CommandText = "select RequestUnit,  UnitName, OrderTotalID as TotalID, OrderControlID as ControlID, OrderDetailID1 as DetailID1, OrderDetailID2 as DetailID2, 
 				   Sum(Request) as Request, CASE WHEN Sum(Request)<>0 THEN Sum(NetPrice*Request)/Sum(Request) ELSE 0 END as NetPrice, Sum(CASE WHEN Type in (1,4) THEN TotalPrice+Avarez-Discont+Maliat ELSE -(TotalPrice+Avarez-Discont+Maliat) END) as TotalPrice, Sum(CASE WHEN Type in (1,4) THEN (NetPrice*Request+Avarez-Discont+Maliat) ELSE -(NetPrice*Request+Avarez-Discont+Maliat) END) as ComputedTotalPrice 
 				   From dbo.ViwAccFactor with(nolock) 
-				   Where Type In (" & FactorTypes.WarehouseOutSaleNormal & "," & FactorTypes.WarehouseOutSaleReturn & $") And Date BETWEEN Convert(datetime,'{ txtDateFrom.DateValue.GeorgianValue.ToString(Common.Constants.DateFormat) }', 111) AND Convert(datetime,'{ txtDateTo.DateValue.GeorgianValue.ToString(Common.Constants.DateFormatTo) }', 111)"
+				   Where Type In (" & CInt(AccTypes.FactorType.Factor) & "," & CInt(AccTypes.FactorType.FactorReturn) & $") And Date BETWEEN Convert(datetime,'{ txtDateFrom.DateValue.GeorgianValue.ToString(Common.DateFormat) }', 111) AND Convert(datetime,'{ txtDateTo.DateValue.GeorgianValue.ToString(Common.DateFormatTo) }', 111)"
 				' When checked, only factors whose WareOutID points at an existing warehouse
 				' record are counted.
 				If Me.cbIncludeNonOutput.Checked Then
@@ -211,7 +214,7 @@ Public Class WareTotalBenefit
 
 				' The row stays detached until AddWareTotalBenefitRow, so skipped accounts never
 				' reach the grid.
-				Dim Ear As dsTemp.WareTotalBenefitRow = Me.dsoTemp.WareTotalBenefit.NewWareTotalBenefitRow
+				Dim Ear As AccWinData.dsTemp.WareTotalBenefitRow = Me.dsoTemp.WareTotalBenefit.NewWareTotalBenefitRow
 				Ear.TotalID = dr.TotalID
 				Ear.ControlID = dr.ControlID
 				Ear.DetailID1 = dr.DetailID1
@@ -230,13 +233,13 @@ Public Class WareTotalBenefit
 					If Ear.DetailID1 <> 0 Then flt &= " AND DetailID1=" & Ear.DetailID1
 					If Ear.DetailID2 <> 0 Then flt &= " AND DetailID2=" & Ear.DetailID2
 
-					Dim ERows() As dsTemp.WareOutValuesRow = Me.dsoTemp.WareOutValues.Select(flt)
+					Dim ERows() As AccWinData.dsTemp.WareOutValuesRow = Me.dsoTemp.WareOutValues.Select(flt)
 					Ear.OutCount = 0D
 					Ear.SellNetPrice = 0D
 					Ear.SellTotalPrice = 0D
 
 					If ERows.Length > 0 Then
-						For Each iRow As dsTemp.WareOutValuesRow In ERows
+						For Each iRow As AccWinData.dsTemp.WareOutValuesRow In ERows
 							Ear.OutCount += iRow.Request
 							Ear.SellTotalPrice += iRow.TotalPrice
 						Next
@@ -245,12 +248,12 @@ Public Class WareTotalBenefit
 					' Average sale price; it stays 0 when nothing was sold.
 					If Ear.OutCount <> 0 Then Ear.SellNetPrice = Ear.SellTotalPrice / Ear.OutCount
 
-					Dim ERowsIn() As dsTemp.WareInValuesRow = Me.dsoTemp.WareInValues.Select(flt)
+					Dim ERowsIn() As AccWinData.dsTemp.WareInValuesRow = Me.dsoTemp.WareInValues.Select(flt)
 					Ear.InCount = 0D
 					Ear.NetPrice = 0D
 					Ear.TotalPrice = 0D
 					If ERowsIn.Length > 0 Then
-						For Each iRowIn As dsTemp.WareInValuesRow In ERowsIn
+						For Each iRowIn As AccWinData.dsTemp.WareInValuesRow In ERowsIn
 							' Receipts are consumed in the order Select returns them until they
 							' cover the sold quantity. The last receipt counts only in part.
 							' Example: 10 sold, receipts of 6 costing 600 and 8 costing 960 give
@@ -334,9 +337,9 @@ Public Class WareTotalBenefit
 		Dim TotalCount As Int64 = 0
 
 		For Each dr As DataGridViewRow In grdMain.Rows
-			Dim eRow As dsTemp.WareTotalBenefitRow
+			Dim eRow As AccWinData.dsTemp.WareTotalBenefitRow
 			Try
-				eRow = CType(DirectCast(dr.DataBoundItem, DataRowView).Row, dsTemp.WareTotalBenefitRow)
+				eRow = CType(DirectCast(dr.DataBoundItem, DataRowView).Row, AccWinData.dsTemp.WareTotalBenefitRow)
 				' Rows not bound to a WareTotalBenefitRow, or with a null TotalBenefit, are left
 				' out of every sum.
 				If eRow.IsTotalBenefitNull Then Continue For
@@ -387,7 +390,7 @@ Public Class WareTotalBenefit
 	Private Sub btnShowWarebook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowWarebook.Click
 		If Me.dsoTemp.WareTotalBenefit.DefaultView.Count = 0 OrElse grdMain.CurrentRow Is Nothing OrElse grdMain.CurrentRowIndex < 0 Then Return
 
-		Dim curRow As dsTemp.WareTotalBenefitRow = CType(Me.grdMain.CurrentRow.DataBoundItem, DataRowView).Row
+		Dim curRow As AccWinData.dsTemp.WareTotalBenefitRow = CType(Me.grdMain.CurrentRow.DataBoundItem, DataRowView).Row
 		If curRow Is Nothing Then
 			Return
 		End If
@@ -428,7 +431,7 @@ Public Class WareTotalBenefit
 	Private Sub btnShowFactorList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowFactorList.Click
 		If Me.dsoTemp.WareTotalBenefit.DefaultView.Count = 0 OrElse grdMain.CurrentRow Is Nothing OrElse grdMain.CurrentRowIndex < 0 Then Return
 
-		Dim curRow As dsTemp.WareTotalBenefitRow = CType(Me.grdMain.CurrentRow.DataBoundItem, DataRowView).Row
+		Dim curRow As AccWinData.dsTemp.WareTotalBenefitRow = CType(Me.grdMain.CurrentRow.DataBoundItem, DataRowView).Row
 		If curRow Is Nothing Then Return
 		' Here We Set Last Values Selected
 
@@ -466,7 +469,7 @@ Public Class WareTotalBenefit
 	Private Sub btnShowLedger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowLedger.Click
 		If Me.dsoTemp.WareTotalBenefit.DefaultView.Count = 0 OrElse grdMain.CurrentRow Is Nothing OrElse grdMain.CurrentRowIndex < 0 Then Return
 
-		Dim curRow As dsTemp.WareTotalBenefitRow = CType(Me.grdMain.CurrentRow.DataBoundItem, DataRowView).Row
+		Dim curRow As AccWinData.dsTemp.WareTotalBenefitRow = CType(Me.grdMain.CurrentRow.DataBoundItem, DataRowView).Row
 		If curRow Is Nothing Then Return
 		' Here We Set Last Values Selected
 

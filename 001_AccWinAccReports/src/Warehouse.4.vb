@@ -164,9 +164,9 @@ Partial Public Class Warehouse
                 ds.AccWarehouseDelivery.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
                 cmd.CommandText = "SELECT * FROM ViwAccWarehouseDetails WITH(NOLOCK) WHERE ID=0 OR WarehouseID = " & ID
                 ds.ViwAccWarehouseDetails.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
-                cmd.CommandText = "SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE ID IN (SELECT HeaderID FROM AccDocItem WITH(NOLOCK) WHERE RelationTable=" & AccTables.AccWarehouseDetails & " AND RelationTableID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ") or ID in (SELECT DocHeaderID FROM AccWarehouseDetails where ID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ")"
+                cmd.CommandText = "SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE ID IN (SELECT HeaderID FROM AccDocItem WITH(NOLOCK) WHERE RelationTable=" & CInt(Document.RelatedObjectType.Warehouse) & " AND RelationTableID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ") or ID in (SELECT DocHeaderID FROM AccWarehouseDetails where ID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ")"
                 ds.AccDocHeader.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
-                cmd.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE HeaderID in " & Common.GetIDList(ds.AccDocHeader, "ID", False) & " OR (RelationTable=" & AccTables.AccWarehouseDetails & " AND RelationTableID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ")"
+                cmd.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE HeaderID in " & Common.GetIDList(ds.AccDocHeader, "ID", False) & " OR (RelationTable=" & CInt(Document.RelatedObjectType.Warehouse) & " AND RelationTableID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ")"
                 ds.AccDocItem.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
 
                 Common.SetDataAdapterTransaction(SharedData.daWarehouse, LockTrans)
@@ -222,9 +222,9 @@ Partial Public Class Warehouse
                 ds.AccWarehouseDelivery.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
                 cmd.CommandText = "SELECT * FROM ViwAccWarehouseDetails WITH(NOLOCK) WHERE ID = " & ID
                 ds.ViwAccWarehouseDetails.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
-                cmd.CommandText = "SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE ID IN (SELECT HeaderID FROM AccDocItem WITH(NOLOCK) WHERE RelationTable=" & AccTables.AccWarehouseDetails & " AND RelationTableID = " & ID & ") or ID in (SELECT DocHeaderID FROM AccWarehouseDetails where ID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ")"
+                cmd.CommandText = "SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE ID IN (SELECT HeaderID FROM AccDocItem WITH(NOLOCK) WHERE RelationTable=" & CInt(Document.RelatedObjectType.Warehouse) & " AND RelationTableID = " & ID & ") or ID in (SELECT DocHeaderID FROM AccWarehouseDetails where ID in " & Common.GetIDList(ds.AccWarehouseDetails, "ID", False) & ")"
                 ds.AccDocHeader.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
-                cmd.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE HeaderID in " & Common.GetIDList(ds.AccDocHeader, "ID", False) & " OR (RelationTable=" & AccTables.AccWarehouseDetails & " AND RelationTableID = " & ID & ")"
+                cmd.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE HeaderID in " & Common.GetIDList(ds.AccDocHeader, "ID", False) & " OR (RelationTable=" & CInt(Document.RelatedObjectType.Warehouse) & " AND RelationTableID = " & ID & ")"
                 ds.AccDocItem.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
 
                 Common.SetDataAdapterTransaction(SharedData.daWarehouse, LockTrans)

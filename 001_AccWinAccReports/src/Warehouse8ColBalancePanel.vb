@@ -16,7 +16,7 @@ Public Class Warehouse8ColBalancePanel
     ''' <summary>
     ''' Passed on from each report window that this panel opens.
     ''' </summary>
-    Public Event ShowDocument As ShowDocHandler
+    Public Event ShowDocument As LedgerShow.ShowDocHandler
     Private frmWarehouse8ColBalanceShow As Warehouse8ColBalanceShow
 #End Region
 
@@ -117,7 +117,7 @@ Public Class Warehouse8ColBalancePanel
 
 #Region "Event Show Ledger"
 
-    Private Sub frmWarehouse8ColBalancePanel_ShowDocument(ByVal sender As Object, ByVal e As ShowDocEvent)
+    Private Sub frmWarehouse8ColBalancePanel_ShowDocument(ByVal sender As Object, ByVal e As LedgerShow.ShowDocEvent)
         RaiseEvent ShowDocument(sender, e)
     End Sub
 
@@ -234,21 +234,21 @@ Public Class Warehouse8ColBalancePanel
         daAccWarehouse8ColBalance.SelectCommand.CommandTimeout = SharedData.MainConnection.ConnectionTimeout
         'Fill filter string
         Dim Filter As String = ""
-        If cbInput.Checked Then Filter &= "," & CType(Warehouse.WareType.Input, Integer) '0
-        If cbOutput.Checked Then Filter &= "," & CType(Warehouse.WareType.Output, Integer) '1
-        If cbInitial.Checked Then Filter &= "," & CType(Warehouse.WareType.Initial, Integer) '2
-        If cbInReturn.Checked Then Filter &= "," & CType(Warehouse.WareType.InReturn, Integer) '3
-        If cbOutReturn.Checked Then Filter &= "," & CType(Warehouse.WareType.OutReturn, Integer) '4
-        If cbAmaniOur.Checked Then Filter &= "," & CType(Warehouse.WareType.AmaniOur, Integer) '5
-        If cbAmaniOurReturn.Checked Then Filter &= "," & CType(Warehouse.WareType.AmaniOurReturn, Integer) '6
-        If cbAmaniOther.Checked Then Filter &= "," & CType(Warehouse.WareType.AmaniOther, Integer) '7
-        If cbAmaniOtherReturn.Checked Then Filter &= "," & CType(Warehouse.WareType.AmaniOtherReturn, Integer) '8
-        If cbInTolid.Checked Then Filter &= "," & CType(Warehouse.WareType.InTolid, Integer) '9
-        If cbInTolidReturn.Checked Then Filter &= "," & CType(Warehouse.WareType.InTolidReturn, Integer) '10
-        If cbSellOut.Checked Then Filter &= "," & CType(Warehouse.WareType.SellOut, Integer) '11
-        If cbMoveFrom.Checked Then Filter &= "," & CType(Warehouse.WareType.MoveFrom, Integer) '12
-        If cbMoveTo.Checked Then Filter &= "," & CType(Warehouse.WareType.MoveTo, Integer) '120
-        If cbSellReturn.Checked Then Filter &= "," & CType(Warehouse.WareType.SellReturn, Integer) '121
+        If cbInput.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.Input, Integer) '0
+        If cbOutput.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.Output, Integer) '1
+        If cbInitial.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.Initial, Integer) '2
+        If cbInReturn.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.InReturn, Integer) '3
+        If cbOutReturn.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.OutReturn, Integer) '4
+        If cbAmaniOur.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.AmaniOur, Integer) '5
+        If cbAmaniOurReturn.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.AmaniOurReturn, Integer) '6
+        If cbAmaniOther.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.AmaniOther, Integer) '7
+        If cbAmaniOtherReturn.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.AmaniOtherReturn, Integer) '8
+        If cbInTolid.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.InTolid, Integer) '9
+        If cbInTolidReturn.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.InTolidReturn, Integer) '10
+        If cbSellOut.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.SellOut, Integer) '11
+        If cbMoveFrom.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.MoveFrom, Integer) '12
+        If cbMoveTo.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.MoveTo, Integer) '120
+        If cbSellReturn.Checked Then Filter &= "," & CType(AccTypes.WarehouseType.SellReturn, Integer) '121
         ' Drops the leading comma, so checking only Input and Output turns ",0,1" into "0,1", the
         ' list that goes into "FormType in (...)".
         If Filter.Length > 1 Then Filter = Filter.Substring(1)

@@ -8,7 +8,7 @@
     Private Sub me_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
         ' Setting Me.Text below raises TextChanged again, and this flag stops that nested call
         ' from cleaning the text twice.
-        If iChangingText Then Exit Sub
+        If iChangingText OrElse Not StandardText Then Exit Sub
         iChangingText = True
         Dim itxt As String = Language.StandardText(Me.Text, False)
         itxt = Language.ReversNumFromStandardText(itxt)
@@ -21,6 +21,8 @@
         End If
         iChangingText = False
     End Sub
+
+    Public Property StandardText As Boolean = True
 
     Public Property Searchable As Boolean
         Get

@@ -13,6 +13,8 @@ Public Class Language
     Public Enum Keyboards As Integer
         Persian = 0
         English = 1
+        Farsi = Persian
+        Translation = 2
     End Enum
 
     ''' <summary>
@@ -213,7 +215,7 @@ Public Class Language
         Return StandardText(sValue, False, True)
     End Function
 
-    Public Shared Function StandardText(ByVal sValue As String, ByVal ForSelect As Boolean, ByVal ConvertDigit As Boolean) As String
+    Public Shared Function StandardText(ByVal sValue As String, Optional ByVal ForSelect As Boolean = False, Optional ByVal ConvertDigit As Boolean = True) As String
         Dim chValue As Char() = sValue.ToCharArray
         Dim rtn As String = ""
         For i As Integer = 0 To chValue.Length - 1

@@ -139,7 +139,7 @@ Public Class PersianDate
     End Property
 
     ''' <summary>Value(Not Georgian, False, NoCentury, Separator) of a Gregorian date.</summary>
-    Public Shared Function GeorgianToPersian(ByVal Georgian As Date, ByVal ToGeorgian As Boolean, ByVal NoCentury As Boolean, ByVal Separator As String) As String
+    Public Shared Function GeorgianToPersian(ByVal Georgian As Date, ByVal ToGeorgian As Boolean, ByVal NoCentury As Boolean, Optional ByVal Separator As String = "/") As String
         Return New PersianDate(Georgian).Value(Not ToGeorgian, False, NoCentury, Separator)
     End Function
 

@@ -25,7 +25,7 @@ Public Class azExceptionShow
         Me.TopMost = True
         Return MyBase.ShowDialog()
     End Function
-    Public Shared Function Show(ByRef ex As Exception, ByVal Title As String, ByVal Message As String) As DialogResult
+    Public Shared Function Show(ByRef ex As Exception, Optional ByVal Title As String = "", Optional ByVal Message As String = "") As DialogResult
         Dim ShowExp As New azExceptionShow
         Dim B As DialogResult = ShowExp.ShowDialog(ex, Title, Message)
         ' A form shown modally is not disposed when it closes, so it is disposed here after the
