@@ -6,7 +6,7 @@ Partial Public Class dsReports2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function AddViwSellFactorDetailRow( _
+        Public Overloads Function AddViwSellFactorDetailRow( _
                     ByVal Number As Long,  _
                     ByVal OrderDate As Date,  _
                     ByVal OrderTotalID As Long,  _

@@ -569,6 +569,12 @@ Partial Public Class dsTemp
                 Me.tableMandehHesabVaznpool.InitVars
             End If
         End If
+        Me.tableUsance = CType(MyBase.Tables("Usance"),UsanceDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableUsance) Is Nothing) Then
+                Me.tableUsance.InitVars
+            End If
+        End If
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -613,6 +619,8 @@ Partial Public Class dsTemp
         MyBase.Tables.Add(Me.tableForChequeSelect)
         Me.tableMandehHesabVaznpool = New MandehHesabVaznpoolDataTable(false)
         MyBase.Tables.Add(Me.tableMandehHesabVaznpool)
+        Me.tableUsance = New UsanceDataTable()
+        MyBase.Tables.Add(Me.tableUsance)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
