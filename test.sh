@@ -11,7 +11,7 @@ if [ ${#dlls[@]} -eq 0 ] || [ -z "$runner" ]; then echo "0 passed, 0 failed"; ex
 rm -f bin/tests/*.results.xml
 rc=0
 for dll in "${dlls[@]}"; do
-  xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" "$dll" -noshadow -parallel none -appdomains denied \
+  xvfb-run -a -s "-screen 0 1920x1080x24" mono "$runner" "$dll" -noshadow -parallel none \
     -xml "${dll%.dll}.results.xml" || rc=1
 done
 python3 - "${dlls[@]}" <<'PY'

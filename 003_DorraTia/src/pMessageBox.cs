@@ -123,6 +123,9 @@ namespace DorraTia
 
 		#region CallBack_WinProc & CallBack_EnumWinProc & Win32API functions, variables and constants
 
+		private delegate System.Int32 CallBack_WinProc(System.Int32 uMsg, System.Int32 wParam, System.Int32 lParam);
+		private delegate System.Int32 CallBack_EnumWinProc(System.Int32 hWnd, System.Int32 lParam);
+
 		private const System.Int32 GWL_HINSTANCE = (-6);
 		private const System.Int32 HCBT_ACTIVATE = 5;
 		private static Int32 xPos = -1000;

@@ -2,7 +2,7 @@ using System;
 using System.Data;
 using System.Data.SqlClient;
 using System.Drawing;
-using AccData;
+using AccWinData;
 using DorraTia;
 using DBAccess;
 using Microsoft.Win32;

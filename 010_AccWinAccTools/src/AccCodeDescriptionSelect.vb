@@ -156,7 +156,7 @@ Public Class AccCodeDescriptionSelect
                     Dim T As String = CType(txtTitle.Tag, String)
                     If txtTitle.SelectionStart < T.Length Then txtTitle.SelectionStart = T.Length
                     If Not txtTitle.Text = T Then txtTitle.Text = T
-                    Tools.MultiBeep()
+                    DorraTia.Tools.MultiBeep()
                 End If
             End If
         Else

@@ -7,7 +7,7 @@ Partial Public Class AccConfigurationValues
     ''' <summary>
     ''' Only the in-memory table changes; no table adapter is called here.
     ''' </summary>
-    Private Sub SaveValue(ByVal dt As AccWinData.dsApplication.AppSettingDataTable, ByVal Name As String, ByVal Description As String, ByVal Value As String, ByVal ImageValue() As Byte, ByVal DateValue As Date, ByVal NumberValue As Decimal)
+    Private Sub SaveValue(ByVal dt As AccWinData.dsApplication.AppSettingDataTable, ByVal Name As String, Optional ByVal Description As String = "", Optional ByVal Value As String = "", Optional ByVal ImageValue() As Byte = Nothing, Optional ByVal DateValue As Date = Nothing, Optional ByVal NumberValue As Decimal = 0)
         Dim dr As AccWinData.dsApplication.AppSettingRow
         ' An existing row with this Name is updated in place, otherwise a new one is added.
         dr = dt.FindByName(Name)

@@ -365,73 +365,73 @@ Partial Public Class AccConfigurationValues
         SaveValue(dTable, "QuickText.F12", , QuickText.F12) 'تنظيمات مربوط به اطلاعات شرکت
 
         'Global
-        SaveValue(dTable, "Global.FlagsValue", , , , , Global.FlagsValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.LedgerDailyRows", , , , , Global.LedgerDailyRows) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.DefaultUnit", , Global.DefaultUnit.ToString()) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.DefaultUnit2", , Global.DefaultUnit2.ToString()) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.DefaultGoodsType", , Global.DefaultGoodsType.ToString()) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.SellingArticles", , Global.SellingArticles.ToString()) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.ProfitAccount", , Global.ProfitAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.ProfitAccount2", , Global.ProfitAccount2.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.ProfitAccount3", , Global.ProfitAccount3.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.LossAccount", , Global.LossAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.LossAccount2", , Global.LossAccount2.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.LossAccount3", , Global.LossAccount3.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.AvarezBuyerAccount", , Global.AvarezBuyerAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.AvarezSellerAccount", , Global.AvarezSellerAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.BaseBuyerAccount", , Global.BaseBuyerAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.BaseOrderAccount", , Global.BaseOrderAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.SeparetProlongedSalesProfitAccount", , Global.SeparetProlongedSalesProfitAccount.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.MelliCardImageWait", , Global.MelliCardImageWait) 'Melli Card Image Wait
-        SaveValue(dTable, "Global.MaxMelliCardImageSize", , Global.MaxMelliCardImageSize) 'Melli Card Image Max Size
-        SaveValue(dTable, "Global.ShowBenefitInForms", , Global.ShowBenefitInForms) 'SaveShow Benefit if foruserRight
-        SaveValue(dTable, "Global.OrderTotals", , Global.OrderTotals.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.BuyerTotals", , Global.BuyerTotals.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.SellerTotals", , Global.SellerTotals.StringValue) 'تنظيمات مربوط به کل برنامه
-        SaveValue(dTable, "Global.SearchSelect", , Global.SearchSelect.ToString()) 'SearchSelect
-        SaveValue(dTable, "Global.JournalFactorNumShow", , Global.JournalFactorNumShow.ToString()) 'JournalFactorNumShow
-        SaveValue(dTable, "Global.LeftMargin", , Global.LeftMargin.ToString()) 'LeftMargin
-        SaveValue(dTable, "Global.ShowConstDescInJournal", , Global.ShowConstDescInJournal.ToString()) 'ShowConstDescInJournal
-        SaveValue(dTable, "Global.ShowConstDescInLedgers", , Global.ShowConstDescInLedgers.ToString()) 'ShowConstDescInLedgers
-        SaveValue(dTable, "Global.ShowDocDescInJournal", , Global.ShowDocDescInJournal.ToString()) 'ShowDocDescInJournal
-        SaveValue(dTable, "Global.HideNumberInChequeList", , Global.HideNumberInChequeList.ToString()) 'HideNumberInChequeList
-        SaveValue(dTable, "Global.HideDateInChequeList", , Global.HideDateInChequeList.ToString()) 'HideDateInChequeList
-        SaveValue(dTable, "Global.StandardBalancReport", , Global.StandardBalancReport.ToString()) 'StandardBalancReport
-        SaveValue(dTable, "Global.SumUpInAccList", , Global.SumUpInAccList.ToString()) 'SumUpInAccList
-        SaveValue(dTable, "Global.AutoBackupDays", , , , , Global.AutoBackupDays) 'AutoBackupDays
-        SaveValue(dTable, "Global.AutoBackupDist", , , , , Global.AutoBackupDist) 'AutoBackupDist
-        SaveValue(dTable, "Global.AutoBackupMin", , , , , Global.AutoBackupMin) 'AutoBackupMin
-        SaveValue(dTable, "Global.UndeleteableBackupDist", , , , , Global.UndeleteableBackupDist) 'UndeleteableBackupDist
-        SaveValue(dTable, "Global.AutoBackupAsk", , Global.AutoBackupAsk.ToString()) 'AutoBackupAsk
+        SaveValue(dTable, "Global.FlagsValue", , , , , [Global].FlagsValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.LedgerDailyRows", , , , , [Global].LedgerDailyRows) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.DefaultUnit", , [Global].DefaultUnit.ToString()) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.DefaultUnit2", , [Global].DefaultUnit2.ToString()) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.DefaultGoodsType", , [Global].DefaultGoodsType.ToString()) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.SellingArticles", , [Global].SellingArticles.ToString()) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.ProfitAccount", , [Global].ProfitAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.ProfitAccount2", , [Global].ProfitAccount2.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.ProfitAccount3", , [Global].ProfitAccount3.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.LossAccount", , [Global].LossAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.LossAccount2", , [Global].LossAccount2.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.LossAccount3", , [Global].LossAccount3.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.AvarezBuyerAccount", , [Global].AvarezBuyerAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.AvarezSellerAccount", , [Global].AvarezSellerAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.BaseBuyerAccount", , [Global].BaseBuyerAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.BaseOrderAccount", , [Global].BaseOrderAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.SeparetProlongedSalesProfitAccount", , [Global].SeparetProlongedSalesProfitAccount.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.MelliCardImageWait", , [Global].MelliCardImageWait) 'Melli Card Image Wait
+        SaveValue(dTable, "Global.MaxMelliCardImageSize", , [Global].MaxMelliCardImageSize) 'Melli Card Image Max Size
+        SaveValue(dTable, "Global.ShowBenefitInForms", , [Global].ShowBenefitInForms) 'SaveShow Benefit if foruserRight
+        SaveValue(dTable, "Global.OrderTotals", , [Global].OrderTotals.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.BuyerTotals", , [Global].BuyerTotals.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.SellerTotals", , [Global].SellerTotals.StringValue) 'تنظيمات مربوط به کل برنامه
+        SaveValue(dTable, "Global.SearchSelect", , [Global].SearchSelect.ToString()) 'SearchSelect
+        SaveValue(dTable, "Global.JournalFactorNumShow", , [Global].JournalFactorNumShow.ToString()) 'JournalFactorNumShow
+        SaveValue(dTable, "Global.LeftMargin", , [Global].LeftMargin.ToString()) 'LeftMargin
+        SaveValue(dTable, "Global.ShowConstDescInJournal", , [Global].ShowConstDescInJournal.ToString()) 'ShowConstDescInJournal
+        SaveValue(dTable, "Global.ShowConstDescInLedgers", , [Global].ShowConstDescInLedgers.ToString()) 'ShowConstDescInLedgers
+        SaveValue(dTable, "Global.ShowDocDescInJournal", , [Global].ShowDocDescInJournal.ToString()) 'ShowDocDescInJournal
+        SaveValue(dTable, "Global.HideNumberInChequeList", , [Global].HideNumberInChequeList.ToString()) 'HideNumberInChequeList
+        SaveValue(dTable, "Global.HideDateInChequeList", , [Global].HideDateInChequeList.ToString()) 'HideDateInChequeList
+        SaveValue(dTable, "Global.StandardBalancReport", , [Global].StandardBalancReport.ToString()) 'StandardBalancReport
+        SaveValue(dTable, "Global.SumUpInAccList", , [Global].SumUpInAccList.ToString()) 'SumUpInAccList
+        SaveValue(dTable, "Global.AutoBackupDays", , , , , [Global].AutoBackupDays) 'AutoBackupDays
+        SaveValue(dTable, "Global.AutoBackupDist", , , , , [Global].AutoBackupDist) 'AutoBackupDist
+        SaveValue(dTable, "Global.AutoBackupMin", , , , , [Global].AutoBackupMin) 'AutoBackupMin
+        SaveValue(dTable, "Global.UndeleteableBackupDist", , , , , [Global].UndeleteableBackupDist) 'UndeleteableBackupDist
+        SaveValue(dTable, "Global.AutoBackupAsk", , [Global].AutoBackupAsk.ToString()) 'AutoBackupAsk
         ' Trim strips leading and trailing white space, so a separator made only of spaces is
         ' stored as an empty string. SearchSeparator must not be Nothing here, or the Trim call
         ' throws and nothing is written.
-        SaveValue(dTable, "Global.SearchSeparator", , Global.SearchSeparator.Trim()) 'SearchSeparator
+        SaveValue(dTable, "Global.SearchSeparator", , [Global].SearchSeparator.Trim()) 'SearchSeparator
         ' LastBackup is passed in the sixth argument. SMS.SendTime at 835 and the lock dates at
         ' 848 to 857 use the same position, not the text slot.
-        SaveValue(dTable, "Global.LastBackup", , , , Global.LastBackup) 'LastBackup
-        SaveValue(dTable, "Global.LastUsedChangeScript", , Global.LastUsedChangeScript.ToString()) 'LastUsedChangeScript
-        SaveValue(dTable, "Global.DayiTaskRefresh", , Global.DayiTaskRefresh.ToString()) 'DayiTaskRefresh
-        SaveValue(dTable, "Global.SystemBeepFreq", , Global.SystemBeepFreq.ToString()) 'SystemBeepFreq
-        SaveValue(dTable, "Global.PostalCodeCheckFlags", , Global.PostalCodeCheckFlags) 'PostalCodeCheckFlags
-        SaveValue(dTable, "Global.LastVersion", , , , , Global.LastVersion) 'LastVersion
-        SaveValue(dTable, "Global.SystemBeepDuration", , Global.SystemBeepDuration.ToString()) 'SystemBeepDuration
-        SaveValue(dTable, "Global.ShowAccountPath", , Global.ShowAccountPath.ToString()) 'ShowAccountPath
-        SaveValue(dTable, "Global.ShowTooltipOnMouseMove", , Global.ShowTooltipOnMouseMove.ToString()) 'ShowTooltipWithDescription
-        SaveValue(dTable, "Global.ShowAccountPathOrder", , Global.ShowAccountPathOrder) 'ShowAccountPathOrder
-        SaveValue(dTable, "Global.AccListFilterAsSearching", , Global.AccListFilterAsSearching.ToString()) 'AccListFilterAsSearching
-        SaveValue(dTable, "Global.AccListFilterAsSearchingMin", , Global.AccListFilterAsSearchingMin.ToString()) 'AccListFilterAsSearchingMin
-        SaveValue(dTable, "Global.UseUniqueWarehouseInfo", , Global.UseUniqueWarehouseInfo) 'UseUniqueWarehouseInfo
-        SaveValue(dTable, "Global.UseSecondBaseCommitees", , Global.UseSecondBaseCommitees) 'UseSecondBaseCommitees
-        SaveValue(dTable, "Global.UseMultilineDescription", , Global.UseMultilineDescription) 'UseMultilineDescription
-        SaveValue(dTable, "Global.ChangeDigitShapes", , Global.ChangeDigitShapes) 'ChangeDigitShapes
-        SaveValue(dTable, "Global.UseAllCellsAutosizeRows", , Global.UseAllCellsAutosizeRows) 'UseAllCellsAutosizeRows
-        SaveValue(dTable, "Global.BookNotPrintSum", , Global.BookNotPrintSum) 'BookNotPrintSum
-        SaveValue(dTable, "Global.BookDateSeparatorType", , Global.BookDateSeparatorType.ToString()) 'BookDateSeparatorType
-        SaveValue(dTable, "Global.BookDocSeparatorType", , Global.BookDocSeparatorType.ToString()) 'BookDocSeparatorType
+        SaveValue(dTable, "Global.LastBackup", , , , [Global].LastBackup) 'LastBackup
+        SaveValue(dTable, "Global.LastUsedChangeScript", , [Global].LastUsedChangeScript.ToString()) 'LastUsedChangeScript
+        SaveValue(dTable, "Global.DayiTaskRefresh", , [Global].DayiTaskRefresh.ToString()) 'DayiTaskRefresh
+        SaveValue(dTable, "Global.SystemBeepFreq", , [Global].SystemBeepFreq.ToString()) 'SystemBeepFreq
+        SaveValue(dTable, "Global.PostalCodeCheckFlags", , [Global].PostalCodeCheckFlags) 'PostalCodeCheckFlags
+        SaveValue(dTable, "Global.LastVersion", , , , , [Global].LastVersion) 'LastVersion
+        SaveValue(dTable, "Global.SystemBeepDuration", , [Global].SystemBeepDuration.ToString()) 'SystemBeepDuration
+        SaveValue(dTable, "Global.ShowAccountPath", , [Global].ShowAccountPath.ToString()) 'ShowAccountPath
+        SaveValue(dTable, "Global.ShowTooltipOnMouseMove", , [Global].ShowTooltipOnMouseMove.ToString()) 'ShowTooltipWithDescription
+        SaveValue(dTable, "Global.ShowAccountPathOrder", , [Global].ShowAccountPathOrder) 'ShowAccountPathOrder
+        SaveValue(dTable, "Global.AccListFilterAsSearching", , [Global].AccListFilterAsSearching.ToString()) 'AccListFilterAsSearching
+        SaveValue(dTable, "Global.AccListFilterAsSearchingMin", , [Global].AccListFilterAsSearchingMin.ToString()) 'AccListFilterAsSearchingMin
+        SaveValue(dTable, "Global.UseUniqueWarehouseInfo", , [Global].UseUniqueWarehouseInfo) 'UseUniqueWarehouseInfo
+        SaveValue(dTable, "Global.UseSecondBaseCommitees", , [Global].UseSecondBaseCommitees) 'UseSecondBaseCommitees
+        SaveValue(dTable, "Global.UseMultilineDescription", , [Global].UseMultilineDescription) 'UseMultilineDescription
+        SaveValue(dTable, "Global.ChangeDigitShapes", , [Global].ChangeDigitShapes) 'ChangeDigitShapes
+        SaveValue(dTable, "Global.UseAllCellsAutosizeRows", , [Global].UseAllCellsAutosizeRows) 'UseAllCellsAutosizeRows
+        SaveValue(dTable, "Global.BookNotPrintSum", , [Global].BookNotPrintSum) 'BookNotPrintSum
+        SaveValue(dTable, "Global.BookDateSeparatorType", , [Global].BookDateSeparatorType.ToString()) 'BookDateSeparatorType
+        SaveValue(dTable, "Global.BookDocSeparatorType", , [Global].BookDocSeparatorType.ToString()) 'BookDocSeparatorType
 
-        SaveValue(dTable, "Global.RevDate", , Global.RevDate) 'RevDate  
-        SaveValue(dTable, "Global.DailyTipChangeSeconds", , Global.DailyTipChangeSeconds) 'DailyTipChangeSeconds  
+        SaveValue(dTable, "Global.RevDate", , [Global].RevDate) 'RevDate  
+        SaveValue(dTable, "Global.DailyTipChangeSeconds", , [Global].DailyTipChangeSeconds) 'DailyTipChangeSeconds  
         SaveValue(dTable, "Main.WindowState", , Main.WindowState)
         SaveValue(dTable, "Main.RightPanleWidth", , Main.RightPanleWidth.ToString())
         SaveValue(dTable, "Main.RightPanleHide", , Main.RightPanleHide.ToString())
@@ -938,9 +938,9 @@ Partial Public Class AccConfigurationValues
         SaveValue(dTable, "SMS.SendPersons", , SMS.SendPersons) 'SMS.SendPersons
         SaveValue(dTable, "SMS.SendCompany", , SMS.SendCompany) 'SMS.SendCompany
 
-        ' SendTime is saved through its Value property in the sixth argument, the same position as
-        ' LastBackup at 347.
-        SaveValue(dTable, "SMS.SendTime", , , , SMS.SendTime.Value) 'SMS.SendTime
+        ' SendTime is saved in the sixth argument, the same position as LastBackup at 347; a time
+        ' that is not set goes in as NullDate.
+        SaveValue(dTable, "SMS.SendTime", , , , SMS.SendTime.GetValueOrDefault) 'SMS.SendTime
         SaveValue(dTable, "SMS.SendShanbeh", , SMS.SendShanbeh) 'SMS.SendShanbeh
         SaveValue(dTable, "SMS.SendYekSh", , SMS.SendYekSh) 'SMS.SendYekSh
         SaveValue(dTable, "SMS.SendDoSh", , SMS.SendDoSh) 'SMS.SendDoSh

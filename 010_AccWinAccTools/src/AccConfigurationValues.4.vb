@@ -41,6 +41,18 @@ Partial Public Class AccConfigurationValues
             ' Convert the encrypted stream to a printable string.
             Return Convert.ToBase64String(ms.ToArray)
         End Function
+
+        ''' <summary>
+        ''' The reverse of EncryptData with the same key: the Base64 text back to the plain text.
+        ''' </summary>
+        Public Function DecryptData(ByVal encryptedtext As String) As String
+            Dim encryptedBytes() As Byte = Convert.FromBase64String(encryptedtext)
+            Dim ms As New System.IO.MemoryStream
+            Dim decStream As New System.Security.Cryptography.CryptoStream(ms, TripleDes.CreateDecryptor(), System.Security.Cryptography.CryptoStreamMode.Write)
+            decStream.Write(encryptedBytes, 0, encryptedBytes.Length)
+            decStream.FlushFinalBlock()
+            Return System.Text.Encoding.Unicode.GetString(ms.ToArray)
+        End Function
     End Class
 
 

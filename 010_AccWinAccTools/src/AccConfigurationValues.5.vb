@@ -242,11 +242,24 @@ Partial Public Class AccConfigurationValues
             None = 1
             Round = 2
             Cut = 3
+            Five
+            Float
+            Four
+            NoDecimal
+            RoundTomanNoDecimal
+            Show
+            ShowOneDecimal
+            Three
+            Trancate
+            Truncate
         End Enum
         Public Enum DecimalShowType
             None = 1
             Variable = 2
             TwoDigit = 3
+            NoDecimal
+            Rial
+            ShowWithDecimal
         End Enum
 
 #Region "Options Flags"
@@ -776,6 +789,7 @@ Partial Public Class AccConfigurationValues
         Public WareNames, WareCodes As String()
         Public ShowRemainder, ShowExistance As Boolean
         Public MaxWarehouseCount, SerialRightNumverLen As Integer
+        Public WareNetPriceNotUseHaml, WareNetPriceNotUseTakhfif As Boolean
         Public Oft, RotubatPayeh, RotubatFasli As Double
         ''' <summary>
         ''' MohasebehStandard is nullable. Nothing is its default and a third state apart from True

@@ -346,6 +346,18 @@ Partial Public Class AccConfigurationValues
         Normal
         Shoe
         Carton
+        ABCD
+        Hard
+        Kharidari
+        LHW
+        SizeSelling
+        Soft
+        Tolid
+        Unit
+        ZowjInUnit
+        Zowjkol
+        tedadi
+        vaznSize
     End Enum
 
     Public Structure ChickenType
@@ -479,11 +491,17 @@ Partial Public Class AccConfigurationValues
         None
         LastLevel
         Full
+        KodHesabKol
+        No
     End Enum
 
     Public Enum FactorFormatType
         Standard
         StandardOnForm
+        Darman
+        Dovom
+        Iranian
+        Yek
     End Enum
 
     Public Enum PrintCodeTypeStruct
@@ -491,6 +509,10 @@ Partial Public Class AccConfigurationValues
         IranCode
         StandardCode
         BarCode
+        Acc_Code
+        Bar_Code
+        Iran_Code
+        Standard_Code
     End Enum
 
     ''' <summary>

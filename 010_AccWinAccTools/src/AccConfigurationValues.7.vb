@@ -45,6 +45,10 @@ Partial Public Class AccConfigurationValues
         Detailed
         Brief
         Item2
+        Grouped
+        ManualForAllDocs
+        PerDocItem
+        Temp2
     End Enum
 
     ''' <summary>
@@ -65,6 +69,18 @@ Partial Public Class AccConfigurationValues
         LIFO
         LastBuy
         LastSell
+        Balance
+        BalanceByTotal
+        FromBeginingByDetail2
+        FromBeginingByDetail2Day
+        Last2MonthMean
+        Last3MonthMean
+        Last6MonthMean
+        LastMonthMean
+        MeanOutput
+        NUMBER_ONLY
+        NUMBER_USER
+        WarePriceWithMeanOutput
     End Enum
 
 End Class

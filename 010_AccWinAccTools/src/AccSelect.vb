@@ -24,7 +24,7 @@ Partial Public Class AccSelect
         End Get
         Set(ByVal value As AccTypes.CodeTypes)
             _CodeType = value
-            If CodeType <> AccTypes.CodeTypes.code Then
+            If CodeType <> AccTypes.CodeTypes.AccCode Then
                 dgcCode2.Visible = True
                 CodeCol = "Code2"
                 Dim frm As New DorraTia.ProgressWaitMessage("در حال بازسازي ليست")
@@ -183,7 +183,7 @@ Partial Public Class AccSelect
             End Select
         End If
 
-        If CodeType <> Global.AccWin.AccTools.AccTypes.CodeTypes.code Then
+        If CodeType <> Global.AccWin.AccTools.AccTypes.CodeTypes.AccCode Then
             dgcCode2.Visible = True
             CodeCol = "Code2"
             Dim frm As New DorraTia.ProgressWaitMessage("در حال بازسازي ليست")
@@ -435,7 +435,8 @@ Partial Public Class AccSelect
         InitialFilter = dt.DefaultView.RowFilter
         cbSearchAnyWhere.Checked = SharedData.AppConfig.AccList.SearchAnywhere
         cbFilterAsSearching.Checked = SharedData.AppConfig.Global.AccListFilterAsSearching
-        dgcCode.Width = AccToolsSettings.AccListCodeWidth
+        ' A width is restored once one was saved; before that the designer's width stays.
+        If AccToolsSettings.AccListCodeWidth > 0 Then dgcCode.Width = AccToolsSettings.AccListCodeWidth
     End Sub
 
     Private Sub grdMainNoAutoSize_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)

@@ -52,6 +52,7 @@
         FactorOtherA5 = 30
         TaxUnits = 101
         Arz = 202
+        Unit
     End Enum
     Public Enum ChequeStatus
         Normal
@@ -63,6 +64,15 @@
         ''' 255 lies outside the 0 to 4 used by the other statuses.
         ''' </summary>
         All = 255
+        NotRecive
+        Passed
+        Register
+        RegisterUnConfirm
+        ReturnedCheque
+        UnCashed
+        UnCashedBackReceived
+        havale
+        varizShodeh
     End Enum
     Public Enum BookType
         ''' <summary>
@@ -74,12 +84,63 @@
         Detail1
         Detail2
         Journal
+        Acc
+        Ana
+        BalanceBook
+        BkTarazKol
+        BkTarazMo
+        BkTarazTa
+        BkTarazTaInTa
+        BookTemp
+        ControlBook
+        Controls
+        Detail
+        DetailBook
+        DetailBook1
+        DetailBook2
+        DetailBook3
+        Detaile
+        Details1
+        Details2
+        Gen
+        JozeAvval
+        JozeChaharom
+        JozeDovom
+        JozeSevom
+        Jrn
+        Kol
+        KolAndMoeen
+        Level1
+        Level2
+        Level3
+        Level4
+        Level5
+        MoeenBalanceBook
+        MoeenBook
+        Moein
+        SanadTafsilBook
+        Shop
+        Tafsili1
+        Tafsili2
+        Tafsili2BalanceBook
+        TafsiliBalanceBook
+        TafsiliBook1
+        TafsiliBook2
+        Total
+        TotalBook
+        TransferBook
     End Enum
     Public Enum AccSellectType
         Full
         Control
         Detail1
         Detail2
+        Account
+        All
+        None
+        Normal
+        Sellect
+        Total
     End Enum
     Public Enum AccType
         AccTypePayable
@@ -88,6 +149,7 @@
         AccTypeCompany
         AccTypeWarehouse
         AccTypePayment
+        POSBarCode
     End Enum
     Public Enum ChickenReportType
         List
@@ -122,6 +184,9 @@
         Vizitor
         FormMore
         List3
+        FVencherName2
+        FactorTrucksse
+        SellFactorDetail
     End Enum
     Public Enum FactorReportType
         FactorList
@@ -155,6 +220,10 @@
         KharidGheirRasmiByPerson
         KharidGheirRasmiSummary
         FactorOrderList
+        ByOrder
+        ByPerson
+        FactorBook
+        FisforushiGheirKala
     End Enum
     Public Enum SellFactorStatisticType
         List
@@ -171,6 +240,10 @@
         fstAllBuyer
         fstAllOrder
         fstAllSource
+        Buy
+        BuyerSeller
+        Sell
+        SellerBuyer
     End Enum
     Public Enum ChequeAccountType
         InCredit
@@ -182,9 +255,20 @@
         IranCode
         BarCode
         StandardCode
+        AccountFull
+        All
+        Avali
+        Detail1
+        IDAccount
+        Ignore
+        ModulCode
+        None
+        Normal
+        UserCode
     End Enum
     Public Enum CommitteeType1
         ctNone
+        [Nothing] = ctNone
         ctCredit
         ctDebit
         ctIncome
@@ -193,6 +277,12 @@
         ctAgreement
         ctWarehouser
         ctFound
+        AccClass_CommitteeID1
+        All
+        AllNone
+        None
+        Normal
+        PayableAccount
     End Enum
     Public Enum CommitteeType2
         ctNone
@@ -237,6 +327,17 @@
         ''' </summary>
         MoveTo = 120
         SellReturn
+        InWarehouseDocument
+        IncreaseDecrease
+        Ordering
+        OutWarehouseDocument
+        Points_Reward
+        Primary
+        PurchaseFactor
+        ReturnFromSales
+        ReturnFromTransfer
+        StartInventory
+        Transfer
     End Enum
     ''' <summary>
     ''' These values do not line up with WarehouseType: Input is 2 here but 0 there, so a value cast
@@ -277,6 +378,34 @@
         ''' Ebtal is 1000, set apart from the running values 0 to 10.
         ''' </summary>
         Ebtal = 1000
+        AfterSell
+        Back
+        BackSell
+        BackwardBuy
+        BarAvordRalrator
+        Buy
+        BuyBargasht
+        BuyEstelahi
+        BuyFactor
+        Buy_pre
+        BuyerStockIn
+        Ersali
+        ForoshReal
+        ForoshVirtual
+        OrderRalrator
+        Order_Bank
+        OtherSell
+        Pish
+        Pre
+        PreFac
+        [Return]
+        Sale
+        Sefaresh
+        Sell
+        SellFactor
+        SellReturnReal
+        SellerDetail
+        WebOrder
     End Enum
     ''' <summary>
     ''' Returns False only for SellAndBuy, SellAndBuyPish and SellAndBuyGheir (5 to 7). Every other
@@ -287,4 +416,61 @@
             Return (Type <> AccTypes.FactorType.SellAndBuy AndAlso Type <> AccTypes.FactorType.SellAndBuyGheir AndAlso Type <> AccTypes.FactorType.SellAndBuyPish)
         End Get
     End Property
+    ''' <summary>
+    ''' Values of AccAccount.AccType: the account type a picker lists.
+    ''' </summary>
+    Public Enum AccTebleTypes
+        AccWare = AccType.AccTypeWarehouse
+    End Enum
+    ''' <summary>
+    ''' Values of AccAccount.SelectionLevel that pick one level of the chart (11 to 14).
+    ''' </summary>
+    Public Enum SelectionLevelType
+        TotalLevel = 11
+    End Enum
+    Public Enum AccountLevel
+        Group = 11
+        Moein = 12
+        Tafzili = 13
+        TafziliTafsili = 14
+    End Enum
+    Public Enum AccListType
+        Real
+    End Enum
 End Class
+
+''' <summary>
+''' The print rights of the books in a user's Reports access field.
+''' </summary>
+Public Enum AccBasicAccess As Long
+    PrintGenBook = 2
+    PrintAccBook = 8
+    PrintAnaBook = 32
+    PrintTemp = 128
+    PrintJournal = 512
+End Enum
+
+''' <summary>
+''' The show and print rights of the books in a user's Reports access field, one pair of bits a
+''' book: general, control, detail, detail in detail and journal.
+''' </summary>
+Public Enum AccessPermission As Long
+    Show = 1
+    Print = 2
+    Showv2 = 4
+    Printv2 = 8
+    Showv3 = 16
+    Printv3 = 32
+    Show_DetailBook_v4 = 64
+    Print_DetailBook_v4 = 128
+    ShowJournal = 256
+    PrintJournal = 512
+End Enum
+
+''' <summary>
+''' Rights in a user's Document access field: Search, the right to look documents up, is its
+''' view bit (Security.AccessLev.View).
+''' </summary>
+Public Enum DocumentAccess As Long
+    Search = Security.AccessLev.View
+End Enum

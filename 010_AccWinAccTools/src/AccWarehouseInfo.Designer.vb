@@ -1,5 +1,5 @@
 Partial Class AccWarehouseInfo
-    Inherits AccWin.UI.BaseFormRad
+    Inherits AccWin.AccTools.BaseFormRad
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

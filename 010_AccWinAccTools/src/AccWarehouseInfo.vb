@@ -1,5 +1,5 @@
 Public Class AccWarehouseInfo
-    Inherits AccWin.UI.BaseFormRad
+    Inherits AccWin.AccTools.BaseFormRad
     ''' <summary>
     ''' ActiveRow is the row being edited. It lives in the shared dsoAccounts table, so edits to it
     ''' are visible outside this form.

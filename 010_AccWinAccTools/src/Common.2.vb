@@ -54,6 +54,9 @@ Public Class SecLog
         jtNormal = 0
         jtWarning = 1
         jtError = 2
+        General
+        Load
+        Normal
     End Enum
 
     ''' <summary>
@@ -104,13 +107,16 @@ Public Class SecLog
         jsWarehouseRegenTruckDocs = 33
         jsWarehouseRearrange = 34
         jsTaxInquiryResult = 35
+        AccDocNumber
+        General
+        Warehouse
     End Enum
 
     ''' <summary>
     ''' Appends one line per call to the current day's file; any exception is passed to ReportErrors
     ''' instead of reaching the caller.
     ''' </summary>
-    Public Shared Sub SaveLog(ByVal Title As String, ByVal SectionID As JournalSectioID, Optional ByVal Type As JournalType = JournalType.jtNormal)
+    Public Shared Sub SaveLog(ByVal Title As String, Optional ByVal SectionID As JournalSectioID = JournalSectioID.jdDebug, Optional ByVal Type As JournalType = JournalType.jtNormal)
         Try
             Dim sw As TextWriter
             Dim pd As New PersianDate

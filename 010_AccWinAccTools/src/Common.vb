@@ -34,11 +34,26 @@ Public Class Common
         Unkhown
     End Enum
 
+    ''' <summary>
+    ''' Single rights of a user's access fields, as Security.AccessLev names them.
+    ''' </summary>
+    Public Enum AccessLevels As Long
+        Print = Security.AccessLev.Print
+    End Enum
+
     Public Enum AccountType
         Goods
         Buy
         Sell
         Final
+        BuyAccount
+        Good
+        GoodsAccounts
+        InGoods
+        InOutDocument
+        SellAccount
+        SoodVaZiyan
+        TotalBuy
     End Enum
     ''' <summary>
     ''' Any index out of range, including negative ones, falls back to the last entry; i = 7 returns
@@ -1938,7 +1953,7 @@ Public Class Common
         ' gives a three-character part ending in "2".
         If SharedData.AppConfig.Company.SellFactor.Price2CodeIsFixed Then
             If (SharedData.AppConfig.Company.SellFactor.Price2Code.ToString.Length < Ps(Ps.Length - 1).Length) Then
-                Ps(Ps.Length - 1) = Tools.Zeros(Ps(Ps.Length - 1).Length - SharedData.AppConfig.Company.SellFactor.Price2Code.ToString.Length) & SharedData.AppConfig.Company.SellFactor.Price2Code.ToString
+                Ps(Ps.Length - 1) = DorraTia.Tools.Zeros(Ps(Ps.Length - 1).Length - SharedData.AppConfig.Company.SellFactor.Price2Code.ToString.Length) & SharedData.AppConfig.Company.SellFactor.Price2Code.ToString
             Else
                 Ps(Ps.Length - 1) = SharedData.AppConfig.Company.SellFactor.Price2Code.ToString
             End If
@@ -1950,7 +1965,7 @@ Public Class Common
             If Integer.TryParse(Ps(Ps.Length - 1), i) Then
                 i += SharedData.AppConfig.Company.SellFactor.Price2Code
                 If (i.ToString.Length < Ps(Ps.Length - 1).Length) Then
-                    Ps(Ps.Length - 1) = Tools.Zeros(Ps(Ps.Length - 1).Length - i.ToString.Length) & i.ToString
+                    Ps(Ps.Length - 1) = DorraTia.Tools.Zeros(Ps(Ps.Length - 1).Length - i.ToString.Length) & i.ToString
                 Else
                     Ps(Ps.Length - 1) = i.ToString
                 End If
@@ -2658,5 +2673,35 @@ Public Class Common
         If Row Is Nothing Then Return AccCreditType.Unkhown
         If Row.RowState = DataRowState.Deleted OrElse Row.RowState = DataRowState.Detached Then Return AccCreditType.Unkhown
         Return CType(Row.CreditType, AccCreditType)
+    End Function
+
+    ''' <summary>
+    ''' The title of a factor form of this type, e.g. for the title of its print or list. TaxIns is
+    ''' the tax-office state of the factor (1 original, 2 corrective, 3 cancelling, 4 return); a
+    ''' state other than the original is named after the title.
+    ''' </summary>
+    Public Shared Function FactorFormName(ByVal Type As AccTypes.FactorType, Optional ByVal TaxIns As Integer = 1) As String
+        Dim Name As String
+        Select Case Type
+            Case AccTypes.FactorType.PishFactor : Name = "پیش فاکتور"
+            Case AccTypes.FactorType.Factor : Name = "فاکتور فروش"
+            Case AccTypes.FactorType.FactorReturn : Name = "برگشت از فروش"
+            Case AccTypes.FactorType.PishFrosh : Name = "پیش فروش"
+            Case AccTypes.FactorType.GheirRasmi : Name = "فاکتور غیر رسمی"
+            Case AccTypes.FactorType.SellAndBuy : Name = "فرم خرید و فروش"
+            Case AccTypes.FactorType.SellAndBuyPish : Name = "پیش فاکتور خرید و فروش"
+            Case AccTypes.FactorType.SellAndBuyGheir : Name = "فرم خرید و فروش غیر رسمی"
+            Case AccTypes.FactorType.Kharid : Name = "فاکتور خرید"
+            Case AccTypes.FactorType.KharidReturn : Name = "برگشت از خرید"
+            Case AccTypes.FactorType.KharidGheirRasmi : Name = "فاکتور خرید غیر رسمی"
+            Case AccTypes.FactorType.Ebtal : Name = "فاکتور ابطالی"
+            Case Else : Name = "فاکتور"
+        End Select
+        Select Case TaxIns
+            Case 2 : Name &= " اصلاحی"
+            Case 3 : Name &= " ابطالی"
+            Case 4 : Name &= " برگشتی"
+        End Select
+        Return Name
     End Function
 End Class

@@ -10,6 +10,22 @@ Public Class PrinterOptions
 		A3Portrait
 		A5Portrait
 		A5Landscape
+		A3_Landscape
+		A3_Portrait
+		A4
+		A4_2pp
+		A4_Landscape
+		A4_Portrait
+		A4_V
+		A5
+		A5Landspace
+		A6Portupine
+		Dok
+		FLOOR
+		Landscape
+		Letter
+		[Lib]
+		Portrait
 	End Enum
 	Public Property Paper() As PaperType
 		Get

@@ -240,7 +240,7 @@ Public Class ReRegister
         If DateTime.Compare(DateTime.FromBinary(d), Now) > 0 Then Return 0
         If DateTime.Compare(DateTime.FromBinary(d).AddDays(UpdateNoteDays), Now) < 0 Then
 
-            SaveSetting("AccWin", "Register", "Value", "000000000000000000")
+            Interaction.SaveSetting("AccWin", "Register", "Value", "000000000000000000")
             Return -1
         End If
         Dim frm As New ReRegister

@@ -98,7 +98,7 @@ Public Class RegisterCheck
                If value = NullValue Then
                   val = ReRegister.InitReRegisteration()
                   If val >= 0 Then
-                     SaveSetting("AccWin", "Register", "Value", "0000000000000000000")
+                     Interaction.SaveSetting("AccWin", "Register", "Value", "0000000000000000000")
                   End If
                End If
             End If
@@ -202,7 +202,7 @@ Public Class RegisterCheck
       Access = GetAccess(s, True)
       If Access > 0 Then
          If SaveRegisteration(Access) Then
-            SaveSetting("AccWin", "Register", "Value", s)
+            Interaction.SaveSetting("AccWin", "Register", "Value", s)
             DalsaTor.Show("<B>تنظیمات اولیه با موفقیت اعمال گردید." & vbCrLf &
                           vbCrLf &
                           "<RED>   توجه: «کد ثبت» خود را در محل مطمئنی ذخیره نمایید تا در صورت بروز مشکل برای ویندوز و نصب مجدد ویندوز و برنامه استفاده نمایید.   </RED>" & vbCrLf &

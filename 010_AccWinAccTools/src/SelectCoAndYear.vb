@@ -152,7 +152,7 @@ Public Class SelectCoAndYear
             Cmd.CommandType = CommandType.Text
 
             MyDT.DefaultView.Sort = "dbid asc"
-            For Each Row As Data.DataRowView In MyDT.DefaultView
+            For Each Row As DataRowView In MyDT.DefaultView
 
                 With CType(Row.Row, dsApplication.DatabasesRow)
 

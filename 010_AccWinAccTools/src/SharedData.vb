@@ -21,6 +21,8 @@ Public Class SharedData
         Payroll = 12
         CDC = 13
         Joojeh = 14
+        CanSeeSellFactors
+        GetSellFactors
     End Enum
     Public Shared IsMultiuser As Boolean = True
     Public Shared DoMultiuser As Boolean = False
@@ -343,7 +345,7 @@ Public Class SharedData
     ''' Returns the AccList row for an exact four-ID key. TotalID 0 always gives Nothing. Hits are
     ''' remembered in dsTemp.AccListTemp by LocalID when UseAccTemp is on.
     ''' </summary>
-    Public Shared Function FindAccListRow(ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal SearchDB As Boolean, ByVal ForShow As Boolean) As AccWinData.dsAccounts.AccListRow
+    Public Shared Function FindAccListRow(ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal SearchDB As Boolean, Optional ByVal ForShow As Boolean = False) As AccWinData.dsAccounts.AccListRow
         If TotalID = 0 Then Return Nothing
         Dim rActTemp As AccWinData.dsAccounts.AccListTempRow
         Dim rAcc As AccWinData.dsAccounts.AccDetailRow

@@ -147,7 +147,7 @@ Public Class UsanceBill
         ''' period number, the balance before that period and its interest.
         ''' </summary>
         Public Shared Function Calculate(ByVal Amount As Decimal, ByVal Term As Decimal, ByVal Rate As Decimal, ByVal TermType As TermTypes, ByVal RateType As RateTypes, ByVal LoanType As LoanTypes, _
-                                  Optional ByVal PartialType As PartialTypes = PartialTypes.Ingnore, Optional ByVal DtOut As dsTemp.UsanceDataTable = Nothing) As Decimal
+                                  Optional ByVal PartialType As PartialTypes = PartialTypes.Ingnore, Optional ByVal DtOut As AccWinData.dsTemp.UsanceDataTable = Nothing) As Decimal
             If DtOut IsNot Nothing Then
                 WaitMessage.Show("در حال انجام محاسبات", "")
             End If

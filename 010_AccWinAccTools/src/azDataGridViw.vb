@@ -59,9 +59,9 @@ Public Class azDataGridViw
     ''' Row count above which bulk marking unbinds the data source during the loop and rebinds
     ''' afterwards.
     ''' </summary>
-    Private ReadOnly Property ListItemsDataSource As Integer = 1000
+    Public ReadOnly Property ListItemsDataSource As Integer = 1000
 
-    Private Property GenRowSelectedEvent As Boolean = True
+    Public Property GenRowSelectedEvent As Boolean = True
     ''' <summary>
     ''' Shared by every instance. DrawHeaderIcon sets CountFormat's alignment before each use.
     ''' </summary>
@@ -556,6 +556,30 @@ Public Class azDataGridViw
         Return True
     End Function
 
+    ''' <summary>Asks for a file and writes the shown columns to it as an Excel sheet.</summary>
+    Public Function ExcelExport() As Boolean
+        Return ExportExcel(Name, True)
+    End Function
+
+    ''' <summary>
+    ''' Shows only the rows that hold Text: in the column the grid is sorted on when OnSorted is
+    ''' set (in any shown column while it is not sorted), otherwise in any shown column. An empty
+    ''' Text shows every row again.
+    ''' </summary>
+    Public Sub RowsFilter(ByVal Text As String, ByVal OnSorted As Boolean)
+        Dim dv As DataView = GetDV()
+        If dv Is Nothing Then Return
+        ' Quotes are doubled and the LIKE wildcards taken as plain characters.
+        Text = Text.Trim.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]")
+        Dim Parts As New List(Of String)
+        For Each col As DataGridViewColumn In Columns
+            If col.Visible AndAlso dv.Table.Columns.Contains(col.DataPropertyName) AndAlso (Not OnSorted OrElse SortedColumn Is Nothing OrElse col Is SortedColumn) Then
+                Parts.Add("CONVERT([" & col.DataPropertyName & "], 'System.String') LIKE '%" & Text & "%'")
+            End If
+        Next
+        dv.RowFilter = If(Text.Length = 0 OrElse Parts.Count = 0, "", String.Join(" OR ", Parts))
+    End Sub
+
     Public Function ExportExcel(TableName As String, VisibleOnly As Boolean, Optional SelectedRows As Boolean = True) As Boolean
         If Not EnabledExportValue Then Return False
         Using DlgBox As SaveFileDialog = New SaveFileDialog
@@ -914,9 +938,16 @@ Public Class azDataGridViw
         XlsExport_1.SheetOptions.TitlesFormat.Font.Bold = True
         XlsExport_1.SheetOptions.TitlesFormat.Font.Name = "B Titr"
 
+        ' The form may name the sheet and add rows of its own before the table is built.
+        Dim ExportArgs As New ExcelExportEvent
+        RaiseEvent ExportStart(Me, ExportArgs)
+        If ExportArgs.ExcelTitle <> "" Then TableName = ExportArgs.ExcelTitle
         Dim TempDataAdapter As DataTable =
             CreateTableForExport(TableName, VisibleOnly, SelectFields, SelectedRows)
-        If TempDataAdapter Is Nothing Then Return False
+        If TempDataAdapter Is Nothing Then
+            RaiseEvent ExportEnd(Me, ExportArgs)
+            Return False
+        End If
 
         XlsExport_1.FileName = FileName
         XlsExport_1.DataSource = ExportSource.DataTable
@@ -939,9 +970,21 @@ Public Class azDataGridViw
             TempDataAdapter.Dispose()
             TempDataAdapter = Nothing
             WaitMessage.Hide()
+            RaiseEvent ExportEnd(Me, ExportArgs)
         End Try
         Return True
     End Function
+
+    ''' <summary>
+    ''' Data of ExportStart and ExportEnd, raised around an Excel export: ExcelTitle, when set at
+    ''' the start, names the exported sheet.
+    ''' </summary>
+    Public Class ExcelExportEvent
+        Inherits EventArgs
+        Public Property ExcelTitle As String = ""
+    End Class
+    Public Event ExportStart(ByVal sender As Object, ByVal e As ExcelExportEvent)
+    Public Event ExportEnd(ByVal sender As Object, ByVal e As ExcelExportEvent)
 
     ''' <summary>
     ''' Writes a header line of quoted column names, then one line per row. Only values in
@@ -1087,6 +1130,10 @@ Public Class azDataGridViw
     ''' </summary>
     Public Sub [Select](RowIndex As Integer)
         CurrentCell = Rows.Item(RowIndex).Cells(FirstColumn)
+    End Sub
+    ''' <summary>Gives the grid the focus, as Control.Select does.</summary>
+    Public Sub [Select]()
+        MyBase.Select()
     End Sub
     Public Sub SelectRow(RowIndex As Integer, ForceTrue As Boolean)
         If DesignMode Then Return
@@ -1265,7 +1312,7 @@ Public Class azDataGridViw
     ''' Otherwise it draws the count of marked rows, or repaints the plain header when nothing
     ''' is marked. A Graphics it creates itself is disposed at the end of the drawing branch.
     ''' </summary>
-    Protected Sub DrawHeaderIcon(Optional gr As Graphics = Nothing, Optional Over As Boolean = False)
+    Public Sub DrawHeaderIcon(Optional gr As Graphics = Nothing, Optional Over As Boolean = False)
         If Rows.Count <= 0 Then Return
         Try
             If Rows(0).DataBoundItem Is Nothing Then Return

@@ -208,8 +208,8 @@ Partial Class ucDocItems
         Me.acProject.AutohideButtons = False
         Me.acProject.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(222, Byte), Integer))
         Me.acProject.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.acProject.CodeType = AccWin.AccTypes.CodeTypes.AccCode
-        Me.acProject.CommType = AccWin.AccTypes.CommitteeType1.ctNone
+        Me.acProject.CodeType = AccWin.AccTools.AccTypes.CodeTypes.AccCode
+        Me.acProject.CommType = AccWin.AccTools.AccTypes.CommitteeType1.ctNone
         Me.acProject.ControlIDs = Nothing
         Me.acProject.Detail1IDs = Nothing
         Me.acProject.Detail2IDs = Nothing
@@ -225,7 +225,7 @@ Partial Class ucDocItems
         Me.acProject.SelectedRow = Nothing
         Me.acProject.SelectionLevel = 13
         Me.acProject.SelectLeaf = False
-        Me.acProject.SellectType = AccWin.AccTypes.AccSellectType.Full
+        Me.acProject.SellectType = AccWin.AccTools.AccTypes.AccSellectType.Full
         Me.acProject.ShowList = True
         Me.acProject.ShowRemainder = False
         Me.acProject.ShowSellectType = False
@@ -263,8 +263,8 @@ Partial Class ucDocItems
         Me.acCostCenter.AutohideButtons = False
         Me.acCostCenter.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(222, Byte), Integer))
         Me.acCostCenter.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.acCostCenter.CodeType = AccWin.AccTypes.CodeTypes.AccCode
-        Me.acCostCenter.CommType = AccWin.AccTypes.CommitteeType1.ctNone
+        Me.acCostCenter.CodeType = AccWin.AccTools.AccTypes.CodeTypes.AccCode
+        Me.acCostCenter.CommType = AccWin.AccTools.AccTypes.CommitteeType1.ctNone
         Me.acCostCenter.ControlIDs = Nothing
         Me.acCostCenter.Detail1IDs = Nothing
         Me.acCostCenter.Detail2IDs = Nothing
@@ -280,7 +280,7 @@ Partial Class ucDocItems
         Me.acCostCenter.SelectedRow = Nothing
         Me.acCostCenter.SelectionLevel = 13
         Me.acCostCenter.SelectLeaf = False
-        Me.acCostCenter.SellectType = AccWin.AccTypes.AccSellectType.Full
+        Me.acCostCenter.SellectType = AccWin.AccTools.AccTypes.AccSellectType.Full
         Me.acCostCenter.ShowList = True
         Me.acCostCenter.ShowRemainder = False
         Me.acCostCenter.ShowSellectType = False
@@ -318,8 +318,8 @@ Partial Class ucDocItems
         Me.acAccTitle.AutohideButtons = False
         Me.acAccTitle.BackColor = System.Drawing.Color.FromArgb(CType(CType(239, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(222, Byte), Integer))
         Me.acAccTitle.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.acAccTitle.CodeType = AccWin.AccTypes.CodeTypes.AccCode
-        Me.acAccTitle.CommType = AccWin.AccTypes.CommitteeType1.ctNone
+        Me.acAccTitle.CodeType = AccWin.AccTools.AccTypes.CodeTypes.AccCode
+        Me.acAccTitle.CommType = AccWin.AccTools.AccTypes.CommitteeType1.ctNone
         Me.acAccTitle.ControlIDs = Nothing
         Me.acAccTitle.Detail1IDs = Nothing
         Me.acAccTitle.Detail2IDs = Nothing
@@ -335,7 +335,7 @@ Partial Class ucDocItems
         Me.acAccTitle.SelectedRow = Nothing
         Me.acAccTitle.SelectionLevel = 0
         Me.acAccTitle.SelectLeaf = True
-        Me.acAccTitle.SellectType = AccWin.AccTypes.AccSellectType.Full
+        Me.acAccTitle.SellectType = AccWin.AccTools.AccTypes.AccSellectType.Full
         Me.acAccTitle.ShowList = True
         Me.acAccTitle.ShowRemainder = False
         Me.acAccTitle.ShowSellectType = False

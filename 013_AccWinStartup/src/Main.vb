@@ -2,6 +2,7 @@ Imports System.Threading
 Imports Telerik.WinControls.UI
 Imports Telerik.WinControls.UI.Data
 Imports System.Net
+Imports Data = System.Data
 
 Public Class Main
     ''' <summary>
@@ -89,7 +90,7 @@ Public Class Main
             cnMain.Open()
 
             DBCOm.CommandType = System.Data.CommandType.Text
-            For Each DBRow As DataSet.DatabasesRow In DBList.DefaultView
+            For Each DBRow As DataSet.DatabasesRow In DBList.Rows
                 If DBRow.name.Trim <> "" Then
                     ' dbid 1 to 4 are the SQL Server system databases.
                     If DBRow.dbid <= 4 Then Continue For
@@ -612,6 +613,8 @@ Public Class Main
         Else
             P.StartInfo.FileName = "AccWin32.exe"
         End If
+        ' The program is looked for beside AccWinStartup.exe, whatever the current folder.
+        P.StartInfo.FileName = IO.Path.Combine(Application.StartupPath, P.StartInfo.FileName)
         If LastChangeScript > 0 Then P.StartInfo.Arguments = "-N" & LastChangeScript Else P.StartInfo.Arguments = String.Empty
         P.StartInfo.CreateNoWindow = False
         P.Start()

@@ -285,7 +285,7 @@ CREATE TABLE [dbo].[AccWarehouseInfo] (
 	[AccID] bigint NULL DEFAULT (0),
 	[Avarez] decimal(18, 4) NULL DEFAULT (0),
 	[BarCode] nvarchar(20) NULL,
-	[Base] nvarchar(250) NULL,
+	[Base] bigint NULL DEFAULT (0),
 	[Code] nvarchar(20) NULL,
 	[ControlID1] bigint NULL DEFAULT (0),
 	[Description] nvarchar(2000) NULL,
@@ -298,21 +298,21 @@ CREATE TABLE [dbo].[AccWarehouseInfo] (
 	[Oft] float NULL DEFAULT (0),
 	[OrderPoint] decimal(18, 4) NULL DEFAULT (0),
 	[Pakaging] int NULL DEFAULT (0),
-	[Phisics] nvarchar(250) NULL,
+	[Phisics] bigint NULL DEFAULT (0),
 	[Price] decimal(18, 4) NULL DEFAULT (0),
 	[PriceSell] decimal(18, 4) NULL DEFAULT (0),
-	[ProdType] nvarchar(250) NULL,
-	[RotubatFasli] nvarchar(250) NULL,
-	[RotubatPayeh] nvarchar(250) NULL,
+	[ProdType] bigint NULL DEFAULT (0),
+	[RotubatFasli] int NULL DEFAULT (0),
+	[RotubatPayeh] int NULL DEFAULT (0),
 	[StandardCode] nvarchar(20) NULL,
-	[StandardFormula] nvarchar(250) NULL,
+	[StandardFormula] bit NULL DEFAULT (0),
 	[TotalID1] bigint NULL DEFAULT (0),
 	[Type] bigint NULL DEFAULT (0),
 	[Unit] bigint NULL DEFAULT (0),
-	[UnitSecondary] nvarchar(250) NULL,
+	[UnitSecondary] bigint NULL DEFAULT (0),
 	[UpdateDate] datetime NULL,
 	[Updater] bigint NULL DEFAULT (0),
-	[UseLocallRotubatSetting] nvarchar(250) NULL,
+	[UseLocallRotubatSetting] bit NULL DEFAULT (0),
 	[WareAddress] nvarchar(500) NULL,
 	CONSTRAINT [PK_AccWarehouseInfo] PRIMARY KEY ([ID])
 )
@@ -324,13 +324,13 @@ CREATE TABLE [dbo].[AccDocHeader] (
 	[UserNumber] bigint NULL DEFAULT (0),
 	[DocDate] datetime NULL,
 	[DocValue] decimal(18, 4) NULL DEFAULT (0),
-	[Description] int NULL DEFAULT (0),
+	[Description] nvarchar(2000) NULL,
 	[Flags] int NULL DEFAULT (0),
 	[IsPermanent] bit NULL DEFAULT (0),
 	[UpdateDate] datetime NULL,
 	[Updater] int NULL DEFAULT (0),
-	[DocDatePer] int NULL DEFAULT (0),
-	[TempDate] int NULL DEFAULT (0),
+	[DocDatePer] nvarchar(10) NULL,
+	[TempDate] datetime NULL,
 	[TempNumber] int NULL DEFAULT (0),
 	CONSTRAINT [PK_AccDocHeader] PRIMARY KEY ([ID])
 )
@@ -342,7 +342,7 @@ CREATE TABLE [dbo].[AccDocItem] (
 	[CostCenter] int NULL DEFAULT (0),
 	[Credit] decimal(18, 4) NULL DEFAULT (0),
 	[Debit] decimal(18, 4) NULL DEFAULT (0),
-	[Description] int NULL DEFAULT (0),
+	[Description] nvarchar(2000) NULL,
 	[DetailID1] int NULL DEFAULT (0),
 	[DetailID2] int NULL DEFAULT (0),
 	[FormData] nvarchar(4000) NULL,
@@ -626,7 +626,7 @@ CREATE TABLE [dbo].[AccSellFactorShip] (
 	[TarikhParvaneh] datetime NULL,
 	[TarikhMojKhoroj] datetime NULL,
 	[TarikhDarkhastBazarghah] datetime NULL,
-	[TarkhisKar] datetime NULL,
+	[TarkhisKar] nvarchar(100) NULL,
 	[txtParvaneh] nvarchar(15) NULL,
 	[PishForosh] bit NULL DEFAULT (0),
 	[Flags] int NULL DEFAULT (0),
@@ -755,6 +755,8 @@ CREATE TABLE [dbo].[AccFactorDetail] (
 	[WarehouseNo] bigint NULL DEFAULT (0),
 	[SumInFactor] bit NULL DEFAULT (0),
 	[OrderID] bigint NULL DEFAULT (0),
+	[Number] bigint NULL DEFAULT (0),
+	[Date] datetime NULL,
 	CONSTRAINT [PK_AccFactorDetail] PRIMARY KEY ([ID])
 )
 GO
@@ -894,6 +896,7 @@ CREATE TABLE [dbo].[AccWarehouseDetails] (
 	[VUpdater] bigint NULL DEFAULT (0),
 	[Maliat] decimal(18, 4) NULL DEFAULT (0),
 	[Avarez] decimal(18, 4) NULL DEFAULT (0),
+	[Date] datetime NULL,
 	CONSTRAINT [PK_AccWarehouseDetails] PRIMARY KEY ([ID])
 )
 GO
@@ -1082,7 +1085,7 @@ GO
 
 CREATE TABLE [dbo].[AccChequeReceipt] (
 	[Description] nvarchar(2000) NULL,
-	[ForWhat] int NULL DEFAULT (0),
+	[ForWhat] nvarchar(250) NULL,
 	[ID] bigint IDENTITY(1, 1) NOT NULL,
 	[InsertDate] datetime NULL,
 	[Inserter] bigint NULL DEFAULT (0),
@@ -1090,13 +1093,14 @@ CREATE TABLE [dbo].[AccChequeReceipt] (
 	[ReceiptDate] datetime NULL,
 	[Recipient] nvarchar(250) NULL,
 	[Text] nvarchar(4000) NULL,
-	[Title] int NULL DEFAULT (0),
+	[Title] nvarchar(250) NULL,
 	[Type] int NULL DEFAULT (0),
 	[UpdateDate] datetime NULL,
 	[Updater] bigint NULL DEFAULT (0),
 	[ChequeDate] datetime NULL,
 	[DocItemID] bigint NULL DEFAULT (0),
 	[CashDocItemID] bigint NULL DEFAULT (0),
+	[Status] int NULL DEFAULT (0),
 	CONSTRAINT [PK_AccChequeReceipt] PRIMARY KEY ([ID])
 )
 GO
@@ -1114,6 +1118,7 @@ CREATE TABLE [dbo].[AccChequeReceiptItem] (
 	[ReceiptID] bigint NULL DEFAULT (0),
 	[UpdateDate] datetime NULL,
 	[Updater] bigint NULL DEFAULT (0),
+	[ChequeReceiptID] AS ([ReceiptID]),
 	CONSTRAINT [PK_AccChequeReceiptItem] PRIMARY KEY ([ID])
 )
 GO
@@ -1408,6 +1413,7 @@ CREATE TABLE [dbo].[Chicken] (
 	[ControlC] bit NULL DEFAULT (0),
 	[ControlD] bit NULL DEFAULT (0),
 	[Flags] smallint NULL DEFAULT (0),
+	[TruckDate] datetime NULL,
 	CONSTRAINT [PK_Chicken] PRIMARY KEY ([ID])
 )
 GO
@@ -1437,6 +1443,7 @@ CREATE TABLE [dbo].[POSMain] (
 	[Status] int NULL DEFAULT (0),
 	[UpdateDate] datetime NULL,
 	[Updater] bigint NULL DEFAULT (0),
+	[CashID] bigint NULL DEFAULT (0),
 	CONSTRAINT [PK_POSMain] PRIMARY KEY ([ID])
 )
 GO
@@ -1455,6 +1462,8 @@ CREATE TABLE [dbo].[POSDetail] (
 	[UpdateDate] datetime NULL,
 	[Updater] bigint NULL DEFAULT (0),
 	[ID] bigint IDENTITY(1, 1) NOT NULL,
+	[Number] bigint NULL DEFAULT (0),
+	[Date] datetime NULL,
 	CONSTRAINT [PK_POSDetail] PRIMARY KEY ([ID])
 )
 GO
@@ -2175,7 +2184,7 @@ BEGIN
 	BEGIN
 		SET IDENTITY_INSERT AccDocHeader ON
 		INSERT INTO AccDocHeader (ID, Number, UserNumber, DocDate, DocValue, Description, Flags, IsPermanent, UpdateDate, Updater, DocDatePer, TempNumber)
-		VALUES (0, 0, 0, GETDATE(), 0, N'', 0, 0, GETDATE(), 0, 0, 0)
+		VALUES (0, 0, 0, GETDATE(), 0, N'', 0, 0, GETDATE(), 0, N'', 0)
 		SET IDENTITY_INSERT AccDocHeader OFF
 	END
 	IF NOT EXISTS (SELECT ID FROM AccDocItem WHERE ID = 0)
