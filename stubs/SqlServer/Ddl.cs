@@ -38,7 +38,7 @@ namespace SqlServerStandIn
             if (identity) type = "INTEGER";
             var sb = new StringBuilder(Q(name) + " " + type);
             bool colPk = col.Constraints.OfType<UniqueConstraintDefinition>().Any(u => u.IsPrimaryKey);
-            if ((identity && pk.Count == 0) || colPk) sb.Append(" PRIMARY KEY");
+            if ((identity && pk.Count == 0) || colPk) sb.Append(identity ? " PRIMARY KEY AUTOINCREMENT" : " PRIMARY KEY"); // AUTOINCREMENT: no value comes twice, as in T-SQL
             foreach (var c in col.Constraints)
             {
                 if (c is NullableConstraintDefinition n && !n.Nullable) sb.Append(" NOT NULL");
@@ -73,7 +73,10 @@ namespace SqlServerStandIn
                     // an IDENTITY column that is the whole primary key was made the rowid above
                     var cols = u.Columns.Select(x => LastId(x.Column)).ToList();
                     if (u.IsPrimaryKey && cols.Count == 1 && def.ColumnDefinitions.Any(c => c.IdentityOptions != null && c.ColumnIdentifier.Value.Equals(cols[0], StringComparison.OrdinalIgnoreCase)))
-                    { lines[def.ColumnDefinitions.ToList().FindIndex(c => c.ColumnIdentifier.Value.Equals(cols[0], StringComparison.OrdinalIgnoreCase))] += ""; }
+                    {
+                        lines[def.ColumnDefinitions.ToList().FindIndex(c => c.ColumnIdentifier.Value.Equals(cols[0], StringComparison.OrdinalIgnoreCase))] += (u.ConstraintIdentifier != null ? " CONSTRAINT " + Q(u.ConstraintIdentifier.Value) : "") + " PRIMARY KEY AUTOINCREMENT";
+                        continue;
+                    }
                     lines.Add((u.ConstraintIdentifier != null ? "CONSTRAINT " + Q(u.ConstraintIdentifier.Value) + " " : "") + (u.IsPrimaryKey ? "PRIMARY KEY" : "UNIQUE") + " (" + string.Join(", ", cols.Select(Q)) + ")");
                 }
             return "CREATE " + (temp ? "TEMP " : "") + "TABLE " + target + " (\n  " + string.Join(",\n  ", lines) + "\n)";
@@ -161,7 +164,7 @@ namespace SqlServerStandIn
                 {
                     var (head, elems) = TableSql(tname, ctx);
                     int i = FindColumn(elems, col.ColumnIdentifier.Value);
-                    elems[i] = full.Replace(" PRIMARY KEY", "").Replace(" UNIQUE", "");
+                    elems[i] = full.Replace(" PRIMARY KEY AUTOINCREMENT", "").Replace(" PRIMARY KEY", "").Replace(" UNIQUE", "");
                     WriteTableSql(tname, head, elems, ctx);
                 }
             }
@@ -218,7 +221,7 @@ namespace SqlServerStandIn
                 }
                 if (Scalar("SELECT count(*) FROM sqlite_master WHERE type = 'index' AND name = " + Renderer.Lit(tname + "." + n) + " COLLATE NOCASE", ctx) is long k && k > 0)
                 { NonQuery("DROP INDEX " + Q(tname + "." + n), ctx); continue; }
-                if (i >= 0 && elems[i].StartsWith(marker, StringComparison.OrdinalIgnoreCase)) continue; // FK/CHECK/PK kept with the table
+                if (i >= 0) continue; // FK/CHECK/PK kept with the table
                 if (el.IsIfExists) continue;
                 throw new SqlError(3728, $"'{n}' is not a constraint.");
             }
@@ -233,7 +236,7 @@ namespace SqlServerStandIn
             if (ac.DataType == null) return;
             string e = elems[i];
             string type = ColumnTypeText(ac.DataType);
-            var sb = new StringBuilder(Q(ac.ColumnIdentifier.Value) + " " + (e.Contains(" PRIMARY KEY") && e.Contains(" INTEGER") ? "INTEGER PRIMARY KEY" : type));
+            var sb = new StringBuilder(Q(ac.ColumnIdentifier.Value) + " " + (e.Contains(" PRIMARY KEY") && e.Contains(" INTEGER") ? "INTEGER PRIMARY KEY" + (e.Contains(" AUTOINCREMENT") ? " AUTOINCREMENT" : "") : type));
             if (ac.AlterTableAlterColumnOption == AlterTableAlterColumnOption.NoOptionDefined && ac.Collation == null)
             {
                 bool notNull = ac.ScriptTokenStream.Skip(ac.DataType.LastTokenIndex + 1).Take(ac.LastTokenIndex - ac.DataType.LastTokenIndex)

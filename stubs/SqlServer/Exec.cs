@@ -214,6 +214,10 @@ namespace SqlServerStandIn
                 case ReconfigureStatement:
                     using (var m = Server.OpenFile(Server.MasterFile)) Server.Exec(m, "UPDATE configurations SET value_in_use = value");
                     break;
+                case DbccStatement db when db.Command == DbccCommand.CheckIdent && db.Literals.Count >= 3:
+                    // DBCC CHECKIDENT (table, RESEED, n): the next identity value is n + 1
+                    NonQuery("UPDATE sqlite_sequence SET seq = " + Values.ToLong(Eval(db.Literals[2].Value, ctx)) + " WHERE name = " + Renderer.Lit(Values.ObjName(Values.ToText(Eval(db.Literals[0].Value, ctx)))) + " COLLATE NOCASE", ctx);
+                    break;
                 case CheckpointStatement: case DbccStatement: case SetUserStatement: case WaitForStatement: case GrantStatement: case DenyStatement: case RevokeStatement:
                 case CreateStatisticsStatement: case UpdateStatisticsStatement: case DropStatisticsStatement: case CreateSchemaStatement: case AlterIndexStatement:
                     break;
@@ -296,27 +300,20 @@ namespace SqlServerStandIn
             var qs = sel.QueryExpression as QuerySpecification;
             if (qs != null && qs.SelectElements.Any(e => e is SelectSetVariable))
             {
-                var parts = qs.SelectElements.Select(e => e is SelectSetVariable v ? R.R(v.Expression) : R.R(e)).ToList();
-                var last = qs.SelectElements.Last();
-                string sql = "SELECT " + string.Join(", ", parts) + " " + R.Range(last.LastTokenIndex + 1, qs.LastTokenIndex);
-                if (qs.TopRowFilter != null) sql += " LIMIT " + R.R(qs.TopRowFilter.Expression);
-                var rs = Query(sql, ctx);
-                var vars = qs.SelectElements.Select(e => e as SelectSetVariable).ToList();
-                foreach (var row in rs.Rows)
-                    for (int i = 0; i < vars.Count; i++)
-                        if (vars[i] != null)
-                        {
-                            object val = row[i];
-                            if (vars[i].AssignmentKind == AssignmentKind.AddEquals)
-                            {
-                                using var cmd = conn.CreateCommand();
-                                cmd.CommandText = "SELECT tsql_add(@a, @b)";
-                                cmd.Parameters.AddWithValue("@a", Values.ToSqlite(ctx.Vars[vars[i].Variable.Name.ToLowerInvariant()].Value)); cmd.Parameters.AddWithValue("@b", Values.ToSqlite(val));
-                                val = cmd.ExecuteScalar(); if (val is DBNull) val = null;
-                            }
-                            Assign(ctx, vars[i].Variable.Name, val);
-                        }
-                rowCount = rs.Rows.Count;
+                // T-SQL assigns row by row (SELECT @s = @s + x FROM t adds up), so the assigned variables are read
+                // and written through tsql_var/tsql_setvar while SQLite runs the query
+                string Var(SelectSetVariable v) => Renderer.Lit(v.Variable.Name.ToLowerInvariant());
+                R.Subst = qs.SelectElements.OfType<SelectSetVariable>().Select(v => v.Variable.Name.ToLowerInvariant()).Distinct().ToDictionary(n => n, n => "tsql_var(" + Renderer.Lit(n) + ")");
+                string sql;
+                try
+                {
+                    var parts = qs.SelectElements.Select(e => e is SelectSetVariable v ? "tsql_setvar(" + Var(v) + ", " + (v.AssignmentKind == AssignmentKind.AddEquals ? "tsql_add(tsql_var(" + Var(v) + "), " + R.R(v.Expression) + ")" : R.R(v.Expression)) + ")" : R.R(e)).ToList();
+                    sql = "SELECT " + string.Join(", ", parts) + " " + R.Range(qs.SelectElements.Last().LastTokenIndex + 1, qs.LastTokenIndex);
+                    if (qs.TopRowFilter != null) sql += " LIMIT " + R.R(qs.TopRowFilter.Expression);
+                }
+                finally { R.Subst = null; }
+                var outer = varCtx; varCtx = ctx;
+                try { rowCount = Query(sql, ctx).Rows.Count; } finally { varCtx = outer; }
                 if (!noCount && ctx.Depth == 0 && !ctx.T.InProc) ctx.T.Done(rowCount, CmdSelect);
                 return;
             }
@@ -409,32 +406,32 @@ namespace SqlServerStandIn
                 }
             }
             string src;
+            // values take the column's T-SQL type, as SQL Server converts them on assignment
+            var decls = Decls(spec.Target);
+            string Val(string sql, int i) => insertCols != null && i < insertCols.Count && decls != null && decls.TryGetValue(insertCols[i], out var ty) ? Coerce(ty, sql) : sql;
             switch (spec.InsertSource)
             {
                 case ValuesInsertSource v:
-                    {
-                        // values take the column's T-SQL type, as SQL Server converts them on assignment
-                        var decls = Decls(spec.Target);
-                        string Val(ScalarExpression e, int i) => insertCols != null && i < insertCols.Count && decls != null && decls.TryGetValue(insertCols[i], out var ty) ? Coerce(ty, R.R(e)) : R.R(e);
-                        src = v.IsDefaultValues ? " DEFAULT VALUES" : " VALUES " + string.Join(", ", v.RowValues.Select(rv => "(" + string.Join(", ", rv.ColumnValues.Select(Val)) + ")"));
-                    }
+                    src = v.IsDefaultValues ? " DEFAULT VALUES" : " VALUES " + string.Join(", ", v.RowValues.Select(rv => "(" + string.Join(", ", rv.ColumnValues.Select((e, i) => Val(R.R(e), i))) + ")"));
                     break;
-                case SelectInsertSource s: src = " " + R.R(s.Select); break;
+                case SelectInsertSource s:
+                    src = insertCols == null || decls == null ? " " + R.R(s.Select) : " WITH __src(" + string.Join(", ", insertCols.Select((_, i) => "c" + i)) + ") AS (" + R.R(s.Select) + ") SELECT " + string.Join(", ", insertCols.Select((_, i) => Val("c" + i, i))) + " FROM __src";
+                    break;
                 case ExecuteInsertSource e:
                     {
                         // INSERT ... EXEC: run the procedure, then insert the rows of its first result set.
                         var capture = new TokenStream();
                         var inner = new Ctx { R = ctx.R, Vars = ctx.Vars, T = capture, Depth = ctx.Depth + 1 };
                         captured = new List<ResultSet>();
-                        try { Execute(e.Execute, inner); } finally { }
-                        var sets = captured; captured = null;
+                        List<ResultSet> sets;
+                        try { Execute(e.Execute, inner); } finally { sets = captured; captured = null; }
                         long n = 0;
                         foreach (var rs in sets)
                             foreach (var row in rs.Rows)
                             {
                                 EnsureTx();
                                 using var cmd = conn.CreateCommand();
-                                cmd.CommandText = "INSERT INTO " + target + cols + " VALUES (" + string.Join(", ", row.Select((_, i) => "@c" + i)) + ")";
+                                cmd.CommandText = "INSERT INTO " + target + cols + " VALUES (" + string.Join(", ", row.Select((_, i) => Val("@c" + i, i))) + ")";
                                 for (int i = 0; i < row.Length; i++) cmd.Parameters.AddWithValue("@c" + i, Values.ToSqlite(row[i]));
                                 try { n += cmd.ExecuteNonQuery(); } catch (SqliteException ex) { throw Map(ex, cmd.CommandText); }
                             }

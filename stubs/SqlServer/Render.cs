@@ -59,7 +59,7 @@ namespace SqlServerStandIn
 
         readonly Dictionary<TSqlFragment, string> overrides = new Dictionary<TSqlFragment, string>();
 
-        /// <summary>Renders a fragment as the given SQL from now on.</summary>
+        /// <summary>Renders a fragment as the given SQL from now on (\u0001 in it stands for the fragment's own rendering).</summary>
         public void Override(TSqlFragment f, string sql) { if (!overrides.ContainsKey(f)) Add(f); overrides[f] = sql; }
 
         public string R(TSqlFragment f)
@@ -103,8 +103,7 @@ namespace SqlServerStandIn
                     {
                         string v = t.Text.ToLowerInvariant();
                         if (v.StartsWith("@@")) return t.Text;
-                        if (Subst != null && Subst.TryGetValue(v, out var sql)) return "(" + sql + ")";
-                        Vars.Add(v); return v;
+                        return Variable(v);
                     }
                 case TSqlTokenType.HexLiteral:
                     {
@@ -116,6 +115,12 @@ namespace SqlServerStandIn
                     return t.Text;
             }
             return t.Text;
+        }
+
+        string Variable(string v)
+        {
+            if (Subst != null && Subst.TryGetValue(v, out var sql)) return "(" + sql + ")";
+            Vars.Add(v); return v.Replace("@@", "@__");
         }
 
         public string TableName(SchemaObjectName o) =>
@@ -135,7 +140,7 @@ namespace SqlServerStandIn
 
         string Special(TSqlFragment f)
         {
-            if (overrides.TryGetValue(f, out var o)) return o;
+            if (overrides.TryGetValue(f, out var o)) return o.Replace("\u0001", Range(f.FirstTokenIndex, f.LastTokenIndex));
             switch (f)
             {
                 case BinaryExpression b: return (b.BinaryExpressionType == BinaryExpressionType.Add ? "tsql_add(" : "tsql_sub(") + R(b.FirstExpression) + ", " + R(b.SecondExpression) + ")";
@@ -147,7 +152,12 @@ namespace SqlServerStandIn
                 case RightFunctionCall c: return "tsql_right(" + Args(c.Parameters) + ")";
                 case ParameterlessCall c:
                     return c.ParameterlessCallType == ParameterlessCallType.CurrentTimestamp ? Session.Now : "tsql_user()";
-                case GlobalVariableExpression g: return s.GlobalVariable(g.Name);
+                case GlobalVariableExpression g:
+                    {   // a name that is no global variable is a local variable named @@... (SQLite parameter @__...)
+                        string gv = s.GlobalVariable(g.Name);
+                        if (gv != null) return gv;
+                        return Variable(g.Name.ToLowerInvariant());
+                    }
                 case FunctionCall fc: return Function(fc);
                 case NamedTableReference t:
                     return TableName(t.SchemaObject) + (t.Alias != null ? " AS " + Q(t.Alias.Value) : "");

@@ -200,7 +200,7 @@ namespace SqlServerStandIn
             "@@LANGUAGE" => "'us_english'",
             "@@MAX_PRECISION" => "38",
             "@@NESTLEVEL" => "0",
-            _ => throw new SqlError(137, $"Must declare the scalar variable \"{name}\".")
+            _ => null
         };
 
         // ---------------------------------------------------------------- entry points
@@ -336,7 +336,7 @@ namespace SqlServerStandIn
             foreach (var v in ctx.R.Vars)
             {
                 if (!ctx.Vars.TryGetValue(v, out var var)) throw new SqlError(137, $"Must declare the scalar variable \"{v}\".");
-                cmd.Parameters.AddWithValue(v, Values.ToSqlite(var.Value));
+                cmd.Parameters.AddWithValue(v.Replace("@@", "@__"), Values.ToSqlite(var.Value));
             }
             return cmd;
         }
@@ -515,6 +515,11 @@ namespace SqlServerStandIn
             ctx.R.Vars = new HashSet<string>();
             return Convert.ToInt64(Scalar("SELECT CASE WHEN " + ctx.R.R(e) + " THEN 1 ELSE 0 END", ctx) ?? 0L) == 1;
         }
+
+        Ctx varCtx;   // the variables that tsql_var/tsql_setvar read and write (SELECT @v = ...)
+        public object GetVar(string name) => VarOf(name).Value;
+        public object SetVar(string name, object value) { Assign(varCtx, name, value); return VarOf(name).Value; }
+        Var VarOf(string name) => varCtx.Vars.TryGetValue(name, out var v) ? v : throw new SqlError(137, $"Must declare the scalar variable \"{name}\".");
 
         void Assign(Ctx ctx, string name, object value)
         {

@@ -175,22 +175,23 @@ namespace SqlServerStandIn
             public override void Visit(InPredicate n) { if (n.Values != null) foreach (var v in n.Values) Pairs.Add((n.Expression, v)); }
         }
 
-        /// <summary>A string literal compared with a datetime column is a datetime in T-SQL ('2019/03/10', '03/10/2019');
-        /// SQLite compares text, so such literals are rewritten to the stored form.</summary>
+        /// <summary>A string compared with a datetime column or variable is a datetime in T-SQL ('2019/03/10', '03/10/2019',
+        /// an nvarchar parameter); SQLite compares text, so such literals are rewritten to the stored form and such variables converted.</summary>
         void DateLiterals(TSqlStatement st, Ctx ctx)
         {
             var f = new LiteralFinder();
             st.Accept(f);
-            if (f.Pairs.Count == 0 || f.Tables.Count == 0) return;
+            if (f.Pairs.Count == 0) return;
             var scope = new Scope();
             foreach (var t in f.Tables) scope.Tables.Add((t.Alias?.Value ?? t.SchemaObject.BaseIdentifier.Value, t.SchemaObject.BaseIdentifier.Value));
+            string VarType(ScalarExpression e) => e is VariableReference v && ctx.Vars.TryGetValue(v.Name.ToLowerInvariant(), out var var) ? var.Type : null;
             foreach (var (col, lit) in f.Pairs)
             {
-                if (!(lit is StringLiteral sl) || !(col is ColumnReferenceExpression cr)) continue;
                 string type;
-                try { type = ColumnTypeOf(cr, scope); } catch { continue; }
+                try { type = col is ColumnReferenceExpression cr ? ColumnTypeOf(cr, scope) : VarType(col); } catch { continue; }
                 if (TdsType.FromSqlName(type)?.Type != 0x6F) continue;
-                try { ctx.R.Override(sl, Renderer.Lit((string)Values.Convert(sl.Value, type))); } catch (SqlError) { }
+                if (lit is StringLiteral sl) try { ctx.R.Override(sl, Renderer.Lit((string)Values.Convert(sl.Value, type))); } catch (SqlError) { }
+                if (lit is VariableReference && TdsType.FromSqlName(VarType(lit))?.Type == 0xE7) ctx.R.Override(lit, "tsql_convert('datetime', \u0001, NULL)");
             }
         }
 }

@@ -237,6 +237,8 @@ namespace SqlServerStandIn
             c.CreateFunction("tsql_host", () => s.Host);
             c.CreateFunction("tsql_app", () => s.App);
             c.CreateFunction("tsql_error", (long what) => s.ErrorInfo((int)what));
+            c.CreateFunction("tsql_var", (string name) => { var r = ToSqlite(s.GetVar(name)); return r is DBNull ? null : r; });
+            c.CreateFunction("tsql_setvar", (string name, object v) => { var r = ToSqlite(s.SetVar(name, Arg(v))); return r is DBNull ? null : r; });
             c.CreateFunction<object, object>("tsql_raise", msg => throw new SqlError(50000, ToText(msg)));
         }
 

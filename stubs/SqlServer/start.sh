@@ -23,11 +23,12 @@ if [ ! -f "$DLL" ] || [ -n "$(find "$HERE" -name '*.cs' -newer "$DLL" -o -name '
 fi
 
 mkdir -p "$DATA"
+SKIP=$(( $(cat "$OUT/server.log" 2>/dev/null | wc -c) + 1 ))   # only this start's own log lines count below
 setsid nohup dotnet "$DLL" --port "$PORT" --data "$DATA" >>"$OUT/server.log" 2>&1 </dev/null &
 PID=$!
 echo "$PID" >"$OUT/server.pid"
 for _ in $(seq 1 100); do
-  if listening; then
+  if tail -c +"$SKIP" "$OUT/server.log" | grep -q "listening on 127.0.0.1:$PORT"; then
     echo "SQL Server stand-in: pid $PID on 127.0.0.1:$PORT, data in $DATA (log: $OUT/server.log)"
     exit 0
   fi
