@@ -67,17 +67,17 @@ Public Class POSCashShow
             Dim Row As dsPOS.POSCashRow = ViewRow.Row
             'Calculate remainder
             Select Case Row.Action
-                Case POSCash.enumActions.OutPay
+                Case POSCash.CashTypes.PayCash
                     OutSum = OutSum + Row.Value
-                Case POSCash.enumActions.InPay
+                Case POSCash.CashTypes.CashOut
                     InSum = InSum + Row.Value
-                Case POSCash.enumActions.[Return]
+                Case POSCash.CashTypes.CashMissed
                     ReturnSum = ReturnSum + Row.Value
-                Case POSCash.enumActions.FreeInPay
+                Case POSCash.CashTypes.CashAdd
                     FreeInSum = FreeInSum + Row.Value
-                Case POSCash.enumActions.FreeOutPay
+                Case POSCash.CashTypes.PayCredit
                     FreeOutSum = FreeOutSum + Row.Value
-                Case POSCash.enumActions.PayPOS
+                Case POSCash.CashTypes.PayPOS
                     PayPOS = PayPOS + Row.Value
             End Select
             ' Red means the balance is negative and green means zero. For example, Out 500, In

@@ -421,7 +421,4 @@ Partial Public Class POSPrint
         End With
     End Sub
 
-
-    Private Property pnlPaper As Panel
-    Public Property FormDefinition As String
 End Class

@@ -9,12 +9,6 @@ Partial Public Class POSPrint
     Inherits AccWin.AccTools.BaseForm
 
     ''' <summary>
-    ''' At 96 pixels per inch this is about 3.78 pixels per millimetre, so an 80 mm paper width
-    ''' comes to about 302 pixels.
-    ''' </summary>
-    Const DPM As Double = 96.0 / 25.4 'Dot Per Milimeter
-
-    ''' <summary>
     ''' Draws the whole receipt in millimetre page units, either to the printer or to the preview.
     ''' In the preview it may call itself once more after fixing the paper height to fit the
     ''' content.
@@ -85,23 +79,23 @@ Partial Public Class POSPrint
             rec.Y += .DetailTitleHeight
             rec.Height = .ItemHeight
 
-            If (.ShowFlag And ShowFlags.Logo) > 0 Then
+            If (.ShowFlag And POSPrintFlags.ShowLogo) > 0 Then
                 If Not DrawImage(gr, IsScreen AndAlso ActiveItem = ActiveItems.Logo, .LogoLoc, .LogoFile) Then Exit Sub
             End If
-            If (.ShowFlag And ShowFlags.SellerName) > 0 Then
+            If (.ShowFlag And POSPrintFlags.ShowSellerName) > 0 Then
                 StrFormat.Alignment = StringAlignment.Center
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.SelectName, .SellerNameFont, .SellerNameLoc,
                    SharedData.AppConfig.POS.SellerName, .Margin) Then Exit Sub
             End If
 
-            If (.ShowFlag And ShowFlags.Num) > 0 Then
+            If (.ShowFlag And POSPrintFlags.ShowFactorNo) > 0 Then
                 StrFormat.Alignment = StringAlignment.Far
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.NumberLbl, .LableFont, .NumberLblLoc, "شماره فاكتور:") Then Exit Sub
                 StrFormat.Alignment = StringAlignment.Near
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.Number, .ValueFont, .NumberLoc, MainRow.Number) Then Exit Sub
             End If
             Dim prsDate = New DorraTia.PersianDate(MainRow._Date)
-            If (.ShowFlag And ShowFlags.Date) > 0 Then
+            If (.ShowFlag And POSPrintFlags.ShowDate) > 0 Then
                 StrFormat.Alignment = StringAlignment.Far
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.DateOfLbl, .LableFont, .DateLblLoc, "تاريخ:") Then Exit Sub
                 StrFormat.Alignment = StringAlignment.Near
@@ -111,13 +105,13 @@ Partial Public Class POSPrint
                 Then _
                     Exit Sub
             End If
-            If (.ShowFlag And ShowFlags.Debit) > 0 Then
+            If (.ShowFlag And POSPrintFlags.ShowDebitName) > 0 Then
                 StrFormat.Alignment = StringAlignment.Far
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.DebitLbl, .LableFont, .DebitLblLoc, "طرف حساب:") Then Exit Sub
                 StrFormat.Alignment = StringAlignment.Near
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.Debit, .ValueFont, .DebitLoc, "صندوق") Then Exit Sub
             End If
-            If (.ShowFlag And ShowFlags.Time) > 0 Then
+            If (.ShowFlag And POSPrintFlags.ShowTime) > 0 Then
                 StrFormat.Alignment = StringAlignment.Far
                 If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.TimeLbl, .LableFont, .TimeLblLoc, "ساعت:") Then _
                     Exit Sub

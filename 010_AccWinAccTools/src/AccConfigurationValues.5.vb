@@ -242,24 +242,24 @@ Partial Public Class AccConfigurationValues
             None = 1
             Round = 2
             Cut = 3
-            Five
-            Float
-            Four
-            NoDecimal
-            RoundTomanNoDecimal
-            Show
-            ShowOneDecimal
-            Three
-            Trancate
-            Truncate
+            Five = 4
+            Float = 5
+            Four = 6
+            NoDecimal = 7
+            RoundTomanNoDecimal = 8
+            Show = 9
+            ShowOneDecimal = 10
+            Three = 11
+            Trancate = 12
+            Truncate = 13
         End Enum
         Public Enum DecimalShowType
             None = 1
             Variable = 2
             TwoDigit = 3
-            NoDecimal
-            Rial
-            ShowWithDecimal
+            NoDecimal = 4
+            Rial = 5
+            ShowWithDecimal = 6
         End Enum
 
 #Region "Options Flags"

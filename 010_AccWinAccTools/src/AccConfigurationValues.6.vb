@@ -346,18 +346,18 @@ Partial Public Class AccConfigurationValues
         Normal
         Shoe
         Carton
-        ABCD
-        Hard
-        Kharidari
-        LHW
-        SizeSelling
-        Soft
-        Tolid
-        Unit
-        ZowjInUnit
-        Zowjkol
-        tedadi
-        vaznSize
+        ABCD = 3
+        Hard = 4
+        Kharidari = 5
+        LHW = 6
+        SizeSelling = 7
+        Soft = 8
+        Tolid = 9
+        Unit = 10
+        ZowjInUnit = 11
+        Zowjkol = 12
+        tedadi = 13
+        vaznSize = 14
     End Enum
 
     Public Structure ChickenType
@@ -491,17 +491,17 @@ Partial Public Class AccConfigurationValues
         None
         LastLevel
         Full
-        KodHesabKol
-        No
+        KodHesabKol = 3
+        No = 4
     End Enum
 
     Public Enum FactorFormatType
         Standard
         StandardOnForm
-        Darman
-        Dovom
-        Iranian
-        Yek
+        Darman = 2
+        Dovom = 3
+        Iranian = 4
+        Yek = 5
     End Enum
 
     Public Enum PrintCodeTypeStruct
@@ -509,10 +509,10 @@ Partial Public Class AccConfigurationValues
         IranCode
         StandardCode
         BarCode
-        Acc_Code
-        Bar_Code
-        Iran_Code
-        Standard_Code
+        Acc_Code = 4
+        Bar_Code = 5
+        Iran_Code = 6
+        Standard_Code = 7
     End Enum
 
     ''' <summary>

@@ -45,10 +45,10 @@ Partial Public Class AccConfigurationValues
         Detailed
         Brief
         Item2
-        Grouped
-        ManualForAllDocs
-        PerDocItem
-        Temp2
+        Grouped = 3
+        ManualForAllDocs = 4
+        PerDocItem = 5
+        Temp2 = 6
     End Enum
 
     ''' <summary>
@@ -69,18 +69,18 @@ Partial Public Class AccConfigurationValues
         LIFO
         LastBuy
         LastSell
-        Balance
-        BalanceByTotal
-        FromBeginingByDetail2
-        FromBeginingByDetail2Day
-        Last2MonthMean
-        Last3MonthMean
-        Last6MonthMean
-        LastMonthMean
-        MeanOutput
-        NUMBER_ONLY
-        NUMBER_USER
-        WarePriceWithMeanOutput
+        Balance = 8
+        BalanceByTotal = 9
+        FromBeginingByDetail2 = 10
+        FromBeginingByDetail2Day = 11
+        Last2MonthMean = 12
+        Last3MonthMean = 13
+        Last6MonthMean = 14
+        LastMonthMean = 15
+        MeanOutput = 16
+        NUMBER_ONLY = 17
+        NUMBER_USER = 18
+        WarePriceWithMeanOutput = 19
     End Enum
 
 End Class

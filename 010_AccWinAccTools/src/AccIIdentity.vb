@@ -98,8 +98,7 @@ Implements System.Security.Principal.IIdentity
         Dim des As New TripleDESCryptoServiceProvider()
 
         Try
-            Dim derivedPassword As New PasswordDeriveBytes(Password, s)
-            des.Key = derivedPassword.CryptDeriveKey("TripleDES", "SHA1", 192, des.IV)
+            des.Key = CryptDeriveKey(Password)
             S1 = Encoding.UTF7.GetString(des.Key)
             If S1 = UserRow.Password Then
                 Return True
@@ -113,6 +112,30 @@ Implements System.Security.Principal.IIdentity
             des.Clear()
         End Try
 
+    End Function
+
+    ''' <summary>
+    ''' The Triple DES key that PasswordDeriveBytes.CryptDeriveKey("TripleDES", "SHA1", 192) gives
+    ''' on Windows, where CryptoAPI makes it (Mono has no CryptoAPI): the SHA-1 hash of the UTF-8
+    ''' password, spread to 24 bytes through the 0x36 and 0x5C pads, each byte with odd parity.
+    ''' </summary>
+    Private Shared Function CryptDeriveKey(ByVal Password As String) As Byte()
+        Dim sha1 As New SHA1Managed
+        Dim Hash() As Byte = sha1.ComputeHash(Encoding.UTF8.GetBytes(Password))
+        Dim Pad1(63) As Byte, Pad2(63) As Byte
+        For i As Integer = 0 To 63
+            Pad1(i) = CByte(&H36 Xor If(i < Hash.Length, Hash(i), 0))
+            Pad2(i) = CByte(&H5C Xor If(i < Hash.Length, Hash(i), 0))
+        Next
+        Dim Key() As Byte = sha1.ComputeHash(Pad1).Concat(sha1.ComputeHash(Pad2)).Take(24).ToArray
+        For i As Integer = 0 To Key.Length - 1
+            Dim Bits As Integer = 0
+            For b As Integer = 1 To 7
+                Bits += (Key(i) >> b) And 1
+            Next
+            Key(i) = CByte((Key(i) And &HFE) Or If(Bits Mod 2 = 0, 1, 0))
+        Next
+        Return Key
     End Function
 
     Private Function GetHashedPassword(ByVal UserName As String) As String

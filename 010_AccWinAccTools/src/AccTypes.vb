@@ -52,7 +52,7 @@
         FactorOtherA5 = 30
         TaxUnits = 101
         Arz = 202
-        Unit
+        Unit = 203
     End Enum
     Public Enum ChequeStatus
         Normal
@@ -64,15 +64,15 @@
         ''' 255 lies outside the 0 to 4 used by the other statuses.
         ''' </summary>
         All = 255
-        NotRecive
-        Passed
-        Register
-        RegisterUnConfirm
-        ReturnedCheque
-        UnCashed
-        UnCashedBackReceived
-        havale
-        varizShodeh
+        NotRecive = 256
+        Passed = 257
+        Register = 258
+        RegisterUnConfirm = 259
+        ReturnedCheque = 260
+        UnCashed = 261
+        UnCashedBackReceived = 262
+        havale = 263
+        varizShodeh = 264
     End Enum
     Public Enum BookType
         ''' <summary>
@@ -84,63 +84,63 @@
         Detail1
         Detail2
         Journal
-        Acc
-        Ana
-        BalanceBook
-        BkTarazKol
-        BkTarazMo
-        BkTarazTa
-        BkTarazTaInTa
-        BookTemp
-        ControlBook
-        Controls
-        Detail
-        DetailBook
-        DetailBook1
-        DetailBook2
-        DetailBook3
-        Detaile
-        Details1
-        Details2
-        Gen
-        JozeAvval
-        JozeChaharom
-        JozeDovom
-        JozeSevom
-        Jrn
-        Kol
-        KolAndMoeen
-        Level1
-        Level2
-        Level3
-        Level4
-        Level5
-        MoeenBalanceBook
-        MoeenBook
-        Moein
-        SanadTafsilBook
-        Shop
-        Tafsili1
-        Tafsili2
-        Tafsili2BalanceBook
-        TafsiliBalanceBook
-        TafsiliBook1
-        TafsiliBook2
-        Total
-        TotalBook
-        TransferBook
+        Acc = 5
+        Ana = 6
+        BalanceBook = 7
+        BkTarazKol = 8
+        BkTarazMo = 9
+        BkTarazTa = 10
+        BkTarazTaInTa = 11
+        BookTemp = 12
+        ControlBook = 13
+        Controls = 14
+        Detail = 15
+        DetailBook = 16
+        DetailBook1 = 17
+        DetailBook2 = 18
+        DetailBook3 = 19
+        Detaile = 20
+        Details1 = 21
+        Details2 = 22
+        Gen = 23
+        JozeAvval = 24
+        JozeChaharom = 25
+        JozeDovom = 26
+        JozeSevom = 27
+        Jrn = 28
+        Kol = 29
+        KolAndMoeen = 30
+        Level1 = 31
+        Level2 = 32
+        Level3 = 33
+        Level4 = 34
+        Level5 = 35
+        MoeenBalanceBook = 36
+        MoeenBook = 37
+        Moein = 38
+        SanadTafsilBook = 39
+        Shop = 40
+        Tafsili1 = 41
+        Tafsili2 = 42
+        Tafsili2BalanceBook = 43
+        TafsiliBalanceBook = 44
+        TafsiliBook1 = 45
+        TafsiliBook2 = 46
+        Total = 47
+        TotalBook = 48
+        TransferBook = 49
     End Enum
     Public Enum AccSellectType
         Full
         Control
         Detail1
         Detail2
-        Account
-        All
-        None
-        Normal
-        Sellect
-        Total
+        Account = 4
+        All = 5
+        None = 6
+        Normal = 7
+        Sellect = 8
+        Total = 9
     End Enum
     Public Enum AccType
         AccTypePayable
@@ -149,7 +149,7 @@
         AccTypeCompany
         AccTypeWarehouse
         AccTypePayment
-        POSBarCode
+        POSBarCode = 6
     End Enum
     Public Enum ChickenReportType
         List
@@ -184,9 +184,9 @@
         Vizitor
         FormMore
         List3
-        FVencherName2
-        FactorTrucksse
-        SellFactorDetail
+        FVencherName2 = 15
+        FactorTrucksse = 16
+        SellFactorDetail = 17
     End Enum
     Public Enum FactorReportType
         FactorList
@@ -220,10 +220,10 @@
         KharidGheirRasmiByPerson
         KharidGheirRasmiSummary
         FactorOrderList
-        ByOrder
-        ByPerson
-        FactorBook
-        FisforushiGheirKala
+        ByOrder = 31
+        ByPerson = 32
+        FactorBook = 33
+        FisforushiGheirKala = 34
     End Enum
     Public Enum SellFactorStatisticType
         List
@@ -240,10 +240,10 @@
         fstAllBuyer
         fstAllOrder
         fstAllSource
-        Buy
-        BuyerSeller
-        Sell
-        SellerBuyer
+        Buy = 8
+        BuyerSeller = 9
+        Sell = 10
+        SellerBuyer = 11
     End Enum
     Public Enum ChequeAccountType
         InCredit
@@ -255,16 +255,16 @@
         IranCode
         BarCode
         StandardCode
-        AccountFull
-        All
-        Avali
-        Detail1
-        IDAccount
-        Ignore
-        ModulCode
-        None
-        Normal
-        UserCode
+        AccountFull = 4
+        All = 5
+        Avali = 6
+        Detail1 = 7
+        IDAccount = 8
+        Ignore = 9
+        ModulCode = 10
+        None = 11
+        Normal = 12
+        UserCode = 13
     End Enum
     Public Enum CommitteeType1
         ctNone
@@ -277,12 +277,12 @@
         ctAgreement
         ctWarehouser
         ctFound
-        AccClass_CommitteeID1
-        All
-        AllNone
-        None
-        Normal
-        PayableAccount
+        AccClass_CommitteeID1 = 9
+        All = 10
+        AllNone = 11
+        None = ctNone
+        Normal = 12
+        PayableAccount = 13
     End Enum
     Public Enum CommitteeType2
         ctNone
@@ -327,17 +327,17 @@
         ''' </summary>
         MoveTo = 120
         SellReturn
-        InWarehouseDocument
-        IncreaseDecrease
-        Ordering
-        OutWarehouseDocument
-        Points_Reward
-        Primary
-        PurchaseFactor
-        ReturnFromSales
-        ReturnFromTransfer
-        StartInventory
-        Transfer
+        InWarehouseDocument = 122
+        IncreaseDecrease = 123
+        Ordering = 124
+        OutWarehouseDocument = 125
+        Points_Reward = 126
+        Primary = 127
+        PurchaseFactor = 128
+        ReturnFromSales = 129
+        ReturnFromTransfer = 130
+        StartInventory = 131
+        Transfer = 132
     End Enum
     ''' <summary>
     ''' These values do not line up with WarehouseType: Input is 2 here but 0 there, so a value cast
@@ -378,34 +378,34 @@
         ''' Ebtal is 1000, set apart from the running values 0 to 10.
         ''' </summary>
         Ebtal = 1000
-        AfterSell
-        Back
-        BackSell
-        BackwardBuy
-        BarAvordRalrator
-        Buy
-        BuyBargasht
-        BuyEstelahi
-        BuyFactor
-        Buy_pre
-        BuyerStockIn
-        Ersali
-        ForoshReal
-        ForoshVirtual
-        OrderRalrator
-        Order_Bank
-        OtherSell
-        Pish
-        Pre
-        PreFac
-        [Return]
-        Sale
-        Sefaresh
-        Sell
-        SellFactor
-        SellReturnReal
-        SellerDetail
-        WebOrder
+        AfterSell = 1001
+        Back = 1002
+        BackSell = FactorReturn
+        BackwardBuy = KharidReturn
+        BarAvordRalrator = 1003
+        Buy = Kharid
+        BuyBargasht = KharidReturn
+        BuyEstelahi = 1004
+        BuyFactor = Kharid
+        Buy_pre = 1005
+        BuyerStockIn = 1006
+        Ersali = 1007
+        ForoshReal = 1008
+        ForoshVirtual = 1009
+        OrderRalrator = 1010
+        Order_Bank = 1011
+        OtherSell = 1012
+        Pish = PishFactor
+        Pre = PishFactor
+        PreFac = PishFactor
+        [Return] = FactorReturn
+        Sale = Factor
+        Sefaresh = 1013
+        Sell = Factor
+        SellFactor = Factor
+        SellReturnReal = FactorReturn
+        SellerDetail = 1014
+        WebOrder = 1015
     End Enum
     ''' <summary>
     ''' Returns False only for SellAndBuy, SellAndBuyPish and SellAndBuyGheir (5 to 7). Every other

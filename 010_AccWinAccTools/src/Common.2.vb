@@ -54,9 +54,9 @@ Public Class SecLog
         jtNormal = 0
         jtWarning = 1
         jtError = 2
-        General
-        Load
-        Normal
+        General = 3
+        Load = 4
+        Normal = 5
     End Enum
 
     ''' <summary>
@@ -107,9 +107,9 @@ Public Class SecLog
         jsWarehouseRegenTruckDocs = 33
         jsWarehouseRearrange = 34
         jsTaxInquiryResult = 35
-        AccDocNumber
-        General
-        Warehouse
+        AccDocNumber = 36
+        General = 37
+        Warehouse = 38
     End Enum
 
     ''' <summary>

@@ -46,14 +46,14 @@ Public Class Common
         Buy
         Sell
         Final
-        BuyAccount
-        Good
-        GoodsAccounts
-        InGoods
-        InOutDocument
-        SellAccount
-        SoodVaZiyan
-        TotalBuy
+        BuyAccount = Buy
+        Good = Goods
+        GoodsAccounts = Goods
+        InGoods = Goods
+        InOutDocument = 4
+        SellAccount = Sell
+        SoodVaZiyan = 5
+        TotalBuy = Buy
     End Enum
     ''' <summary>
     ''' Any index out of range, including negative ones, falls back to the last entry; i = 7 returns

@@ -10,22 +10,22 @@ Public Class PrinterOptions
 		A3Portrait
 		A5Portrait
 		A5Landscape
-		A3_Landscape
-		A3_Portrait
-		A4
-		A4_2pp
-		A4_Landscape
-		A4_Portrait
-		A4_V
-		A5
-		A5Landspace
-		A6Portupine
-		Dok
-		FLOOR
-		Landscape
-		Letter
-		[Lib]
-		Portrait
+		A3_Landscape = 5
+		A3_Portrait = 6
+		A4 = 7
+		A4_2pp = 8
+		A4_Landscape = 9
+		A4_Portrait = 10
+		A4_V = 11
+		A5 = 12
+		A5Landspace = 13
+		A6Portupine = 14
+		Dok = 15
+		FLOOR = 16
+		Landscape = 17
+		Letter = 18
+		[Lib] = 19
+		Portrait = 20
 	End Enum
 	Public Property Paper() As PaperType
 		Get

@@ -21,8 +21,8 @@ Public Class SharedData
         Payroll = 12
         CDC = 13
         Joojeh = 14
-        CanSeeSellFactors
-        GetSellFactors
+        CanSeeSellFactors = SellFactor
+        GetSellFactors = SellFactor
     End Enum
     Public Shared IsMultiuser As Boolean = True
     Public Shared DoMultiuser As Boolean = False
