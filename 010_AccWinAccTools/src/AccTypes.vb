@@ -135,12 +135,12 @@
         Control
         Detail1
         Detail2
-        Account = 4
-        All = 5
-        None = 6
-        Normal = 7
-        Sellect = 8
-        Total = 9
+        Account = Full
+        All = Full
+        None = Full
+        Normal = Full
+        Sellect = Full
+        Total = Full
     End Enum
     Public Enum AccType
         AccTypePayable
@@ -262,10 +262,16 @@
         IDAccount = 8
         Ignore = 9
         ModulCode = 10
-        None = 11
-        Normal = 12
+        None = AccCode
+        Normal = AccCode
+        [Default] = AccCode
         UserCode = 13
     End Enum
+    ''' <summary>
+    ''' The committee type a picker lists; ctNone lists every account. The names newer callers
+    ''' use for a filter-less picker (All, AllNone, Normal, Default and the class filters this version has
+    ''' no committee type for) stand for ctNone.
+    ''' </summary>
     Public Enum CommitteeType1
         ctNone
         [Nothing] = ctNone
@@ -277,12 +283,13 @@
         ctAgreement
         ctWarehouser
         ctFound
-        AccClass_CommitteeID1 = 9
-        All = 10
-        AllNone = 11
+        AccClass_CommitteeID1 = ctNone
+        All = ctNone
+        AllNone = ctNone
         None = ctNone
-        Normal = 12
-        PayableAccount = 13
+        Normal = ctNone
+        [Default] = ctNone
+        PayableAccount = ctNone
     End Enum
     Public Enum CommitteeType2
         ctNone

@@ -62,6 +62,25 @@ namespace Telerik.WinControls.UI
             if (handler != null) handler(this, new StateChangedEventArgs(ToggleState));
         }
 
+        /// <summary>Draws the glyph on the reading side (right to left as well, which Mono's CheckBox
+        /// does not), then the text.</summary>
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            bool rtl = RightToLeft == RightToLeft.Yes;
+            const int glyph = 13;
+            Rectangle box = new Rectangle(rtl ? ClientSize.Width - glyph - 1 : 1, (ClientSize.Height - glyph) / 2, glyph, glyph);
+            DrawGlyph(e.Graphics, box);
+            Rectangle text = new Rectangle(rtl ? 0 : glyph + 4, 0, ClientSize.Width - glyph - 4, ClientSize.Height);
+            TextFormatFlags flags = TextFormatFlags.VerticalCenter | (rtl ? TextFormatFlags.Right | TextFormatFlags.RightToLeft : TextFormatFlags.Left);
+            TextRenderer.DrawText(e.Graphics, Text, Font, text, Enabled ? ForeColor : SystemColors.GrayText, flags);
+        }
+
+        protected virtual void DrawGlyph(Graphics g, Rectangle box)
+        {
+            ButtonState state = CheckState == CheckState.Checked ? ButtonState.Checked : CheckState == CheckState.Indeterminate ? ButtonState.Checked | ButtonState.Inactive : ButtonState.Normal;
+            ControlPaint.DrawCheckBox(g, box, state | (Enabled ? 0 : ButtonState.Inactive));
+        }
+
         public void BeginInit() { }
         public void EndInit() { }
     }
@@ -87,18 +106,9 @@ namespace Telerik.WinControls.UI
             base.OnClick(e);
         }
 
-        /// <summary>Draws a round glyph instead of the check box's square.</summary>
-        protected override void OnPaint(PaintEventArgs e)
+        protected override void DrawGlyph(Graphics g, Rectangle box)
         {
-            e.Graphics.Clear(BackColor);
-            bool rtl = RightToLeft == RightToLeft.Yes;
-            const int glyph = 13;
-            int top = (ClientSize.Height - glyph) / 2;
-            Rectangle box = new Rectangle(rtl ? ClientSize.Width - glyph - 1 : 1, top, glyph, glyph);
-            ControlPaint.DrawRadioButton(e.Graphics, box, (Checked ? ButtonState.Checked : ButtonState.Normal) | (Enabled ? 0 : ButtonState.Inactive));
-            Rectangle text = new Rectangle(rtl ? 0 : glyph + 4, 0, ClientSize.Width - glyph - 4, ClientSize.Height);
-            TextFormatFlags flags = TextFormatFlags.VerticalCenter | (rtl ? TextFormatFlags.Right | TextFormatFlags.RightToLeft : TextFormatFlags.Left);
-            TextRenderer.DrawText(e.Graphics, Text, Font, text, Enabled ? ForeColor : SystemColors.GrayText, flags);
+            ControlPaint.DrawRadioButton(g, box, (Checked ? ButtonState.Checked : ButtonState.Normal) | (Enabled ? 0 : ButtonState.Inactive));
         }
 
         protected override void OnCheckedChanged(EventArgs e)
