@@ -52,6 +52,43 @@ Partial Public Class FactorList
         grdMain.ExportExcel(lblTitle.Text, True, True)
     End Sub
 
+    ''' <summary>
+    ''' The list as shown (or its marked invoices) in the invoice list report.
+    ''' </summary>
+    Private Sub btnPrintList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrintList.Click, miPrintList.Click
+        Using Options As New PrinterOptions
+            If grdMain.IsAnySelected Then Options.rbPrintSelected.IsChecked = True Else Options.rbPrintAll.IsChecked = True
+            If Options.ShowDialog <> DialogResult.OK Then Exit Sub
+            Call New FactorListPrint().ShowReport(lblTitle.Text, dsoMain.AccFactor, Options, MdiParent, txtDateFrom.Text, txtDateTo.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the marked invoices with their documents and warehouse forms; administrators only.
+    ''' </summary>
+    Private Sub btnDeleteSelected_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnDeleteSelected.Click
+        If Not My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator) Then
+            DalsaTor.Show("این امکان فقط برای کاربران با دسترسی «مدیر» است.")
+            Exit Sub
+        End If
+        If Not grdMain.IsAnySelected Then
+            DalsaTor.Show("برای حذف، فاکتورهای مورد نظر را انتخاب کنید.")
+            Exit Sub
+        End If
+        Dim Rows = SelectedFactors()
+        If DalsaTor.Show("آیا می‌خواهید تعداد «" & Rows.Count.ToString & "» فاکتور انتخاب شده " &
+                         vbCrLf & vbCrLf & " <RED><B>به صورت کامل و به همراه اسناد و رسید/حواله‌های مربوط (در صورت وجود) حذف شوند؟</B></RED>" &
+                         vbCrLf & vbCrLf & "<RED>در صورت تایید امکان برگرداندن فاکتورهای حذف شده وجود ندارد.</RED>" & vbCrLf,
+                         "دقت نمایید", MessageBoxButtons.YesNo) <> DialogResult.Yes Then Exit Sub
+        For Each r In Rows
+            SecLog.SaveLog("حذف گروهی - فاکتور شماره  " & r.Number, SecLog.JournalSectioID.jsSellFactorDelete, SecLog.JournalType.jtNormal)
+            WaitMessage.Show("در حال حذف فاکتور شماره " & r.Number & "...", "")
+            DataObj.DeleteFull(r.ID)
+        Next
+        WaitMessage.Hide()
+        FillList()
+    End Sub
+
     Private Sub miRefresh_Click(ByVal sender As Object, ByVal e As EventArgs) Handles miRefresh.Click, lblTitle.Click
         FillList()
     End Sub
@@ -106,5 +143,16 @@ Partial Public Class FactorList
             pnlSelection.Visible = Count > 0
             pnlDown.Height = 115 - If(pnlSelection.Visible, 0, pnlSelection.Height)
         End If
+    End Sub
+End Class
+
+''' <summary>
+''' Print or preview of an invoice list (the rows of AccFactor) for a date range.
+''' </summary>
+Public Class FactorListPrint
+    Inherits ReportPrint
+
+    Public Sub ShowReport(ByVal Title As String, ByVal AccDt As dsFactor.AccFactorDataTable, ByVal Options As PrinterOptions, ByVal MdiParent As Form, ByVal DateFrom As String, ByVal DateTo As String)
+        Publish(New rptFactorSummaryReportA4, AccDt, Title, Options, MdiParent, "DateFrom", DateFrom, "DateTo", DateTo)
     End Sub
 End Class
