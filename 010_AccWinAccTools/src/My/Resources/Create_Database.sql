@@ -2172,6 +2172,8 @@ BEGIN
 	IF @Result > 0 RETURN
 	SELECT TOP 1 @ResultID = M.ID, @Result = 15 FROM POSCash C INNER JOIN POSMain M ON M.DocHeaderID = C.DocHeaderID WHERE C.DocItemID = @ItemID
 	IF @Result > 0 RETURN
+	SELECT TOP 1 @ResultID = ID, @Result = 18 FROM Chicken WHERE DocItemID = @ItemID
+	IF @Result > 0 RETURN
 	SET @Result = 0
 END
 GO
@@ -2572,15 +2574,20 @@ BEGIN
 END
 GO
 -- Cost price of one good up to a date from its input lines (other than form @WarehouseID):
--- the weighted mean, or with @MeanType 2 / 3 the lowest / highest unit price.
+-- the weighted mean, or with @MeanType 2 / 3 the lowest / highest unit price. The lines' own
+-- carriage (Haml) adds to their price and their discount (Takhfif) takes from it unless
+-- @UseHaml / @UseTakhfif is 0. @ReqValue is the quantity the caller prices (Warehouse.ComputeNetPrice
+-- sends it); these means don't depend on it.
 CREATE PROCEDURE [dbo].[WareComputeNetPrice]
 	@TotalID bigint, @ControlID bigint, @DetailID1 bigint, @DetailID2 bigint, @UptoDate datetime,
-	@MeanType int = 0, @WarehouseID bigint = 0, @WarehouseNo bigint = 0, @MeanOnly bit = 0, @TheMean decimal(18, 4) = 0 OUTPUT
+	@MeanType int = 0, @WarehouseID bigint = 0, @WarehouseNo bigint = 0, @MeanOnly bit = 0, @TheMean decimal(18, 4) = 0 OUTPUT,
+	@UseHaml bit = 1, @UseTakhfif bit = 1, @ReqValue decimal(18, 4) = 0
 AS
 BEGIN
 	SET NOCOUNT ON
 	DECLARE @SumPrice decimal(18, 4), @SumNum decimal(18, 4), @Mean decimal(18, 4)
-	SELECT @SumPrice = ISNULL(SUM(D.TotalPrice), 0), @SumNum = ISNULL(SUM(D.Request), 0),
+	SELECT @SumPrice = ISNULL(SUM(ISNULL(D.TotalPrice, 0) + CASE WHEN @UseHaml = 1 THEN ISNULL(D.Haml, 0) ELSE 0 END
+			- CASE WHEN @UseTakhfif = 1 THEN ISNULL(D.Takhfif, 0) ELSE 0 END), 0), @SumNum = ISNULL(SUM(D.Request), 0),
 		@Mean = CASE WHEN @MeanType = 2 THEN MIN(D.NetPrice) WHEN @MeanType = 3 THEN MAX(D.NetPrice) ELSE NULL END
 	FROM AccWarehouseDetails D INNER JOIN AccWarehouse W ON W.ID = D.WarehouseID
 	WHERE D.OrderTotalID = @TotalID AND D.OrderControlID = @ControlID AND D.OrderDetailID1 = @DetailID1 AND D.OrderDetailID2 = @DetailID2
@@ -2595,6 +2602,7 @@ GO
 -- the second unit). @TotalID -1 lists every good, 0 the total accounts, otherwise the level
 -- below the given parent. @Filter is a condition on FormType; @WarehouseNums limits the
 -- warehouses to a comma list; @Flags2 -8 leaves out, 8 keeps only, 0 keeps all note forms.
+-- @ByDate 1 takes the forms by date, 0 by form number, NULL by the number of their voucher.
 CREATE PROCEDURE [dbo].[AccWarehouse8ColBalance]
 	@ByDate bit = 1, @StartNum bigint = 0, @EndNum bigint = 2000000000, @StartDate datetime = '19000101', @EndDate datetime = '29991231',
 	@TotalID bigint = 0, @ControlID bigint = 0, @DetailID bigint = 0, @ParentCode nvarchar(100) = N'',
@@ -2607,10 +2615,10 @@ BEGIN
 		Phase int, IsIn int, Request decimal(18, 4), Request2 decimal(18, 4), Price decimal(18, 4))
 	INSERT INTO #W (TotalID, ControlID, DetailID1, DetailID2, FormType, WarehouseNo, Phase, IsIn, Request, Request2, Price)
 	SELECT D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2, W.InOROut, W.WarehouseID,
-		CASE WHEN (@ByDate = 1 AND W.[Date] < @StartDate) OR (@ByDate = 0 AND W.Number < @StartNum) THEN 0 ELSE 1 END,
+		CASE WHEN (@ByDate = 1 AND W.[Date] < @StartDate) OR (@ByDate = 0 AND W.Number < @StartNum) OR (@ByDate IS NULL AND H.Number < @StartNum) THEN 0 ELSE 1 END,
 		[dbo].[WareIsIn](W.InOROut), ISNULL(D.Request, 0), ISNULL(D.Value2, 0), ISNULL(D.TotalPrice, 0)
-	FROM AccWarehouseDetails D INNER JOIN AccWarehouse W ON W.ID = D.WarehouseID
-	WHERE ((@ByDate = 1 AND W.[Date] <= @EndDate) OR (@ByDate = 0 AND W.Number <= @EndNum))
+	FROM AccWarehouseDetails D INNER JOIN AccWarehouse W ON W.ID = D.WarehouseID LEFT OUTER JOIN AccDocHeader H ON H.ID = D.DocHeaderID AND H.ID > 0
+	WHERE ((@ByDate = 1 AND W.[Date] <= @EndDate) OR (@ByDate = 0 AND W.Number <= @EndNum) OR (@ByDate IS NULL AND H.Number <= @EndNum))
 		AND (ISNULL(@WarehouseNo, 0) = 0 OR W.WarehouseID = @WarehouseNo)
 		AND (ISNULL(@Flags2, 0) = 0 OR (@Flags2 < 0 AND (ISNULL(W.Flags, 0) & 8) = 0) OR (@Flags2 > 0 AND (ISNULL(W.Flags, 0) & 8) = 8))
 		AND (ISNULL(@TotalID, 0) <= 0 OR D.OrderTotalID = @TotalID)
