@@ -181,7 +181,7 @@ Partial Public Class frmChickenFull
         End With
         Return True
     End Function
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click, miSave.Click
         If (Not _AutoSave) Then
             ' This asks only for a live shipment with no generated journal line. The default
             ' button is No.

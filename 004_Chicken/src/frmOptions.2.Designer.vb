@@ -183,7 +183,7 @@ Partial Class frmOptions
         Me.Label8 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.UsanceBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.DsTemp = New AccWin.AccTools.dsTemp()
+        Me.DsTemp = New AccWinData.dsTemp()
         Me.epMain = New System.Windows.Forms.ErrorProvider(Me.components)
         Me.cmMain = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.miCalc = New System.Windows.Forms.ToolStripMenuItem()

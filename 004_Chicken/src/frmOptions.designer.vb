@@ -61,7 +61,7 @@ Partial Class frmOptions
     Friend WithEvents cbChangesDocAsTruckDateChanged As CheckBox
     Friend WithEvents tpUsance As TabPage
     Friend WithEvents UsanceBindingSource As BindingSource
-    Friend WithEvents DsTemp As AccWin.AccTools.dsTemp
+    Friend WithEvents DsTemp As AccWinData.dsTemp
     Friend WithEvents epMain As ErrorProvider
     Friend WithEvents cmMain As ContextMenuStrip
     Friend WithEvents miCalc As ToolStripMenuItem
