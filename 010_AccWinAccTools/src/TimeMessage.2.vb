@@ -34,12 +34,12 @@ Partial Public Class TimeMessage
         ' Handles up to five red spans, and each <RED> needs a later </RED>. Starts and lengths
         ' refer to the text with red tags removed.
         Do Until (ik < 0) OrElse (IRR > 4)
-            ik = lblMsg.Text.IndexOf("<RED>")
             ir = lblMsg.Text.IndexOf("</RED>", ik)
             lblMsg.Text = lblMsg.Text.Substring(0, ik) & lblMsg.Text.Substring(ik + 5, ir - ik - 5) & lblMsg.Text.Substring(ir + 6)
             LR(IRR) = ik
             LL(IRR) = ir - ik - 5
             IRR += 1
+            ik = lblMsg.Text.IndexOf("<RED>")
         Loop
 
         ' Red tags are stripped first, so bold positions need no adjustment; only red spans shift.
@@ -47,7 +47,6 @@ Partial Public Class TimeMessage
         Dim ib1 As Integer
         ik = lblMsg.Text.IndexOf("<B>")
         Do Until (ik < 0) OrElse (IB > 4)
-            ik = lblMsg.Text.IndexOf("<B>")
             ib1 = lblMsg.Text.IndexOf("</B>", ik)
             lblMsg.Text = lblMsg.Text.Substring(0, ik) & lblMsg.Text.Substring(ik + 3, ib1 - ik - 3) & lblMsg.Text.Substring(ib1 + 4)
             LB(IB) = ik
@@ -73,6 +72,7 @@ Partial Public Class TimeMessage
                 End If
             Next
             IB += 1
+            ik = lblMsg.Text.IndexOf("<B>")
         Loop
 
         While IRR > 0
