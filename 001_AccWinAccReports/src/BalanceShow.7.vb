@@ -34,7 +34,11 @@ Partial Public Class BalanceShow
         Cursor = Cursors.WaitCursor
         lblComputing.Visible = True
         lblComputing.Refresh()
+        ' Without combined reports the panel lists no units: the balance is of the open company.
+        If Not AccToolsSettings.UseCombinedReports AndAlso _BalanceForm.pnlList.Controls.Count = 0 Then _BalanceForm.pnlList.Controls.Add(New CheckBox With {.Tag = SharedData.MainConnection.Database, .Checked = True})
         LoadBalanceData()
+        ' LoadBalanceData detaches the grid while it fills the table.
+        grdMainNoAutoSize.DataSource = dsMain.AccBalanceReport
         lblComputing.Visible = False
         ComputeSums(dsMain.AccBalanceReport.DefaultView.Count - 1)
         grdMainNoAutoSize_RowSelected(Nothing, Nothing)
@@ -43,18 +47,19 @@ Partial Public Class BalanceShow
 
     ''' <summary>
     ''' Totals of the top-level accounts shown, up to row LastIndex; lower levels are already in
-    ''' their parents' figures.
+    ''' their parents' figures. Rows read from AccBalanceReport carry no Level: they lie below
+    ''' the headings added for them.
     ''' </summary>
     Private Sub ComputeSums(ByVal LastIndex As Integer)
         Dim View As DataView = dsMain.AccBalanceReport.DefaultView
         Dim TopLevel As Integer = Integer.MaxValue
         For Each rv As DataRowView In View
-            TopLevel = Math.Min(TopLevel, CInt(CType(rv.Row, AccBalanceReportRow).Level))
+            TopLevel = Math.Min(TopLevel, If(rv.Row.IsNull("Level"), Short.MaxValue, CInt(rv("Level"))))
         Next
         Dim Debit, Credit, RemDebit, RemCredit As Decimal, Items As Integer
         For i As Integer = 0 To Math.Min(LastIndex, View.Count - 1)
             Dim r As AccBalanceReportRow = CType(View(i).Row, AccBalanceReportRow)
-            If r.Level <> TopLevel Then Continue For
+            If If(r.IsNull("Level"), Short.MaxValue, CInt(r.Level)) <> TopLevel Then Continue For
             Debit += r.Debit : Credit += r.Credit : RemDebit += r.RemDebit : RemCredit += r.RemCredit : Items += 1
         Next
         lblDebitSum.Value = Debit : lblCreditSum.Value = Credit

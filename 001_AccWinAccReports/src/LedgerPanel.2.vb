@@ -40,7 +40,8 @@ Partial Public Class LedgerPanel
             acAccountTo.Visible = False
             Me.Height = 520
         Else
-            Me.Width = 57
+            ' As narrow as the form allows (its MinimumSize, which Windows keeps and Mono gives up).
+            Me.Width = MinimumSize.Width
         End If
         ' These are reset on every call because the journal case below disables or hides them, and
         ' the same form can be reopened for another ledger type.

@@ -284,9 +284,9 @@ Partial Public Class LedgerShow
                 dgcEndDate.Width = My.Settings.DateColumnWidth
                 dgcEndDate.Visible = True
             Else
-                ' The end-date column gets zero width as well as being hidden, so it takes no
-                ' space.
-                dgcEndDate.Width = 0
+                ' The end-date column gets its smallest width as well as being hidden, so it
+                ' takes no space.
+                dgcEndDate.Width = dgcEndDate.MinimumWidth
                 dgcEndDate.Visible = False
             End If
             dgcNumber.Width = My.Settings.DocNoColumnWidth

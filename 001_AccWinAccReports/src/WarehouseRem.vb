@@ -189,8 +189,9 @@ Public Class WarehouseRem
         Timer1.Enabled = False
         dsMain.ViwAccWarehouseRem.Clear()
         ' The grid stays unbound while rows are loaded, titled and coloured, and is bound again
-        ' only at the end.
+        ' only at the end, to the table's view without the designer's table member.
         grdMain.DataSource = Nothing
+        grdMain.DataMember = String.Empty
         WaitMessage.Show("در حال تهیه گزارش...", "")
         PrepareData(dsMain, False)
         lblTotalItem.Value = dsMain.ViwAccWarehouseRem.Count

@@ -202,8 +202,9 @@ Public Class WarehouseRem2
         Timer1.Enabled = False
         dsMain.ViwAccWarehouseRem.Clear()
         ' The grid is detached while the table is refilled and recoloured, and reattached to the
-        ' DefaultView once the rows are ready.
+        ' DefaultView once the rows are ready, without the designer's table member.
         grdMain.DataSource = Nothing
+        grdMain.DataMember = String.Empty
         WaitMessage.Show("در حال تهیه گزارش...", "")
 
         PrepareData(dsMain, False)

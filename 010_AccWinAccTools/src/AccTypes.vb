@@ -86,11 +86,11 @@
         Journal
         Acc = 5
         Ana = 6
-        BalanceBook = 7
-        BkTarazKol = 8
-        BkTarazMo = 9
-        BkTarazTa = 10
-        BkTarazTaInTa = 11
+        BalanceBook = 0
+        BkTarazKol = 0
+        BkTarazMo = 1
+        BkTarazTa = 2
+        BkTarazTaInTa = 3
         BookTemp = 12
         ControlBook = 13
         Controls = 14
@@ -115,15 +115,15 @@
         Level3 = 33
         Level4 = 34
         Level5 = 35
-        MoeenBalanceBook = 36
+        MoeenBalanceBook = 1
         MoeenBook = 37
         Moein = 38
         SanadTafsilBook = 39
         Shop = 40
         Tafsili1 = 41
         Tafsili2 = 42
-        Tafsili2BalanceBook = 43
-        TafsiliBalanceBook = 44
+        Tafsili2BalanceBook = 3
+        TafsiliBalanceBook = 2
         TafsiliBook1 = 45
         TafsiliBook2 = 46
         Total = 47
