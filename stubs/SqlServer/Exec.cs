@@ -334,7 +334,11 @@ namespace SqlServerStandIn
                 return;
             }
             IList<bool> blank = null;
-            if (qs != null) blank = qs.SelectElements.Select(e => e is SelectScalarExpression se && se.ColumnName == null && !(se.Expression is ColumnReferenceExpression)).ToList();
+            // a UNION takes its column names from its first query
+            var first = sel.QueryExpression;
+            while (first is BinaryQueryExpression bq) first = bq.FirstQueryExpression;
+            while (first is QueryParenthesisExpression qp) first = qp.QueryExpression;
+            if (first is QuerySpecification fq) blank = fq.SelectElements.Select(e => e is SelectScalarExpression se && se.ColumnName == null && !(se.Expression is ColumnReferenceExpression)).ToList();
             string text = R.R(sel.WithCtesAndXmlNamespaces) + " " + R.R(sel.QueryExpression);
             List<string> hints = null;
             try { hints = SelectTypes(sel.QueryExpression, ctx); } catch { }
