@@ -24,6 +24,7 @@ Public Module Startup
         SharedData.CurDBUser = My.Settings.DataBaseUser
         SharedData.CurDBPass = AccConfigurationValues.DeCode(My.Settings.DataBasePass)
         SharedData.CurUseSQLUser = My.Settings.DataBaseSQLUser
+        SetListColors()
         For Each Arg As String In Args
             If Arg.ToUpper.StartsWith("-N") AndAlso Not Integer.TryParse(Arg.Substring(2), LastChangeScript) Then
                 DorraTia.DalsaTor.Show("مقداری عددی قابل شناسایی نیست. مقدار اشتباه:" & Arg.Substring(2))
@@ -39,6 +40,31 @@ Public Module Startup
         RegisterCheck.RegisterKey = GetSetting("AccWin", "Register", "Value", "")
         Return RegisterCheck.CheckRegisteration() >= 0
     End Function
+
+    ''' <summary>
+    ''' The lists' and report panels' colours, which AccToolsSettings leaves black for the host to
+    ''' set: the plain colours of a grid, and a distinct colour for each kind of marked row.
+    ''' </summary>
+    Private Sub SetListColors()
+        AccToolsSettings.ListBackgroundColor = SystemColors.AppWorkspace
+        AccToolsSettings.ListBackColor = SystemColors.Window
+        AccToolsSettings.ListAlternationgBackColor = Color.WhiteSmoke
+        AccToolsSettings.ListForeColor = SystemColors.WindowText
+        AccToolsSettings.ListGridLineColor = SystemColors.ControlDark
+        AccToolsSettings.ListHeaderBackColor = SystemColors.Control
+        AccToolsSettings.ListHeaderForeColor = SystemColors.ControlText
+        AccToolsSettings.ListLocationColor = SystemColors.Highlight
+        AccToolsSettings.ListSelectionBackColor = Color.LightSkyBlue
+        AccToolsSettings.ListSelectionForeColor = SystemColors.WindowText
+        AccToolsSettings.ListSelectionColor1 = Color.Blue
+        AccToolsSettings.ListSelectionColor2 = Color.Green
+        AccToolsSettings.ListSelectionColor3 = Color.DarkOrange
+        AccToolsSettings.ListSelectionColor4 = Color.Purple
+        AccToolsSettings.ListSelectionColorRed = Color.Red
+        AccToolsSettings.ReportBackColor = SystemColors.Control
+        AccToolsSettings.ReportLabel = SystemColors.ControlText
+        AccToolsSettings.ReportValue = Color.Navy
+    End Sub
 
     ''' <summary>
     ''' Logs the user in against SecUser; on success he becomes My.User and PublicValues.CurUser.

@@ -39,6 +39,7 @@ Implements System.Security.Principal.IIdentity
                     UserAccess.Factor = Security.FactorAccessType.All
                     UserAccess.Kharid = Security.FactorAccessType.All
                     UserAccess.Payroll = Security.PayrollAccessType.All
+                    UserAccess.POS = -1
                     UserAccess.Warehouses = ""
                 Else
                     UserAccess.Account = CType(.AccessAccount, Security.AccountAccessType)

@@ -28,6 +28,8 @@ Public Class StartTests
         Assert.True(Startup.LogIn("مدير سيستم", ""))
         Assert.True(New ApplicationServices.User().IsInRole(ApplicationServices.BuiltInRole.Administrator))
         Assert.Equal(Security.DocumentAccessType.All, PublicValues.CurUser.Access.Document)
+        ' The administrator may sell at the point of sale (POSForm.ShowDialog refuses without Edit).
+        Assert.True(CBool(PublicValues.CurUser.Access.POS And Security.AccessLev.Edit))
 
         Using Cmd As New SqlCommand("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', @Total, @Total); INSERT INTO AccControl (Code, Title, TitleNoSpace) VALUES ('01', @Control, @Control); INSERT INTO AccTotalControl (TotalID, ControlID) SELECT MAX(T.ID), MAX(C.ID) FROM AccTotal T, AccControl C", PublicValues.GetConnection())
             Cmd.Parameters.AddWithValue("@Total", "صندوق")
@@ -48,6 +50,11 @@ Public Class StartTests
             Ledger.Show()
             Assert.Same(F, Ledger.MdiParent)
             Assert.Contains(Ledger, F.MdiChildren)
+            ' The lists draw in the colours the start set, text readable on its cells.
+            Dim Grid As New AccDataGridViw
+            Ledger.Controls.Add(Grid)
+            Grid.RefreshSettings()
+            Assert.NotEqual(Grid.DefaultCellStyle.BackColor.ToArgb, Grid.DefaultCellStyle.ForeColor.ToArgb)
         End Using
     End Sub
 
