@@ -14,6 +14,13 @@ INSERT INTO AppSetting ([Name], TheValue, UserID) SELECT 'Company.SellFactor.Uni
 INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Company.TarikhShamsi', N'True', 0)
 INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Company.TarikhBaGharn', N'True', 0)
 INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Company.PriceUnit', N'ریال', 0)
+-- The forms' background colour (opaque white; 0 would be transparent, which a form cannot take).
+INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Visuals.Background.Color1', N'-1', 0)
+-- Poultry settings whose boxes in the poultry options take no 0: the values those boxes start with.
+INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Chicken.MaxAddressLenght', N'145', 0)
+INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Chicken.EditByListDays', N'7', 0)
+INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Chicken.DailyTaskDays', N'5', 0)
+INSERT INTO AppSetting ([Name], TheValue, UserID) VALUES ('Chicken.WeightUp', N'100', 0)
 GO
 -- The first user, the system manager, with an empty password. AccIIdentity keeps in Password the
 -- UTF-7 text of the Triple DES key that PasswordDeriveBytes.CryptDeriveKey (SHA1, 192 bits)

@@ -170,6 +170,10 @@ CREATE TABLE [dbo].[AccTotal] (
 	[Updater] bigint NULL DEFAULT (0),
 	[AttachPath] nvarchar(500) NULL,
 	[TitleNoSpace] nvarchar(200) NULL,
+	-- Read only by the view ViwPOSDetail that POSData.ClearErrorData writes; nothing stores them.
+	[Group1ID] AS (CONVERT(bigint, NULL)),
+	[Name] AS (CONVERT(nvarchar(200), NULL)),
+	[AccTitle] AS (CONVERT(nvarchar(200), NULL)),
 	CONSTRAINT [PK_AccTotal] PRIMARY KEY ([ID])
 )
 GO
@@ -188,6 +192,10 @@ CREATE TABLE [dbo].[AccControl] (
 	[Active] bit NULL DEFAULT (0),
 	[AttachPath] nvarchar(500) NULL,
 	[TitleNoSpace] nvarchar(200) NULL,
+	-- Read only by the view ViwPOSDetail that POSData.ClearErrorData writes; nothing stores them.
+	[TotalID] AS (CONVERT(bigint, NULL)),
+	[Name] AS (CONVERT(nvarchar(200), NULL)),
+	[ControlTitle] AS (CONVERT(nvarchar(200), NULL)),
 	CONSTRAINT [PK_AccControl] PRIMARY KEY ([ID])
 )
 GO
@@ -206,6 +214,18 @@ CREATE TABLE [dbo].[AccDetail] (
 	[Active] bit NULL DEFAULT (0),
 	[AttachPath] nvarchar(500) NULL,
 	[TitleNoSpace] nvarchar(200) NULL,
+	-- Read only by the view ViwPOSDetail that POSData.ClearErrorData writes; nothing stores them.
+	[ControlID] AS (CONVERT(bigint, NULL)),
+	[Group1ID] AS (CONVERT(bigint, NULL)),
+	[Group2ID] AS (CONVERT(bigint, NULL)),
+	[L1Name] AS (CONVERT(nvarchar(200), NULL)),
+	[L2Name] AS (CONVERT(nvarchar(200), NULL)),
+	[L3Name] AS (CONVERT(nvarchar(200), NULL)),
+	[L4Name] AS (CONVERT(nvarchar(200), NULL)),
+	[L1Level] AS (CONVERT(int, NULL)),
+	[L2Level] AS (CONVERT(int, NULL)),
+	[L3Level] AS (CONVERT(int, NULL)),
+	[L4Level] AS (CONVERT(int, NULL)),
 	CONSTRAINT [PK_AccDetail] PRIMARY KEY ([ID])
 )
 GO
@@ -1444,6 +1464,18 @@ CREATE TABLE [dbo].[POSMain] (
 	[UpdateDate] datetime NULL,
 	[Updater] bigint NULL DEFAULT (0),
 	[CashID] bigint NULL DEFAULT (0),
+	[Type] int NULL DEFAULT (0),
+	[POSDate] datetime NULL,
+	[Name] nvarchar(50) NULL,
+	[NationalNo] nvarchar(15) NULL,
+	[PhoneNumber] nvarchar(50) NULL,
+	[Address] nvarchar(500) NULL,
+	[PayCredit] decimal(18, 4) NULL DEFAULT (0),
+	[DiscountAccBuy] bigint NULL DEFAULT (0),
+	[DiscountAccSell] bigint NULL DEFAULT (0),
+	[DiscountType] int NULL DEFAULT (0),
+	[CustomerID] bigint NULL DEFAULT (0),
+	[SalePrint] bit NULL DEFAULT (0),
 	CONSTRAINT [PK_POSMain] PRIMARY KEY ([ID])
 )
 GO
@@ -1464,6 +1496,30 @@ CREATE TABLE [dbo].[POSDetail] (
 	[ID] bigint IDENTITY(1, 1) NOT NULL,
 	[Number] bigint NULL DEFAULT (0),
 	[Date] datetime NULL,
+	[RowOrder] int NULL DEFAULT (0),
+	[POSNo] int NULL DEFAULT (0),
+	[Time] int NULL DEFAULT (0),
+	[Type] int NULL DEFAULT (0),
+	[OrderID1] bigint NULL DEFAULT (0),
+	[OrderID2] bigint NULL DEFAULT (0),
+	[OrderID3] bigint NULL DEFAULT (0),
+	[OrderID4] bigint NULL DEFAULT (0),
+	[UnitPrice1] decimal(18, 4) NULL DEFAULT (0),
+	[UnitPrice2] decimal(18, 4) NULL DEFAULT (0),
+	[UnitPrice3] decimal(18, 4) NULL DEFAULT (0),
+	[UnitPrice4] decimal(18, 4) NULL DEFAULT (0),
+	[BuyPrice] decimal(18, 4) NULL DEFAULT (0),
+	[BWithdrawn] decimal(18, 4) NULL DEFAULT (0),
+	[BNumber] decimal(18, 4) NULL DEFAULT (0),
+	[Debit] decimal(18, 4) NULL DEFAULT (0),
+	[Description] nvarchar(2000) NULL,
+	[DocHeaderID] bigint NULL DEFAULT (0),
+	[DocItemID] bigint NULL DEFAULT (0),
+	[SalePercent] decimal(18, 4) NULL DEFAULT (0),
+	[BonusPercent] decimal(18, 4) NULL DEFAULT (0),
+	[SaleOrderID] bigint NULL DEFAULT (0),
+	[SaleAmount] decimal(18, 4) NULL DEFAULT (0),
+	[BonusAmount] decimal(18, 4) NULL DEFAULT (0),
 	CONSTRAINT [PK_POSDetail] PRIMARY KEY ([ID])
 )
 GO
@@ -1480,6 +1536,127 @@ CREATE TABLE [dbo].[POSCash] (
 	[Value] decimal(18, 4) NULL DEFAULT (0),
 	[ID] bigint IDENTITY(1, 1) NOT NULL,
 	CONSTRAINT [PK_POSCash] PRIMARY KEY ([ID])
+)
+GO
+
+-- Groups, directories, list accounts and items read by the view ViwPOSDetail that POSData.ClearErrorData writes.
+CREATE TABLE [dbo].[AccGroup1] (
+	[ID] bigint IDENTITY(1, 1) NOT NULL,
+	[Name] nvarchar(200) NULL,
+	CONSTRAINT [PK_AccGroup1] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[AccGroup2] (
+	[ID] bigint IDENTITY(1, 1) NOT NULL,
+	[Name] nvarchar(200) NULL,
+	CONSTRAINT [PK_AccGroup2] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[AccDirectory] (
+	[ID] bigint IDENTITY(1, 1) NOT NULL,
+	[Name] nvarchar(200) NULL,
+	CONSTRAINT [PK_AccDirectory] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[AccList] (
+	[ID] bigint IDENTITY(1, 1) NOT NULL,
+	[DirectoryID] bigint NULL DEFAULT (0),
+	[sLevel1] nvarchar(20) NULL,
+	[sLevel2] nvarchar(20) NULL,
+	[sLevel3] nvarchar(20) NULL,
+	[sLevel4] nvarchar(20) NULL,
+	[Nature] int NULL DEFAULT (0),
+	[AssetFlow] int NULL DEFAULT (0),
+	[CashFlow] int NULL DEFAULT (0),
+	CONSTRAINT [PK_AccList] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[WarehouseItem] (
+	[ID] bigint IDENTITY(1, 1) NOT NULL,
+	[AccListID] bigint NULL DEFAULT (0),
+	[CodeFileID] bigint NULL DEFAULT (0),
+	[Code] nvarchar(20) NULL,
+	[Title] nvarchar(200) NULL,
+	[PrimaryBuyPrice] decimal(18, 4) NULL DEFAULT (0),
+	[PrimarySalePrice] decimal(18, 4) NULL DEFAULT (0),
+	[SupportionBuyPercent] decimal(18, 4) NULL DEFAULT (0),
+	[SupportBuyPrice] decimal(18, 4) NULL DEFAULT (0),
+	[AverageBuyPrice] decimal(18, 4) NULL DEFAULT (0),
+	[AverageSalePrice] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice1] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice1] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice2] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice2] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice3] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice3] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice4] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice4] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice5] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice5] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice6] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice6] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice7] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice7] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice8] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice8] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice9] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice9] decimal(18, 4) NULL DEFAULT (0),
+	[ListBuyPrice10] decimal(18, 4) NULL DEFAULT (0),
+	[ListSalePrice10] decimal(18, 4) NULL DEFAULT (0),
+	[SaleOrderMinDiscountPercent] decimal(18, 4) NULL DEFAULT (0),
+	[SaleOrderMaxDiscountPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultSaleTaxPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultPurchaseTaxPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultSaleDutyPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultPurchaseDutyPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultSaleAdditionsPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultPurchaseAdditionsPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultSaleDeductionsPercent] decimal(18, 4) NULL DEFAULT (0),
+	[DefaultPurchaseDeductionsPercent] decimal(18, 4) NULL DEFAULT (0),
+	[PrintOrder] int NULL DEFAULT (0),
+	[ActivePrices] int NULL DEFAULT (0),
+	[Group1ID] bigint NULL DEFAULT (0),
+	[Group2ID] bigint NULL DEFAULT (0),
+	[Group3ID] bigint NULL DEFAULT (0),
+	[Group4ID] bigint NULL DEFAULT (0),
+	[Group5ID] bigint NULL DEFAULT (0),
+	[Group6ID] bigint NULL DEFAULT (0),
+	[Group7ID] bigint NULL DEFAULT (0),
+	[Group8ID] bigint NULL DEFAULT (0),
+	[Group9ID] bigint NULL DEFAULT (0),
+	[Group10ID] bigint NULL DEFAULT (0),
+	[Description] nvarchar(2000) NULL,
+	[Address] nvarchar(250) NULL,
+	[OrderUnitID] bigint NULL DEFAULT (0),
+	[StorUnitID] bigint NULL DEFAULT (0),
+	[UseOrderUnit] bit NULL DEFAULT (0),
+	[TaxationCodeList] nvarchar(250) NULL,
+	[TaxationCodeTitle] nvarchar(250) NULL,
+	[IsVariableAmount] bit NULL DEFAULT (0),
+	[IsExact] bit NULL DEFAULT (0),
+	[OrderQuantity] decimal(18, 4) NULL DEFAULT (0),
+	[OrderMaxQuantity] decimal(18, 4) NULL DEFAULT (0),
+	[StoreQuantity] decimal(18, 4) NULL DEFAULT (0),
+	[ForeignQuantity] decimal(18, 4) NULL DEFAULT (0),
+	[AccDocItemID] bigint NULL DEFAULT (0),
+	[UpdateDate] datetime NULL,
+	[Updater] bigint NULL DEFAULT (0),
+	[systemItem] bit NULL DEFAULT (0),
+	[DiscontAgreeSale] bit NULL DEFAULT (0),
+	[DiscontAgreeBuy] bit NULL DEFAULT (0),
+	[POSAllow] bit NULL DEFAULT (0),
+	[AllowPOSText] bit NULL DEFAULT (0),
+	[AllowPOSRTL] bit NULL DEFAULT (0),
+	[AllowPOSNumeric] bit NULL DEFAULT (0),
+	[MaxWidthPOS] int NULL DEFAULT (0),
+	[UseInSale] bit NULL DEFAULT (0),
+	[NoDiscount] bit NULL DEFAULT (0),
+	[NoAddDeduct] bit NULL DEFAULT (0),
+	CONSTRAINT [PK_WarehouseItem] PRIMARY KEY ([ID])
 )
 GO
 
@@ -1599,6 +1776,28 @@ SELECT H.Number, H.UserNumber, H.DocDate, H.DocValue, H.ID AS Expr, H.Flags, H.I
 	I.ID, I.HeaderID, I.TotalID, I.ControlID, I.DetailID1, I.DetailID2, I.Credit, I.Debit, I.Description,
 	I.ShowOrder, I.RelationID, I.UpdateDate, I.Updater, [dbo].[FARSI_DATE2](H.DocDate) AS DocDatePer, CAST(0 AS bit) AS Selected
 FROM AccDocHeader H INNER JOIN AccDocItem I ON I.HeaderID = H.ID
+WHERE H.ID > 0
+GO
+-- Voucher lines for DocsShow: header, type, codes and titles of each level, the total account's
+-- group (AccCommittee), cost center and project (first-level details). Code1 is the line's code
+-- down to its first detail, Code2 its full code.
+CREATE VIEW [dbo].[AccDocs]
+AS
+SELECT H.DocDate, [dbo].[FARSI_DATE2](H.DocDate) AS DocDatePer, H.Number, H.UserNumber, H.ID,
+	CASE H.Flags WHEN 2 THEN N'افتتاحیه' WHEN 3 THEN N'اختتامیه' WHEN 4 THEN N'یادداشت' ELSE N'عادی' END AS DocType,
+	[dbo].[GetAccCode](I.TotalID, I.ControlID, I.DetailID1, 0) AS Code1, [dbo].[GetAccCode](I.TotalID, I.ControlID, I.DetailID1, I.DetailID2) AS Code2,
+	G.Code AS gCode, G.Title AS gTitle, RTRIM(T.Code) AS tCode, T.Title AS tTitle, RTRIM(C.Code) AS cCode, C.Title AS cTitle,
+	RTRIM(D1.Code) AS d1Code, D1.Title AS d1Title, RTRIM(D2.Code) AS d2Code, D2.Title AS d2Title,
+	I.Description, I.Debit, I.Credit, I.ID AS ItemID, I.RelationID, I.ShowOrder,
+	I.CostCenter, CC.Code AS ccCode, CC.Title AS ccTitle, I.Project, PR.Code AS prCode, PR.Title AS prTitle, CAST(0 AS bit) AS Selected
+FROM AccDocHeader H INNER JOIN AccDocItem I ON I.HeaderID = H.ID
+	LEFT OUTER JOIN AccTotal T ON T.ID = I.TotalID
+	LEFT OUTER JOIN AccCommittee G ON G.ID = T.CommitteRef
+	LEFT OUTER JOIN AccControl C ON C.ID = I.ControlID
+	LEFT OUTER JOIN AccDetail D1 ON D1.ID = I.DetailID1
+	LEFT OUTER JOIN AccDetail D2 ON D2.ID = I.DetailID2
+	LEFT OUTER JOIN AccDetail CC ON CC.ID = I.CostCenter
+	LEFT OUTER JOIN AccDetail PR ON PR.ID = I.Project
 WHERE H.ID > 0
 GO
 -- Voucher lines with header, codes and titles (ledger and journal reports).
@@ -1905,8 +2104,8 @@ GO
 -- Point-of-sale lines with their sale.
 CREATE VIEW [dbo].[ViwPOSDetail]
 AS
-SELECT D.*, M.Number, M.[Date], M.PersonTotalID, M.PersonControlID, M.PersonDetailID1, M.PersonDetailID2, M.CashName, M.CashNo,
-	M.DocHeaderID, M.DocItemID, M.Status AS MainStatus,
+SELECT D.*, M.PersonTotalID, M.PersonControlID, M.PersonDetailID1, M.PersonDetailID2, M.CashName, M.CashNo,
+	M.DocHeaderID AS DocHeaderIDM, M.DocItemID AS DocItemIDM, M.Status AS MainStatus,
 	[dbo].[GetAccTitle](D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2) AS OrderTitle
 FROM POSDetail D INNER JOIN POSMain M ON M.ID = D.MainID
 GO

@@ -1,0 +1,47 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports AccWin.AccTools
+
+''' <summary>
+''' A company database made by the program's own Common.CreateNewDB on this machine's SQL Server
+''' stand-in (stubs/SqlServer), with what the program's start gives the screens (settings, user,
+''' connection, the small-lists adapter); dropped again at the end.
+''' </summary>
+Public Class Company
+    Implements IDisposable
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Public ReadOnly Name As String = "POSTest" & Process.GetCurrentProcess.Id & "_" & (Environment.TickCount And &HFFFF)
+
+    Public Sub New()
+        Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Root, "stubs", "SqlServer", "start.sh") & """") With {.UseShellExecute = False}).WaitForExit()
+        SharedData.CurDBServer = "(local)"
+        SharedData.CurDBUser = "sa"
+        SharedData.CurDBPass = "sa"
+        SharedData.CurUseSQLUser = True
+        SharedData.CurDBFilename = ""
+        SharedData.CurDataBase = Name
+        SharedData.MainConnection = PublicValues.GetConnection()
+        Common.CreateNewDB(Name, Path.Combine(Path.GetTempPath, Name), "شرکت آزمایشی")
+        SharedData.AppConfig = New AccConfigurationValues
+        SharedData.AppConfig.Company.TarikhMask = "0000/00/00"
+        SharedData.AppConfig.Company.TarikhShamsi = True
+        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = 1, .Title = "admin"}
+        SharedData.daSmallLists = New SqlDataAdapter("SELECT * FROM SmallLists", SharedData.MainConnection)
+    End Sub
+
+    Public Sub Run(ByVal Sql As String)
+        Using Conn = PublicValues.GetConnection(), Cmd As New SqlCommand(Sql, Conn)
+            Conn.Open()
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SharedData.MainConnection.Close()
+        SqlConnection.ClearAllPools()
+        Using Conn = PublicValues.GetConnection("master"), Cmd As New SqlCommand("ALTER DATABASE [" & Name & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" & Name & "]", Conn)
+            Conn.Open()
+            Cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+End Class

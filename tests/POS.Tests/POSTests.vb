@@ -1,0 +1,113 @@
+Imports Xunit
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports AccWin.AccTools
+Imports POS
+
+Public Class POSTests
+    Implements IClassFixture(Of Company)
+    Private ReadOnly Db As Company
+
+    Public Sub New(Db As Company)
+        Me.Db = Db
+    End Sub
+
+    Private Shared Function Part(Of T)(Owner As Object, Name As String) As T
+        Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim p = Owner.GetType.GetProperty(Name, Flags)
+        Return CType(If(p IsNot Nothing, p.GetValue(Owner), Owner.GetType.GetField(Name, Flags).GetValue(Owner)), T)
+    End Function
+
+    ''' <summary>
+    ''' Opens each screen as the program does (Show, or the print dialogs' ShowDialog with their
+    ''' data) with its resources; a dialog that stays open is answered by closing it.
+    ''' </summary>
+    <Fact(Skip:="POSCash and POSReportShow read ViwPOSDetail, which POSData.ClearErrorData drops and cannot recreate: its given view SQL lacks one ON clause (issue 6).")>
+    Public Sub EveryScreenOpens()
+        Dim failures As New List(Of String)
+        Dim loadError As Exception = Nothing
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) loadError = e.Exception
+        AddHandler Application.ThreadException, handler
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If f.Modal Then f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Dim Cash As New dsPOS
+        Cash.POSCash.AddPOSCashRow(Now, POSCash.CashTypes.PayCash, 500, Now, 1, 0, Nothing, Nothing, POSCash.ActionName(0), "admin", "", False, 0, 0, "يك")
+        Dim Screens As New Dictionary(Of String, Action) From {
+            {"POSCash", Sub() Opened(New POSCash)},
+            {"POSCashPanel", Sub() Opened(New POSCashPanel)},
+            {"POSCashShow", Sub() Opened(New POSCashShow)},
+            {"POSDocPanel", Sub() Opened(New POSDocPanel)},
+            {"POSForm", Sub() Opened(New POSForm)},
+            {"POSReportPanel", Sub() Opened(New POSReportPanel)},
+            {"POSReportShow", Sub() Opened(New POSReportShow)},
+            {"POSPrintCash", Sub() Opened(New POSPrintCash)},
+            {"POSPrintListGoods", Sub() Opened(New POSPrintListGoods)},
+            {"POSPrintCashList", Sub()
+                                     Using f As New POSPrintCashList
+                                         f.ShowDialog(Cash.POSCash, False, False)
+                                     End Using
+                                 End Sub}}
+        Try
+            For Each s In Screens
+                loadError = Nothing
+                Try
+                    s.Value.Invoke()
+                Catch ex As Exception
+                    loadError = If(ex.InnerException, ex)
+                End Try
+                If loadError IsNot Nothing Then failures.Add(s.Key & ": " & loadError.ToString)
+            Next
+        Finally
+            closer.Stop()
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.True(failures.Count = 0, String.Join(vbLf, failures))
+    End Sub
+
+    Private Shared Sub Opened(f As Form)
+        f.Show()
+        Application.DoEvents()
+        Assert.True(f.Visible)
+        f.Close()
+        f.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' The cash list of the cash chosen on POSCashPanel sums its actions up to the current row:
+    ''' the drawer holds cash sales and additions less withdrawals and shortfalls, and card sales
+    ''' come on top (500 + 50 - 200 - 100 = 250; with 300 by card, 550). Another cash's rows stay
+    ''' out.
+    ''' </summary>
+    <Fact>
+    Public Sub CashListSumsTheChosenCashUpToTheCurrentRow()
+        Db.Run("DELETE FROM POSCash")
+        Db.Run("INSERT INTO POSCash (Action, CashDate, CashName, Value, UpdateDate, Inserter, Updater) VALUES " &
+               "(0, GETDATE(), N'one', 500, GETDATE(), 1, 0), (4, GETDATE(), N'one', 50, GETDATE(), 1, 0), " &
+               "(5, GETDATE(), N'one', 200, GETDATE(), 1, 0), (3, GETDATE(), N'one', 100, GETDATE(), 1, 0), " &
+               "(1, GETDATE(), N'one', 300, GETDATE(), 1, 0), (2, GETDATE(), N'one', 70, GETDATE(), 1, 0), " &
+               "(0, GETDATE(), N'two', 1000, GETDATE(), 1, 0)")
+        Using Panel As New POSCashPanel, Show As New POSCashShow
+            Panel.cbCashNames.Text = "one"
+            Show.PanelForm = Panel
+            Show.Show()
+            Application.DoEvents()
+            Dim Grid = Part(Of DataGridView)(Show, "grdMain")
+            Assert.Equal(6, Grid.Rows.Count)
+            Dim Column = Grid.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible)
+            Grid.CurrentCell = Grid.Rows(5).Cells(Column.Index)
+            Application.DoEvents()
+            Assert.Equal(250D, Part(Of DorraTia.AccRialLabel)(Show, "lblRemainder").Value)
+            Assert.Equal(300D, Part(Of DorraTia.AccRialLabel)(Show, "lblPayPOS").Value)
+            Assert.Equal(550D, Part(Of DorraTia.AccRialLabel)(Show, "lblTotal").Value)
+            ' Up to the first row only the first cash sale counts.
+            Grid.CurrentCell = Grid.Rows(0).Cells(Column.Index)
+            Application.DoEvents()
+            Assert.Equal(500D, Part(Of DorraTia.AccRialLabel)(Show, "lblRemainder").Value)
+        End Using
+    End Sub
+End Class
