@@ -2152,7 +2152,7 @@ BEGIN
 		CASE WHEN S.Credit > S.Debit THEN S.Credit - S.Debit ELSE 0 END AS RemCredit,
 		S.AccID,
 		CASE WHEN ISNULL(@ParentCode, N'') = N'' THEN RTRIM(A.Code) ELSE RTRIM(@ParentCode) + N'-' + RTRIM(A.Code) END AS AccCode,
-		A.Title
+		A.Title, CAST(0 AS int) AS ReportCount, CAST(0 AS decimal(18, 4)) AS FirstDebit, CAST(0 AS decimal(18, 4)) AS FirstCredit
 	FROM (SELECT AccID, SUM(Debit) AS Debit, SUM(Credit) AS Credit FROM #Items WHERE AccID > 0 GROUP BY AccID) S
 		INNER JOIN (SELECT ID, Code, Title, 0 AS Lvl FROM AccTotal UNION ALL SELECT ID, Code, Title, 1 FROM AccControl
 			UNION ALL SELECT ID, Code, Title, 2 FROM AccDetail) A
@@ -2198,7 +2198,7 @@ BEGIN
 		CASE WHEN S.Credit > S.Debit THEN S.Credit - S.Debit ELSE 0 END AS RemCredit,
 		S.AccID,
 		CASE WHEN ISNULL(@ParentCode, N'') = N'' THEN RTRIM(A.Code) ELSE RTRIM(@ParentCode) + N'-' + RTRIM(A.Code) END AS AccCode,
-		A.Title
+		A.Title, CAST(0 AS int) AS ReportCount, CAST(0 AS decimal(18, 4)) AS FirstDebit, CAST(0 AS decimal(18, 4)) AS FirstCredit
 	FROM (SELECT AccID, SUM(Debit) AS Debit, SUM(Credit) AS Credit FROM #Items WHERE AccID > 0 GROUP BY AccID) S
 		INNER JOIN (SELECT ID, Code, Title, 0 AS Lvl FROM AccTotal UNION ALL SELECT ID, Code, Title, 1 FROM AccControl
 			UNION ALL SELECT ID, Code, Title, 2 FROM AccDetail) A
