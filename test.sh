@@ -10,9 +10,14 @@ dlls=(bin/tests/*.Tests.dll)
 if [ ${#dlls[@]} -eq 0 ] || [ -z "$runner" ]; then echo "0 passed, 0 failed"; exit 0; fi
 rm -f bin/tests/*.results.xml
 rc=0
+run() { # Mono may hang unloading a test AppDomain after the tests ended: then the run is repeated without one.
+  xvfb-run -a -s "-screen 0 1920x1080x24" timeout -k 10 "$2" mono "$runner" "$1" -noshadow -parallel none \
+    -xml "${1%.dll}.results.xml" "${@:3}"
+}
 for dll in "${dlls[@]}"; do
-  xvfb-run -a -s "-screen 0 1920x1080x24" mono "$runner" "$dll" -noshadow -parallel none \
-    -xml "${dll%.dll}.results.xml" || rc=1
+  run "$dll" 300; r=$?
+  if [ ! -f "${dll%.dll}.results.xml" ]; then run "$dll" 600 -appdomains denied; r=$?; fi
+  [ $r -eq 0 ] || rc=1
 done
 python3 - "${dlls[@]}" <<'PY'
 import sys, xml.etree.ElementTree as ET

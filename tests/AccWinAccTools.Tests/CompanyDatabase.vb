@@ -8,7 +8,7 @@ Imports AccWin.AccTools
 ''' </summary>
 Public Class CompanyDatabase
     Implements IDisposable
-    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
     Public Const CompanyName As String = "شرکت آزمایشی"
     Public ReadOnly Name As String = "AccToolsTest" & Process.GetCurrentProcess.Id & "_" & (Environment.TickCount And &HFFFF)
 

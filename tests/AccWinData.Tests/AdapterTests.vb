@@ -9,7 +9,7 @@ Imports Xunit
 ''' </summary>
 Public Class AdapterTests
     Implements IDisposable
-    Private Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Private Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
     Private Const Server As String = "Data Source=127.0.0.1;User ID=sa;Password=1;Pooling=false;Initial Catalog="
     Private ReadOnly Db As String = "AwdTest" & Process.GetCurrentProcess.Id
 

@@ -7,7 +7,7 @@ Imports System.IO
 ''' </summary>
 Public Class Companies
     Implements IDisposable
-    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
     Public Const Server As String = "Data Source=127.0.0.1;User ID=sa;Password=1;Initial Catalog=master;Pooling=false;"
     Public ReadOnly Prefix As String = "AwsTest" & Process.GetCurrentProcess.Id
 

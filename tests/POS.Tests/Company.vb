@@ -9,7 +9,7 @@ Imports AccWin.AccTools
 ''' </summary>
 Public Class Company
     Implements IDisposable
-    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
     Public ReadOnly Name As String = "POSTest" & Process.GetCurrentProcess.Id & "_" & (Environment.TickCount And &HFFFF)
 
     Public Sub New()

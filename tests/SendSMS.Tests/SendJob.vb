@@ -5,7 +5,7 @@ Imports Xunit
 
 ''' <summary>The send job of FrmSendSMS against the SMS stand-in (stubs/SmsService) on port 5086.</summary>
 Public Class SendJob
-    Private Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Private Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
     Private Const Key As String = "send-job-test-account"
     Private Const Line As Long = 30001234
 

@@ -9,7 +9,7 @@ Imports System.Text.RegularExpressions
 Public Class Database
     Implements IDisposable
     Private Shared Made As Integer
-    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", ".."))
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
     Public Const Server As String = "Data Source=(local);User ID=sa;Password=sa;Pooling=false;"
     Public ReadOnly ConnStr As String
     Private ReadOnly Name As String
