@@ -745,7 +745,7 @@ Public Class POSData
                                         "dbo.AccList ON dbo.AccDetail.Group1ID = dbo.AccList.ID INNER JOIN " & _
                                         "dbo.AccList AccList_1 INNER JOIN " & _
                                         "dbo.AccDirectory ON AccList_1.DirectoryID = dbo.AccDirectory.ID INNER JOIN " & _
-                                        "dbo.WarehouseItem ON AccList_1.ID = dbo.WarehouseItem.AccListID ON dbo.POSDetail.OrderID1 = dbo.WarehouseItem.ID"
+                                        "dbo.WarehouseItem ON AccList_1.ID = dbo.WarehouseItem.AccListID ON dbo.AccList.ID = AccList_1.ID ON dbo.POSDetail.OrderID1 = dbo.WarehouseItem.ID"
 
 
 

@@ -52,6 +52,7 @@ namespace SqlServerStandIn
             public override void Visit(QuerySpecification n) { if (n.TopRowFilter != null || n.OffsetClause != null) r.Add(n); }
             public override void Visit(SelectScalarExpression n) { if (n.ColumnName != null || (n.Expression is ColumnReferenceExpression c && c.ColumnType != ColumnType.Wildcard && c.MultiPartIdentifier != null)) r.Add(n); }
             public override void Visit(ColumnReferenceExpression n) { if (n.MultiPartIdentifier != null && n.MultiPartIdentifier.Count > 2) r.Add(n); }
+            public override void Visit(QualifiedJoin n) { if (n.SecondTableReference is JoinTableReference) r.Add(n); }
         }
 
         public static string Q(string id) => "\"" + id.Replace("\"", "\"\"") + "\"";
@@ -177,6 +178,11 @@ namespace SqlServerStandIn
                     }
                 case SelectScalarExpression se:
                     return R(se.Expression) + " AS " + Q(se.ColumnName != null ? se.ColumnName.Value : ((ColumnReferenceExpression)se.Expression).MultiPartIdentifier.Identifiers.Last().Value);
+                case QualifiedJoin j:
+                    {   // A JOIN B JOIN C ON x ON y -> A JOIN (B JOIN C ON x) ON y
+                        var b = j.SecondTableReference;
+                        return Range(j.FirstTokenIndex, b.FirstTokenIndex - 1) + "(" + R(b) + ")" + Range(b.LastTokenIndex + 1, j.LastTokenIndex);
+                    }
                 case ColumnReferenceExpression cr:
                     {
                         var ids = cr.MultiPartIdentifier.Identifiers;

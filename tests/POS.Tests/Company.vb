@@ -25,7 +25,8 @@ Public Class Company
         SharedData.AppConfig = New AccConfigurationValues
         SharedData.AppConfig.Company.TarikhMask = "0000/00/00"
         SharedData.AppConfig.Company.TarikhShamsi = True
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = 1, .Title = "admin"}
+        Dim User As New AccIIdentity("مدير سيستم", "")
+        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access, .Title = User.DisplayName}
         SharedData.daSmallLists = New SqlDataAdapter("SELECT * FROM SmallLists", SharedData.MainConnection)
     End Sub
 

@@ -19,10 +19,10 @@ Public Class POSTests
     End Function
 
     ''' <summary>
-    ''' Opens each screen as the program does (Show, or the print dialogs' ShowDialog with their
-    ''' data) with its resources; a dialog that stays open is answered by closing it.
+    ''' Opens each screen as the program does (Show, or the sales screen's and the print dialogs'
+    ''' ShowDialog) with its resources; a dialog that stays open is answered by closing it.
     ''' </summary>
-    <Fact(Skip:="POSCash and POSReportShow read ViwPOSDetail, which POSData.ClearErrorData drops and cannot recreate: its given view SQL lacks one ON clause (issue 6).")>
+    <Fact>
     Public Sub EveryScreenOpens()
         Dim failures As New List(Of String)
         Dim loadError As Exception = Nothing
@@ -42,7 +42,14 @@ Public Class POSTests
             {"POSCashPanel", Sub() Opened(New POSCashPanel)},
             {"POSCashShow", Sub() Opened(New POSCashShow)},
             {"POSDocPanel", Sub() Opened(New POSDocPanel)},
-            {"POSForm", Sub() Opened(New POSForm)},
+            {"POSForm", Sub()
+                            Using f As New POSForm
+                                Dim Shown As Boolean
+                                AddHandler f.Shown, Sub() Shown = True
+                                f.ShowDialog()
+                                Assert.True(Shown)
+                            End Using
+                        End Sub},
             {"POSReportPanel", Sub() Opened(New POSReportPanel)},
             {"POSReportShow", Sub() Opened(New POSReportShow)},
             {"POSPrintCash", Sub() Opened(New POSPrintCash)},
