@@ -116,4 +116,20 @@ Public Class ChickenTests
             Assert.False(Part(Of Control)(f, "txtCancelDate").Enabled)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The poultry settings (frmOptions, opened as the menu opens it) load the company's values and
+    ''' OK stores what was typed, so a fresh read of the settings gives it back.
+    ''' </summary>
+    <Fact>
+    Public Sub OptionsOkStoresTheSettings()
+        Using f As New frmOptions
+            AddHandler f.Shown, Sub()
+                                    Part(Of DorraTia.azNumericUpDown)(f, "txtBaseWeight").Value = 2.75D
+                                    Part(Of Button)(f, "btnOk").PerformClick()
+                                End Sub
+            Assert.Equal(DialogResult.OK, f.ShowDialog())
+        End Using
+        Assert.Equal(2.75D, CDec(New AccConfigurationValues().Chicken.BaseWeight))
+    End Sub
 End Class

@@ -29,14 +29,16 @@ Public Class POSTests
         Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) loadError = e.Exception
         AddHandler Application.ThreadException, handler
         Dim closer As New Timer With {.Interval = 300}
+        Dim closed As New HashSet(Of String)
         AddHandler closer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                        If f.Modal Then f.Close()
+                                        If f.Modal Then closed.Add(f.GetType.Name) : f.Close()
                                     Next
                                 End Sub
         closer.Start()
         Dim Cash As New dsPOS
         Cash.POSCash.AddPOSCashRow(Now, POSCash.CashTypes.PayCash, 500, Now, 1, 0, Nothing, Nothing, POSCash.ActionName(0), "admin", "", False, 0, 0, "يك")
+        Dim Sale = Cash.POSMain.AddPOSMainRow(0, 0, 1, Now, 0, 0, 0, 0, "", 0, False, 0, 0, Now, 1, Now, 0, "يك", Nothing, Nothing, Nothing, "", False, "admin", "", Nothing, Nothing)
         Dim Screens As New Dictionary(Of String, Action) From {
             {"POSCash", Sub() Opened(New POSCash)},
             {"POSCashPanel", Sub() Opened(New POSCashPanel)},
@@ -44,16 +46,23 @@ Public Class POSTests
             {"POSDocPanel", Sub() Opened(New POSDocPanel)},
             {"POSForm", Sub()
                             Using f As New POSForm
-                                Dim Shown As Boolean
-                                AddHandler f.Shown, Sub() Shown = True
                                 f.ShowDialog()
-                                Assert.True(Shown)
                             End Using
                         End Sub},
             {"POSReportPanel", Sub() Opened(New POSReportPanel)},
             {"POSReportShow", Sub() Opened(New POSReportShow)},
             {"POSPrintCash", Sub() Opened(New POSPrintCash)},
             {"POSPrintListGoods", Sub() Opened(New POSPrintListGoods)},
+            {"POSPrint", Sub()
+                             Using f As New POSPrint
+                                 f.ShowDialog(Sale, False, False)
+                             End Using
+                         End Sub},
+            {"POSPrintList", Sub()
+                                 Using f As New POSPrintList
+                                     f.ShowDialog(Cash.POSMain, False, False)
+                                 End Using
+                             End Sub},
             {"POSPrintCashList", Sub()
                                      Using f As New POSPrintCashList
                                          f.ShowDialog(Cash.POSCash, False, False)
@@ -68,6 +77,9 @@ Public Class POSTests
                     loadError = If(ex.InnerException, ex)
                 End Try
                 If loadError IsNot Nothing Then failures.Add(s.Key & ": " & loadError.ToString)
+            Next
+            For Each Dialog In {"POSForm", "POSPrint", "POSPrintList", "POSPrintCashList"}
+                If Not closed.Contains(Dialog) Then failures.Add(Dialog & ": never shown")
             Next
         Finally
             closer.Stop()
