@@ -25,6 +25,8 @@ Public Module Startup
         SharedData.CurDBPass = AccConfigurationValues.DeCode(My.Settings.DataBasePass)
         SharedData.CurUseSQLUser = My.Settings.DataBaseSQLUser
         SetListColors()
+        ' Seconds the new-number notes (TimeMessage) stay; its timer needs a positive value.
+        AccToolsSettings.WaitMessageTime = 3
         For Each Arg As String In Args
             If Arg.ToUpper.StartsWith("-N") AndAlso Not Integer.TryParse(Arg.Substring(2), LastChangeScript) Then
                 DorraTia.DalsaTor.Show("مقداری عددی قابل شناسایی نیست. مقدار اشتباه:" & Arg.Substring(2))
