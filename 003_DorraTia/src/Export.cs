@@ -50,7 +50,9 @@ namespace DorraTia
             export.Options.WaitCursor = true;
             #region fix decimal separator
             // Saves the thread culture's three decimal separators so the finally block can put
-            // them back; they are forced to "." only for the duration of SaveToFile.
+            // them back; they are forced to "." only for the duration of SaveToFile. A read-only
+            // thread culture (Mono's) is first replaced by a writable copy of itself.
+            if (Thread.CurrentThread.CurrentCulture.IsReadOnly) Thread.CurrentThread.CurrentCulture = (System.Globalization.CultureInfo)Thread.CurrentThread.CurrentCulture.Clone();
             string numberSeparator = Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator;
             string percentSeparator = Thread.CurrentThread.CurrentCulture.NumberFormat.PercentDecimalSeparator;
             string currencySeparator = Thread.CurrentThread.CurrentCulture.NumberFormat.CurrencyDecimalSeparator;

@@ -87,11 +87,16 @@ namespace DorraTia
 			System.Int32 intPtrInstance;
 			System.Int32 intThreadID;
 			CallBack_WinProc delProc = new CallBack_WinProc(WinProc);
-			intPtrInstance = GetWindowLong(0, GWL_HINSTANCE);
-			intThreadID = GetCurrentThreadId();
 			// Install a CBT hook on this thread just before the box is shown, so WinProc sees the
-			// message box window as it is activated.
-			hHook = SetWindowsHookEx(WH_CBT, delProc, intPtrInstance, intThreadID);
+			// message box window as it is activated. Without the Win32 DLLs (Mono) the box is shown
+			// unhooked, with its own captions and place.
+			try
+			{
+				intPtrInstance = GetWindowLong(0, GWL_HINSTANCE);
+				intThreadID = GetCurrentThreadId();
+				hHook = SetWindowsHookEx(WH_CBT, delProc, intPtrInstance, intThreadID);
+			}
+			catch (TypeLoadException) { }
 			return System.Windows.Forms.MessageBox.Show(Prompt, Title, buttons, icon, DefaultButton, options);
 		}
 

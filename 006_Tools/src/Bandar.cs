@@ -92,6 +92,11 @@ namespace Tools
         private string authentication = "";
         private string webUserName = "";
         private string webUserPass = "";
+        /// <summary>The port's web service: the application setting BandarAddress, else the port's own site.</summary>
+        private static string Address
+        {
+            get { return System.Configuration.ConfigurationManager.AppSettings["BandarAddress"] ?? "https://pishrodarya.ir/"; }
+        }
 
 
         /// <summary>
@@ -124,7 +129,7 @@ namespace Tools
             {
                 var client = new HttpClient();
                 // Asks for records of one fixed day only.
-                var request = new HttpRequestMessage(HttpMethod.Get, "https://pishrodarya.ir/services/AddressService/api/Address/read/" + GoodID + "?fromDate=1400/01/01&toDate=1400/01/01");
+                var request = new HttpRequestMessage(HttpMethod.Get, Address + "services/AddressService/api/Address/read/" + GoodID + "?fromDate=1400/01/01&toDate=1400/01/01");
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
@@ -148,7 +153,7 @@ namespace Tools
             try
             {
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Get, "https://pishrodarya.ir/services/AddressService/api/Address/read/" + GoodID + "?fromDate=" + fromDate + "&toDate=" + toDate);
+                var request = new HttpRequestMessage(HttpMethod.Get, Address + "services/AddressService/api/Address/read/" + GoodID + "?fromDate=" + fromDate + "&toDate=" + toDate);
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
@@ -253,7 +258,7 @@ namespace Tools
                 }
                 Data.Append("\r\n]");
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/services/AddressService/api/Address/add");
+                var request = new HttpRequestMessage(HttpMethod.Post, Address + "services/AddressService/api/Address/add");
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
@@ -336,7 +341,7 @@ namespace Tools
                 }
                 Data.Append("\r\n]");
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/services/AddressService/api/Address/add");
+                var request = new HttpRequestMessage(HttpMethod.Post, Address + "services/AddressService/api/Address/add");
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
@@ -378,7 +383,7 @@ namespace Tools
                 Data.Append("\"\r\n }");
                 Data.Append("\r\n]");
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/services/AddressService/api/Address/delete");
+                var request = new HttpRequestMessage(HttpMethod.Post, Address + "services/AddressService/api/Address/delete");
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
@@ -407,7 +412,7 @@ namespace Tools
             try
             {
                 var client = new HttpClient();
-                var request = new HttpRequestMessage(HttpMethod.Post, "https://pishrodarya.ir/WorknetWebSite/service/api/Report/thirdparty");
+                var request = new HttpRequestMessage(HttpMethod.Post, Address + "WorknetWebSite/service/api/Report/thirdparty");
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
