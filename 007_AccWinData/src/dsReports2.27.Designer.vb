@@ -83,6 +83,22 @@ Partial Public Class dsReports2
         AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
         AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
         Me.EndInit
+        Me.InitExpressions
+    End Sub
+
+    Private Sub InitExpressions()
+        Me.AccWarehouse8ColBalance.RequestRemColumn.Expression = "(RequestFirst+RequestIn)-RequestOut"
+        Me.AccWarehouse8ColBalance.RequestRemRialColumn.Expression = "(RequestFirstRial+RequestInRial)-RequestOutRial"
+        Me.AccWarehouse8ColBalance.RequestRem2Column.Expression = "(RequestFirst2+RequestIn2)-RequestOut2"
+        Me.AccWarehouse8ColBalance.RequestRemRial2Column.Expression = "(RequestFirstRial2+RequestInRial2)-RequestOutRial2"
+        Me.AccWarehouse8ColBalance.RemOrderPointColumn.Expression = "RequestRem-OrderPoint"
+        Me.ViwAccWarehouse.IsInOrOutColumn.Expression = "iif(RequestIn>0,0,1)"
+        Me.ViwAccWarehouse.FactorTotalColumn.Expression = "FactorFee*Request"
+        Me.ViwAccWarehouse.FactorProfitColumn.Expression = "(FactorFee-NetPrice)*Request"
+        Me.ViwWareCount.DiffrenceColumn.Expression = "EndCount-ExistCount"
+        Me.ViwWareCount.EndCountColumn.Expression = "iif(Count3<>0,Count3,Count2)"
+        Me.ViwWareCount.TotalRialColumn.Expression = "EndCount*Mean"
+        Me.ViwWareCount.DiffrenceRialColumn.Expression = "Diffrence*Mean"
     End Sub
     
     Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
@@ -12163,6 +12179,18 @@ Partial Public Class dsReports2
         End Sub
 
         Private Sub InitClass()
+            ' The columns of the view ViwAccWarehouseSumAccount that daAccWarehouseSumAccount maps.
+            MyBase.Columns.Add("TotalID", GetType(Long))
+            MyBase.Columns.Add("ControlID", GetType(Long))
+            MyBase.Columns.Add("DetailID1", GetType(Long))
+            MyBase.Columns.Add("DetailID2", GetType(Long))
+            MyBase.Columns.Add("Price", GetType(Decimal))
+            MyBase.Columns.Add("Request", GetType(Decimal))
+            MyBase.Columns.Add("MeanPrice", GetType(Decimal))
+            MyBase.Columns.Add("AccTitle", GetType(String))
+            MyBase.Columns.Add("AccCode", GetType(String))
+            MyBase.Columns.Add("Request2", GetType(Decimal))
+            MyBase.Columns.Add("MeanPrice2", GetType(Decimal))
         End Sub
 
         Public Function NewViwAccWarehouseSumAccountRow() As ViwAccWarehouseSumAccountRow
