@@ -27,6 +27,9 @@ Public Module Startup
         SetListColors()
         ' Seconds the new-number notes (TimeMessage) stay; its timer needs a positive value.
         AccToolsSettings.WaitMessageTime = 3
+        ' The grids' Excel export sets the thread culture's decimal separators, which Mono's user
+        ' culture refuses as read-only: the thread takes a writable copy, as .NET gives it.
+        Threading.Thread.CurrentThread.CurrentCulture = CType(Globalization.CultureInfo.CurrentCulture.Clone(), Globalization.CultureInfo)
         For Each Arg As String In Args
             If Arg.ToUpper.StartsWith("-N") AndAlso Not Integer.TryParse(Arg.Substring(2), LastChangeScript) Then
                 DorraTia.DalsaTor.Show("مقداری عددی قابل شناسایی نیست. مقدار اشتباه:" & Arg.Substring(2))

@@ -50,10 +50,11 @@ Partial Public Class POSForm
     End Sub
 
     ''' <summary>
-    ''' A deleted or detached record is skipped, since reading its fields would fail.
+    ''' No record (none is left once the form has closed), a deleted or a detached one is
+    ''' skipped, since reading its fields would fail.
     ''' </summary>
     Private Sub txtNumber_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtNumber.Validating
-        If ActiveRow.RowState = DataRowState.Detached OrElse
+        If ActiveRow Is Nothing OrElse ActiveRow.RowState = DataRowState.Detached OrElse
             ActiveRow.RowState = DataRowState.Deleted Then Return
         ' Zero or negative numbers keep focus in the box.
         If txtNumber.Value <= 0 Then

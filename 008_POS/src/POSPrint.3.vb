@@ -231,9 +231,8 @@ Partial Public Class POSPrint
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         Dim NewPaper As PaperKind
-        ' A missing default printer is detected only through the text of the settings' string
-        ' form. On a match the method returns before any dialog is shown.
-        If PrintDocument1.PrinterSettings.ToString.Contains("Default printer is not set") Then
+        ' Without a valid default printer the method returns before any dialog is shown.
+        If Not PrintDocument1.PrinterSettings.IsValid Then
             DalsaTor.Show("هيچ چاپگري نصب نشده است يا <RED>«چاپگر پيش فرض»</RED> مشخص نشده است.")
             Exit Sub
         End If

@@ -210,7 +210,7 @@ Public Class POSPrintCash
     End Sub
 
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
-        If PrintDocument1.PrinterSettings.ToString.Contains("Default printer is not set") Then
+        If Not PrintDocument1.PrinterSettings.IsValid Then
             DalsaTor.Show("هيچ چاپگري نصب نشده است يا <RED>«چاپگر پيش فرض»</RED> مشخص نشده است.")
             Exit Sub
         End If

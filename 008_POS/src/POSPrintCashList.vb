@@ -229,8 +229,8 @@ Public Class POSPrintCashList
     '   there is the possiblity that the form may not show correct
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
 
-        ' This check relies on the text of PrinterSettings.ToString().
-        If PrintDocument1.PrinterSettings.ToString().Contains("Default printer is not set") Then
+        ' Without a valid default printer nothing is printed.
+        If Not PrintDocument1.PrinterSettings.IsValid Then
             DalsaTor.Show("هيچ چاپگري نصب نشده است يا <RED>«چاپگر پيش فرض»</RED> مشخص نشده است.")
             Return
         End If

@@ -227,7 +227,7 @@ Public Class POSPrintList
 
 #Region "Print"
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        If PrintDocument1.PrinterSettings.ToString.Contains("Default printer is not set") Then
+        If Not PrintDocument1.PrinterSettings.IsValid Then
             DalsaTor.Show("هيچ چاپگري نصب نشده است يا <RED>«چاپگر پيش فرض»</RED> مشخص نشده است.")
             Exit Sub
         End If

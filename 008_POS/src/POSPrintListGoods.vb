@@ -228,9 +228,8 @@ Public Class POSPrintListGoods
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As System.EventArgs) Handles btnPrint.Click
-        ' A missing default printer is detected from the text that PrinterSettings.ToString
-        ' produces.
-        If PrintDocument1.PrinterSettings.ToString.Contains("Default printer is not set") Then
+        ' Without a valid default printer nothing is printed.
+        If Not PrintDocument1.PrinterSettings.IsValid Then
             DalsaTor.Show("هيچ چاپگري نصب نشده است يا <RED>«چاپگر پيش فرض»</RED> مشخص نشده است.")
             Return
         End If

@@ -1642,7 +1642,6 @@ Partial Public Class dsPOS
             Me.columnID.AutoIncrement = true
             Me.columnID.AutoIncrementSeed = -1
             Me.columnID.AutoIncrementStep = -1
-            Me.columnID.ReadOnly = true
         End Sub
 
         Public Function NewViwPOSDetailRow() As ViwPOSDetailRow

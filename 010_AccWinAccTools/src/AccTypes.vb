@@ -260,12 +260,12 @@
         Avali = 6
         Detail1 = 7
         IDAccount = 8
-        Ignore = 9
+        Ignore = AccCode
         ModulCode = 10
         None = AccCode
         Normal = AccCode
         [Default] = AccCode
-        UserCode = 13
+        UserCode = IranCode
     End Enum
     ''' <summary>
     ''' The committee type a picker lists; ctNone lists every account. The names newer callers

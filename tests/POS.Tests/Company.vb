@@ -20,6 +20,8 @@ Public Class Company
         SharedData.CurUseSQLUser = True
         SharedData.CurDBFilename = ""
         SharedData.CurDataBase = Name
+        ' As AccWin.Startup.Prepare: seconds the new-number notes (TimeMessage) stay.
+        AccToolsSettings.WaitMessageTime = 3
         SharedData.MainConnection = PublicValues.GetConnection()
         Common.CreateNewDB(Name, Path.Combine(Path.GetTempPath, Name), "شرکت آزمایشی")
         SharedData.AppConfig = New AccConfigurationValues
@@ -36,6 +38,13 @@ Public Class Company
             Cmd.ExecuteNonQuery()
         End Using
     End Sub
+
+    Public Function Table(ByVal Sql As String) As DataTable
+        Table = New DataTable
+        Using Conn = PublicValues.GetConnection(), da As New SqlDataAdapter(Sql, Conn)
+            da.Fill(Table)
+        End Using
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         SharedData.MainConnection.Close()

@@ -129,4 +129,67 @@ Public Class POSTests
             Assert.Equal(500D, Part(Of DorraTia.AccRialLabel)(Show, "lblRemainder").Value)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A sale at the terminal as the cashier makes it on POSForm: the item's barcode followed by
+    ''' the quantity in the code box (the item priced 12,500 in its warehouse info, 3 of it), Add,
+    ''' Save (which prints the receipt, or says there is no printer), End. POSMain gets the sale
+    ''' with number 1 and its cash payment of 37,500, POSDetail the line with its quantity, price
+    ''' and total; the terminal makes no voucher (vouchers are made at the cash desk).
+    ''' </summary>
+    <Fact>
+    Public Sub ASaleIsSavedWithItsLine()
+        Db.Run("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('13', N'كالا', N'كالا'); " &
+               "INSERT INTO AccControl (Code, Title, TitleNoSpace) VALUES ('001', N'برنج', N'برنج'); " &
+               "INSERT INTO AccTotalControl (TotalID, ControlID) SELECT MAX(T.ID), MAX(C.ID) FROM AccTotal T, AccControl C; " &
+               "INSERT INTO AccWarehouseInfo (Type, AccID, PriceSell, BarCode, UpdateDate, TotalID, ControlID, DetailID1, DetailID2, TotalID1, ControlID1, DetailID11, DetailID21) " &
+               "SELECT 1, MAX(ID), 12500, '10001', GETDATE(), NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL FROM AccControl")
+        AccWin.Startup.LoadData()
+        ' The terminal reads five-digit barcodes, the quantity typed after them.
+        SharedData.AppConfig.POS.UseCode = AccTypes.CodeTypes.BarCode
+        SharedData.AppConfig.POS.CodeLen = 5
+        SharedData.AppConfig.Save()
+        Dim Item = SharedData.dsoAccounts.AccList.Single(Function(r) r.ControlID > 0)
+        Dim Shown As New List(Of String)
+        Dim Errors As New List(Of Exception)
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) Errors.Add(e.Exception)
+        AddHandler Application.ThreadException, handler
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If f.Modal AndAlso Not TypeOf f Is POSForm Then Shown.Add(f.GetType.Name & ": " & String.Join(" ", f.Controls.Find("lblMsg", True).Select(Function(c) c.Text))) : f.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            Using Sale As New POSForm
+                AddHandler Sale.Shown, Sub()
+                                           Part(Of TextBox)(Sale, "txtOrderCode").Text = "100013"
+                                           Part(Of Button)(Sale, "btnAdd").PerformClick()
+                                           Part(Of Button)(Sale, "btnSave").PerformClick()
+                                           Part(Of Button)(Sale, "btnEnd").PerformClick()
+                                       End Sub
+                Sale.ShowDialog()
+                ' Save ran past the receipt: the sale is the previous one, a new one is open.
+                Assert.Equal(1D, Part(Of DorraTia.AccRialLabel)(Sale, "lblPrevNum").Value)
+            End Using
+        Finally
+            closer.Stop()
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.True(Errors.Count = 0, String.Join(vbLf, Errors))
+        ' With no printer on the machine the receipt step says so instead of printing.
+        Assert.Equal(Not New Drawing.Printing.PrinterSettings().IsValid, Shown.Any(Function(d) d.Contains("چاپگر")))
+        Dim Main = Db.Table("SELECT ID, Number, PayCash, PayPOS, Discont FROM POSMain")
+        Assert.True(Main.Rows.Count = 1, String.Join(vbLf, Shown))
+        Assert.Equal(1L, CLng(Main.Rows(0)("Number")))
+        Assert.Equal(37500D, CDec(Main.Rows(0)("PayCash")))
+        Assert.Equal(0D, CDec(Main.Rows(0)("PayPOS")))
+        Assert.Equal(0D, CDec(Main.Rows(0)("Discont")))
+        Dim Line = Db.Table("SELECT MainID, OrderTotalID, OrderControlID, Request, NetPrice, TotalPrice FROM POSDetail").Rows.Cast(Of DataRow).Single
+        Assert.Equal(CLng(Main.Rows(0)("ID")), CLng(Line("MainID")))
+        Assert.Equal({Item.TotalID, Item.ControlID}, {CLng(Line("OrderTotalID")), CLng(Line("OrderControlID"))})
+        Assert.Equal({3D, 12500D, 37500D}, {CDec(Line("Request")), CDec(Line("NetPrice")), CDec(Line("TotalPrice"))})
+        Assert.Equal(0, Db.Table("SELECT ID FROM AccDocHeader WHERE ID > 0").Rows.Count)
+    End Sub
 End Class
