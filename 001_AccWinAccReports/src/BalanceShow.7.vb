@@ -198,12 +198,8 @@ Partial Public Class BalanceShow
         Dim Acc As AccWinData.dsAccounts.AccListRow = SharedData.FindAccListRow(r.AccCode.Trim, False)
         If Acc Is Nothing Then Exit Sub
         With frmLedgerPanel
-            Select Case r.Level
-                Case 1 : .Type = AccTypes.BookType.TotalBook
-                Case 2 : .Type = AccTypes.BookType.TransferBook
-                Case 3 : .Type = AccTypes.BookType.DetailBook
-                Case Else : .Type = AccTypes.BookType.DetailBook1
-            End Select
+            ' The account's own level: rows the balance reads carry no Level.
+            .Type = If(Acc.DetailID2 > 0, AccTypes.BookType.DetailBook1, If(Acc.DetailID1 > 0, AccTypes.BookType.DetailBook, If(Acc.ControlID > 0, AccTypes.BookType.TransferBook, AccTypes.BookType.TotalBook)))
             .acAccount.SelectedRow = Acc
             .txtDateFrom.DateValue = _BalanceForm.txtDateFrom.DateValue
             .txtDateTo.DateValue = _BalanceForm.txtDateTo.DateValue

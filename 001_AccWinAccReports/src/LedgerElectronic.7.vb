@@ -42,7 +42,8 @@ Partial Public Class LedgerElectronic
 
     ''' <summary>
     ''' Remain is the running balance from the balance brought forward, on the account's own side
-    ''' (or on the side the company settings fix).
+    ''' (or on the side the company settings fix); lines read without their account run debit less
+    ''' credit.
     ''' </summary>
     Private Sub ShowRem()
         Dim Remin As Decimal = lblSumCreditPrev.Value - lblSumDebitPrev.Value
@@ -54,7 +55,7 @@ Partial Public Class LedgerElectronic
                     Remin += dr.Credit - dr.Debit
                 ElseIf Not .ValueNegativeBoth AndAlso .ValueNegativeCredit Then
                     Remin += dr.Debit - dr.Credit
-                ElseIf Common.GetCreditType(dr.TotalID) = Common.AccCreditType.Credit Then
+                ElseIf Not dr.IsTotalIDNull AndAlso Common.GetCreditType(dr.TotalID) = Common.AccCreditType.Credit Then
                     Remin += dr.Credit - dr.Debit
                 Else
                     Remin += dr.Debit - dr.Credit

@@ -86,14 +86,14 @@ Partial Public Class LedgerPanel
                 ' This limits the range to accounts at the level of the current book type,
                 ' judged by which of the level IDs are zero.
                 Select Case Type
-                    Case AccTypes.BookType.ControlBook
+                    Case AccTypes.BookType.TotalBook
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND ControlID=0 "
-                    Case AccTypes.BookType.DetailBook1
+                    Case AccTypes.BookType.TransferBook
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &=
                             " AND ControlID>0 AND DetailID1=0"
-                    Case AccTypes.BookType.DetailBook2
+                    Case AccTypes.BookType.DetailBook
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID1>0 AND DetailID2=0"
-                    Case AccTypes.BookType.DetailBook3
+                    Case AccTypes.BookType.DetailBook1
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
 
                 End Select
@@ -120,7 +120,7 @@ Partial Public Class LedgerPanel
         ' row's own ID is matched against the column for the book's level. When AccForm holds
         ' more than one account, those picks are used and UseRow and the range are ignored.
         Select Case Type
-            Case AccTypes.BookType.ControlBook
+            Case AccTypes.BookType.TotalBook
                 If rbTypeNormal.IsChecked Then
                     If AccForm.Count > 1 Then
                         ' Starting with "1=0" lets every picked account be added with " OR ".
@@ -153,7 +153,7 @@ Partial Public Class LedgerPanel
                         If UseRow IsNot Nothing Then FilterFull &= " AND TotalID=" & UseRow("ID")
                     End If
                 End If
-            Case AccTypes.BookType.DetailBook1
+            Case AccTypes.BookType.TransferBook
                 If rbTypeNormal.IsChecked Then
                     If AccForm.Count > 1 Then
                         FilterFull &= " AND (1=0"
@@ -191,7 +191,7 @@ Partial Public Class LedgerPanel
                         If UseRow IsNot Nothing Then FilterFull &= " AND ControlID=" & UseRow("ID")
                     End If
                 End If
-            Case AccTypes.BookType.DetailBook2
+            Case AccTypes.BookType.DetailBook
                 If rbTypeNormal.IsChecked Then
                     If AccForm.Count > 1 Then
                         FilterFull &= " AND (1=0"
@@ -232,7 +232,7 @@ Partial Public Class LedgerPanel
                     End If
                 End If
 
-            Case AccTypes.BookType.DetailBook3
+            Case AccTypes.BookType.DetailBook1
                 If rbTypeNormal.IsChecked Then
                     If AccForm.Count > 1 Then
                         FilterFull &= " AND (1=0"

@@ -818,12 +818,12 @@ Partial Public Class LedgerShow
                             Me.dgcFactor.Width = 60
                             Me.dgcFactor.Visible = True
                         Else
-                            Me.dgcFactor.Width = 0
+                            Me.dgcFactor.Width = dgcFactor.MinimumWidth
                             Me.dgcFactor.Visible = False
                         End If
 
                     Else
-                        Me.dgcFactor.Width = 0
+                        Me.dgcFactor.Width = dgcFactor.MinimumWidth
                         Me.dgcFactor.Visible = False
                     End If
                     ' Each row with a term entry takes the colour of the first of the nine
@@ -1080,7 +1080,7 @@ Partial Public Class LedgerShow
             Me.cbDescriptionFromPersonInfo.Visible = False
             ComputeDocSearchFilter(strFilter, strFilter1)
             With _SearchForm
-                Me.dgcFactor.Width = 0
+                Me.dgcFactor.Width = dgcFactor.MinimumWidth
                 Me.dgcFactor.Visible = False
                 Me.grdMainNoAutoSize.DataSource = Nothing
 

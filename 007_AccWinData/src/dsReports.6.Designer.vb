@@ -548,6 +548,8 @@ Partial Public Class dsReports
             Me.TableName = "AccDocumentGoods"
             Me.BeginInit
             Me.InitClass
+            ' The slice's IsDebit, Code and Mil formulas: the ledgers sort and describe lines by them.
+            Me.InitExpressions
             Me.EndInit
         End Sub
 

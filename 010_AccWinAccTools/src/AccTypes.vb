@@ -84,14 +84,14 @@
         Detail1
         Detail2
         Journal
-        Acc = 5
-        Ana = 6
+        Acc = TransferBook
+        Ana = DetailBook
         BalanceBook = 0
         BkTarazKol = 0
         BkTarazMo = 1
         BkTarazTa = 2
         BkTarazTaInTa = 3
-        BookTemp = 12
+        BookTemp = DetailBook1
         ControlBook = 13
         Controls = 14
         Detail = 15
@@ -102,12 +102,12 @@
         Detaile = 20
         Details1 = 21
         Details2 = 22
-        Gen = 23
+        Gen = TotalBook
         JozeAvval = 24
         JozeChaharom = 25
         JozeDovom = 26
         JozeSevom = 27
-        Jrn = 28
+        Jrn = Journal
         Kol = 29
         KolAndMoeen = 30
         Level1 = 31

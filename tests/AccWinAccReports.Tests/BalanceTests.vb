@@ -16,7 +16,7 @@ Public Class BalanceTests
         Try
             Using Db As New CompanyDatabase
                 Using Cmd As New SqlCommand("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'), ('21', N'بانک', N'بانک');" &
-                    "INSERT INTO AccDocHeader (Number, DocDate) VALUES (1, GETDATE());" &
+                    "INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, GETDATE(), 1);" &
                     "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT SCOPE_IDENTITY(), ID, CASE Code WHEN '11' THEN 100 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 100 END FROM AccTotal", PublicValues.GetConnection())
                     Cmd.Connection.Open()
                     Cmd.ExecuteNonQuery()

@@ -25,7 +25,7 @@ Public Class BalanceTests
         D.Voucher(102, #1/5/2030#, 2, Db.Line(Debtors, 100, 0, "ControlID", Customers, "DetailID1", A), Db.Line(Sales, 0, 100))
         D.Voucher(103, #2/10/2030#, 1, Db.Line(Debtors, 40, 0, "ControlID", Customers, "DetailID1", A, "CostCenter", Shop), Db.Line(Sales, 0, 40, "CostCenter", Shop))
         D.Voucher(104, #3/1/2030#, 1, Db.Line(Debtors, 25, 0, "ControlID", Customers, "DetailID1", B, "CostCenter", Shop, "Project", Build), Db.Line(Sales, 0, 25, "Project", Build))
-        D.Voucher(105, #3/2/2030#, 4, Db.Line(Debtors, 7, 0, "ControlID", Customers, "DetailID1", B), Db.Line(Sales, 0, 7))
+        D.Voucher(105, #3/2/2030#, 0, Db.Line(Debtors, 7, 0, "ControlID", Customers, "DetailID1", B), Db.Line(Sales, 0, 7))
         Dim Start = #2/1/2030#, [End] = #3/31/2030#.AddSeconds(71999.9)
 
         ' BalancePanel, six-column balance of the first details under 31-01, notes left out.

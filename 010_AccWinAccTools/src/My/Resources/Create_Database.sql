@@ -1784,7 +1784,7 @@ GO
 CREATE VIEW [dbo].[AccDocs]
 AS
 SELECT H.DocDate, [dbo].[FARSI_DATE2](H.DocDate) AS DocDatePer, H.Number, H.UserNumber, H.ID,
-	CASE H.Flags WHEN 2 THEN N'افتتاحیه' WHEN 3 THEN N'اختتامیه' WHEN 4 THEN N'یادداشت' ELSE N'عادی' END AS DocType,
+	CASE H.Flags WHEN 2 THEN N'افتتاحیه' WHEN 3 THEN N'اختتامیه' WHEN 0 THEN N'یادداشت' ELSE N'عادی' END AS DocType,
 	[dbo].[GetAccCode](I.TotalID, I.ControlID, I.DetailID1, 0) AS Code1, [dbo].[GetAccCode](I.TotalID, I.ControlID, I.DetailID1, I.DetailID2) AS Code2,
 	G.Code AS gCode, G.Title AS gTitle, RTRIM(T.Code) AS tCode, T.Title AS tTitle, RTRIM(C.Code) AS cCode, C.Title AS cTitle,
 	RTRIM(D1.Code) AS d1Code, D1.Title AS d1Title, RTRIM(D2.Code) AS d2Code, D2.Title AS d2Title,
@@ -1807,7 +1807,7 @@ SELECT H.ID, H.Number, H.UserNumber, H.DocDate, H.Flags, H.IsPermanent, H.TempNu
 	I.ID AS ItemID, I.TotalID, I.ControlID, I.DetailID1, I.DetailID2, I.Credit, I.Debit, I.Description,
 	I.RelationID, I.ShowOrder, I.Confirmed, I.CostCenter, I.Project, I.RelationTable, I.RelationTableID,
 	[dbo].[FARSI_DATE2](H.DocDate) AS DocDatePer, T.Code AS TotalCode, C.Code AS ControlCode, D1.Code AS DetailCode1, D2.Code AS DetailCode2,
-	T.Title AS TotalTitle, C.Title AS ControlTitle, D1.Title AS Detail1Title, D2.Title AS Detail2Title,
+	ISNULL(T.Title, N'') AS TotalTitle, ISNULL(C.Title, N'') AS ControlTitle, ISNULL(D1.Title, N'') AS Detail1Title, ISNULL(D2.Title, N'') AS Detail2Title,
 	COALESCE(D2.Title, D1.Title, C.Title, T.Title) AS AccTitle, CAST(0 AS bit) AS Selected
 FROM AccDocHeader H INNER JOIN AccDocItem I ON I.HeaderID = H.ID
 	LEFT OUTER JOIN AccTotal T ON T.ID = I.TotalID
@@ -2110,7 +2110,7 @@ SELECT D.*, M.PersonTotalID, M.PersonControlID, M.PersonDetailID1, M.PersonDetai
 FROM POSDetail D INNER JOIN POSMain M ON M.ID = D.MainID
 GO
 -- Balance of the accounts one level below the given parent, over the vouchers in range.
--- Voucher Flags: 1 normal, 2 opening (initial), 3 closing (final), 4 note.
+-- Voucher Flags: 0 note, 1 normal, 2 opening (initial), 3 closing (final).
 -- @TotalID 0 lists total accounts, @TotalID > 0 its control accounts, @ControlID > 0 its first
 -- details, @DetailID > 0 its second details. Codes are @ParentCode-Code.
 CREATE PROCEDURE [dbo].[AccBalanceReport]
@@ -2132,7 +2132,7 @@ BEGIN
 		AND ((@ByDate = 1 AND H.DocDate BETWEEN @StartDate AND @EndDate) OR (@ByDate = 0 AND H.Number BETWEEN @StartNum AND @EndNum))
 		AND (@UseInitial = 1 OR ISNULL(H.Flags, 0) <> 2)
 		AND (@UseFinal = 1 OR ISNULL(H.Flags, 0) <> 3)
-		AND (@UseNote = 1 OR ISNULL(H.Flags, 0) <> 4)
+		AND (@UseNote = 1 OR ISNULL(H.Flags, 0) <> 0)
 		AND (@UsePermanent = 1 OR H.IsPermanent = 1)
 		AND (ISNULL(@TotalID, 0) <= 0 OR I.TotalID = @TotalID)
 		AND (ISNULL(@ControlID, 0) <= 0 OR I.ControlID = @ControlID)
@@ -2226,7 +2226,7 @@ BEGIN
 		AND ((@ByDate = 1 AND H.DocDate BETWEEN @StartDate AND @EndDate) OR (@ByDate = 0 AND H.Number BETWEEN @StartNum AND @EndNum))
 		AND (@UseInitial = 1 OR ISNULL(H.Flags, 0) <> 2)
 		AND (@UseFinal = 1 OR ISNULL(H.Flags, 0) <> 3)
-		AND (@UseNote = 1 OR ISNULL(H.Flags, 0) <> 4)
+		AND (@UseNote = 1 OR ISNULL(H.Flags, 0) <> 0)
 		AND (@UsePermanent = 1 OR H.IsPermanent = 1)
 	-- The caller names the lines Docs; the filter runs on the copied lines.
 	IF ISNULL(@WhereStr, N'') <> N''
