@@ -168,20 +168,20 @@ Public Module Startup
         With SharedData.dsoAccounts
             .AccList.Clear()
             For Each T As AccWinData.dsAccounts.AccTotalRow In .AccTotal
-                AddAcc(T.ID, 0, 0, 0, T.Code.Trim, T.Title, T.TitleNoSpace, T.CreditType)
+                AddAcc(T.ID, 0, 0, 0, T.Code.Trim, T.Title, T.TitleNoSpace, T.CreditType, T.Type)
                 For Each TC As AccWinData.dsAccounts.AccTotalControlRow In .AccTotalControl.Select("TotalID=" & T.ID)
                     Dim C As AccWinData.dsAccounts.AccControlRow = .AccControl.FindByID(TC.ControlID)
                     If C Is Nothing Then Continue For
                     Dim CCode As String = T.Code.Trim & Common.CodeSeparator & C.Code.Trim
-                    AddAcc(T.ID, C.ID, 0, 0, CCode, C.Title, C.TitleNoSpace, C.CreditType)
+                    AddAcc(T.ID, C.ID, 0, 0, CCode, C.Title, C.TitleNoSpace, C.CreditType, C.Type)
                     For Each CD As AccWinData.dsAccounts.AccControlDetailRow In .AccControlDetail.Select("ControlID=" & C.ID)
                         Dim D As AccWinData.dsAccounts.AccDetailRow = .AccDetail.FindByID(CD.DetailID)
                         If D Is Nothing Then Continue For
                         Dim DCode As String = CCode & Common.CodeSeparator & D.Code.Trim
-                        AddAcc(T.ID, C.ID, D.ID, 0, DCode, D.Title, D.TitleNoSpace, D.CreditType)
+                        AddAcc(T.ID, C.ID, D.ID, 0, DCode, D.Title, D.TitleNoSpace, D.CreditType, D.Type)
                         For Each DD As AccWinData.dsAccounts.AccDetailDetailRow In .AccDetailDetail.Select("DetailID1=" & D.ID)
                             Dim D2 As AccWinData.dsAccounts.AccDetailRow = .AccDetail.FindByID(DD.DetailID2)
-                            If D2 IsNot Nothing Then AddAcc(T.ID, C.ID, D.ID, D2.ID, DCode & Common.CodeSeparator & D2.Code.Trim, D2.Title, D2.TitleNoSpace, D2.CreditType)
+                            If D2 IsNot Nothing Then AddAcc(T.ID, C.ID, D.ID, D2.ID, DCode & Common.CodeSeparator & D2.Code.Trim, D2.Title, D2.TitleNoSpace, D2.CreditType, D2.Type)
                         Next
                     Next
                 Next
@@ -189,8 +189,8 @@ Public Module Startup
         End With
     End Sub
 
-    Private Sub AddAcc(ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal Code As String, ByVal Title As String, ByVal TitleNoSpace As String, ByVal CreditType As Integer)
-        Dim r As AccWinData.dsAccounts.AccListRow = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, ControlID, DetailID1, DetailID2, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, -1, TitleNoSpace, String.Empty, 0, 0, 0, 0, CreditType)
+    Private Sub AddAcc(ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal Code As String, ByVal Title As String, ByVal TitleNoSpace As String, ByVal CreditType As Integer, ByVal Type As Integer)
+        Dim r As AccWinData.dsAccounts.AccListRow = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, ControlID, DetailID1, DetailID2, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, Type, TitleNoSpace, String.Empty, 0, 0, 0, 0, CreditType)
         r.SetBackColorNull()
         r.SetForeColorNull()
     End Sub

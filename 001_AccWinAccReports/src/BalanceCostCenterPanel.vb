@@ -167,6 +167,9 @@ Public Class BalanceCostCenterPanel
         If cbPermanent.Checked Then
             Me.daBalanceCostCenterReport.SelectCommand.Parameters("@UsePermanent").Value = 0
             Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@UsePermanent").Value = 0
+        Else
+            Me.daBalanceCostCenterReport.SelectCommand.Parameters("@UsePermanent").Value = 1
+            Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@UsePermanent").Value = 1
         End If
         If Not cbNote.Checked Then
             Me.daBalanceCostCenterReport.SelectCommand.Parameters("@UseNote").Value = 0

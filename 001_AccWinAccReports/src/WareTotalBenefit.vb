@@ -149,9 +149,9 @@ Public Class WareTotalBenefit
 				   Sum(Request) as Request, CASE WHEN Sum(Request)<>0 THEN Sum(NetPrice*Request)/Sum(Request) ELSE 0 END as NetPrice, Sum(CASE WHEN Type in (1,4) THEN TotalPrice+Avarez-Discont+Maliat ELSE -(TotalPrice+Avarez-Discont+Maliat) END) as TotalPrice, Sum(CASE WHEN Type in (1,4) THEN (NetPrice*Request+Avarez-Discont+Maliat) ELSE -(NetPrice*Request+Avarez-Discont+Maliat) END) as ComputedTotalPrice 
 				   From dbo.ViwAccFactor with(nolock) 
 				   Where Type In (" & CInt(AccTypes.FactorType.Factor) & "," & CInt(AccTypes.FactorType.FactorReturn) & $") And Date BETWEEN Convert(datetime,'{ txtDateFrom.DateValue.GeorgianValue.ToString(Common.DateFormat) }', 111) AND Convert(datetime,'{ txtDateTo.DateValue.GeorgianValue.ToString(Common.DateFormatTo) }', 111)"
-				' When checked, only factors whose WareOutID points at an existing warehouse
-				' record are counted.
-				If Me.cbIncludeNonOutput.Checked Then
+				' Unless sales without a warehouse issue (فروش بدون حواله) are included, only
+				' factors whose WareOutID points at an existing warehouse record are counted.
+				If Not Me.cbIncludeNonOutput.Checked Then
 					OnCmd.CommandText += " AND FactorID in (select id from AccFactor with(nolock) where WareOutID in (Select ID from AccWarehouse with(nolock)))"
 				End If
 

@@ -123,14 +123,14 @@ Partial Public Class WarehouseShow
                 If SharedData.AppConfig.Warehouse.DocGeneration = AccConfigurationValues.WarehouseDocGenerationTypes.ManualForAllDocs Then 'برای نمایش و چاپ نام سند تولید کننده حواله
                     dgcOtherTitle.Width = 110
                 Else
-                    dgcOtherTitle.Width = 0
+                    dgcOtherTitle.Width = dgcOtherTitle.MinimumWidth
                 End If
 
-                ' Price columns are hidden for a count-only report, both with zero width and with
+                ' Price columns are hidden for a count-only report, both with the least width and with
                 ' Visible set to False.
                 If .cbCountOnly.Checked Then
-                    dgcTotalPrice.Width = 0
-                    dgcPrice.Width = 0
+                    dgcTotalPrice.Width = dgcTotalPrice.MinimumWidth
+                    dgcPrice.Width = dgcPrice.MinimumWidth
                     dgcTotalPrice.Visible = False
                     dgcPrice.Visible = False
                 Else

@@ -5820,6 +5820,10 @@ Partial Public Class dsReports
             MyBase.Columns.Add(Me.columnPrinterPerson)
             Me.columnIsTotal = New Global.System.Data.DataColumn("IsTotal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIsTotal)
+            ' The view's voucher ID, line ID and relation, which DocPrintPanel's adapter maps.
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("Expr", GetType(Long), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element))
+            MyBase.Columns.Add(New Global.System.Data.DataColumn("RelationID", GetType(Long), Nothing, Global.System.Data.MappingType.Element))
         End Sub
 
         Public Function NewViwDocumentRow() As ViwDocumentRow

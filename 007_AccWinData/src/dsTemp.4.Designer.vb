@@ -15,6 +15,8 @@ Partial Public Class dsTemp
     Private Sub InitExpressions()
         Me.DebitCreditPersons.TotalSarresidColumn.Expression = "SumFactor+SumPishPardakhtDebit-SumPishPardakhtCredit"
         Me.AnbarSelect.UsedColumn.Expression = "Tonaj-Remainder"
+        Me.WareTotalBenefit.UnitBenefitColumn.Expression = "SellNetPrice-NetPrice"
+        Me.WareTotalBenefit.TotalBenefitColumn.Expression = "SellTotalPrice-TotalPrice"
     End Sub
     
     Private Function ShouldSerializeSellFactorBuyValues() As Boolean

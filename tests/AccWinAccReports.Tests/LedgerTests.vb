@@ -56,6 +56,7 @@ Public Class LedgerTests
             f.Dispose()
         Next
         SharedData.dsoAccounts.AccList.Clear()
+        SharedData.FindAccListClearCash()
         Db.Dispose()
         ' The other tests build their forms with no database.
         SharedData.MainConnection = Nothing

@@ -2041,7 +2041,8 @@ SELECT F.[Type], F.Number, F.UserNumber, F.[Date], F.SeriallID, F.PersonTotalID,
 	F.AvarezDetailID1, F.AvarezDetailID2, F.Haml, F.HamlIsPercent, F.HamlTotalID, F.HamlControlID, F.HamlDetailID1, F.HamlDetailID2,
 	[dbo].[FARSI_DATE2](F.[Date]) AS DatePer, D.ID, D.FactorID, D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2,
 	D.Request, D.RequestUnit, D.NetPrice, D.TotalPrice, D.DocItemID, D.DocHeaderID, D.Status, D.OtherTotalID, D.OtherControlID,
-	D.OtherDetailID1, D.OtherDetailID2, D.Value2, D.Unit2 AS Unit, D.UpdateDate, D.Updater
+	D.OtherDetailID1, D.OtherDetailID2, D.Value2, D.Unit2 AS Unit, D.UpdateDate, D.Updater,
+	F.Paid, F.IsPermanent, F.SellType, F.VizitorTotalID, F.CostCenter, F.Project, F.TaxIns, F.TaxUID, F.[UID]
 FROM AccFactor F INNER JOIN AccFactorDetail D ON D.FactorID = F.ID
 GO
 -- Received cheques with the vouchers that hold them.
@@ -2053,7 +2054,9 @@ SELECT C.ID, C.DebitTotalID, C.DebitControlID, C.DebitDetailID1, C.DebitDetailID
 	C.CashItemRelationID, C.UpdateDate, C.Updater, [dbo].[FARSI_DATE2](C.ChequeDate) AS ChequeDatePer, CAST(0 AS bit) AS Selected,
 	H.Flags, H.IsPermanent, C.CashDocItemID, C.DocItemID, I.Description AS ItemDescription, CI.Description AS CashItemDescription,
 	C.CostCenter, C.Project, C.ReturnDocItemID, RH.Number AS ReturnNumber, RI.Description AS ReturnDescription,
-	I.HeaderID AS DocHeaderID, CI.HeaderID AS CashDocHeaderID, RI.HeaderID AS ReturnDocHeaderID
+	I.HeaderID AS DocHeaderID, CI.HeaderID AS CashDocHeaderID, RI.HeaderID AS ReturnDocHeaderID,
+	C.OwnerTotalID, C.OwnerControlID, C.OwnerDetailID1, C.OwnerDetailID2,
+	C.CreditTotalID AS PersonTotalID, C.CreditControlID AS PersonControlID, C.CreditDetailID1 AS PersonDetailID1, C.CreditDetailID2 AS PersonDetailID2
 FROM AccChequeIn C LEFT OUTER JOIN AccDocItem I ON I.ID = C.DocItemID LEFT OUTER JOIN AccDocHeader H ON H.ID = I.HeaderID
 	LEFT OUTER JOIN AccDocItem CI ON CI.ID = C.CashDocItemID LEFT OUTER JOIN AccDocHeader CH ON CH.ID = CI.HeaderID
 	LEFT OUTER JOIN AccDocItem RI ON RI.ID = C.ReturnDocItemID LEFT OUTER JOIN AccDocHeader RH ON RH.ID = RI.HeaderID
@@ -2069,7 +2072,7 @@ SELECT L.ID, O.DebitTotalID, O.DebitControlID, O.DebitDetailID1, O.DebitDetailID
 	CI.Description AS CashItemDescription, L.TotalID, L.ControlID, L.DetailID1, L.DetailID2,
 	O.DebitTotalID AS PersonTotalID, O.DebitControlID AS PersonControlID, O.DebitDetailID1 AS PersonDetailID1, O.DebitDetailID2 AS PersonDetailID2,
 	RI.Description AS ReturnDescription, RH.Number AS ReturnNumber, RH.Flags AS ReturnFlags, RH.IsPermanent AS ReturnIsPermanent,
-	L.ReturnDocItemID, I.HeaderID AS DocHeaderID, RI.HeaderID AS ReturnDocHeaderID, CI.HeaderID AS CashDocHeaderID
+	L.ReturnDocItemID, I.HeaderID AS DocHeaderID, RI.HeaderID AS ReturnDocHeaderID, CI.HeaderID AS CashDocHeaderID, O.CostCenter, O.Project
 FROM AccChequeOutItemInfo L INNER JOIN AccChequeOut O ON O.ID = L.ChequeOutID
 	LEFT OUTER JOIN AccChequeInfo N ON N.ID = L.ChequeInfoID
 	LEFT OUTER JOIN AccDocItem I ON I.ID = O.DocItemID LEFT OUTER JOIN AccDocHeader H ON H.ID = I.HeaderID
@@ -2081,7 +2084,8 @@ CREATE VIEW [dbo].[ViewChequeFreeReport]
 AS
 SELECT C.*, H.Number AS DocNumber, H.Flags, H.IsPermanent, I.Description AS ItemDescription, I.HeaderID AS DocHeaderID,
 	I.TotalID, I.ControlID, I.DetailID1, I.DetailID2, I.Debit, I.Credit, ISNULL(I.Debit, 0) + ISNULL(I.Credit, 0) AS ChequeValue,
-	[dbo].[FARSI_DATE2](C.ChequeDate) AS ChequeDatePer, CAST(0 AS bit) AS Selected, 0 AS CashDocItemID
+	[dbo].[FARSI_DATE2](C.ChequeDate) AS ChequeDatePer, CAST(0 AS bit) AS Selected, CASE WHEN I.Debit > 0 THEN 1 ELSE 0 END AS CashDocItemID,
+	I.TotalID AS DebitTotalID, I.ControlID AS DebitControlID, I.DetailID1 AS DebitDetailID1, I.DetailID2 AS DebitDetailID2
 FROM AccChequeFree C LEFT OUTER JOIN AccDocItem I ON I.ID = C.DocItemID LEFT OUTER JOIN AccDocHeader H ON H.ID = I.HeaderID
 GO
 -- Persons with their account code and title.

@@ -1,0 +1,194 @@
+Imports Xunit
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports AccWin.AccTools
+Imports AccWin.AccReports
+
+''' <summary>
+''' The cost-center and project balances, the voucher print and the voucher export of a company
+''' database made on the stand-in, opened as the main program's menu opens them, over three
+''' vouchers: voucher 1 takes 100 from the bank (21) into the cash box (11), the cash line on cost
+''' center 101 and the bank line on 102, both on project 201, finalized; voucher 2 does the same with 40 in
+''' two bank lines (25 and 15), all on 101; voucher 3 is a note (Flags 0) of 7 on 102.
+''' </summary>
+Public Class CostCenterAndDocPrintTests
+    Implements IDisposable
+
+    Private ReadOnly Db As New CompanyDatabase
+    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
+    Private ReadOnly Principal As System.Security.Principal.IPrincipal = Threading.Thread.CurrentPrincipal
+
+    Public Sub New()
+        ' The program stamps each header and line it saves with UpdateDate.
+        Using Cmd As New SqlCommand("DECLARE @Cash bigint, @Bank bigint, @A bigint, @B bigint, @P bigint, @H bigint;" &
+            "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'); SET @Cash = SCOPE_IDENTITY();" &
+            "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('21', N'بانك', N'بانك'); SET @Bank = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDetail (Code, Title, TitleNoSpace) VALUES ('101', N'اداري', N'اداري'); SET @A = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDetail (Code, Title, TitleNoSpace) VALUES ('102', N'فروش', N'فروش'); SET @B = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDetail (Code, Title, TitleNoSpace) VALUES ('201', N'ساختمان', N'ساختمان'); SET @P = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDocHeader (Number, UserNumber, DocDate, Flags, IsPermanent, UpdateDate) VALUES (1, 1, '2024-03-21', 1, 1, GETDATE()); SET @H = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit, CostCenter, Project, Description, ShowOrder, UpdateDate) VALUES (@H, @Cash, 100, 0, @A, @P, N'دريافت', 1, GETDATE()), (@H, @Bank, 0, 100, @B, @P, N'دريافت', 2, GETDATE());" &
+            "INSERT INTO AccDocHeader (Number, UserNumber, DocDate, Flags, UpdateDate) VALUES (2, 2, '2024-03-22', 1, GETDATE()); SET @H = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit, CostCenter, Project, Description, ShowOrder, UpdateDate) VALUES (@H, @Cash, 40, 0, @A, 0, N'دريافت دوم', 1, GETDATE()), (@H, @Bank, 0, 25, @A, 0, N'دريافت دوم', 2, GETDATE()), (@H, @Bank, 0, 15, @A, 0, N'دريافت دوم', 3, GETDATE());" &
+            "INSERT INTO AccDocHeader (Number, UserNumber, DocDate, Flags, UpdateDate) VALUES (3, 3, '2024-03-22', 0, GETDATE()); SET @H = SCOPE_IDENTITY();" &
+            "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit, CostCenter, Project, Description, ShowOrder, UpdateDate) VALUES (@H, @Cash, 7, 0, @B, 0, N'يادداشت', 1, GETDATE()), (@H, @Bank, 0, 7, @B, 0, N'يادداشت', 2, GETDATE());" &
+            "SELECT @Cash, @Bank", PublicValues.GetConnection())
+            Cmd.Connection.Open()
+            Using r = Cmd.ExecuteReader
+                r.Read()
+                Account(CLng(r(0)), "11", "صندوق")
+                Account(CLng(r(1)), "21", "بانك")
+            End Using
+            Cmd.Connection.Close()
+        End Using
+        SharedData.AppConfig = New AccConfigurationValues
+        Dim User As New AccIIdentity("مدير سيستم", "")
+        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
+        ' The print names its printer person from the logged-in identity, as the program's start sets it.
+        Threading.Thread.CurrentPrincipal = New System.Security.Principal.GenericPrincipal(User, {User.Role.ToString})
+    End Sub
+
+    ''' <summary>A total account of the chart as the program's start lists it in AccList.</summary>
+    Private Shared Sub Account(ByVal TotalID As Long, ByVal Code As String, ByVal Title As String)
+        Dim r = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, 0, 0, 0, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, -1, Title, String.Empty, 0, 0, 0, 0, 0)
+        r.SetBackColorNull()
+        r.SetForeColorNull()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToArray
+            f.Dispose()
+        Next
+        SharedData.dsoAccounts.AccList.Clear()
+        SharedData.FindAccListClearCash()
+        Db.Dispose()
+        ' The other tests build their forms with no database.
+        SharedData.MainConnection = Nothing
+        SharedData.AppConfig = Config
+        Threading.Thread.CurrentPrincipal = Principal
+    End Sub
+
+    ''' <summary>A control of a form (Friend in the library; some have no Name).</summary>
+    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
+    End Function
+
+    ''' <summary>The rows of a grid as "Col1 Col2 ..." of the given columns.</summary>
+    Private Shared Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", From c In Columns Select Format(CType(r.DataBoundItem, DataRowView)(c)))).ToArray
+    End Function
+
+    Private Shared Function Text(ByVal C As Control) As String
+        Return C.Text & " " & String.Join(" ", C.Controls.Cast(Of Control).Select(AddressOf Text))
+    End Function
+
+    Private Shared Function Format(ByVal v As Object) As String
+        If TypeOf v Is Decimal OrElse TypeOf v Is Double OrElse TypeOf v Is Long Then Return CDec(v).ToString("0.####")
+        Return CStr(v).Trim
+    End Function
+
+    ''' <summary>
+    ''' The cost-center balance (تراز مراکز هزینه) lists each cost center of the plain vouchers
+    ''' (the note left out) with its debit, credit and remainder, the sums equal on both sides;
+    ''' the project balance (تراز پروژه ها) lists the one project.
+    ''' </summary>
+    <Fact>
+    Public Sub CostCenterAndProjectBalancesShowTheirRows()
+        Dim Panel As New BalanceCostCenterPanel(True)
+        Panel.Show()
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Dim Shown = Application.OpenForms.OfType(Of BalanceCostCenterShow).Single
+        Dim Grid = Part(Of DataGridView)(Shown, "grdMainNoAutoSize")
+        Assert.Equal({"101 اداري 140 40 100 0", "102 فروش 0 100 0 100"}, Rows(Grid, "AccCode", "Title", "Debit", "Credit", "RemDebit", "RemCredit"))
+        Assert.Equal({"140 140"}, {String.Join(" ", From c In {"Debit", "Credit"} Select Grid.Rows.Cast(Of DataGridViewRow).Sum(Function(r) CDec(CType(r.DataBoundItem, DataRowView)(c))).ToString("0"))})
+        Shown.Dispose()
+        Dim Project As New BalanceCostCenterPanel(False)
+        Project.Show()
+        Part(Of Button)(Project, "btnShow").PerformClick()
+        Shown = Application.OpenForms.OfType(Of BalanceCostCenterShow).Single
+        Assert.Equal({"201 ساختمان 100 100 0 0"}, Rows(Part(Of DataGridView)(Shown, "grdMainNoAutoSize"), "AccCode", "Title", "Debit", "Credit", "RemDebit", "RemCredit"))
+    End Sub
+
+    ''' <summary>
+    ''' The finalized-only option (قطعی شده) of the cost-center balance leaves out the vouchers not
+    ''' finalized; unticked again, the next show has them back.
+    ''' </summary>
+    <Fact>
+    Public Sub CostCenterBalanceFinalizedOnlyTurnsOff()
+        Dim Panel As New BalanceCostCenterPanel(True)
+        Panel.Show()
+        For Each Finalized In {True, False}
+            Part(Of CheckBox)(Panel, "cbPermanent").Checked = Finalized
+            Part(Of Button)(Panel, "btnShow").PerformClick()
+            Using Shown = Application.OpenForms.OfType(Of BalanceCostCenterShow).Single
+                Assert.Equal(If(Finalized, {"101 100 0", "102 0 100"}, {"101 140 40", "102 0 100"}), Rows(Part(Of DataGridView)(Shown, "grdMainNoAutoSize"), "AccCode", "Debit", "Credit"))
+            End Using
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The voucher print (چاپ اسناد), debit and credit lines ticked and its print options answered
+    ''' with OK, opens the report of every voucher: per voucher each account's subtotal row (the
+    ''' bank's two lines summed), then its lines, the account's code and title filled in.
+    ''' </summary>
+    <Fact>
+    Public Sub VoucherPrintShowsEachVouchersLines()
+        Dim Panel As New DocPrintPanel
+        Panel.Show(0)
+        Part(Of CheckBox)(Panel, "cbShowDebit").Checked = True
+        Part(Of CheckBox)(Panel, "cbShowCredits").Checked = True
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Dlg In Application.OpenForms.OfType(Of PrinterOptions).ToList
+                                        CType(Dlg.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Part(Of Button)(Panel, "btnPrint").PerformClick()
+        Answer.Stop()
+        Dim Print = Application.OpenForms.OfType(Of DocPrint).Single
+        Dim Found As New List(Of Control)(Print.Controls.Find("CrystalReportViewer", True)), i As Integer
+        While i < Found.Count : Found.AddRange(Found(i).Controls.Cast(Of Control)) : i += 1 : End While
+        Dim Lines = Rows(Found.OfType(Of DataGridView).Single, "Number", "AccountCode", "AccountName", "Debit", "Credit", "IsTotal")
+        Assert.Equal({"1 11 صندوق 100 0 True", "1 11 صندوق 100 0 False", "1 21 بانك 0 100 True", "1 21 بانك 0 100 False",
+                      "2 11 صندوق 40 0 True", "2 11 صندوق 40 0 False", "2 21 بانك 0 40 True", "2 21 بانك 0 15 False", "2 21 بانك 0 25 False",
+                      "3 11 صندوق 7 0 True", "3 11 صندوق 7 0 False", "3 21 بانك 0 7 True", "3 21 بانك 0 7 False"}, Lines)
+    End Sub
+
+    ''' <summary>
+    ''' The voucher export (صدور اسناد), export pressed with a file named, writes the chosen vouchers'
+    ''' headers and lines to that file and says it saved them.
+    ''' </summary>
+    <Fact>
+    Public Sub VoucherExportWritesTheVouchers()
+        Dim File = IO.Path.Combine(IO.Path.GetTempPath, Db.Name & ".ACDF")
+        Dim Said As String = Nothing, Pressed As Boolean
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each F In Application.OpenForms.Cast(Of Form).ToList
+                                        If TypeOf F IsNot DocExport AndAlso F.Modal AndAlso F.Visible Then
+                                            Said &= Text(F)
+                                            F.DialogResult = DialogResult.OK
+                                        ElseIf TypeOf F Is DocExport AndAlso F.Visible AndAlso Not Pressed Then
+                                            Pressed = True
+                                            Part(Of TextBox)(F, "txtFile").Text = File
+                                            ' Pressed after the tick, so the timer ticks on to answer the message.
+                                            F.BeginInvoke(New Action(AddressOf Part(Of Button)(F, "btnExport").PerformClick))
+                                        End If
+                                    Next
+                                End Sub
+        Answer.Start()
+        Call New DocExport().ShowDialog(-1)
+        Answer.Stop()
+        Try
+            Dim Written As New AccWinData.dsDoc
+            Written.ReadXml(File)
+            Assert.Equal({1L, 2L, 3L}, Written.AccDocHeader.Select(Function(h) h.Number).OrderBy(Function(n) n))
+            Assert.Equal(7, Written.AccDocItem.Count)
+            Assert.Equal(147D, Written.AccDocItem.Sum(Function(l) l.Debit))
+            Assert.Contains("ذخیره شد", Said)
+        Finally
+            IO.File.Delete(File)
+        End Try
+    End Sub
+End Class

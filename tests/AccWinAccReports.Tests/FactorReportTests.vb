@@ -1,0 +1,146 @@
+Imports Xunit
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports AccWin.AccTools
+Imports AccWin.AccReports
+
+''' <summary>
+''' The invoice report and the goods profit report of a company database made on the stand-in,
+''' opened as the main program's menu opens them. Customers 11 and 12, goods 31 and 32. Goods
+''' received today: 10 of 31 for 600, 4 of 32 for 80. Invoices today: 1 to 11 (2 of 31 for 200,
+''' 1 of 32 for 50), 2 to 12 (3 of 31 for 300); yesterday a return 3 from 11 (1 of 31 for 100).
+''' Warehouse issues today: 5 of 31 for 500, 2 of 32 for 70.
+''' </summary>
+Public Class FactorReportTests
+    Implements IDisposable
+
+    Private ReadOnly Db As New CompanyDatabase
+    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
+    Private ReadOnly Customer2 As AccWinData.dsAccounts.AccListRow
+
+    Public Sub New()
+        Using Cmd As New SqlCommand("DECLARE @A bigint, @B bigint, @X bigint, @Y bigint, @F bigint, @W bigint;" &
+            "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'خریدار یک', N'خریداریک'); SET @A = SCOPE_IDENTITY();" &
+            "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('12', N'خریدار دو', N'خریداردو'); SET @B = SCOPE_IDENTITY();" &
+            "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('31', N'پیچ', N'پیچ'); SET @X = SCOPE_IDENTITY();" &
+            "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('32', N'مهره', N'مهره'); SET @Y = SCOPE_IDENTITY();" &
+            "INSERT INTO AccWarehouse (InOROut, Number, [Date]) VALUES (0, 1, @Today); SET @W = SCOPE_IDENTITY();" &
+            "INSERT INTO AccWarehouseDetails (WarehouseID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@W, @X, 10, 60, 600), (@W, @Y, 4, 20, 80);" &
+            "INSERT INTO AccWarehouse (InOROut, Number, [Date]) VALUES (1, 2, @Today); SET @W = SCOPE_IDENTITY();" &
+            "INSERT INTO AccWarehouseDetails (WarehouseID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@W, @X, 5, 100, 500), (@W, @Y, 2, 35, 70);" &
+            "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (1, 1, @Today, @A); SET @F = SCOPE_IDENTITY();" &
+            "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 2, 100, 200), (@F, @Y, 1, 50, 50);" &
+            "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (1, 2, @Today, @B); SET @F = SCOPE_IDENTITY();" &
+            "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 3, 100, 300);" &
+            "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (2, 3, @Yesterday, @A); SET @F = SCOPE_IDENTITY();" &
+            "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 1, 100, 100);" &
+            "SELECT @A, @B, @X, @Y", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Today", Today)
+            Cmd.Parameters.AddWithValue("@Yesterday", Today.AddDays(-1))
+            Cmd.Connection.Open()
+            Using r = Cmd.ExecuteReader
+                r.Read()
+                Account(CLng(r(0)), "11", "خریدار یک", -1)
+                Customer2 = Account(CLng(r(1)), "12", "خریدار دو", -1)
+                Account(CLng(r(2)), "31", "پیچ", 4)
+                Account(CLng(r(3)), "32", "مهره", 4)
+            End Using
+            Cmd.Connection.Close()
+        End Using
+        SharedData.AppConfig = New AccConfigurationValues
+        Dim User As New AccIIdentity("مدير سيستم", "")
+        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
+    End Sub
+
+    ''' <summary>A total account of the chart as the program's start lists it in AccList (Type 4: goods).</summary>
+    Private Shared Function Account(ByVal TotalID As Long, ByVal Code As String, ByVal Title As String, ByVal Type As Integer) As AccWinData.dsAccounts.AccListRow
+        Dim r = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, 0, 0, 0, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, Type, Title, String.Empty, 0, 0, 0, 0, 0)
+        r.SetBackColorNull()
+        r.SetForeColorNull()
+        Return r
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToArray
+            f.Dispose()
+        Next
+        SharedData.dsoAccounts.AccList.Clear()
+        SharedData.FindAccListClearCash()
+        Db.Dispose()
+        ' The other tests build their forms with no database.
+        SharedData.MainConnection = Nothing
+        SharedData.AppConfig = Config
+    End Sub
+
+    ''' <summary>A control of a form (Friend in the library).</summary>
+    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
+    End Function
+
+    ''' <summary>The rows a grid shows, each as the given columns' values.</summary>
+    Private Shared Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", Columns.Select(Function(c) Format(CType(r.DataBoundItem, DataRowView)(c))))).ToArray
+    End Function
+
+    Private Shared Function Format(ByVal v As Object) As String
+        Return If(TypeOf v Is Decimal, CDec(v).ToString("0.##"), Convert.ToString(v))
+    End Function
+
+    ''' <summary>
+    ''' The invoice report (گزارش فاکتورها) over invoices and returns from yesterday on lists each
+    ''' line with its customer, so the sums per customer and kind come out right; chosen by a
+    ''' customer, it lists only that customer's invoice and its footer sums it.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoiceReportSumsPerCustomerAndKind()
+        Dim Panel As New FactorPanel
+        Panel.Show()
+        Part(Of CheckBox)(Panel, "cbUseFactors").Checked = True
+        Part(Of CheckBox)(Panel, "cbUseReturns").Checked = True
+        Part(Of RadioButton)(Panel, "rbGroupByPerson").Checked = True
+        Part(Of AccDateFull)(Panel, "txtDateFrom").GeorgianValue = Today.AddDays(-1)
+        Part(Of AccDateFull)(Panel, "txtDateTo").GeorgianValue = Today
+        Part(Of Button)(Panel, "btnAll").PerformClick()
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Dim Report = Application.OpenForms.OfType(Of FactorReport).Single
+        Dim Lines = Part(Of DataGridView)(Report, "grdMain").Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView))
+        Assert.Equal({"خریدار یک 2 100", "خریدار یک 1 250", "خریدار دو 1 300"},
+                     Lines.GroupBy(Function(v) CStr(v("PersonName")) & " " & CStr(v("Type"))).Select(Function(g) g.Key & " " & g.Sum(Function(v) CDec(v("TotalPrice"))).ToString("0.##")))
+        Part(Of AccAccountFull)(Panel, "acPerson").SelectedRow = Customer2
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Assert.Equal({"2 300"}, Rows(Part(Of DataGridView)(Report, "grdMain"), "Number", "TotalPrice"))
+        Assert.Equal(300D, Part(Of DorraTia.AccRialLabel)(Report, "lblSumTotal").Value)
+    End Sub
+
+    ''' <summary>Opens the goods profit report as the menu does and shows today's figures.</summary>
+    Private Shared Function Profit(ByVal Kind As WareTotalBenefit.SellPriceType) As WareTotalBenefit
+        Dim Form As New WareTotalBenefit
+        Form.Show(Kind)
+        Part(Of AccDateFull)(Form, "txtDateFrom").GeorgianValue = Today
+        Part(Of AccDateFull)(Form, "txtDateTo").GeorgianValue = Today
+        Part(Of Button)(Form, "btnRefresh").PerformClick()
+        Return Form
+    End Function
+
+    ''' <summary>
+    ''' The goods profit by warehouse issues (سود کالاها، بر اساس خروج انبار): each good's issued
+    ''' quantity and sale amount less the cost of as many units received, and the sums below.
+    ''' </summary>
+    <Fact>
+    Public Sub ProfitByWarehouseIssues()
+        Dim Form = Profit(WareTotalBenefit.SellPriceType.WareOut)
+        Assert.Equal({"31 5 500 300 200", "32 2 70 40 30"}, Rows(Part(Of DataGridView)(Form, "grdMain"), "Code", "OutCount", "SellTotalPrice", "TotalPrice", "TotalBenefit"))
+        Assert.Equal({570D, 340D, 230D}, {Part(Of DorraTia.AccRialLabel)(Form, "lblTotalSellSum").Value, Part(Of DorraTia.AccRialLabel)(Form, "lblTotalBuySum").Value, Part(Of DorraTia.AccRialLabel)(Form, "lblBenefitSum").Value})
+    End Sub
+
+    ''' <summary>
+    ''' The goods profit by invoices (بر اساس فاکتور): today's invoiced quantity and amount of
+    ''' each good less the cost of as many units received; with «فروش بدون حواله» checked, as it
+    ''' opens, invoices with no warehouse issue count.
+    ''' </summary>
+    <Fact>
+    Public Sub ProfitByInvoices()
+        Dim Form = Profit(WareTotalBenefit.SellPriceType.Factor)
+        Assert.Equal({"31 5 500 300 200", "32 1 50 20 30"}, Rows(Part(Of DataGridView)(Form, "grdMain"), "Code", "OutCount", "SellTotalPrice", "TotalPrice", "TotalBenefit"))
+    End Sub
+End Class

@@ -1,0 +1,143 @@
+Imports Xunit
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports AccWin.AccTools
+Imports AccWin.AccReports
+
+''' <summary>
+''' The warehouse screens of the main program's menu (goods book, receipts and issues, stock-taking
+''' tags, remainders) over a company database made on the stand-in with two warehouse forms in
+''' warehouse 1: receipt 1 takes in 10 screws (31) for 1000 and 3 nuts (32) for 300, issue 2 gives
+''' out 4 screws for 480 and 1 nut for 100.
+''' </summary>
+Public Class WarehouseReportTests
+    Implements IDisposable
+
+    Private ReadOnly Db As New CompanyDatabase
+    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
+    Private ReadOnly Screw As AccWinData.dsAccounts.AccListRow
+
+    Public Sub New()
+        Using Cmd As New SqlCommand("INSERT INTO AccTotal (Code, Title, TitleNoSpace, Type) VALUES ('31', N'پيچ', N'پيچ', 4), ('32', N'مهره', N'مهره', 4);" &
+            "INSERT INTO AccWarehouse (InOROut, Number, [Date]) VALUES (0, 1, @D1), (1, 2, @D2);" &
+            "INSERT INTO AccWarehouseDetails (WarehouseID, WarehouseNo, OrderTotalID, Request, NetPrice, TotalPrice) " &
+            "SELECT W.ID, 1, T.ID, 10, 100, 1000 FROM AccWarehouse W, AccTotal T WHERE W.Number = 1 AND T.Code = '31' " &
+            "UNION ALL SELECT W.ID, 1, T.ID, 3, 100, 300 FROM AccWarehouse W, AccTotal T WHERE W.Number = 1 AND T.Code = '32' " &
+            "UNION ALL SELECT W.ID, 1, T.ID, 4, 120, 480 FROM AccWarehouse W, AccTotal T WHERE W.Number = 2 AND T.Code = '31' " &
+            "UNION ALL SELECT W.ID, 1, T.ID, 1, 100, 100 FROM AccWarehouse W, AccTotal T WHERE W.Number = 2 AND T.Code = '32'", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@D1", Today.AddDays(-1))
+            Cmd.Parameters.AddWithValue("@D2", Today)
+            Cmd.Connection.Open()
+            Cmd.ExecuteNonQuery()
+            Cmd.Connection.Close()
+        End Using
+        ' The chart as the program's start loads it (the goods' Type 4, AccTypeWarehouse, which the
+        ' tags select by, comes from their accounts), with nothing of an earlier chart cached.
+        SharedData.FindAccListClearCash()
+        AccWin.Startup.LoadData()
+        Screw = SharedData.dsoAccounts.AccList.Single(Function(r) r.Code.Trim = "31")
+        SharedData.AppConfig = New AccConfigurationValues
+        Dim User As New AccIIdentity("مدير سيستم", "")
+        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form).ToArray
+            f.Dispose()
+        Next
+        SharedData.dsoAccounts.AccList.Clear()
+        SharedData.dsoAccounts.AccTotal.Clear()
+        SharedData.FindAccListClearCash()
+        Db.Dispose()
+        ' The other tests build their forms with no database.
+        SharedData.MainConnection = Nothing
+        SharedData.AppConfig = Config
+    End Sub
+
+    ''' <summary>A control of a form (Friend in the library).</summary>
+    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
+    End Function
+
+    ''' <summary>The rows a grid shows, in its order, as the given columns joined by spaces.</summary>
+    Private Shared Function Lines(ByVal Grid As DataGridView, ParamArray Columns As String()) As String()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(" ", From c In Columns
+                                                                                     Let v = CType(r.DataBoundItem, DataRowView)(c)
+                                                                                     Select If(TypeOf v Is String, CStr(v), CDec(Val(v)).ToString("0.####")))).ToArray
+    End Function
+
+    ''' <summary>Moves the grid's current cell to its last row, as a user going down the list.</summary>
+    Private Shared Sub GoToEnd(ByVal Grid As DataGridView)
+        Grid.CurrentCell = Grid.Rows(Grid.Rows.Count - 1).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+    End Sub
+
+    Private Shared Function Values(ByVal Show As Form, ParamArray Names As String()) As Decimal()
+        Return Names.Select(Function(n) Part(Of DorraTia.AccRialLabel)(Show, n).Value).ToArray
+    End Function
+
+    ''' <summary>
+    ''' The goods book (گزارش انبار) of the screw lists its receipt and issue with the running
+    ''' remainder, and at its last line shows the sums in (10) and out (4), the remainder (6) and
+    ''' the money in and out.
+    ''' </summary>
+    <Fact>
+    Public Sub GoodsBookShowsTheGoodsInOutAndRemainder()
+        Dim Panel As New WarehousePanel
+        Panel.Show()
+        Part(Of Object)(Panel, "acAccount").SelectedRow = Screw
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Dim Show = Application.OpenForms.OfType(Of WarehouseShow).Single
+        Dim Grid = Part(Of DataGridView)(Show, "grdMain")
+        Assert.Equal({"10 0 10 1000", "0 4 6 480"}, Lines(Grid, "RequestIn", "RequestOut", "RequestRem", "TotalPrice"))
+        GoToEnd(Grid)
+        Assert.Equal({10D, 4D, 6D, 1000D, 480D}, Values(Show, "lblRequestInSum", "lblRequestOutSum", "lblRequestInRem", "lblRialRequestInSum", "lblRialRequestOutSum"))
+    End Sub
+
+    ''' <summary>
+    ''' The receipts list (ورود و خروج انبار) shows the two receipt lines and their sum (13, 1300);
+    ''' with issues asked for, the two issue lines and theirs (5, 580).
+    ''' </summary>
+    <Fact>
+    Public Sub InOutListsReceiptsOrIssues()
+        For Each Output In {False, True}
+            Dim Panel As New WarehouseInOutPanel
+            Panel.Show()
+            Part(Of CheckBox)(Panel, "cbOutput").Checked = Output
+            Part(Of Button)(Panel, "btnShow").PerformClick()
+            Dim Show = Application.OpenForms.OfType(Of WarehouseInOutShow).Single
+            Dim Grid = Part(Of DataGridView)(Show, "grdMain")
+            Assert.Equal(If(Output, {"31 4", "32 1"}, {"31 10", "32 3"}), Lines(Grid, "Code", "Request"))
+            GoToEnd(Grid)
+            Assert.Equal(If(Output, {5D, 580D}, {13D, 1300D}), Values(Show, "lblSum", "lblRialSum"))
+            Show.Dispose()
+            Panel.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The stock-taking tags (تگ انبارگردانی) print one tag for each good, with its title.
+    ''' </summary>
+    <Fact>
+    Public Sub TagsPrintOneTagForEachGood()
+        Dim Panel As New WareTagPanel
+        Panel.Show()
+        Part(Of Button)(Panel, "btnPrint").PerformClick()
+        Dim Print = Application.OpenForms.OfType(Of WareTagPrint).Single
+        Dim Found As New List(Of Control)(Print.Controls.Find("CrystalReportViewer2", True)), i As Integer
+        While i < Found.Count : Found.AddRange(Found(i).Controls.Cast(Of Control)) : i += 1 : End While
+        Assert.Equal({"پيچ", "مهره"}, Lines(Found.OfType(Of DataGridView).Single, "Title"))
+    End Sub
+
+    ''' <summary>
+    ''' The remainders (مانده انبار) by good and warehouse, and (مانده انبار 2) by good, show for
+    ''' each good its in, out and remaining quantities, the largest remainder first.
+    ''' </summary>
+    <Fact>
+    Public Sub RemaindersShowEachGoodsInOutAndRemainder()
+        For Each Show As Form In {New WarehouseRem, CType(New WarehouseRem2, Form)}
+            Show.Show()
+            Assert.Equal({"پيچ 10 4 6", "مهره 3 1 2"}, Lines(Part(Of DataGridView)(Show, "grdMain"), "OrderTitle", "RequestIn", "RequestOut", "RequestRem"))
+            Show.Dispose()
+        Next
+    End Sub
+End Class
