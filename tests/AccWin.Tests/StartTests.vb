@@ -55,6 +55,15 @@ Public Class StartTests
             Ledger.Controls.Add(Grid)
             Grid.RefreshSettings()
             Assert.NotEqual(Grid.DefaultCellStyle.BackColor.ToArgb, Grid.DefaultCellStyle.ForeColor.ToArgb)
+            ' A list's Excel export sets the thread's decimal separators, which the start left writable.
+            Dim Table As New DataTable
+            Table.Columns.Add("Value", GetType(Decimal))
+            Table.Rows.Add(1.5D)
+            Grid.DataSource = Table
+            Dim File = IO.Path.Combine(IO.Path.GetTempPath, Db.Name & ".xls")
+            Assert.True(Grid.ExportExcel(File, "List"))
+            Assert.True(IO.File.Exists(File))
+            IO.File.Delete(File)
         End Using
     End Sub
 
