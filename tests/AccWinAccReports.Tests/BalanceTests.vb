@@ -9,35 +9,24 @@ Imports AccWin.AccReports
 
 ''' <summary>The general balance of a company database made on the stand-in.</summary>
 Public Class BalanceTests
+    Inherits ReportCompany
+
+    Public Sub New()
+        MyBase.New("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'), ('21', N'بانک', N'بانک');" &
+                    "INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, GETDATE(), 1);" &
+                    "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT SCOPE_IDENTITY(), ID, CASE Code WHEN '11' THEN 100 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 100 END FROM AccTotal")
+    End Sub
+
     ''' <summary>Opened as the main program's menu opens it, the balance lists both accounts.</summary>
     <Fact>
     Public Sub GeneralBalanceShowsItsAccounts()
-        Dim Config = SharedData.AppConfig
-        Try
-            Using Db As New CompanyDatabase
-                Using Cmd As New SqlCommand("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'), ('21', N'بانک', N'بانک');" &
-                    "INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, GETDATE(), 1);" &
-                    "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT SCOPE_IDENTITY(), ID, CASE Code WHEN '11' THEN 100 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 100 END FROM AccTotal", PublicValues.GetConnection())
-                    Cmd.Connection.Open()
-                    Cmd.ExecuteNonQuery()
-                    Cmd.Connection.Close()
-                End Using
-                SharedData.AppConfig = New AccConfigurationValues
-                Dim User As New AccIIdentity("مدير سيستم", "")
-                PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
-                Using Panel As New BalancePanel
-                    Panel.Show(AccTypes.BookType.BkTarazKol)
-                    CType(Panel.Controls.Find("btnShow", True)(0), Object).PerformClick()
-                    Using Show = Application.OpenForms.OfType(Of BalanceShow).Single
-                        Dim Grid = CType(Show.Controls.Find("grdMainNoAutoSize", True)(0), DataGridView)
-                        Assert.Equal({"11", "21"}, Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("AccCode")).Trim))
-                    End Using
-                End Using
+        Using Panel As New BalancePanel
+            Panel.Show(AccTypes.BookType.BkTarazKol)
+            CType(Panel.Controls.Find("btnShow", True)(0), Object).PerformClick()
+            Using Show = Application.OpenForms.OfType(Of BalanceShow).Single
+                Dim Grid = CType(Show.Controls.Find("grdMainNoAutoSize", True)(0), DataGridView)
+                Assert.Equal({"11", "21"}, Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("AccCode")).Trim))
             End Using
-        Finally
-            ' The other tests build their forms with no database.
-            SharedData.MainConnection = Nothing
-            SharedData.AppConfig = Config
-        End Try
+        End Using
     End Sub
 End Class

@@ -11,13 +11,10 @@ Imports AccWin.AccReports
 ''' AccChequeOut: 201 uncashed 700, 202 cashed 400), each written in voucher 1.
 ''' </summary>
 Public Class ChequeTests
-    Implements IDisposable
-
-    Private ReadOnly Db As New CompanyDatabase
-    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
+    Inherits ReportCompany
 
     Public Sub New()
-        Using Cmd As New SqlCommand("DECLARE @H bigint, @I bigint, @O bigint;" &
+        MyBase.New("DECLARE @H bigint, @I bigint, @O bigint;" &
             "INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, '2024-03-21', 1); SET @H = SCOPE_IDENTITY();" &
             "INSERT INTO AccDocItem (HeaderID, Debit, Credit, Description, ShowOrder) VALUES (@H, 1000, 0, N'چك دريافتي', 1); SET @I = SCOPE_IDENTITY();" &
             "INSERT INTO AccChequeIn (DocItemID, ChequeNo, ChequeDate, ChequeValue, Status, Description, UpdateDate) VALUES " &
@@ -25,30 +22,8 @@ Public Class ChequeTests
             "INSERT INTO AccDocItem (HeaderID, Debit, Credit, Description, ShowOrder) VALUES (@H, 0, 1100, N'چك پرداختي', 2); SET @I = SCOPE_IDENTITY();" &
             "INSERT INTO AccChequeOut (DocItemID, Description, UpdateDate) VALUES (@I, N'پرداخت', '2024-03-21'); SET @O = SCOPE_IDENTITY();" &
             "INSERT INTO AccChequeOutItemInfo (ChequeOutID, ChequeNo, ChequeDate, ChequeValue, Status, UpdateDate) VALUES " &
-            "(@O, 201, '2024-04-05', 700, 0, '2024-03-21'), (@O, 202, '2024-04-20', 400, 1, '2024-03-21');", PublicValues.GetConnection())
-            Cmd.Connection.Open()
-            Cmd.ExecuteNonQuery()
-            Cmd.Connection.Close()
-        End Using
-        SharedData.AppConfig = New AccConfigurationValues
-        Dim User As New AccIIdentity("مدير سيستم", "")
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
+            "(@O, 201, '2024-04-05', 700, 0, '2024-03-21'), (@O, 202, '2024-04-20', 400, 1, '2024-03-21');")
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToArray
-            f.Dispose()
-        Next
-        Db.Dispose()
-        ' The other tests build their forms with no database.
-        SharedData.MainConnection = Nothing
-        SharedData.AppConfig = Config
-    End Sub
-
-    ''' <summary>A control of a form (Friend in the library).</summary>
-    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
-    End Function
 
     ''' <summary>Opens the cheque panel as the menu does, presses its show button and returns the list.</summary>
     Private Shared Function ShowCheques(ByVal ChequeIn As Boolean) As ChequeShow

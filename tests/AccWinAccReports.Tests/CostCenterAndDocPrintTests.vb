@@ -12,15 +12,13 @@ Imports AccWin.AccReports
 ''' two bank lines (25 and 15), all on 101; voucher 3 is a note (Flags 0) of 7 on 102.
 ''' </summary>
 Public Class CostCenterAndDocPrintTests
-    Implements IDisposable
+    Inherits ReportCompany
 
-    Private ReadOnly Db As New CompanyDatabase
-    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
     Private ReadOnly Principal As System.Security.Principal.IPrincipal = Threading.Thread.CurrentPrincipal
 
     Public Sub New()
         ' The program stamps each header and line it saves with UpdateDate.
-        Using Cmd As New SqlCommand("DECLARE @Cash bigint, @Bank bigint, @A bigint, @B bigint, @P bigint, @H bigint;" &
+        MyBase.New("DECLARE @Cash bigint, @Bank bigint, @A bigint, @B bigint, @P bigint, @H bigint;" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'); SET @Cash = SCOPE_IDENTITY();" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('21', N'بانك', N'بانك'); SET @Bank = SCOPE_IDENTITY();" &
             "INSERT INTO AccDetail (Code, Title, TitleNoSpace) VALUES ('101', N'اداري', N'اداري'); SET @A = SCOPE_IDENTITY();" &
@@ -32,46 +30,17 @@ Public Class CostCenterAndDocPrintTests
             "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit, CostCenter, Project, Description, ShowOrder, UpdateDate) VALUES (@H, @Cash, 40, 0, @A, 0, N'دريافت دوم', 1, GETDATE()), (@H, @Bank, 0, 25, @A, 0, N'دريافت دوم', 2, GETDATE()), (@H, @Bank, 0, 15, @A, 0, N'دريافت دوم', 3, GETDATE());" &
             "INSERT INTO AccDocHeader (Number, UserNumber, DocDate, Flags, UpdateDate) VALUES (3, 3, '2024-03-22', 0, GETDATE()); SET @H = SCOPE_IDENTITY();" &
             "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit, CostCenter, Project, Description, ShowOrder, UpdateDate) VALUES (@H, @Cash, 7, 0, @B, 0, N'يادداشت', 1, GETDATE()), (@H, @Bank, 0, 7, @B, 0, N'يادداشت', 2, GETDATE());" &
-            "SELECT @Cash, @Bank", PublicValues.GetConnection())
-            Cmd.Connection.Open()
-            Using r = Cmd.ExecuteReader
-                r.Read()
-                Account(CLng(r(0)), "11", "صندوق")
-                Account(CLng(r(1)), "21", "بانك")
-            End Using
-            Cmd.Connection.Close()
-        End Using
-        SharedData.AppConfig = New AccConfigurationValues
-        Dim User As New AccIIdentity("مدير سيستم", "")
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
+            "SELECT @Cash, @Bank")
+        Account(CLng(Selected(0)), 0, "11", "صندوق")
+        Account(CLng(Selected(1)), 0, "21", "بانك")
         ' The print names its printer person from the logged-in identity, as the program's start sets it.
         Threading.Thread.CurrentPrincipal = New System.Security.Principal.GenericPrincipal(User, {User.Role.ToString})
     End Sub
 
-    ''' <summary>A total account of the chart as the program's start lists it in AccList.</summary>
-    Private Shared Sub Account(ByVal TotalID As Long, ByVal Code As String, ByVal Title As String)
-        Dim r = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, 0, 0, 0, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, -1, Title, String.Empty, 0, 0, 0, 0, 0)
-        r.SetBackColorNull()
-        r.SetForeColorNull()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToArray
-            f.Dispose()
-        Next
-        SharedData.dsoAccounts.AccList.Clear()
-        SharedData.FindAccListClearCash()
-        Db.Dispose()
-        ' The other tests build their forms with no database.
-        SharedData.MainConnection = Nothing
-        SharedData.AppConfig = Config
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         Threading.Thread.CurrentPrincipal = Principal
     End Sub
-
-    ''' <summary>A control of a form (Friend in the library; some have no Name).</summary>
-    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
-    End Function
 
     ''' <summary>The rows of a grid as "Col1 Col2 ..." of the given columns.</summary>
     Private Shared Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()
@@ -137,19 +106,8 @@ Public Class CostCenterAndDocPrintTests
         Panel.Show(0)
         Part(Of CheckBox)(Panel, "cbShowDebit").Checked = True
         Part(Of CheckBox)(Panel, "cbShowCredits").Checked = True
-        Dim Answer As New Timer With {.Interval = 100}
-        AddHandler Answer.Tick, Sub()
-                                    For Each Dlg In Application.OpenForms.OfType(Of PrinterOptions).ToList
-                                        CType(Dlg.Controls.Find("btnOk", True)(0), Button).PerformClick()
-                                    Next
-                                End Sub
-        Answer.Start()
-        Part(Of Button)(Panel, "btnPrint").PerformClick()
-        Answer.Stop()
-        Dim Print = Application.OpenForms.OfType(Of DocPrint).Single
-        Dim Found As New List(Of Control)(Print.Controls.Find("CrystalReportViewer", True)), i As Integer
-        While i < Found.Count : Found.AddRange(Found(i).Controls.Cast(Of Control)) : i += 1 : End While
-        Dim Lines = Rows(Found.OfType(Of DataGridView).Single, "Number", "AccountCode", "AccountName", "Debit", "Credit", "IsTotal")
+        AnsweringPrintOptions(AddressOf Part(Of Button)(Panel, "btnPrint").PerformClick)
+        Dim Lines = Rows(ReportGrid(Application.OpenForms.OfType(Of DocPrint).Single, "CrystalReportViewer"), "Number", "AccountCode", "AccountName", "Debit", "Credit", "IsTotal")
         Assert.Equal({"1 11 صندوق 100 0 True", "1 11 صندوق 100 0 False", "1 21 بانك 0 100 True", "1 21 بانك 0 100 False",
                       "2 11 صندوق 40 0 True", "2 11 صندوق 40 0 False", "2 21 بانك 0 40 True", "2 21 بانك 0 15 False", "2 21 بانك 0 25 False",
                       "3 11 صندوق 7 0 True", "3 11 صندوق 7 0 False", "3 21 بانك 0 7 True", "3 21 بانك 0 7 False"}, Lines)

@@ -12,14 +12,12 @@ Imports AccWin.AccReports
 ''' Warehouse issues today: 5 of 31 for 500, 2 of 32 for 70.
 ''' </summary>
 Public Class FactorReportTests
-    Implements IDisposable
+    Inherits ReportCompany
 
-    Private ReadOnly Db As New CompanyDatabase
-    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
     Private ReadOnly Customer2 As AccWinData.dsAccounts.AccListRow
 
     Public Sub New()
-        Using Cmd As New SqlCommand("DECLARE @A bigint, @B bigint, @X bigint, @Y bigint, @F bigint, @W bigint;" &
+        MyBase.New("DECLARE @A bigint, @B bigint, @X bigint, @Y bigint, @F bigint, @W bigint;" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'خریدار یک', N'خریداریک'); SET @A = SCOPE_IDENTITY();" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('12', N'خریدار دو', N'خریداردو'); SET @B = SCOPE_IDENTITY();" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('31', N'پیچ', N'پیچ'); SET @X = SCOPE_IDENTITY();" &
@@ -34,48 +32,12 @@ Public Class FactorReportTests
             "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 3, 100, 300);" &
             "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (2, 3, @Yesterday, @A); SET @F = SCOPE_IDENTITY();" &
             "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 1, 100, 100);" &
-            "SELECT @A, @B, @X, @Y", PublicValues.GetConnection())
-            Cmd.Parameters.AddWithValue("@Today", Today)
-            Cmd.Parameters.AddWithValue("@Yesterday", Today.AddDays(-1))
-            Cmd.Connection.Open()
-            Using r = Cmd.ExecuteReader
-                r.Read()
-                Account(CLng(r(0)), "11", "خریدار یک", -1)
-                Customer2 = Account(CLng(r(1)), "12", "خریدار دو", -1)
-                Account(CLng(r(2)), "31", "پیچ", 4)
-                Account(CLng(r(3)), "32", "مهره", 4)
-            End Using
-            Cmd.Connection.Close()
-        End Using
-        SharedData.AppConfig = New AccConfigurationValues
-        Dim User As New AccIIdentity("مدير سيستم", "")
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
+            "SELECT @A, @B, @X, @Y", New SqlParameter("@Today", Today), New SqlParameter("@Yesterday", Today.AddDays(-1)))
+        Account(CLng(Selected(0)), 0, "11", "خریدار یک")
+        Customer2 = Account(CLng(Selected(1)), 0, "12", "خریدار دو")
+        Account(CLng(Selected(2)), 0, "31", "پیچ", 4)
+        Account(CLng(Selected(3)), 0, "32", "مهره", 4)
     End Sub
-
-    ''' <summary>A total account of the chart as the program's start lists it in AccList (Type 4: goods).</summary>
-    Private Shared Function Account(ByVal TotalID As Long, ByVal Code As String, ByVal Title As String, ByVal Type As Integer) As AccWinData.dsAccounts.AccListRow
-        Dim r = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, 0, 0, 0, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, Type, Title, String.Empty, 0, 0, 0, 0, 0)
-        r.SetBackColorNull()
-        r.SetForeColorNull()
-        Return r
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToArray
-            f.Dispose()
-        Next
-        SharedData.dsoAccounts.AccList.Clear()
-        SharedData.FindAccListClearCash()
-        Db.Dispose()
-        ' The other tests build their forms with no database.
-        SharedData.MainConnection = Nothing
-        SharedData.AppConfig = Config
-    End Sub
-
-    ''' <summary>A control of a form (Friend in the library).</summary>
-    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
-    End Function
 
     ''' <summary>The rows a grid shows, each as the given columns' values.</summary>
     Private Shared Function Rows(ByVal Grid As DataGridView, ByVal ParamArray Columns() As String) As String()

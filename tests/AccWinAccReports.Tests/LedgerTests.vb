@@ -10,16 +10,14 @@ Imports AccWin.AccReports
 ''' the bank (21) into the cash box's rial account (11-01), voucher 2 puts 30 back.
 ''' </summary>
 Public Class LedgerTests
-    Implements IDisposable
+    Inherits ReportCompany
 
-    Private ReadOnly Db As New CompanyDatabase
-    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
     Private ReadOnly Cash As AccWinData.dsAccounts.AccListRow
 
     Public Sub New()
         ' Flags 1: a plain voucher (0 is a note, which the ledgers leave out unless asked).
         ' Texts in the standard letters, as the program stores them.
-        Using Cmd As New SqlCommand("DECLARE @Cash bigint, @Rial bigint, @Bank bigint, @H bigint;" &
+        MyBase.New("DECLARE @Cash bigint, @Rial bigint, @Bank bigint, @H bigint;" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'); SET @Cash = SCOPE_IDENTITY();" &
             "INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('21', N'بانك', N'بانك'); SET @Bank = SCOPE_IDENTITY();" &
             "INSERT INTO AccControl (Code, Title, TitleNoSpace) VALUES ('01', N'صندوق ريالي', N'صندوقريالي'); SET @Rial = SCOPE_IDENTITY();" &
@@ -28,39 +26,10 @@ Public Class LedgerTests
             "INSERT INTO AccDocItem (HeaderID, TotalID, ControlID, Debit, Credit, Description, ShowOrder) VALUES (@H, @Cash, @Rial, 100, 0, N'دريافت از بانك', 1), (@H, @Bank, 0, 0, 100, N'دريافت از بانك', 2);" &
             "INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (2, '2024-03-22', 1); SET @H = SCOPE_IDENTITY();" &
             "INSERT INTO AccDocItem (HeaderID, TotalID, ControlID, Debit, Credit, Description, ShowOrder) VALUES (@H, @Bank, 0, 30, 0, N'واريز به بانك', 1), (@H, @Cash, @Rial, 0, 30, N'واريز به بانك', 2);" &
-            "SELECT @Cash, @Rial, @Bank", PublicValues.GetConnection())
-            Cmd.Connection.Open()
-            Using r = Cmd.ExecuteReader
-                r.Read()
-                Cash = Account(CLng(r(0)), 0, "11", "صندوق")
-                Account(CLng(r(0)), CLng(r(1)), "11" & Common.CodeSeparator & "01", "صندوق ريالي")
-                Account(CLng(r(2)), 0, "21", "بانك")
-            End Using
-            Cmd.Connection.Close()
-        End Using
-        SharedData.AppConfig = New AccConfigurationValues
-        Dim User As New AccIIdentity("مدير سيستم", "")
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
-    End Sub
-
-    ''' <summary>An account of the chart as the program's start lists it in AccList.</summary>
-    Private Shared Function Account(ByVal TotalID As Long, ByVal ControlID As Long, ByVal Code As String, ByVal Title As String) As AccWinData.dsAccounts.AccListRow
-        Dim r = SharedData.dsoAccounts.AccList.AddAccListRow(TotalID, ControlID, 0, 0, Code, Title, 0, 0, 0, 0, 0, 0, 0, 0, String.Empty, String.Empty, 0, False, 0, 0, False, -1, Title, String.Empty, 0, 0, 0, 0, 0)
-        r.SetBackColorNull()
-        r.SetForeColorNull()
-        Return r
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToArray
-            f.Dispose()
-        Next
-        SharedData.dsoAccounts.AccList.Clear()
-        SharedData.FindAccListClearCash()
-        Db.Dispose()
-        ' The other tests build their forms with no database.
-        SharedData.MainConnection = Nothing
-        SharedData.AppConfig = Config
+            "SELECT @Cash, @Rial, @Bank")
+        Cash = Account(CLng(Selected(0)), 0, "11", "صندوق")
+        Account(CLng(Selected(0)), CLng(Selected(1)), "11" & Common.CodeSeparator & "01", "صندوق ريالي")
+        Account(CLng(Selected(2)), 0, "21", "بانك")
     End Sub
 
     ''' <summary>Opens the ledger panel of Kind as the menu does and presses its show button.</summary>
@@ -70,11 +39,6 @@ Public Class LedgerTests
         If Acc IsNot Nothing Then Panel.acAccount.SelectedRow = Acc
         Part(Of Button)(Panel, "btnShow").PerformClick()
         Return Application.OpenForms.OfType(Of LedgerShow).Single
-    End Function
-
-    ''' <summary>A control of a form (Friend in the library; some have no Name).</summary>
-    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
     End Function
 
     ''' <summary>The lines a report's list shows, in its order: number, debit, credit, description.</summary>

@@ -11,53 +11,24 @@ Imports AccWin.AccReports
 ''' out 4 screws for 480 and 1 nut for 100.
 ''' </summary>
 Public Class WarehouseReportTests
-    Implements IDisposable
+    Inherits ReportCompany
 
-    Private ReadOnly Db As New CompanyDatabase
-    Private ReadOnly Config As AccConfigurationValues = SharedData.AppConfig
     Private ReadOnly Screw As AccWinData.dsAccounts.AccListRow
 
     Public Sub New()
-        Using Cmd As New SqlCommand("INSERT INTO AccTotal (Code, Title, TitleNoSpace, Type) VALUES ('31', N'پيچ', N'پيچ', 4), ('32', N'مهره', N'مهره', 4);" &
+        MyBase.New("INSERT INTO AccTotal (Code, Title, TitleNoSpace, Type) VALUES ('31', N'پيچ', N'پيچ', 4), ('32', N'مهره', N'مهره', 4);" &
             "INSERT INTO AccWarehouse (InOROut, Number, [Date]) VALUES (0, 1, @D1), (1, 2, @D2);" &
             "INSERT INTO AccWarehouseDetails (WarehouseID, WarehouseNo, OrderTotalID, Request, NetPrice, TotalPrice) " &
             "SELECT W.ID, 1, T.ID, 10, 100, 1000 FROM AccWarehouse W, AccTotal T WHERE W.Number = 1 AND T.Code = '31' " &
             "UNION ALL SELECT W.ID, 1, T.ID, 3, 100, 300 FROM AccWarehouse W, AccTotal T WHERE W.Number = 1 AND T.Code = '32' " &
             "UNION ALL SELECT W.ID, 1, T.ID, 4, 120, 480 FROM AccWarehouse W, AccTotal T WHERE W.Number = 2 AND T.Code = '31' " &
-            "UNION ALL SELECT W.ID, 1, T.ID, 1, 100, 100 FROM AccWarehouse W, AccTotal T WHERE W.Number = 2 AND T.Code = '32'", PublicValues.GetConnection())
-            Cmd.Parameters.AddWithValue("@D1", Today.AddDays(-1))
-            Cmd.Parameters.AddWithValue("@D2", Today)
-            Cmd.Connection.Open()
-            Cmd.ExecuteNonQuery()
-            Cmd.Connection.Close()
-        End Using
+            "UNION ALL SELECT W.ID, 1, T.ID, 1, 100, 100 FROM AccWarehouse W, AccTotal T WHERE W.Number = 2 AND T.Code = '32'", New SqlParameter("@D1", Today.AddDays(-1)), New SqlParameter("@D2", Today))
         ' The chart as the program's start loads it (the goods' Type 4, AccTypeWarehouse, which the
         ' tags select by, comes from their accounts), with nothing of an earlier chart cached.
         SharedData.FindAccListClearCash()
         AccWin.Startup.LoadData()
         Screw = SharedData.dsoAccounts.AccList.Single(Function(r) r.Code.Trim = "31")
-        SharedData.AppConfig = New AccConfigurationValues
-        Dim User As New AccIIdentity("مدير سيستم", "")
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access}
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form).ToArray
-            f.Dispose()
-        Next
-        SharedData.dsoAccounts.AccList.Clear()
-        SharedData.dsoAccounts.AccTotal.Clear()
-        SharedData.FindAccListClearCash()
-        Db.Dispose()
-        ' The other tests build their forms with no database.
-        SharedData.MainConnection = Nothing
-        SharedData.AppConfig = Config
-    End Sub
-
-    ''' <summary>A control of a form (Friend in the library).</summary>
-    Private Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
-        Return CType(Owner.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(Owner), T)
-    End Function
 
     ''' <summary>The rows a grid shows, in its order, as the given columns joined by spaces.</summary>
     Private Shared Function Lines(ByVal Grid As DataGridView, ParamArray Columns As String()) As String()
@@ -122,10 +93,7 @@ Public Class WarehouseReportTests
         Dim Panel As New WareTagPanel
         Panel.Show()
         Part(Of Button)(Panel, "btnPrint").PerformClick()
-        Dim Print = Application.OpenForms.OfType(Of WareTagPrint).Single
-        Dim Found As New List(Of Control)(Print.Controls.Find("CrystalReportViewer2", True)), i As Integer
-        While i < Found.Count : Found.AddRange(Found(i).Controls.Cast(Of Control)) : i += 1 : End While
-        Assert.Equal({"پيچ", "مهره"}, Lines(Found.OfType(Of DataGridView).Single, "Title"))
+        Assert.Equal({"پيچ", "مهره"}, Lines(ReportGrid(Application.OpenForms.OfType(Of WareTagPrint).Single, "CrystalReportViewer2"), "Title"))
     End Sub
 
     ''' <summary>

@@ -3,6 +3,7 @@ using System.Data;
 using System.Linq;
 using AccWinData;
 using Newtonsoft.Json.Linq;
+using DorraTiaExport.Tests;
 using Xunit;
 
 namespace Tools.Tests

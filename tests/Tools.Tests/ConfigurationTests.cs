@@ -4,6 +4,7 @@ using System.Diagnostics;
 using System.Drawing;
 using System.IO;
 using Microsoft.Win32;
+using DorraTiaExport.Tests;
 using Xunit;
 
 namespace Tools.Tests

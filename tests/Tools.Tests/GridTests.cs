@@ -6,6 +6,7 @@ using System.Windows.Forms;
 using NPOI.HSSF.UserModel;
 using NPOI.SS.UserModel;
 using Tools.UC;
+using DorraTiaExport.Tests;
 using Xunit;
 
 namespace Tools.Tests
