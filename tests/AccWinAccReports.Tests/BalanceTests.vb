@@ -13,8 +13,8 @@ Public Class BalanceTests
 
     Public Sub New()
         MyBase.New("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('11', N'صندوق', N'صندوق'), ('21', N'بانک', N'بانک');" &
-                    "INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, GETDATE(), 1);" &
-                    "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT SCOPE_IDENTITY(), ID, CASE Code WHEN '11' THEN 100 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 100 END FROM AccTotal")
+                    "DECLARE @H bigint; INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, GETDATE(), 1); SET @H = SCOPE_IDENTITY();" &
+                    "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT @H, ID, CASE Code WHEN '11' THEN 100 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 100 END FROM AccTotal")
     End Sub
 
     ''' <summary>Opened as the main program's menu opens it, the balance lists both accounts.</summary>
