@@ -19,7 +19,7 @@ Public Class AdapterTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Run("master", "DROP DATABASE [" & Db & "]")
+        Run("master", "ALTER DATABASE [" & Db & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" & Db & "]")
     End Sub
 
     Private Sub Run(ByVal Catalog As String, ByVal Sql As String)

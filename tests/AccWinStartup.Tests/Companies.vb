@@ -44,7 +44,7 @@ Public Class Companies
                 While R.Read : Names.Add(R.GetString(0)) : End While
             End Using
             For Each Name In Names
-                Run(Conn, "DROP DATABASE [" & Name & "]")
+                Run(Conn, "ALTER DATABASE [" & Name & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" & Name & "]")
             Next
         End Using
     End Sub

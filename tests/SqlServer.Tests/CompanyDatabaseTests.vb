@@ -36,7 +36,7 @@ Public Class CompanyDatabase
 
     Public Sub Dispose() Implements IDisposable.Dispose
         SqlConnection.ClearAllPools()
-        Using Conn = PublicValues.GetConnection("master"), Cmd As New SqlCommand("DROP DATABASE [" & Name & "]", Conn)
+        Using Conn = PublicValues.GetConnection("master"), Cmd As New SqlCommand("ALTER DATABASE [" & Name & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" & Name & "]", Conn)
             Conn.Open()
             Cmd.ExecuteNonQuery()
         End Using

@@ -74,7 +74,7 @@ namespace Tools.Tests
             {
                 Registry.LocalMachine.CreateSubKey(@"Software\ABO\1400").DeleteValue("kh", false);
                 SqlConnection.ClearAllPools();
-                Run(Server, "DROP DATABASE [" + name + "]");
+                Run(Server, "ALTER DATABASE [" + name + "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" + name + "]");
             }
         }
 

@@ -39,7 +39,7 @@ Public Class Database
     Public Sub Dispose() Implements IDisposable.Dispose
         Using Conn As New SqlConnection(Server)
             Conn.Open()
-            Run(Conn, "DROP DATABASE [" & Name & "]")
+            Run(Conn, "ALTER DATABASE [" & Name & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" & Name & "]")
         End Using
     End Sub
 
