@@ -10,7 +10,7 @@ Imports AccWin.AccTools
 Public Class Company
     Implements IDisposable
     Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "..", ".."))
-    Public ReadOnly Name As String = "ChickenTest" & Process.GetCurrentProcess.Id & "_" & (Environment.TickCount And &HFFFF)
+    Public ReadOnly Name As String = "CompanyTest" & Process.GetCurrentProcess.Id & "_" & (Environment.TickCount And &HFFFF)
 
     Public Sub New()
         Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Root, "stubs", "SqlServer", "start.sh") & """") With {.UseShellExecute = False}).WaitForExit()
@@ -25,9 +25,11 @@ Public Class Company
         SharedData.AppConfig = New AccConfigurationValues
         SharedData.AppConfig.Company.TarikhMask = "0000/00/00"
         SharedData.AppConfig.Company.TarikhShamsi = True
-        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = 1, .Title = "admin"}
+        Dim User As New AccIIdentity("مدير سيستم", "")
+        PublicValues.CurUser = New PublicValues.UserInfo With {.ID = User.UserID, .Access = User.Access, .Title = User.DisplayName}
         SharedData.daSmallLists = New SqlDataAdapter("SELECT * FROM SmallLists", SharedData.MainConnection)
-        AccToolsSettings.WaitMessageTime = 1
+        ' As AccWin.Startup.Prepare: seconds the new-number notes (TimeMessage) stay.
+        AccToolsSettings.WaitMessageTime = 3
         SharedData.daDocHeader = Adapter("AccDocHeader")
         SharedData.daDocItem = Adapter("AccDocItem")
     End Sub
@@ -53,6 +55,13 @@ Public Class Company
             Cmd.ExecuteNonQuery()
         End Using
     End Sub
+
+    Public Function Table(ByVal Sql As String) As DataTable
+        Table = New DataTable
+        Using Conn = PublicValues.GetConnection(), da As New SqlDataAdapter(Sql, Conn)
+            da.Fill(Table)
+        End Using
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         SharedData.MainConnection.Close()

@@ -3,20 +3,21 @@ Imports AccWin.AccTools
 Imports Xunit
 
 ''' <summary>
-''' One company database for all schema tests, made by the program's own Common.CreateNewDB (which
-''' runs the schema scripts) on the SQL Server stand-in that .ci/run starts on (local), and dropped
-''' at the end. Each group writes its own accounts, dates and numbers, so the groups don't meet.
+''' One company database for the tests of a class or collection, made by the program's own
+''' Common.CreateNewDB (which runs the schema scripts) on the SQL Server stand-in that .ci/run
+''' starts on (local), and dropped at the end. Each group writes its own accounts, dates and
+''' numbers, so the groups don't meet.
 ''' </summary>
 Public Class CompanyDatabase
     Implements IDisposable
-    Public ReadOnly Name As String = "SchemaTest" & Process.GetCurrentProcess.Id & "_" & Now.Ticks
+    Public ReadOnly Name As String = "CompanyTest" & Process.GetCurrentProcess.Id & "_" & Now.Ticks
 
     Public Sub New()
         SharedData.CurDBServer = "(local)"
         SharedData.CurDBUser = "sa"
         SharedData.CurDBPass = "1"
         SharedData.CurUseSQLUser = True
-        Common.CreateNewDB(Name, IO.Path.Combine(IO.Path.GetTempPath, Name), "Schema Test")
+        Common.CreateNewDB(Name, IO.Path.Combine(IO.Path.GetTempPath, Name), "Test Company")
     End Sub
 
     Public Function Connection() As SqlConnection

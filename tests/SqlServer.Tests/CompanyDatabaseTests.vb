@@ -3,46 +3,6 @@ Imports AccWin.AccTools
 Imports AccWinData
 Imports Xunit
 
-''' <summary>
-''' A company database made by the program's own Common.CreateNewDB (which runs the schema
-''' scripts) on the SQL Server stand-in that .ci/run starts on (local), reached through
-''' PublicValues.GetConnection with SharedData's settings.
-''' </summary>
-Public Class CompanyDatabase
-    Implements IDisposable
-    Public ReadOnly Name As String = "SqlServerTest" & Process.GetCurrentProcess.Id & "_" & Now.Ticks
-
-    Public Sub New()
-        SharedData.CurDBServer = "(local)"
-        SharedData.CurDBUser = "sa"
-        SharedData.CurDBPass = "1"
-        SharedData.CurUseSQLUser = True
-        Common.CreateNewDB(Name, IO.Path.Combine(IO.Path.GetTempPath, Name), "Test Company")
-    End Sub
-
-    Public Function Connection() As SqlConnection
-        Return PublicValues.GetConnection(Name)
-    End Function
-
-    Public Function Scalar(ByVal Sql As String, ParamArray Values() As Object) As Object
-        Using Conn = Connection(), Cmd As New SqlCommand(Sql, Conn)
-            For i = 0 To Values.Length - 1
-                Cmd.Parameters.AddWithValue("@p" & i, Values(i))
-            Next
-            Conn.Open()
-            Return Cmd.ExecuteScalar
-        End Using
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        SqlConnection.ClearAllPools()
-        Using Conn = PublicValues.GetConnection("master"), Cmd As New SqlCommand("ALTER DATABASE [" & Name & "] SET SINGLE_USER WITH ROLLBACK IMMEDIATE; DROP DATABASE [" & Name & "]", Conn)
-            Conn.Open()
-            Cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-End Class
-
 Public Class CompanyDatabaseTests
     Implements IClassFixture(Of CompanyDatabase)
     Private ReadOnly Db As CompanyDatabase

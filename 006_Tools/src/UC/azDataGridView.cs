@@ -838,7 +838,7 @@ namespace Tools.UC
                             else if (dv.Table.Columns[count].DataType.Name == "Long" || dv.Table.Columns[count].DataType.Name == "Int" || dv.Table.Columns[count].DataType.Name == "Short") drv[count] = 0;
                             else if (dv.Table.Columns[count].DataType.Name == "DateTime") drv[count] = DateTime.Now;
                             else drv[count] = 0;
-                // The new row joins the table here; else the last one would stay pending in the view.
+                // Each imported row joins the table.
                 drv.EndEdit();
             }
             dt.Dispose();
