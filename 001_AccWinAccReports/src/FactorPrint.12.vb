@@ -11,34 +11,7 @@ Partial Public Class FactorPrint
 
     End Sub
     Public Sub SetPictureSize()
-
-        ' Size in pixels is millimetres × DPM × ZoomRatio.
-        pnlPaper.Width = CInt(Paper.Width * DPM * ZoomRatio)
-        pnlPaper.Height = CInt(Paper.Height * DPM * ZoomRatio)
-
-        If pnlPaper.Width > Me.ClientSize.Width Then
-            pnlPaper.Top = 0
-        Else
-            pnlPaper.Left = CInt((pnlMain.Width - pnlPaper.Width) / 2)
-            If pnlPaper.Left <> Math.Round((pnlMain.Width - pnlPaper.Width) / 2) Then
-                pnlPaper.Left = CInt((pnlMain.Width - pnlPaper.Width) / 2)
-            End If
-            ' When the paper is wider than the panel, it keeps to the left edge instead of a negative
-            ' offset.
-            If pnlPaper.Left < 0 Then pnlPaper.Left = 0
-        End If
-
-        If pnlPaper.Height > Me.ClientSize.Height Then
-            pnlPaper.Top = 0
-        Else
-            pnlPaper.Top = CInt((pnlMain.Height - pnlPaper.Height) / 2)
-            If pnlPaper.Top <> Math.Round((pnlMain.Height - pnlPaper.Height) / 2) Then
-                pnlPaper.Left = CInt((pnlMain.Width - pnlPaper.Width) / 2)
-            End If
-            If pnlPaper.Top < 0 Then pnlPaper.Top = 0
-        End If
-
-
+        FactorPrintM.SetPictureSize(pnlPaper, pnlMain, Me.ClientSize, Paper, ZoomRatio)
     End Sub
     Private Sub ApplyOptions()
 

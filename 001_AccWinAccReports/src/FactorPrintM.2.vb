@@ -153,12 +153,19 @@ Partial Public Class FactorPrintM
 
   End Sub
   Public Sub SetPictureSize()
+    SetPictureSize(pnlPaper, pnlMain, Me.ClientSize, Paper, ZoomRatio)
+  End Sub
+  ''' <summary>
+  ''' Sizes and centres the paper panel of FactorPrintM or FactorPrint in its main panel; ClientSize
+  ''' is the form's.
+  ''' </summary>
+  Friend Shared Sub SetPictureSize(ByVal pnlPaper As Panel, ByVal pnlMain As Panel, ByVal ClientSize As Size, ByVal Paper As Size, ByVal ZoomRatio As Single)
 
     ' Size in pixels is millimetres × DPM × ZoomRatio.
     pnlPaper.Width = CInt(Paper.Width * DPM * ZoomRatio)
     pnlPaper.Height = CInt(Paper.Height * DPM * ZoomRatio)
 
-    If pnlPaper.Width > Me.ClientSize.Width Then
+    If pnlPaper.Width > ClientSize.Width Then
       pnlPaper.Top = 0
     Else
       pnlPaper.Left = CInt((pnlMain.Width - pnlPaper.Width) / 2)
@@ -170,7 +177,7 @@ Partial Public Class FactorPrintM
       If pnlPaper.Left < 0 Then pnlPaper.Left = 0
     End If
 
-    If pnlPaper.Height > Me.ClientSize.Height Then
+    If pnlPaper.Height > ClientSize.Height Then
       pnlPaper.Top = 0
     Else
       pnlPaper.Top = CInt((pnlMain.Height - pnlPaper.Height) / 2)

@@ -263,11 +263,8 @@ Partial Public Class LedgerElectronic
 
 
     Private Sub btnShowDoc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowDoc.Click
-        If AccTools.AccToolsSettings.UseCombinedReports Then Exit Sub
-        If dsMain.AccDocumentGoods.DefaultView.Count <= 0 OrElse grdMainNoAutoSize.CurrentRow Is Nothing OrElse grdMainNoAutoSize.CurrentRowIndex < 0 Then Exit Sub
-
-        Dim CurrentRecord As dsReports.AccDocumentGoodsRow = CType(dsMain.AccDocumentGoods.DefaultView(grdMainNoAutoSize.CurrentRowIndex).Row, dsReports.AccDocumentGoodsRow)
-        If CurrentRecord.ID <= 0 Then Exit Sub
+        Dim CurrentRecord As dsReports.AccDocumentGoodsRow = LedgerGrid.DocumentRow(dsMain.AccDocumentGoods, grdMainNoAutoSize)
+        If CurrentRecord Is Nothing Then Exit Sub
         RaiseEvent ShowDocument(Me, New ShowDocEvent(CurrentRecord.ID, CurrentRecord.ItemID, ShowDocEvent.FormType.Documnet))
     End Sub
 
@@ -276,44 +273,7 @@ Partial Public Class LedgerElectronic
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        Dim PrintForm As New AccTools.PrinterOptions
-        With PrintForm
-            .cbUseAlternate.Enabled = True
-            .cbMultiLine.Enabled = True
-            .gbPrintRegion.Enabled = True
-            .gbSortOn.Enabled = True
-            Select Case AccTools.AccToolsSettings.ReportPaperOrient
-                Case 1 : .Paper = AccTools.PrinterOptions.PaperType.Dok
-                Case 2 : .Paper = AccTools.PrinterOptions.PaperType.A4
-                Case 3 : .Paper = AccTools.PrinterOptions.PaperType.Lib
-            End Select
-            If pnlSelectionSum.Visible Then
-                .rbPrintSelected.IsChecked = True
-            Else
-                .rbPrintAll.IsChecked = True
-            End If
-            Dim FixedRows As Boolean = False
-            FixedRows = SharedData.AppConfig.Global.LedgerDailyRowsFixed
-            If FixedRows Then
-                .MultiLine = False
-                Dim DailyRow As Integer = SharedData.AppConfig.Global.LedgerDailyRows
-                If DailyRow < 20 Then .Paper = AccTools.PrinterOptions.PaperType.A4
-            End If
-            If SharedData.AppConfig.Global.BookShowRowInPage AndAlso .UseAlternate Then
-                .UseAlternate = False
-                .Note = "توجه: انتخاب همزمان «استفاده از زمینه متفاوت برای سطرهای زوج و فرد» و «نمایش ردیف در صفحه» مشکلاتی دارد. لذا گزینه مذکور از انتخاب خارج شده است."
-            End If
-            If .ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
-        End With
-
-        Dim FrmPrint As New LedgerPrint
-        Dim ReportTitle As String = String.Empty
-        Dim Filter1 As String = String.Empty
-        Dim Filter2 As String = String.Empty
-        Dim Filter3 As String = String.Empty
-        Dim Filter4 As String = String.Empty
-        If PrintForm.rbSortAsDefault.IsChecked Then dsMain.AccDocumentGoods.DefaultView.Sort = "[DocDate], [Number], [ShowOrder], [ItemID]"
-        FrmPrint.ShowReport(ReportTitle, dsMain.AccDocumentGoods, Filter1, Filter2, Filter3, Filter4, PrintForm, SumCreditPrev, SumDebitPrev, MdiParent, False, False, False, txtDescription.Text)
+        LedgerGrid.PrintLedger(dsMain.AccDocumentGoods, pnlSelectionSum, SumCreditPrev, SumDebitPrev, MdiParent, txtDescription.Text)
     End Sub
 
     Private Sub btnEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnd.Click
