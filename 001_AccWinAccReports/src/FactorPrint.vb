@@ -32,7 +32,7 @@ Partial Public Class FactorPrint
     Private dsDefinition As New AccWinData.dsApplication.SmallListsDataTable
     Private MultiFactorRows() As AccFactorRow = Nothing
     Private MultiFactorIndex As Integer = 0
-    Private ActiveFactor As FactorDefinitionType = Nothing
+    Private ActiveFactor As FactorPrintM.FactorDefinitionType = Nothing
     ''' <summary>
     ''' Three slots, each starting as an empty string rather than Nothing, so string operations on
     ''' an unset slot do not fail on a null reference.

@@ -197,38 +197,8 @@ Partial Public Class FactorPrintM
 
     Else
       With ActiveFactor
-        Dim RemoveHeight As Integer = 0
-        ' When the seller is printed, RemoveHeight stays 0 and the shifts below change nothing.
-        If SharedData.AppConfig.Factor.PrintSeller = False Then
-          RemoveHeight = ActiveFactor.SellerLoc.Height
-        End If
-        .BuyerLoc.Y -= RemoveHeight
-        .BuyerTitleLblLoc.Y -= RemoveHeight
-        .BuyerTitleLoc.Y -= RemoveHeight
-
-        .BuyerFinancialCodeLblLoc.Y -= RemoveHeight
-        .BuyerFinancialCodeLoc.Y -= RemoveHeight
-
-        .BuyerAddressLblLoc.Y -= RemoveHeight
-        .BuyerAddressLoc.Y -= RemoveHeight
-
-        .BuyerTelLblLoc.Y -= RemoveHeight
-        .BuyerTelLoc.Y -= RemoveHeight
-
-        .BuyerFaxLblLoc.Y -= RemoveHeight
-        .BuyerFaxLoc.Y -= RemoveHeight
-
-        .BuyerEmailLblLoc.Y -= RemoveHeight
-        .BuyerEmailLoc.Y -= RemoveHeight
-
-        .BuyerWebLblLoc.Y -= RemoveHeight
-        .BuyerWebLoc.Y -= RemoveHeight
-
-        .BuyerPostiLblLoc.Y -= RemoveHeight
-        .BuyerPostiLoc.Y -= RemoveHeight
-
-        .BuyerShenasLblLoc.Y -= RemoveHeight
-        .BuyerShenasLoc.Y -= RemoveHeight
+        Dim RemoveHeight As Integer
+        LiftBuyer(ActiveFactor)
 
         .DetailLoc = .Margin
         .DetailLoc.Y = .BuyerLoc.Bottom
@@ -272,8 +242,52 @@ Partial Public Class FactorPrintM
 
   End Sub
   Private Sub MoveUpSummary(ByVal MoveUp As Integer)
+    MoveUpSummary(ActiveFactor, MoveUp)
+  End Sub
+  ''' <summary>
+  ''' Lifts the buyer block of Def by the seller block's height when the seller is not printed
+  ''' (FactorPrint and FactorPrintM).
+  ''' </summary>
+  Friend Shared Sub LiftBuyer(ByRef Def As FactorDefinitionType)
+    With Def
+      Dim RemoveHeight As Integer = 0
+      ' When the seller is printed, RemoveHeight stays 0 and the shifts below change nothing.
+      If SharedData.AppConfig.Factor.PrintSeller = False Then
+        RemoveHeight = Def.SellerLoc.Height
+      End If
+      .BuyerLoc.Y -= RemoveHeight
+      .BuyerTitleLblLoc.Y -= RemoveHeight
+      .BuyerTitleLoc.Y -= RemoveHeight
 
-    With ActiveFactor
+      .BuyerFinancialCodeLblLoc.Y -= RemoveHeight
+      .BuyerFinancialCodeLoc.Y -= RemoveHeight
+
+      .BuyerAddressLblLoc.Y -= RemoveHeight
+      .BuyerAddressLoc.Y -= RemoveHeight
+
+      .BuyerTelLblLoc.Y -= RemoveHeight
+      .BuyerTelLoc.Y -= RemoveHeight
+
+      .BuyerFaxLblLoc.Y -= RemoveHeight
+      .BuyerFaxLoc.Y -= RemoveHeight
+
+      .BuyerEmailLblLoc.Y -= RemoveHeight
+      .BuyerEmailLoc.Y -= RemoveHeight
+
+      .BuyerWebLblLoc.Y -= RemoveHeight
+      .BuyerWebLoc.Y -= RemoveHeight
+
+      .BuyerPostiLblLoc.Y -= RemoveHeight
+      .BuyerPostiLoc.Y -= RemoveHeight
+
+      .BuyerShenasLblLoc.Y -= RemoveHeight
+      .BuyerShenasLoc.Y -= RemoveHeight
+    End With
+  End Sub
+  ''' <summary>Moves the summary blocks of Def up by MoveUp (FactorPrint and FactorPrintM).</summary>
+  Friend Shared Sub MoveUpSummary(ByRef Def As FactorDefinitionType, ByVal MoveUp As Integer)
+
+    With Def
       .SummaryLoc.Y -= MoveUp
       .SumLblLoc.Y -= MoveUp
       .SumLoc.Y -= MoveUp
