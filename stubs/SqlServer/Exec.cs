@@ -716,6 +716,19 @@ namespace SqlServerStandIn
                         return 0;
                     }
                 case "sp_reset_connection": Reset(); return 0;
+                case "xp_servicecontrol":
+                    {
+                        // The stand-in has no SQL Server Agent service: its state is "Stopped." and it cannot be started.
+                        string action = Values.ToText(Arg(0, ""))?.ToUpperInvariant();
+                        if (action == "START") throw new SqlError(22003, "StartService() returned error 1058, 'The service cannot be started, either because it is disabled or because it has no enabled devices associated with it.'");
+                        if (action != "QUERYSTATE") break;
+                        var rs = new ResultSet();
+                        rs.Names.Add("Current Service State");
+                        rs.Types.Add(TdsType.NVarChar(false));
+                        rs.Rows.Add(new object[] { "Stopped." });
+                        ctx.T.Result(rs, noCount);
+                        return 0;
+                    }
             }
             // user procedures
             var def = conn.CreateCommand();

@@ -320,7 +320,7 @@ namespace SqlServerStandIn
     {
         public int Number; public byte Class = 16;
         public SqlError(int number, string message, byte cls = 16) : base(message) { Number = number; Class = cls; }
-        static readonly HashSet<int> statementLevel = new HashSet<int> { 2627, 2601, 515, 547, 8152, 2628, 50000, 3701, 2714, 1801, 3702, 3703, 15010, 220, 232, 544, 4902, 3728, 1752, 4924, 2812, 201, 8145, 3902, 3903, 628 };
+        static readonly HashSet<int> statementLevel = new HashSet<int> { 2627, 2601, 515, 547, 8152, 2628, 50000, 3701, 2714, 1801, 3702, 3703, 15010, 220, 232, 544, 4902, 3728, 1752, 4924, 2812, 201, 8145, 3902, 3903, 628, 22003 };
         public bool StatementLevel => statementLevel.Contains(Number);
     }
 }

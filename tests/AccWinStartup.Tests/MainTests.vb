@@ -26,6 +26,8 @@ Public Class MainTests
     <Fact>
     Public Sub ListsTheCompaniesOnTheServer()
         Using D As New Dialogs, F = Open()
+            ' The start's SQL Agent query gets the stand-in's answer, not «cannot continue».
+            Assert.DoesNotContain(D.Said, Function(S) S.Contains("عدم امکان ادامه"))
             Assert.Contains("Alpha سال 1391", Company(F, "A 1391").Text)
             Assert.Contains("Beta سال 1392", Company(F, "B 1392").Text)
         End Using
