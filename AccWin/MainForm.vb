@@ -4,7 +4,7 @@ Imports AccWin.AccReports
 
 ''' <summary>
 ''' The MDI main window: a menu item for each screen a user opens directly, and the host of the
-''' ShowDocument, ShowForm and DefineAccount requests the screens raise.
+''' ShowDocument and ShowForm requests the screens raise.
 ''' </summary>
 Public Class MainForm
     Inherits Form
@@ -34,20 +34,18 @@ Public Class MainForm
             Item("سررسید و سود", Sub() Child(New UsanceBill).Show()))
         Menu("چک", SharedData.HasSystemAccess(SharedData.SystemAccessType.Cheque),
             Item("چک های دریافتی", Sub() Child(New ChequePanel).Show(True, False, False, False, False, False)),
-            Item("چک های پرداختی", Sub() Child(New ChequePanel).Show(False, True, False, False, False, False)),
-            Item("جستجوی چک", Sub() Call New ChequeSearch().ShowDialog()))
+            Item("چک های پرداختی", Sub() Child(New ChequePanel).Show(False, True, False, False, False, False)))
         Menu("فروش و خرید", SharedData.HasSystemAccess(SharedData.SystemAccessType.Factor),
             Item("گزارش فاکتورها", Sub() Child(New FactorPanel).Show()),
             Item("فهرست فاکتورها", Sub(T) Child(New FactorList).Show(CType(T, AccTypes.FactorType)), Nothing, AccTypes.FactorType.PishFactor, AccTypes.FactorType.Factor, AccTypes.FactorType.FactorReturn, AccTypes.FactorType.PishFrosh, AccTypes.FactorType.GheirRasmi, AccTypes.FactorType.SellAndBuy, AccTypes.FactorType.SellAndBuyPish, AccTypes.FactorType.SellAndBuyGheir, AccTypes.FactorType.Kharid, AccTypes.FactorType.KharidReturn, AccTypes.FactorType.KharidGheirRasmi),
-            Item("سود کالاها", Sub(T) Child(New WareTotalBenefit).Show(CType(T, WareTotalBenefit.SellPriceType)), {"بر اساس خروج انبار", "بر اساس فاکتور", "بر اساس سفارش"}, WareTotalBenefit.SellPriceType.WareOut, WareTotalBenefit.SellPriceType.Factor, WareTotalBenefit.SellPriceType.Order))
+            Item("سود کالاها", Sub(T) Child(New WareTotalBenefit).Show(CType(T, WareTotalBenefit.SellPriceType)), {"بر اساس خروج انبار", "بر اساس فاکتور"}, WareTotalBenefit.SellPriceType.WareOut, WareTotalBenefit.SellPriceType.Factor))
         Menu("انبار", SharedData.HasSystemAccess(SharedData.SystemAccessType.Warehouse),
             Item("گزارش انبار", Sub() Child(New WarehousePanel).Show()),
             Item("ورود و خروج انبار", Sub() Child(New WarehouseInOutPanel).Show()),
             Item("تراز 8 ستونی انبار", Sub() Child(New Warehouse8ColBalancePanel).Show()),
             Item("تگ انبارگردانی", Sub() Child(New WareTagPanel).Show()),
             Item("مانده انبار", Sub() Child(New WarehouseRem).Show()),
-            Item("مانده انبار 2", Sub() Child(New WarehouseRem2).Show()),
-            Item("انتخاب کل کالا", Sub() Call New WareSelectTotal().ShowDialog()))
+            Item("مانده انبار 2", Sub() Child(New WarehouseRem2).Show()))
         Menu("فروشگاه", True,
             Item("فروش فروشگاهی", Sub() Call New POS.POSForm().ShowDialog()),
             Item("صندوق", Sub() Child(New POS.POSCash).Show()),
@@ -57,9 +55,6 @@ Public Class MainForm
         Menu("مرغداری", SharedData.HasSystemAccess(SharedData.SystemAccessType.Chicken),
             Item("مرغداری", Sub() Child(New Chicken.frmChickenFull).Show()),
             Item("تنظیمات مرغداری", Sub() Call New Chicken.frmOptions().ShowDialog()))
-        Menu("ابزار", True,
-            Item("دریافت از شرکت دیگر", Sub(T) Call New SelectCoAndYear(CInt(T)).ShowDialog(), {"سفارشات", "فروش", "انبار"}, 1, 2, 3),
-            Item("ارسال پیامک", Sub() Child(New Tools.FrmSendSMS(SharedData.AppConfig.SMS.Password, SharedData.AppConfig.SMS.LineNumber)).Show()))
         msMain.MdiWindowListItem = Menu("پنجره", True)
     End Sub
 
@@ -97,16 +92,8 @@ Public Class MainForm
                 Case "ShowForm", "ShowFactor" : ev.AddEventHandler(F, [Delegate].CreateDelegate(ev.EventHandlerType, Me, GetType(MainForm).GetMethod("ShowFactor")))
             End Select
         Next
-        HookDefineAccount(F)
         Return F
     End Function
-
-    Private Sub HookDefineAccount(ByVal C As Control)
-        If TypeOf C Is AccGetCodeDescription Then AddHandler CType(C, AccGetCodeDescription).DefineAccount, AddressOf DefineAccount
-        For Each cc As Control In C.Controls
-            HookDefineAccount(cc)
-        Next
-    End Sub
 
     ''' <summary>
     ''' A voucher opens in the voucher print screen: the voucher of line ItemID, else voucher
@@ -131,14 +118,6 @@ Public Class MainForm
     ''' <summary>An invoice opens in the invoice print screen.</summary>
     Public Sub ShowFactor(ByVal sender As Object, ByVal e As FactorList.ShowFactorEvent)
         Child(New FactorPrint).Show(e.ID, e.Type, False)
-    End Sub
-
-    ''' <summary>
-    ''' The account entry form is not part of the program: the ledger screen, where accounts are
-    ''' looked at, opens instead.
-    ''' </summary>
-    Public Sub DefineAccount(ByVal sender As Object, ByVal e As EventArgs)
-        Child(New LedgerPanel).Show(AccTypes.BookType.TotalBook)
     End Sub
 
     Private Sub ShowPhoneBook()

@@ -46,6 +46,15 @@ Public Class StartTests
 
         Using F As New MainForm
             F.Show()
+            ' A dialog that only hands a choice to a caller is no menu item, nor is a kind the
+            ' screen does not make.
+            Dim Items = F.MainMenuStrip.Items.Cast(Of ToolStripMenuItem).ToList
+            Dim i As Integer
+            Do While i < Items.Count
+                Items.AddRange(Items(i).DropDownItems.OfType(Of ToolStripMenuItem))
+                i += 1
+            Loop
+            Assert.Empty(Items.Select(Function(mi) mi.Text).Intersect({"جستجوی چک", "انتخاب کل کالا", "دریافت از شرکت دیگر", "ارسال پیامک", "بر اساس سفارش"}))
             Dim Ledger = F.Child(New AccReports.LedgerElectronic)
             Ledger.Show()
             Assert.Same(F, Ledger.MdiParent)
