@@ -388,6 +388,10 @@ Public Class azDataGridViw
         DefaultCellStyle.ForeColor = AccToolsSettings.ListForeColor
         If Not DefaultCellStyle.Font Is AccToolsSettings.ListBodyFont Then _
         DefaultCellStyle.Font = AccToolsSettings.ListBodyFont
+        ' Rows as high as the body font asks, as the default height is for the default font:
+        ' Mono draws no text line that does not fit whole in its cell, and Persian text, drawn in
+        ' a fallback font, needs a taller line than digits.
+        RowTemplate.Height = DefaultCellStyle.Font.Height + 9
 
         AlternatingRowsDefaultCellStyle.BackColor = AccToolsSettings.ListAlternationgBackColor
         BackgroundColor = AccToolsSettings.ListBackgroundColor
@@ -769,9 +773,7 @@ Public Class azDataGridViw
         Else
             ' Walks visible columns in display order, so the output follows the on-screen
             ' order, not the column index order.
-            Dim col As DataGridViewColumn = Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-
-            While Not col Is Nothing
+            For Each col As DataGridViewColumn In Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex)
                 ' Trims the grid's own header text as a side effect.
                 col.HeaderText = col.HeaderText.Trim
                 If Not VisibleOnly OrElse col.Visible Then
@@ -798,9 +800,7 @@ Public Class azDataGridViw
                         ColsCount += 1
                     End If
                 End If
-                col = Columns.GetNextColumn(col, DataGridViewElementStates.Visible,
-                                            DataGridViewElementStates.None)
-            End While
+            Next
         End If
         Dim Objects(ColsCount - 1) As Object
         ' True means every row is exported. With SelectedRows requested, all rows are still
@@ -1277,8 +1277,11 @@ Public Class azDataGridViw
     ''' </summary>
     Protected Overrides Sub OnRowEnter(e As DataGridViewCellEventArgs)
         If CanFocus Then
-            If DefaultCellStyle.SelectionForeColor.ToArgb() <> Rows(e.RowIndex).DefaultCellStyle.ForeColor.ToArgb() Then
-                DefaultCellStyle.SelectionForeColor = Rows(e.RowIndex).DefaultCellStyle.ForeColor
+            ' A row without a fore color (ARGB 0) gives black, as Windows draws it; Mono would
+            ' draw it transparent.
+            Dim Fore As Color = Color.FromArgb(255, Rows(e.RowIndex).DefaultCellStyle.ForeColor)
+            If DefaultCellStyle.SelectionForeColor.ToArgb() <> Fore.ToArgb() Then
+                DefaultCellStyle.SelectionForeColor = Fore
             End If
         End If
         MyBase.OnRowEnter(e)
