@@ -1,0 +1,70 @@
+Imports Xunit
+Imports System.IO
+Imports System.Windows.Forms
+Imports AccWin.AccTools
+
+''' <summary>
+''' The person info dialog, opened as its callers open it.
+''' </summary>
+Public Class PersonInfoTests
+    Implements IClassFixture(Of CompanyDatabase)
+
+    Public Sub New(Db As CompanyDatabase)
+        Db.Use()
+        SharedData.AppConfig = New AccConfigurationValues
+    End Sub
+
+    ''' <summary>
+    ''' A person's info opens with no notice, its city box offers the shipped cities and shows the
+    ''' name of the person's City code.
+    ''' </summary>
+    <Fact>
+    Public Sub PersonInfoListsTheCitiesAndNamesThePersonsCity()
+        ' The build puts Shahr.xml beside the programs (and these tests); under the runner the
+        ' program's folder is the runner's, so the shipped file goes there for the test.
+        Dim Beside = Path.Combine(Application.StartupPath, "Shahr.xml")
+        File.Copy(Path.Combine(Path.GetDirectoryName(GetType(PersonInfoTests).Assembly.Location), "Shahr.xml"), Beside, True)
+        Dim Person = SharedData.dsoAccounts.AccPersonInfo.NewAccPersonInfoRow
+        Person.Type = 2
+        Person.AccID = 77
+        Person.Name = "علی رضایی"
+        Person.Code = ""
+        Person.Branch = ""
+        Person.InIran = True
+        Person.RealOrCompany = True
+        Person.CompanyType = 2
+        Person.GroupType = 2
+        Person.City = 105
+        SharedData.dsoAccounts.AccPersonInfo.AddAccPersonInfoRow(Person)
+        Dim Notices As New List(Of String)
+        Dim City As String = Nothing
+        Dim Cities As AutoCompleteStringCollection = Nothing
+        Dim Closer As New Timer With {.Interval = 200}
+        AddHandler Closer.Tick, Sub()
+                                    For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If TypeOf F Is DorraTia.DalsaTor Then
+                                            Notices.Add(F.Controls.Find("lblMsg", True)(0).Text)
+                                            F.Close()
+                                        ElseIf TypeOf F Is AccPersonInfo AndAlso F.Visible Then
+                                            Dim Box = CType(F.Controls.Find("txtCity", True)(0), TextBox)
+                                            City = Box.Text
+                                            Cities = Box.AutoCompleteCustomSource
+                                            F.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
+        Try
+            Using Dialog As New AccPersonInfo
+                Dialog.Show(77L, 2S, "علی رضایی", "13-01-0001", False)
+            End Using
+        Finally
+            Closer.Dispose()
+            File.Delete(Beside)
+            File.Delete(Path.Combine(Application.StartupPath, "Shahrs.xml"))
+        End Try
+        Assert.Empty(Notices)
+        Assert.Equal("اصفهان\اصفهان", City)
+        Assert.Contains("تهران\تهران", Cities.Cast(Of String))
+    End Sub
+End Class
