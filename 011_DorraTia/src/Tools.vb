@@ -179,12 +179,12 @@ Public Class Tools
         End Function
     End Class
 
-    <Runtime.InteropServices.DllImport("Kernel32", EntryPoint:="Beep", CharSet:=Runtime.InteropServices.CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> _
-    Private Shared Function Beep2(ByVal dwfreq As Integer, ByVal dwduration As Integer) As Integer
-    End Function
+    Private Shared Sub Beep2(ByVal dwfreq As Integer, ByVal dwduration As Integer)
+        Console.Beep(dwfreq, dwduration)
+    End Sub
 
     Public Shared Sub MultiBeep()
-        ' Plays the Kernel32 tone and then the standard Visual Basic beep.
+        ' Plays the tone and then the standard Visual Basic beep.
         Beep2(SystemBeepFreq, SystemBeepDuration)
         Beep()
     End Sub

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports AccWin.AccTools
 
 ''' <summary>
-''' The person info dialog, opened as its callers open it.
+''' The person info dialog and the account list's search, opened as their callers open them.
 ''' </summary>
 Public Class PersonInfoTests
     Implements IClassFixture(Of CompanyDatabase)
@@ -66,5 +66,19 @@ Public Class PersonInfoTests
         Assert.Empty(Notices)
         Assert.Equal("اصفهان\اصفهان", City)
         Assert.Contains("تهران\تهران", Cities.Cast(Of String))
+    End Sub
+
+    ''' <summary>
+    ''' Text that matches no account goes back to the last text, with a beep and no error.
+    ''' </summary>
+    <Fact>
+    Public Sub AccountSearchWithNoMatchGoesBackToTheLastText()
+        Using List As New AccSelect
+            List.Show(0, 0, -1, AccTypes.CodeTypes.AccCode, "", "", "", "", "")
+            Dim Box = List.Controls.Find("txtTitle", True)(0)
+            Box.Text = "زززز"
+            Assert.Equal("", Box.Text)
+            List.Close()
+        End Using
     End Sub
 End Class
