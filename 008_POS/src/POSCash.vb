@@ -26,6 +26,8 @@ Public Class POSCash
     Private Sub POSCash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         lblUser.Text = PublicValues.CurUser.Title.Trim
         Common.SetSmallListComboBox(cbCashNames, "POSMain", "CashName")
+        ' The drawer is this terminal's, whose name its sales and cash rows carry.
+        cbCashNames.Text = My.Settings.CashName
         ' Value is set to 0 before Maximum changes so the number can follow the new maximum. Value
         ' then moves to the last document number, which fires NumDocNumber_ValueChanged and fills
         ' lblDocNum.

@@ -1382,17 +1382,17 @@ Public Class POSData
                         Dim RelationID As Integer = GetMaxRelationID(DocHeaderID) + 1
                         Dim r() As dsPOS.AccDocItemRow
                         With dr
-                            r = ds.AccDocItem.Select("Debit <> 0 and TotalID=" & .OrderTotalID & " AND ControlID=" & .OrderControlID & " AND DetailID1=" & .OrderDetailID1 & " AND  DetailID2=" & .OrderDetailID2)
+                            r = ds.AccDocItem.Select("Credit <> 0 and TotalID=" & .OrderTotalID & " AND ControlID=" & .OrderControlID & " AND DetailID1=" & .OrderDetailID1 & " AND  DetailID2=" & .OrderDetailID2)
                         End With
 
                         If r.Length > 0 Then
                             DocItemRow = r(0)
-                            DocItemRow.Debit += dr.TotalPrice
+                            DocItemRow.Credit += dr.TotalPrice
 
                         Else
                             Dim acr As AccListRow = Common.GetCorespondAcc(Common.AccountType.Good, dr.OrderTotalID, dr.OrderControlID, dr.OrderDetailID1, dr.OrderDetailID2)
                             DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), acr.TotalID, acr.ControlID, acr.DetailID1, _
-                                                                        acr.DetailID2, 0, dr.TotalPrice, ItemDescription, GetDocItemCount(DocNum) + 1, RelationID, _
+                                                                        acr.DetailID2, dr.TotalPrice, 0, ItemDescription, GetDocItemCount(DocNum) + 1, RelationID, _
                                                                         Now(), PublicValues.CurUser.ID, 0, 15, dr.ID, 0)
                         End If
 
@@ -1424,20 +1424,20 @@ Public Class POSData
                     End If
                     If PayDiscont > 0 Then
                         With SharedData.AppConfig.POS.DiscontAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, IIf(PayDiscont > 0, PayDiscont, 0), IIf(PayDiscont > 0, 0, PayDiscont), ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, IIf(PayDiscont > 0, 0, PayDiscont), IIf(PayDiscont > 0, PayDiscont, 0), ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If
                     'Line Conditions
                     If PayCash > 0 Then
                         With SharedData.AppConfig.POS.CashAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, PayCash, 0, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, PayCash, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If
                     If Paypos > 0 Then
                         With SharedData.AppConfig.POS.BankPOSAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, Paypos, 0, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, Paypos, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If
@@ -1480,7 +1480,7 @@ Public Class POSData
                         Dim RelationID As Integer = GetMaxRelationID(DocHeaderID) + 1
                         With dr
                             With Common.GetCorespondAcc(Common.AccountType.Good, .OrderTotalID, .OrderControlID, .OrderDetailID1, .OrderDetailID2)
-                                DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, dr.TotalPrice, ItemDescription, GetDocItemCount(DocNum) + 1, RelationID, Now(), PublicValues.CurUser.ID, 0, 15, dr.ID, 0)
+                                DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, dr.TotalPrice, 0, ItemDescription, GetDocItemCount(DocNum) + 1, RelationID, Now(), PublicValues.CurUser.ID, 0, 15, dr.ID, 0)
                                 dr.POSMainRow.DocItemID = DocItemRow.ID
                             End With
                         End With
@@ -1499,7 +1499,7 @@ Public Class POSData
 
                     If Paycredit > 0 Then
                         With SharedData.AppConfig.POS.DiscontAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, Paycredit, 0, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, Paycredit, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If
@@ -1507,14 +1507,14 @@ Public Class POSData
                     'Line Conditions
                     If PayCash > 0 Then
                         With SharedData.AppConfig.POS.CashAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, PayCash, 0, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, PayCash, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If
 
                     If Paypos > 0 Then
                         With SharedData.AppConfig.POS.BankPOSAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, Paypos, 0, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, Paypos, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If

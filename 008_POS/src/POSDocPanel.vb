@@ -28,7 +28,9 @@ Public Class POSDocPanel
 
 		objPOS.FillCash(dsoPOS, CNFDates)
 		For Each Row As dsPOS.POSCashRow In dsoPOS.POSCash
-			' Each cash row adds one line to the selected voucher.
+			' Each cash row adds one line to the selected voucher. The action's name is no
+			' column of the table: it comes from the action, as POSCashShow gives it.
+			Row.ActionName = POSCash.ActionName(Row.Action)
 			objPOS.CreateArticle(dsoPOS, NumDocNumber.Value, Row)
 		Next
 
