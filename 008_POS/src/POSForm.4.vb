@@ -75,6 +75,8 @@ Partial Public Class POSForm
         ' Prints only after the sale was saved, so the printout matches stored data.
         If SavePOS(ID) Then
             SaveToDB()
+            ' The save gave a new sale its ID: the lines are shown under it again.
+            cbShowReturned_CheckedChanged(Nothing, Nothing)
             Dim PrintForm As New POSPrint
             PrintForm.ShowDialog(ActiveRow, False, False)
             PrintForm.Dispose()

@@ -506,7 +506,14 @@ Partial Public Class POSPrint
             ' A scaled font is made for each call and disposed right after drawing.
             Dim f As New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
 
-            gr.DrawString(Text, f, SbrShcol, r, StrFormat)
+            ' libgdiplus lays a box out in device pixels whatever the page unit, so a box in
+            ' millimetres shows no text: it is drawn in pixels, and the millimetres come back.
+            Dim Scale As Single = gr.PageScale
+            gr.PageUnit = GraphicsUnit.Pixel
+            gr.PageScale = 1
+            gr.DrawString(Text, f, SbrShcol, New RectangleF(r.X * gr.DpiX * Scale / 25.4F, r.Y * gr.DpiY * Scale / 25.4F, r.Width * gr.DpiX * Scale / 25.4F, r.Height * gr.DpiY * Scale / 25.4F), StrFormat)
+            gr.PageUnit = GraphicsUnit.Millimeter
+            gr.PageScale = Scale
             f.Dispose()
             If DefinePOS AndAlso IsActive Then
                 gr.DrawRectangle(ActivePen, r.X, r.Y, r.Width, r.Height)
