@@ -144,6 +144,8 @@ Public Class POSTests
                "INSERT INTO AccTotalControl (TotalID, ControlID) SELECT MAX(T.ID), MAX(C.ID) FROM AccTotal T, AccControl C; " &
                "INSERT INTO AccWarehouseInfo (Type, AccID, PriceSell, BarCode, UpdateDate, TotalID, ControlID, DetailID1, DetailID2, TotalID1, ControlID1, DetailID11, DetailID21) " &
                "SELECT 1, MAX(ID), 12500, '10001', GETDATE(), NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL FROM AccControl")
+        ' The accounts another test class's company left in the shared lists go first.
+        SharedData.dsoAccounts.Clear()
         AccWin.Startup.LoadData()
         ' The terminal reads five-digit barcodes, the quantity typed after them.
         SharedData.AppConfig.POS.UseCode = AccTypes.CodeTypes.BarCode
