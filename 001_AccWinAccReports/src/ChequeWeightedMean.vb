@@ -111,6 +111,9 @@ Public Class ChequeWeightedMean
             If grdMain.DataSource.Count > 20 Then grdMain.DataSource = Nothing
         Else
             grdMain.DataSource = Nothing
+            ' The designer's DataMember names a table of dsMain, and the DataView bound below has
+            ' no such member.
+            grdMain.DataMember = String.Empty
         End If
 
         For Each row As dsReports.AccChequeWeightedMeanRow In dsMain.AccChequeWeightedMean

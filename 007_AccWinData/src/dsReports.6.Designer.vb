@@ -4559,6 +4559,7 @@ Partial Public Class dsReports
             MyBase.Columns.Add(Me.columnDayToBase)
             Me.columnWeightedValue = New Global.System.Data.DataColumn("WeightedValue", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnWeightedValue)
+            Me.columnWeightedValue.Expression = "DayToBase*ChequeValue"
             Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnID)
             Me.columnID.AutoIncrement = true

@@ -92,6 +92,20 @@ Public Class ChequeTests
     End Sub
 
     ''' <summary>
+    ''' The list's weighted-mean button (راس گیری) opens the weighted mean of the received cheques:
+    ''' its base date is the day on which their value-weighted days come to zero, within half a
+    ''' day: 2024-04-10, where 500 x 9 + 300 x 0 - 200 x 21 = 300 over 1000 gives a mean of 0.3.
+    ''' </summary>
+    <Fact>
+    Public Sub ChequeWeightedMeanFindsTheBaseDate()
+        Part(Of Telerik.WinControls.UI.RadButton)(ShowCheques(True), "btnWeightedMean").PerformClick()
+        Dim Mean = Application.OpenForms.OfType(Of ChequeWeightedMean).Single
+        Assert.Equal(#4/10/2024#, Part(Of AccDate)(Mean, "txtBaseDate").DateValue.GeorgianValue.Date)
+        Assert.Equal("0.3", Part(Of Label)(Mean, "lblResult").Text)
+        Assert.Equal(1000D, Part(Of DorraTia.AccRialLabel)(Mean, "lblTotalSum").Value)
+    End Sub
+
+    ''' <summary>
     ''' The list's select button marks the current cheque: the selection sums show its value, and
     ''' the selected-only button narrows the list to it.
     ''' </summary>
