@@ -336,7 +336,7 @@ Public Class ChequeShow
                         r.ProjectTitle = t3.Title
                     End If
                 End If
-                r.TypeText = r.Type
+                r.TypeText = r.Status
                 PerDate.GeorgianValue = r.UpdateDate
                 r.UpdateDatePer = PerDate.GetDateTime(Not AppConfig.Company.TarikhBaGharn, True)
                 r.UpdaterName = GetUserName(r.Updater)

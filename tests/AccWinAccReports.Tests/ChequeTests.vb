@@ -33,10 +33,10 @@ Public Class ChequeTests
         Return Application.OpenForms.OfType(Of ChequeShow).Single
     End Function
 
-    ''' <summary>The cheques the list shows, in its order: number, value, status.</summary>
+    ''' <summary>The cheques the list shows, in its order: number, value, status (its وضعیت column).</summary>
     Private Shared Function Lines(ByVal Show As Form) As String()
         Return Part(Of DataGridView)(Show, "grdMain").Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)).
-            Select(Function(v) String.Format("{0} {1:0} {2}", v("ChequeNo"), v("ChequeValue"), v("Status"))).ToArray
+            Select(Function(v) String.Format("{0} {1:0} {2}", v("ChequeNo"), v("ChequeValue"), v("TypeText"))).ToArray
     End Function
 
     ''' <summary>The cashed, uncashed and whole sums with the last cheque current (they run up to the current one).</summary>
