@@ -5715,9 +5715,9 @@ Partial Public Class dsReports
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddViwDocumentRow(ByVal Number As Long, ByVal UserNumber As Long, ByVal DocDate As Date, ByVal DocValue As Decimal, ByVal Flags As Integer, ByVal IsPermanent As Boolean, ByVal HeaderID As Long, ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal Credit As Decimal, ByVal Debit As Decimal, ByVal Description As String, ByVal ShowOrder As Integer, ByVal Updater As Long, ByVal UpdateDate As Date, ByVal ItemID As Long, ByVal DocDatePer As String, ByVal Selected As Boolean, ByVal AccountCode As String, ByVal AccountName As String, ByVal DocDescription As String, ByVal IsLast As Boolean, ByVal IsDebit As Boolean, ByVal UpdaterPerson As String, ByVal PrinterPerson As String, ByVal IsTotal As Boolean) As ViwDocumentRow
+        Public Overloads Function AddViwDocumentRow(ByVal Number As Long, ByVal UserNumber As Long, ByVal DocDate As Date, ByVal DocValue As Decimal, ByVal Flags As Integer, ByVal IsPermanent As Boolean, ByVal HeaderID As Long, ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal Credit As Decimal, ByVal Debit As Decimal, ByVal Description As String, ByVal ShowOrder As Integer, ByVal Updater As Long, ByVal UpdateDate As Date, ByVal ItemID As Long, ByVal DocDatePer As String, ByVal Selected As Boolean, ByVal AccountCode As String, ByVal AccountName As String, ByVal DocDescription As String, ByVal IsTotal As Boolean, ByVal IsDebit As Boolean, ByVal UpdaterPerson As String, ByVal PrinterPerson As String, ByVal IsLast As Boolean) As ViwDocumentRow
             Dim rowViwDocumentRow As ViwDocumentRow = CType(Me.NewRow,ViwDocumentRow)
-            Dim columnValuesArray() As Object = New Object() {Number, UserNumber, DocDate, DocValue, Flags, IsPermanent, HeaderID, TotalID, ControlID, DetailID1, DetailID2, Credit, Debit, Description, ShowOrder, Updater, UpdateDate, ItemID, DocDatePer, Selected, AccountCode, AccountName, DocDescription, IsLast, IsDebit, UpdaterPerson, PrinterPerson, IsTotal}
+            Dim columnValuesArray() As Object = New Object() {Number, UserNumber, DocDate, DocValue, Flags, IsPermanent, HeaderID, TotalID, ControlID, DetailID1, DetailID2, Credit, Debit, Description, ShowOrder, Updater, UpdateDate, ItemID, DocDatePer, Selected, AccountCode, AccountName, DocDescription, IsTotal, IsDebit, UpdaterPerson, PrinterPerson, IsLast}
             rowViwDocumentRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowViwDocumentRow)
             Return rowViwDocumentRow
@@ -5811,16 +5811,16 @@ Partial Public Class dsReports
             MyBase.Columns.Add(Me.columnAccountName)
             Me.columnDocDescription = New Global.System.Data.DataColumn("DocDescription", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocDescription)
-            Me.columnIsLast = New Global.System.Data.DataColumn("IsLast", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIsLast)
+            Me.columnIsTotal = New Global.System.Data.DataColumn("IsTotal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsTotal)
             Me.columnIsDebit = New Global.System.Data.DataColumn("IsDebit", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIsDebit)
             Me.columnUpdaterPerson = New Global.System.Data.DataColumn("UpdaterPerson", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUpdaterPerson)
             Me.columnPrinterPerson = New Global.System.Data.DataColumn("PrinterPerson", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrinterPerson)
-            Me.columnIsTotal = New Global.System.Data.DataColumn("IsTotal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIsTotal)
+            Me.columnIsLast = New Global.System.Data.DataColumn("IsLast", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIsLast)
             ' The view's voucher ID, line ID and relation, which DocPrintPanel's adapter maps.
             MyBase.Columns.Add(New Global.System.Data.DataColumn("Expr", GetType(Long), Nothing, Global.System.Data.MappingType.Element))
             MyBase.Columns.Add(New Global.System.Data.DataColumn("ID", GetType(Long), Nothing, Global.System.Data.MappingType.Element))

@@ -114,6 +114,37 @@ Public Class CostCenterAndDocPrintTests
     End Sub
 
     ''' <summary>
+    ''' A voucher opened in the voucher print (as from مرور اسناد) whose cash line is on a
+    ''' sub-account (11-01): the cash subtotal row comes out as a subtotal that is not the last
+    ''' level, its line as the last level; the bank, with no sub-account, a subtotal that is.
+    ''' </summary>
+    <Fact>
+    Public Sub VoucherPrintMarksTheSubtotalOfASubAccount()
+        Dim Control As Long
+        Using Cmd As New SqlCommand("INSERT INTO AccControl (Code, Title, TitleNoSpace) VALUES ('01', @Title, @Title); SET @C = SCOPE_IDENTITY(); INSERT INTO AccTotalControl (TotalID, ControlID) VALUES (@Cash, @C);" &
+                                    "INSERT INTO AccDocHeader (Number, UserNumber, DocDate, Flags, UpdateDate) VALUES (4, 4, '2024-03-23', 1, GETDATE()); SET @H = SCOPE_IDENTITY();" &
+                                    "INSERT INTO AccDocItem (HeaderID, TotalID, ControlID, Debit, Credit, Description, ShowOrder, UpdateDate) VALUES (@H, @Cash, @C, 9, 0, N'تنخواه', 1, GETDATE()), (@H, @Bank, 0, 0, 9, N'تنخواه', 2, GETDATE());" &
+                                    "SELECT @C", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Title", "صندوق مرکزی")
+            Cmd.Parameters.AddWithValue("@Cash", Selected(0))
+            Cmd.Parameters.AddWithValue("@Bank", Selected(1))
+            Cmd.Parameters.Add("@C", SqlDbType.BigInt).Value = 0
+            Cmd.Parameters.Add("@H", SqlDbType.BigInt).Value = 0
+            Cmd.Connection.Open()
+            Control = CLng(Cmd.ExecuteScalar)
+            Cmd.Connection.Close()
+        End Using
+        Account(CLng(Selected(0)), Control, "11-01", "صندوق مرکزی")
+        Dim Panel As New DocPrintPanel
+        Panel.Show(4)
+        Part(Of CheckBox)(Panel, "cbShowDebit").Checked = True
+        Part(Of CheckBox)(Panel, "cbShowCredits").Checked = True
+        AnsweringPrintOptions(AddressOf Part(Of Button)(Panel, "btnPrint").PerformClick)
+        Assert.Equal({"4 11 9 0 True False", "4 11-01 9 0 False True", "4 21 0 9 True True", "4 21 0 9 False True"},
+                     Rows(ReportGrid(Application.OpenForms.OfType(Of DocPrint).Single, "CrystalReportViewer"), "Number", "AccountCode", "Debit", "Credit", "IsTotal", "IsLast"))
+    End Sub
+
+    ''' <summary>
     ''' The voucher export (صدور اسناد), export pressed with a file named, writes the chosen vouchers'
     ''' headers and lines to that file and says it saved them.
     ''' </summary>
