@@ -2237,7 +2237,11 @@ Partial Public Class dsFactor
 
         Public Property VizitorTotalID() As Long
             Get
-                Return CType(Me(Me.tableAccFactor.VizitorTotalIDColumn),Long)
+                If Me.IsVizitorTotalIDNull Then
+                    Return 0
+                Else
+                    Return CType(Me(Me.tableAccFactor.VizitorTotalIDColumn),Long)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.VizitorTotalIDColumn) = value
@@ -2264,7 +2268,11 @@ Partial Public Class dsFactor
 
         Public Property VizitorDetailID1() As Long
             Get
-                Return CType(Me(Me.tableAccFactor.VizitorDetailID1Column),Long)
+                If Me.IsNull(Me.tableAccFactor.VizitorDetailID1Column) Then
+                    Return 0
+                Else
+                    Return CType(Me(Me.tableAccFactor.VizitorDetailID1Column),Long)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.VizitorDetailID1Column) = value
@@ -2336,7 +2344,11 @@ Partial Public Class dsFactor
 
         Public Property PersonAddress() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonAddressColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonAddressColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonAddressColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonAddressColumn) = value
@@ -2345,7 +2357,11 @@ Partial Public Class dsFactor
 
         Public Property PersonWeb() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonWebColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonWebColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonWebColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonWebColumn) = value
@@ -2372,7 +2388,11 @@ Partial Public Class dsFactor
 
         Public Property VizitorDetailID2() As Long
             Get
-                Return CType(Me(Me.tableAccFactor.VizitorDetailID2Column),Long)
+                If Me.IsNull(Me.tableAccFactor.VizitorDetailID2Column) Then
+                    Return 0
+                Else
+                    Return CType(Me(Me.tableAccFactor.VizitorDetailID2Column),Long)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.VizitorDetailID2Column) = value
@@ -2381,7 +2401,11 @@ Partial Public Class dsFactor
 
         Public Property PersonCodePosti() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonCodePostiColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonCodePostiColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonCodePostiColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonCodePostiColumn) = value
@@ -2444,7 +2468,11 @@ Partial Public Class dsFactor
 
         Public Property PersonTel() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonTelColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonTelColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonTelColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonTelColumn) = value
@@ -2453,7 +2481,11 @@ Partial Public Class dsFactor
 
         Public Property PersonFax() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonFaxColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonFaxColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonFaxColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonFaxColumn) = value
@@ -2462,7 +2494,11 @@ Partial Public Class dsFactor
 
         Public Property Description() As String
             Get
-                Return CType(Me(Me.tableAccFactor.DescriptionColumn),String)
+                If Me.IsDescriptionNull Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.DescriptionColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.DescriptionColumn) = value
@@ -2489,7 +2525,11 @@ Partial Public Class dsFactor
 
         Public Property PersonShenase() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonShenaseColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonShenaseColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonShenaseColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonShenaseColumn) = value
@@ -2579,7 +2619,11 @@ Partial Public Class dsFactor
 
         Public Property PersonEmail() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonEmailColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonEmailColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonEmailColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonEmailColumn) = value
@@ -2588,7 +2632,11 @@ Partial Public Class dsFactor
 
         Public Property VizitorControlID() As Long
             Get
-                Return CType(Me(Me.tableAccFactor.VizitorControlIDColumn),Long)
+                If Me.IsNull(Me.tableAccFactor.VizitorControlIDColumn) Then
+                    Return 0
+                Else
+                    Return CType(Me(Me.tableAccFactor.VizitorControlIDColumn),Long)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.VizitorControlIDColumn) = value
@@ -2642,7 +2690,11 @@ Partial Public Class dsFactor
 
         Public Property PersonFinancialCode() As String
             Get
-                Return CType(Me(Me.tableAccFactor.PersonFinancialCodeColumn),String)
+                If Me.IsNull(Me.tableAccFactor.PersonFinancialCodeColumn) Then
+                    Return String.Empty
+                Else
+                    Return CType(Me(Me.tableAccFactor.PersonFinancialCodeColumn),String)
+                End If
             End Get
             Set
                 Me(Me.tableAccFactor.PersonFinancialCodeColumn) = value

@@ -8,8 +8,9 @@ Imports AccWin.AccReports
 ''' The invoice report and the goods profit report of a company database made on the stand-in,
 ''' opened as the main program's menu opens them. Customers 11 and 12, goods 31 and 32. Goods
 ''' received today: 10 of 31 for 600, 4 of 32 for 80. Invoices today: 1 to 11 (2 of 31 for 200,
-''' 1 of 32 for 50), 2 to 12 (3 of 31 for 300); yesterday a return 3 from 11 (1 of 31 for 100).
-''' Warehouse issues today: 5 of 31 for 500, 2 of 32 for 70.
+''' 1 of 32 for 50), 2 to 12 (3 of 31 for 300); yesterday a return 3 from 11 (1 of 31 for 100),
+''' written first, so that an invoice's ID is not its number. Warehouse issues today: 5 of 31 for
+''' 500, 2 of 32 for 70.
 ''' </summary>
 Public Class FactorReportTests
     Inherits ReportCompany
@@ -26,12 +27,12 @@ Public Class FactorReportTests
             "INSERT INTO AccWarehouseDetails (WarehouseID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@W, @X, 10, 60, 600), (@W, @Y, 4, 20, 80);" &
             "INSERT INTO AccWarehouse (InOROut, Number, [Date]) VALUES (1, 2, @Today); SET @W = SCOPE_IDENTITY();" &
             "INSERT INTO AccWarehouseDetails (WarehouseID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@W, @X, 5, 100, 500), (@W, @Y, 2, 35, 70);" &
+            "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (2, 3, @Yesterday, @A); SET @F = SCOPE_IDENTITY();" &
+            "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 1, 100, 100);" &
             "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (1, 1, @Today, @A); SET @F = SCOPE_IDENTITY();" &
             "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 2, 100, 200), (@F, @Y, 1, 50, 50);" &
             "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (1, 2, @Today, @B); SET @F = SCOPE_IDENTITY();" &
             "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 3, 100, 300);" &
-            "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (2, 3, @Yesterday, @A); SET @F = SCOPE_IDENTITY();" &
-            "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (@F, @X, 1, 100, 100);" &
             "SELECT @A, @B, @X, @Y", New SqlParameter("@Today", Today), New SqlParameter("@Yesterday", Today.AddDays(-1)))
         Account(CLng(Selected(0)), 0, "11", "خریدار یک")
         Customer2 = Account(CLng(Selected(1)), 0, "12", "خریدار دو")
@@ -68,10 +69,42 @@ Public Class FactorReportTests
         Dim Lines = Part(Of DataGridView)(Report, "grdMain").Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView))
         Assert.Equal({"خریدار یک 2 100", "خریدار یک 1 250", "خریدار دو 1 300"},
                      Lines.GroupBy(Function(v) CStr(v("PersonName")) & " " & CStr(v("Type"))).Select(Function(g) g.Key & " " & g.Sum(Function(v) CDec(v("TotalPrice"))).ToString("0.##")))
+        ' Each line's goods code and name (کد کالا، کالا).
+        Assert.Equal({"31 پیچ", "32 مهره"}, Lines.Select(Function(v) v("OrderCode") & " " & v("OrderName")).Distinct.OrderBy(Function(t) t))
         Part(Of AccAccountFull)(Panel, "acPerson").SelectedRow = Customer2
         Part(Of Button)(Panel, "btnShow").PerformClick()
         Assert.Equal({"2 300"}, Rows(Part(Of DataGridView)(Report, "grdMain"), "Number", "TotalPrice"))
         Assert.Equal(300D, Part(Of DorraTia.AccRialLabel)(Report, "lblSumTotal").Value)
+    End Sub
+
+    ''' <summary>
+    ''' The sales invoice list (فهرست فاکتورها، فاکتور فروش), opened in the main window as its menu
+    ''' opens it, shows today's two invoices with their buyers and totals, and its current invoice
+    ''' opens in the invoice print window and is drawn there, all with no error shown.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoiceListShowsAndPrintsItsInvoices()
+        Using D As New Dialogs, Main As New AccWin.MainForm
+            ' The list fills through the shared invoice adapter the program's start makes.
+            AccWin.Startup.LoadData()
+            Main.Show()
+            Dim List = Main.Child(New FactorList)
+            List.Show(AccTypes.FactorType.Factor)
+            Dim Grid = Part(Of azDataGridViw)(List, "grdMain")
+            Assert.Equal({"1 خریدار یک 250", "2 خریدار دو 300"}, Rows(Grid, "Number", "PersonName", "TotalPrice"))
+            Grid.CurrentRowIndex = 1
+            Part(Of Telerik.WinControls.UI.RadButton)(List, "btnModify").PerformClick()
+            Dim Print = Main.MdiChildren.OfType(Of FactorPrint).Single
+            Assert.Equal("چاپ فاکتور فروش", Print.Text)
+            Dim Shown = CType(GetType(FactorPrint).GetField("MainRow", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Print), AccWinData.dsFactor.AccFactorRow)
+            Assert.Equal(2L, Shown.Number)
+            ' The invoice drawn on its paper, the buyer's codes and phones left empty.
+            Dim Paper = Part(Of Control)(Print, "pnlPaper")
+            Using Page As New Drawing.Bitmap(Paper.Width, Paper.Height)
+                Paper.DrawToBitmap(Page, New Drawing.Rectangle(Drawing.Point.Empty, Page.Size))
+            End Using
+            Assert.Empty(D.Seen)
+        End Using
     End Sub
 
     ''' <summary>Opens the goods profit report as the menu does and shows today's figures.</summary>

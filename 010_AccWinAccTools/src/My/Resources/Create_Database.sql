@@ -2013,7 +2013,7 @@ SELECT
 	D.ID AS FactorDetailID, D.FactorID, D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2, D.Request,
 	D.RequestUnit, D.NetPrice, D.TotalPrice, D.DocItemID, D.DocHeaderID, D.Status, D.Unit2, D.Value2, D.Maliat, D.Discont AS FactorDiscont,
 	D.Avarez AS FactorAvarez, D.Heigh, D.Lenght, D.Width, D.ZowjInUnit, D.Pakaging, D.Oft, D.WarehouseNo, D.SumInFactor,
-	F.Number AS FactorNo, [dbo].[FARSI_DATE2](F.[Date]) AS DatePer, U.Title AS UnitName, U2.Title AS Unit2Name,
+	F.ID AS FactorNo, [dbo].[FARSI_DATE2](F.[Date]) AS DatePer, U.Title AS UnitName, U2.Title AS Unit2Name,
 	[dbo].[GetAccTitle](F.PersonTotalID, F.PersonControlID, F.PersonDetailID1, F.PersonDetailID2) AS PersonTitle,
 	[dbo].[GetAccTitle](D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2) AS OrderTitle,
 	[dbo].[GetAccTitle](D.OtherTotalID, D.OtherControlID, D.OtherDetailID1, D.OtherDetailID2) AS OtherTitle,
@@ -2042,7 +2042,9 @@ SELECT F.[Type], F.Number, F.UserNumber, F.[Date], F.SeriallID, F.PersonTotalID,
 	[dbo].[FARSI_DATE2](F.[Date]) AS DatePer, D.ID, D.FactorID, D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2,
 	D.Request, D.RequestUnit, D.NetPrice, D.TotalPrice, D.DocItemID, D.DocHeaderID, D.Status, D.OtherTotalID, D.OtherControlID,
 	D.OtherDetailID1, D.OtherDetailID2, D.Value2, D.Unit2 AS Unit, D.UpdateDate, D.Updater,
-	F.Paid, F.IsPermanent, F.SellType, F.VizitorTotalID, F.CostCenter, F.Project, F.TaxIns, F.TaxUID, F.[UID]
+	F.Paid, F.IsPermanent, F.SellType, F.VizitorTotalID, F.CostCenter, F.Project, F.TaxIns, F.TaxUID, F.[UID],
+	[dbo].[GetAccCode](D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2) AS OrderCode,
+	[dbo].[GetAccTitle](D.OrderTotalID, D.OrderControlID, D.OrderDetailID1, D.OrderDetailID2) AS OrderName
 FROM AccFactor F INNER JOIN AccFactorDetail D ON D.FactorID = F.ID
 GO
 -- Received cheques with the vouchers that hold them.
