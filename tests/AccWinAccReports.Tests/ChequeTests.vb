@@ -33,10 +33,10 @@ Public Class ChequeTests
         Return Application.OpenForms.OfType(Of ChequeShow).Single
     End Function
 
-    ''' <summary>The cheques the list shows, in its order: number, value, status.</summary>
+    ''' <summary>The cheques the list shows, in its order: number, value, status (its وضعیت column).</summary>
     Private Shared Function Lines(ByVal Show As Form) As String()
         Return Part(Of DataGridView)(Show, "grdMain").Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)).
-            Select(Function(v) String.Format("{0} {1:0} {2}", v("ChequeNo"), v("ChequeValue"), v("Status"))).ToArray
+            Select(Function(v) String.Format("{0} {1:0} {2}", v("ChequeNo"), v("ChequeValue"), v("TypeText"))).ToArray
     End Function
 
     ''' <summary>The cashed, uncashed and whole sums with the last cheque current (they run up to the current one).</summary>
@@ -89,6 +89,20 @@ Public Class ChequeTests
         Panel.txtDateFrom.DateValue = New DorraTia.PersianDate(#4/1/2024#)
         Panel.txtDateTo.DateValue = New DorraTia.PersianDate(#4/10/2024#)
         Assert.Equal({"101 500 0", "102 300 1"}, List(Panel.rbDateRange))
+    End Sub
+
+    ''' <summary>
+    ''' The list's weighted-mean button (راس گیری) opens the weighted mean of the received cheques:
+    ''' its base date is the day on which their value-weighted days come to zero, within half a
+    ''' day: 2024-04-10, where 500 x 9 + 300 x 0 - 200 x 21 = 300 over 1000 gives a mean of 0.3.
+    ''' </summary>
+    <Fact>
+    Public Sub ChequeWeightedMeanFindsTheBaseDate()
+        Part(Of Telerik.WinControls.UI.RadButton)(ShowCheques(True), "btnWeightedMean").PerformClick()
+        Dim Mean = Application.OpenForms.OfType(Of ChequeWeightedMean).Single
+        Assert.Equal(#4/10/2024#, Part(Of AccDate)(Mean, "txtBaseDate").DateValue.GeorgianValue.Date)
+        Assert.Equal("0.3", Part(Of Label)(Mean, "lblResult").Text)
+        Assert.Equal(1000D, Part(Of DorraTia.AccRialLabel)(Mean, "lblTotalSum").Value)
     End Sub
 
     ''' <summary>
