@@ -137,6 +137,21 @@ Partial Public Class AccDate
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono's MaskedTextBox clears its text whenever Mask is set, even to the mask it has; the date
+    ''' is written again under the new mask, as .NET keeps it.
+    ''' </summary>
+    Public Shadows Property Mask() As String
+        Get
+            Return MyBase.Mask
+        End Get
+        Set(ByVal value As String)
+            Dim HadDate As Boolean = MyBase.MaskCompleted
+            MyBase.Mask = value
+            If HadDate Then SetText()
+        End Set
+    End Property
+
     Protected Sub SetText()
         MyBase.Text = _Date.Value(IsShamsi, , Mask.Length = 8, "/")
         If IsShamsi Then

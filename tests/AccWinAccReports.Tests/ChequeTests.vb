@@ -101,6 +101,7 @@ Public Class ChequeTests
         Part(Of Telerik.WinControls.UI.RadButton)(ShowCheques(True), "btnWeightedMean").PerformClick()
         Dim Mean = Application.OpenForms.OfType(Of ChequeWeightedMean).Single
         Assert.Equal(#4/10/2024#, Part(Of AccDate)(Mean, "txtBaseDate").DateValue.GeorgianValue.Date)
+        Assert.Equal("1403/01/22", Part(Of AccDate)(Mean, "txtBaseDate").Text)
         Assert.Equal("0.3", Part(Of Label)(Mean, "lblResult").Text)
         Assert.Equal(1000D, Part(Of DorraTia.AccRialLabel)(Mean, "lblTotalSum").Value)
     End Sub
