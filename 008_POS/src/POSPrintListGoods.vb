@@ -595,7 +595,7 @@ Public Class POSPrintListGoods
             ItemOldFont = ItemFont
             ItemFont = New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio _
                                 , ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
-            gr.DrawString(Text, ItemFont, tmpBrsh, R, StrFormat)
+            POSPrint.DrawMillimetreText(gr, Text, ItemFont, tmpBrsh, R, StrFormat, _IsScreen)
 
             ItemFont.Dispose()
             ItemFont = ItemOldFont

@@ -1,0 +1,103 @@
+Imports Xunit
+Imports System.IO
+Imports System.Windows.Forms
+Imports AccWin.AccTools
+Imports POS
+
+''' <summary>
+''' What the POS prints on the machine's default printer: CUPS's PDF queue, whose pages land as
+''' PDF files in ~/PDF and are read back with pdftotext (README, .ci/run). The shop sells one
+''' good, Rice, at 4,100 (barcode 10001).
+''' </summary>
+Public Class ReceiptPrintTests
+    Implements IClassFixture(Of Company), IDisposable
+    Private Shared ReadOnly Pages As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+    Private Shared Prepared As String
+
+    Public Sub New(Db As Company)
+        If Prepared = Db.Name Then Return
+        Prepared = Db.Name
+        Db.Run("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('13', N'كالا', N'كالا'); " &
+               "INSERT INTO AccControl (Code, Title, TitleNoSpace) VALUES ('001', N'Rice', N'Rice'); " &
+               "INSERT INTO AccTotalControl (TotalID, ControlID) SELECT MAX(T.ID), MAX(C.ID) FROM AccTotal T, AccControl C; " &
+               "INSERT INTO AccWarehouseInfo (Type, AccID, PriceSell, BarCode, UpdateDate, TotalID, ControlID, DetailID1, DetailID2, TotalID1, ControlID1, DetailID11, DetailID21) " &
+               "SELECT 1, ControlID, 4100, '10001', GETDATE(), TotalID, ControlID, NULL, NULL, NULL, NULL, NULL, NULL FROM AccTotalControl")
+        SharedData.dsoAccounts.Clear()
+        SharedData.FindAccListClearCash()
+        AccWin.Startup.LoadData()
+        SharedData.AppConfig.POS.UseCode = AccTypes.CodeTypes.BarCode
+        SharedData.AppConfig.POS.CodeLen = 5
+        SharedData.AppConfig.Save()
+    End Sub
+
+    ''' <summary>The accounts the receipt looked up stay out of the next company's lookups.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SharedData.FindAccListClearCash()
+    End Sub
+
+    ''' <summary>The text of the page printed since Start that holds Mark (waits up to a minute for cups-pdf).</summary>
+    Private Shared Function PrintedPage(Start As Date, Mark As String) As String
+        For Try1 = 1 To 120
+            For Each Pdf In If(Directory.Exists(Pages), Directory.GetFiles(Pages, "*.pdf"), {})
+                If File.GetLastWriteTime(Pdf) < Start Then Continue For
+                Using p = Process.Start(New ProcessStartInfo("pdftotext", "-q """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim Text = p.StandardOutput.ReadToEnd
+                    p.WaitForExit()
+                    If Text.Contains(Mark) Then Return Text
+                End Using
+            Next
+            Threading.Thread.Sleep(500)
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Save (F2) at the terminal prints the sale's receipt straight to the default printer: the
+    ''' page holds the good's title and its line's total (3 x 4,100).
+    ''' </summary>
+    <Fact>
+    Public Sub SavedSalePrintsItsReceipt()
+        Dim Start = Now
+        Using Answer As New Dialogs, Sale As New POSForm
+            AddHandler Sale.Shown, Sub()
+                                       Sale.Controls.Find("txtOrderCode", True)(0).Text = "100013"
+                                       For Each Name In {"btnAdd", "btnSave", "btnEnd"}
+                                           CType(Sale.Controls.Find(Name, True)(0), Button).PerformClick()
+                                       Next
+                                   End Sub
+            Sale.ShowDialog()
+        End Using
+        Assert.Contains("12/300", PrintedPage(Start, "Rice"))
+    End Sub
+
+    ''' <summary>
+    ''' The cash desk's printouts, printed straight as their screens print them (POSCash's cash
+    ''' print, a Shift-click on the sales and cash lists' print, the goods list), hold their
+    ''' amounts: the drawer's balance, a sale's cash, a cash action's value, a good's title and price.
+    ''' </summary>
+    <Fact>
+    Public Sub CashDeskPrintoutsHoldTheirAmounts()
+        Dim Data As New dsPOS, Day = #3/20/2024 10:00:00 AM#
+        Data.POSMain.AddPOSMainRow(0, 0, 8, Day, 0, 0, 0, 0, "", 0, False, 0, 43000, Day, 1, Day, 0, "يك", Nothing, Nothing, Nothing, "", False, "admin", "", Nothing, Nothing)
+        Data.POSCash.AddPOSCashRow(Day, POSCash.CashTypes.PayCash, 65000, Day, 1, 0, Nothing, Nothing, "", "admin", "", False, 0, 0, "يك")
+        Dim Start = Now
+        Using Answer As New Dialogs
+            Using Print As New POSPrintCash
+                Print.ShowDialog(9, 86000D, False, True)
+            End Using
+            Using Print As New POSPrintList
+                Print.ShowDialog(Data.POSMain, False, True)
+            End Using
+            Using Print As New POSPrintCashList
+                Print.ShowDialog(Data.POSCash, False, True)
+            End Using
+            Using Print As New POSPrintListGoods
+                Print.ShowDialog(False, True)
+            End Using
+        End Using
+        For Each Amount In {"86/000", "43/000", "65/000"}
+            Assert.Contains(Amount, PrintedPage(Start, Amount))
+        Next
+        Assert.Contains("4/100", PrintedPage(Start, "Rice"))
+    End Sub
+End Class
