@@ -89,7 +89,10 @@ namespace CrystalDecisions.CrystalReports.Engine
 
         private void PrintPage(object sender, PrintPageEventArgs e)
         {
-            Rectangle area = e.MarginBounds;
+            // Laid out in points: libgdiplus puts text in a box in the printer's device units
+            // (points) whatever the page unit, and would show none in hundredths of an inch.
+            e.Graphics.PageUnit = GraphicsUnit.Point;
+            Rectangle area = Rectangle.Round(new RectangleF(e.MarginBounds.X * 0.72f, e.MarginBounds.Y * 0.72f, e.MarginBounds.Width * 0.72f, e.MarginBounds.Height * 0.72f));
             int lineHeight = (int)Math.Ceiling(font.GetHeight(e.Graphics)) + 2;
             if (pages == null) pages = Paginate(Math.Max(3, area.Height / lineHeight));
             if (page > pages.Count) { e.HasMorePages = false; return; }
