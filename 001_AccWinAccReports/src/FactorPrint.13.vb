@@ -59,6 +59,8 @@ Partial Public Class FactorPrint
         SetPaper(PrintDialog1.PrinterSettings, Paper)
         If Not IsAutoPrint AndAlso PrintDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+        ' The page takes the paper and orientation SetPaper gave (Mono keeps the document's own).
+        PrintDocument1.DefaultPageSettings = PrintDocument1.PrinterSettings.DefaultPageSettings
         Select Case PrintDocument1.PrinterSettings.PrintRange
             Case PrintRange.AllPages : If cbPageNumber.Items.Count > 0 Then cbPageNumber.SelectedIndex = 0
             Case PrintRange.SomePages : If cbPageNumber.Items.Count >= PrintDocument1.PrinterSettings.FromPage Then cbPageNumber.SelectedIndex = PrintDocument1.PrinterSettings.FromPage - 1
@@ -96,6 +98,9 @@ Partial Public Class FactorPrint
         End Using
         MainRow = dsMain.AccFactor.FindByID(ID)
         If MainRow Is Nothing Then Exit Sub
+        ' The buyer's name is his account's title, as FactorPrintM gives it.
+        Dim Buyer = SharedData.FindAccListRow(MainRow.PersonTotalID, MainRow.PersonControlID, MainRow.PersonDetailID1, MainRow.PersonDetailID2, False, False)
+        If Buyer IsNot Nothing Then MainRow.PersonName = Buyer.Title
         DefineType = Type
         IsAutoPrint = AutoPrint
         dsDefinition.Merge(Common.GetSmallList(DefineType + DefineTypeAdd))

@@ -105,10 +105,13 @@ Partial Public Class FactorPrintM
 
     If IsAutoPrint Then
       PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+      ' The page takes the paper and orientation set above (Mono keeps the document's own).
+      PrintDocument1.DefaultPageSettings = PrintDocument1.PrinterSettings.DefaultPageSettings
       PrintDocument1.Print()
     Else
       If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
         PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+        PrintDocument1.DefaultPageSettings = PrintDocument1.PrinterSettings.DefaultPageSettings
         If PrintDocument1.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.AllPages Then
           ' Printing all pages starts from the first page, whatever page was being previewed.
           If cbPageNumber.SelectedIndex <> 0 Then cbPageNumber.SelectedIndex = 0

@@ -5,16 +5,18 @@ Imports AccWin.AccTools
 Imports POS
 
 ''' <summary>
-''' What the POS prints on the machine's default printer: CUPS's PDF queue, whose pages land as
-''' PDF files in ~/PDF and are read back with pdftotext (README, .ci/run). The shop sells one
-''' good, Rice, at 4,100 (barcode 10001).
+''' What the POS and the invoices print on the machine's default printer: CUPS's PDF queue, whose
+''' pages land as PDF files in ~/PDF and are read back with pdftotext (README, .ci/run). The shop
+''' sells one good, Rice, at 4,100 (barcode 10001); sales invoice 1 sold 5 of it to Customer Ali.
 ''' </summary>
-Public Class ReceiptPrintTests
+Public Class PrintTests
     Implements IClassFixture(Of Company), IDisposable
     Private Shared ReadOnly Pages As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
     Private Shared Prepared As String
+    Private ReadOnly Db As Company
 
     Public Sub New(Db As Company)
+        Me.Db = Db
         If Prepared = Db.Name Then Return
         Prepared = Db.Name
         Db.Run("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('13', N'كالا', N'كالا'); " &
@@ -22,6 +24,9 @@ Public Class ReceiptPrintTests
                "INSERT INTO AccTotalControl (TotalID, ControlID) SELECT MAX(T.ID), MAX(C.ID) FROM AccTotal T, AccControl C; " &
                "INSERT INTO AccWarehouseInfo (Type, AccID, PriceSell, BarCode, UpdateDate, TotalID, ControlID, DetailID1, DetailID2, TotalID1, ControlID1, DetailID11, DetailID21) " &
                "SELECT 1, ControlID, 4100, '10001', GETDATE(), TotalID, ControlID, NULL, NULL, NULL, NULL, NULL, NULL FROM AccTotalControl")
+        Db.Run("INSERT INTO AccTotal (Code, Title, TitleNoSpace) VALUES ('14', N'Customer Ali', N'CustomerAli'); " &
+               "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) SELECT 1, 1, GETDATE(), MAX(ID) FROM AccTotal; " &
+               "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, OrderControlID, Request, NetPrice, TotalPrice) SELECT MAX(F.ID), MAX(TC.TotalID), MAX(TC.ControlID), 5, 4100, 20500 FROM AccFactor F, AccTotalControl TC")
         SharedData.dsoAccounts.Clear()
         SharedData.FindAccListClearCash()
         AccWin.Startup.LoadData()
@@ -30,7 +35,7 @@ Public Class ReceiptPrintTests
         SharedData.AppConfig.Save()
     End Sub
 
-    ''' <summary>The accounts the receipt looked up stay out of the next company's lookups.</summary>
+    ''' <summary>The accounts the prints looked up stay out of the next company's lookups.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         SharedData.FindAccListClearCash()
     End Sub
@@ -99,5 +104,28 @@ Public Class ReceiptPrintTests
             Assert.Contains(Amount, PrintedPage(Start, Amount))
         Next
         Assert.Contains("4/100", PrintedPage(Start, "Rice"))
+    End Sub
+
+    ''' <summary>
+    ''' The sales invoice printed straight from the invoice list, alone (FactorPrint) and with the
+    ''' marked ones (FactorPrintM), comes out whole on its landscape A4 page: the buyer at its right
+    ''' edge, the good's line and the sum.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoicePrintsWhole()
+        Dim ID = CLng(Db.Table("SELECT MAX(ID) FROM AccFactor").Rows(0)(0)), Invoice As New AccWinData.dsFactor
+        Using Factor As New AccWin.AccReports.Factor
+            Factor.FillByID(ID, Invoice, False)
+        End Using
+        For Each Print As Action In {Sub() Call New AccWin.AccReports.FactorPrint().Show(ID, AccTypes.FactorType.Factor, True),
+                                     Sub() Call New AccWin.AccReports.FactorPrintM().Show({Invoice.AccFactor.FindByID(ID)}, AccTypes.FactorType.Factor, True)}
+            Dim Start = Now
+            Using Answer As New Dialogs
+                Print()
+                Application.DoEvents()
+            End Using
+            Dim Page = PrintedPage(Start, "Customer Ali")
+            Assert.True(Page.Contains("Rice") AndAlso Page.Contains("20,500"), Page)
+        Next
     End Sub
 End Class
