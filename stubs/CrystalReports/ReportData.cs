@@ -49,13 +49,15 @@ namespace CrystalDecisions.CrystalReports.Engine
         }
     }
 
-    /// <summary>Prints a report as its parameter lines followed by its rows in equal columns.</summary>
+    /// <summary>Prints a report as its parameter lines followed by its rows in columns as wide as
+    /// their values.</summary>
     internal class ReportPrinter
     {
         private readonly ReportDocument report;
         private readonly DataView view;
         private readonly Font font = new Font("Tahoma", 9f);
         private List<List<string[]>> pages;
+        private float[] widths;
         private int page, lastPage;
 
         private ReportPrinter(ReportDocument report)
@@ -95,18 +97,33 @@ namespace CrystalDecisions.CrystalReports.Engine
             Rectangle area = Rectangle.Round(new RectangleF(e.MarginBounds.X * 0.72f, e.MarginBounds.Y * 0.72f, e.MarginBounds.Width * 0.72f, e.MarginBounds.Height * 0.72f));
             int lineHeight = (int)Math.Ceiling(font.GetHeight(e.Graphics)) + 2;
             if (pages == null) pages = Paginate(Math.Max(3, area.Height / lineHeight));
+            if (widths == null) widths = ColumnWidths(e.Graphics, area.Width);
             if (page > pages.Count) { e.HasMorePages = false; return; }
             StringFormat format = new StringFormat(StringFormatFlags.DirectionRightToLeft | StringFormatFlags.NoWrap) { Trimming = StringTrimming.EllipsisCharacter };
             int y = area.Top;
             foreach (string[] line in pages[page - 1])
             {
-                int width = area.Width / line.Length;
+                float x = area.Right;
                 for (int c = 0; c < line.Length; c++)
-                    e.Graphics.DrawString(line[c], font, Brushes.Black, new RectangleF(area.Right - (c + 1) * width, y, width, lineHeight), format);
+                {
+                    float width = line.Length == 1 ? area.Width : widths[c];
+                    x -= width;
+                    e.Graphics.DrawString(line[c], font, Brushes.Black, new RectangleF(x, y, width, lineHeight), format);
+                }
                 y += lineHeight;
             }
             page++;
             e.HasMorePages = page <= pages.Count && page <= lastPage;
+        }
+
+        /// <summary>Each column's share of the width: as its widest value (a caption gives way), all
+        /// of them filling the print area.</summary>
+        private float[] ColumnWidths(Graphics g, float total)
+        {
+            if (view == null) return new float[0];
+            float[] w = view.Table.Columns.Cast<DataColumn>().Select(col => 4 + view.Cast<DataRowView>()
+                .Select(r => g.MeasureString(Convert.ToString(r.Row[col]), font).Width).DefaultIfEmpty(0).Max()).ToArray();
+            return w.Select(x => x * total / w.Sum()).ToArray();
         }
 
         /// <summary>Pages of lines: the parameters on the first page, then the rows, the column

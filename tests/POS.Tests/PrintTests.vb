@@ -5,9 +5,10 @@ Imports AccWin.AccTools
 Imports POS
 
 ''' <summary>
-''' What the POS and the invoices print on the machine's default printer: CUPS's PDF queue, whose
-''' pages land as PDF files in ~/PDF and are read back with pdftotext (README, .ci/run). The shop
-''' sells one good, Rice, at 4,100 (barcode 10001); sales invoice 1 sold 5 of it to Customer Ali.
+''' What the POS, the invoices and the report viewer print on the machine's default printer: CUPS's
+''' PDF queue, whose pages land as PDF files in ~/PDF and are read back with pdftotext (README,
+''' .ci/run). The shop sells one good, Rice, at 4,100 (barcode 10001); sales invoice 1 sold 5 of
+''' it to Customer Ali.
 ''' </summary>
 Public Class PrintTests
     Implements IClassFixture(Of Company), IDisposable
@@ -127,5 +128,30 @@ Public Class PrintTests
             Dim Page = PrintedPage(Start, "Customer Ali")
             Assert.True(Page.Contains("Rice") AndAlso Page.Contains("20,500"), Page)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' The general balance, printed from its print window (the report viewer's print), holds the
+    ''' balance's rows: voucher 1 moved 777,000 from the goods (13) to Customer Ali (14).
+    ''' </summary>
+    <Fact>
+    Public Sub BalancePrintHoldsItsRows()
+        Db.Run("INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (1, GETDATE(), 1); " &
+               "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT (SELECT MAX(ID) FROM AccDocHeader), ID, CASE Code WHEN '14' THEN 777000 ELSE 0 END, CASE Code WHEN '14' THEN 0 ELSE 777000 END FROM AccTotal")
+        Dim Start = Now
+        Using Answer As New Dialogs, Panel As New AccWin.AccReports.BalancePanel
+            Panel.Show(AccTypes.BookType.BkTarazKol)
+            CType(Panel.Controls.Find("btnShow", True)(0), Object).PerformClick()
+            Using Balance = Application.OpenForms.OfType(Of AccWin.AccReports.BalanceShow).Single
+                CType(Balance.Controls.Find("btnPrint", True)(0), Object).PerformClick()
+                Using Print = Application.OpenForms.OfType(Of AccWin.AccReports.BalancePrint).Single
+                    CType(Print.Controls.Find("btnPrint", True)(0), Button).PerformClick()
+                End Using
+            End Using
+        End Using
+        ' Both accounts' rows hold the amount as turnover and as remainder; Customer Ali's title is
+        ' whole (pdftotext may put spaces into it).
+        Dim Page = PrintedPage(Start, "777000")
+        Assert.True(Page.Split({"777000"}, StringSplitOptions.None).Length = 5 AndAlso Page.Replace(" ", "").Contains("CustomerAli"), Page)
     End Sub
 End Class
