@@ -106,7 +106,7 @@ Partial Public Class FactorPrint
             ' drawing.
             Dim PF = New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
 
-            DrawMillimetreText(gr, Text, PF, Br, RF, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, PF, Br, RF, StrFormat, _IsScreen)
 
 
             PF.Dispose()
@@ -126,20 +126,6 @@ Partial Public Class FactorPrint
 
     End Function
 
-    ''' <summary>
-    ''' Draws Text in a box given in millimetres at the page scale. libgdiplus lays a box out in
-    ''' device units whatever the page unit (pixels on screen, points on the printer), so a box in
-    ''' millimetres shows no text: it is drawn in device units, and the millimetres come back.
-    ''' </summary>
-    Friend Shared Sub DrawMillimetreText(gr As Graphics, Text As String, f As Font, b As Brush, r As RectangleF, Format As StringFormat, IsScreen As Boolean)
-        Dim Scale As Single = gr.PageScale
-        Dim PerMM As Single = If(IsScreen, gr.DpiX, 72) * Scale / 25.4F
-        gr.PageUnit = If(IsScreen, GraphicsUnit.Pixel, GraphicsUnit.Point)
-        gr.PageScale = 1
-        gr.DrawString(Text, f, b, New RectangleF(r.X * PerMM, r.Y * PerMM, r.Width * PerMM, r.Height * PerMM), Format)
-        gr.PageUnit = GraphicsUnit.Millimeter
-        gr.PageScale = Scale
-    End Sub
 
     Function DrawTextWithRec(gr As Graphics, IsActive As Boolean, ItemFont As Font, Loc As Rectangle, Text As String, Container As Rectangle, MaxDigit As Integer) As Boolean
         Text = Text.Trim()
@@ -184,7 +170,7 @@ Partial Public Class FactorPrint
                 ' Boxes are filled from the right: with Text "123" and MaxDigit 5, boxes 3 to 5
                 ' get '1', '2', '3' and boxes 1 and 2 stay empty. Characters beyond MaxDigit on
                 ' the left are dropped.
-                If (MaxDigit - i + 1) <= Text.Length Then DrawMillimetreText(gr, Text.Substring(Text.Length - MaxDigit + i - 1, 1), PF, Br, RF, StrFormat, _IsScreen)
+                If (MaxDigit - i + 1) <= Text.Length Then Common.DrawMillimetreText(gr, Text.Substring(Text.Length - MaxDigit + i - 1, 1), PF, Br, RF, StrFormat, _IsScreen)
                 RF.X += RF.Width
             Next
 

@@ -111,7 +111,7 @@ Partial Public Class FactorPrintM
         rec.Height = Loc.Height
         If rec.Width > 0 Then
             Dim usefont As New Drawing.Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
-            FactorPrint.DrawMillimetreText(gr, Text, usefont, useBr, rec, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, usefont, useBr, rec, StrFormat, _IsScreen)
             usefont.Dispose()
             If DefineFactor AndAlso IsActive Then DrawRoundedRectangle(gr, ActivePen, rec, AccTools.SharedData.AppConfig.Factor.PrintRecCorners)
         Else
@@ -164,7 +164,7 @@ Partial Public Class FactorPrintM
                 ' Digits are right-aligned: box T shows character Length - MaxDigit + T - 1. "42"
                 ' in 5 boxes fills only boxes 4 and 5, and "123456" in 5 boxes shows "23456",
                 ' dropping the leading characters.
-                If MaxDigit - T + 1 <= Text.Length Then FactorPrint.DrawMillimetreText(gr, Text.Substring(Text.Length - MaxDigit + T - 1, 1), usefont, useBr, rec, StrFormat, _IsScreen)
+                If MaxDigit - T + 1 <= Text.Length Then Common.DrawMillimetreText(gr, Text.Substring(Text.Length - MaxDigit + T - 1, 1), usefont, useBr, rec, StrFormat, _IsScreen)
                 rec.X += rec.Width
             Next
             usefont.Dispose()

@@ -506,7 +506,7 @@ Partial Public Class POSPrint
             ' A scaled font is made for each call and disposed right after drawing.
             Dim f As New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
 
-            DrawMillimetreText(gr, Text, f, SbrShcol, r, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, f, SbrShcol, r, StrFormat, _IsScreen)
             f.Dispose()
             If DefinePOS AndAlso IsActive Then
                 gr.DrawRectangle(ActivePen, r.X, r.Y, r.Width, r.Height)
@@ -521,20 +521,6 @@ Partial Public Class POSPrint
         Return True
     End Function
 
-    ''' <summary>
-    ''' Draws Text in a box given in millimetres at the page scale. libgdiplus lays a box out in
-    ''' device units whatever the page unit (pixels on screen, points on the printer), so a box in
-    ''' millimetres shows no text: it is drawn in device units, and the millimetres come back.
-    ''' </summary>
-    Friend Shared Sub DrawMillimetreText(ByVal gr As Graphics, ByVal Text As String, ByVal f As Font, ByVal b As Brush, ByVal r As RectangleF, ByVal Format As StringFormat, ByVal IsScreen As Boolean)
-        Dim Scale As Single = gr.PageScale
-        Dim PerMM As Single = If(IsScreen, gr.DpiX, 72) * Scale / 25.4F
-        gr.PageUnit = If(IsScreen, GraphicsUnit.Pixel, GraphicsUnit.Point)
-        gr.PageScale = 1
-        gr.DrawString(Text, f, b, New RectangleF(r.X * PerMM, r.Y * PerMM, r.Width * PerMM, r.Height * PerMM), Format)
-        gr.PageUnit = GraphicsUnit.Millimeter
-        gr.PageScale = Scale
-    End Sub
     Function DrawImage(ByVal gr As Graphics, ByVal IsActive As Boolean, ByVal Loc As Rectangle, ByVal ImageFile As String) As Boolean
         ' Outside definition mode a logo box of 2 or less is skipped. A missing file draws
         ' nothing, but the selection outline is still shown.

@@ -420,7 +420,7 @@ XCheck:
             ' A scaled copy of the font is made for each call and disposed right after, leaving
             ' the layout font untouched.
             Dim TmpFont As New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
-            POSPrint.DrawMillimetreText(gr, Text, TmpFont, BrushType, R, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, TmpFont, BrushType, R, StrFormat, _IsScreen)
             TmpFont.Dispose()
             If DefinePOS AndAlso IsActive Then gr.DrawRectangle(ActivePen, R.X, R.Y, R.Width, R.Height)
 

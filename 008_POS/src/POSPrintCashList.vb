@@ -648,7 +648,7 @@ Public Class POSPrintCashList
             ' draws only a marker line, in layout mode.
             FnTmp = New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio,
                             ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
-            POSPrint.DrawMillimetreText(gr, Text, FnTmp, Br, rec, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, FnTmp, Br, rec, StrFormat, _IsScreen)
 
             FnTmp.Dispose()
             If DefinePOS AndAlso IsActive Then gr.DrawRectangle(ActivePen, rec.X, rec.Y, rec.Width, rec.Height)

@@ -611,7 +611,7 @@ Public Class POSPrintList
             ' string.
             F = New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
 
-            POSPrint.DrawMillimetreText(gr, Text, F, Brs, ExRec, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, F, Brs, ExRec, StrFormat, _IsScreen)
             F.Dispose()
 
             If DefinePOS AndAlso IsActive Then

@@ -595,7 +595,7 @@ Public Class POSPrintListGoods
             ItemOldFont = ItemFont
             ItemFont = New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio _
                                 , ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
-            POSPrint.DrawMillimetreText(gr, Text, ItemFont, tmpBrsh, R, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, ItemFont, tmpBrsh, R, StrFormat, _IsScreen)
 
             ItemFont.Dispose()
             ItemFont = ItemOldFont

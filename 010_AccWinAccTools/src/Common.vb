@@ -2704,4 +2704,18 @@ Public Class Common
         End Select
         Return Name
     End Function
+    ''' <summary>
+    ''' Draws Text in a box given in millimetres at the page scale. libgdiplus lays a box out in
+    ''' device units whatever the page unit (pixels on screen, points on the printer), so a box in
+    ''' millimetres shows no text: it is drawn in device units, and the millimetres come back.
+    ''' </summary>
+    Public Shared Sub DrawMillimetreText(ByVal gr As Graphics, ByVal Text As String, ByVal f As Font, ByVal b As Brush, ByVal r As RectangleF, ByVal Format As StringFormat, ByVal IsScreen As Boolean)
+        Dim Scale As Single = gr.PageScale
+        Dim PerMM As Single = If(IsScreen, gr.DpiX, 72) * Scale / 25.4F
+        gr.PageUnit = If(IsScreen, GraphicsUnit.Pixel, GraphicsUnit.Point)
+        gr.PageScale = 1
+        gr.DrawString(Text, f, b, New RectangleF(r.X * PerMM, r.Y * PerMM, r.Width * PerMM, r.Height * PerMM), Format)
+        gr.PageUnit = GraphicsUnit.Millimeter
+        gr.PageScale = Scale
+    End Sub
 End Class

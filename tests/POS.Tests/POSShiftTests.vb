@@ -1,6 +1,5 @@
 Imports Xunit
 Imports System.Drawing
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports AccWin.AccTools
 Imports POS
@@ -40,12 +39,6 @@ Public Class POSShiftTests
         Db.Run("DELETE FROM POSDetail; DELETE FROM POSMain; DELETE FROM POSCash; DELETE FROM AccDocItem WHERE Description LIKE N'فروشگاه%'")
     End Sub
 
-    Private Shared Function Part(Of T)(Owner As Object, Name As String) As T
-        Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim p = Owner.GetType.GetProperty(Name, Flags)
-        Return CType(If(p IsNot Nothing, p.GetValue(Owner), Owner.GetType.GetField(Name, Flags).GetValue(Owner)), T)
-    End Function
-
     ''' <summary>The POS lines of the voucher whose description starts so, as "account: debit/credit".</summary>
     Private Function Lines(Description As String) As String()
         Return Db.Table("SELECT C.Title, I.Debit, I.Credit FROM AccDocItem I JOIN AccControl C ON C.ID = I.ControlID WHERE I.Description LIKE N'" & Description & "%'").Rows.Cast(Of DataRow).
@@ -76,11 +69,11 @@ Public Class POSShiftTests
         Using D As New Dialogs, Cash As New POSCash
             Cash.Show()
             Application.DoEvents()
-            Assert.Equal({212000D, 300D}, {Part(Of DorraTia.AccNumber)(Cash, "txtPayCash").Value, Part(Of DorraTia.AccNumber)(Cash, "txtPayDiscont").Value})
-            Part(Of DorraTia.AccNumber)(Cash, "txtCashAdd").Value = 50000
-            Part(Of Button)(Cash, "btnCashSave").PerformClick()
+            Assert.Equal({212000D, 300D}, {POSTests.Part(Of DorraTia.AccNumber)(Cash, "txtPayCash").Value, POSTests.Part(Of DorraTia.AccNumber)(Cash, "txtPayDiscont").Value})
+            POSTests.Part(Of DorraTia.AccNumber)(Cash, "txtCashAdd").Value = 50000
+            POSTests.Part(Of Button)(Cash, "btnCashSave").PerformClick()
             Assert.Equal({"اضافه: 0/50000", "صندوق: 50000/0"}, Lines("فروشگاه: بابت اضافه"))
-            Part(Of Button)(Cash, "btnEndShift").PerformClick()
+            POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
             Assert.Empty(D.Seen)
         End Using
         Assert.Equal({"4: 50000", "0: 212000"}, Db.Table("SELECT Action, Value FROM POSCash ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & ": " & CDec(r(1)).ToString("0")))
@@ -99,7 +92,7 @@ Public Class POSShiftTests
             Using D As New Dialogs, Cash As New POSCash
                 Cash.Show()
                 Application.DoEvents()
-                Part(Of Button)(Cash, "btnEndShift").PerformClick()
+                POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
                 Assert.Empty(D.Seen)
             End Using
         Finally
@@ -118,7 +111,7 @@ Public Class POSShiftTests
         Using D As New Dialogs, Doc As New POSDocPanel
             Doc.Show()
             Application.DoEvents()
-            Assert.Equal(1D, Part(Of NumericUpDown)(Doc, "NumDocNumber").Value)
+            Assert.Equal(1D, POSTests.Part(Of NumericUpDown)(Doc, "NumDocNumber").Value)
             Doc.btnStart.PerformClick()
             Assert.Empty(D.Seen)
         End Using
@@ -144,15 +137,15 @@ Public Class POSShiftTests
             Using Sale As New POSForm
                 AddHandler Sale.Shown, Sub()
                                            For Each Code In {"100014", "100023"}
-                                               Part(Of TextBox)(Sale, "txtOrderCode").Text = Code
-                                               Part(Of Button)(Sale, "btnAdd").PerformClick()
+                                               POSTests.Part(Of TextBox)(Sale, "txtOrderCode").Text = Code
+                                               POSTests.Part(Of Button)(Sale, "btnAdd").PerformClick()
                                            Next
-                                           Part(Of Button)(Sale, "btnPrint").PerformClick()
-                                           Part(Of Button)(Sale, "btnSave").PerformClick()
-                                           Part(Of Button)(Sale, "btnEnd").PerformClick()
+                                           POSTests.Part(Of Button)(Sale, "btnPrint").PerformClick()
+                                           POSTests.Part(Of Button)(Sale, "btnSave").PerformClick()
+                                           POSTests.Part(Of Button)(Sale, "btnEnd").PerformClick()
                                        End Sub
                 Sale.ShowDialog()
-                Assert.Equal(1D, Part(Of DorraTia.AccRialLabel)(Sale, "lblPrevNum").Value)
+                Assert.Equal(1D, POSTests.Part(Of DorraTia.AccRialLabel)(Sale, "lblPrevNum").Value)
             End Using
         Finally
             closer.Stop()
@@ -166,13 +159,13 @@ Public Class POSShiftTests
     ''' quantity and title cells of the two item rows (their borders left out).
     ''' </summary>
     Private Shared Function InkInItemCells(Print As POSPrint) As IEnumerable(Of Integer)
-        Dim Paper = Part(Of Panel)(Print, "pnlPaper")
+        Dim Paper = POSTests.Part(Of Panel)(Print, "pnlPaper")
         Dim Ink As New List(Of Integer)
         Using Image As New Bitmap(Paper.Width, Paper.Height)
             Paper.DrawToBitmap(Image, New Rectangle(0, 0, Paper.Width, Paper.Height))
             ' The layout as that drawing left it.
-            Dim POS = Part(Of POSPrint.POSDefinitionType)(Print, "ActivePOS")
-            Dim Scale = 96 / 25.4 * Part(Of Single)(Print, "ZoomRatio")
+            Dim POS = POSTests.Part(Of POSPrint.POSDefinitionType)(Print, "ActivePOS")
+            Dim Scale = 96 / 25.4 * POSTests.Part(Of Single)(Print, "ZoomRatio")
             With POS
                 For Row = 0 To 1
                     Dim Top = .Margin.Top + .DetailLoc.Y + .DetailTitleHeight + Row * .ItemHeight

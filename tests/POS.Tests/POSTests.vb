@@ -12,7 +12,7 @@ Public Class POSTests
         Me.Db = Db
     End Sub
 
-    Private Shared Function Part(Of T)(Owner As Object, Name As String) As T
+    Friend Shared Function Part(Of T)(Owner As Object, Name As String) As T
         Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
         Dim p = Owner.GetType.GetProperty(Name, Flags)
         Return CType(If(p IsNot Nothing, p.GetValue(Owner), Owner.GetType.GetField(Name, Flags).GetValue(Owner)), T)
