@@ -41,13 +41,14 @@ Public Class PrintTests
         SharedData.FindAccListClearCash()
     End Sub
 
-    ''' <summary>The text of the page printed since Start that holds Mark (waits up to a minute for cups-pdf).</summary>
+    ''' <summary>The text of the page printed since Start that holds Mark, without the spaces that
+    ''' pdftotext may put between a word's letters (waits up to a minute for cups-pdf).</summary>
     Private Shared Function PrintedPage(Start As Date, Mark As String) As String
         For Try1 = 1 To 120
             For Each Pdf In If(Directory.Exists(Pages), Directory.GetFiles(Pages, "*.pdf"), {})
                 If File.GetLastWriteTime(Pdf) < Start Then Continue For
                 Using p = Process.Start(New ProcessStartInfo("pdftotext", "-q """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-                    Dim Text = p.StandardOutput.ReadToEnd
+                    Dim Text = p.StandardOutput.ReadToEnd.Replace(" ", "")
                     p.WaitForExit()
                     If Text.Contains(Mark) Then Return Text
                 End Using
@@ -125,7 +126,7 @@ Public Class PrintTests
                 Print()
                 Application.DoEvents()
             End Using
-            Dim Page = PrintedPage(Start, "Customer Ali")
+            Dim Page = PrintedPage(Start, "CustomerAli")
             Assert.True(Page.Contains("Rice") AndAlso Page.Contains("20,500"), Page)
         Next
     End Sub
@@ -149,9 +150,8 @@ Public Class PrintTests
                 End Using
             End Using
         End Using
-        ' Both accounts' rows hold the amount as turnover and as remainder; Customer Ali's title is
-        ' whole (pdftotext may put spaces into it).
+        ' Both accounts' rows hold the amount as turnover and as remainder; Customer Ali's title is whole.
         Dim Page = PrintedPage(Start, "777000")
-        Assert.True(Page.Split({"777000"}, StringSplitOptions.None).Length = 5 AndAlso Page.Replace(" ", "").Contains("CustomerAli"), Page)
+        Assert.True(Page.Split({"777000"}, StringSplitOptions.None).Length = 5 AndAlso Page.Contains("CustomerAli"), Page)
     End Sub
 End Class
