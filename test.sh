@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Runs the xunit tests under Mono (GUI tests under Xvfb), one process per test assembly,
-# and prints "N passed, N failed" last.
+# and prints "N passed, N failed" last. The Xvfb screen is a laptop's 1366x768, on which some dialogs are larger than the screen.
 set -uo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
@@ -11,7 +11,7 @@ if [ ${#dlls[@]} -eq 0 ] || [ -z "$runner" ]; then echo "0 passed, 0 failed"; ex
 rm -f bin/tests/*.results.xml
 rc=0
 run() { # Mono may hang unloading a test AppDomain after the tests ended: then the run is repeated without one.
-  xvfb-run -a -s "-screen 0 1920x1080x24" timeout -k 10 "$2" mono "$runner" "$1" -noshadow -parallel none \
+  xvfb-run -a -s "-screen 0 1366x768x24" timeout -k 10 "$2" mono "$runner" "$1" -noshadow -parallel none \
     -xml "${1%.dll}.results.xml" "${@:3}"
 }
 for dll in "${dlls[@]}"; do

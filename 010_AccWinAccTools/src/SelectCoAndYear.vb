@@ -309,9 +309,11 @@ Public Class SelectCoAndYear
         Me.Close()
     End Sub
 
-    Private Sub Main_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        ' The list is loaded on the first paint so the form is visible while the server is
-        ' queried. Load has already copied the settings by then.
+    Private Sub Main_Paint(sender As Object, e As System.EventArgs) Handles MyBase.Paint, MyBase.Shown
+        ' The list is loaded when the form first shows or paints, so the form is visible while the
+        ' server is queried. Load has already copied the settings by then. Shown is needed because
+        ' no Paint comes for the form itself while all of its own surface is covered or off screen,
+        ' as when Mono centres it larger than the screen.
         If FirstPaint Then
             FirstPaint = False
             ReffreshList()

@@ -15,15 +15,18 @@ Public Class SelectCoAndYearTests
                 Cmd.Connection.Close()
             End Using
             Using F As New SelectCoAndYear(1)
-                F.Show()
-                ' The list is made at the first paint.
-                F.Refresh()
-                Dim Listed = F.Controls.Find("pnlMain", True)(0).Controls.OfType(Of Button).Where(Function(B) {Empty.Name, WithOrders.Name}.Contains(CType(B.Tag, SelectCoAndYear.DatabaseInfo).Name)).ToList
-                Dim Company = Assert.Single(Listed)
-                Assert.Equal(CompanyDatabase.CompanyName & " سال 1385 - (تعداد 1)", Company.Text)
-                Company.PerformClick()
+                ' Opened as a caller opens it; a second after it shows, the listed company is pressed.
+                Dim Listed As List(Of Button) = Nothing
+                Dim Look As New Timer With {.Interval = 1000}
+                AddHandler Look.Tick, Sub()
+                                          Look.Stop()
+                                          Listed = F.Controls.Find("pnlMain", True)(0).Controls.OfType(Of Button).Where(Function(B) {Empty.Name, WithOrders.Name}.Contains(CType(B.Tag, SelectCoAndYear.DatabaseInfo).Name)).ToList
+                                          If Listed.Count = 1 Then Listed(0).PerformClick() Else F.Close()
+                                      End Sub
+                Look.Start()
+                Assert.Equal(DialogResult.OK, F.ShowDialog())
+                Assert.Equal(CompanyDatabase.CompanyName & " سال 1385 - (تعداد 1)", Assert.Single(Listed).Text)
                 Assert.Equal(WithOrders.Name, F.SelectedDataBase)
-                Assert.Equal(DialogResult.OK, F.DialogResult)
             End Using
         End Using
     End Sub
