@@ -97,7 +97,9 @@ namespace DorraTia
 				hHook = SetWindowsHookEx(WH_CBT, delProc, intPtrInstance, intThreadID);
 			}
 			catch (TypeLoadException) { }
-			return System.Windows.Forms.MessageBox.Show(Prompt, Title, buttons, icon, DefaultButton, options);
+			DialogResult result = System.Windows.Forms.MessageBox.Show(Prompt, Title, buttons, icon, DefaultButton, options);
+			GC.KeepAlive(delProc);
+			return result;
 		}
 
 		public static DialogResult Show(string Prompt, string Title, MessageBoxButtons buttons, MessageBoxIcon icon, MessageBoxDefaultButton DefaultButton)
