@@ -92,6 +92,12 @@ namespace Tools
         private string authentication = "";
         private string webUserName = "";
         private string webUserPass = "";
+
+        private static string JsonText(string s)
+        {
+            string q = JsonConvert.ToString(s);
+            return q.Substring(1, q.Length - 2);
+        }
         /// <summary>The port's web service: the application setting BandarAddress, else the port's own site.</summary>
         private static string Address
         {
@@ -221,15 +227,15 @@ namespace Tools
                     Data.Append("\",\r\n \"havCode\": \"");
                     Data.Append(r.BuyerRef);
                     Data.Append("\",\r\n \"receiverName\": \"");
-                    Data.Append(r.Destination.Trim());
+                    Data.Append(JsonText(r.Destination.Trim()));
                     Data.Append("\", \r\n \"receiverAddress\": \"");
-                    // Backslashes in the address are doubled so they survive as literal characters
-                    // in the JSON string.
-                    Data.Append(r.AddressBandar.Trim().Replace("\\", "\\\\"));
+                    // The texts are escaped for the JSON string, so quotes and backslashes survive
+                    // as literal characters.
+                    Data.Append(JsonText(r.AddressBandar.Trim()));
                     Data.Append("\", \r\n \"receiverPostalCode\": \"");
                     Data.Append(r.PostalCode.Trim());
                     Data.Append("\",\r\n \"receiverTel\": \"");
-                    Data.Append(r.Tel.Trim());
+                    Data.Append(JsonText(r.Tel.Trim()));
                     Data.Append("\",\r\n \"receiverNationalCode\": \"");
                     Data.Append(r.Meli.Trim());
                     Data.Append("\",\r\n \"receiverJahadYektaCode\": \"");
@@ -243,12 +249,12 @@ namespace Tools
                     // after the cut, so fewer than 70 may be sent.
                     if (r.RequestText.Length > 70)
                         r.RequestText = r.RequestText.Substring(0, 70);
-                    Data.Append(r.RequestText.Trim());
+                    Data.Append(JsonText(r.RequestText.Trim()));
                     Data.Append("\",\r\n \"groupCode\": \"");
                     Data.Append("1");
                     Data.Append("\",\r\n \"weight\": ");
-                    // The "#" format writes digits with no group separators.
-                    Data.Append(r.Request.ToString("#"));
+                    // The "0" format writes digits with no group separators.
+                    Data.Append(r.Request.ToString("0"));
                     Data.Append(",\r\n \"sendTraili\": ");
                     // A bool prints as True or False; lowering gives the JSON literals true and
                     // false.
@@ -319,13 +325,13 @@ namespace Tools
                     long BuyerRef = curYear + 100L * r.ID;
                     Data.Append(BuyerRef.ToString("#"));
                     Data.Append("\",\r\n \"receiverName\": \"");
-                    Data.Append(r.Destination.Trim());
+                    Data.Append(JsonText(r.Destination.Trim()));
                     Data.Append("\", \r\n \"receiverAddress\": \"");
-                    Data.Append(r.Address.Trim().Replace("\\","\\\\"));
+                    Data.Append(JsonText(r.Address.Trim()));
                     Data.Append("\", \r\n \"receiverPostalCode\": \"");
                     Data.Append(r.PostalCode.Trim());
                     Data.Append("\",\r\n \"receiverTel\": \"");
-                    Data.Append(r.Tel.Trim());
+                    Data.Append(JsonText(r.Tel.Trim()));
                     Data.Append("\",\r\n \"receiverNationalCode\": \"");
                     Data.Append(r.MelliCode.Trim());
                     Data.Append("\",\r\n \"receiverJahadYektaCode\": \"");
@@ -333,7 +339,7 @@ namespace Tools
                     Data.Append("\",\r\n \"groupCode\": \"");
                     Data.Append("1");
                     Data.Append("\",\r\n \"weight\": ");
-                    Data.Append(r.Request.ToString("#"));
+                    Data.Append(r.Request.ToString("0"));
                     Data.Append(",\r\n \"sendTraili\": ");
                     Data.Append(r.Trailer.ToString().ToLower());
                     Data.Append("\r\n }");

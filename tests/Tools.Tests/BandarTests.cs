@@ -64,7 +64,8 @@ namespace Tools.Tests
         /// <summary>
         /// SendAddress's job for orders: each live order row goes to the add service as one object of
         /// a valid JSON array (the row's own company code when it has one, else the instance's; line
-        /// breaks dropped, the address's backslashes kept, the text cut to 70), deleted rows not at all,
+        /// breaks dropped, the address's backslashes and a name's quotes kept, a weight of 0 written, the
+        /// text cut to 70), deleted rows not at all,
         /// and the reply comes back as a table.
         /// </summary>
         [Fact]
@@ -77,7 +78,8 @@ namespace Tools.Tests
                 dsExchange.OrderDataTable orders = new dsExchange().Order;
                 orders.BeginLoadData();
                 Order(orders, 0, "Tehran\\Karaj\r\nStreet 1", new string('x', 80));
-                Order(orders, 7, "Qom", "two tonnes");
+                dsExchange.OrderRow quoted = Order(orders, 7, "Qom", "two tonnes");
+                quoted.Destination = "شرکت \"سهند\""; quoted.Request = 0;
                 Order(orders, 8, "Gone", "deleted").AcceptChanges();
                 orders.Rows[2].Delete();
 
@@ -89,7 +91,7 @@ namespace Tools.Tests
                 Assert.Equal(2, sent.Count);
                 Assert.Equal("G1|12|9|598|علی|Tehran\\KarajStreet 1|1234567890|021555|0012345678|A1|K1|T1|" + new string('x', 70) + "|1|2000|True",
                              string.Join("|", sent[0].Values<JProperty>().Select(p => p.Value.ToString())));
-                Assert.Equal("7", (string)sent[1]["companyCode"]);
+                Assert.Equal("7|شرکت \"سهند\"|0", sent[1]["companyCode"] + "|" + sent[1]["receiverName"] + "|" + sent[1]["weight"]);
                 Assert.Equal(2, reply.Rows.Count);
                 Assert.Empty(dialogs.Titles);
             }
