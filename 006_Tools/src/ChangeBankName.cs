@@ -224,6 +224,8 @@ namespace Tools
                 // Normalized the same way as TitleNoSpace so the LIKE match ignores spaces and
                 // character variants.
                 NewBankTitle = Language.RemoveSpace(Language.StandardText(NewBankTitle));
+                // No bank selected: an empty title would match every row.
+                if (string.IsNullOrEmpty(NewBankTitle)) return null;
                 // Returns null when no bank row matches. This includes reads before Load has
                 // filled dtBank.
                 if (dtBank.Select("TitleNoSpace like '%" + NewBankTitle + "%'").Length == 0) return null;
