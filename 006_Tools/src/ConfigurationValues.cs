@@ -1005,10 +1005,18 @@ namespace Tools
             cnn.ConnectionString = ConnStr;
          SqlCommand cmd = new SqlCommand();
          // Opening HKLM\Software for writing needs administrative rights. Without them, OpenSubKey
-         // may return null or throw, and CreateSubKey then returns null, which is reported as
+         // may return null or throw, and either case leaves rk null, which is reported as
          // insufficient access.
-         RegistryKey regkey = Registry.LocalMachine.OpenSubKey("Software", true);
-         RegistryKey rk = regkey.CreateSubKey("ABO");
+         RegistryKey regkey = null;
+         RegistryKey rk = null;
+         try
+         {
+            regkey = Registry.LocalMachine.OpenSubKey("Software", true);
+            if (regkey != null)
+               rk = regkey.CreateSubKey("ABO");
+         }
+         catch (System.Security.SecurityException) { }
+         catch (UnauthorizedAccessException) { }
          if (rk == null)
          {
             DalsaTor.Show("دسترسی کافی برای اجرای برنامه وجود ندارد. لطفا دسترسی کاربر جاری را افزایش دهید.", "توجه");
@@ -1048,9 +1056,8 @@ namespace Tools
                cmd.CommandText = "ALTER TABLE[dbo].[AppSettings] ADD CONSTRAINT[DF_AppSettings_UserID]  DEFAULT((0)) FOR[UserID]";
                cmd.ExecuteNonQuery();
                // Rows are copied from the older AppSetting table, and it is dropped next. If
-               // AppSetting does not exist, this INSERT throws a SqlException, setup reports
-               // failure, and no install time is recorded.
-               cmd.CommandText = "INSERT INTO [dbo].[AppSettings]([Name],[Description],[TheValue],[UserID],[DateValue],[NumberValue])\n   SELECT[Name],[Description],[TheValue],[UserID],GETDATE(),0\n   FROM[dbo].[AppSetting]\n";
+               // AppSetting does not exist, nothing is copied.
+               cmd.CommandText = "IF EXISTS(SELECT* FROM sys.objects WHERE object_id = OBJECT_ID(N'[dbo].[AppSetting]') AND type in (N'U'))\n INSERT INTO [dbo].[AppSettings]([Name],[Description],[TheValue],[UserID],[DateValue],[NumberValue])\n   SELECT[Name],[Description],[TheValue],[UserID],GETDATE(),0\n   FROM[dbo].[AppSetting]\n";
                cmd.ExecuteNonQuery();
             }
             // The older table is dropped on every pass that reaches this point, not just the one
