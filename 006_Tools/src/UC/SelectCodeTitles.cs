@@ -63,6 +63,7 @@ namespace Tools.UC
 				{
 					this.ItemCodes[index] = value.Split(',')[0];
 					this.ItemNames[index] = Language.StandardText(value.Split(',')[1]);
+					this.ItemIDs[index] = 0L;
 					if (value.Split(',').Length > 2)
 					{
 						long.TryParse(value.Split(',')[2], out this.ItemIDs[index]);
