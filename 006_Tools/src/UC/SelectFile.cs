@@ -72,10 +72,13 @@ namespace Tools.UC
 			openFileDialog.Filter = this.FileFilter;
 			openFileDialog.Multiselect = true;
 			Language.Keyboard = Language.Keyboards.Persian;
-			openFileDialog.ShowDialog();
+			DialogResult dialogResult = openFileDialog.ShowDialog();
 			Language.Keyboard = Language.Keyboards.English;
 			// With Multiselect on, FileName holds only the first chosen file.
-			this.txtFile.Text = openFileDialog.FileName;
+			if (dialogResult == DialogResult.OK)
+			{
+				this.txtFile.Text = openFileDialog.FileName;
+			}
 			openFileDialog.Dispose();
 		}
 
