@@ -81,5 +81,22 @@ namespace Tools.Tests
             Assert.Equal(new[] { "علی:10.5", "رضا:7", "حسن:3", "علی:10.5", "حسن:3" },
                          list.Rows.Cast<DataRow>().Select(r => r["Name"] + ":" + r["Amount"]));
         }
+
+        /// <summary>
+        /// Select all and unselect all over a grid that shows the row for a new entry: every row of the
+        /// list is ticked, then unticked, and no error comes up.
+        /// </summary>
+        [Fact]
+        public void SelectAllAndUnselectAllPassOverTheNewRow()
+        {
+            using (Dialogs dialogs = new Dialogs())
+            {
+                grid.SelectAllRows();
+                Assert.Equal(new object[] { true, true, true }, list.Rows.Cast<DataRow>().Select(r => r["Selected"]));
+                grid.UnSelectAllRows();
+                Assert.Equal(new object[] { false, false, false }, list.Rows.Cast<DataRow>().Select(r => r["Selected"]));
+                Assert.Empty(dialogs.Titles);
+            }
+        }
     }
 }

@@ -95,6 +95,7 @@ namespace Tools.UC
         }
         public bool ExportExcel(string TableName, bool VisibleOnly)
         {
+            if (!EnabledExportValue) return false;
             System.Windows.Forms.SaveFileDialog ofg = new SaveFileDialog();
             ofg.InitialDirectory = System.Windows.Forms.Application.StartupPath;
             ofg.OverwritePrompt = true;
@@ -115,6 +116,7 @@ namespace Tools.UC
         }
         public bool Export(string TableName, bool VisibleOnly)
         {
+            if (!EnabledExportValue) return false;
             System.Windows.Forms.SaveFileDialog ofg = new SaveFileDialog();
             ofg.InitialDirectory = System.Windows.Forms.Application.StartupPath;
             ofg.OverwritePrompt = true;
@@ -386,6 +388,7 @@ namespace Tools.UC
                 foreach (DataGridViewRow r in Rows)
                 {
                     wait.AddOne();
+                    if (r.DataBoundItem == null) continue;
                     ((DataRowView)r.DataBoundItem).Row[SelectedField] = true;
                     if ((DataRowView)r.DataBoundItem != null)
                         ((DataRowView)r.DataBoundItem).EndEdit();
@@ -419,10 +422,11 @@ namespace Tools.UC
                 foreach (DataGridViewRow r in Rows)
                 {
                     wait.AddOne();
-                    if ((bool)((DataRowView)r.DataBoundItem).Row[SelectedField])
+                    if (r.DataBoundItem == null) continue;
+                    if (((DataRowView)r.DataBoundItem).Row[SelectedField] != System.DBNull.Value && (bool)((DataRowView)r.DataBoundItem).Row[SelectedField])
                     {
                         ((DataRowView)r.DataBoundItem).Row[SelectedField] = false;
-                        if (((DataRowView)CurrentRow.DataBoundItem).Row.Table.Columns.Contains("BackColor"))
+                        if (((DataRowView)r.DataBoundItem).Row.Table.Columns.Contains("BackColor"))
                             ((DataRowView)r.DataBoundItem).Row["BackColor"] = System.DBNull.Value;
                         if ((DataRowView)r.DataBoundItem != null)
                             ((DataRowView)r.DataBoundItem).EndEdit();
@@ -462,7 +466,7 @@ namespace Tools.UC
                         if (((DataRowView)r.DataBoundItem).Row[SelectedField] != System.DBNull.Value && (bool)((DataRowView)r.DataBoundItem).Row[SelectedField])
                             ((DataRowView)r.DataBoundItem).Row[SelectedField] = false;
                         else ((DataRowView)r.DataBoundItem).Row[SelectedField] = true;
-                        if (((DataRowView)CurrentRow.DataBoundItem).Row.Table.Columns.Contains("BackColor"))
+                        if (((DataRowView)r.DataBoundItem).Row.Table.Columns.Contains("BackColor"))
                             if (!(bool)((DataRowView)r.DataBoundItem).Row[SelectedField]) ((DataRowView)r.DataBoundItem)["BackColor"] = System.DBNull.Value;
                     }
                 }
@@ -471,7 +475,7 @@ namespace Tools.UC
                 }
             }
             // EndEdit is called only on the first row, after the loop has set every flag.
-            if ((DataRowView)Rows[0].DataBoundItem != null) 
+            if (Rows.Count > 0 && (DataRowView)Rows[0].DataBoundItem != null) 
                 ((DataRowView)Rows[0].DataBoundItem).EndEdit();
             wait.Hide();
             wait.Dispose();
@@ -808,7 +812,7 @@ namespace Tools.UC
             foreach (DataGridViewColumn col in Columns)
                 dt.Columns.Add(col.HeaderText, col.ValueType);
             dt.ReadXml(xr);
-            DataView dv = (DataView)DataSource;
+            DataView dv = GetDV();
             foreach (DataColumn dcXML in dt.Columns) // موقت برای ریختن در پایگاه داده که نام فیلدها با هم متفاوت است
                 foreach (DataGridViewColumn col in Columns)
                     if (dcXML.ColumnName == col.HeaderText)
