@@ -373,15 +373,14 @@ namespace Tools
                             else
                             {
                                 sumvalue += valuesend;
+                                // This counts only rows that were sent, and sumvalue adds only
+                                // units from successful sends.
+                                nCount += 1;
                             }
-
-                            // This counts every row attempted, failed ones included, while
-                            // sumvalue adds only units from successful sends.
-                            nCount += 1;
                         }
 
-                    // This summary replaces any per-row error text set in the loop.
-                    lblMsg.Text = "تعداد «" + nCount.ToString() + "» پیامک به ارزش «" + sumvalue.ToString() + "»پیامک ارسال شد.";
+                    // This summary follows any per-row error text set in the loop.
+                    lblMsg.Text = (lblMsg.Text.Length > 0 ? lblMsg.Text + " " : "") + "تعداد «" + nCount.ToString() + "» پیامک به ارزش «" + sumvalue.ToString() + "»پیامک ارسال شد.";
                     SetRemSMS(mysms);
                 }
                 else
