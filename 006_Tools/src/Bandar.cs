@@ -140,11 +140,11 @@ namespace Tools
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
-                string zz = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
+                string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 WaitMessage.Hide();
                 // Counts as connected only when the body is exactly an empty JSON array. Records
                 // on that day, extra whitespace or an error body all give false.
-                return zz == "[]";
+                return reply == "[]";
             }
             catch (Exception ex)
             {
@@ -164,10 +164,10 @@ namespace Tools
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
-                string zz = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
+                string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 // The body must be a JSON array of objects. Anything else throws here, and the
                 // method returns null.
-                var dt = JsonConvert.DeserializeObject<DataTable>(zz);
+                var dt = JsonConvert.DeserializeObject<DataTable>(reply);
                 WaitMessage.Hide();
                 return dt;
             }
@@ -271,14 +271,14 @@ namespace Tools
                 var content = new StringContent(Data.ToString(), null, "application/json");
                 request.Content = content;
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
-                string zz = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
+                string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 if(Debug)
                 {
                     // Shows the raw reply before parsing, so it can be seen even when parsing
                     // fails.
-                    DalsaTor.Show(zz);
+                    DalsaTor.Show(reply);
                 }
-                var dt = JsonConvert.DeserializeObject<DataTable>(zz);
+                var dt = JsonConvert.DeserializeObject<DataTable>(reply);
                 WaitMessage.Hide();
                 return dt;
             }
@@ -354,8 +354,8 @@ namespace Tools
                 var content = new StringContent(Data.ToString(), null, "application/json");
                 request.Content = content;
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
-                string zz = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
-                var dt = JsonConvert.DeserializeObject<DataTable>(zz);
+                string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
+                var dt = JsonConvert.DeserializeObject<DataTable>(reply);
                 WaitMessage.Hide();
                 return dt;
             }
@@ -396,8 +396,8 @@ namespace Tools
                 var content = new StringContent(Data.ToString(), null, "application/json");
                 request.Content = content;
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
-                string zz = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
-                var dt = JsonConvert.DeserializeObject<DataTable>(zz);
+                string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
+                var dt = JsonConvert.DeserializeObject<DataTable>(reply);
                 WaitMessage.Hide();
                 return dt;
             }
@@ -431,19 +431,19 @@ namespace Tools
                 // Unlike the other calls, a non-success status throws here and ends in a null
                 // result.
                 response.EnsureSuccessStatusCode();
-                string zz = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
+                string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 // The reply wraps the rows. The marker is 8 characters long, so i + 7 starts the
                 // text at its opening bracket. If the marker is not found, the whole body is
                 // parsed.
-                var i = zz.IndexOf("value\":[");
+                var i = reply.IndexOf("value\":[");
                 if (i > 0)
-                    zz = zz.Substring(i + 7);
+                    reply = reply.Substring(i + 7);
                 // Cuts just after the closing bracket of the rows array, dropping the formatters
                 // section that follows.
-                i = zz.IndexOf("],\"formatters");
+                i = reply.IndexOf("],\"formatters");
                 if (i > 0)
-                    zz = zz.Substring(0, i + 1);
-                var dt = JsonConvert.DeserializeObject<DataTable>(zz);
+                    reply = reply.Substring(0, i + 1);
+                var dt = JsonConvert.DeserializeObject<DataTable>(reply);
                 WaitMessage.Hide();
                 return dt;
             }
