@@ -71,24 +71,24 @@ namespace Tools.UC
         {
             if (!EnabledExportValue) return false;
 
-            System.Windows.Forms.SaveFileDialog ofg = new SaveFileDialog();
-            ofg.InitialDirectory = System.Windows.Forms.Application.StartupPath;
-            ofg.OverwritePrompt = true;
-            ofg.CheckFileExists = false;
-            ofg.CheckPathExists = true;
-            ofg.RestoreDirectory = true;
-            ofg.Title = "تعیین فایل برای ذخیره اطلاعات نمایش داده شده.";
+            System.Windows.Forms.SaveFileDialog saveDialog = new SaveFileDialog();
+            saveDialog.InitialDirectory = System.Windows.Forms.Application.StartupPath;
+            saveDialog.OverwritePrompt = true;
+            saveDialog.CheckFileExists = false;
+            saveDialog.CheckPathExists = true;
+            saveDialog.RestoreDirectory = true;
+            saveDialog.Title = "تعیین فایل برای ذخیره اطلاعات نمایش داده شده.";
             // Characters that are not allowed in Windows file names are replaced with spaces
             // before the name is used as the default file name.
             TableName = TableName.Replace("/", " ").Replace("\\", " ").Replace(":", " ").Replace("*", " ").Replace("?", " ").Replace("\"", " ").Replace("<", " ").Replace(">", " ").Replace("|", " ");
-            ofg.FileName = TableName + ".xml";
-            ofg.DefaultExt = "xml";
-            ofg.Filter = "XML files (*.xml)|*.xml";
-            ofg.AddExtension = true;
-            if (ofg.ShowDialog() == System.Windows.Forms.DialogResult.OK)
-                if (ofg.FileName.Length > 0)
-                    ExportXML(ofg.FileName, TableName, VisibleOnly);
-            ofg.Dispose();
+            saveDialog.FileName = TableName + ".xml";
+            saveDialog.DefaultExt = "xml";
+            saveDialog.Filter = "XML files (*.xml)|*.xml";
+            saveDialog.AddExtension = true;
+            if (saveDialog.ShowDialog() == System.Windows.Forms.DialogResult.OK)
+                if (saveDialog.FileName.Length > 0)
+                    ExportXML(saveDialog.FileName, TableName, VisibleOnly);
+            saveDialog.Dispose();
             // The result is true even when the user cancels, so it reports only that export was
             // enabled.
             return true;
@@ -96,49 +96,49 @@ namespace Tools.UC
         public bool ExportExcel(string TableName, bool VisibleOnly)
         {
             if (!EnabledExportValue) return false;
-            System.Windows.Forms.SaveFileDialog ofg = new SaveFileDialog();
-            ofg.InitialDirectory = System.Windows.Forms.Application.StartupPath;
-            ofg.OverwritePrompt = true;
-            ofg.CheckFileExists = false;
-            ofg.CheckPathExists = true;
-            ofg.RestoreDirectory = true;
-            ofg.Title = "تعیین فایل برای ذخیره اطلاعات نمایش داده شده.";
+            System.Windows.Forms.SaveFileDialog saveDialog = new SaveFileDialog();
+            saveDialog.InitialDirectory = System.Windows.Forms.Application.StartupPath;
+            saveDialog.OverwritePrompt = true;
+            saveDialog.CheckFileExists = false;
+            saveDialog.CheckPathExists = true;
+            saveDialog.RestoreDirectory = true;
+            saveDialog.Title = "تعیین فایل برای ذخیره اطلاعات نمایش داده شده.";
             TableName = TableName.Replace("/", " ").Replace("\\", " ").Replace(":", " ").Replace("*", " ").Replace("?", " ").Replace("\"", " ").Replace("<", " ").Replace(">", " ").Replace("|", " ");
-            ofg.FileName = TableName + ".xls";
-            ofg.DefaultExt = "XLS";
-            ofg.Filter = "Excel files (*.XLS)|*.xls";
-            ofg.AddExtension = true;
-            if (ofg.ShowDialog() == System.Windows.Forms.DialogResult.OK)
-                if (ofg.FileName.Length > 0)
-                    ExportExcel(ofg.FileName, TableName, VisibleOnly);
-            ofg.Dispose();
+            saveDialog.FileName = TableName + ".xls";
+            saveDialog.DefaultExt = "XLS";
+            saveDialog.Filter = "Excel files (*.XLS)|*.xls";
+            saveDialog.AddExtension = true;
+            if (saveDialog.ShowDialog() == System.Windows.Forms.DialogResult.OK)
+                if (saveDialog.FileName.Length > 0)
+                    ExportExcel(saveDialog.FileName, TableName, VisibleOnly);
+            saveDialog.Dispose();
             return true;
         }
         public bool Export(string TableName, bool VisibleOnly)
         {
             if (!EnabledExportValue) return false;
-            System.Windows.Forms.SaveFileDialog ofg = new SaveFileDialog();
-            ofg.InitialDirectory = System.Windows.Forms.Application.StartupPath;
-            ofg.OverwritePrompt = true;
-            ofg.CheckFileExists = false;
-            ofg.CheckPathExists = true;
-            ofg.RestoreDirectory = true;
-            ofg.Title = "تعیین فایل برای ذخیره اطلاعات نمایش داده شده.";
+            System.Windows.Forms.SaveFileDialog saveDialog = new SaveFileDialog();
+            saveDialog.InitialDirectory = System.Windows.Forms.Application.StartupPath;
+            saveDialog.OverwritePrompt = true;
+            saveDialog.CheckFileExists = false;
+            saveDialog.CheckPathExists = true;
+            saveDialog.RestoreDirectory = true;
+            saveDialog.Title = "تعیین فایل برای ذخیره اطلاعات نمایش داده شده.";
             TableName = TableName.Replace("/", " ").Replace("\\", " ").Replace(":", " ").Replace("*", " ").Replace("?", " ").Replace("\"", " ").Replace("<", " ").Replace(">", " ").Replace("|", " ");
-            ofg.FileName = TableName + ".xls";
-            ofg.DefaultExt = "XLS";
-            ofg.Filter = "XML files (*.XML)|*.xml|Excel files (*.XLS)|*.xls";
+            saveDialog.FileName = TableName + ".xls";
+            saveDialog.DefaultExt = "XLS";
+            saveDialog.Filter = "XML files (*.XML)|*.xml|Excel files (*.XLS)|*.xls";
             // Excel is offered as the default choice, and the chosen filter decides the format.
-            ofg.FilterIndex = 2;
-            ofg.AddExtension = true;
+            saveDialog.FilterIndex = 2;
+            saveDialog.AddExtension = true;
 
-            if (ofg.ShowDialog() == System.Windows.Forms.DialogResult.OK)
-                if (ofg.FileName.Length > 0)
-                    if (ofg.FilterIndex == 1)
-                        ExportXML(ofg.FileName, TableName, VisibleOnly);
+            if (saveDialog.ShowDialog() == System.Windows.Forms.DialogResult.OK)
+                if (saveDialog.FileName.Length > 0)
+                    if (saveDialog.FilterIndex == 1)
+                        ExportXML(saveDialog.FileName, TableName, VisibleOnly);
                     else
-                        ExportExcel(ofg.FileName, TableName, VisibleOnly);
-            ofg.Dispose();
+                        ExportExcel(saveDialog.FileName, TableName, VisibleOnly);
+            saveDialog.Dispose();
             return true;
         }
         public bool ExportXML(string FileName, string TableName)
