@@ -390,7 +390,7 @@ namespace Tools.UC
                     wait.AddOne();
                     if (r.DataBoundItem == null) continue;
                     ((DataRowView)r.DataBoundItem).Row[SelectedField] = true;
-                    if ((DataRowView)r.DataBoundItem != null)
+                    if (r.DataBoundItem != null)
                         ((DataRowView)r.DataBoundItem).EndEdit();
                 }
             }
@@ -428,7 +428,7 @@ namespace Tools.UC
                         ((DataRowView)r.DataBoundItem).Row[SelectedField] = false;
                         if (((DataRowView)r.DataBoundItem).Row.Table.Columns.Contains("BackColor"))
                             ((DataRowView)r.DataBoundItem).Row["BackColor"] = System.DBNull.Value;
-                        if ((DataRowView)r.DataBoundItem != null)
+                        if (r.DataBoundItem != null)
                             ((DataRowView)r.DataBoundItem).EndEdit();
                     }
                 }
@@ -461,7 +461,7 @@ namespace Tools.UC
                 wait.AddOne();
                 try
                 {
-                    if ((DataRowView)r.DataBoundItem != null)
+                    if (r.DataBoundItem != null)
                     {
                         if (((DataRowView)r.DataBoundItem).Row[SelectedField] != System.DBNull.Value && (bool)((DataRowView)r.DataBoundItem).Row[SelectedField])
                             ((DataRowView)r.DataBoundItem).Row[SelectedField] = false;
@@ -475,7 +475,7 @@ namespace Tools.UC
                 }
             }
             // EndEdit is called only on the first row, after the loop has set every flag.
-            if (Rows.Count > 0 && (DataRowView)Rows[0].DataBoundItem != null) 
+            if (Rows.Count > 0 && Rows[0].DataBoundItem != null) 
                 ((DataRowView)Rows[0].DataBoundItem).EndEdit();
             wait.Hide();
             wait.Dispose();
