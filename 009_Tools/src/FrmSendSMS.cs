@@ -166,12 +166,12 @@ namespace Tools
             txtTemplate.Text = txtTemplate.Text.Replace("<<", "«");
             txtTemplate.Text = txtTemplate.Text.Replace(">>", "»");
 
-            string ss = txtTemplate.Text.Replace("«نام»", Row.Name);
+            string smsText = txtTemplate.Text.Replace("«نام»", Row.Name);
             // The cast to long drops any fraction before N0 adds group separators, e.g. 1234567.8
             // becomes "1,234,567".
-            ss = ss.Replace("«مبلغ»", ((long)Row.Value1).ToString("N0"));
-            ss = ss.Replace("«مانده»", Row.Value2.ToString("N0"));
-            return ss;
+            smsText = smsText.Replace("«مبلغ»", ((long)Row.Value1).ToString("N0"));
+            smsText = smsText.Replace("«مانده»", Row.Value2.ToString("N0"));
+            return smsText;
         }
 
         private void grdPersons_CurrentCellChanged(object sender, EventArgs e)
