@@ -139,8 +139,7 @@ namespace Tools
         private void SetRemSMS(SMS mysms)
         {
             string msgget = "";
-            string creditValue = mysms.GetUserCredit(apiKey, out msgget);
-            this.lblRemSMS.Text = creditValue;
+            this.lblRemSMS.Text = mysms.GetUserCredit(apiKey, out msgget);
         }
 
         private void CountSelected()
