@@ -104,8 +104,8 @@ namespace DorraTia
                         writer.WriteStartRow();
                         // Header cells use each column's Caption, which falls back to ColumnName
                         // when no caption is set.
-                        foreach (DataColumn dateColumn in data.Columns)
-                            writer.WriteExcelUnstyledCell(dateColumn.Caption);
+                        foreach (DataColumn column in data.Columns)
+                            writer.WriteExcelUnstyledCell(column.Caption);
                         writer.WriteEndRow();
                         foreach (System.Data.DataRow row in data.Rows)
                         {
