@@ -202,11 +202,11 @@ namespace DorraTia
 		{
 			// A 256-character buffer holds the button caption, not a class name. Longer text is
 			// truncated and will not match any case.
-			System.Text.StringBuilder strbClassName = new System.Text.StringBuilder(256);
-			GetWindowText(hWnd, strbClassName, strbClassName.Capacity);
+			System.Text.StringBuilder caption = new System.Text.StringBuilder(256);
+			GetWindowText(hWnd, caption, caption.Capacity);
 			// Captions are compared uppercased and trimmed, with or without the & mnemonic, so
 			// "&Ok" and "OK" both match. Text that matches no case is left as it is.
-			switch (strbClassName.ToString().ToUpper().Trim())
+			switch (caption.ToString().ToUpper().Trim())
 			{
 				case "&OK":
 				case "OK":
