@@ -102,7 +102,7 @@ namespace DorraTia
 
         public void Dispose()
         {
-            ((IDisposable)writer).Dispose();
+            writer.Dispose();
         }
     }
 }
