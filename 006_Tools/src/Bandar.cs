@@ -308,9 +308,9 @@ namespace Tools
                     // A positive per-row haml code overrides the one passed in.
                     if (r.HamlCode > 0)
                         Haml = r.HamlCode.ToString("#");
-                    string hc = CompanyCode;
+                    string coCode = CompanyCode;
                     if (r.CompanyCode > 0)
-                        hc = r.CompanyCode.ToString("#");
+                        coCode = r.CompanyCode.ToString("#");
                     if (RowsAdded > 0)
                         Data.Append(", \r\n ");
                     Data.Append("{ \r\n \"goId\": \"");
@@ -318,7 +318,7 @@ namespace Tools
                     Data.Append("\", \r\n \"hamlCode\": \"");
                     Data.Append(Haml);
                     Data.Append("\", \r\n \"companyCode\": \"");
-                    Data.Append(hc);
+                    Data.Append(coCode);
                     Data.Append("\",\r\n \"havCode\": \"");
                     // For example, curYear 98 and ID 5 give 598. The year stays in the last two
                     // digits only while it is 0 to 99; 1400 with ID 5 gives 1900.
