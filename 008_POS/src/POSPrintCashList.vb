@@ -784,7 +784,7 @@ Public Class POSPrintCashList
         ' rounds to 53, minus the 4 mm margin = 49.
         p.X = CType(e, MouseEventArgs).X / DPM / ZoomRatio - ActivePOS.Margin.Left
         p.Y = CType(e, MouseEventArgs).Y / DPM / ZoomRatio - ActivePOS.Margin.Top
-        Dim xx As ActiveItems = ActiveItem   ' save last active item
+        Dim OldActiveItem As ActiveItems = ActiveItem   ' save last active item
         ActiveItem = ActiveItems.None
 
         With ActivePOS
@@ -810,7 +810,7 @@ Public Class POSPrintCashList
             End If
         End With
 
-        If xx <> ActiveItem Then
+        If OldActiveItem <> ActiveItem Then
             tspHelp.Text = "حركت چرخ موس همراه با Ctrl = حركت افقي" &
                 " | حركت چرخ موس همراه با Shift = تغيير اندازه "
             SetLocations()
