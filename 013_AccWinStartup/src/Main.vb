@@ -631,7 +631,7 @@ Public Class Main
         Dim Btn As RadButton = Nothing
         Dim b As RadButton
         For Each b In pnlMain.Controls
-            If CInt(b.Height) = 80 Then Btn = b : Exit For
+            If b.Height = 80 Then Btn = b : Exit For
         Next
         If Btn Is Nothing Then
             DorraTia.DalsaTor.Show("هیچیک از <RED>شرکت/واحدها</RED> انتخاب نشده است." & vbCrLf & vbCrLf & "توضیح: برای انتخاب، ضمن نگه داشتن کلید  Shift شرکت/واحد مورد نظر را با موس انتخاب نمایید.", "انتخاب کنید")
