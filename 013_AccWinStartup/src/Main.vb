@@ -168,8 +168,8 @@ Public Class Main
                             If DBRow.IsFileNameNull = False Then ToolTip &= "مسیر فایل:" & DBRow.FileName & vbCrLf
                             If DBRow.Iscompatibility_levelNull = False Then ToolTip &= "نسخه:" & DBRow.compatibility_level & vbCrLf
                             If DBRow.IsnameNull = False Then
-                                Dim ptmp As New DorraTia.PersianDate(DBRow.created)
-                                ToolTip &= "تاریخ ایجاد:" & ptmp.GetDateTime(False, True)
+                                Dim CreatedDate As New DorraTia.PersianDate(DBRow.created)
+                                ToolTip &= "تاریخ ایجاد:" & CreatedDate.GetDateTime(False, True)
                             End If
                             ttipMain.SetToolTip(btn, ToolTip)
                         Catch ex As Exception
