@@ -119,19 +119,19 @@ Public Class Factor
 		Try
 			DBCn.Open()
 			DBCmd.CommandText = "select TheValue from AppSetting where Name = 'Company.SellFactor.UnitMultiply'"
-			Dim UnitMultiply As Object = DBCmd.ExecuteScalar
-			Dim UnitMultiply2 As Integer
+			Dim Scalar As Object = DBCmd.ExecuteScalar
+			Dim UnitMultiply As Integer
 			' A NULL setting falls back to a multiplier of 1000.
-			If UnitMultiply Is DBNull.Value Then
-				UnitMultiply2 = 1000
+			If Scalar Is DBNull.Value Then
+				UnitMultiply = 1000
 			Else
-				UnitMultiply2 = CInt(CDec(UnitMultiply))
+				UnitMultiply = CInt(CDec(Scalar))
 			End If
 			Value2 = 0
-			' Priced quantity is UnitMultiply2 * Request less the weight of trucks with no
+			' Priced quantity is UnitMultiply * Request less the weight of trucks with no
 			' DocItemID. For example, multiplier 1000, Request 2, an unposted truck of 1500 and
 			' SellPrice 3 give 3 * (2000 - 1500) = 1500.
-			DBCmd.CommandText = "SELECT SUM(Factor.SellPrice * (" & UnitMultiply2 & " * Factor.Request - (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN COALESCE (Trucks.Weigh, 0) ELSE 0 END))) AS Varizi " &
+			DBCmd.CommandText = "SELECT SUM(Factor.SellPrice * (" & UnitMultiply & " * Factor.Request - (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN COALESCE (Trucks.Weigh, 0) ELSE 0 END))) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
 			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.BuyerPaid Is null Or Factor.BuyerPaid = 1)) and Factor.OrderDate >= '" & FromDate.ToShortDateString & "' and Factor.OrderDate <= '" & ToDate.ToShortDateString & "' and (Factor.ControlA=1 or Factor.ControlB=1) and Factor.SellType=3"
@@ -141,11 +141,11 @@ Public Class Factor
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.BuyerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.BuyerDetailID1=" & DetailID1
 			If DetailID2 > 0 Then DBCmd.CommandText &= " AND Factor.BuyerDetailID2=" & DetailID2
-			UnitMultiply = DBCmd.ExecuteScalar
-			If UnitMultiply Is DBNull.Value Then
+			Scalar = DBCmd.ExecuteScalar
+			If Scalar Is DBNull.Value Then
 				Value2 += 0
 			Else
-				Value2 += CDec(UnitMultiply)
+				Value2 += CDec(Scalar)
 			End If
 			' ControlC sales count only truck weight that already has a DocItemID, which is the
 			' opposite of the previous query.
@@ -157,18 +157,18 @@ Public Class Factor
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.BuyerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.BuyerDetailID1=" & DetailID1
 			If DetailID2 > 0 Then DBCmd.CommandText &= " AND Factor.BuyerDetailID2=" & DetailID2
-			UnitMultiply = DBCmd.ExecuteScalar
-			If UnitMultiply Is DBNull.Value Then
+			Scalar = DBCmd.ExecuteScalar
+			If Scalar Is DBNull.Value Then
 				Value2 += 0
 			Else
-				Value2 += CDec(UnitMultiply)
+				Value2 += CDec(Scalar)
 			End If
 
 			Value3 = 0
 
 			' This mirrors the two sales queries from the seller side, using BuyPrice and the
 			' Seller account columns. The result feeds Value3, which is subtracted.
-			DBCmd.CommandText = "SELECT SUM(Factor.BuyPrice * (" & UnitMultiply2 & " * Factor.Request - (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN COALESCE (Trucks.Weigh, 0) ELSE 0 END))) AS Varizi " &
+			DBCmd.CommandText = "SELECT SUM(Factor.BuyPrice * (" & UnitMultiply & " * Factor.Request - (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN COALESCE (Trucks.Weigh, 0) ELSE 0 END))) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
 			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= '" & FromDate.ToShortDateString & "'and Factor.OrderDate <= '" & ToDate.ToShortDateString & "' and (Factor.ControlA=1 or Factor.ControlB=1) and Factor.BuyType=3"
@@ -176,11 +176,11 @@ Public Class Factor
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.SellerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID1=" & DetailID1
 			If DetailID2 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID2=" & DetailID2
-			UnitMultiply = DBCmd.ExecuteScalar
-			If UnitMultiply Is DBNull.Value Then
+			Scalar = DBCmd.ExecuteScalar
+			If Scalar Is DBNull.Value Then
 				Value3 += 0
 			Else
-				Value3 += CDec(UnitMultiply)
+				Value3 += CDec(Scalar)
 			End If
 
 			DBCmd.CommandText = "SELECT SUM(Factor.BuyPrice * (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN 0 ELSE COALESCE (Trucks.Weigh, 0) END)) AS Varizi " &
@@ -191,11 +191,11 @@ Public Class Factor
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.SellerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID1=" & DetailID1
 			If DetailID2 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID2=" & DetailID2
-			UnitMultiply = DBCmd.ExecuteScalar
-			If UnitMultiply Is DBNull.Value Then
+			Scalar = DBCmd.ExecuteScalar
+			If Scalar Is DBNull.Value Then
 				Value3 += 0
 			Else
-				Value3 += CDec(UnitMultiply)
+				Value3 += CDec(Scalar)
 			End If
 
 			' ComputeRem opens a second connection, so this one is closed first rather than held
