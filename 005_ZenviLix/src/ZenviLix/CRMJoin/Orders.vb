@@ -49,7 +49,7 @@ Public Class Orders
         Dim Command As SqlCommand = New SqlCommand("", Conn)
         Command.CommandTimeout = Command.Connection.ConnectionTimeout
 
-        Dim TmpVal As Object
+        Dim Scalar As Object
         Dim OrderDetailID1 As Long = 0L
         Dim SellerDetailID1 As Long = 0L
         Dim BuyerDetailID1 As Long = 0L
@@ -104,8 +104,8 @@ Public Class Orders
                 ' zero-row update.
                 If OrderID > 0L Then
                     Command.CommandText = "select ID from AccSellFactor Where ID=" & OrderID
-                    TmpVal = Command.ExecuteScalar()
-                    If TmpVal Is Nothing OrElse TmpVal Is DBNull.Value Then
+                    Scalar = Command.ExecuteScalar()
+                    If Scalar Is Nothing OrElse Scalar Is DBNull.Value Then
                         ErrCode = 1001
                         Return OrderID
                     End If
@@ -121,13 +121,13 @@ Public Class Orders
                         " Values(" & SellFactorNumber & ",'" & OrderDate.Date & "'," & OrderTotalID & "," & OrderControlID & "," & OrderDetailID1 & ",0, 0, @Source, " & BuyerTotalID & ", " & BuyerControlID & ", " & BuyerDetailID1 & ", 0, " & SellerTotalID & ", " & SellerControlID & ", " & SellerDetailID1 & ", 0, @Request, " & SellFactorUnit & ", @RequestText, 1, 0, 0, 0, " & SellType & ", " & SellTime & ", " & SellPrice & ", " & BuyType & ", " & BuyTime & ", " & BuyPrice & ", @City, @Destination, @Address, 0, 0, 1, @Description, GetDate(), 0, " & IIf(Trailer, 1, 0) & ", 0, GetDate()" &
                         ", 0, 0, 1, 0, 0, 1, @MelliCode, @Tel, 0, 0, GetDate(), 0" &
                         ", '', 0, GetDate(), 0, 0, 0, 0, @PostalCode, '', 0, '', 0, 0, GetDate(), 0, GetDate()); select SCOPE_IDENTITY()"
-                    TmpVal = Command.ExecuteScalar()
-                    If TmpVal Is DBNull.Value Then
+                    Scalar = Command.ExecuteScalar()
+                    If Scalar Is DBNull.Value Then
                         ErrCode = 1008
                         Return OrderID
                     Else
                         ' The identity arrives as a decimal and converts implicitly to Long.
-                        OrderID = TmpVal
+                        OrderID = Scalar
                         Return OrderID
                     End If
                 End If
