@@ -38,16 +38,16 @@ Partial Public Class ChartType1
             miChartTypeSplineArea.Click, miChartTypeStackedArea.Click, miChartTypeStackedArea100.Click, miChartTypeStackedBar.Click, _
             miChartTypeStackedBar100.Click, miChartTypeStackedColumn.Click, miChartTypeStackedColumn100.Click, miChartTypeStepLine.Click, _
             miChartTypeStock.Click, miChartTypeTreeLineBreak.Click
-        ' The Tag is cast before the branch is chosen. Only the branches that use msg.Text
+        ' The Tag is cast before the branch is chosen. Only the branches that use SeriesItem.Text
         ' dereference it, so the all-series branches work even with an empty Tag.
-        Dim msg As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
+        Dim SeriesItem As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
         Dim mi As ToolStripMenuItem
         ' The match is late-bound on the item's Name string, not on the object. Renaming a menu
         ' item in the designer makes it fall through every Case, and then only the button caption
         ' changes.
         Select Case sender.name
             Case "miChartTypePoint"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Point
             Case "miChartTypeArea"
                 ' Area, bar, column, stacked, range, error-bar, candlestick and stock kinds are
                 ' applied to every series, so all series share that kind. The other kinds change
@@ -60,9 +60,9 @@ Partial Public Class ChartType1
                     St.ChartType = DataVisualization.Charting.SeriesChartType.Bar
                 Next
             Case "miChartTypeBoxPlot"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.BoxPlot
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.BoxPlot
             Case "miChartTypeBubble"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Bubble
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Bubble
             Case "miChartTypeCandlestick"
                 For Each St As DataVisualization.Charting.Series In Chart1.Series
                     St.ChartType = DataVisualization.Charting.SeriesChartType.Candlestick
@@ -78,61 +78,61 @@ Partial Public Class ChartType1
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Doughnut
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Doughnut
                 End If
             Case "miChartTypeErrorBar"
                 For Each St As DataVisualization.Charting.Series In Chart1.Series
                     St.ChartType = DataVisualization.Charting.SeriesChartType.ErrorBar
                 Next
             Case "miChartTypeFastLine"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.FastLine
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.FastLine
             Case "miChartTypeFastPoint"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.FastPoint
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.FastPoint
             Case "miChartTypeFunnel"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Funnel
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Funnel
                 End If
             Case "miChartTypeKagi"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Kagi
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Kagi
                 End If
             Case "miChartTypeLine"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Line
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Line
             Case "miChartTypePie"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Pie
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Pie
                 End If
             Case "miChartTypePoint"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Point
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Point
             Case "miChartTypePointAndFigure"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.PointAndFigure
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.PointAndFigure
                 End If
             Case "miChartTypePolar"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Polar
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Polar
                 End If
             Case "miChartTypePyramid"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Pyramid
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Pyramid
                 End If
             Case "miChartTypeRadar"
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Radar
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Radar
                 End If
             Case "miChartTypeRange"
                 For Each St As DataVisualization.Charting.Series In Chart1.Series
@@ -150,10 +150,10 @@ Partial Public Class ChartType1
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Renko
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Renko
                 End If
             Case "miChartTypeSpline"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.Spline
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.Spline
             Case "miChartTypeSplineArea"
                 For Each St As DataVisualization.Charting.Series In Chart1.Series
                     St.ChartType = DataVisualization.Charting.SeriesChartType.SplineArea
@@ -187,7 +187,7 @@ Partial Public Class ChartType1
                     St.ChartType = DataVisualization.Charting.SeriesChartType.StackedColumn100
                 Next
             Case "miChartTypeStepLine"
-                Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.StepLine
+                Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.StepLine
             Case "miChartTypeStock"
                 For Each St As DataVisualization.Charting.Series In Chart1.Series
                     St.ChartType = DataVisualization.Charting.SeriesChartType.Stock
@@ -196,7 +196,7 @@ Partial Public Class ChartType1
                 If Chart1.Series.Count > 1 Then
                     DalsaTor.Show(Msg1Seri)
                 Else
-                    Chart1.Series(msg.Text).ChartType = DataVisualization.Charting.SeriesChartType.ThreeLineBreak
+                    Chart1.Series(SeriesItem.Text).ChartType = DataVisualization.Charting.SeriesChartType.ThreeLineBreak
                 End If
         End Select
         ' The button takes the clicked item's caption even when the choice was refused above, so
@@ -216,8 +216,8 @@ Partial Public Class ChartType1
     ''' </summary>
     Private Sub txtSeriesText_TextChanged(sender As Object, e As EventArgs) Handles txtSeriesText.TextChanged
         If cbSeriesChangeName.Checked = True Then
-            Dim obj As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
-            Chart1.Series(obj.Text).LegendText = txtSeriesText.Text
+            Dim SeriesItem As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
+            Chart1.Series(SeriesItem.Text).LegendText = txtSeriesText.Text
         End If
     End Sub
     ''' <summary>
@@ -225,21 +225,21 @@ Partial Public Class ChartType1
     ''' the swatch unchanged.
     ''' </summary>
     Private Sub pnlSeriesColor1_Click(sender As Object, e As EventArgs) Handles pnlSeriesColor1.Click
-        Dim msg As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
-        ColorDialog1.Color = Chart1.Series(msg.Text).Color
+        Dim SeriesItem As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
+        ColorDialog1.Color = Chart1.Series(SeriesItem.Text).Color
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
-            Chart1.Series(msg.Text).Color = ColorDialog1.Color
+            Chart1.Series(SeriesItem.Text).Color = ColorDialog1.Color
             ' The swatch panel mirrors the series colour so the chosen value stays visible.
             pnlSeriesColor1.BackColor = ColorDialog1.Color
         End If
     End Sub
     Private Sub pnlSeriesColor2_Click(sender As Object, e As EventArgs) Handles pnlSeriesColor2.Click
-        Dim msg As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
+        Dim SeriesItem As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
         ' BackSecondaryColor is the second colour of the series gradient. It shows only while the
         ' series' BackGradientStyle is not None.
-        ColorDialog1.Color = Chart1.Series(msg.Text).BackSecondaryColor
+        ColorDialog1.Color = Chart1.Series(SeriesItem.Text).BackSecondaryColor
         If ColorDialog1.ShowDialog() = DialogResult.OK Then
-            Chart1.Series(msg.Text).BackSecondaryColor = ColorDialog1.Color
+            Chart1.Series(SeriesItem.Text).BackSecondaryColor = ColorDialog1.Color
             pnlSeriesColor2.BackColor = ColorDialog1.Color
         End If
     End Sub
@@ -320,8 +320,8 @@ Partial Public Class ChartType1
         ' Titles(0) or Legends(0) to exist, because indexing an empty collection throws.
         If GradientType = GradientSelectionType.Series Then
             lblSeriesGradiant.Text = sender.Text
-            Dim obj As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
-            Chart1.Series(obj.Text).BackGradientStyle = newGrad
+            Dim SeriesItem As ToolStripMenuItem = CType(pnlSeriesOption.Tag, Windows.Forms.ToolStripMenuItem)
+            Chart1.Series(SeriesItem.Text).BackGradientStyle = newGrad
         ElseIf GradientType = GradientSelectionType.Title Then
             Chart1.Titles(0).BackGradientStyle = newGrad
         ElseIf GradientType = GradientSelectionType.Legend Then
