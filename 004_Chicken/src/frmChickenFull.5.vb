@@ -358,10 +358,10 @@ Partial Public Class frmChickenFull
             ' The generated lines are copied by position onto the existing rows. Row IDs survive
             ' regeneration, and only accounts, amounts, descriptions and stamps are rewritten.
             ' GenerateArticle must return at least NumDoc rows.
-            Dim drItemss() As dsChicken.AccDocItemRow = DataObj.GenerateArticle(ActiveRow).Select
+            Dim GeneratedItems() As dsChicken.AccDocItemRow = DataObj.GenerateArticle(ActiveRow).Select
             For Counter As Integer = 0 To NumDoc - 1
                 drItem = dsMain.AccDocItem.DefaultView(Counter).Row
-                With drItemss(Counter)
+                With GeneratedItems(Counter)
                     drItem.TotalID = .TotalID
                     drItem.ControlID = .ControlID
                     drItem.DetailID1 = .DetailID1
