@@ -221,7 +221,7 @@ Partial Public Class frmChickenFull
         With ActiveRow
             Dim drItem As dsChicken.AccDocItemRow = Nothing
             Dim drItems() As dsChicken.AccDocItemRow
-            Dim cr As String
+            Dim ItemFilter As String
             If .DocItemID > 0 Then
                 drItem = dsMain.AccDocItem.FindByID(.DocItemID)
                 If drItem Is Nothing Then
@@ -286,22 +286,22 @@ Partial Public Class frmChickenFull
             End If
             ' With no relation, the group is every line of the header.
             If drItem.RelationID > 0 Then
-                cr = "HeaderID=" & .DocHeaderID & " AND RelationID=" & drItem.RelationID
+                ItemFilter = "HeaderID=" & .DocHeaderID & " AND RelationID=" & drItem.RelationID
             Else
-                cr = "HeaderID=" & .DocHeaderID
+                ItemFilter = "HeaderID=" & .DocHeaderID
             End If
-            drItems = dsMain.AccDocItem.Select(cr, "", DataViewRowState.CurrentRows)
-            dsMain.AccDocItem.DefaultView.RowFilter = cr
+            drItems = dsMain.AccDocItem.Select(ItemFilter, "", DataViewRowState.CurrentRows)
+            dsMain.AccDocItem.DefaultView.RowFilter = ItemFilter
             ' With more than four lines in the group, only the lines naming this truck number are
             ' moved to a fresh relation, separating them from the rest of the header.
             If drItems.Length > 4 Then 'print driver payment detailedaccount
-                cr += " AND Description like '%كاميون " & .TruckNo.StandardText(True, AppConfig.Global.ChangeDigitShapes) & "%'"
+                ItemFilter += " AND Description like '%كاميون " & .TruckNo.StandardText(True, AppConfig.Global.ChangeDigitShapes) & "%'"
                 NewRelation = DocObj.GetMaxRelationID(.DocHeaderID)
                 If .DocItemRelationID <= NewRelation Then .DocItemRelationID = NewRelation + 1
                 For Each drItemi As dsChicken.AccDocItemRow In .AccDocItemRow.AccDocHeaderRow.GetAccDocItemRows
                     If .DocItemRelationID <= drItemi.RelationID Then .DocItemRelationID = drItemi.RelationID + 1
                 Next
-                drItems = dsMain.AccDocItem.Select(cr, "", DataViewRowState.CurrentRows)
+                drItems = dsMain.AccDocItem.Select(ItemFilter, "", DataViewRowState.CurrentRows)
                 For Each drItemi As dsChicken.AccDocItemRow In drItems
                     drItemi.RelationID = .DocItemRelationID
                 Next
