@@ -560,13 +560,13 @@ Partial Public Class POSPrint
         Dim OldLoc As Rectangle = Loc
         Dim tmp As Integer
 
-        tmp = CInt(Loc.X - Move.X)
+        tmp = Loc.X - Move.X
         If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Width Then : OldLoc.X = tmp
         Else
             ' Past the margin the position is pinned to the nearer edge.
             If tmp > 0 Then OldLoc.X = ActivePOS.Margin.Width Else OldLoc.X = 0
         End If
-        tmp = CInt(Loc.Y - Move.Y)
+        tmp = Loc.Y - Move.Y
         If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Height Then : OldLoc.Y = tmp
         Else
             If tmp > 0 Then OldLoc.Y = ActivePOS.Margin.Height Else OldLoc.Y = 0
@@ -612,7 +612,7 @@ Partial Public Class POSPrint
         Dim OldLoc As Integer
         Dim tmp As Integer
 
-        tmp = CInt(Loc - Move)
+        tmp = Loc - Move
         If Vertical Then 'رسم خط عمودی
             If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Width Then : OldLoc = tmp
             Else

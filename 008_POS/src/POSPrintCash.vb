@@ -829,7 +829,7 @@ XCheck:
         If Move.X = 0 AndAlso Move.Y = 0 Then Exit Sub
 
         Dim NewLoc As Rectangle = Loc
-        Dim NewVal As Integer = CInt(Loc.X - Move.X)
+        Dim NewVal As Integer = Loc.X - Move.X
         If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Width Then
             NewLoc.X = NewVal
         Else
@@ -840,7 +840,7 @@ XCheck:
             End If
         End If
 
-        NewVal = CInt(Loc.Y - Move.Y)
+        NewVal = Loc.Y - Move.Y
         If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Height Then
             NewLoc.Y = NewVal
         Else
@@ -877,7 +877,7 @@ XCheck:
 
         If Move = 0 Then Exit Sub
 
-        Dim NewLoc As Integer = CInt(Loc - Move)
+        Dim NewLoc As Integer = Loc - Move
         If Vertical Then
             If NewLoc >= 0 AndAlso NewLoc < ActivePOS.Margin.Width Then
             Else
@@ -981,7 +981,7 @@ XCheck:
     Private Sub MoveLocation(ByRef Loc As Rectangle, Move As Point)
         If Not DefinePOS Then Return
 
-        Dim NewVal As Integer = CInt(Loc.X - Move.X)
+        Dim NewVal As Integer = Loc.X - Move.X
         If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Width Then
             Loc.X = NewVal
         Else
@@ -992,7 +992,7 @@ XCheck:
             End If
         End If
 
-        NewVal = CInt(Loc.Y - Move.Y)
+        NewVal = Loc.Y - Move.Y
         If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Height Then
             Loc.Y = NewVal
         Else
@@ -1008,7 +1008,7 @@ XCheck:
     Private Sub MoveLocation(ByRef Loc As Integer, Move As Integer)
         If Not DefinePOS Then Return
 
-        Dim NewVal As Integer = CInt(Loc - Move)
+        Dim NewVal As Integer = Loc - Move
         If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Height Then
             Loc = NewVal
         Else
