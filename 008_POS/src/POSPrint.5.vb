@@ -186,14 +186,14 @@ Partial Public Class POSPrint
     Private Sub MoveLocation(ByRef Loc As Integer, e As MouseEventArgs)
         If Not DefinePOS Then Exit Sub
         If My.Computer.Keyboard.ShiftKeyDown Then
-            Dim tmp As Integer = CInt(Loc - (e.Delta / 120))
-            If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Width Then : Loc = tmp
+            Dim NewVal As Integer = CInt(Loc - (e.Delta / 120))
+            If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Width Then : Loc = NewVal
             Else
                 If e.Delta > 0 Then Loc = ActivePOS.Margin.Width Else Loc = 0
             End If
         Else
-            Dim tmp As Integer = CInt(Loc - (e.Delta / 120))
-            If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Height Then : Loc = tmp
+            Dim NewVal As Integer = CInt(Loc - (e.Delta / 120))
+            If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Height Then : Loc = NewVal
             Else
                 If e.Delta > 0 Then Loc = ActivePOS.Margin.Height Else Loc = 0
             End If
@@ -558,18 +558,18 @@ Partial Public Class POSPrint
         If Not DefinePOS Then Exit Sub
         If Move.X = 0 AndAlso Move.Y = 0 Then Exit Sub
         Dim OldLoc As Rectangle = Loc
-        Dim tmp As Integer
+        Dim OldVal As Integer
 
-        tmp = Loc.X - Move.X
-        If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Width Then : OldLoc.X = tmp
+        OldVal = Loc.X - Move.X
+        If OldVal >= 0 AndAlso OldVal < ActivePOS.Margin.Width Then : OldLoc.X = OldVal
         Else
             ' Past the margin the position is pinned to the nearer edge.
-            If tmp > 0 Then OldLoc.X = ActivePOS.Margin.Width Else OldLoc.X = 0
+            If OldVal > 0 Then OldLoc.X = ActivePOS.Margin.Width Else OldLoc.X = 0
         End If
-        tmp = Loc.Y - Move.Y
-        If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Height Then : OldLoc.Y = tmp
+        OldVal = Loc.Y - Move.Y
+        If OldVal >= 0 AndAlso OldVal < ActivePOS.Margin.Height Then : OldLoc.Y = OldVal
         Else
-            If tmp > 0 Then OldLoc.Y = ActivePOS.Margin.Height Else OldLoc.Y = 0
+            If OldVal > 0 Then OldLoc.Y = ActivePOS.Margin.Height Else OldLoc.Y = 0
         End If
 
         tspInfo.Text = RectToStr(Loc)
@@ -610,18 +610,18 @@ Partial Public Class POSPrint
         If Not DefinePOS Then Exit Sub
         If Move = 0 Then Exit Sub
         Dim OldLoc As Integer
-        Dim tmp As Integer
+        Dim OldVal As Integer
 
-        tmp = Loc - Move
+        OldVal = Loc - Move
         If Vertical Then 'رسم خط عمودی
-            If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Width Then : OldLoc = tmp
+            If OldVal >= 0 AndAlso OldVal < ActivePOS.Margin.Width Then : OldLoc = OldVal
             Else
-                If tmp > 0 Then OldLoc = ActivePOS.Margin.Width Else OldLoc = 0
+                If OldVal > 0 Then OldLoc = ActivePOS.Margin.Width Else OldLoc = 0
             End If
         Else
-            If tmp >= 0 AndAlso tmp < ActivePOS.Margin.Height Then : OldLoc = tmp
+            If OldVal >= 0 AndAlso OldVal < ActivePOS.Margin.Height Then : OldLoc = OldVal
             Else
-                If tmp > 0 Then OldLoc = ActivePOS.Margin.Height Else OldLoc = 0
+                If OldVal > 0 Then OldLoc = ActivePOS.Margin.Height Else OldLoc = 0
             End If
         End If
 
