@@ -1466,12 +1466,12 @@ Public Class POSPrintCashList
     ''' False.
     ''' </summary>
     Private Function StrToRect(Str As String, ByRef Rec As Rectangle) As Boolean
-        Dim tmp() As String = Str.Split(";"c)
+        Dim Parts() As String = Str.Split(";"c)
         Try
-            Rec.X = Integer.Parse(tmp(0))
-            Rec.Y = Integer.Parse(tmp(1))
-            Rec.Width = Integer.Parse(tmp(2))
-            Rec.Height = Integer.Parse(tmp(3))
+            Rec.X = Integer.Parse(Parts(0))
+            Rec.Y = Integer.Parse(Parts(1))
+            Rec.Width = Integer.Parse(Parts(2))
+            Rec.Height = Integer.Parse(Parts(3))
         Catch ex As Exception
             Return False
         End Try
@@ -1491,10 +1491,10 @@ Public Class POSPrintCashList
     ''' Throws on malformed text; the FormDefinition setter catches it.
     ''' </summary>
     Private Function StrToFont(Str As String) As Font
-        Dim tmp() As String = Str.Split(";"c)
+        Dim Parts() As String = Str.Split(";"c)
 
-        Return New Font(tmp(0), CSng(tmp(1)), CType([Enum].Parse(GetType(FontStyle), tmp(2)), FontStyle),
-                        CType([Enum].Parse(GetType(GraphicsUnit), tmp(3)), GraphicsUnit), CByte(tmp(4)))
+        Return New Font(Parts(0), CSng(Parts(1)), CType([Enum].Parse(GetType(FontStyle), Parts(2)), FontStyle),
+                        CType([Enum].Parse(GetType(GraphicsUnit), Parts(3)), GraphicsUnit), CByte(Parts(4)))
     End Function
 
     ''' <summary>
@@ -1522,33 +1522,33 @@ Public Class POSPrintCashList
             ' Defaults are loaded first. If a field fails to parse, the fields before it keep
             ' their parsed values and the rest keep defaults; the error is reported, not thrown.
             Call LoadDefaults()
-            Dim tmp() As String = value.Split(","c)
+            Dim Parts() As String = value.Split(","c)
             With ActivePOS
                 Try
-                    .ShowFlag = CType(Long.Parse(tmp(0)), Flags)
-                    Call StrToRect(tmp(1), .Margin)
+                    .ShowFlag = CType(Long.Parse(Parts(0)), Flags)
+                    Call StrToRect(Parts(1), .Margin)
 
-                    Call StrToRect(tmp(2), .LogoLoc)
-                    Call StrToRect(tmp(3), .TitleLoc)
-                    Call StrToRect(tmp(4), .CoNameLoc)
-                    Call StrToRect(tmp(5), .DetailLoc)
-                    .DetailTitleHeight = Integer.Parse(tmp(6))
-                    .ItemHeight = Integer.Parse(tmp(7))
+                    Call StrToRect(Parts(2), .LogoLoc)
+                    Call StrToRect(Parts(3), .TitleLoc)
+                    Call StrToRect(Parts(4), .CoNameLoc)
+                    Call StrToRect(Parts(5), .DetailLoc)
+                    .DetailTitleHeight = Integer.Parse(Parts(6))
+                    .ItemHeight = Integer.Parse(Parts(7))
 
-                    .PriceWidth = Integer.Parse(tmp(8))
+                    .PriceWidth = Integer.Parse(Parts(8))
 
-                    .ActionWidth = Integer.Parse(tmp(9))
-                    .DateWidth = Integer.Parse(tmp(10))
-                    .TitleFont = StrToFont(tmp(11))
+                    .ActionWidth = Integer.Parse(Parts(9))
+                    .DateWidth = Integer.Parse(Parts(10))
+                    .TitleFont = StrToFont(Parts(11))
 
-                    .CoDateFont = StrToFont(tmp(12))
-                    .DetailTitleFont = StrToFont(tmp(13))
-                    .DateFont = StrToFont(tmp(14))
-                    .ValueFont = StrToFont(tmp(15))
-                    .TextFont = StrToFont(tmp(16))
+                    .CoDateFont = StrToFont(Parts(12))
+                    .DetailTitleFont = StrToFont(Parts(13))
+                    .DateFont = StrToFont(Parts(14))
+                    .ValueFont = StrToFont(Parts(15))
+                    .TextFont = StrToFont(Parts(16))
 
-                    Paper.Width = Integer.Parse(tmp(17))
-                    Paper.Height = Integer.Parse(tmp(18))
+                    Paper.Width = Integer.Parse(Parts(17))
+                    Paper.Height = Integer.Parse(Parts(18))
                 Catch ex As Exception
                     Common.ReportErrors(ex, "", True)
                     azExceptionShow.Show(ex, "", "")
