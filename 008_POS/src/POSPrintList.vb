@@ -1458,12 +1458,12 @@ Public Class POSPrintList
     ''' returned.
     ''' </summary>
     Private Function StrToRect(ByVal Str As String, ByRef Rec As Rectangle) As Boolean
-        Dim ss As String() = Str.Split(CChar(";"))
+        Dim Parts As String() = Str.Split(CChar(";"))
         Try
-            Rec.X = Integer.Parse(ss(0))
-            Rec.Y = Integer.Parse(ss(1))
-            Rec.Width = Integer.Parse(ss(2))
-            Rec.Height = Integer.Parse(ss(3))
+            Rec.X = Integer.Parse(Parts(0))
+            Rec.Y = Integer.Parse(Parts(1))
+            Rec.Width = Integer.Parse(Parts(2))
+            Rec.Height = Integer.Parse(Parts(3))
         Catch ex As Exception
             Return False
         End Try
@@ -1481,12 +1481,12 @@ Public Class POSPrintList
     End Function
 
     Private Function StrToFont(ByVal Str As String) As Font
-        Dim ss As String() = Str.Split(CChar(";"))
-        Return New Font(ss(0), _
-    CSng(ss(1)), _
-    CType([Enum].Parse(GetType(System.Drawing.FontStyle), ss(2)), System.Drawing.FontStyle), _
-                        CType([Enum].Parse(GetType(System.Drawing.GraphicsUnit), ss(3)), System.Drawing.GraphicsUnit), _
-                        CByte(ss(4)))
+        Dim Parts As String() = Str.Split(CChar(";"))
+        Return New Font(Parts(0), _
+    CSng(Parts(1)), _
+    CType([Enum].Parse(GetType(System.Drawing.FontStyle), Parts(2)), System.Drawing.FontStyle), _
+                        CType([Enum].Parse(GetType(System.Drawing.GraphicsUnit), Parts(3)), System.Drawing.GraphicsUnit), _
+                        CByte(Parts(4)))
     End Function
 
 #End Region
@@ -1515,32 +1515,32 @@ Public Class POSPrintList
             ' default. If parsing throws partway, the fields already read stay applied and the
             ' rest keep their defaults.
             LoadDefaults()
-            Dim ss As String() = value.Split(CChar(","))
+            Dim Parts As String() = value.Split(CChar(","))
             With ActivePOS
                 Try
-                    .ShowFlag = Long.Parse(ss(0))
+                    .ShowFlag = Long.Parse(Parts(0))
 
-                    StrToRect(ss(1), .Margin)
-                    StrToRect(ss(2), .LogoLoc)
-                    StrToRect(ss(3), .TitleLoc)
-                    StrToRect(ss(4), .CoNameLoc)
-                    StrToRect(ss(5), .DetailLoc)
-                    .DetailTitleHeight = Integer.Parse(ss(6))
-                    .ItemHeight = Integer.Parse(ss(7))
-                    .PriceWidth = Integer.Parse(ss(8))
-                    .DateWidth = Integer.Parse(ss(9))
-                    .NumberWidth = Integer.Parse(ss(10))
+                    StrToRect(Parts(1), .Margin)
+                    StrToRect(Parts(2), .LogoLoc)
+                    StrToRect(Parts(3), .TitleLoc)
+                    StrToRect(Parts(4), .CoNameLoc)
+                    StrToRect(Parts(5), .DetailLoc)
+                    .DetailTitleHeight = Integer.Parse(Parts(6))
+                    .ItemHeight = Integer.Parse(Parts(7))
+                    .PriceWidth = Integer.Parse(Parts(8))
+                    .DateWidth = Integer.Parse(Parts(9))
+                    .NumberWidth = Integer.Parse(Parts(10))
 
-                    .TitleFont = StrToFont(ss(11))
-                    .CoNameFont = StrToFont(ss(12))
-                    .DetailTitleFont = StrToFont(ss(13))
-                    .DateFont = StrToFont(ss(14))
-                    .PriceFont = StrToFont(ss(15))
-                    .NumberFont = StrToFont(ss(16))
+                    .TitleFont = StrToFont(Parts(11))
+                    .CoNameFont = StrToFont(Parts(12))
+                    .DetailTitleFont = StrToFont(Parts(13))
+                    .DateFont = StrToFont(Parts(14))
+                    .PriceFont = StrToFont(Parts(15))
+                    .NumberFont = StrToFont(Parts(16))
 
 
-                    Paper.Width = Integer.Parse(ss(17))
-                    Paper.Height = Integer.Parse(ss(18))
+                    Paper.Width = Integer.Parse(Parts(17))
+                    Paper.Height = Integer.Parse(Parts(18))
                 Catch ex As Exception
                     ReportErrors(ex, "", True)
                     DorraTia.azExceptionShow.Show(ex, "", "")
