@@ -758,21 +758,21 @@ Public Class Main
     End Sub
 
     Private Sub btnSelectDBServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectDBServer.Click
-        Dim ds As New AccWin.AccTools.SelectDatasource
-        ds.DBServer = AccWin.AccTools.SharedData.CurDBServer
-        ds.DBSQLPassword = AccWin.AccTools.SharedData.CurDBPass
+        Dim DatasourceForm As New AccWin.AccTools.SelectDatasource
+        DatasourceForm.DBServer = AccWin.AccTools.SharedData.CurDBServer
+        DatasourceForm.DBSQLPassword = AccWin.AccTools.SharedData.CurDBPass
         ' DBSQLSA is true only for SQL authentication with the user "sa". The chosen values live
         ' in SharedData, and reach the config files only when a company is clicked.
-        ds.DBSQLSA = AccWin.AccTools.SharedData.CurUseSQLUser AndAlso AccWin.AccTools.SharedData.CurDBUser.ToLower = "sa"
-        ds.DBSQLUser = AccWin.AccTools.SharedData.CurDBUser
-        If ds.ShowDialog = Windows.Forms.DialogResult.OK Then
-            AccWin.AccTools.SharedData.CurDBServer = ds.DBServer
-            AccWin.AccTools.SharedData.CurDBPass = ds.DBSQLPassword
-            AccWin.AccTools.SharedData.CurUseSQLUser = ds.DBSQLSA
-            AccWin.AccTools.SharedData.CurDBUser = ds.DBSQLUser
+        DatasourceForm.DBSQLSA = AccWin.AccTools.SharedData.CurUseSQLUser AndAlso AccWin.AccTools.SharedData.CurDBUser.ToLower = "sa"
+        DatasourceForm.DBSQLUser = AccWin.AccTools.SharedData.CurDBUser
+        If DatasourceForm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            AccWin.AccTools.SharedData.CurDBServer = DatasourceForm.DBServer
+            AccWin.AccTools.SharedData.CurDBPass = DatasourceForm.DBSQLPassword
+            AccWin.AccTools.SharedData.CurUseSQLUser = DatasourceForm.DBSQLSA
+            AccWin.AccTools.SharedData.CurDBUser = DatasourceForm.DBSQLUser
             ReffreshList()
         End If
-        ds.Dispose()
+        DatasourceForm.Dispose()
     End Sub
 
     Private Sub Main_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
