@@ -22,29 +22,29 @@ Partial Public Class WarehouseInOutShow
         If dsMain.ViwAccWarehouse.DefaultView.Count > 0 AndAlso (Not grdMain.CurrentRowIndex < 0) Then
             ' An ErrorText on the current row is shown in the message panel; otherwise the panel
             ' is hidden.
-            Dim avav As dsReports2.ViwAccWarehouseRow = DirectCast(dsMain.ViwAccWarehouse.DefaultView(grdMain.CurrentRowIndex).Row, dsReports2.ViwAccWarehouseRow)
-            If (Not avav Is Nothing) AndAlso Not avav.IsErrorTextNull Then
+            Dim CurRow As dsReports2.ViwAccWarehouseRow = DirectCast(dsMain.ViwAccWarehouse.DefaultView(grdMain.CurrentRowIndex).Row, dsReports2.ViwAccWarehouseRow)
+            If (Not CurRow Is Nothing) AndAlso Not CurRow.IsErrorTextNull Then
                 pnlMsg.Visible = True
-                lblMsg.Text = avav.ErrorText
+                lblMsg.Text = CurRow.ErrorText
             Else
                 pnlMsg.Visible = False
             End If
             ' Running totals cover the rows from the top of the current view down to and including
             ' the current row, in view order. For example, Request values 5, 3, 2 with the second
             ' row current give lblSum 8, and lblVRem is that sum minus the VRequest sum.
-            Dim ddd, jjj, kkk As Decimal : ddd = 0 : jjj = 0 : kkk = 0
-            Dim nn As Long = 0
+            Dim SumRequest, SumPrice, SumVRequest As Decimal : SumRequest = 0 : SumPrice = 0 : SumVRequest = 0
+            Dim RowNumber As Long = 0
             For Each row As System.Data.DataRowView In dsMain.ViwAccWarehouse.DefaultView
-                nn += 1
-                Dim sarf As dsReports2.ViwAccWarehouseRow = CType(row.Row, dsReports2.ViwAccWarehouseRow)
-                ddd += sarf.Request : jjj += sarf.TotalPrice : kkk += sarf.VRequest
-                If sarf Is avav Then Exit For
+                RowNumber += 1
+                Dim WareRow As dsReports2.ViwAccWarehouseRow = CType(row.Row, dsReports2.ViwAccWarehouseRow)
+                SumRequest += WareRow.Request : SumPrice += WareRow.TotalPrice : SumVRequest += WareRow.VRequest
+                If WareRow Is CurRow Then Exit For
             Next
             ' LastNumber only grows here, so it keeps the furthest row position that has ever been
             ' reached.
-            If nn > LastNumber Then LastNumber = nn
-            lblSum.Value = ddd : lblRialSum.Value = jjj : lblVerify.Value = kkk
-            lblVRem.Value = ddd - kkk
+            If RowNumber > LastNumber Then LastNumber = RowNumber
+            lblSum.Value = SumRequest : lblRialSum.Value = SumPrice : lblVerify.Value = SumVRequest
+            lblVRem.Value = SumRequest - SumVRequest
         End If
     End Sub
 
@@ -55,17 +55,17 @@ Partial Public Class WarehouseInOutShow
             lblSelSum.Value = 0 : lblSelRialSum.Value = 0 : lblSelVerify.Value = 0
             Dim data As System.Data.DataRow() = dsMain.ViwAccWarehouse.Select("Selected")
             For i As Integer = 0 To data.Length - 1
-                Dim sarf As dsReports2.ViwAccWarehouseRow = DirectCast(data(i), dsReports2.ViwAccWarehouseRow)
-                lblSelSum.Value += sarf.Request : lblSelRialSum.Value += sarf.TotalPrice : lblSelVerify.Value += sarf.VRequest
+                Dim WareRow As dsReports2.ViwAccWarehouseRow = DirectCast(data(i), dsReports2.ViwAccWarehouseRow)
+                lblSelSum.Value += WareRow.Request : lblSelRialSum.Value += WareRow.TotalPrice : lblSelVerify.Value += WareRow.VRequest
             Next
         Else
-            Dim avav As dsReports2.ViwAccWarehouseRow = DirectCast(e.Row, dsReports2.ViwAccWarehouseRow)
+            Dim CurRow As dsReports2.ViwAccWarehouseRow = DirectCast(e.Row, dsReports2.ViwAccWarehouseRow)
             ' When Action is True, the row's amounts are subtracted; otherwise they are added. The
             ' running values depend on each change arriving exactly once.
             If e.Action Then
-                lblSelSum.Value -= avav.Request : lblSelRialSum.Value -= avav.TotalPrice : lblSelVerify.Value -= avav.VRequest
+                lblSelSum.Value -= CurRow.Request : lblSelRialSum.Value -= CurRow.TotalPrice : lblSelVerify.Value -= CurRow.VRequest
             Else
-                lblSelSum.Value += avav.Request : lblSelRialSum.Value += avav.TotalPrice : lblSelVerify.Value += avav.VRequest
+                lblSelSum.Value += CurRow.Request : lblSelRialSum.Value += CurRow.TotalPrice : lblSelVerify.Value += CurRow.VRequest
             End If
         End If
         lblSelCount.Value = grdMain.SelectedCount : lblSelVRem.Value = lblSelSum.Value - lblSelVerify.Value
@@ -213,14 +213,14 @@ Partial Public Class WarehouseInOutShow
     Private Sub btnShowDoc_Click( _
                             ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowDoc.Click
         If dsMain.ViwAccWarehouse.DefaultView.Count > 0 AndAlso (Not grdMain.CurrentRowIndex < 0) Then
-            Dim avav As dsReports2.ViwAccWarehouseRow = _
+            Dim CurRow As dsReports2.ViwAccWarehouseRow = _
                         CType(dsMain.ViwAccWarehouse.DefaultView(grdMain.CurrentRowIndex).Row, dsReports2.ViwAccWarehouseRow)
             ' A row with a positive DocItemID opens by that item id with kind 1; otherwise the
             ' row's own ID is sent with kind 0.
-            If avav.DocItemID > 0 Then
-                RaiseEvent ShowDocument(sender, New LedgerShow.ShowDocEvent(1, avav.DocItemID))
+            If CurRow.DocItemID > 0 Then
+                RaiseEvent ShowDocument(sender, New LedgerShow.ShowDocEvent(1, CurRow.DocItemID))
             Else
-                RaiseEvent ShowDocument(sender, New LedgerShow.ShowDocEvent(0, avav.ID))
+                RaiseEvent ShowDocument(sender, New LedgerShow.ShowDocEvent(0, CurRow.ID))
             End If
             Me.Refresh()
         End If
@@ -273,8 +273,8 @@ Partial Public Class WarehouseInOutShow
                 If strFilter.Length <= 5 Then strFilter = String.Empty
                 Dim data As System.Data.DataRow() = dsMain.ViwAccWarehouse.Select(strFilter)
                 For i As Integer = 0 To data.Length - 1
-                    Dim Sarf As dsReports2.ViwAccWarehouseRow = DirectCast(data(i), dsReports2.ViwAccWarehouseRow)
-                    Sarf.Selected = True
+                    Dim WareRow As dsReports2.ViwAccWarehouseRow = DirectCast(data(i), dsReports2.ViwAccWarehouseRow)
+                    WareRow.Selected = True
                 Next
             End If
         End With
