@@ -214,87 +214,87 @@ Public Class WareTotalBenefit
 
 				' The row stays detached until AddWareTotalBenefitRow, so skipped accounts never
 				' reach the grid.
-				Dim Ear As AccWinData.dsTemp.WareTotalBenefitRow = Me.dsoTemp.WareTotalBenefit.NewWareTotalBenefitRow
-				Ear.TotalID = dr.TotalID
-				Ear.ControlID = dr.ControlID
-				Ear.DetailID1 = dr.DetailID1
-				Ear.DetailID2 = dr.DetailID2
-				Ear.Flags = 0
-				Ear.Code = dr.Code
-				Ear.Title = dr.Title
-				Ear.TitleNoSpace = dr.TitleNoSpace
-				Ear.Selected = False
+				Dim BenefitRow As AccWinData.dsTemp.WareTotalBenefitRow = Me.dsoTemp.WareTotalBenefit.NewWareTotalBenefitRow
+				BenefitRow.TotalID = dr.TotalID
+				BenefitRow.ControlID = dr.ControlID
+				BenefitRow.DetailID1 = dr.DetailID1
+				BenefitRow.DetailID2 = dr.DetailID2
+				BenefitRow.Flags = 0
+				BenefitRow.Code = dr.Code
+				BenefitRow.Title = dr.Title
+				BenefitRow.TitleNoSpace = dr.TitleNoSpace
+				BenefitRow.Selected = False
 
 				Try
 					' Only non-zero levels enter the filter, so a total or control row sums every
 					' value row beneath it.
-					Dim flt As String = "TotalID=" & Ear.TotalID
-					If Ear.ControlID <> 0 Then flt &= " AND ControlID=" & Ear.ControlID
-					If Ear.DetailID1 <> 0 Then flt &= " AND DetailID1=" & Ear.DetailID1
-					If Ear.DetailID2 <> 0 Then flt &= " AND DetailID2=" & Ear.DetailID2
+					Dim flt As String = "TotalID=" & BenefitRow.TotalID
+					If BenefitRow.ControlID <> 0 Then flt &= " AND ControlID=" & BenefitRow.ControlID
+					If BenefitRow.DetailID1 <> 0 Then flt &= " AND DetailID1=" & BenefitRow.DetailID1
+					If BenefitRow.DetailID2 <> 0 Then flt &= " AND DetailID2=" & BenefitRow.DetailID2
 
 					Dim ERows() As AccWinData.dsTemp.WareOutValuesRow = Me.dsoTemp.WareOutValues.Select(flt)
-					Ear.OutCount = 0D
-					Ear.SellNetPrice = 0D
-					Ear.SellTotalPrice = 0D
+					BenefitRow.OutCount = 0D
+					BenefitRow.SellNetPrice = 0D
+					BenefitRow.SellTotalPrice = 0D
 
 					If ERows.Length > 0 Then
 						For Each iRow As AccWinData.dsTemp.WareOutValuesRow In ERows
-							Ear.OutCount += iRow.Request
-							Ear.SellTotalPrice += iRow.TotalPrice
+							BenefitRow.OutCount += iRow.Request
+							BenefitRow.SellTotalPrice += iRow.TotalPrice
 						Next
 					End If
 
 					' Average sale price; it stays 0 when nothing was sold.
-					If Ear.OutCount <> 0 Then Ear.SellNetPrice = Ear.SellTotalPrice / Ear.OutCount
+					If BenefitRow.OutCount <> 0 Then BenefitRow.SellNetPrice = BenefitRow.SellTotalPrice / BenefitRow.OutCount
 
 					Dim ERowsIn() As AccWinData.dsTemp.WareInValuesRow = Me.dsoTemp.WareInValues.Select(flt)
-					Ear.InCount = 0D
-					Ear.NetPrice = 0D
-					Ear.TotalPrice = 0D
+					BenefitRow.InCount = 0D
+					BenefitRow.NetPrice = 0D
+					BenefitRow.TotalPrice = 0D
 					If ERowsIn.Length > 0 Then
 						For Each iRowIn As AccWinData.dsTemp.WareInValuesRow In ERowsIn
 							' Receipts are consumed in the order Select returns them until they
 							' cover the sold quantity. The last receipt counts only in part.
 							' Example: 10 sold, receipts of 6 costing 600 and 8 costing 960 give
 							' 600 + 960/8*4 = 1080 for 10 units.
-							If Ear.InCount + iRowIn.Request > Ear.OutCount Then
-								Ear.TotalPrice += iRowIn.TotalPrice / iRowIn.Request * (Ear.OutCount - Ear.InCount)
-								Ear.InCount = Ear.OutCount
+							If BenefitRow.InCount + iRowIn.Request > BenefitRow.OutCount Then
+								BenefitRow.TotalPrice += iRowIn.TotalPrice / iRowIn.Request * (BenefitRow.OutCount - BenefitRow.InCount)
+								BenefitRow.InCount = BenefitRow.OutCount
 								Exit For
 							End If
-							Ear.InCount += iRowIn.Request
-							Ear.TotalPrice += iRowIn.TotalPrice
+							BenefitRow.InCount += iRowIn.Request
+							BenefitRow.TotalPrice += iRowIn.TotalPrice
 						Next
 					End If
 					' NetPrice is the average cost of the matched receipts, taken before any
 					' scaling below.
-					If Ear.InCount <> 0 Then Ear.NetPrice = Ear.TotalPrice / Ear.InCount
+					If BenefitRow.InCount <> 0 Then BenefitRow.NetPrice = BenefitRow.TotalPrice / BenefitRow.InCount
 					' Reached only when receipts ran out before covering the sales. The cost is
 					' scaled up to the sold quantity, e.g. 5 received for 500 against 10 sold
 					' gives 1000.
-					If Ear.InCount <> Ear.OutCount AndAlso Ear.InCount > 0 Then Ear.TotalPrice = (Ear.OutCount * Ear.TotalPrice) / Ear.InCount
+					If BenefitRow.InCount <> BenefitRow.OutCount AndAlso BenefitRow.InCount > 0 Then BenefitRow.TotalPrice = (BenefitRow.OutCount * BenefitRow.TotalPrice) / BenefitRow.InCount
 
 				Catch ex As Exception
 					azExceptionShow.Show(ex, "", "")
 				End Try
 
 				' Here We Write Values
-				If Ear.IsTotalPriceNull OrElse Ear.TotalPrice = 0 OrElse Ear.IsSellTotalPriceNull OrElse Ear.SellTotalPrice = 0 Then
-					Ear.Delete()
+				If BenefitRow.IsTotalPriceNull OrElse BenefitRow.TotalPrice = 0 OrElse BenefitRow.IsSellTotalPriceNull OrElse BenefitRow.SellTotalPrice = 0 Then
+					BenefitRow.Delete()
 					Continue For
 				Else
 					If cbShowAccRem.Checked Then
 						Dim Debit, Cheque As Decimal
-						SharedData.FindAccValue(Ear.TotalID, Ear.ControlID, Ear.DetailID1, Ear.DetailID2, Debit, Cheque)
+						SharedData.FindAccValue(BenefitRow.TotalID, BenefitRow.ControlID, BenefitRow.DetailID1, BenefitRow.DetailID2, Debit, Cheque)
 						' Positive when Cheque exceeds Debit. Column visibility is set only while
 						' some row is kept.
-						Ear.AccRem = Cheque - Debit
+						BenefitRow.AccRem = Cheque - Debit
 						dgcAccRem.Visible = True
 					Else
 						dgcAccRem.Visible = False
 					End If
-					Me.dsoTemp.WareTotalBenefit.AddWareTotalBenefitRow(Ear)
+					Me.dsoTemp.WareTotalBenefit.AddWareTotalBenefitRow(BenefitRow)
 				End If
 			Next
 
