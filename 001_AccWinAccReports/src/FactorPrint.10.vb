@@ -400,7 +400,7 @@ Partial Public Class FactorPrint
     Private Sub miOpenDef_Click(sender As Object, e As EventArgs)
         ' Late-bound read of the sender's Text. It holds the bare file name, which the load
         ' handler turns back into a full .pdef path.
-        Me.txtFileName.Text = CType(sender, Object).Text
+        Me.txtFileName.Text = sender.Text
         btnLoadFile.PerformClick()
     End Sub
 

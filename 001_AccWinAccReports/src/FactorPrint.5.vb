@@ -394,7 +394,7 @@ Partial Public Class FactorPrint
 
 
     Private Sub btnOk_Click(sender As Object, e As EventArgs)
-        DirectCast(Me, Form).Close()
+        Me.Close()
     End Sub
 
     Private Sub me_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
