@@ -46,25 +46,25 @@ Public Class WareTagPanel
     Sub PrepareData(ByRef ds As dsReports2)
         Dim SUBJECT As String
         Dim HesabKol As dsAccounts.AccListRow = acAccount.SelectedRow
-        Dim acod As String = "Type=4"
-        Dim gn As String
+        Dim AccFilter As String = "Type=4"
+        Dim GroupCode As String
 
         If HesabKol Is Nothing Then
             SUBJECT = "«كلیه انبارها»"
-            gn = String.Empty
+            GroupCode = String.Empty
         Else
             ' Apostrophes are doubled so a code that contains one still gives a valid filter
             ' expression.
-            acod &= " AND Code Like '" & HesabKol.Code.Replace("'", "''") & "%'"
+            AccFilter &= " AND Code Like '" & HesabKol.Code.Replace("'", "''") & "%'"
             SUBJECT = HesabKol.Title
-            gn = HesabKol.Code
+            GroupCode = HesabKol.Code
         End If
 
         Dim wareName As String
 
         Dim u As Long
         Dim sw As Long
-        Dim xx As String = ""
+        Dim UnitTitle As String = ""
         Dim UnitDT As dsApplication.SmallListsDataTable
         UnitDT = Common.GetSmallList(1)
 
@@ -74,7 +74,7 @@ Public Class WareTagPanel
         ' exception.
         ds.EnforceConstraints = False
 
-        For Each dr As dsAccounts.AccListRow In SharedData.dsoAccounts.AccList.Select(acod)
+        For Each dr As dsAccounts.AccListRow In SharedData.dsoAccounts.AccList.Select(AccFilter)
             If Common.IsAccountLeaf(dr.Code) = False Then
                 Continue For
             End If
@@ -89,9 +89,9 @@ Public Class WareTagPanel
             End If
 
             If u <> sw Then
-                Dim uu As dsApplication.SmallListsRow
-                uu = UnitDT.FindByID(u)
-                If uu IsNot Nothing Then xx = uu.Title
+                Dim UnitRow As dsApplication.SmallListsRow
+                UnitRow = UnitDT.FindByID(u)
+                If UnitRow IsNot Nothing Then UnitTitle = UnitRow.Title
             End If
 
             wareName = dr.Code
@@ -101,7 +101,7 @@ Public Class WareTagPanel
             With dr
                 Dim ro As dsReports2.ViwWareCountRow
                 ro = ds.ViwWareCount.AddViwWareCountRow(.TotalID, .ControlID, .DetailID1, .DetailID2, u, 0, 0, 0, _
-            1, 0, 0, 0, .Title, Now, Now, 0, "", "", wareName, xx, 0, 0, SUBJECT, 0)
+            1, 0, 0, 0, .Title, Now, Now, 0, "", "", wareName, UnitTitle, 0, 0, SUBJECT, 0)
                 ' The counts are set to null, not 0, so the tag carries no count.
                 ro.SetCount1Null()
                 ro.SetCount2Null()
