@@ -75,14 +75,14 @@ Partial Public Class SellFactor : Implements IDisposable
             Dim CCID As String = FindValueByID(WareID, "AccWarehouseDetails", "WarehouseID")
             If CCID Is Nothing Then Return False
 
-            Dim xx As Long = 0
-            Long.TryParse(CCID, xx)
-            CCID = FindValueByID(xx, "AccWarehouse", "CostCenter")
+            Dim ParsedID As Long = 0
+            Long.TryParse(CCID, ParsedID)
+            CCID = FindValueByID(ParsedID, "AccWarehouse", "CostCenter")
             If CCID Is Nothing Then Return False
 
-            xx = 0
-            Long.TryParse(CCID, xx)
-            Dim CostCenter As String = AccTools.SharedData.FindCostCenter(xx)
+            ParsedID = 0
+            Long.TryParse(CCID, ParsedID)
+            Dim CostCenter As String = AccTools.SharedData.FindCostCenter(ParsedID)
             ' The second character is the type digit plus one, so "32045" gives Type 1. If that
             ' character is not a digit, TryParse sets Type to 0.
             Integer.TryParse(CostCenter.Substring(1, 1), Type)

@@ -418,10 +418,10 @@ Partial Public Class SellFactor
                 If a.Length < 5 Then
                     Return Dest
                 Else
-                    Dim rrr As AccListRow = FindAccListRow(Long.Parse(a(1)), Long.Parse(a(2)), Long.Parse(a(3)), Long.Parse(a(4)), True)
+                    Dim AccRow As AccListRow = FindAccListRow(Long.Parse(a(1)), Long.Parse(a(2)), Long.Parse(a(3)), Long.Parse(a(4)), True)
                     ' An unknown account yields an empty string, not the coded text.
-                    If rrr Is Nothing Then Return String.Empty
-                    Return rrr.Title
+                    If AccRow Is Nothing Then Return String.Empty
+                    Return AccRow.Title
                 End If
             Else
                 Return Dest
