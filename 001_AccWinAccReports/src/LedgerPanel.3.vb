@@ -4,12 +4,12 @@ Imports DorraTia
 Partial Public Class LedgerPanel
     Inherits AccTools.BaseFormRad
 
-    Private j As Integer
+    Private AccIndex As Integer
 
     ''' <summary>
     ''' Builds two filter fragments for one account per call. Filter1 selects the rows inside the
     ''' chosen range and Filter selects the rows before it. Both share the account, goods and flag
-    ''' conditions. Across an account range, DoNext and j carry the position between calls, and a
+    ''' conditions. Across an account range, DoNext and AccIndex carry the position between calls, and a
     ''' True result means more accounts remain to be processed.
     ''' </summary>
     Function ComputeLedgerFilter(dsoAcc As AccWinData.dsAccounts, ByRef Filter1 As String, ByRef Filter As String) As Boolean
@@ -39,17 +39,17 @@ Partial Public Class LedgerPanel
                 ' An empty range leaves DoNext False, so the code falls through to the
                 ' single-account lookup below.
                 DoNext = dsoAcc.AccList.DefaultView.Count > 0
-                j = 0
+                AccIndex = 0
             End If
             ComputeLedgerFilter = DoNext
         End If
 
         If DoNext Then
-            ' Takes the current account and advances j. After the last account it clears the view
+            ' Takes the current account and advances AccIndex. After the last account it clears the view
             ' filter and returns False, which tells the caller this was the final pass.
-            UseRow = dsoAcc.AccList.DefaultView(j).Row
-            j += 1
-            If j >= dsoAcc.AccList.DefaultView.Count Then
+            UseRow = dsoAcc.AccList.DefaultView(AccIndex).Row
+            AccIndex += 1
+            If AccIndex >= dsoAcc.AccList.DefaultView.Count Then
                 dsoAcc.AccList.DefaultView.RowFilter = String.Empty
                 DoNext = False
             End If
