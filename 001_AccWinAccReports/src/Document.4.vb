@@ -101,8 +101,7 @@ Partial Public Class Document
                 If n Is Nothing OrElse n Is DBNull.Value Then
                     Return 0
                 Else
-                    Dim i As Integer = CType(n, Integer)
-                    Return i
+                    Return CType(n, Integer)
                 End If
             Finally
                 CloseConn()

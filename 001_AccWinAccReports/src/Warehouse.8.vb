@@ -285,8 +285,7 @@ Partial Public Class Warehouse
             ' summary text selected at the end of the script.
             Dim result As Object = myCommand.ExecuteScalar()
             If result Is Nothing OrElse result Is DBNull.Value Then Return "وضعیت پیش بینی نشده"
-            Dim message As String = CStr(result)
-            Return message
+            Return CStr(result)
         Finally
             CloseConn()
         End Try
