@@ -408,14 +408,14 @@ Partial Public Class LedgerShow
 
                                         Select Case objDoc.FindRelatedObject(documentGoodsRow.ItemID, lngRelatedObjectID)
                                             Case Document.RelatedObjectType.ChequeIn, Document.RelatedObjectType.ChequeInCash, Document.RelatedObjectType.ChequeInReturn
-                                                Dim strCheqNo As Long
-                                                If AccTools.Common.FindChequeInfoFromItemDescription(documentGoodsRow.Description, strCheqNo, objPdStart) = True Then
+                                                Dim ChequeNo As Long
+                                                If AccTools.Common.FindChequeInfoFromItemDescription(documentGoodsRow.Description, ChequeNo, objPdStart) = True Then
                                                     objEndDate = objPdStart.GeorgianValue
                                                 End If
 
                                             Case Document.RelatedObjectType.ChequeOut, Document.RelatedObjectType.ChequeOutCash, Document.RelatedObjectType.ChequeOutReturn
-                                                Dim strCheqNo As Long
-                                                If AccTools.Common.FindChequeInfoFromItemDescription(documentGoodsRow.Description, strCheqNo, objPdStart) = True Then
+                                                Dim ChequeNo As Long
+                                                If AccTools.Common.FindChequeInfoFromItemDescription(documentGoodsRow.Description, ChequeNo, objPdStart) = True Then
                                                     objEndDate = objPdStart.GeorgianValue
                                                 End If
 
