@@ -27,7 +27,7 @@ Public Class Email
         End If
         Dim fromMail As New MailAddress(SharedData.AppConfig.Email.EMail, SharedData.AppConfig.Email.Name)
 
-        Dim fromEmail As New NetworkCredential(SharedData.AppConfig.Email.UserName, SharedData.AppConfig.Email.Password)
+        Dim credentials As New NetworkCredential(SharedData.AppConfig.Email.UserName, SharedData.AppConfig.Email.Password)
         Dim att As System.Net.Mail.Attachment = Nothing
         ' This is created before the Try, so an error opening the file is not handled by the Catch
         ' blocks below.
@@ -41,27 +41,27 @@ Public Class Email
             Client.DeliveryMethod = SmtpDeliveryMethod.Network
             Client.EnableSsl = SharedData.AppConfig.Email.UseSSL
             If SharedData.AppConfig.Email.LoginOnSend Then
-                Client.Credentials = fromEmail
+                Client.Credentials = credentials
             End If
             msg.From = fromMail
-            Dim tmp() As String = ToEmail.Split(";"c)
+            Dim addresses() As String = ToEmail.Split(";"c)
             ' msg is Shared and reused, so recipients from the previous call must be cleared
             ' before adding new ones.
             msg.To.Clear()
             msg.CC.Clear()
             msg.Bcc.Clear()
-            For Each enma As String In tmp
+            For Each address As String In addresses
                 ' Empty pieces from ";" separators are skipped, so "a@x;;b@x;" yields two
                 ' recipients.
-                If enma.Trim.Length > 0 Then msg.To.Add(enma)
+                If address.Trim.Length > 0 Then msg.To.Add(address)
             Next
-            tmp = CC.Split(";"c)
-            For Each enma As String In tmp
-                If enma.Trim.Length > 0 Then msg.CC.Add(enma)
+            addresses = CC.Split(";"c)
+            For Each address As String In addresses
+                If address.Trim.Length > 0 Then msg.CC.Add(address)
             Next
-            tmp = BCC.Split(";"c)
-            For Each enma As String In tmp
-                If enma.Trim.Length > 0 Then msg.Bcc.Add(enma)
+            addresses = BCC.Split(";"c)
+            For Each address As String In addresses
+                If address.Trim.Length > 0 Then msg.Bcc.Add(address)
             Next
             msg.Subject = Subject
             msg.SubjectEncoding = System.Text.Encoding.UTF8
