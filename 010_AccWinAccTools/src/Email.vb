@@ -76,7 +76,6 @@ Public Class Email
                 disposition.ReadDate = System.IO.File.GetLastAccessTime(FileName)
                 msg.Attachments.Add(att)
             End If
-            Dim str As String = ToEmail
             Client.Send(msg)
             MailSent = False
 
