@@ -173,7 +173,7 @@ Public Class QuickListTextBoxWindow
 
     Public Function GetSelected() As String
         If Not (grdMainNoAutoSize.CurrentRow Is Nothing) Then
-            Return CType(CType((CType(grdMainNoAutoSize.CurrentRow.DataBoundItem, DataRowView))("Title"), String), String)
+            Return CType((CType(grdMainNoAutoSize.CurrentRow.DataBoundItem, DataRowView))("Title"), String)
         Else
             Return String.Empty
         End If
