@@ -181,19 +181,19 @@ Public Class PublicValues
                 Dim dr As SqlClient.SqlDataReader = .ExecuteReader
 
                 While dr.Read
-                    Dim TB As String = dr.GetString(0).Trim
+                    Dim databaseName As String = dr.GetString(0).Trim
                     ' Column 3 of sp_helpdb is dbid; ids 1 to 4 are the system databases and
                     ' are skipped.
-                    Dim lecvl As Int16 = dr.GetInt16(3)
+                    Dim dbId As Int16 = dr.GetInt16(3)
 
-                    If TB = String.Empty OrElse lecvl <= 4 Then
+                    If databaseName = String.Empty OrElse dbId <= 4 Then
                         Continue While
                     End If
                     Try
                         Try
                             ' The year is the last space-separated word of the name, e.g.
                             ' "AccWin 1392" gives 1392; names without one are treated as 1385.
-                            Dim mStr() As String = TB.Split(New Char() {Chr(32)})
+                            Dim mStr() As String = databaseName.Split(New Char() {Chr(32)})
                             Dim mYear As Integer = 1385
                             If mStr.Length > 1 And IsNumeric(mStr(mStr.Length - 1)) Then
                                 mYear = Integer.Parse(mStr(mStr.Length - 1))
@@ -207,12 +207,12 @@ Public Class PublicValues
 
                                 ' Closing brackets are doubled so the name stays inside its
                                 ' brackets.
-                                .CommandText = "Use [" & TB.Replace("]", "]]") & "]" & vbCrLf & "Select TheValue from dbo.AppSetting where [Name]='Company.SysName'"
+                                .CommandText = "Use [" & databaseName.Replace("]", "]]") & "]" & vbCrLf & "Select TheValue from dbo.AppSetting where [Name]='Company.SysName'"
                                 .Connection.Open()
                                 Try
                                     ' Each entry reads "<system name> سال <year>,<database
                                     ' name>"; a database whose query fails is skipped.
-                                    Found.Add(CType(.ExecuteScalar, String) & " سال " & mYear & "," & TB)
+                                    Found.Add(CType(.ExecuteScalar, String) & " سال " & mYear & "," & databaseName)
                                 Catch ex As Exception
                                 Finally
                                     .Connection.Close()
