@@ -1380,16 +1380,16 @@ Public Class azDataGridViw
                         gr.FillRectangle(Brushes.LightSkyBlue, rec)
                         CountFormat.Alignment = StringAlignment.Center
                         Try
-                            Dim HHH As SizeF = gr.MeasureString(SelectedCount.ToString, CountFont)
+                            Dim textSize As SizeF = gr.MeasureString(SelectedCount.ToString, CountFont)
                             gr.TranslateTransform(rec.Left + (rec.Width / 2), rec.Top)
                             ' The horizontal scale fits the text to the box and is clamped
                             ' between 0.5 and 2. A 40 pixel box and a 10 pixel number give 4,
                             ' which is clamped to 2. The vertical scale is box height over
                             ' text height plus 0.2.
-                            Dim wid As Double = rec.Width / HHH.Width
-                            If wid > 2 Then wid = 2
-                            If wid < 0.5 Then wid = 0.5
-                            gr.ScaleTransform(wid, rec.Height / HHH.Height + 0.2)
+                            Dim widthScale As Double = rec.Width / textSize.Width
+                            If widthScale > 2 Then widthScale = 2
+                            If widthScale < 0.5 Then widthScale = 0.5
+                            gr.ScaleTransform(widthScale, rec.Height / textSize.Height + 0.2)
                             gr.DrawString(SelectedCount.ToString, CountFont, Brushes.Black, PointF.Empty, CountFormat)
                         Catch Ex As Exception
                             Common.ReportErrors(Ex, "DrawIcon", True)
