@@ -654,12 +654,12 @@ Public Class Common
     ''' </summary>
     Public Shared Sub ExecuteSQLScript(ByVal Conn As SqlConnection, ByVal Script As String)
         Dim FileName As String = GetTempFileName("TMP")
-        Dim Temp As IO.TextWriter
+        Dim writer As IO.TextWriter
         ' The script is written as UTF-16 with a byte order mark. OpenText detects the mark, so
         ' Persian text in scripts survives the round trip.
-        Temp = New IO.StreamWriter(FileName, True, Text.Encoding.Unicode)
-        Temp.Write(Script)
-        Temp.Close()
+        writer = New IO.StreamWriter(FileName, True, Text.Encoding.Unicode)
+        writer.Write(Script)
+        writer.Close()
         ExecuteSQLScriptFile(Conn, FileName)
     End Sub
 
@@ -706,20 +706,20 @@ Public Class Common
     Public Shared Sub ReportErrors(ByVal e As Exception, Optional ByVal MoreInfo As String = "", Optional ByVal ShowFullError As Boolean = True)
         ' Every failure while writing is swallowed, so reporting an error never throws.
         Try
-            Dim Temp As IO.TextWriter
+            Dim writer As IO.TextWriter
             ' One log file per month sits next to the program, named with two-digit year and
             ' month, and entries are appended.
-            Temp = New IO.StreamWriter(Application.StartupPath & "\WinAccErrors" & Now.ToString("yyMM") & ".txt", True)
+            writer = New IO.StreamWriter(Application.StartupPath & "\WinAccErrors" & Now.ToString("yyMM") & ".txt", True)
 
-            Temp.WriteLine("==========================================================")
-            Temp.WriteLine(" Error on: " & New PersianDate().Value(True, False) & " = " &
+            writer.WriteLine("==========================================================")
+            writer.WriteLine(" Error on: " & New PersianDate().Value(True, False) & " = " &
                 Now.ToString)
-            If Not (e Is Nothing) Then Temp.WriteLine(" Message: " & e.Message)
-            If MoreInfo.Length > 0 Then Temp.WriteLine("    MoreInfo: " & MoreInfo)
-            If (Not (e Is Nothing)) AndAlso ShowFullError Then Temp.WriteLine("    Detail: " & e.ToString)
-            Temp.WriteLine("==========================================================")
-            Temp.WriteLine()
-            Temp.Close()
+            If Not (e Is Nothing) Then writer.WriteLine(" Message: " & e.Message)
+            If MoreInfo.Length > 0 Then writer.WriteLine("    MoreInfo: " & MoreInfo)
+            If (Not (e Is Nothing)) AndAlso ShowFullError Then writer.WriteLine("    Detail: " & e.ToString)
+            writer.WriteLine("==========================================================")
+            writer.WriteLine()
+            writer.Close()
         Catch ex As Exception
         End Try
 
