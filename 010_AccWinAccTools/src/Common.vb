@@ -1527,7 +1527,7 @@ Public Class Common
             For Each J As DataRow In SharedData.dsoAccounts.AccTotalControl.Select("TotalID=" & TotalID)
                 For Each R As DataRow In Temp
                     If Not R Is Nothing Then
-                        If CType(J, dsAccounts.AccTotalControlRow).ControlID = CLng(CType(R, DataRow)(0)) Then
+                        If CType(J, dsAccounts.AccTotalControlRow).ControlID = CLng(R(0)) Then
                             If DetailID1 > 0 Then
                                 Exit For
                             End If
