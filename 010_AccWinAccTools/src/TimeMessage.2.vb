@@ -28,51 +28,51 @@ Partial Public Class TimeMessage
         ' SecondsToWait seconds; 3 gives 300 ms ticks. Zero or less throws, since Timer needs a
         ' positive interval.
         Timer1.Interval = SecondsToWait * 100
-        Dim ir As Integer
-        Dim ik As Integer = lblMsg.Text.IndexOf("<RED>")
+        Dim redEnd As Integer
+        Dim tagStart As Integer = lblMsg.Text.IndexOf("<RED>")
         Dim LR(5) As Integer, LL(5) As Integer, IRR As Integer = 0
         ' Handles up to five red spans, and each <RED> needs a later </RED>. Starts and lengths
         ' refer to the text with red tags removed.
-        Do Until (ik < 0) OrElse (IRR > 4)
-            ir = lblMsg.Text.IndexOf("</RED>", ik)
-            lblMsg.Text = lblMsg.Text.Substring(0, ik) & lblMsg.Text.Substring(ik + 5, ir - ik - 5) & lblMsg.Text.Substring(ir + 6)
-            LR(IRR) = ik
-            LL(IRR) = ir - ik - 5
+        Do Until (tagStart < 0) OrElse (IRR > 4)
+            redEnd = lblMsg.Text.IndexOf("</RED>", tagStart)
+            lblMsg.Text = lblMsg.Text.Substring(0, tagStart) & lblMsg.Text.Substring(tagStart + 5, redEnd - tagStart - 5) & lblMsg.Text.Substring(redEnd + 6)
+            LR(IRR) = tagStart
+            LL(IRR) = redEnd - tagStart - 5
             IRR += 1
-            ik = lblMsg.Text.IndexOf("<RED>")
+            tagStart = lblMsg.Text.IndexOf("<RED>")
         Loop
 
         ' Red tags are stripped first, so bold positions need no adjustment; only red spans shift.
         Dim LB(5) As Integer, LBL(5) As Integer, IB As Integer = 0
-        Dim ib1 As Integer
-        ik = lblMsg.Text.IndexOf("<B>")
-        Do Until (ik < 0) OrElse (IB > 4)
-            ib1 = lblMsg.Text.IndexOf("</B>", ik)
-            lblMsg.Text = lblMsg.Text.Substring(0, ik) & lblMsg.Text.Substring(ik + 3, ib1 - ik - 3) & lblMsg.Text.Substring(ib1 + 4)
-            LB(IB) = ik
-            LBL(IB) = ib1 - ik - 3
+        Dim boldEnd As Integer
+        tagStart = lblMsg.Text.IndexOf("<B>")
+        Do Until (tagStart < 0) OrElse (IB > 4)
+            boldEnd = lblMsg.Text.IndexOf("</B>", tagStart)
+            lblMsg.Text = lblMsg.Text.Substring(0, tagStart) & lblMsg.Text.Substring(tagStart + 3, boldEnd - tagStart - 3) & lblMsg.Text.Substring(boldEnd + 4)
+            LB(IB) = tagStart
+            LBL(IB) = boldEnd - tagStart - 3
 
             ' Removing <B> (3 chars) and </B> (4 chars) shifts red spans. Starts after </B> move
             ' back 7 and starts after <B> move back 3. Lengths lose whatever tags fall inside
             ' them.
             For i As Integer = 0 To IRR - 1
-                If LR(i) + LL(i) > ib1 Then
-                    If LR(i) <= ik Then
+                If LR(i) + LL(i) > boldEnd Then
+                    If LR(i) <= tagStart Then
                         LL(i) -= 7
-                    ElseIf LR(i) <= ib1 Then
+                    ElseIf LR(i) <= boldEnd Then
                         LL(i) -= 4
                     End If
-                ElseIf LR(i) + LL(i) > ik AndAlso LR(i) <= ik Then
+                ElseIf LR(i) + LL(i) > tagStart AndAlso LR(i) <= tagStart Then
                     LL(i) -= 3
                 End If
-                If LR(i) > ib1 Then
+                If LR(i) > boldEnd Then
                     LR(i) -= 7
-                ElseIf LR(i) > ik Then
+                ElseIf LR(i) > tagStart Then
                     LR(i) -= 3
                 End If
             Next
             IB += 1
-            ik = lblMsg.Text.IndexOf("<B>")
+            tagStart = lblMsg.Text.IndexOf("<B>")
         Loop
 
         While IRR > 0
