@@ -12,7 +12,7 @@ Partial Public Class BaseFormKryp
                     ' The base must run first so Result holds the system answer. 1 (HTCLIENT)
                     ' becomes 2 (HTCAPTION), so pressing on empty client area drags the window.
                     MyBase.WndProc(m)
-                    If m.Result.ToInt32 = 1 Then m.Result = CType(2, IntPtr)
+                    If m.Result.ToInt32 = HTCLIENT Then m.Result = CType(HTCAPTION, IntPtr)
                     ' Return keeps the message from reaching the base a second time.
                     Return
             End Select
