@@ -60,19 +60,19 @@ Public Class AzTblBox
     ''' Shifts spans that were recorded earlier after one tag pair is removed. i and j are the open
     ''' and close positions in the text before removal. The open tag is 2 + TagLen long and the
     ''' close tag is 3 + TagLen, so a pair is 5 + 2 * TagLen long: 11 for RED, GRN and BLU, and 7
-    ''' for B. aEnd holds span lengths, not end positions.
+    ''' for B. aLength holds span lengths, not end positions.
     ''' </summary>
-    Private Sub CorrectIndexes(ByVal aStart() As Integer, ByVal aEnd() As Integer, ByVal aCount As Integer, ByVal i As Integer, ByVal j As Integer, ByVal TagLen As Integer)
+    Private Sub CorrectIndexes(ByVal aStart() As Integer, ByVal aLength() As Integer, ByVal aCount As Integer, ByVal i As Integer, ByVal j As Integer, ByVal TagLen As Integer)
         For I2 As Integer = 0 To aCount - 1
-            If aStart(I2) + aEnd(I2) > j Then
+            If aStart(I2) + aLength(I2) > j Then
                 If aStart(I2) <= i Then
                     ' This span wraps the whole removed pair, so it loses the full pair length.
-                    aEnd(I2) -= (5 + (2 * TagLen)) '2,3 and 4 for RED
+                    aLength(I2) -= (5 + (2 * TagLen)) '2,3 and 4 for RED
                 Else
-                    If aStart(I2) <= j Then aEnd(I2) -= (2 + (2 * TagLen)) '1 and 2 for RED
+                    If aStart(I2) <= j Then aLength(I2) -= (2 + (2 * TagLen)) '1 and 2 for RED
                 End If
-            ElseIf aStart(I2) + aEnd(I2) > i Then
-                If aStart(I2) <= i Then aEnd(I2) -= (2 + TagLen) '1 and 2 for RED
+            ElseIf aStart(I2) + aLength(I2) > i Then
+                If aStart(I2) <= i Then aLength(I2) -= (2 + TagLen) '1 and 2 for RED
             End If
             If aStart(I2) > j Then
                 ' Spans after the close tag move left by the full pair length.

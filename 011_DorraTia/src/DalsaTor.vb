@@ -71,27 +71,27 @@ Public Class DalsaTor
 
     ''' <summary>
     ''' Shifts ranges recorded by an earlier tag pass after a later pass removes one tag pair. i and
-    ''' j are the indexes of the opening and closing tags in the text before that removal. Each aEnd
-    ''' entry is a length, not an end index, so aStart + aEnd is the end position. An opening tag is
+    ''' j are the indexes of the opening and closing tags in the text before that removal. Each aLength
+    ''' entry is a length, not an end index, so aStart + aLength is the end position. An opening tag is
     ''' 2 + TagLen characters and a closing tag is 3 + TagLen, so a pair is 5 + 2 * TagLen: 11 for
     ''' the colour tags and 7 for "&lt;B&gt;&lt;/B&gt;".
     ''' </summary>
-    Private Sub CorrectIndexes(ByVal aStart() As Integer, ByVal aEnd() As Integer, ByVal aCount As Integer, ByVal i As Integer, ByVal j As Integer, ByVal TagLen As Integer)
+    Private Sub CorrectIndexes(ByVal aStart() As Integer, ByVal aLength() As Integer, ByVal aCount As Integer, ByVal i As Integer, ByVal j As Integer, ByVal TagLen As Integer)
         Dim n As Integer
         For n = 0 To aCount - 1
             ' A range that encloses both removed tags loses the whole pair from its length. One
             ' that ends between them and starts at or before i loses only the opening tag.
-            If aStart(n) + aEnd(n) > j Then
+            If aStart(n) + aLength(n) > j Then
                 If aStart(n) <= i Then
-                    aEnd(n) -= 5 + 2 * TagLen
+                    aLength(n) -= 5 + 2 * TagLen
                 Else
                     If aStart(n) <= j Then
-                        aEnd(n) -= (2 + 2 * TagLen)
+                        aLength(n) -= (2 + 2 * TagLen)
                     End If
                 End If
-            ElseIf aStart(n) + aEnd(n) > i Then
+            ElseIf aStart(n) + aLength(n) > i Then
                 If aStart(n) <= i Then
-                    aEnd(n) -= (2 + TagLen)
+                    aLength(n) -= (2 + TagLen)
                 End If
             End If
             ' Worked example: after the red pass the text is "<B>xy</B>z" and red covers z at
