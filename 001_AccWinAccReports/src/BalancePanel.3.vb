@@ -190,6 +190,7 @@ Partial Public Class BalancePanel
                                 ' into dt.
                                 For Each accRow As dsAccounts.AccListRow In dsAcc.AccList
                                     If accRow.ControlID = 0 Then
+                                        currReportCount += 1
                                         daBalanceReport.SelectCommand.Parameters("@TotalID").Value = accRow.TotalID
                                         ' The code passed as @ParentCode goes through the same
                                         ' Replace and Trim chain everywhere in this method.
@@ -311,14 +312,12 @@ Partial Public Class BalancePanel
                                     End If
                                 Next
                                 level = 3
-                                ' The header pass walks the shared account list, not this
-                                ' company's dsAcc. Sorting by Code numbers the groups in code
-                                ' order. RowFilter is cleared so that a filter left on the
-                                ' shared view does not hide accounts. Both settings stay on
-                                ' the shared view after this method returns.
-                                SharedData.dsoAccounts.AccList.DefaultView.Sort = "Code"
-                                SharedData.dsoAccounts.AccList.DefaultView.RowFilter = String.Empty
-                                For Each drv As DataRowView In SharedData.dsoAccounts.AccList.DefaultView
+                                ' The header pass walks this company's dsAcc. Sorting by Code
+                                ' numbers the groups in code order. RowFilter is cleared so
+                                ' that a filter left on the view does not hide accounts.
+                                dsAcc.AccList.DefaultView.Sort = "Code"
+                                dsAcc.AccList.DefaultView.RowFilter = String.Empty
+                                For Each drv As DataRowView In dsAcc.AccList.DefaultView
                                     Dim accRow As dsAccounts.AccListRow = CType(drv.Row, dsAccounts.AccListRow)
                                     If accRow.ControlID = 0 Then
                                         ' Each total or control header opens a new group, so
@@ -374,7 +373,7 @@ Partial Public Class BalancePanel
                                                     _AccBalanceReportRow.SetBackColorNull()
                                                 End With
                                             Else
-                                                Dim _AccBalanceReportRow = dt.AddAccBalanceReportRow(0D, 0D, 0D, 0D, accRow.TotalID, accRow.Title, False, accRow.Code, currReportCount, AccTypes.BookType.JozeSevom, 0, 0D, 0, 0)
+                                                Dim _AccBalanceReportRow = dt.AddAccBalanceReportRow(0D, 0D, 0D, 0D, accRow.ControlID, accRow.Title, False, accRow.Code, currReportCount, AccTypes.BookType.JozeSevom, 0, 0D, 0, 0)
                                                 _AccBalanceReportRow.SetForeColorNull()
                                                 _AccBalanceReportRow.SetBackColorNull()
                                             End If
@@ -584,8 +583,9 @@ Partial Public Class BalancePanel
                 End If
                 dt.RemoveAccBalanceReportRow(NextRow)
                 cnt -= 1
+            Else
+                i += 1
             End If
-            i += 1
         End While
 
         dt.EndLoadData()
