@@ -158,16 +158,19 @@ Partial Public Class BalancePanel
             FRep.ShowReport(Title, CType(CType(sender, RadButton).FindForm, BalanceShow).dsMain.AccBalanceReport, DateFrom, DateTo, CustomTitle1, AccCode, qDlg, qDepth, CType(sender, Control).Name = "btnPrintContinues", Me.MdiParent, cb6Col.Checked, Description)
         Else
             daBalanceReport.SelectCommand.Parameters("@StartDate").Value = txtDateFrom.DateValue.GeorgianValue
-            daBalanceReport.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(71999.9)
+            daBalanceReport.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(86399.9)
             daBalanceReport.SelectCommand.Parameters("@StartNum").Value = txtDocFrom.Value
             daBalanceReport.SelectCommand.Parameters("@EndNum").Value = txtDocTo.Value
             daBalanceReportInitial.SelectCommand.Parameters("@StartDate").Value = txtDateFrom.DateValue.GeorgianValue
-            daBalanceReportInitial.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(71999.9)
+            daBalanceReportInitial.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(86399.9)
             daBalanceReportInitial.SelectCommand.Parameters("@StartNum").Value = txtDocFrom.Value
             daBalanceReportInitial.SelectCommand.Parameters("@EndNum").Value = txtDocTo.Value
             If cbPermanent.IsChecked Then
                 daBalanceReport.SelectCommand.Parameters("@UsePermanent").Value = 0
                 daBalanceReportInitial.SelectCommand.Parameters("@UsePermanent").Value = 0
+            Else
+                daBalanceReport.SelectCommand.Parameters("@UsePermanent").Value = 1
+                daBalanceReportInitial.SelectCommand.Parameters("@UsePermanent").Value = 1
             End If
             If Not cbNote.IsChecked Then
                 daBalanceReport.SelectCommand.Parameters("@UseNote").Value = 0
