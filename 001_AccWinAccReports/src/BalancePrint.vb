@@ -53,6 +53,7 @@ Public Class BalancePrint
         End If
         rpt.PrintOptions.DissociatePageSizeAndPrinterPaperSize = False
 
+        Dim PrevMatched As Boolean = False
         Dim I As Integer = 0 'شمارنده ای که از طریق آن اسکی فیلدها میسازیم
         ' When this is off, or the grid has no sort, the report keeps the sort defined in its
         ' layout.
@@ -63,7 +64,7 @@ Public Class BalancePrint
             ' just before it.
             For Each Item As String In SortFields
                 If Item = "DESC" Then
-                    rpt.DataDefinition.SortFields(I - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                    If PrevMatched Then rpt.DataDefinition.SortFields(I - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
                 Else
                     If Item.StartsWith(",") Then Item = Item.Substring(1)
                     If Item.StartsWith("[") Then Item = Item.Substring(1)
@@ -73,6 +74,7 @@ Public Class BalancePrint
                     ' A token that yields Nothing, such as an ASC word, is skipped and does not
                     ' advance I.
                     Dim SortField As CrystalDecisions.CrystalReports.Engine.FieldDefinition = rpt.Database.Tables(0).Fields(Item)
+                    PrevMatched = SortField IsNot Nothing
                     If SortField IsNot Nothing Then
                         ' Sort field slots that already exist in the report are overwritten in
                         ' order; none are added here.
@@ -211,6 +213,8 @@ Public Class BalancePrint
             End If
             ' Prints one copy, not collated, with no preview form shown.
             rpt.PrintToPrinter(1, False, FromPage, ToPage)
+            rpt.Close()
+            rpt.Dispose()
         Else
             CrystalReportViewer.ReportSource = rpt
             ' Gives the viewer the same record filter that was set on the report.
