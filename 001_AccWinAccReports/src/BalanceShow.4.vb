@@ -141,15 +141,15 @@ Partial Public Class BalanceShow
                 daBalanceReportInitial.SelectCommand.Parameters("@ByDate").Value = 0
             End If
             daBalanceReport.SelectCommand.Parameters("@StartDate").Value = .txtDateFrom.DateValue.GeorgianValue
-            ' 71999.9 seconds is 19:59:59.9, so an end date held at midnight becomes
-            ' 19:59:59.9 on that same day. The initial-balance query below uses the same end
-            ' time, so both result sets cover the same period.
-            daBalanceReport.SelectCommand.Parameters("@EndDate").Value = .txtDateTo.DateValue.GeorgianValue.AddSeconds(71999.9)
+            ' 86399.9 seconds is 23:59:59.9, so an end date held at midnight covers that
+            ' whole day. The initial-balance query below uses the same end time, so both
+            ' result sets cover the same period.
+            daBalanceReport.SelectCommand.Parameters("@EndDate").Value = .txtDateTo.DateValue.GeorgianValue.AddSeconds(86399.9)
             daBalanceReport.SelectCommand.Parameters("@StartNum").Value = .txtDocFrom.Value
             daBalanceReport.SelectCommand.Parameters("@EndNum").Value = .txtDocTo.Value
 
             daBalanceReportInitial.SelectCommand.Parameters("@StartDate").Value = .txtDateFrom.DateValue.GeorgianValue
-            daBalanceReportInitial.SelectCommand.Parameters("@EndDate").Value = .txtDateTo.DateValue.GeorgianValue.AddSeconds(71999.9)
+            daBalanceReportInitial.SelectCommand.Parameters("@EndDate").Value = .txtDateTo.DateValue.GeorgianValue.AddSeconds(86399.9)
             daBalanceReportInitial.SelectCommand.Parameters("@StartNum").Value = .txtDocFrom.Value
             daBalanceReportInitial.SelectCommand.Parameters("@EndNum").Value = .txtDocTo.Value
 
@@ -467,7 +467,7 @@ Partial Public Class BalanceShow
                                                 bRow2 = Nothing
                                             Else
                                                 With dsMain.AccBalanceReport.AddAccBalanceReportRow(
-                                                     0, 0, 0, 0, accRow.TotalID, accRow.Title, False, accRow.Code.Trim, 0, 2, 0, 0, 0, 0)
+                                                     0, 0, 0, 0, accRow.ControlID, accRow.Title, False, accRow.Code.Trim, 0, 3, 0, 0, 0, 0)
                                                     .SetForeColorNull()
                                                     .SetBackColorNull()
                                                 End With
@@ -632,8 +632,9 @@ Partial Public Class BalanceShow
                     End If
                     dsMain.AccBalanceReport.RemoveAccBalanceReportRow(row2)
                     count -= 1
+                Else
+                    i += 1
                 End If
-                i += 1
             Loop
             ' With this global setting on, every row with Level above 1 is removed, leaving
             ' only top-level rows.
