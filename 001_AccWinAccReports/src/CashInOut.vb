@@ -116,7 +116,7 @@ Public Class CashInOut
         End If
         If OpenConn() Then cmd.Transaction = LockTrans
         Try
-            Dim Dr As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
+            Using Dr As SqlDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
             If Dr.Read Then
                 If Dr.IsDBNull(1) Then
                     SumValues = 0
@@ -128,6 +128,7 @@ Public Class CashInOut
                 SumValues = 0
                 Return 0
             End If
+            End Using
         Finally
             CloseConn()
         End Try
@@ -143,11 +144,11 @@ Public Class CashInOut
     End Function
 
     Public Function GetCount(ByRef SumValues As Decimal, ByVal CashDate As Date, ByVal CashIn As Boolean, ByVal CashOut As Boolean) As Integer
-        Return Me.GetCount(SumValues, CashIn, CashOut, "FormDate= Convert(datetime,'" & CashDate.ToString("yyyy/MM/dd") & "', 111)")
+        Return Me.GetCount(SumValues, CashIn, CashOut, "FormDate= Convert(datetime,'" & CashDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
 
     Public Function GetCountUpto(ByRef SumValues As Decimal, ByVal CashDate As Date, ByVal CashIn As Boolean, ByVal CashOut As Boolean) As Integer
-        Return Me.GetCount(SumValues, CashIn, CashOut, "FormDate<= Convert(datetime,'" & CashDate.ToString("yyyy/MM/dd") & "', 111)")
+        Return Me.GetCount(SumValues, CashIn, CashOut, "FormDate<= Convert(datetime,'" & CashDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
 
 #End Region
@@ -353,7 +354,7 @@ Public Class CashInOut
                     Return 0
                 End If
             Finally
-                Me.Connection.Close()
+                CloseConn()
             End Try
         Else
             Return Rs(0).ID
@@ -371,6 +372,7 @@ Public Class CashInOut
     End Function
     Private Shared MaxNumber1 As Integer = 0
     Private Shared MaxNumber2 As Integer = 0
+    Private Shared MaxDatabase As String = Nothing
 
     Public Function GetNewNumber(ByVal CashType As Integer) As Long
         Dim cmd As New SqlCommand("", Me.Connection)
@@ -382,6 +384,11 @@ Public Class CashInOut
             If Value Is Nothing OrElse Value Is DBNull.Value Then
                 Return 1
             Else
+                If MaxDatabase <> Me.Connection.DataSource & "|" & Me.Connection.Database Then
+                    MaxNumber1 = 0
+                    MaxNumber2 = 0
+                    MaxDatabase = Me.Connection.DataSource & "|" & Me.Connection.Database
+                End If
                 If CashType = 1 Then
                     If MaxNumber1 < CType(Value, Long) Then MaxNumber1 = CLng(Value)
                     Return MaxNumber1 + 1
@@ -391,7 +398,7 @@ Public Class CashInOut
                 End If
             End If
         Finally
-            Me.Connection.Close()
+            CloseConn()
         End Try
     End Function
 
