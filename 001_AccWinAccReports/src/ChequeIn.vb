@@ -79,7 +79,7 @@ Public Class ChequeIn
         If WhereStr IsNot Nothing AndAlso WhereStr.Trim.Length > 0 Then Cmd.CommandText &= " Where " & WhereStr
         If OpenConn() Then Cmd.Transaction = LockTrans
         Try
-            Dim rdr As SqlDataReader = Cmd.ExecuteReader(CommandBehavior.SingleRow)
+            Using rdr As SqlDataReader = Cmd.ExecuteReader(CommandBehavior.SingleRow)
             If rdr.Read Then
                 If rdr.IsDBNull(1) Then
                     SumValues = 0
@@ -95,6 +95,7 @@ Public Class ChequeIn
                 SumValues = 0
                 Return 0
             End If
+            End Using
         Finally
             CloseConn()
         End Try
@@ -149,7 +150,7 @@ Public Class ChequeIn
     Public Function GetFirstDate() As Date
         Dim Cmd As New SqlCommand("SELECT Top 1 ChequeDate FROM AccChequeIn WITH(NOLOCK) ORDER BY ChequeDate ASC", Connection)
         Cmd.CommandTimeout = Cmd.Connection.ConnectionTimeout
-        Connection.Open()
+        If OpenConn() Then Cmd.Transaction = LockTrans
         Try
             Dim DateObj1, DateObj2 As Object
             DateObj1 = Cmd.ExecuteScalar
@@ -443,7 +444,7 @@ Public Class ChequeIn
                 End If
                 With row
                     Dim acc = SharedData.FindAccListRow(.DebitTotalID, .DebitControlID, .DebitDetailID1, .DebitDetailID2, True, False)
-                    Dim newrow = ds.ChequeList.AddChequeListRow(row.ID + 10000000, row.DebitTotalID, row.DebitControlID, .DebitDetailID1, .DebitDetailID2, row.CreditTotalID, row.CreditControlID, .CreditDetailID1, .CreditDetailID2, 0, 0, 0, 0, acc.Title, "", "", row.ChequeNo, row.ChequeDatePer, row.ChequeValue, 0, 0, False, row.Description, row.ChequeDatePer, row.Status, .ChequeDate, .CostCenter, .Project, .CostCenterTitle, .ProjectTitle, "")
+                    Dim newrow = ds.ChequeList.AddChequeListRow(row.ID + 10000000, row.DebitTotalID, row.DebitControlID, .DebitDetailID1, .DebitDetailID2, row.CreditTotalID, row.CreditControlID, .CreditDetailID1, .CreditDetailID2, 0, 0, 0, 0, If(acc IsNot Nothing, acc.Title, ""), "", "", row.ChequeNo, row.ChequeDatePer, row.ChequeValue, 0, 0, False, row.Description, row.ChequeDatePer, row.Status, .ChequeDate, .CostCenter, .Project, .CostCenterTitle, .ProjectTitle, "")
                     newrow.SetBackColorNull()
                     newrow.SetForeColorNull()
                 End With
@@ -506,7 +507,7 @@ Public Class ChequeIn
                 Else : Return 0
                 End If
             Finally
-                Connection.Close()
+                CloseConn()
             End Try
         Else : Return newRs(0).ID
         End If
