@@ -245,6 +245,7 @@ Public Class ChequePanel
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        If Not ValidateOk() Then Exit Sub
         Dim ds As New AccWinData.dsReports
         ChequeReport.FillData(ds, Me)
         Dim ReportTitle As String
