@@ -46,6 +46,7 @@ Public Class ChequePrint
         rpt.SetDataSource(_DT)
         ' Sort Report:
         Dim i As Integer = 0
+        Dim PrevMatched As Boolean = False
         ' A sorting failure is only reported to the user. The report is still built and shown or
         ' printed.
         Try
@@ -69,9 +70,10 @@ Public Class ChequePrint
                     ' DESC always follows its field, so it flips the sort field filled just before
                     ' it (slot i - 1).
                     If S = "DESC" Then
-                        rpt.DataDefinition.SortFields.Item(i - 1).SortDirection = SortDirection.DescendingOrder
+                        If PrevMatched Then rpt.DataDefinition.SortFields.Item(i - 1).SortDirection = SortDirection.DescendingOrder
                     Else
                         Dim F As FieldDefinition = rpt.Database.Tables(0).Fields(S)
+                        PrevMatched = F IsNot Nothing
                         If Not F Is Nothing Then
                             ' Fields are written into the sort slots the report already defines,
                             ' in order. The report must hold at least as many sort fields as the
@@ -180,7 +182,12 @@ Public Class ChequePrint
 
 
             ' Direct printing sends one copy without collation, and the preview form is not shown.
-            rpt.PrintToPrinter(1, False, FromPage, ToPage)
+            Try
+                rpt.PrintToPrinter(1, False, FromPage, ToPage)
+            Finally
+                rpt.Close()
+                rpt.Dispose()
+            End Try
         Else
             Me.CrystalReportViewer.ReportSource = rpt
             ' The viewer gets the same record filter, so the preview matches what is printed.
