@@ -84,7 +84,7 @@ Public Class ChequeReceipt
         End If
         OpenConn()
         Try
-            Dim dr As SqlDataReader = Cmd.ExecuteReader(CommandBehavior.SingleRow)
+            Using dr As SqlDataReader = Cmd.ExecuteReader(CommandBehavior.SingleRow)
             If dr.Read Then
                 If dr.IsDBNull(1) Then
                     SumValues = 0
@@ -100,6 +100,7 @@ Public Class ChequeReceipt
                 SumValues = 0
                 Return 0
             End If
+            End Using
         Finally
             CloseConn()
         End Try
@@ -111,17 +112,17 @@ Public Class ChequeReceipt
 
     Public Function GetCount(ByRef SumValues As Decimal, ByVal ChequeDate As Date, Optional ByVal UnCashed As Boolean = False) As Integer
         If UnCashed Then
-            Return GetCount(SumValues, "ChequeDate= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd") & "', 111) AND Status=" & CType(ChequeStatus.UnCashed, Integer))
+            Return GetCount(SumValues, "ChequeDate= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND Status=" & CType(ChequeStatus.UnCashed, Integer))
         Else
-            Return GetCount(SumValues, "ChequeDate= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd") & "', 111)")
+            Return GetCount(SumValues, "ChequeDate= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
         End If
     End Function
 
     Public Function GetCountUpto(ByRef SumValues As Decimal, ByVal ChequeDate As Date, Optional ByVal UnCashed As Boolean = False) As Integer
         If UnCashed Then
-            Return GetCount(SumValues, "ChequeDate<= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd") & "', 111) AND Status=" & CType(ChequeStatus.UnCashed, Integer))
+            Return GetCount(SumValues, "ChequeDate<= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND Status=" & CType(ChequeStatus.UnCashed, Integer))
         Else
-            Return GetCount(SumValues, "ChequeDate<= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd") & "', 111)")
+            Return GetCount(SumValues, "ChequeDate<= Convert(datetime,'" & ChequeDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
         End If
     End Function
 
@@ -166,7 +167,7 @@ Public Class ChequeReceipt
     Public Function GetFirstDate() As Date
         Dim Cmd As New SqlCommand("SELECT Top 1 ChequeDate FROM AccChequeReceipt WITH(NOLOCK) ORDER BY ChequeDate ASC", Connection)
         Cmd.CommandTimeout = Cmd.Connection.ConnectionTimeout
-        Connection.Open()
+        OpenConn()
         Try
             Dim res As Object = Cmd.ExecuteScalar
 
@@ -330,7 +331,7 @@ Public Class ChequeReceipt
             Using daItem As New SqlDataAdapter(CmdItemText, myConnection)
                 Dim Cmd As New SqlCommand("", myConnection)
                 Cmd.CommandTimeout = Cmd.Connection.ConnectionTimeout
-                Connection.Open()
+                OpenConn()
                 Try
                     ds.Clear()
                     Cmd.CommandText = "SELECT * FROM AccChequeReceipt WITH(NOLOCK) WHERE ID=0 or ID=" & ID
@@ -350,6 +351,7 @@ Public Class ChequeReceipt
                         End Try
                     End If
                 Finally
+                    CloseConn()
                 End Try
             End Using
         End Using
@@ -474,7 +476,7 @@ Public Class ChequeReceipt
                 With Item
                     Dim AccList As AccWinData.dsAccounts.AccListRow = SharedData.FindAccListRow(.DebitTotalID, .DebitControlID, .DebitDetailID1, .DebitDetailID2, True, False)
                     With ds.ChequeList.AddChequeListRow(.ID + 10000000, .DebitTotalID, .DebitControlID, .DebitDetailID1, .DebitDetailID2, .CreditTotalID, .CreditControlID, .CreditDetailID1, .CreditDetailID2, _
-                                                   0, 0, 0, 0, AccList.Title, "", _
+                                                   0, 0, 0, 0, If(AccList Is Nothing, "", AccList.Title), "", _
                                                    "", .ChequeNo, _
                                                    .ChequeDatePer, .ChequeValue, 0, 0, False, .Description, .ChequeDatePer, .Status, .ChequeDate, .CostCenter, .Project, .CostCenterTitle, .ProjectTitle, String.Empty)
                         .SetBackColorNull()
@@ -542,7 +544,7 @@ Public Class ChequeReceipt
                     Return 0
                 End If
             Finally
-                Connection.Close()
+                CloseConn()
             End Try
         Else
             Return res(0).ID
@@ -556,6 +558,7 @@ Public Class ChequeReceipt
                 Using cb As New SqlCommandBuilder(da)
                     Using cbItem As SqlCommandBuilder = New SqlCommandBuilder(daItem)
                         Try
+                            OpenConn()
                             If Deleted Then
                                 daItem.Update(ds.AccChequeReceiptItem)
                                 da.Update(ds.AccChequeReceipt)
@@ -571,7 +574,7 @@ Public Class ChequeReceipt
                             azExceptionShow.Show(ex, "خطای ذخیره", "")
                             Common.ReportErrors(ex, "", True)
                         Finally
-                            Connection.Close()
+                            CloseConn()
                         End Try
                     End Using
                 End Using
