@@ -165,13 +165,13 @@ Public Class ChequeReport
                             If .DetailID2 > 0 Then filter3 &= " AND DebitDetailID2=" & .DetailID2
                         End With
                     Case AccSellectType.Control
-                        filter2 &= " AND (OwnerControlID=" & CType(.acReciver.SelectedRow("ID"), Long) & " OR CreditControlID=" & CType(.acReciver.SelectedRow("ID"), Long) & ")"
+                        filter2 &= " AND (OwnerControlID=" & CType(.acReciver.SelectedRow("ID"), Long) & " OR PersonControlID=" & CType(.acReciver.SelectedRow("ID"), Long) & ")"
                         filter3 &= " AND DebitControlID=" & CType(.acReciver.SelectedRow("ID"), Long)
                     Case AccSellectType.Detail1
-                        filter2 &= " AND (OwnerDetailID1=" & CType(.acReciver.SelectedRow("ID"), Long) & " OR CreditDetailID1=" & CType(.acReciver.SelectedRow("ID"), Long) & ")"
+                        filter2 &= " AND (OwnerDetailID1=" & CType(.acReciver.SelectedRow("ID"), Long) & " OR PersonDetailID1=" & CType(.acReciver.SelectedRow("ID"), Long) & ")"
                         filter3 &= " AND DebitDetailID1=" & CType(.acReciver.SelectedRow("ID"), Long)
                     Case AccSellectType.Detail2
-                        filter2 &= " AND (OwnerDetailID2=" & CType(.acReciver.SelectedRow("ID"), Long) & " OR CreditDetailID2=" & CType(.acReciver.SelectedRow("ID"), Long) & ")"
+                        filter2 &= " AND (OwnerDetailID2=" & CType(.acReciver.SelectedRow("ID"), Long) & " OR PersonDetailID2=" & CType(.acReciver.SelectedRow("ID"), Long) & ")"
                         filter3 &= " AND DebitDetailID2=" & CType(.acReciver.SelectedRow("ID"), Long)
 
                 End Select
