@@ -14,10 +14,13 @@ Public Class ChequeSelectDoc
         miChashed.Text = "نمایش سند وصول چک به شماره " & numCash
         miReturn.Text = "نمایش سند عودت چک به شماره " & numReturn
 
-        ' Zero or below means there is no such voucher, so its button is disabled.
+        ' Zero or below means there is no such voucher, so its button and menu item are disabled.
         btnCheque.Enabled = numCheque > 0
         btnCashed.Enabled = numCash > 0
         btnReturn.Enabled = numReturn > 0
+        miCheque.Enabled = numCheque > 0
+        miChashed.Enabled = numCash > 0
+        miReturn.Enabled = numReturn > 0
 
         btnCheque.Focus()
 
