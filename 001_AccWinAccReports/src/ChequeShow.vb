@@ -76,7 +76,7 @@ Public Class ChequeShow
             If dsMain.AccChequeReport.DefaultView.Count > 0 AndAlso Not grdMain.CurrentRowIndex < 0 Then
                 ' If the view has shrunk, for example through filtering, the current cell is moved
                 ' to the last remaining row.
-                If grdMain.CurrentRowIndex > dsMain.AccChequeReport.DefaultView.Count Then
+                If grdMain.CurrentRowIndex >= dsMain.AccChequeReport.DefaultView.Count Then
                     grdMain.CurrentCell = grdMain.Rows(dsMain.AccChequeReport.DefaultView.Count - 1).Cells(grdMain.FirstColumn)
                 End If
                 btnPrint.Enabled = True
@@ -512,6 +512,7 @@ Public Class ChequeShow
                 .Top = Me.PointToScreen(New Point(1, grdMain.GetCellDisplayRectangle(0, grdMain.CurrentRowIndex, True).Top)).Y
                 .Top += 80
                 .ShowDialog(DetailRow.DocItemID)
+                .Dispose()
             End With
         End If
     End Sub
