@@ -236,7 +236,7 @@ Public Class ChequeWeightedMean
 
         Dim sum As Decimal = 0
         For Each Row As dsReports.AccChequeWeightedMeanRow In dsMain.AccChequeWeightedMean
-            sum += Row.ChequeValue
+            If Not Row.IsChequeValueNull Then sum += Row.ChequeValue
         Next
         lblTotalSum.Value = sum
 
