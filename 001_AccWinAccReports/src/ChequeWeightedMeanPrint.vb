@@ -32,6 +32,7 @@ Public Class ChequeWeightedMeanPrint
         rpt1.SetDataSource(_DT)
 
         Dim iSortIndex As Integer = 0
+        Dim prevMatched As Boolean = False
         If _DT.DefaultView.Sort.Trim <> String.Empty Then
             ' The sort string is split on spaces, so "[DocDatePer] DESC, [Amount]" gives
             ' "[DOCDATEPER]", "DESC," and "[AMOUNT]". The trims below strip the brackets and
@@ -46,11 +47,12 @@ Public Class ChequeWeightedMeanPrint
                 If part = "DESC" Then
                     ' DESC follows its column name, so it sets the direction of the sort field
                     ' that the previous part just filled.
-                    rpt1.DataDefinition.SortFields(iSortIndex - 1).SortDirection = SortDirection.DescendingOrder
+                    If prevMatched Then rpt1.DataDefinition.SortFields(iSortIndex - 1).SortDirection = SortDirection.DescendingOrder
                 Else
                     ' Parts that are not report fields, such as ASC, are passed over and do not
                     ' use up a sort slot.
                     Dim findF As FieldDefinition = rpt1.Database.Tables(0).Fields(part)
+                    prevMatched = findF IsNot Nothing
                     If (findF IsNot Nothing) Then
                         ' Each matched column replaces the report's own sort field at the next
                         ' index, so the report must already have one at that index.
@@ -116,6 +118,8 @@ Public Class ChequeWeightedMeanPrint
                 PageNoTO = Convert.ToInt32(_Options.txtPageTo.Value)
             End If
             rpt1.PrintToPrinter(1, False, PageNoFrom, PageNoTO)
+            rpt1.Close()
+            rpt1.Dispose()
         Else
             CrystalReportViewer.ReportSource = rpt1
             ' The viewer applies the same record filter as the report.
