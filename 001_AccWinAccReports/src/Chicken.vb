@@ -99,7 +99,7 @@ Public Class Chicken
 	ByVal ID As Long, ByRef TruckNo As String, ByRef TruckDate As DateTime, ByRef OrderDate As DateTime, _
 	ByRef SellTime As Integer, ByRef SellType As Integer, ByRef BuyTime As Integer, ByRef BuyType As Integer) As Boolean
 		'default {1=ده روزه 5=5 روزه، 6 = تحویلی، 7(بجای 0)=عرف}
-		Dim aCmd As New SqlCommand("SELECT ID, TruckNo, OrderDate, TruckDate, SellType, BuyType FROM dbo.Chicken Where ID =" & ID, myConnection)
+		Dim aCmd As New SqlCommand("SELECT ID, TruckNo, OrderDate, TruckDate, SellDays, BuyDays, SellType, BuyType FROM dbo.Chicken Where ID =" & ID, myConnection)
 
 		aCmd.CommandTimeout = aCmd.Connection.ConnectionTimeout
 
@@ -296,7 +296,7 @@ Public Class Chicken
 	End Function
 
 	Public Function GetLastNumber(ByVal [Date] As Date) As Integer
-		Dim aCmd As New SqlCommand("SELECT Top 1 Number FROM Chicken WITH(NOLOCK) where OrderDate <=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd") & "', 111) ORDER BY Number DESC", myConnection)
+		Dim aCmd As New SqlCommand("SELECT Top 1 Number FROM Chicken WITH(NOLOCK) where OrderDate <=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) ORDER BY Number DESC", myConnection)
 		aCmd.CommandTimeout = aCmd.Connection.ConnectionTimeout
 
 		If OpenConn() Then aCmd.Transaction = LockTrans
@@ -314,7 +314,7 @@ Public Class Chicken
 	End Function
 
 	Public Function GetFirstNumber(ByVal [Date] As Date) As Integer
-		Dim aCmd As New SqlCommand("SELECT Top 1 Number FROM Chicken WITH(NOLOCK) where OrderDate >=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd") & "', 111) ORDER BY Number ASC", myConnection)
+		Dim aCmd As New SqlCommand("SELECT Top 1 Number FROM Chicken WITH(NOLOCK) where OrderDate >=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) ORDER BY Number ASC", myConnection)
 		aCmd.CommandTimeout = aCmd.Connection.ConnectionTimeout
 
 		If OpenConn() Then aCmd.Transaction = LockTrans
@@ -567,7 +567,7 @@ Public Class Chicken
 				aCmd.CommandText = "SELECT * FROM Chicken WITH(NOLOCK) WHERE ID=" & ID
 				ds.Chicken.Load(aCmd.ExecuteReader, LoadOption.OverwriteChanges)
 
-				daViwChicken.Fill(ds.viwChicken, " Chicken.ID=1")
+				daViwChicken.Fill(ds.viwChicken, " Chicken.ID=" & ID)
 
 				Dim t As Long
 
