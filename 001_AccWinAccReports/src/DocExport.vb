@@ -96,7 +96,7 @@ Public Class DocExport
             ' Every choice starts with "ID>0" so each filter has the same shape.
             Qs = " ID>0 "
         ElseIf rbByDate.Checked Then
-            Qs = String.Format(" ID>0 AND DocDate >=  Convert(datetime,'{0}', 111) AND DocDate <= Convert(datetime,'{1}', 111)", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+            Qs = String.Format(" ID>0 AND DocDate >=  Convert(datetime,'{0}', 111) AND DocDate < Convert(datetime,'{1}', 111)", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
         ElseIf rbByDocNo.Checked Then
             Qs = " ID>0 AND Number >= " & txtDocFrom.Value & " AND Number <=" & txtDocTo.Value
         ElseIf rbByUserNo.Checked Then
@@ -107,6 +107,7 @@ Public Class DocExport
         PrgBar.Minimum = 1
         PrgBar.Maximum = 5
         PrgBar.Value = 1
+        Try
         PrgBar.Show()
         PrgBar.Refresh()
 
@@ -132,6 +133,13 @@ Public Class DocExport
         PrgBar.Value = 5
         PrgBar.Refresh()
         PrgBar.Hide()
+        Catch ex As Exception
+            PrgBar.Hide()
+            DorraTia.DalsaTor.Show(ex.Message, "توجه")
+            Return
+        Finally
+            PrgBar.Dispose()
+        End Try
 
         DorraTia.DalsaTor.Show("ذخیره شد", "پایان عملیات")
         Me.Close()
