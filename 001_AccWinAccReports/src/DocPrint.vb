@@ -16,8 +16,9 @@ Public Class DocPrint
     Public Sub ShowReport(ByVal dt As ViwDocumentDataTable, ByRef Options As PrinterOptions, ByVal MdiParent As Form, ByVal PrintUserNumber As Boolean)
 
         Dim rpt As ReportClass
-        ' The Ctrl state is read live here and again at each later check, not stored once.
-        If My.Computer.Keyboard.CtrlKeyDown Then
+        ' The Ctrl state is read once here and used for each later check.
+        Dim CtrlHeld As Boolean = My.Computer.Keyboard.CtrlKeyDown
+        If CtrlHeld Then
             rpt = New rptDocumentShomaran
         Else
             If SharedData.AppConfig.DefDocument.PrintCodeColumn Then
@@ -42,7 +43,7 @@ Public Class DocPrint
                 r.DocDatePer = New PersianDate(r.DocDate).Value(False, False, Not SharedData.AppConfig.Company.TarikhBaGharn, "/")
             Next
 
-        ElseIf My.Computer.Keyboard.CtrlKeyDown Then
+        ElseIf CtrlHeld Then
 
             For Each r As ViwDocumentRow In dt
                 r.DocDatePer = New PersianDate(r.DocDate).Value(True, False, Not SharedData.AppConfig.Company.TarikhBaGharn, ",")
@@ -56,11 +57,11 @@ Public Class DocPrint
         rpt.PrintOptions.DissociatePageSizeAndPrinterPaperSize = False
         ' Ctrl overrides a landscape choice. The A3 branch runs only when Paper is neither
         ' Portrait nor Landscape.
-        If Not My.Computer.Keyboard.CtrlKeyDown AndAlso Options.Paper = PrinterOptions.PaperType.Landscape Then
+        If Not CtrlHeld AndAlso Options.Paper = PrinterOptions.PaperType.Landscape Then
             rpt.PrintOptions.PaperOrientation = PaperOrientation.Landscape
             rpt.PrintOptions.PaperSize = PaperSize.PaperA4
 
-        ElseIf My.Computer.Keyboard.CtrlKeyDown OrElse Options.Paper = PrinterOptions.PaperType.Portrait Then
+        ElseIf CtrlHeld OrElse Options.Paper = PrinterOptions.PaperType.Portrait Then
             rpt.PrintOptions.PaperOrientation = PaperOrientation.Portrait
             rpt.PrintOptions.PaperSize = PaperSize.PaperA4
 
@@ -146,7 +147,12 @@ Public Class DocPrint
             End If
 
             ' Prints one uncollated copy. The form is never shown on this path.
-            rpt.PrintToPrinter(1, False, iFrom, iTo)
+            Try
+                rpt.PrintToPrinter(1, False, iFrom, iTo)
+            Finally
+                rpt.Close()
+                rpt.Dispose()
+            End Try
 
         Else
             CrystalReportViewer.ReportSource = rpt
