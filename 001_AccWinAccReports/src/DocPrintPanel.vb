@@ -111,8 +111,8 @@ Public Class DocPrintPanel
             ' Every range also skips rows with ID <= 0 and rows where Credit+Debit is zero.
             Region = " ID>0 AND (Credit+Debit)>0"
         ElseIf Me.rbByDate.Checked Then
-            Region = String.Format(" ID>0 AND (Credit+Debit)>0 AND DocDate >=  Convert(datetime,'{0}', 111) AND DocDate <= Convert(datetime,'{1}', 111)", _
-            Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), Me.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+            Region = String.Format(" ID>0 AND (Credit+Debit)>0 AND DocDate >=  Convert(datetime,'{0}', 111) AND DocDate < Convert(datetime,'{1}', 111)", _
+            Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), Me.txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
         ElseIf Me.rbByDocNo.Checked Then
             Region = String.Format(" ID>0 AND (Credit+Debit)>0 AND Number >= {0} AND Number <= {1}", Me.txtDocFrom.Value, Me.txtDocTo.Value)
         ElseIf Me.rbByUserNo.Checked Then
@@ -133,6 +133,8 @@ Public Class DocPrintPanel
         Dim Account As AccWinData.dsAccounts.AccListRow
         Dim bsRow As AccWinData.dsReports.ViwDocumentRow
         Dim TotalSum As Decimal = 0
+        ' The Shift state is read once here and used for each later check.
+        Dim ShiftHeld As Boolean = My.Computer.Keyboard.ShiftKeyDown
         For Each bsRow In dt
             TotalSum += bsRow.Debit
             bsRow.UpdaterPerson = AccTools.Security.GetUserName(bsRow.Updater)
@@ -147,7 +149,7 @@ Public Class DocPrintPanel
                 bsRow.AccountCode = Account.Code.Replace(ChrW(&H202A) & "-" & ChrW(&H202B), "-")
                 bsRow.AccountName = Account.Title
 
-                If My.Computer.Keyboard.ShiftKeyDown Then
+                If ShiftHeld Then
                     bsRow.AccountCode = bsRow.AccountCode.Replace(ChrW(&H202A) & "-" & ChrW(&H202B), "-")
                     ' Holding Shift keeps only the text after the last hyphen, for example
                     ' "1-02-003" gives "003".
@@ -160,7 +162,7 @@ Public Class DocPrintPanel
         Next
         ' Holding Shift also writes the debit total in words into every row. The total covers
         ' every fetched row, so a multi-voucher print shows one combined sum.
-        If My.Computer.Keyboard.ShiftKeyDown Then
+        If ShiftHeld Then
             Dim DocDesc As String = DorraTia.Tools.Num2Alphabet(TotalSum) & " " & SharedData.AppConfig.Company.PriceUnit
             For Each bsRow In dt
                 bsRow.DocDescription = DocDesc
@@ -177,9 +179,14 @@ Public Class DocPrintPanel
             ' The sort on the next line uses IsDebit, so this expression has to be set first.
             dt.IsDebitColumn.Expression = "Debit>0"
             ' The grouping below relies on this order: by voucher, then debits before credits,
-            ' then by account code. Changing the sort changes which rows are merged into one
+            ' then by account code (by total and control account first when Shift is held, since
+            ' the codes are shortened). Changing the sort changes which rows are merged into one
             ' subtotal.
-            dt.DefaultView.Sort = "Number, IsDebit DESC, AccountCode, Debit, Credit"
+            If ShiftHeld Then
+                dt.DefaultView.Sort = "Number, IsDebit DESC, TotalID, ControlID, AccountCode, Debit, Credit"
+            Else
+                dt.DefaultView.Sort = "Number, IsDebit DESC, AccountCode, Debit, Credit"
+            End If
             For Each bsRowView As DataRowView In dt.DefaultView
                 bsRow = DirectCast(bsRowView.Row, AccWinData.dsReports.ViwDocumentRow)
                 ' A new account subtotal row starts when the account, the voucher or the side
@@ -216,7 +223,7 @@ Public Class DocPrintPanel
                 End If
                 ' Control-level rows are only built for rows that have a detail account, and only
                 ' when control printing is ticked or Shift is held.
-                If bsRow.DetailID1 > 0 AndAlso (Me.cbUseControl.Checked OrElse My.Computer.Keyboard.ShiftKeyDown) Then
+                If bsRow.DetailID1 > 0 AndAlso (Me.cbUseControl.Checked OrElse ShiftHeld) Then
                     ' This mirrors the subtotal rule one level down. Rows are merged while the
                     ' voucher, the side and the ControlID stay the same.
                     If bsRow.ControlID <> ControlID OrElse bsRow.Number <> HeaderID OrElse (IsDebit AndAlso Not bsRow.IsDebit) Then
@@ -234,7 +241,7 @@ Public Class DocPrintPanel
                         Else
                             bsRowNewControl.AccountCode = Account.Code
                             bsRowNewControl.AccountName = Account.Title
-                            If My.Computer.Keyboard.ShiftKeyDown Then
+                            If ShiftHeld Then
                                 bsRowNewControl.AccountCode = bsRowNewControl.AccountCode.Replace(ChrW(&H202A) & "-" & ChrW(&H202B), "-")
                                 While bsRowNewControl.AccountCode.Contains("-")
                                     bsRowNewControl.AccountCode = bsRowNewControl.AccountCode.Substring(bsRowNewControl.AccountCode.IndexOf("-") + 1)
@@ -254,7 +261,7 @@ Public Class DocPrintPanel
                 Else
                     ' In control mode, a row without a detail account gets no control row, so it
                     ' is flagged as a leaf.
-                    If Me.cbUseControl.Checked OrElse My.Computer.Keyboard.ShiftKeyDown Then
+                    If Me.cbUseControl.Checked OrElse ShiftHeld Then
                         bsRow.IsLast = True
                     End If
                 End If
@@ -282,7 +289,7 @@ Public Class DocPrintPanel
                         bsRowNew.ItemArray = bsRow.ItemArray
                         ' When control printing is off, a row with a control account but no detail
                         ' account is flagged as a leaf.
-                        If bsRowNew.ControlID > 0 AndAlso bsRowNew.DetailID1 = 0 AndAlso (Not Me.cbUseControl.Checked AndAlso Not My.Computer.Keyboard.ShiftKeyDown) Then
+                        If bsRowNew.ControlID > 0 AndAlso bsRowNew.DetailID1 = 0 AndAlso (Not Me.cbUseControl.Checked AndAlso Not ShiftHeld) Then
                             bsRowNew.IsLast = True
                         End If
                         dtNew.AddViwDocumentRow(bsRowNew) : ShowOrder += 1
