@@ -55,6 +55,7 @@ Public Class DocSearchPanel
     Dim FirstDocUser As Long
     Dim LastDocUser As Long
     Dim LastValue As Long
+    Dim SuggestionsLoaded As Boolean
     Private Sub DocSearchPanel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Not DesignMode Then
             Using dac As New Document
@@ -92,6 +93,7 @@ Public Class DocSearchPanel
                 Next
             End If
             txtItemDescription.AutoCompleteCustomSource = acSource
+            SuggestionsLoaded = True
             Cursor = Cursors.Default
         End If
     End Sub
@@ -244,6 +246,7 @@ Public Class DocSearchPanel
     End Sub
 
     Private Sub DocSearchPanel_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If Not SuggestionsLoaded Then Return
         Dim ac As AutoCompleteStringCollection = txtItemDescription.AutoCompleteCustomSource
 
         Dim Path As String = Application.StartupPath() & "\Data"
