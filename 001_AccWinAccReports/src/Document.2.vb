@@ -99,12 +99,11 @@ Partial Public Class Document
                     IDList = "WITH(NOLOCK) WHERE ID <> 0 AND ID IN (" & ChequeInRow.DocItemID & "," & ChequeInRow.CashDocItemID & "," & ChequeInRow.ReturnDocItemID & ")"
                     myComm.CommandText = "SELECT * FROM AccDocItem " & IDList
                     ds.AccDocItem.Load(myComm.ExecuteReader, LoadOption.OverwriteChanges)
-                    If ds.AccDocItem.Count > 0 Then
-                        ' This uses the last row in ds.AccDocItem, which is the last row in
-                        ' the table and need not come from the query above when ds already
-                        ' held items. It pulls every line of that header that shares its
-                        ' RelationID.
-                        myComm.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE ID <> 0 AND HeaderID=" & ds.AccDocItem(ds.AccDocItem.Count - 1).HeaderID & " AND RelationID=" & ds.AccDocItem(ds.AccDocItem.Count - 1).RelationID
+                    Dim LinkedItemRow As dsDoc.AccDocItemRow = ds.AccDocItem.FindByID(ChequeInRow.DocItemID)
+                    If Not LinkedItemRow Is Nothing Then
+                        ' This uses the cheque's linked item row. It pulls every line of that
+                        ' header that shares its RelationID.
+                        myComm.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE ID <> 0 AND HeaderID=" & LinkedItemRow.HeaderID & " AND RelationID=" & LinkedItemRow.RelationID
                         ds.AccDocItem.Load(myComm.ExecuteReader, LoadOption.OverwriteChanges)
                     End If
                     ' IDList is reused as a complete WHERE fragment, so headers are fetched
@@ -154,11 +153,13 @@ Partial Public Class Document
                     ' AccChequeOutRow resolves through the dataset relation. It finds its
                     ' parent only because the AccChequeOut row was loaded just above, so that
                     ' load must stay before this line.
+                    If ChequeOutItemInfoRow.AccChequeOutRow.IsDocItemIDNull Then ChequeOutItemInfoRow.AccChequeOutRow.DocItemID = 0
                     IDList = "WITH(NOLOCK) WHERE ID <> 0 AND ID IN (" & ChequeOutItemInfoRow.CashDocItemID & "," & ChequeOutItemInfoRow.ReturnDocItemID & "," & ChequeOutItemInfoRow.AccChequeOutRow.DocItemID & ")"
                     myComm.CommandText = "SELECT * FROM AccDocItem " & IDList
                     ds.AccDocItem.Load(myComm.ExecuteReader, LoadOption.OverwriteChanges)
-                    If ds.AccDocItem.Count > 0 Then
-                        myComm.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE ID <> 0 AND HeaderID=" & ds.AccDocItem(ds.AccDocItem.Count - 1).HeaderID & " AND RelationID=" & ds.AccDocItem(ds.AccDocItem.Count - 1).RelationID
+                    Dim LinkedItemRow As dsDoc.AccDocItemRow = ds.AccDocItem.FindByID(ChequeOutItemInfoRow.AccChequeOutRow.DocItemID)
+                    If Not LinkedItemRow Is Nothing Then
+                        myComm.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE ID <> 0 AND HeaderID=" & LinkedItemRow.HeaderID & " AND RelationID=" & LinkedItemRow.RelationID
                         ds.AccDocItem.Load(myComm.ExecuteReader, LoadOption.OverwriteChanges)
                     End If
                     myComm.CommandText = "SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE ID IN (SELECT HeaderID FROM AccDocItem " & IDList & ")"
@@ -189,10 +190,13 @@ Partial Public Class Document
                 ds.AccChequeOutDebit.Load(myComm.ExecuteReader, LoadOption.OverwriteChanges)
                 Dim ChequeOutRow As dsDoc.AccChequeOutRow = ds.AccChequeOut.FindByID(ID)
                 If Not ChequeOutRow Is Nothing Then
+                    If ChequeOutRow.IsDocItemIDNull Then ChequeOutRow.DocItemID = 0
                     ' GetAccChequeOutItemInfoRows walks the dataset relation, so
                     ' AccChequeOutItemInfo must be loaded before this loop. Each item info row
                     ' then costs two further queries.
                     For Each ChequeOutItemInfoRow As dsDoc.AccChequeOutItemInfoRow In ChequeOutRow.GetAccChequeOutItemInfoRows
+                        If ChequeOutItemInfoRow.IsCashDocItemIDNull Then ChequeOutItemInfoRow.CashDocItemID = 0
+                        If ChequeOutItemInfoRow.IsReturnDocItemIDNull Then ChequeOutItemInfoRow.ReturnDocItemID = 0
                         IDList = "WITH(NOLOCK) WHERE ID <> 0 AND ID IN (" & ChequeOutItemInfoRow.CashDocItemID & "," & ChequeOutItemInfoRow.ReturnDocItemID & "," & ChequeOutItemInfoRow.AccChequeOutRow.DocItemID & ")"
                         myComm.CommandText = "SELECT * FROM AccDocItem " & IDList
                         ds.AccDocItem.Load(myComm.ExecuteReader, LoadOption.OverwriteChanges)
@@ -274,7 +278,7 @@ Partial Public Class Document
 
     Public Function GetItemCount(ByVal AfterDate As Date) As Long
         Using myComm As New SqlCommand("SELECT Count(*) FROM AccDocItem WITH(NOLOCK) where " & _
-                    " HeaderID in (Select ID from AccDocHeader WITH(NOLOCK) where DOCDATE >= '" & AfterDate.ToString("yyyy/MM/dd") & "')", myConnection)
+                    " HeaderID in (Select ID from AccDocHeader WITH(NOLOCK) where DOCDATE >= '" & AfterDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "')", myConnection)
             Dim Result As Object
             myComm.CommandTimeout = myComm.Connection.ConnectionTimeout
             If OpenConn() Then
