@@ -365,7 +365,7 @@ Partial Public Class Document
     Public Sub FillByFilter(ByVal Filter As String, ByVal ds As dsDoc, ByVal dsAcc As dsAccounts)
         Using myCommand As New SqlCommand("", myConnection)
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
-            OpenConn()
+            If OpenConn() Then myCommand.Transaction = LockTrans
             Try
                 ds.Clear()
                 ds.EnforceConstraints = False
