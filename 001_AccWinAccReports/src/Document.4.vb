@@ -210,7 +210,7 @@ Partial Public Class Document
                 SecLog.SaveLog("Document AddDocHeader END NotFound" & DocNum)
                 Return Nothing
             Finally
-                myConnection.Close()
+                CloseConn()
             End Try
         End Using
     End Function
