@@ -28,6 +28,7 @@ Partial Public Class Document
 
             Select Case CType(di1.RelationTable, RelatedObjectType)
                 Case RelatedObjectType.None
+                    di1.RelationTableID = 0
 
                 Case RelatedObjectType.ChequeIn
                     Dim OnRelationTableID As Long = -1
