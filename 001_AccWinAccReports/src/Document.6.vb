@@ -26,27 +26,27 @@ Partial Public Class Document
         If AccToolsSettings.StandardizeText Then
             SecLog.SaveLog("Document Save StandardizeText")
             For Each DocItemO As dsDoc.AccDocItemRow In ds.AccDocItem
-                ' Only rows still Unchanged are normalized. Assigning a different Description
-                ' marks the row Modified, so the updates below write it.
-                If DocItemO.RowState = DataRowState.Unchanged Then
+                ' Only added or modified rows are normalized, and the updates below write
+                ' them.
+                If DocItemO.RowState = DataRowState.Added OrElse DocItemO.RowState = DataRowState.Modified Then
                     DocItemO.Description = Language.StandardText(DocItemO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
             Next
 
             For Each DocHeaderO As dsDoc.AccDocHeaderRow In ds.AccDocHeader
-                If DocHeaderO.RowState = DataRowState.Unchanged Then
+                If DocHeaderO.RowState = DataRowState.Added OrElse DocHeaderO.RowState = DataRowState.Modified Then
                     DocHeaderO.Description = Language.StandardText(DocHeaderO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
             Next
 
             For Each DocAttachO As dsDoc.AccDocAttachRow In ds.AccDocAttach
-                If DocAttachO.RowState = DataRowState.Unchanged Then
+                If DocAttachO.RowState = DataRowState.Added OrElse DocAttachO.RowState = DataRowState.Modified Then
                     DocAttachO.Description = Language.StandardText(DocAttachO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
             Next
 
             For Each SelAndBuyO As dsDoc.AccSelAndBuyForm1Row In ds.AccSelAndBuyForm1
-                If SelAndBuyO.RowState = DataRowState.Unchanged Then
+                If SelAndBuyO.RowState = DataRowState.Added OrElse SelAndBuyO.RowState = DataRowState.Modified Then
                     SelAndBuyO.Description = Language.StandardText(SelAndBuyO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                     SelAndBuyO.TruckNo = Language.StandardText(SelAndBuyO.TruckNo, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
@@ -54,24 +54,24 @@ Partial Public Class Document
 
             If UseWarehouse Then
                 For Each AccWarehouseO As dsDoc.AccWarehouseRow In ds.AccWarehouse
-                    If AccWarehouseO.RowState = DataRowState.Unchanged Then
+                    If AccWarehouseO.RowState = DataRowState.Added OrElse AccWarehouseO.RowState = DataRowState.Modified Then
                         AccWarehouseO.Description = Language.StandardText(AccWarehouseO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                     End If
                 Next
             End If
 
             For Each AccSellFactorO As dsDoc.AccSellFactorRow In ds.AccSellFactor
-                If AccSellFactorO.RowState = DataRowState.Unchanged Then
+                If AccSellFactorO.RowState = DataRowState.Added OrElse AccSellFactorO.RowState = DataRowState.Modified Then
                     AccSellFactorO.Description = Language.StandardText(AccSellFactorO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
             Next
             For Each AccChequeInO As dsDoc.AccChequeInRow In ds.AccChequeIn
-                If AccChequeInO.RowState = DataRowState.Unchanged Then
+                If AccChequeInO.RowState = DataRowState.Added OrElse AccChequeInO.RowState = DataRowState.Modified Then
                     AccChequeInO.Description = Language.StandardText(AccChequeInO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
             Next
             For Each AccChequeOutO As dsDoc.AccChequeOutRow In ds.AccChequeOut
-                If AccChequeOutO.RowState = DataRowState.Unchanged Then
+                If AccChequeOutO.RowState = DataRowState.Added OrElse AccChequeOutO.RowState = DataRowState.Modified Then
                     AccChequeOutO.Description = Language.StandardText(AccChequeOutO.Description, False, SharedData.AppConfig.Global.ChangeDigitShapes)
                 End If
             Next
@@ -79,10 +79,12 @@ Partial Public Class Document
 
         ' With no transaction yet, the connection is reopened from scratch and a ReadCommitted
         ' transaction is started for all the updates below.
+        Dim BeganTrans As Boolean = False
         If LockTrans Is Nothing Then
             If myConnection.State = ConnectionState.Open Then myConnection.Close()
             myConnection.Open()
             LockTrans = myConnection.BeginTransaction(System.Data.IsolationLevel.ReadCommitted)
+            BeganTrans = True
         Else
             ' An existing transaction is useless without its open connection, so the save stops
             ' here.
@@ -118,6 +120,11 @@ Partial Public Class Document
                     DocNumbers = "شخـص دیگری در حال اصلاح سند <RED><B>" & DocNumbers & " است." & vbCrLf & vbCrLf & "برای ذخیره باید سند " & DocNumbers2 & " آزاد شود."
                 End If
                 DalsaTor.Show(DocNumbers)
+                If BeganTrans Then
+                    LockTrans.Dispose()
+                    LockTrans = Nothing
+                    myConnection.Close()
+                End If
                 Return False
             End If
         End If
