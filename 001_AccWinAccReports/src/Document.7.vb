@@ -285,9 +285,11 @@ Partial Public Class Document
                         ForID = fm.ForID
                         ForType = fm.ForType
                         Warehouse = fm.Warehouse
+                        fm.Dispose()
                         r.Close()
                         Return True
                     End If
+                    fm.Dispose()
                     ' On cancel ForType goes back to 1, and ForID and RemValue are cleared; Num
                     ' and Warehouse keep whatever the caller passed in.
                     ForType = 1
@@ -314,8 +316,8 @@ Partial Public Class Document
                 If OpenConn() Then .Transaction = LockTrans
                 Try
                     ' This differs from FindForCash in two ways: a receipt must have at least one
-                    ' cash line (CashValue not null), and it is matched by ForID at or above the
-                    ' given one rather than equal to it.
+                    ' cash line (CashValue not null), and it is matched by ForID equal to the
+                    ' given one.
                     .CommandText = "Select distinct  Ware.InOROut, " & _
                                  "Ware.Number, " & _
                                              "Ware.Date, " & _
@@ -328,12 +330,12 @@ Partial Public Class Document
                                              "where ForID>0 AND ForType=1 group by ForID) as Cash 	on Cash.ForID = Ware.ForID	where TotalPrice>0 and " & _
                                              "not Cash.CashValue is null and (Ware.TotalPrice-isnull(Cash.CashValue,0)) >0 " & _
                                              ") Detail left outer join	dbo.AccWarehouse as Ware on Detail.ForID=Ware.id" & _
-                                          " where Detail.ForID >=@ForID"
+                                          " where Detail.ForID =@ForID"
                     .Parameters.AddWithValue("@InOutType", CStr(InOutType))
                     .Parameters.AddWithValue("@ForID", ForID)
                     Dim r As SqlDataReader = .ExecuteReader
-                    ' Only the first row read is used. With no ORDER BY, which qualifying receipt
-                    ' that is depends on the server's plan.
+                    ' Only the first row read is used; it belongs to the receipt with the given
+                    ' ForID.
                     If r.Read Then
                         ' Indexes 1, 3 and 7 are Number, WarehouseID and Remainder in the select
                         ' list.
@@ -438,9 +440,11 @@ Partial Public Class Document
                         ForID = fm.ForID
                         ForType = fm.ForType
                         Warehouse = fm.Warehouse
+                        fm.Dispose()
                         r.Close()
                         Return True
                     End If
+                    fm.Dispose()
                     ' On cancel ForType is reset to 1, and ForID and RemValue are cleared; Num and
                     ' Warehouse are left untouched.
                     ForType = 1
@@ -463,7 +467,7 @@ Partial Public Class Document
                 If OpenConn() Then .Transaction = LockTrans
                 Try
                     ' Only receipts that already have a Paya payment and still have a positive
-                    ' remainder qualify. ForID is matched as a lower bound.
+                    ' remainder qualify. ForID must match exactly.
                     .CommandText = "Select distinct  Ware.InOROut, " & _
                                  "Ware.Number, " & _
                                              "Ware.Date, " & _
@@ -480,7 +484,7 @@ Partial Public Class Document
                                              "	on Paya.ForID = Ware.ForID	where TotalPrice>0 and " & _
                                              "not Paya.PayaValue is null and (Ware.TotalPrice-isnull(Paya.PayaValue,0)) >0 " & _
                                              ") Detail left outer join	dbo.AccWarehouse as Ware on Detail.ForID=Ware.id" & _
-                                          " where Detail.ForID >=@ForID"
+                                          " where Detail.ForID =@ForID"
                     .Parameters.AddWithValue("@InOutType", CStr(InOutType))
                     .Parameters.AddWithValue("@ForID", ForID)
                     Dim r As SqlDataReader = .ExecuteReader
