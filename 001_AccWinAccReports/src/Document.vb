@@ -266,7 +266,7 @@ Imports AccWin.AccTools
                Com.CommandTimeout = Com.Connection.ConnectionTimeout
                If OpenConn() Then Com.Transaction = LockTrans
                Try
-                   Return Com.ExecuteScalar
+                   Return Com.ExecuteNonQuery
                Finally
                    CloseConn()
                End Try
@@ -313,10 +313,12 @@ Imports AccWin.AccTools
 					While dr.Read
 						Filter &= "," & dr.GetInt64(0)
 					End While
+					dr.Close()
 					Filter &= ")"
 					CloseConn()
 					Return [Select](" Number IN " & Filter)
 				End If
+				dr.Close()
 				Return Nothing
 			Finally
 				CloseConn()
@@ -343,6 +345,7 @@ Imports AccWin.AccTools
 						Return Result
 					End While
 				End If
+				dr.Close()
 				Return 0
 			Finally
 				CloseConn()
@@ -503,7 +506,7 @@ Imports AccWin.AccTools
 		Dim accDocHeaderRows As AccDocHeaderRow()
 
 		FindByDate(DocDate, ds, Filter)
-		accDocHeaderRows = CType(ds.AccDocHeader.Select("DocDate='" & DocDate.ToString("yyyy/MM/dd") & "'"),  _
+		accDocHeaderRows = CType(ds.AccDocHeader.Select("DocDate='" & DocDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "'"),  _
 		  AccDocHeaderRow())
 		If accDocHeaderRows.Length > 0 Then
 			Return accDocHeaderRows(accDocHeaderRows.Length - 1)
@@ -517,11 +520,11 @@ Imports AccWin.AccTools
 		Dim accDocHeaderRows As AccDocHeaderRow()
 
 		FindByDate(DocDate, ds, Filter)
-		accDocHeaderRows = CType(ds.AccDocHeader.Select("DocDate='" & DocDate.ToString("yyyy/MM/dd") & "' AND Number=" & BaseNumber), AccDocHeaderRow())
+		accDocHeaderRows = CType(ds.AccDocHeader.Select("DocDate='" & DocDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "' AND Number=" & BaseNumber), AccDocHeaderRow())
 		If accDocHeaderRows.Length > 0 Then
 			Return BaseNumber
 		Else
-			accDocHeaderRows = CType(ds.AccDocHeader.Select("DocDate='" & DocDate.ToString("yyyy/MM/dd") & "'"), AccDocHeaderRow())
+			accDocHeaderRows = CType(ds.AccDocHeader.Select("DocDate='" & DocDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "'"), AccDocHeaderRow())
 			If accDocHeaderRows.Length > 0 Then
 				Return accDocHeaderRows(accDocHeaderRows.Length - 1).Number
 			Else
@@ -536,7 +539,7 @@ Imports AccWin.AccTools
 		Using Com As New SqlCommand("", myConnection)
 			With Com
 				.CommandTimeout = Com.Connection.ConnectionTimeout
-				.CommandText = String.Format("SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE DocDate= Convert(datetime,'{0}', 111)", DocDate.ToString("yyyy/MM/dd"))
+				.CommandText = String.Format("SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE DocDate= Convert(datetime,'{0}', 111)", DocDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
 				If Filter.Trim.Length > 0 Then
 					.CommandText &= " AND " & Filter
 				End If
@@ -547,7 +550,7 @@ Imports AccWin.AccTools
 					ds.AccDocHeader.Load(.ExecuteReader, LoadOption.OverwriteChanges)
 
 					Dim accDocHeaderRows As AccDocHeaderRow() = _
-						  CType(ds.AccDocHeader.Select(String.Format("DocDate='#{0}#'", DocDate.ToString("yyyy/MM/dd"))),  _
+						  CType(ds.AccDocHeader.Select(String.Format("DocDate=#{0}#", DocDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))),  _
 						AccDocHeaderRow())
 					If accDocHeaderRows.Length > 0 Then
 						Return accDocHeaderRows(accDocHeaderRows.Length - 1)
