@@ -79,19 +79,19 @@ Public Class Factor
         If Not ConnIsOpen Then myConnection.Close()
     End Sub
     Public Function GetCount(ByRef SumValues As Decimal, Optional ByVal WhereStr As String = Nothing) As Integer
-        Dim com As New SqlCommand("SELECT Count(*) as Total, CAST(Sum(Request) as DECIMAL) as SumValues FROM AccFactorDetail WITH(NOLOCK)", Connection)
+        Dim com As New SqlCommand("SELECT Count(*) as Total, Sum(Request) as SumValues FROM AccFactorDetail WITH(NOLOCK)", Connection)
         com.CommandTimeout = com.Connection.ConnectionTimeout
         If Not WhereStr Is Nothing AndAlso WhereStr.Trim.Length > 0 Then
             com.CommandText &= " Where " & WhereStr
         End If
         If OpenConn() Then com.Transaction = LockTrans
         Try
-            Dim dr As SqlDataReader = com.ExecuteReader(CommandBehavior.SingleRow)
+            Using dr As SqlDataReader = com.ExecuteReader(CommandBehavior.SingleRow)
             If dr.Read Then
                 If dr.IsDBNull(1) Then
                     SumValues = 0
                 Else
-                    SumValues = dr.GetDecimal(1)
+                    SumValues = Convert.ToDecimal(dr.GetValue(1))
                 End If
                 If dr.IsDBNull(0) Then
                     Return 0
@@ -102,6 +102,7 @@ Public Class Factor
                 SumValues = 0
                 Return 0
             End If
+            End Using
         Finally
             CloseConn()
         End Try
@@ -110,10 +111,10 @@ Public Class Factor
         Return GetCount(0)
     End Function
     Public Function GetCount(ByRef SumValues As Decimal, ByVal TheDate As Date) As Integer
-        Return GetCount(SumValues, "[Date]=Convert(datetime, '" & TheDate.ToString("yyyy/MM/dd") & "', 111)")
+        Return GetCount(SumValues, "[Date]=Convert(datetime, '" & TheDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
     Public Function GetCountUpto(ByRef SumValues As Decimal, ByVal TheDate As Date) As Integer
-        Return GetCount(SumValues, "[Date]<= Convert(datetime,'" & TheDate.ToString("yyyy/MM/dd") & "', 111)")
+        Return GetCount(SumValues, "[Date]<= Convert(datetime,'" & TheDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
     Public Enum DescriptionType
         Summary
@@ -593,7 +594,7 @@ Public Class Factor
                 If ds.AccDocHeader.FindByID(dr2.DocHeaderID) Is Nothing Then
                     dr2.DocHeaderID = 0
                 End If
-                If dr2.IsDocItemRelationIDNull Then
+                If dr2.IsDocItemIDNull Then
                     dr2.DocItemID = 0
                 End If
                 If ds.AccDocItem.FindByID(dr2.DocItemID) Is Nothing Then
@@ -675,7 +676,7 @@ Public Class Factor
             ds.AccFactorDetail.Clear()
             ds.AccFactor.Clear()
 
-            com.CommandText = "SELECT * FROM AccFactor WITH(NOLOCK) where [Date] >  Convert(datetime,'" & DateFrom.ToString("yyyy/MM/dd") & "', 111) AND [Date] <=  Convert(datetime,'" & DateTo.ToString("yyyy/MM/dd") & "', 111) "
+            com.CommandText = "SELECT * FROM AccFactor WITH(NOLOCK) where [Date] >  Convert(datetime,'" & DateFrom.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND [Date] <=  Convert(datetime,'" & DateTo.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) "
             If FactorNumbers.Trim.Length > 0 Then
                 com.CommandText &= " AND FactorNo in (" & FactorNumbers & ")"
             End If
@@ -813,6 +814,16 @@ Public Class Factor
                 com.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE HeaderID = " & DocID
                 ds.AccDocItem.Load(com.ExecuteReader(), LoadOption.OverwriteChanges)
 
+                com.CommandText = String.Format("SELECT * FROM AccFactor WITH(NOLOCK) WHERE ID IN (SELECT FactorID FROM AccFactorDetail WITH(NOLOCK) WHERE DocHeaderID = {0} OR ID IN (SELECT RelationTableID FROM AccDocItem WITH(NOLOCK) WHERE HeaderID = {0} AND RelationTable = {1:d}))",
+                                                DocID, Document.RelatedObjectType.Factor)
+                ds.AccFactor.Load(com.ExecuteReader(), LoadOption.OverwriteChanges)
+
+                com.CommandText = String.Format("SELECT * FROM AccFactorDetail WITH(NOLOCK) WHERE FactorID IN {0}", GetIDList(ds.AccFactor, "ID", False))
+                ds.AccFactorDetail.Load(com.ExecuteReader(), LoadOption.OverwriteChanges)
+
+                com.CommandText = String.Format("SELECT * FROM ViwAccFactorDetail WITH(NOLOCK) WHERE FactorID IN {0}", GetIDList(ds.AccFactor, "ID", False))
+                ds.ViwAccFactorDetail.Load(com.ExecuteReader(), LoadOption.OverwriteChanges)
+
                 SetDataAdapterTransaction(daFactor, LockTrans)
                 SetConnection(daFactor, myConnection)
                 If Lock AndAlso TransIsMyOwn AndAlso ds.AccFactor.DefaultView.Count > 0 Then
@@ -898,7 +909,7 @@ Public Class Factor
                     i = ds.AccDocItem.DefaultView.Count
                     If BreifID = -1 Then
                         DalsaTor.Show("به دلیل وضعیت پیش بینی نشده، ممکن است یک یا چند فاکتور فروش شما با مشکل مواجه شود" & vbNewLine & vbNewLine & "ضمن عذرخواهی از مشکل پیش آمده، خواهشمندیم جهت انجام اصلاحات لازم،این مورد را گزارش نمایید.", "خطای داخلی")
-                        BreifID = dr.RelationTableID
+                        BreifID = 0
                     End If
                     Do While i > 0
                         i -= 1
@@ -1130,8 +1141,8 @@ Public Class Factor
         Next
         s = s.Replace(Language.StandardText("«مقدار»"), Math.Round(Value, ActualPrecision(Value, SharedData.AppConfig.Factor.Decimals)).ToString(sFormat))
         s = s.Replace(Language.StandardText("«واحد»"), Unit)
-        s = s.Replace(Language.StandardText("«مقدار2»", True), Math.Round(Value2, ActualPrecision(Value, SharedData.AppConfig.Factor.Decimals)).ToString(sFormat))
-        s = s.Replace(Language.StandardText("«مقدار2»"), Math.Round(Value2, ActualPrecision(Value, SharedData.AppConfig.Factor.Decimals)).ToString(sFormat))
+        s = s.Replace(Language.StandardText("«مقدار2»", True), Math.Round(Value2, ActualPrecision(Value2, SharedData.AppConfig.Factor.Decimals)).ToString(sFormat))
+        s = s.Replace(Language.StandardText("«مقدار2»"), Math.Round(Value2, ActualPrecision(Value2, SharedData.AppConfig.Factor.Decimals)).ToString(sFormat))
         s = s.Replace(Language.StandardText("«واحد2»", True), Unit2)
         s = s.Replace(Language.StandardText("«واحد2»"), Unit2)
         s = s.Replace(Language.StandardText("«نوع فرم»"), FactorFormName(fa.Type, fa.TaxIns))
@@ -1521,6 +1532,28 @@ Public Class Factor
         End Try
     End Function
 
+    Private Shared Function ExecuteIdentitySQL(ByVal SQLCmd As String) As Object
+        Dim cmd As New SqlCommand(SQLCmd & "; SELECT SCOPE_IDENTITY()", SharedData.MainConnection)
+        cmd.CommandTimeout = cmd.Connection.ConnectionTimeout
+        Dim OpenConnection As Boolean = False
+        If SharedData.MainConnection.State = ConnectionState.Closed Then
+            SharedData.MainConnection.Open()
+            OpenConnection = True
+        End If
+        Try
+            Dim res As Object = cmd.ExecuteScalar
+            If res Is DBNull.Value Then Return Nothing
+            Return res
+        Catch ex As Exception
+            ReportErrors(ex, "", True)
+            Return Nothing
+        Finally
+            If OpenConnection Then
+                SharedData.MainConnection.Close()
+            End If
+        End Try
+    End Function
+
     Public Shared Function DeleteDocs(ByVal FactorFrom As Long, ByVal FactorTo As Long, ByVal Types As String) As Integer
         Dim res As Integer = ExecuteSQL("delete AccDocItem where RelationTable in (12,13) and RelationTableID in (Select ID from AccFactorDetail where FactorID in (Select ID from AccFactor where Type in (" & Types & ") AND Number Between " & FactorFrom & " and " & FactorTo & " ))")
         ExecuteSQL("update AccFactorDetail set DocItemID=0,DocItemRelationID=0 where (DocItemID<>0 or DocItemRelationID<>0) and FactorID in (Select ID from AccFactor where Type in (" & Types & ") AND Number Between " & FactorFrom & " and " & FactorTo & " )")
@@ -1564,7 +1597,7 @@ Public Class Factor
             Result = ExecuteCountSQL("select Count(*) from AccFactor where ID=" & FactorID & " AND (TaxUID = Cast(CAST(0x0 AS UNIQUEIDENTIFIER) as Nvarchar(100)) or TaxUID='' or TaxUID is null)")
             If Result = 1 Then
                 Result = ExecuteSQL("update AccFactor set UID='" & UID.ToString & "', TaxUID='" & SqlText(TaxUID) & "' where ID=" & FactorID)
-                Return True
+                Return IIf(Result = 1, True, False)
             Else
                 Return False
             End If
@@ -1575,7 +1608,7 @@ Public Class Factor
     Public Function LoadLog(ByVal ds As dsTax, ByVal ID As Long) As Boolean
         Dim com As New SqlCommand("", Connection)
         com.CommandTimeout = com.Connection.ConnectionTimeout
-        OpenConn()
+        If OpenConn() Then com.Transaction = LockTrans
 
         Try
             ds.EnforceConstraints = False
@@ -1606,14 +1639,15 @@ Public Class Factor
                      "[Setm],[CapNaghdi],[InspNesieh],[TvopPaiedTax],[Tax17],[Cdcn],[Cdcd],[Tonw],[Torv],[Tocv]" & _
                      ",[UID],[ReferenceNumber],[InsertDate],[Inserter]) " & _
                      "VALUES " & _
-                     " (" & .ID & "," & .Number.ToString & "," & .UserNumber.ToString & ",'" & SqlText(.Taxid) & "',Convert(datetime, '" & ._Date.ToString("yyyy/MM/dd HH:mm:ss") & "', 111),'" & SqlText(.DatePer) & "'," & .Indatim.ToString & "," & _
-                     "Convert(datetime, '" & .CreateDate.ToString("yyyy/MM/dd HH:mm:ss") & "', 111),'" & SqlText(.CreateDatePer) & "'," & .Indati2m.ToString & "," & .Inty.ToString & ",'" & SqlText(.Inno) & "','" & SqlText(.Irtaxid) & "'," & .Inp.ToString & "," & .Ins.ToString & ",'" & SqlText(.Tins) & "','" & SqlText(.Description) & "'," & _
-                     "Convert(datetime, '" & .UpdateDate.ToString("yyyy/MM/dd HH:mm:ss") & "', 111)," & .Updater.ToString & "," & .Tob.ToString & ",'" & SqlText(.Bid) & "','" & SqlText(.Tinb) & "','" & SqlText(.Sbc) & "','" & SqlText(.Bpc) & "','" & SqlText(.Bbc) & "'," & .Ft.ToString & ",'" & SqlText(.Bpn) & "','" & SqlText(.Scln) & "'," & _
+                     " (" & .ID & "," & .Number.ToString & "," & .UserNumber.ToString & ",'" & SqlText(.Taxid) & "',Convert(datetime, '" & ._Date.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111),'" & SqlText(.DatePer) & "'," & .Indatim.ToString & "," & _
+                     "Convert(datetime, '" & .CreateDate.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111),'" & SqlText(.CreateDatePer) & "'," & .Indati2m.ToString & "," & .Inty.ToString & ",'" & SqlText(.Inno) & "','" & SqlText(.Irtaxid) & "'," & .Inp.ToString & "," & .Ins.ToString & ",'" & SqlText(.Tins) & "','" & SqlText(.Description) & "'," & _
+                     "Convert(datetime, '" & .UpdateDate.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111)," & .Updater.ToString & "," & .Tob.ToString & ",'" & SqlText(.Bid) & "','" & SqlText(.Tinb) & "','" & SqlText(.Sbc) & "','" & SqlText(.Bpc) & "','" & SqlText(.Bbc) & "'," & .Ft.ToString & ",'" & SqlText(.Bpn) & "','" & SqlText(.Scln) & "'," & _
                      "'" & SqlText(.Scc) & "','" & SqlText(.Crn) & "','" & SqlText(.Billid) & "',N'" & SqlText(.PersonTitle) & "'," & .TprdisTotalPrice.ToString & "," & .TdisDiscont.ToString & "," & .Tadis.ToString & "," & .TvamMaliatAfzodeh.ToString & "," & .TodamSayerMaliat.ToString & "," & .TbillPaid.ToString & "," & _
                      "" & .Setm.ToString & "," & .CapNaghdi.ToString & "," & .InspNesieh.ToString & "," & .TvopPaiedTax.ToString & "," & .Tax17.ToString & ",'" & SqlText(.Cdcn) & "'," & .Cdcd.ToString & "," & .Tonw.ToString & "," & .Torv.ToString & "," & .Tocv.ToString & "," & _
-                     "'" & .UID.ToString & "','" & SqlText(.ReferenceNumber.ToString) & "',Convert(datetime, '" & Date.Now.ToString("yyyy/MM/dd HH:mm:ss") & "', 111)," & PublicValues.CurUser.ID & ")"
+                     "'" & .UID.ToString & "','" & SqlText(.ReferenceNumber.ToString) & "',Convert(datetime, '" & Date.Now.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111)," & PublicValues.CurUser.ID & ")"
 
-                Dim UpdatedRows As Integer = ExecuteSQL(QueryStr)
+                Dim HeaderLogID As Object = ExecuteIdentitySQL(QueryStr)
+                Dim UpdatedRows As Integer = IIf(HeaderLogID Is Nothing, 0, 1)
                 If UpdatedRows > 0 Then
                     Dim BodyRow As FactorBodyRow
                     For Each BodyRow In HeaderRow.GetFactorBodyRows
@@ -1627,10 +1661,10 @@ Public Class Factor
                                  "[Spro],[Bros],[Tcpbs],[Cop],[Vop],[Bsrn],[Tsstam],[Nw],[Ssrv]," & _
                                  "[Sscv],[InsertDate],[Inserter]) " & _
                      "VALUES " & _
-                     " (IDENT_CURRENT('TaxFactorHeader')," & .HeaderID & ",'" & SqlText(.Sstid) & "',N'" & SqlText(.Sstt) & "','" & SqlText(.Mu) & "'," & .Am.ToString & "," & .Fee.ToString & "," & .Cfee.ToString & ",'" & SqlText(.Cut) & "'," & .Exr.ToString & "," & .Prdis.ToString & "," & .Dis.ToString & "," & .Adis.ToString & "," & _
+                     " (" & HeaderLogID.ToString & "," & .HeaderID & ",'" & SqlText(.Sstid) & "',N'" & SqlText(.Sstt) & "','" & SqlText(.Mu) & "'," & .Am.ToString & "," & .Fee.ToString & "," & .Cfee.ToString & ",'" & SqlText(.Cut) & "'," & .Exr.ToString & "," & .Prdis.ToString & "," & .Dis.ToString & "," & .Adis.ToString & "," & _
                      "" & .Vra.ToString & "," & .Vam.ToString & ",'" & SqlText(.Odt) & "'," & .Odr.ToString & "," & .Odam.ToString & ",'" & SqlText(.Olt) & "'," & .Olr.ToString & "," & .Olam.ToString & "," & .Consfee.ToString & "," & _
                      "" & .Spro.ToString & "," & .Bros.ToString & "," & .Tcpbs.ToString & "," & .Cop.ToString & "," & .Vop.ToString & ",'" & SqlText(.Bsrn) & "'," & .Tsstam.ToString & "," & .Nw.ToString & "," & .Ssrv.ToString & "," & _
-                     "" & .Sscv.ToString & ",Convert(datetime,'" & Date.Now.ToString("yyyy/MM/dd HH:mm:ss") & "', 111)," & PublicValues.CurUser.ID & ")"
+                     "" & .Sscv.ToString & ",Convert(datetime,'" & Date.Now.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111)," & PublicValues.CurUser.ID & ")"
                             UpdatedRows = ExecuteSQL(QueryStr)
                         End With
                     Next
@@ -1639,11 +1673,13 @@ Public Class Factor
                         Rows = CType(HeaderRow.Table.DataSet, dsTax).Results.Select("ReferenceNumber=' " & HeaderRow.ReferenceNumber.Trim.ToString & "' OR ReferenceNumber='" & HeaderRow.ReferenceNumber.Trim.ToString & "'")
                         For Each dr As dsTax.ResultsRow In Rows
                             With dr
-                                QueryStr = "INSERT INTO [dbo].[TaxResults] ([UID],[ReferenceNumber],[Status],[FAILED],[ConfirmationReferenceId],[Type],[code],[msg],[detail],[InsertDate],[Inserter]) VALUES  ('" & .UID.ToString & "','" & SqlText(.ReferenceNumber.ToString) & "','" & SqlText(.Status) & "'," & IIf(.FAILED, 0, 1) & ",'" & SqlText(.ConfirmationReferenceId.ToString) & "','" & SqlText(.Type) & "','" & SqlText(.code) & "',N'" & SqlText(.msg) & "','" & SqlText(.Detail.ToString) & "',Convert(datetime,'" & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss") & "', 111)," & PublicValues.CurUser.ID & ")"
+                                QueryStr = "INSERT INTO [dbo].[TaxResults] ([UID],[ReferenceNumber],[Status],[FAILED],[ConfirmationReferenceId],[Type],[code],[msg],[detail],[InsertDate],[Inserter]) VALUES  ('" & .UID.ToString & "','" & SqlText(.ReferenceNumber.ToString) & "','" & SqlText(.Status) & "'," & IIf(.FAILED, 0, 1) & ",'" & SqlText(.ConfirmationReferenceId.ToString) & "','" & SqlText(.Type) & "','" & SqlText(.code) & "',N'" & SqlText(.msg) & "','" & SqlText(.Detail.ToString) & "',Convert(datetime,'" & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111)," & PublicValues.CurUser.ID & ")"
                                 UpdatedRows = ExecuteSQL(QueryStr)
                             End With
                         Next
                     End If
+                Else
+                    Return False
                 End If
             End With
 
