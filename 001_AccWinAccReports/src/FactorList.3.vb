@@ -23,7 +23,7 @@ Partial Public Class FactorList
     Private Sub grdMain_Paint(sender As Object, e As PaintEventArgs) Handles grdMain.Paint
 
         If dsoMain.AccFactor.DefaultView.Count > 0 AndAlso grdMain.CurrentRowIndex >= 0 Then
-            If grdMain.CurrentRowIndex > dsoMain.AccFactor.DefaultView.Count Then grdMain.CurrentCell = grdMain.Rows(dsoMain.AccFactor.DefaultView.Count).Cells(grdMain.FirstColumn)
+            If grdMain.CurrentRowIndex >= dsoMain.AccFactor.DefaultView.Count Then grdMain.CurrentCell = grdMain.Rows(dsoMain.AccFactor.DefaultView.Count - 1).Cells(grdMain.FirstColumn)
             btnModify.Enabled = True
         Else
             btnModify.Enabled = False
@@ -198,9 +198,9 @@ Partial Public Class FactorList
                     If cbTaxSendSuccess.Checked Then
                         ' A FAILED result with this type and code is counted together with the
                         ' SUCCESS results.
-                        Filter &= " AND [UID] IN (select [UID] from TaxResults where [Status]=' SUCCESS' OR ([Status]=' FAILED' AND Type=N'خطا' AND code='0300101'))"
+                        Filter &= " AND ([UID] IN (select [UID] from TaxResults where [Status]=' SUCCESS' OR ([Status]=' FAILED' AND Type=N'خطا' AND code='0300101')) OR TaxUID = Cast(CAST(0x0 AS UNIQUEIDENTIFIER) as Nvarchar(100)) or TaxUID='' or TaxUID is null)"
                     Else
-                        Filter &= " AND NOT [UID] IN (select [UID] from TaxResults where [Status]=' SUCCESS' OR ([Status]=' FAILED' AND Type=N'خطا' AND code='0300101'))"
+                        Filter &= " AND (NOT [UID] IN (select [UID] from TaxResults where [Status]=' SUCCESS' OR ([Status]=' FAILED' AND Type=N'خطا' AND code='0300101')) OR TaxUID = Cast(CAST(0x0 AS UNIQUEIDENTIFIER) as Nvarchar(100)) or TaxUID='' or TaxUID is null)"
                     End If
 
                 Else
@@ -247,7 +247,7 @@ Partial Public Class FactorList
             End If
 
 
-            If cbShowAll.Checked = False Then Filter &= $" AND Date BETWEEN Convert(datetime,'{txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd")}', 111) AND Convert(datetime,'{txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99")}', 111)"
+            If cbShowAll.Checked = False Then Filter &= $" AND Date >= Convert(datetime,'{txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture)}', 111) AND Date < Convert(datetime,'{txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture)}', 111)"
             ' Detail rows are grouped into one row per invoice. Discont is the sum of line
             ' discounts plus FactorDiscont, taken as a percent of the summed TotalPrice when
             ' DiscontIsPercent is 1. Avarez is the sum of line Avarez and Maliat plus
@@ -303,8 +303,8 @@ Partial Public Class FactorList
                     ' from these columns, so it turns negative too. The table is cleared on every
                     ' fill, so each row is negated only once.
                     Row.Discont = Decimal.Negate(Row.Discont)
-                    Row.Avarez = Decimal.Negate(Row.Avarez)
-                    Row.Haml = Decimal.Negate(Row.Haml)
+                    If Not Row.AvarezIsPercent OrElse AppConfig.Factor.UseNewTax Then Row.Avarez = Decimal.Negate(Row.Avarez)
+                    If Not Row.HamlIsPercent Then Row.Haml = Decimal.Negate(Row.Haml)
                     Row.Request = Decimal.Negate(Row.Request)
                     Row.TotalPrice = Decimal.Negate(Row.TotalPrice)
                     Row.Value2 = Decimal.Negate(Row.Value2)
@@ -409,9 +409,9 @@ Partial Public Class FactorList
             dgcAvarez.DefaultCellStyle.Format = Format
             dgcDiscont.DefaultCellStyle.Format = Format
             dgcHaml.DefaultCellStyle.Format = Format
+            Format = Common.NumberFormat(AppConfig.Factor.Decimals)
             dgcRequest.DefaultCellStyle.Format = Format
             dgcValue2.DefaultCellStyle.Format = Format
-            Format = Common.NumberFormat(AppConfig.Factor.Decimals)
 
             ' Deleting selected rows is allowed only for users in the Windows Administrators role.
             btnDeleteSelected.Enabled = My.User.IsInRole(ApplicationServices.BuiltInRole.Administrator)

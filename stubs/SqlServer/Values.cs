@@ -53,8 +53,10 @@ namespace SqlServerStandIn
         }
         public static Guid ToGuid(object v) => v switch
         {
-            Guid g => g, byte[] b => new Guid(b), _ => Guid.Parse(ToText(v))
+            Guid g => g, byte[] b when b.Length < 16 => new Guid(PadGuid(b)), byte[] b => new Guid(b), _ => Guid.Parse(ToText(v))
         };
+        // Binary shorter than 16 bytes is padded with zeros, so CAST(0x0 AS UNIQUEIDENTIFIER) is the empty GUID.
+        static byte[] PadGuid(byte[] b) { var g = new byte[16]; Array.Copy(b, g, b.Length); return g; }
         public static string ToText(object v) => v switch
         {
             null => null, string s => s, double d => d.ToString("R", Inv), decimal m => m.ToString(Inv),
