@@ -509,11 +509,12 @@ Partial Public Class FactorPrint
         Try
             ' The file holds exactly the FormDefinition text, which the load handler assigns back
             ' unchanged.
-            Dim sw As TextWriter = New StreamWriter(FilePath, False)
-            Dim st As String = FormDefinition
-            sw.Write(st)
-            sw.Close()
-            sw.Dispose()
+            Using sw As TextWriter = New StreamWriter(FilePath, False)
+                Dim st As String = FormDefinition
+                sw.Write(st)
+                sw.Close()
+                sw.Dispose()
+            End Using
             DalsaTor.Show("تعریف چاپ فاکتور در فایل زیر ذخیره شد." & vbCr & vbCr & FilePath)
         Catch ex As Exception
             Common.ReportErrors(ex, "", True)
@@ -542,10 +543,10 @@ Partial Public Class FactorPrint
             Dim sr As TextReader = New StreamReader(FilePath)
             ' Assigned before SetPictureSize and Refresh, so both work on the loaded layout.
             FormDefinition = sr.ReadToEnd
-            SetPictureSize()
-            Me.Refresh()
             sr.Close()
             sr.Dispose()
+            SetPictureSize()
+            Me.Refresh()
             DalsaTor.Show("اطلاعات تعریف چاپ فاکتور بازخوانی شد." & vbCr & vbCr & "<B><BLU>" & txtFileName.Text & "</BLU></B>")
         Catch ex As Exception
             Common.ReportErrors(ex, "", True)
