@@ -88,7 +88,7 @@ Partial Public Class FactorPrint
             End If
 
             '---------------------------------------------------
-            If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .NetPriceWidth + .UnitWidth + .ValueWidth + .DescriptionWidth + 5 > .DetailLoc.Width Then
+            If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .TotalPriceWidth + .NetPriceWidth + .UnitWidth + .ValueWidth + .DescriptionWidth + 5 > .DetailLoc.Width Then
                 ' The description column gives up width first.
                 .DescriptionWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .UnitWidth - .ValueWidth - .GrandTotalWidth - .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 5
             End If
@@ -99,22 +99,22 @@ Partial Public Class FactorPrint
             ' through to grand total.
             If .DescriptionWidth < 5 Then
                 .DescriptionWidth = 5
-                If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .NetPriceWidth + .UnitWidth + .ValueWidth + 10 > .DetailLoc.Width Then
+                If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .TotalPriceWidth + .NetPriceWidth + .UnitWidth + .ValueWidth + 10 > .DetailLoc.Width Then
                     .ValueWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .UnitWidth - .GrandTotalWidth - .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 10
                 End If
                 If .ValueWidth < 5 Then
                     .ValueWidth = 5
-                    If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .NetPriceWidth + .UnitWidth + 15 > .DetailLoc.Width Then
+                    If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .TotalPriceWidth + .NetPriceWidth + .UnitWidth + 15 > .DetailLoc.Width Then
                         .UnitWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .GrandTotalWidth - .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 15
                     End If
                     If .UnitWidth < 5 Then
                         .UnitWidth = 5
-                        If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .NetPriceWidth + 20 > .DetailLoc.Width Then
+                        If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .TotalPriceWidth + .NetPriceWidth + 20 > .DetailLoc.Width Then
                             .NetPriceWidth = .DetailLoc.Width - .TotalPriceWidth - .GrandTotalWidth - .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 20
                         End If
                         If .NetPriceWidth < 5 Then
                             .NetPriceWidth = 5
-                            If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + 25 > .DetailLoc.Width Then
+                            If IIf(PrintTax, .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth, 0) + .TotalPriceWidth + 25 > .DetailLoc.Width Then
                                 .TotalPriceWidth = .DetailLoc.Width - .GrandTotalWidth - .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 25
                             End If
                             If .TotalPriceWidth < 5 Then
@@ -141,10 +141,10 @@ Partial Public Class FactorPrint
                                             End If
                                         End If
                                     End If
+                                Else
+                                    ' Without tax, total price is pinned at 5.
+                                    .TotalPriceWidth = 5
                                 End If
-                            Else
-                                ' Without tax, total price takes the whole width minus 30.
-                                .TotalPriceWidth = .DetailLoc.Width - 30
                             End If
                         End If
                     End If
