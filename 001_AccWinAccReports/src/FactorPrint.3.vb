@@ -54,8 +54,10 @@ Partial Public Class FactorPrint
         ' The pen is replaced only for Yek and Dovom, so any other format type keeps whatever
         ' MyPen held before.
         If ShowUnit = AccConfigurationValues.FactorFormatType.Yek Then
+            If MyPen IsNot Nothing Then MyPen.Dispose()
             MyPen = New Pen(Color.Black, 0.2)
         ElseIf ShowUnit = AccConfigurationValues.FactorFormatType.Dovom Then
+            If MyPen IsNot Nothing Then MyPen.Dispose()
             MyPen = New Pen(Color.Gray, 0.1)
         End If
         StrFormat.LineAlignment = StringAlignment.Near
@@ -117,7 +119,9 @@ Partial Public Class FactorPrint
                     ImageRect.Width = Paper.Width * DPM * ZoomRatio
                     ImageRect.Height = Paper.Height * DPM * ZoomRatio
                     If .FactorImage.Trim.Length > 0 Then
-                        gr.DrawImage(Image.FromFile(.FactorImage.Trim), ImageRect)
+                        Using bgImg As Image = Image.FromFile(.FactorImage.Trim)
+                            gr.DrawImage(bgImg, ImageRect)
+                        End Using
                     End If
                 Catch ex As Exception
 
@@ -999,7 +1003,7 @@ Partial Public Class FactorPrint
                 If SharedData.AppConfig.Factor.PrintForDarman Then
                     Dim C As Integer
                     Dim SmallTitl As String
-                    If titl.EndsWith(")") Then
+                    If titl.EndsWith(")") AndAlso titl.Contains("(") Then
                         C = titl.LastIndexOf("(")
                         SmallTitl = titl.Substring(C + 1, titl.Length - C - 2)
                         titl = titl.Substring(0, C)
@@ -1444,7 +1448,7 @@ Partial Public Class FactorPrint
                 End If
                 If SharedData.AppConfig.Factor.ShowSignAllPage OrElse PageCount = cbPageNumber.SelectedIndex + 1 Then
                     If SharedData.AppConfig.Factor.PrintSignBox OrElse (IsScreen AndAlso Me.ActiveItem = ActiveItems.SellerSign) Then DrawRectangle(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.SellerSign, .SellerSignLoc)
-                    If SharedData.AppConfig.Factor.PrintSignBox OrElse (IsScreen AndAlso Me.ActiveItem = ActiveItems.SellerSign) Then DrawRectangle(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.BuyerSign, .BuyerSignLoc)
+                    If SharedData.AppConfig.Factor.PrintSignBox OrElse (IsScreen AndAlso Me.ActiveItem = ActiveItems.BuyerSign) Then DrawRectangle(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.BuyerSign, .BuyerSignLoc)
                 End If
                 ' Side titles are drawn vertically in the strip layout. The Xor further down
                 ' undoes this under the same condition.
@@ -1656,7 +1660,7 @@ Partial Public Class FactorPrint
                     recBody.Width = .ValueWidth
                     I -= .ValueWidth
                     If SharedData.AppConfig.Factor.Use2Unit AndAlso SharedData.AppConfig.Factor.UniqueUnit Then
-                        If DrawText(gr, False, .DetailTitleFont, recBody, SharedData.AppConfig.Factor.ValueText & vbNewLine & "(" & RowsArray(0).UnitName & ")", Nothing) = False Then Exit Sub
+                        If DrawText(gr, False, .DetailTitleFont, recBody, SharedData.AppConfig.Factor.ValueText & vbNewLine & "(" & If(RowsArray.Length > 0, RowsArray(0).UnitName, "") & ")", Nothing) = False Then Exit Sub
                     Else
                         If DrawText(gr, False, .DetailTitleFont, recBody, SharedData.AppConfig.Factor.ValueText & IIf(SharedData.AppConfig.Factor.Use2Unit, vbNewLine & SharedData.AppConfig.Factor.ValueText & " 2", ""), Nothing) = False Then Exit Sub
                     End If
@@ -1702,13 +1706,13 @@ Partial Public Class FactorPrint
                         If SharedData.AppConfig.Factor.Use2Unit Then
 
                             If SharedData.AppConfig.Factor.UniqueUnit Then
-                                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & SumRequest.ToString("#,#0.###;(#,#0.###);0") & " " & RowsArray(0).UnitName & " معادل " & SumValue2.ToString("#,#0.###;(#,#0.###);0") & " " & RowsArray(0).Unit2Name, .SummaryLoc) = False Then Exit Sub
+                                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & SumRequest.ToString("#,#0.###;(#,#0.###);0") & " " & If(RowsArray.Length > 0, RowsArray(0).UnitName, "") & " معادل " & SumValue2.ToString("#,#0.###;(#,#0.###);0") & " " & If(RowsArray.Length > 0 AndAlso Not RowsArray(0).IsUnit2NameNull, RowsArray(0).Unit2Name, ""), .SummaryLoc) = False Then Exit Sub
                             Else
                                 If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & SumRequest.ToString("#,#0.###;(#,#0.###);0") & " معادل " & SumValue2.ToString("#,#0.###;(#,#0.###);0"), .SummaryLoc) = False Then Exit Sub
                             End If
                         Else
                             If SharedData.AppConfig.Factor.UniqueUnit Then
-                                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & SumRequest.ToString("#,#0.###;(#,#0.###);0") & " " & RowsArray(0).UnitName, .SummaryLoc) = False Then Exit Sub
+                                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & SumRequest.ToString("#,#0.###;(#,#0.###);0") & " " & If(RowsArray.Length > 0, RowsArray(0).UnitName, ""), .SummaryLoc) = False Then Exit Sub
                             Else
                                 If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & SumRequest.ToString("#,#0.###;(#,#0.###);0"), .SummaryLoc) = False Then Exit Sub
                             End If
