@@ -7,7 +7,7 @@ Partial Public Class FactorPrint
 
 
     Function DrawText45(gr As Graphics, IsActive As Boolean, ItemFont As Font, Loc As Rectangle, Text As String) As Boolean
-        Text = Text.Trim()
+        If Text IsNot Nothing Then Text = Text.Trim()
         If Text Is Nothing Then Return True
         If Loc.Height <= 2 And DefineFactor = False Then Return True
 
@@ -28,6 +28,7 @@ Partial Public Class FactorPrint
             Dim WR As New Point((RF.Width + RF.X) / 2, (RF.Height + RF.Y) / 2)
             gr.RenderingOrigin = WR
             PF = New Font(ItemFont.FontFamily, (ItemFont.Size * ZoomRatio) * AppConfig.Factor.WatermarkSize, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
+            Dim OldTransform As Drawing2D.Matrix = gr.Transform
 
 
             ' The offsets are tuned for each listed paper size. Any other size uses the same
@@ -55,16 +56,18 @@ Partial Public Class FactorPrint
             gr.DrawString(Text, PF, Br, RF, StrFormat)
 
             PF.Dispose()
-            gr.RotateTransform(AppConfig.Factor.WatermarkDegre + 10)
+            gr.Transform = OldTransform
+            OldTransform.Dispose()
 
         End If
 
+        Br.Dispose()
         Return True
 
     End Function
 
     Function DrawText(gr As Graphics, IsActive As Boolean, ItemFont As Font, Loc As Rectangle, Text As String, Container As Rectangle) As Boolean
-        Text = Text.Trim()
+        If Text IsNot Nothing Then Text = Text.Trim()
         dt += 1
         ' A zero or negative size is replaced by 5 x 3, so the element is still drawn and can be
         ' picked in the designer.
@@ -128,7 +131,7 @@ Partial Public Class FactorPrint
 
 
     Function DrawTextWithRec(gr As Graphics, IsActive As Boolean, ItemFont As Font, Loc As Rectangle, Text As String, Container As Rectangle, MaxDigit As Integer) As Boolean
-        Text = Text.Trim()
+        If Text IsNot Nothing Then Text = Text.Trim()
         dt += 1
         If Text Is Nothing Then Return True
         ' This rounds the width down or up to a multiple of MaxDigit so every box is the same
@@ -209,7 +212,9 @@ Partial Public Class FactorPrint
             If ImageFile IsNot Nothing Then
                 Using ms As New IO.MemoryStream(ImageFile)
                     Try
-                        gr.DrawImage(Image.FromStream(ms), RF.X, RF.Y, RF.Width, RF.Height)
+                        Using img As Image = Image.FromStream(ms)
+                            gr.DrawImage(img, RF.X, RF.Y, RF.Width, RF.Height)
+                        End Using
                     Catch ex As Exception
                         ReportErrors(ex, "", True)
                         DorraTia.azExceptionShow.Show(ex, "خطا", "وضعیت پیش بینی نشده احتمالا فایل داده شده تصویر نیست.")
@@ -244,8 +249,8 @@ Partial Public Class FactorPrint
             If ImageFile IsNot Nothing Then
                 Using ms As New IO.MemoryStream(ImageFile)
                     Try
-                        Dim bmp = CType(Image.FromStream(ms), Bitmap)
-                        Dim trasparent As New Bitmap(bmp.Width, bmp.Height)
+                        Using bmp = CType(Image.FromStream(ms), Bitmap)
+                        Using trasparent As New Bitmap(bmp.Width, bmp.Height)
                         For II As Integer = 0 To trasparent.Height - 1
                             For y As Integer = 0 To trasparent.Width - 1
                                 Dim pixu As Color = bmp.GetPixel(y, II)
@@ -256,6 +261,8 @@ Partial Public Class FactorPrint
                             Next
                         Next
                         gr.DrawImage(trasparent, RF.X, RF.Y, RF.Width, RF.Height)
+                        End Using
+                        End Using
                     Catch ex As Exception
                         ReportErrors(ex, "", True)
                         DorraTia.azExceptionShow.Show(ex, "خطا", "وضعیت پیش بینی نشده احتمالا فایل داده شده تصویر نیست.")
