@@ -192,7 +192,6 @@ Partial Public Class FactorPrint
                 MoveLocation(ActiveFactor.SellerTelLblLoc, e, False)
                 MoveLocation(ActiveFactor.SellerTitleLblLoc, e, False)
                 MoveLocation(ActiveFactor.SellerTitleLoc, e, False)
-                MoveLocation(ActiveFactor.SellerTelLoc, e, False)
                 MoveLocation(ActiveFactor.SellerWebLoc, e, False)
                 MoveLocation(ActiveFactor.SellerWebLblLoc, e, False)
                 MoveLocation(ActiveFactor.SellerShenasLoc, e, False)
@@ -234,9 +233,9 @@ Partial Public Class FactorPrint
             Case ActiveItems.SellerShenasLbl
                 MoveLocation(ActiveFactor.SellerShenasLblLoc, e, True)
             Case ActiveItems.SellType
-                MoveLocation(ActiveFactor.ValueSumLoc, e, True)
-            Case ActiveItems.ValueSum
                 MoveLocation(ActiveFactor.SellTypeLoc, e, True)
+            Case ActiveItems.ValueSum
+                MoveLocation(ActiveFactor.ValueSumLoc, e, True)
             Case ActiveItems.SellTypeLbl
                 MoveLocation(ActiveFactor.SellTypeLblLoc, e, True)
             Case ActiveItems.Sum
