@@ -40,7 +40,7 @@ Partial Public Class FactorPrint
                     If ActiveItem = ActiveItems.SellerSign Then
                         ' The wrap target is set directly and does not go through the skip checks
                         ' below.
-                        ActiveItem = ActiveItems.Logo
+                        ActiveItem = ActiveItems.Margin
                     Else
                         ActiveItem += 1
                         ' Skipping relies on these enum values being consecutive in this order.
