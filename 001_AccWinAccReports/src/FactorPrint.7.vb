@@ -87,13 +87,14 @@ Partial Public Class FactorPrint
             txt = "100"
         End If
         If txt.EndsWith("%") Then txt = txt.Substring(0, txt.Length - 1)
-        ' ZoomRatio is Single, so TryParse's Double result is copied back into it. A failed parse
-        ' leaves the result TryParse assigned and skips the redraw.
-        If Not Double.TryParse(txt, ZoomRatio) Then
+        ' TryParse writes into a local Double, so a failed parse leaves ZoomRatio as it was and
+        ' skips the redraw.
+        Dim parsed As Double
+        If Not Double.TryParse(txt, parsed) Then
             Exit Sub
         End If
         ' "30%" gives 30/100, computed in Single as 0.3F. An empty box counts as 100%.
-        ZoomRatio = ZoomRatio / 100
+        ZoomRatio = CSng(parsed) / 100
 
         SetZoomCheck()
         SetPictureSize()
@@ -249,15 +250,16 @@ Partial Public Class FactorPrint
         Return True
     End Function
     ''' <summary>
-    ''' Written as name;size;style;unit;charset. StrToFont expects exactly this order, with style
-    ''' and unit as enum names and the charset as a byte.
+    ''' Written as name;size;style;unit;charset. StrToFont expects exactly this order, with the size
+    ''' in invariant culture, style and unit as enum names (a combined style, whose name holds a
+    ''' comma, as its number) and the charset as a byte.
     ''' </summary>
     Private Function FontToStr(ByVal fnt As Font) As String
-        Return fnt.Name & ";" & fnt.Size.ToString & ";" & fnt.Style.ToString & ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
+        Return fnt.Name & ";" & fnt.Size.ToString(Globalization.CultureInfo.InvariantCulture) & ";" & If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
     End Function
     Private Function StrToFont(ByVal Str As String) As Font
         Dim temp() As String = Str.Split(";")
-        ' The size was written with the writer's culture separator. Both "." and "/" are mapped to
+        ' The size may have been written with the writer's culture separator. Both "." and "/" are mapped to
         ' the current culture's separator before CSng, so "10.5" and "10/5" both read as 10.5.
         temp(1) = temp(1).Replace(".", Threading.Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator)
         temp(1) = temp(1).Replace("/", Threading.Thread.CurrentThread.CurrentCulture.NumberFormat.NumberDecimalSeparator)
@@ -285,8 +287,8 @@ Partial Public Class FactorPrint
             ' The indices below refer to the text after ReversNumFromStandardText, not to the raw
             ' stored value.
             Dim temp() As String = DorraTia.Language.ReversNumFromStandardText(value).Split(",")
-            ' A text with fewer than 76 fields leaves the current layout untouched.
-            If temp.Length < 76 Then Return
+            ' A text with fewer than 77 fields leaves the current layout untouched.
+            If temp.Length < 77 Then Return
             With ActiveFactor
                 Try
                     .ShowFlag = Integer.Parse(temp(0))
@@ -442,11 +444,11 @@ Partial Public Class FactorPrint
                         StrToRect(temp(109), .PrePayLblLoc)
                         StrToRect(temp(110), .PrePayLoc)
                     End If
-                    If temp.Length > 111 Then
+                    If temp.Length > 112 Then
                         .EvenBackground.Color = Color.FromArgb(Integer.Parse(temp(111)))
                         .PrintFormat = Integer.Parse(temp(112))
                     End If
-                    If temp.Length > 113 Then
+                    If temp.Length > 122 Then
                         StrToRect(temp(113), .TaxStatusLblLoc)
                         StrToRect(temp(114), .TaxStatusLoc)
                         StrToRect(temp(115), .TaxidLblLoc)
@@ -457,12 +459,14 @@ Partial Public Class FactorPrint
                         StrToRect(temp(120), .IrTaxNumLoc)
                         StrToRect(temp(121), .TaxRefLblLoc)
                         StrToRect(temp(122), .TaxRefLoc)
-                        StrToRect(temp(123), .TaxFormTypeLblLoc)
-                        StrToRect(temp(124), .TaxFormTypeLoc)
-                        StrToRect(temp(125), .TolidAzLblLoc)
-                        StrToRect(temp(126), .TolidAzLoc)
-                        StrToRect(temp(127), .TolidLblLoc)
-                        StrToRect(temp(128), .TolidLoc)
+                        If temp.Length > 128 Then
+                            StrToRect(temp(123), .TaxFormTypeLblLoc)
+                            StrToRect(temp(124), .TaxFormTypeLoc)
+                            StrToRect(temp(125), .TolidAzLblLoc)
+                            StrToRect(temp(126), .TolidAzLoc)
+                            StrToRect(temp(127), .TolidLblLoc)
+                            StrToRect(temp(128), .TolidLoc)
+                        End If
                     Else
                         .TaxStatusLblLoc = New Rectangle(121, 0, 20, 5)
                         .TaxStatusLoc = New Rectangle(100, 0, 21, 5)
