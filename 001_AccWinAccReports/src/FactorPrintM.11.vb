@@ -554,11 +554,12 @@ Partial Public Class FactorPrintM
         Try
             ' The layout text is written as plain text in the platform's default UTF-8
             ' encoding, which load reads back the same way.
-            Dim w As TextWriter = New StreamWriter(FileName, False)
-            Dim X As String = FormDefinition
-            w.Write(X)
-            w.Close()
-            w.Dispose()
+            Using w As TextWriter = New StreamWriter(FileName, False)
+                Dim X As String = FormDefinition
+                w.Write(X)
+                w.Close()
+                w.Dispose()
+            End Using
             ' The success message only appears after the writer is closed, so the file is
             ' complete when the user sees it.
             dalsaTor.Show("تعریف چاپ فاکتور در فایل زیر ذخیره شد." & vbCr & vbCr & FileName)
@@ -582,14 +583,15 @@ Partial Public Class FactorPrintM
             Exit Sub
         End If
         Try
-            Dim r As TextReader = New StreamReader(FileName)
-            ' The loaded text replaces the layout as a whole. The paper size is then
-            ' recomputed from it before the form repaints.
-            FormDefinition = r.ReadToEnd()
-            SetPictureSize()
-            Refresh()
-            r.Close()
-            r.Dispose()
+            Using r As TextReader = New StreamReader(FileName)
+                ' The loaded text replaces the layout as a whole. The paper size is then
+                ' recomputed from it before the form repaints.
+                FormDefinition = r.ReadToEnd()
+                SetPictureSize()
+                Refresh()
+                r.Close()
+                r.Dispose()
+            End Using
 
             dalsaTor.Show("اطلاعات تعریف چاپ فاکتور بازخوانی شد." & vbCr & vbCr & "<B><BLU>" & txtFileName.Text & "</BLU></B>")
         Catch ex As Exception
