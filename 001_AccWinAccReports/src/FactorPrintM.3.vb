@@ -94,7 +94,7 @@ Partial Public Class FactorPrintM
             ' has a floor of 5, and each later step reserves 5 more for every column already
             ' floored (+5, +10 and so on up to +45).
             If (.GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth +
-                .NetPriceWidth + .UnitWidth + .ValueWidth + .DescriptionWidth + 5) > .DetailLoc.Width Then
+                .TotalPriceWidth + .NetPriceWidth + .UnitWidth + .ValueWidth + .DescriptionWidth + 5) > .DetailLoc.Width Then
                 .DescriptionWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .UnitWidth - .ValueWidth -
                                     .GrandTotalWidth - .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 5
             End If
@@ -102,27 +102,27 @@ Partial Public Class FactorPrintM
             If .DescriptionWidth < 5 Then
                 .DescriptionWidth = 5
                 If (.GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth +
-                    .NetPriceWidth + .UnitWidth + .ValueWidth + 10) > .DetailLoc.Width Then
+                    .TotalPriceWidth + .NetPriceWidth + .UnitWidth + .ValueWidth + 10) > .DetailLoc.Width Then
                     .ValueWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .UnitWidth - .GrandTotalWidth -
                                   .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 10
                 End If
                 If .ValueWidth < 5 Then
                     .ValueWidth = 5
                     If (.GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth +
-                        .NetPriceWidth + .UnitWidth + 15) > .DetailLoc.Width Then
+                        .TotalPriceWidth + .NetPriceWidth + .UnitWidth + 15) > .DetailLoc.Width Then
                         .UnitWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .GrandTotalWidth -
                                      .MaliatAvarezWidth - .DiscontTotalWidth - .DiscontWidth - 15
                     End If
                     If .UnitWidth < 5 Then
                         .UnitWidth = 5
                         If (.GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth +
-                            .NetPriceWidth + 20) > .DetailLoc.Width Then
+                            .TotalPriceWidth + .NetPriceWidth + 20) > .DetailLoc.Width Then
                             .NetPriceWidth = .DetailLoc.Width - .TotalPriceWidth - .GrandTotalWidth - .MaliatAvarezWidth -
                                              .DiscontTotalWidth - .DiscontWidth - 20
                         End If
                         If .NetPriceWidth < 5 Then
                             .NetPriceWidth = 5
-                            If (.GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth + 25) _
+                            If (.GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth + .TotalPriceWidth + 25) _
                                     > .DetailLoc.Width Then
                                 .TotalPriceWidth = .DetailLoc.Width - .GrandTotalWidth - .MaliatAvarezWidth -
                                                    .DiscontTotalWidth - .DiscontWidth - 25
@@ -151,9 +151,9 @@ Partial Public Class FactorPrintM
                                             End If
                                         End If
                                     End If
+                                Else
+                                    .TotalPriceWidth = 5
                                 End If
-                            Else
-                                .TotalPriceWidth = .DetailLoc.Width - 30
                             End If
                         End If
                     End If
