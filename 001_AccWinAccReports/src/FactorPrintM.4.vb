@@ -50,8 +50,10 @@ Partial Public Class FactorPrintM
 
         ' A format type other than Iranian or Darman leaves MyPen as the previous call set it.
         If FormatType = AccTools.AccConfigurationValues.FactorFormatType.Iranian Then
+            If MyPen IsNot Nothing Then MyPen.Dispose()
             MyPen = New Pen(Color.Black, 0.2)
         ElseIf FormatType = AccTools.AccConfigurationValues.FactorFormatType.Darman Then
+            If MyPen IsNot Nothing Then MyPen.Dispose()
             MyPen = New Pen(Color.Gray, 0.1)
         End If
 
@@ -101,7 +103,7 @@ Partial Public Class FactorPrintM
                     If FactorRow.Description.Contains("<<<") Then FactorRow.Description = System.Text.RegularExpressions.Regex.Replace(FactorRow.Description, "<<<.*>>>", "")
                     If FactorRow.Description.Contains("<<") Then FactorRow.Description = System.Text.RegularExpressions.Regex.Replace(FactorRow.Description, "<<.*>>", "")
 
-                    If FactorRow.IsTypeNull = True Then DefineType = FactorRow.Type
+                    If FactorRow.IsTypeNull = False Then DefineType = FactorRow.Type
 
                     ' The configured code kind is written into each detail row's OrderCode,
                     ' and those values are later measured and printed. A row with no warehouse
@@ -129,12 +131,13 @@ Partial Public Class FactorPrintM
                         Next
                     End If
 
-                    ' CreatedFrom, CreatedTo, TaxIns and IrNumber are not cleared per factor,
-                    ' so a value set for an earlier factor stays when this one sets none. A
-                    ' positive OrderID replaces the warehouse number in CreatedFrom.
+                    ' CreatedFrom, CreatedTo and TaxIns are cleared per factor, so a value
+                    ' set for an earlier factor is not printed on this one. A positive OrderID
+                    ' replaces the warehouse number in CreatedFrom.
+                    CreatedFrom = String.Empty : CreatedTo = String.Empty : TaxIns = String.Empty
                     If SharedData.AppConfig.Factor.PrintFormNums = True Then
                         Using w As New Warehouse
-                            If FactorRow.FromWarehouse Then
+                            If FactorRow.IsFromWarehouseNull = False AndAlso FactorRow.FromWarehouse Then
                                 CreatedFrom = If(FactorRow.IsFromWarehouseNull = False AndAlso FactorRow.FromWarehouse, w.GetNumberWarehouseByID(FactorRow.WarehouseID), "ندارد")
                             Else
                                 CreatedTo = w.GetNumberWarehouseByFactorID(FactorRow.ID)
@@ -177,6 +180,8 @@ Partial Public Class FactorPrintM
 
                         If FactorRow.IsIrIDNull = False AndAlso FactorRow.IrID > 0 Then
                             IrNumber = Fac.GetNumberByID(FactorRow.IrID)
+                        Else
+                            IrNumber = 0
                         End If
                     End If
 
@@ -227,7 +232,9 @@ Partial Public Class FactorPrintM
                             RectF.Height = Paper.Height * DPM * ZoomRatio
 
                             If .FactorImage.Trim.Length > 0 Then
-                                gr.DrawImage(Image.FromFile(.FactorImage.Trim), RectF)
+                                Using BackImage = Image.FromFile(.FactorImage.Trim)
+                                    gr.DrawImage(BackImage, RectF)
+                                End Using
                             End If
                         Catch ex As Exception
 
@@ -566,11 +573,11 @@ Partial Public Class FactorPrintM
                         If SharedData.AppConfig.Factor.PrintFullPage OrElse DefineFactor Then
                             .DetailLoc.Height = DetailHeight
                         Else
-                            ' Here pcount multiplies the raw SelectedIndex, without
-                            ' subtracting ForeColor. Under UseNewTax one extra row is added
+                            ' Here pcount multiplies this factor's page offset, SelectedIndex
+                            ' less ForeColor. Under UseNewTax one extra row is added
                             ' for the totals line. A negative result is clamped to 0 so the
                             ' grid code below sees an empty table.
-                            Dim pcount As Integer = cbPageNumber.SelectedIndex * Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
+                            Dim pcount As Integer = (cbPageNumber.SelectedIndex - ForeColor) * Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
                             .DetailLoc.Height = Math.Min(BottomMargin, .DetailTitleHeight + ((temp.Length - pcount + (If(UseNewTax, 1, 0))) * .ItemHeight))
                             If .DetailLoc.Height < 0 Then .DetailLoc.Height = 0
 
@@ -606,7 +613,7 @@ Partial Public Class FactorPrintM
                                 ' whole.
                                 If SharedData.AppConfig.Factor.PrintAccCode = 1 Then
                                     If Code.LastIndexOf("-") > 0 Then
-                                        Code = Code.Substring(Code.LastIndexOf("-") + 2)
+                                        Code = Code.Substring(Math.Min(Code.LastIndexOf("-") + 2, Code.Length))
                                     End If
                                 End If
                                 DescriptionWidth = Math.Max(DescriptionWidth, gr.MeasureString(".." & Code, .DetailDigitFont, SectionRec.Width, StrFormat).Width)
@@ -683,7 +690,7 @@ Partial Public Class FactorPrintM
                     ' The band to the right of all item columns is the row-number column,
                     ' filled before the rows are drawn. The sum covers only the columns listed
                     ' here.
-                    SectionRec.X = SectionRec.Left + .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth + .TotalPriceWidth + .NetPriceWidth + .ZowjKolWidth + .ZowjInUnitLineWidth + .ValueWidth + .DescriptionWidth + .CodeWidth
+                    SectionRec.X = SectionRec.Left + .GrandTotalWidth + .MaliatAvarezWidth + .DiscontTotalWidth + .DiscontWidth + .TotalPriceWidth + .NetPriceWidth + If(SharedData.AppConfig.Factor.SellingType <> AccTools.AccConfigurationValues.SellingTypes.Unit, .UnitWidth, 0) + .WidthWidth + .LenghtWidth + .HeighWidth + .ZowjKolWidth + .ZowjInUnitLineWidth + .ValueWidth + .DescriptionWidth + .CodeWidth
                     SectionRec.Height -= .DetailTitleHeight
                     SectionRec.Width = .DetailLoc.Width - SectionRec.X
                     DrawRectangleFill(gr, SectionRec)
@@ -880,7 +887,7 @@ Partial Public Class FactorPrintM
 
                             If SharedData.AppConfig.Factor.PrintAccCode = 1 Then
                                 If Code.LastIndexOf("-") > 0 Then
-                                    Code = Code.Substring(Code.LastIndexOf("-") + 2)
+                                    Code = Code.Substring(Math.Min(Code.LastIndexOf("-") + 2, Code.Length))
                                 End If
                             End If
                             SectionRec.Width -= DescriptionWidth * ZoomRatio
@@ -896,10 +903,10 @@ Partial Public Class FactorPrintM
                         Dim Width As Integer
                         ' In Darman mode a trailing "(...)" on the item title moves into its
                         ' own 35-wide column: "Aspirin (A12)" becomes "A12" plus "Aspirin ". A
-                        ' title without the trailing ")" shows the dash placeholder there.
+                        ' title without a trailing "(...)" shows the dash placeholder there.
                         If SharedData.AppConfig.Factor.PrintForDarman Then
                             Dim ShName As String
-                            If Description.EndsWith(")") Then
+                            If Description.EndsWith(")") AndAlso Description.LastIndexOf("(") >= 0 Then
                                 Dim sepator = Description.LastIndexOf("(")
                                 ShName = Description.Substring(sepator + 1, Description.Length - sepator - 2)
                                 Description = Description.Substring(0, (sepator))
@@ -1519,7 +1526,7 @@ Partial Public Class FactorPrintM
                             SectionRec.X = SectionRec.Right : SectionRec.Width = .ValueWidth
                             RecordLastWidth -= .ValueWidth
                             If SharedData.AppConfig.Factor.Use2Unit AndAlso SharedData.AppConfig.Factor.UniqueUnit Then
-                                If DrawText(gr, False, .DetailTitleFont, SectionRec, SharedData.AppConfig.Factor.ValueText & vbNewLine & "(" & temp(0).UnitName & ")") = False Then Exit Sub
+                                If DrawText(gr, False, .DetailTitleFont, SectionRec, SharedData.AppConfig.Factor.ValueText & vbNewLine & "(" & If(temp.Length > 0, temp(0).UnitName, "") & ")") = False Then Exit Sub
                             Else
                                 If DrawText(gr, False, .DetailTitleFont, SectionRec, SharedData.AppConfig.Factor.ValueText & IIf(SharedData.AppConfig.Factor.Use2Unit, vbNewLine & SharedData.AppConfig.Factor.ValueText & " 2", "")) = False Then Exit Sub
 
@@ -1563,13 +1570,13 @@ Partial Public Class FactorPrintM
                             If SharedData.AppConfig.Factor.PrintSum Then
                                 If SharedData.AppConfig.Factor.Use2Unit Then
                                     If SharedData.AppConfig.Factor.UniqueUnit Then
-                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & temp(0).UnitName & " معادل " & Value2Sum.ToString("#,#0.###;(#,#0.###);0") & " " & temp(0).Unit2Name, .SummaryLoc) = False Then Exit Sub
+                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & If(temp.Length > 0, temp(0).UnitName, "") & " معادل " & Value2Sum.ToString("#,#0.###;(#,#0.###);0") & " " & If(temp.Length > 0 AndAlso temp(0).IsUnit2NameNull = False, temp(0).Unit2Name, ""), .SummaryLoc) = False Then Exit Sub
                                     Else
                                         If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " معادل " & Value2Sum.ToString("#,#0.###;(#,#0.###);0"), .SummaryLoc) = False Then Exit Sub
                                     End If
                                 Else
                                     If SharedData.AppConfig.Factor.UniqueUnit Then
-                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & temp(0).UnitName, .SummaryLoc) = False Then Exit Sub
+                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & If(temp.Length > 0, temp(0).UnitName, ""), .SummaryLoc) = False Then Exit Sub
                                     Else
                                         If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0"), .SummaryLoc) = False Then Exit Sub
                                     End If
@@ -1680,7 +1687,9 @@ Partial Public Class FactorPrintM
                                     QRText = QRText.Substring(0, p1) & DorraTia.Tools.CalcFloat(QRText.Substring(p1 + 1, p2 - p1 - 1).Trim) & QRText.Substring(p2 + 1)
                                 End If
 
-                                DrawImage(gr, False, SectionRec, Tools.Shared.GenerateQRCode(QRText.ToString, Color.Black, Color.White))
+                                Using QRImage = Tools.Shared.GenerateQRCode(QRText.ToString, Color.Black, Color.White)
+                                    DrawImage(gr, False, SectionRec, QRImage)
+                                End Using
                             End If
                         End If
 
