@@ -31,6 +31,7 @@ Partial Public Class FactorPrintM
             ' WatermarkSize scales the font on top of the zoom, and the product must stay positive
             ' for the Font constructor.
             Dim usefont As New Drawing.Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio * AccTools.SharedData.AppConfig.Factor.WatermarkSize, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
+            Dim OldTransform As Drawing2D.Matrix = gr.Transform
             ' These pairs match ISO A5, A4 and A3 sizes in millimetres, portrait and landscape.
             ' Any other size gets the same offset as A4 landscape.
             If Paper.Width = 148 AndAlso Paper.Height = 210 Then
@@ -63,8 +64,10 @@ Partial Public Class FactorPrintM
             gr.DrawString(Text, usefont, myBrush, rec, StrFormat)
 
             usefont.Dispose()
-            gr.RotateTransform(AccTools.SharedData.AppConfig.Factor.WatermarkDegre + 10)
+            gr.Transform = OldTransform
+            OldTransform.Dispose()
         End If
+        myBrush.Dispose()
         Return True
     End Function
     Public Function DrawText(gr As Drawing.Graphics,
@@ -241,6 +244,8 @@ Partial Public Class FactorPrintM
                         Next
 
                         gr.DrawImage(MyBitMp, rec.X, rec.Y, rec.Width, rec.Height)
+                        MyBitMp.Dispose()
+                        MyImage.Dispose()
                     Catch ex As Exception
                         AccTools.Common.ReportErrors(ex, "", True)
                         azExceptionShow.Show(ex, "خطا", "وضعیت پیش بینی نشده احتمالا فایل داده شده تصویر نیست.")
