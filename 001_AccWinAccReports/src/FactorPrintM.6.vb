@@ -235,9 +235,9 @@ Partial Public Class FactorPrintM
                 Case ActiveItems.SellerShenasLbl
                     MoveLocation(ActiveFactor.SellerShenasLblLoc, e, True)
                 Case ActiveItems.SellType
-                    MoveLocation(ActiveFactor.ValueSumLoc, e, True)
-                Case ActiveItems.ValueSum
                     MoveLocation(ActiveFactor.SellTypeLoc, e, True)
+                Case ActiveItems.ValueSum
+                    MoveLocation(ActiveFactor.ValueSumLoc, e, True)
                 Case ActiveItems.SellTypeLbl
                     MoveLocation(ActiveFactor.SellTypeLblLoc, e, True)
                 Case ActiveItems.Sum
