@@ -36,9 +36,9 @@ Partial Public Class FactorPrintM
             If e.Modifiers = Keys.Control Then
                 If e.KeyCode = Keys.Down OrElse e.KeyCode = Keys.Right Then
                     ' SellerSign is the last item in the cycle, and Ctrl+Down wraps from it to
-                    ' Logo. The skip checks below are not applied after a wrap.
+                    ' Margin. The skip checks below are not applied after a wrap.
                     If ActiveItem = ActiveItems.SellerSign Then
-                        ActiveItem = ActiveItems.Logo
+                        ActiveItem = ActiveItems.Margin
                     Else
                         ActiveItem += 1
 
@@ -343,8 +343,6 @@ Partial Public Class FactorPrintM
                         MoveLocation(ActiveFactor.SellerTelLblLoc, e, False)
                         MoveLocation(ActiveFactor.SellerTitleLblLoc, e, False)
                         MoveLocation(ActiveFactor.SellerTitleLoc, e, False)
-
-                        MoveLocation(ActiveFactor.SellerTelLoc, e, False)
 
                         MoveLocation(ActiveFactor.SellerWebLoc, e, False)
                         MoveLocation(ActiveFactor.SellerWebLblLoc, e, False)
