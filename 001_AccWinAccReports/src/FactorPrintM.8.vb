@@ -118,8 +118,9 @@ Partial Public Class FactorPrintM
         Dim str As String = txtZoom.Text.Trim
         If str.Length = 0 Then str = "100"
         If str.EndsWith("%") Then str = str.Substring(0, str.Length - 1)
-        If Not Single.TryParse(str, ZoomRatio) Then Return
-        ZoomRatio = ZoomRatio / 100
+        Dim zr As Single
+        If Not Single.TryParse(str, zr) Then Return
+        ZoomRatio = zr / 100
 
         ' ZoomRatio must be set before SetZoomCheck, which reads it.
         SetZoomCheck()
@@ -276,11 +277,12 @@ Partial Public Class FactorPrintM
     End Function
 
     ''' <summary>
-    ''' Format is "Name;Size;Style;Unit;GdiCharSet". Size is written in the current culture, so its
-    ''' decimal separator depends on the machine that saved it.
+    ''' Format is "Name;Size;Style;Unit;GdiCharSet". Size is written in the invariant culture, so its
+    ''' decimal separator is always ".". A combined style, whose name holds a comma, is written as
+    ''' its number.
     ''' </summary>
     Private Function FontToStr(ByVal fnt As Font) As String
-        Return fnt.Name & ";" & fnt.Size.ToString & ";" & fnt.Style.ToString & _
+        Return fnt.Name & ";" & fnt.Size.ToString(System.Globalization.CultureInfo.InvariantCulture) & ";" & If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & _
                ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
     End Function
 
@@ -445,10 +447,10 @@ Partial Public Class FactorPrintM
         Set(ByVal Value As String)
             Dim StScr() As String
             StScr = Language.ReversNumFromStandardText(Value).Split(",")
-            ' With fewer than 76 parts the definition is ignored, and ActiveFactor and Paper keep
+            ' With fewer than 77 parts the definition is ignored, and ActiveFactor and Paper keep
             ' their values. Each Length check below lets shorter definitions load; fields past
             ' their end keep their current values.
-            If StScr.Length < 76 Then Exit Property
+            If StScr.Length < 77 Then Exit Property
             With ActiveFactor
                 ' A parse error jumps to the catch after earlier fields have already changed. A
                 ' bad entry therefore leaves a partly loaded layout and also skips the image
@@ -609,12 +611,12 @@ Partial Public Class FactorPrintM
                     End If
 
                     'EvenBackground
-                    If StScr.Length > 111 Then
+                    If StScr.Length > 112 Then
                         .EvenBackground.Color = Color.FromArgb(Integer.Parse(StScr(111)))
                         .PrintFormat = Integer.Parse(StScr(112))
                     End If
 
-                    If StScr.Length > 113 Then
+                    If StScr.Length > 122 Then
                         StrToRect(StScr(113), .TaxStatusLblLoc)
                         StrToRect(StScr(114), .TaxStatusLoc)
                         StrToRect(StScr(115), .TaxidLblLoc)
@@ -626,12 +628,14 @@ Partial Public Class FactorPrintM
                         StrToRect(StScr(121), .TaxRefLblLoc)
                         StrToRect(StScr(122), .TaxRefLoc)
 
-                        StrToRect(StScr(123), .TaxFormTypeLblLoc)
-                        StrToRect(StScr(124), .TaxFormTypeLoc)
-                        StrToRect(StScr(125), .TolidAzLblLoc)
-                        StrToRect(StScr(126), .TolidAzLoc)
-                        StrToRect(StScr(127), .TolidLblLoc)
-                        StrToRect(StScr(128), .TolidLoc)
+                        If StScr.Length > 128 Then
+                            StrToRect(StScr(123), .TaxFormTypeLblLoc)
+                            StrToRect(StScr(124), .TaxFormTypeLoc)
+                            StrToRect(StScr(125), .TolidAzLblLoc)
+                            StrToRect(StScr(126), .TolidAzLoc)
+                            StrToRect(StScr(127), .TolidLblLoc)
+                            StrToRect(StScr(128), .TolidLoc)
+                        End If
 
                     Else
                         ' Definitions without tax fields get default positions for the first ten
