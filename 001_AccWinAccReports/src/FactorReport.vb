@@ -18,8 +18,8 @@ Public Class FactorReport
 
     Private Sub grdMain_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles grdMain.Paint
         If dtMain.DefaultView.Count > 0 AndAlso grdMain.CurrentRowIndex >= 0 Then
-            If grdMain.CurrentRowIndex > dtMain.DefaultView.Count Then
-                grdMain.CurrentCell = grdMain.Rows(dtMain.DefaultView.Count).Cells(grdMain.FirstColumn)
+            If grdMain.CurrentRowIndex >= dtMain.DefaultView.Count Then
+                grdMain.CurrentCell = grdMain.Rows(dtMain.DefaultView.Count - 1).Cells(grdMain.FirstColumn)
             End If
             btnModify.Enabled = True
         Else
@@ -216,6 +216,8 @@ Public Class FactorReport
                     ' it is read.
                     If row.IsWarehouseNoNull Then row.WarehouseNo = 0
                     Warehouse.ComputeNetPrice(Order, row._Date, WareTotal, WareRem, WareFee, SharedData.AppConfig.Warehouse.MeanType, row.WareOutID, row.WarehouseNo, row.Request, Nothing)
+                Else
+                    WareTotal = 0 : WareRem = 0 : WareFee = 0
                 End If
                 row.WareFee = WareFee
                 ' For example, WareFee 80 and Request 5 give WareTotal 400. With TotalPrice 500
@@ -402,20 +404,21 @@ Public Class FactorReport
             Dim txt As String = Replace(txtSearch.Text.Trim, "'", "''")
             ' Name-like columns are matched against two normalised spellings of the text, and
             ' numeric and code columns against the trimmed text as typed.
-            Dim str1 As String = Replace(Language.StandardText(txtSearch.Text.Trim, True, False), "'", "''")
-            Dim str2 As String = Replace(Language.StandardText(txtSearch.Text.Trim, True, True), "'", "''")
+            Dim str1 As String = WarehouseInOutShow.EscapeLike(Replace(Language.StandardText(txtSearch.Text.Trim, True, False), "'", "''"))
+            Dim str2 As String = WarehouseInOutShow.EscapeLike(Replace(Language.StandardText(txtSearch.Text.Trim, True, True), "'", "''"))
+            Dim txtLike As String = WarehouseInOutShow.EscapeLike(txt)
             ' Number and UserNumber must match exactly, while the other fields match on a
             ' substring.
             dtMain.DefaultView.RowFilter = "PersonName like '%" & str1 & "%' OR PersonName like '%" & str2 & "%' " & _
-             " OR Convert(TotalPrice, 'System.String') like '%" & txt & "%' " & _
-             " OR Convert(NetPrice, 'System.String') like '%" & txt & "%' " & _
+             " OR Convert(TotalPrice, 'System.String') like '%" & txtLike & "%' " & _
+             " OR Convert(NetPrice, 'System.String') like '%" & txtLike & "%' " & _
              " OR Convert(Number, 'System.String') = '" & txt & "' " & _
-             " OR Convert(Request, 'System.String') like '%" & txt & "%' " & _
-             " OR DatePer like '%" & txt & "%' " & _
+             " OR Convert(Request, 'System.String') like '%" & txtLike & "%' " & _
+             " OR DatePer like '%" & txtLike & "%' " & _
              " OR VizitorName like '%" & str1 & "%' OR VizitorName like '%" & str2 & "%' " & _
              " OR Description like '%" & str1 & "%' OR Description like '%" & str2 & "%' " & _
              " OR SellTypeName like  '%" & str1 & "%' OR SellTypeName like '%" & str2 & "%' " & _
-             " OR OrderCode like '%" & txt & "%' OR OrderName like '%" & str1 & "%' OR OrderName like '%" & str2 & "%' " & _
+             " OR OrderCode like '%" & txtLike & "%' OR OrderName like '%" & str1 & "%' OR OrderName like '%" & str2 & "%' " & _
              " OR Convert(UserNumber, 'System.String') = '" & txt & "' "
         Else
             dtMain.DefaultView.RowFilter = String.Empty
