@@ -48,14 +48,16 @@ Public Class FactorReportPrint
         ' Grid order is copied only when the grid actually has a sort; otherwise the report keeps
         ' its own sort fields.
         If Options.rbSortAsGrid.IsChecked AndAlso AccDt.DefaultView.Sort.Trim <> String.Empty Then
-            Dim sorts As String() = AccDt.DefaultView.Sort.ToUpper.Split(" ".ToCharArray)
+            Dim sorts As String() = AccDt.DefaultView.Sort.ToUpper.Split(" ,".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
             Dim aField As CrystalDecisions.CrystalReports.Engine.FieldDefinition
+            Dim lastAdded As Boolean = False
             For Each sSort As String In sorts
                 If sSort = "DESC" Then
                     ' A DESC token follows its field name, so it flips the sort field filled just
                     ' before it, at index i - 1.
-                    cryRpt.DataDefinition.SortFields(i - 1).SortDirection = CrystalDecisions.[Shared].SortDirection.DescendingOrder
-                Else
+                    If lastAdded Then cryRpt.DataDefinition.SortFields(i - 1).SortDirection = CrystalDecisions.[Shared].SortDirection.DescendingOrder
+                ElseIf sSort <> "ASC" Then
+                    lastAdded = False
                     ' DataView sort strings may wrap column names in brackets; these are stripped
                     ' so the name matches the report's field name.
                     If sSort.StartsWith("[") Then sSort = sSort.Substring(1)
@@ -66,6 +68,7 @@ Public Class FactorReportPrint
                         ' field exists in the report's first table.
                         cryRpt.DataDefinition.SortFields(i).Field = aField
                         i = i + 1
+                        lastAdded = True
                     End If
                 End If
             Next sSort
@@ -122,6 +125,10 @@ Public Class FactorReportPrint
             Try
                 cryRpt.PrintToPrinter(1, False, start, [end])
             Catch ex As Exception
+                azExceptionShow.Show(ex, "", "")
+            Finally
+                cryRpt.Close()
+                cryRpt.Dispose()
             End Try
         Else
             CrystalReportViewer2.ReportSource = cryRpt
