@@ -54,16 +54,18 @@ Public Class FactorSummaryReportPrint : Inherits BaseForm
         Rpt.SetDataSource(DirectCast(AccDt, System.Data.DataTable))
 
         Dim I As Integer = 0
+        Dim LastFound As Boolean = False
         If Options.rbSortAsGrid.IsChecked AndAlso AccDt.DefaultView.Sort.Trim() <> String.Empty Then
             Dim Fld As FieldDefinition
-            ' The grid sort string is split on spaces and upper-cased, so a DESC token matches
-            ' regardless of case. For example, "[DATE] DESC" gives the tokens "[DATE]" and "DESC".
-            Dim Flds = AccDt.DefaultView.Sort.ToUpper.Split(" "c)
+            ' The grid sort string is split on spaces and commas and upper-cased, so a DESC token
+            ' matches regardless of case. For example, "[DATE] DESC, NUMBER" gives the tokens
+            ' "[DATE]", "DESC" and "NUMBER"; an ASC token is passed over.
+            Dim Flds = AccDt.DefaultView.Sort.ToUpper.Split(" ,".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
             For Each FldStr As String In Flds
                 If FldStr = "DESC" Then
                     ' DESC applies to the sort field filled just before it, at index I - 1.
-                    Rpt.DataDefinition.SortFields(I - 1).SortDirection = SortDirection.DescendingOrder
-                Else
+                    If LastFound Then Rpt.DataDefinition.SortFields(I - 1).SortDirection = SortDirection.DescendingOrder
+                ElseIf FldStr <> "ASC" Then
                     ' The grid's sort string may wrap column names in brackets, so they are
                     ' stripped before the field lookup.
                     If FldStr.StartsWith("[") Then
@@ -73,6 +75,7 @@ Public Class FactorSummaryReportPrint : Inherits BaseForm
                         FldStr = FldStr.Substring(0, FldStr.Length - 1)
                     End If
                     Fld = Rpt.Database.Tables(0).Fields(FldStr)
+                    LastFound = Not (Fld Is Nothing)
                     If Not (Fld Is Nothing) Then
                         ' This assumes the report already defines at least as many sort fields as
                         ' the grid sorts on. Columns the report table lacks are skipped and do not
@@ -138,6 +141,10 @@ Public Class FactorSummaryReportPrint : Inherits BaseForm
             Try
                 Rpt.PrintToPrinter(1, False, PageFrom, PageTo)
             Catch ex As Exception
+                DorraTia.azExceptionShow.Show(ex, "", "")
+            Finally
+                Rpt.Close()
+                Rpt.Dispose()
             End Try
         Else
             Me.CrystalReportViewer2.ReportSource = Rpt
