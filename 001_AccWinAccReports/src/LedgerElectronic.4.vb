@@ -55,9 +55,9 @@ Partial Public Class LedgerElectronic
                     ", txtDocStart.Value)
                 End If
                 ' DENSE_RANK starts at 1, so the first row gets @StartNum+1. For example, a start
-                ' of 100 numbers the rows 101, 102 and so on. Rows with the same Num and DocDate
+                ' of 100 numbers the rows 101, 102 and so on. Rows with the same DocDate
                 ' share a number, and the numbers have no gaps.
-                daDocumentGoods.SelectCommand.CommandText &= String.Format("Select @StartNum+DENSE_RANK() over (Order By Num, DocDate) as Number, * from (
+                daDocumentGoods.SelectCommand.CommandText &= String.Format("Select @StartNum+DENSE_RANK() over (Order By DocDate) as Number, * from (
                         SELECT MIN(ID) as ID, Min(Number) as Num, MIN(ItemID) as ItemID, DocDate, Sum(Credit) as Credit, Sum(Debit) as Debit, '{0}' As Description, 0 AS Selected, DocDatePer, {1}
                         FROM AccDocumentGoodsPhase2 Where Debit<>0 and {2} 
                         group by DocDate, DocDatePer, {3}, Flags
