@@ -102,6 +102,10 @@ Partial Public Class LedgerElectronic
                    SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4
                    FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND {3}", FilterString, FilterString, FilterStringItem, FilterStringItem)
             daDocumentGoods.Fill(daStateOfAffairsTmp)
+        Catch
+            DorraTia.WaitSpinner.Hide()
+            Cursor = Cursors.Default
+            Throw
         Finally
             daDocumentGoods.SelectCommand.CommandText = SummaryStr
         End Try
@@ -179,9 +183,9 @@ Partial Public Class LedgerElectronic
         Dim CountDesAll As Integer = 0
         For Each Row1 As DataRowView In dsMain.AccDocumentGoods.DefaultView
             Dim Row As dsReports.AccDocumentGoodsRow = Row1.Row
-            If Row.Description.Contains(vbCrLf) Then Row.Description = Row.Description.Replace(vbCrLf, " ")
-            If Row.Description.Contains(vbCr) Then Row.Description = Row.Description.Replace(vbCr, " ")
-            If Row.Description.Contains(vbLf) Then Row.Description = Row.Description.Replace(vbLf, " ")
+            If Not Row.IsDescriptionNull AndAlso Row.Description.Contains(vbCrLf) Then Row.Description = Row.Description.Replace(vbCrLf, " ")
+            If Not Row.IsDescriptionNull AndAlso Row.Description.Contains(vbCr) Then Row.Description = Row.Description.Replace(vbCr, " ")
+            If Not Row.IsDescriptionNull AndAlso Row.Description.Contains(vbLf) Then Row.Description = Row.Description.Replace(vbLf, " ")
             CountDesAll += 1
             If Not Row.IsDescriptionNull AndAlso Row.Description.Length > 235 Then
                 CountDes += 1
@@ -231,8 +235,8 @@ Partial Public Class LedgerElectronic
             FrmCbDoc.ShowDialog(CurrentRecord.SysName, CurrentRecord.AccTitle, ShowCodeStr, CurrentRecord.Description)
         Else
             Dim FrmCbDoc As New ShowDocItem
-            If ParentForm IsNot Nothing Then FrmCbDoc.Left = Left + ParentForm.DesktopLocation.X
             FrmCbDoc.Left = Left + 30
+            If ParentForm IsNot Nothing Then FrmCbDoc.Left += ParentForm.DesktopLocation.X
             FrmCbDoc.Width = Width - 30
             FrmCbDoc.Top = (PointToScreen(New Point(1, grdMainNoAutoSize.GetCellDisplayRectangle(0, grdMainNoAutoSize.CurrentRowIndex, True).Top))).Y
             FrmCbDoc.ShowDialog(CurrentRecord.ItemID)
