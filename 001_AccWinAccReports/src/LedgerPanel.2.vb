@@ -49,9 +49,12 @@ Partial Public Class LedgerPanel
         acAccountTo.Enabled = True
         acGoodsType.Enabled = True
         acAccount.Visible = True
-        acAccountTo.Visible = True
+        acAccountTo.Visible = Not AccToolsSettings.UseCombinedReports
         acGoodsType.Visible = True
         gbType.Visible = True
+        Panel6.Visible = True
+        Panel7.Visible = True
+        Panel8.Visible = True
 
         Select Case _Type
             Case BookType.TotalBook
@@ -125,7 +128,7 @@ Partial Public Class LedgerPanel
 
         ' A call made while Flag is True skips rebuilding the view and goes on to the next row.
         ' The range is built only for a normal-type report with an end account chosen.
-        If Flag OrElse acAccountTo.SelectedRow Is Nothing OrElse rbTypeNormal.IsChecked = False Then GoTo Ads2
+        If Flag OrElse acAccount.SelectedRow Is Nothing OrElse acAccountTo.SelectedRow Is Nothing OrElse rbTypeNormal.IsChecked = False Then GoTo Ads2
 
         ' Sorting by Code makes CheckIndex walk the accounts in code order. The range test
         ' compares codes as strings, so '100' falls between '10' and '20'.
@@ -332,15 +335,15 @@ Ads2:
         ' every account, goods and flag condition but covers only rows before the start. Moving
         ' this after the range append would break that.
         If rbByDate.IsChecked Then
-            Filter = Filter1 & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
-            Filter1 += " AND DocDate >=  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)" & _
-                       " AND DocDate <= Convert(datetime,'" & txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+            Filter = Filter1 & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
+            Filter1 += " AND DocDate >=  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" & _
+                       " AND DocDate < Convert(datetime,'" & txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
         ElseIf rbByDocNo.IsChecked Then
             ' Both document numbers are concatenated directly into the filter.
             Filter = Filter1 & " AND Number < " & txtDocFrom.Value
             Filter1 += " AND Number >= " & txtDocFrom.Value & " AND Number <=" & txtDocTo.Value
         Else 'By Period
-            Filter = Filter1 & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+            Filter = Filter1 & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
         End If
 
         Return Flag
