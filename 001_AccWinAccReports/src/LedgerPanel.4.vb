@@ -38,8 +38,9 @@ Partial Public Class LedgerPanel
                     Case 2
                         UseDCheck = True
                     Case 3
-                        Dim fr As New LedgerSelectFactorType()
-                        UseDCheck = (fr.ShowDialog() = Windows.Forms.DialogResult.Yes)
+                        Using fr As New LedgerSelectFactorType()
+                            UseDCheck = (fr.ShowDialog() = Windows.Forms.DialogResult.Yes)
+                        End Using
                 End Select
             End If
 
@@ -73,10 +74,10 @@ Partial Public Class LedgerPanel
         FilterFull = " not TotalID is null "
 
         ' The range is only set up when no walk is in progress, and only in normal mode with
-        ' an end account chosen. The shared AccList.DefaultView keeps this filter and sort
+        ' both a start and an end account chosen. The shared AccList.DefaultView keeps this filter and sort
         ' between calls until the last account is taken.
         If Check2 = False Then
-            If acAccountTo.SelectedRow IsNot Nothing AndAlso rbTypeNormal.IsChecked Then
+            If acAccountTo.SelectedRow IsNot Nothing AndAlso acAccount.SelectedRow IsNot Nothing AndAlso rbTypeNormal.IsChecked Then
                 SharedData.dsoAccounts.AccList.DefaultView.Sort = "Code"
                 ' Codes are compared as text, not numbers. For example, "10" sorts before "9",
                 ' so a range from "9" to "10" matches nothing.
@@ -365,15 +366,15 @@ Partial Public Class LedgerPanel
         ' bounds.
         FilterNoDate = FilterFull
         If rbByDate.IsChecked Then
-            ' Style 111 in Convert reads the text as yyyy/mm/dd. The end date gets a late time
-            ' of day appended so that rows later on the last day still pass.
+            ' Style 111 in Convert reads the text as yyyy/mm/dd. The end bound is the start of
+            ' the day after the end date, so rows at any time on the last day still pass.
             FilterBefore =
-                FilterFull & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") &
+                FilterFull & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) &
                 "', 111)"
             FilterFull &=
-                " AND DocDate >=  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") &
-                "', 111) AND DocDate <= Convert(datetime,'" &
-                txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                " AND DocDate >=  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) &
+                "', 111) AND DocDate < Convert(datetime,'" &
+                txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
         ElseIf rbByDocNo.IsChecked Then
             ' Document-number mode bounds Number only and applies no date limit.
             FilterBefore = FilterFull & " AND Number < " & txtDocFrom.Value
@@ -381,7 +382,7 @@ Partial Public Class LedgerPanel
         Else
             ' When neither mode is chosen, FilterFull gets no range, but FilterBefore is still
             ' cut at the From date.
-            FilterBefore = FilterFull & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+            FilterBefore = FilterFull & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
         End If
         Return Check2
     End Function
