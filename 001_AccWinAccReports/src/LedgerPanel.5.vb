@@ -90,8 +90,12 @@ Partial Public Class LedgerPanel
                 ' The procedure runs on its own before the grouped query, which then reads
                 ' TempNumber and TempDate.
                 If daDocumentGoods.SelectCommand.Connection.State = ConnectionState.Closed Then daDocumentGoods.SelectCommand.Connection.Open()
-                daDocumentGoods.SelectCommand.ExecuteNonQuery()
-                daDocumentGoods.SelectCommand.Connection.Close()
+                Try
+                  daDocumentGoods.SelectCommand.ExecuteNonQuery()
+                Finally
+                  daDocumentGoods.SelectCommand.Connection.Close()
+                  daDocumentGoods.SelectCommand.CommandType = CommandType.Text
+                End Try
                 ' Must go back to Text before Fill, or the SELECT text would be run as a procedure
                 ' name.
                 daDocumentGoods.SelectCommand.CommandType = CommandType.Text
@@ -111,8 +115,8 @@ Partial Public Class LedgerPanel
               daDocumentGoods.SelectCommand.CommandText = "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 1 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & Filter &
                                                           " UNION SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 2 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & Filter
               daDocumentGoods.Fill(SumTable)
-              daDocumentGoods.SelectCommand.CommandText = "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & Filter &
-                                                          " UNION SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & Filter
+              daDocumentGoods.SelectCommand.CommandText = "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & BreifDateFilter &
+                                                          " UNION SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & BreifDateFilter
               daDocumentGoods.Fill(SumTable)
 
               If rbBrief.IsChecked Then
@@ -155,7 +159,7 @@ Partial Public Class LedgerPanel
                     Dim newRow = dtAccDocumentGoods.AddAccDocumentGoodsRow(
                                      RowLoop.ID, RowLoop.Number, RowLoop.UserNumber, RowLoop.DocDate, RowLoop.Flags, RowLoop.IsPermanent, RowLoop.ItemID, RowLoop.TotalID,
                                      0, 0, 0, RowLoop.Credit, 0, ExtraDesc,
-                                     RowLoop.DocDate, RowLoop.DocDatePer, RowLoop.DocDatePer, RowTotal.Code, "", "", "", "", 0, 0, False, 0, 0, 0, 0,
+                                     RowLoop.DocDate, RowLoop.DocDatePer, RowLoop.DocDatePer, If(RowTotal IsNot Nothing, RowTotal.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, 0,
                                      cb.Text, 0, 0, 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
                     newRow.SetForeColorNull()
                     newRow.SetBackColorNull()
