@@ -54,6 +54,7 @@ Partial Public Class LedgerShow
                     ' Skipped rows add nothing to the sums. They also never become l, so the
                     ' factor gap test compares only rows that were counted.
                     If Row.RowState = DataRowState.Detached OrElse (Not Row.IsBackColorNull AndAlso Row.BackColor = Color.MistyRose.ToArgb) Then  'رنگهایی که مجموع سرجمع را خراب میکند/ مثل آیتمهایی که مبلغشون در محاسبات نقش ندارد
+                        If Row Is ActiveDataRow Then Exit For
                         Continue For
                     End If
                     LastDebitSum += Row.Debit
@@ -72,12 +73,12 @@ Partial Public Class LedgerShow
                                 ' Ascending: the previous number must equal this one or be one
                                 ' less. Example: 7 then 9 makes both rows red; 7 then 8, or 7 then
                                 ' 7, does not. A previous number of 0 is never tested.
-                                If Not l.IsFactorNumNull AndAlso l.FactorNum <> 0 AndAlso l.FactorNum <> Row.FactorNum - 1 AndAlso l.FactorNum <> Row.FactorNum Then 'در فاکتور 0 یعنی هدر فاکتور و به ان کاری نداریم
+                                If Not l.IsFactorNumNull AndAlso Not Row.IsFactorNumNull AndAlso l.FactorNum <> 0 AndAlso l.FactorNum <> Row.FactorNum - 1 AndAlso l.FactorNum <> Row.FactorNum Then 'در فاکتور 0 یعنی هدر فاکتور و به ان کاری نداریم
                                     Row.ForeColor = Color.Red.ToArgb
                                     l.ForeColor = Color.Red.ToArgb
                                 End If
                             Else
-                                If Not l.IsFactorNumNull Then
+                                If Not l.IsFactorNumNull AndAlso Not Row.IsFactorNumNull Then
                                     ' Descending: the previous number must equal this one or be
                                     ' one more. Example: 9 then 7 makes both rows red. A current
                                     ' number of 0 is never tested.
@@ -347,6 +348,7 @@ Partial Public Class LedgerShow
     End Sub
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
         btnInfo.Enabled = False
+        Try
         If _LedgerForm Is Nothing Then Exit Sub
         With _LedgerForm
             ' Opens nothing while AccForm has entries or the selection level is 10 or more.
@@ -408,7 +410,9 @@ Partial Public Class LedgerShow
                 End If
             End With
         End With
-        btnInfo.Enabled = True
+        Finally
+            btnInfo.Enabled = True
+        End Try
     End Sub
 
     Private Sub miShowOtherArticle_Click(sender As Object, e As EventArgs) Handles miShowOtherArticle.Click
