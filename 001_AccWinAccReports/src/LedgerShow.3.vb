@@ -248,9 +248,9 @@ Partial Public Class LedgerShow
                 ' Filter is copied from Filter1 before the window is added, so the opening
                 ' balance keeps every other condition and takes only rows before the start
                 ' date. Style 111 reads the text as yyyy/mm/dd.
-                Filter = Filter1 & " AND DocDate < Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
-                Filter1 &= " AND DocDate >= Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)" & _
-                           " AND DocDate <= Convert(datetime, '" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                Filter = Filter1 & " AND DocDate < Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
+                Filter1 &= " AND DocDate >= Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" & _
+                           " AND DocDate < Convert(datetime, '" & .txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
             ElseIf DirectCast(.rbByDocNo, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
                 ' The same split applies by document number: the opening balance is every
                 ' Number below the From value.
@@ -259,7 +259,7 @@ Partial Public Class LedgerShow
             Else
                 ' With neither mode chosen, Filter1 gets no window and only the opening filter
                 ' is limited by the From date.
-                Filter = Filter1 & " AND DocDate < Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+                Filter = Filter1 & " AND DocDate < Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
             End If
         End With
     End Function
