@@ -112,8 +112,12 @@ Partial Public Class LedgerShow
 						' The procedure call opens the connection itself and closes it afterwards.
 						' Fill manages its own opening.
 						If daDocumentGoods.SelectCommand.Connection.State = ConnectionState.Closed Then daDocumentGoods.SelectCommand.Connection.Open()
-						daDocumentGoods.SelectCommand.ExecuteNonQuery()
-						daDocumentGoods.SelectCommand.Connection.Close()
+						Try
+							daDocumentGoods.SelectCommand.ExecuteNonQuery()
+						Finally
+							daDocumentGoods.SelectCommand.Connection.Close()
+							daDocumentGoods.SelectCommand.CommandType = CommandType.Text
+						End Try
 
 						daDocumentGoods.SelectCommand.Parameters.Clear()
 						daDocumentGoods.SelectCommand.CommandType = CommandType.Text
@@ -153,9 +157,9 @@ Partial Public Class LedgerShow
 					'------------- Finding Total Previus Sum 
 					daDocumentGoods.SelectCommand.CommandText =
 						"SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 " &
-						"FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & SqlText & " " &
+						"FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & SqlText2 & " " &
 						"UNION SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 " &
-						"FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & SqlText
+						"FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & SqlText2
 					daDocumentGoods.Fill(sumTbl)
 					'-------------------------------------------------------
 
@@ -215,7 +219,7 @@ Partial Public Class LedgerShow
 										   fRow.IsPermanent,
 									fRow.ItemID, fRow.TotalID, 0, 0, 0, fRow.Credit, 0, QuoteTextForRow,
 										   fRow.DocDate, fRow.DocDatePer, fRow.DocDatePer,
-									FindTotalRow.Code, "", "", "", "", 0,
+									If(FindTotalRow IsNot Nothing, FindTotalRow.Code, ""), "", "", "", "", 0,
 									0, False, 0, 0, 0, 0, rd.Text, 0, 0, 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
 								RowNew.SetForeColorNull()
 								RowNew.SetBackColorNull()
@@ -243,6 +247,7 @@ Partial Public Class LedgerShow
 						' code and title, optionally followed by the document's own description.
 						If _LedgerForm.Type = AccTypes.BookType.Journal Then
 							For Each Row As AccDocumentGoodsRow In dsMain.AccDocumentGoods
+								If Row.SysName <> rd.Text Then Continue For
 								Dim aRow As AccListRow
 								aRow = SharedData.
 									FindAccListRow(Row.TotalID, Row.ControlID, Row.DetailID1, Row.DetailID2, True, False)
@@ -264,6 +269,7 @@ Partial Public Class LedgerShow
 					dsMain.AccDocumentGoods.DefaultView.Sort = "ID"
 					For Each drv As DataRowView In dsMain.AccDocumentGoods.DefaultView
 						Dim row = DirectCast(drv.Row, AccDocumentGoodsRow)
+						If row.RowState = DataRowState.Detached Then Continue For
 						If row.RelationID > 0 AndAlso row.Description.StartsWith("صدور چك") Then
 							' Only rows of the same document (same ID) with a different ItemID and
 							' the same cheque prefix are removed. Only the description of the kept
@@ -303,11 +309,12 @@ Partial Public Class LedgerShow
 								FactorName = Common.FactorFormName(AccTypes.FactorType.BackwardBuy, 1)
 							End If
 							If FactorName.Length > 0 Then
-								' The matching rows are chosen only by RelationID, whatever their
-								' description says. Example: three rows with RelationID 7 and
+								' The matching rows are chosen by RelationID within the row's own
+								' document (same ID), whatever their description says, since
+								' RelationID is numbered per document. Example: three rows with RelationID 7 and
 								' credits 100, 200 and 300 become one row with credit 600, and the
 								' count in the description is 3, including the kept row.
-								Dim rows = CType(dsMain.AccDocumentGoods.Select("RelationID = " & row.RelationID & " AND ItemID <> " & row.ItemID), AccDocumentGoodsRow())
+								Dim rows = CType(dsMain.AccDocumentGoods.Select("RelationID = " & row.RelationID & " AND ID=" & row.ID & " AND ItemID <> " & row.ItemID), AccDocumentGoodsRow())
 								If rows.Length > 0 Then
 									' Only the text from the factor name onward is kept after the
 									' new prefix.
@@ -436,6 +443,8 @@ Partial Public Class LedgerShow
 				' holds four rows here. UNION gives no row order, so each row is matched by its
 				' marker in column 2, not by its position. SUM is NULL when nothing matches, which
 				' is why every value is checked for DBNull.
+				Dim CreditPrevBefore = SumCreditPrev
+				Dim DebitPrevBefore = SumDebitPrev
 				For n As Integer = 0 To 3
 					Select Case sumTbl.Rows(n).Item(2)
 						Case 1 'SumCredit
@@ -473,8 +482,8 @@ Partial Public Class LedgerShow
 				' Previous sums are added to the totals only when the option is checked. Otherwise
 				' they are zeroed, so their labels show 0.
 				If frm.cbSumOfPreviusePage.IsChecked Then
-					lblCreditSum.Value += SumCreditPrev
-					lblDebitSum.Value += SumDebitPrev
+					lblCreditSum.Value += SumCreditPrev - CreditPrevBefore
+					lblDebitSum.Value += SumDebitPrev - DebitPrevBefore
 
 				Else
 					SumCreditPrev = 0
