@@ -100,8 +100,12 @@ Partial Public Class LedgerShow
                             If Me.daDocumentGoods.SelectCommand.Connection.State = ConnectionState.Closed Then
                                 Me.daDocumentGoods.SelectCommand.Connection.Open()
                             End If
-                            Me.daDocumentGoods.SelectCommand.ExecuteNonQuery()
-                            Me.daDocumentGoods.SelectCommand.Connection.Close()
+                            Try
+                                Me.daDocumentGoods.SelectCommand.ExecuteNonQuery()
+                            Finally
+                                Me.daDocumentGoods.SelectCommand.Connection.Close()
+                                Me.daDocumentGoods.SelectCommand.CommandType = CommandType.Text
+                            End Try
                             ' The parameters are cleared and CommandType is set back to Text
                             ' before the command is reused for the text queries that follow.
                             Me.daDocumentGoods.SelectCommand.Parameters.Clear()
@@ -230,7 +234,7 @@ Partial Public Class LedgerShow
                                 ' 500, Debit 0, and the original with Credit 0, Debit 300.
                                 If (row.Credit <> 0) AndAlso (row.Debit <> 0) Then
                                     Dim newRow As AccWinData.dsReports.AccDocumentGoodsRow = dsMain.AccDocumentGoods.AddAccDocumentGoodsRow(row.ID, row.Number, row.UserNumber, row.DocDate, row.Flags, row.IsPermanent, row.ItemID, row.TotalID, 0, 0, 0, _
-                                            row.Credit, 0, strAccDesc, row.DocDate, row.DocDatePer, row.DocDatePer, objAcc.Code, _
+                                            row.Credit, 0, strAccDesc, row.DocDate, row.DocDatePer, row.DocDatePer, If(objAcc IsNot Nothing, objAcc.Code, ""), _
                                             "", "", "", "", 0, 0, False, 0, 0, 0, 0, "", row.CreditPrev, row.DebitPrev, 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
                                     ' The new row starts with no fore or back colour, so the
                                     ' colouring passes below decide its colours.
@@ -536,9 +540,9 @@ Partial Public Class LedgerShow
                         Next
                     End If
 
-                    ' Factor lines are merged per RelationID. The Select below is not limited to
-                    ' one document ID, so every row in the table with the same RelationID is
-                    ' folded into the first one visited.
+                    ' Factor lines are merged per RelationID. The Select below is limited to the
+                    ' row's document ID, so only rows of that document with the same RelationID
+                    ' are folded into the first one visited.
                     If .cbColapseFactors.IsChecked Then
                         Me.dsMain.AccDocumentGoods.DefaultView.Sort = "RelationID, ID"
                         For Each drv As DataRowView In Me.dsMain.AccDocumentGoods.DefaultView
@@ -555,7 +559,7 @@ Partial Public Class LedgerShow
                                     If dRow.Description.Contains(SharedData.AppConfig.Factor.FactorName) Then strFactorName = SharedData.AppConfig.Factor.FactorName Else If dRow.Description.Contains(SharedData.AppConfig.Factor.FactorReturnName) Then strFactorName = SharedData.AppConfig.Factor.FactorReturnName Else If dRow.Description.Contains(SharedData.AppConfig.Factor.FactorGheiRasmiName) Then strFactorName = SharedData.AppConfig.Factor.FactorGheiRasmiName
 
                                     If strFactorName.Length > 0 Then
-                                        Dim drRows() As AccWinData.dsReports.AccDocumentGoodsRow = Me.dsMain.AccDocumentGoods.Select("RelationID = " & dRow.RelationID & " AND ItemID <> " & dRow.ItemID)
+                                        Dim drRows() As AccWinData.dsReports.AccDocumentGoodsRow = Me.dsMain.AccDocumentGoods.Select("RelationID = " & dRow.RelationID & " AND ID=" & dRow.ID & " AND ItemID <> " & dRow.ItemID)
                                         If drRows.Length > 0 Then
                                             ' The new description is the count text followed by
                                             ' the original description cut from where the factor
@@ -580,7 +584,7 @@ Partial Public Class LedgerShow
 
                     ' Rows are told apart by the tag in column 2, not by their position, because
                     ' UNION does not fix the order of its rows.
-                    For iIndex As Integer = 0 To 3
+                    For iIndex As Integer = 0 To dtValue.Rows.Count - 1
                         Select Case dtValue.Rows(iIndex).Item(2)
                             Case 1
                                 If dtValue.Rows(iIndex).Item(0) Is DBNull.Value Then
@@ -698,7 +702,8 @@ Partial Public Class LedgerShow
                             Dim lngDt2ID As Long = 0
                             Dim strChequeFilter As String
                             ' This changes the view's order for the cheque pass. The order the
-                            ' grid shows is not set again after it.
+                            ' grid shows is saved here and set again after it.
+                            Dim strViewSort As String = Me.dsMain.AccDocumentGoods.DefaultView.Sort
                             Me.dsMain.AccDocumentGoods.DefaultView.Sort = "[TotalID],[ControlID],[DetailCode1],[DetailCode2]"
 
                             For Each drv As DataRowView In Me.dsMain.AccDocumentGoods.DefaultView
@@ -717,7 +722,7 @@ Partial Public Class LedgerShow
                                                 ' Style 111 in SQL Server's CONVERT reads the text
                                                 ' as yyyy/mm/dd, which matches the format string
                                                 ' used here.
-                                                strChequeFilter = "Status in (" & CInt(ChequeStatus.NotRecive) & "," & CInt(ChequeStatus.Cashed) & ") AND ChequeDate > Convert(datetime,'" & _LedgerForm.txtDateNow.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+                                                strChequeFilter = "Status in (" & CInt(ChequeStatus.NotRecive) & "," & CInt(ChequeStatus.Cashed) & ") AND ChequeDate > Convert(datetime,'" & _LedgerForm.txtDateNow.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
                                             Else
                                                 strChequeFilter = "Status=" & CInt(ChequeStatus.NotRecive)
                                             End If
@@ -736,7 +741,7 @@ Partial Public Class LedgerShow
                                             If rowAccDocumentGoods.DetailID1 > 0 Then strChequeFilter &= " AND DetailID1=" & rowAccDocumentGoods.DetailID1
                                             If rowAccDocumentGoods.DetailID2 > 0 Then strChequeFilter &= " AND DetailID2=" & rowAccDocumentGoods.DetailID2
                                             strChequeFilter &= ")"
-                                            strChequeFilter &= " AND ChequeDate > Convert(datetime,'" & _LedgerForm.txtDateNow.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+                                            strChequeFilter &= " AND ChequeDate > Convert(datetime,'" & _LedgerForm.txtDateNow.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
                                         End If
 
                                         Me.dsoDoc.EnforceConstraints = False
@@ -777,6 +782,7 @@ Partial Public Class LedgerShow
                                     Next
                                 End If
                             Next
+                            Me.dsMain.AccDocumentGoods.DefaultView.Sort = strViewSort
                         End Using
                     End If
 
@@ -1110,29 +1116,31 @@ Partial Public Class LedgerShow
                     Me.daDocumentGoods.SelectCommand.CommandText = strQuery
                 End Try
                 Me.lblTotalItem.Text = "1 از " & Me.dsMain.AccDocumentGoods.Count
-                ' Row 0 is read as the credit pair and row 1 as the debit pair.
-                If dtValue.Rows(0).Item(0) Is DBNull.Value Then
+                ' The tag in column 2 tells the credit pair (1) from the debit pair (2).
+                Dim iCredit As Integer = If(CInt(dtValue.Rows(0).Item(2)) = 1, 0, 1)
+                Dim iDebit As Integer = 1 - iCredit
+                If dtValue.Rows(iCredit).Item(0) Is DBNull.Value Then
                     Me.lblCreditSum.Value = 0
                 Else
-                    Me.lblCreditSum.Value = dtValue.Rows(0).Item(0)
+                    Me.lblCreditSum.Value = dtValue.Rows(iCredit).Item(0)
                 End If
 
-                If dtValue.Rows(1).Item(0) Is DBNull.Value Then
+                If dtValue.Rows(iDebit).Item(0) Is DBNull.Value Then
                     Me.lblDebitSum.Value = 0
                 Else
-                    Me.lblDebitSum.Value = dtValue.Rows(1).Item(0)
+                    Me.lblDebitSum.Value = dtValue.Rows(iDebit).Item(0)
                 End If
 
-                If dtValue.Rows(0).Item(1) Is DBNull.Value Then
+                If dtValue.Rows(iCredit).Item(1) Is DBNull.Value Then
                     Me.lblCreditItem.Value = 0
                 Else
-                    Me.lblCreditItem.Value = dtValue.Rows(0).Item(1)
+                    Me.lblCreditItem.Value = dtValue.Rows(iCredit).Item(1)
                 End If
 
-                If dtValue.Rows(1).Item(1) Is DBNull.Value Then
+                If dtValue.Rows(iDebit).Item(1) Is DBNull.Value Then
                     Me.lblDebitItem.Value = 0
                 Else
-                    Me.lblDebitItem.Value = dtValue.Rows(1).Item(1)
+                    Me.lblDebitItem.Value = dtValue.Rows(iDebit).Item(1)
                 End If
 
                 If Me.lblDebitSum.Value > Me.lblCreditSum.Value Then
@@ -1322,7 +1330,7 @@ Partial Public Class LedgerShow
         ' rows due before the start are added to the earlier sums and removed. Rows due outside
         ' the range are then removed, and the item counts are rebuilt from what remains.
         If _LedgerForm IsNot Nothing AndAlso _LedgerForm.rbByEndDate.IsChecked Then
-            Me._EndDateFilter = " EndDate < '" & _LedgerForm.txtEndDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "'"
+            Me._EndDateFilter = " EndDate < '" & _LedgerForm.txtEndDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             If _LedgerForm.cbSumOfPreviusePage.IsChecked Then
                 For Each drgr As AccWinData.dsReports.AccDocumentGoodsRow In dsMain.AccDocumentGoods.Select(_EndDateFilter)
                     Me.SumDebitPrev += drgr.Debit
@@ -1330,7 +1338,7 @@ Partial Public Class LedgerShow
                     drgr.Delete()
                 Next
             End If
-            Me._EndDateFilter = " EndDate >  '" & _LedgerForm.txtEndDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "' OR EndDate < '" & _LedgerForm.txtEndDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "'"
+            Me._EndDateFilter = " EndDate >  '" & _LedgerForm.txtEndDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "' OR EndDate < '" & _LedgerForm.txtEndDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "'"
             For Each drgr As AccWinData.dsReports.AccDocumentGoodsRow In dsMain.AccDocumentGoods.Select(_EndDateFilter)
                 drgr.Delete()
             Next
