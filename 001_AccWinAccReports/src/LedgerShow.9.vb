@@ -74,6 +74,9 @@ Partial Public Class LedgerShow
                         ElseIf dr.ItemID = -2 Then
                             RelatedParentType = Document.RelatedObjectType.SellFactorTrucks
                             RelatedParentID = dr.ID
+                        Else
+                            RelatedParentType = Document.RelatedObjectType.Warehouse
+                            RelatedParentID = 0
                         End If
                     End If
 
@@ -106,6 +109,8 @@ Partial Public Class LedgerShow
                                 End If
 
                                 If SelectDateCriteria.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                                    ChequeDueDate.GeorgianValue = dr.DocDate
+                                    ChequeNumber = dr.Number
                                     Exit Select
                                 End If
                             End If
