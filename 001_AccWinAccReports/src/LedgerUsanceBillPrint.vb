@@ -32,6 +32,7 @@ Public Class LedgerUsanceBillPrint
         Rpt.PrintOptions.DissociatePageSizeAndPrinterPaperSize = False
 
         Dim iFields As Integer = 0
+        Dim PrevMatched As Boolean = False
 
 
         If Options.rbSortAsGrid.IsChecked AndAlso AccDt.DefaultView.Sort.Trim <> String.Empty Then
@@ -50,9 +51,14 @@ Public Class LedgerUsanceBillPrint
                 ' The grid column DOCDATEPER is matched to the report field DocDate.
                 If S.ToUpper = "DOCDATEPER" Then S = "DocDate"
                 If S = "DESC" Then
-                    Rpt.DataDefinition.SortFields(iFields - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                    If PrevMatched Then Rpt.DataDefinition.SortFields(iFields - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
                 Else
                     Dim CrysField As FieldDefinition = Rpt.Database.Tables(0).Fields(S)
+                    PrevMatched = CrysField IsNot Nothing
+                    If CrysField IsNot Nothing Then
+                        Rpt.DataDefinition.SortFields(iFields).Field = CrysField
+                        iFields += 1
+                    End If
                 End If
 
             Next
@@ -190,6 +196,8 @@ Public Class LedgerUsanceBillPrint
             End If
             ' Prints one copy, not collated.
             Rpt.PrintToPrinter(1, False, fp, tp)
+            Rpt.Close()
+            Rpt.Dispose()
         Else
             Me.CrystalReportViewer.ReportSource = Rpt
             ' The viewer gets the same record filter, so the preview shows the same rows that
