@@ -95,7 +95,7 @@ Public Class PayaInOut
 
         If OpenConn() Then Command.Transaction = LockTrans
         Try
-            Dim Red As SqlClient.SqlDataReader = Command.ExecuteReader(CommandBehavior.SingleRow)
+            Using Red As SqlClient.SqlDataReader = Command.ExecuteReader(CommandBehavior.SingleRow)
             If Red.Read Then
                 If Red.IsDBNull(1) Then SumValues = 0 Else SumValues = Red.GetDecimal(1)
                 If Red.IsDBNull(0) Then Return 0
@@ -104,6 +104,7 @@ Public Class PayaInOut
                 SumValues = 0
                 Return 0
             End If
+            End Using
         Finally
             CloseConn()
         End Try
@@ -117,10 +118,10 @@ Public Class PayaInOut
         Return GetCount(Dummy, PayaIn, PayaOut)
     End Function
     Public Function GetCount(ByRef SumValues As Decimal, ByVal PayaDate As Date, ByVal PayaIn As Boolean, ByVal PayaOut As Boolean) As Integer
-        Return GetCount(SumValues, PayaIn, PayaOut, "FormDate= Convert(datetime,'" & PayaDate.ToString("yyyy/MM/dd") & "', 111)")
+        Return GetCount(SumValues, PayaIn, PayaOut, "FormDate= Convert(datetime,'" & PayaDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
     Public Function GetCountUpto(ByRef SumValues As Decimal, ByVal PayaDate As Date, ByVal PayaIn As Boolean, ByVal PayaOut As Boolean) As Integer
-        Return GetCount(SumValues, PayaIn, PayaOut, "FormDate<= Convert(datetime,'" & PayaDate.ToString("yyyy/MM/dd") & "', 111)")
+        Return GetCount(SumValues, PayaIn, PayaOut, "FormDate<= Convert(datetime,'" & PayaDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
 
     Public Sub FillByFilter(ByVal ds As AccWinData.dsDoc, ByVal Filter As String)
@@ -293,7 +294,7 @@ Public Class PayaInOut
                 Return 0
             End If
         Finally
-            Connection.Close()
+            CloseConn()
         End Try
     End Function
 #End Region
@@ -325,7 +326,7 @@ Public Class PayaInOut
                 Return MaxNumber2 + 1
             End If
         Finally
-            Connection.Close()
+            CloseConn()
         End Try
     End Function
 
