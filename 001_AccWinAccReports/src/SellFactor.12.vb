@@ -259,17 +259,17 @@ Partial Public Class SellFactor
                             ItemRow.Debit = Math.Round(.AvarezSeller * .BuyPrice * .Request * SharedData.AppConfig.Company.SellFactor.UnitMultiply / 100, SharedData.AppConfig.Company.Decimals)
                         End If
                         ItemRow.Credit = 0
-                        If SharedData.AppConfig.Company.SellFactor.CCBuyerDoc <> 1 Then
+                        If SharedData.AppConfig.Company.SellFactor.CCSellerDoc <> 1 Then
                             If SharedData.AppConfig.Company.SellFactor.CreateCostCenter Then
                                 ItemRow.CostCenter = FindCostCenter(OrderRow.BuyType, OrderRow.BuyTime)
                             Else
-                                ItemRow.CostCenter = .BuyerCostCenter
+                                ItemRow.CostCenter = .SellerCostCenter
                             End If
                         Else
                             ItemRow.CostCenter = 0
                         End If
-                        If SharedData.AppConfig.Company.SellFactor.PrjBuyerDoc <> 1 Then
-                            ItemRow.Project = .BuyerProject
+                        If SharedData.AppConfig.Company.SellFactor.PrjSellerDoc <> 1 Then
+                            ItemRow.Project = .SellerProject
                         Else
                             ItemRow.Project = 0
                         End If
