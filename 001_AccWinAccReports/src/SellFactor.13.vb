@@ -92,10 +92,11 @@ Partial Public Class SellFactor : Implements IDisposable
                 ' Time is read from the rest of the code, so "32045" gives 45.
                 Integer.TryParse(CostCenter.Substring(2), Time)
             ElseIf CostCenter.StartsWith("3A") OrElse CostCenter.StartsWith("3B") Then
+                Type = If(CostCenter.StartsWith("3A"), 10, 11)
                 Integer.TryParse(CostCenter.Substring(2), Time)
             Else
                 Time = 0
-                If (Type = 8) AndAlso (CostCenter = "3910") Then
+                If (Type = 8) AndAlso (CostCenter = "39100") Then
                     Type = 9
                 End If
             End If
@@ -379,7 +380,7 @@ Partial Public Class SellFactor : Implements IDisposable
             ' and contains both "@" and ",". Otherwise the user is warned and the whole group is
             ' dropped from the queue, so the loop still moves forward.
             If (InfoRow Is Nothing) OrElse (InfoRow.WareAddress.Trim.Length < 5) OrElse (Not InfoRow.WareAddress.Contains("@")) OrElse (Not InfoRow.WareAddress.Contains(",")) Then
-                DorraTia.DalsaTor.Show("در مشخصات تکمیلی کالای «" & AccOrderRow.Title & "» ایمیل گیرنده ثبت نشده است.", "توجه")
+                DorraTia.DalsaTor.Show("در مشخصات تکمیلی کالای «" & If(AccOrderRow IsNot Nothing, AccOrderRow.Title, "نامشخص") & "» ایمیل گیرنده ثبت نشده است.", "توجه")
                 dtEmailAddressTempTable.DefaultView.RowFilter = "OrderTotalID=" & FirstRow.OrderTotalID & _
                                                                 " AND OrderControlID=" & FirstRow.OrderControlID & _
                                                                 " AND OrderDetailID1=" & FirstRow.OrderDetailID1 & _
