@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Collections.Generic
 Imports AccWinData.dsReports2
 Imports System.IO.Path
 Imports AccWin.AccTools.Common
@@ -237,6 +238,13 @@ Partial Public Class SellFactor
             msgNo += 1
         End If
 
+        If EmptyReciverError > 0 Then
+            msg += vbCrLf & "تعداد نام تحویل گیرنده خالی: " & EmptyReciverError
+            msgNo += 1
+        End If
+
+        If msgNo > 1 Then DalsaTor.Show(msg, "توجه")
+
     End Sub
 
 
@@ -286,6 +294,7 @@ Partial Public Class SellFactor
         ''''''''''''''''''''''''''
 
         Dim Sefarish As New AccWinData.dsExchange
+        Dim SentRows As New List(Of R)
 
         ' Truncations in this loop are written back into the sales rows of dtTable itself.
         For Each SellRow As R In dtTable
@@ -342,6 +351,7 @@ Partial Public Class SellFactor
 
                 rout.SetForeColorNull()
                 rout.SetBackColorNull()
+                SentRows.Add(SellRow)
 
             Catch ex As Exception
                 azExceptionShow.Show(ex, , "خطا در ايجاد فايل براي ارسال." & vbCrLf _
@@ -364,9 +374,9 @@ Partial Public Class SellFactor
 
             Dim BarbarClass As String = InfoRow.WareAddress.Split(",")(0)
 
-            ' Print counts are raised for every row in the table, including rows skipped above
+            ' Print counts are raised only for rows added to the file, not for rows skipped above
             ' because of errors.
-            SetPrintStatusBar(dtTable.Select(), BarbarClass)
+            SetPrintStatusBar(SentRows.ToArray(), BarbarClass)
 
         End If
 
@@ -376,30 +386,30 @@ Partial Public Class SellFactor
 
     Public Shared Function SetPrintStatus(ByVal SelectedRows() As ViwSellFactorDetailRow, Optional ByVal Reset As Boolean = False) As Boolean
         Try
+            Dim allSet As Boolean = True
             Using sf As New SellFactor
                 For Each sr As ViwSellFactorDetailRow In SelectedRows
                     ' Bit 1 of Flags marks the row as printed. A null value counts as unprinted.
                     If sr.IsFlagsNull Then sr.Flags = 0
                     If Reset Then
-                        If (sr.Flags And 1) = 0 Then
-                            ' ReportDate is stamped only when the bit was clear, so a row keeps
-                            ' its first report date.
+                        If (sr.Flags And 1) <> 0 Then
+                            ' ReportDate is stamped when the set bit is cleared.
                             sr.ReportDate = Now.ToString("yyyy/MM/dd")
                             sr.Flags = sr.Flags Xor 1
                         End If
                         ' A failed database update is reported per truck and the loop continues.
-                        ' The final success message is still shown.
-                        If Not sf.ResetPrintFlag(sr.TrucksID) Then DalsaTor.Show("وضعیت چاپ خودرو شماره " & sr.TruckNo & " اصلاح نشد." & vbCrLf & vbCrLf & "سفارش حاوی این خودرو در حال اصلاح توسط کاربر دیگری است.", "دقت نمایید")
+                        ' The final message is shown only when every truck was updated.
+                        If Not sf.ResetPrintFlag(sr.TrucksID) Then DalsaTor.Show("وضعیت چاپ خودرو شماره " & sr.TruckNo & " اصلاح نشد." & vbCrLf & vbCrLf & "سفارش حاوی این خودرو در حال اصلاح توسط کاربر دیگری است.", "دقت نمایید") : allSet = False
                     Else
                         If (sr.Flags And 1) = 0 Then
                             sr.ReportDate = Now.ToString("yyyy/MM/dd")
                             sr.Flags = sr.Flags Or 1
                         End If
-                        If Not sf.SetPrintFlag(sr.TrucksID) Then DalsaTor.Show("وضعیت چاپ خودرو شماره " & sr.TruckNo & " اصلاح نشد." & vbCrLf & vbCrLf & "سفارش حاوی این خودرو در حال اصلاح توسط کاربر دیگری است.", "دقت نمایید")
+                        If Not sf.SetPrintFlag(sr.TrucksID) Then DalsaTor.Show("وضعیت چاپ خودرو شماره " & sr.TruckNo & " اصلاح نشد." & vbCrLf & vbCrLf & "سفارش حاوی این خودرو در حال اصلاح توسط کاربر دیگری است.", "دقت نمایید") : allSet = False
                     End If
                 Next
             End Using
-            DalsaTor.Show("وضعیت چاپ کلیه خودروهای مشخص شده مقداردهی گردید.", "توجه")
+            If allSet Then DalsaTor.Show("وضعیت چاپ کلیه خودروهای مشخص شده مقداردهی گردید.", "توجه")
             Return True
         Catch ex As Exception
             azExceptionShow.Show(ex, "توجه", "با توجه به خطای پیش آمده، وضعیت چاپ مقداردهی نشد.")
@@ -428,7 +438,7 @@ Partial Public Class SellFactor
             End If
         Catch ex As Exception
             azExceptionShow.Show(ex, "توجه", "با توجه به خطای پیش آمده، وضعیت چاپ مقداردهی نشد.")
-            Return False
+            Return Dest
         End Try
 
     End Function
