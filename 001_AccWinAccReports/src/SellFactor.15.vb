@@ -329,11 +329,11 @@ Partial Public Class SellFactor
                         rowMelliCard.NameNoSpace = Tn
                     End If
                 Next
-                Common.SetDataAdapterTransaction(SharedData.daSmallLists, Nothing)
-                SharedData.SetConnection(SharedData.daSmallLists, cn)
-                ' The adapter is first given this open connection with no transaction, then the
-                ' Update runs on the SmallLists table.
-                SharedData.daSmallLists.Update(dsN.SmallLists)
+                Using da As New SqlDataAdapter("SELECT * FROM MelliCards", cn)
+                    Using cb As New SqlCommandBuilder(da)
+                        da.Update(dsN.MelliCards)
+                    End Using
+                End Using
 
             Finally
                 cn.Close()
