@@ -38,6 +38,12 @@ Partial Public Class SellFactor
                     If Not Row.Description = str Then Row.Description = str
                 Next
 
+                Using da As New SqlClient.SqlDataAdapter("SELECT * FROM Chicken", stConnection)
+                    Using cb As New SqlClient.SqlCommandBuilder(da)
+                        da.Update(ds.Chicken)
+                    End Using
+                End Using
+
             Finally
                 ' The connection is closed even when a load or update throws. Using disposes only
                 ' the command.
