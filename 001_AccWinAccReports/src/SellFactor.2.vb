@@ -92,7 +92,7 @@ Partial Public Class SellFactor
                         ' one. The first row is added from the values already read.
                         If dr.Read Then
 
-                            Dim SelectFrm As New SellFactorAddressSelect
+                            Using SelectFrm As New SellFactorAddressSelect
 
                             SelectFrm.dsoTemp.FactorSelect.AddFactorSelectRow(Num, City, Destination, Address, Tel, CodeMelli, PostalCode, FinancialCode, DestCode)
 
@@ -132,6 +132,7 @@ Partial Public Class SellFactor
                             DestCode = SelectFrm.DestCode
 
                             Return True
+                            End Using
                         End If
 
                     End If
@@ -195,7 +196,7 @@ Partial Public Class SellFactor
                         If Not cndDate.EndsWith(" WHERE ") Then cndDate = cndDate & " AND "
                         ' Dates are written as yyyy/MM/dd text and read back with style 111,
                         ' which expects year/month/day.
-                        cndDate = cndDate & " [Date] BETWEEN Convert(datetime, '" & DateFrom.ToString("yyyy/MM/dd") & "', 111) AND Convert(datetime, '" & DateTo.ToString("yyyy/MM/dd") & "', 111)"
+                        cndDate = cndDate & " [Date] BETWEEN Convert(datetime, '" & DateFrom.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND Convert(datetime, '" & DateTo.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
                     End If
                     cndDate = cndDate & ")"
                 End If
@@ -204,13 +205,13 @@ Partial Public Class SellFactor
                 ' Ware.* yields 21 columns (indexes 0 to 20), Sell.* adds WareOrderID at 21
                 ' and Request at 22, then WareMain.Number is 23 and WareMain.Date is 24. The
                 ' reader below reads by these positions, so adding, removing or reordering a
-                ' column here shifts every index. UNION in the Sell subquery drops a truck row
-                ' identical to a factor row before the outer SUM.
+                ' column here shifts every index. UNION ALL in the Sell subquery keeps a truck row
+                ' identical to a factor row for the outer SUM.
                 myCommand.CommandText = "select Ware.*, Sell.*, WareMain.Number, waremain.Date from (" &
                                         "select ID, WarehouseID, SFKeshti, SFMojavez, SFTonaj, SFBarbari, SFMabda, SFCommision, SFAnbarStart, SFAnbarEnd1, SFAnbarEnd2, SFAfzayesh1, SFAfzayesh2, SFAfzayeshType, SFSarak, [Time], [Description], OrderTotalID, OrderControlID, OrderDetailID1, OrderDetailID2" &
                                         " from AccWarehouseDetails WITH(NOLOCK) where SFMojavez <> '' and SFMojavez <> '0' " & cndDate & ") as Ware" &
                                         "  left outer join " &
-                                        " ( select WareOrderID, Sum(Request) as Request from ( Select WareOrderID, Sum(Request)*" & SharedData.AppConfig.Company.SellFactor.UnitMultiply & " as Request FROM AccSellFactor WITH(NOLOCK) where WareOrderID>0 and (ControlA=1 OR ControlB=1) GROUP BY WareOrderID  union" &
+                                        " ( select WareOrderID, Sum(Request) as Request from ( Select WareOrderID, Sum(Request)*" & SharedData.AppConfig.Company.SellFactor.UnitMultiply & " as Request FROM AccSellFactor WITH(NOLOCK) where WareOrderID>0 and (ControlA=1 OR ControlB=1) GROUP BY WareOrderID  union all" &
                                         " select WareOrderID, SUM(TrucksWeight) as Request from ViwAccSellFactorTrucks  WITH(NOLOCK) where WareOrderID>0 and ControlC=1 GROUP BY WareOrderID " &
                                         " ) t GROUP BY WareOrderID) as Sell " &
                                         " on Sell.WareOrderID=Ware.ID" &
@@ -269,11 +270,11 @@ Partial Public Class SellFactor
                             i += 1 : Taghir = IIf(dr.IsDBNull(i), 0, dr(i))
                             i += 1
                             i += 1 : BackNumber = IIf(dr.IsDBNull(i), String.Empty, dr(i)).trim
-                            ' Column 21 comes from the left join and is null for a permit with
-                            ' no sales, so Sold is 0.
-                            i = 21 : If dr.IsDBNull(21) Then Sold = 0 Else Sold = IsDBNull(i) / SharedData.AppConfig.Company.SellFactor.UnitMultiply
-                            i += 1 : i += 1 : Satr = IIf(dr.IsDBNull(i), String.Empty, dr(i))
-                            i += 1 : Tarikh = IIf(dr.IsDBNull(i), String.Empty, dr(i))
+                            ' Column 22 (Request) comes from the left join and is null for a
+                            ' permit with no sales, so Sold is 0.
+                            i = 21 : If dr.IsDBNull(22) Then Sold = 0 Else Sold = dr(22) / SharedData.AppConfig.Company.SellFactor.UnitMultiply
+                            i += 1 : i += 1 : Satr = IIf(dr.IsDBNull(i), 0, dr(i))
+                            i += 1 : Tarikh = IIf(dr.IsDBNull(i), Now.Date, dr(i))
 
                             ' Remaining amount is the tonnage less Taghir percent, minus what
                             ' was already sold. For example, Anbar 1000, Taghir 2 and Sold 300
@@ -298,6 +299,7 @@ Partial Public Class SellFactor
                             i += 2
                             ' With no Order passed in, each row looks up its own order title.
                             ' Order is reset afterwards so the next row looks up again.
+                            If Order Is Nothing Then OrderTitle = String.Empty
                             If Order Is Nothing AndAlso Not dr.IsDBNull(i) Then
                                 Order = SharedData.FindAccListRow(dr(i), IIf(dr.IsDBNull(i + 1), 0, dr(i + 1)), IIf(dr.IsDBNull(i + 2), 0, dr(i + 2)), IIf(dr.IsDBNull(i + 3), 0, dr(i + 3)), True, False)
                                 If Not Order Is Nothing Then OrderTitle = Order.Title
