@@ -304,7 +304,7 @@ Partial Public Class SellFactor
         ' Style 111 reads yyyy/mm/dd, the pattern the string is built in. The comparison is
         ' against midnight of the given day, so an OrderDate with a later time on that day is
         ' excluded.
-        Using mcmd As SqlCommand = New SqlCommand("SELECT Top 1 Number FROM AccSellFactor WITH(NOLOCK) where OrderDate <=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd") & "', 111) ORDER BY Number DESC", myConnection)
+        Using mcmd As SqlCommand = New SqlCommand("SELECT Top 1 Number FROM AccSellFactor WITH(NOLOCK) where OrderDate <=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) ORDER BY Number DESC", myConnection)
             mcmd.CommandTimeout = mcmd.Connection.ConnectionTimeout
             If OpenConn() Then mcmd.Transaction = LockTrans
             Dim o As Object
@@ -322,7 +322,7 @@ Partial Public Class SellFactor
     ''' are none.
     ''' </summary>
     Public Function GetFirstNumber(ByVal [Date] As Date) As Integer
-        Using mcmd As SqlCommand = New SqlCommand("SELECT Top 1 Number FROM AccSellFactor WITH(NOLOCK) where OrderDate >=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd") & "', 111) ORDER BY Number ASC", myConnection)
+        Using mcmd As SqlCommand = New SqlCommand("SELECT Top 1 Number FROM AccSellFactor WITH(NOLOCK) where OrderDate >=  Convert(datetime,'" & [Date].ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) ORDER BY Number ASC", myConnection)
             mcmd.CommandTimeout = mcmd.Connection.ConnectionTimeout
             If OpenConn() Then mcmd.Transaction = LockTrans
             Dim o As Object
