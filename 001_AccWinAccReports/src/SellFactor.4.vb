@@ -413,7 +413,7 @@ Partial Public Class SellFactor
                 ds.AccSellFactorTrucksView.Clear()
                 ds.EnforceConstraints = False
                 cmd.CommandText = "SELECT * FROM AccSellFactorTrucksView WITH(NOLOCK) WHERE " & Filter
-                ds.AccSellFactorTrucks.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
+                ds.AccSellFactorTrucksView.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
             Finally
                 CloseConn()
             End Try
