@@ -349,6 +349,7 @@ Partial Public Class SellFactor
 
                 ds.EnforceConstraints = True
             Finally
+                If Not TransIsMyOwn Then CloseConn()
             End Try
 
             For Each row As AccWinData.dsDoc.AccSellFactorTrucksRow In ds.AccSellFactorTrucks
