@@ -12,7 +12,7 @@ Partial Public Class SellFactor : Implements IDisposable
 
     ''' <summary>
     ''' Saves the order, its trucks, its document header and items, and its addresses, all under
-    ''' LockTrans. Neither catch rethrows, so Save returns normally after a failure.
+    ''' LockTrans. The general catch rethrows when committing is left to the caller.
     ''' </summary>
     Public Sub Save(ByVal ds As dsDoc, ByVal Deleted As Boolean, ByVal Silent As Boolean, ByVal CloseConnecton As Boolean)
         ' An empty order table leaves the connection and the transaction untouched.
@@ -72,8 +72,8 @@ Partial Public Class SellFactor : Implements IDisposable
                 SharedData.daSellFactor.Update(ds.AccSellFactor)
                 SharedData.daSellFactorTrucks.Update(ds.AccSellFactorTrucks)
             End If
-            ' Each pass deletes row 0. Delete removes an Added row from the table, so Count
-            ' falls only for newly added address rows.
+            ' Each pass deletes row 0. Delete removes an Added row from the table, and any
+            ' other deleted row is accepted, so Count falls on every pass.
             While ds.AccSellFactorAddress.Count > 0
                 Dim sellFactorAddressRow As dsDoc.AccSellFactorAddressRow = ds.AccSellFactorAddress(0)
                 ' An address is inserted only when no row has the same NoSpace. An existing
@@ -91,6 +91,7 @@ Partial Public Class SellFactor : Implements IDisposable
                         cmd.ExecuteNonQuery()
                     End If
                     sellFactorAddressRow.Delete()
+                    If sellFactorAddressRow.RowState = DataRowState.Deleted Then sellFactorAddressRow.AcceptChanges()
                 End Using
             End While
             ' The truck view is not written through an adapter. Its pending changes are only
@@ -115,6 +116,7 @@ Partial Public Class SellFactor : Implements IDisposable
         Catch ex As Exception
             azExceptionShow.Show(ex, "خطای ذخیره", String.Empty)
             ReportErrors(ex, "", True)
+            If Not (TransIsMyOwn AndAlso CloseConnecton) Then Throw
         Finally
             ' Disposing a transaction that was never committed rolls it back, so a failed save
             ' of an owned transaction is undone here.
