@@ -232,7 +232,7 @@ Partial Public Class SellFactor : Implements IDisposable
 
             Text = Text.Replace(DorraTia.Language.StandardText("«نام راننده»"), String.Empty)
             Text = Text.Replace(DorraTia.Language.StandardText("«تلفن راننده»"), String.Empty)
-            Text = Text.Replace(DorraTia.Language.StandardText("«واحد»"), Common.GetUnitName(.RequestUnit))
+            Text = Text.Replace(DorraTia.Language.StandardText("«واحد»"), If(OrderRow.IsRequestUnitNull, String.Empty, Common.GetUnitName(.RequestUnit)))
             Text = Text.Replace(DorraTia.Language.StandardText("«تاريخ»"), DorraTia.PersianDate.GeorgianToPersian(.OrderDate, Not AppConfig.Company.TarikhShamsi, Not AppConfig.Company.TarikhBaGharn))
             Text = Text.Replace(DorraTia.Language.StandardText("«تاريخ سفارش»"), DorraTia.PersianDate.GeorgianToPersian(.OrderDate, Not AppConfig.Company.TarikhShamsi, Not AppConfig.Company.TarikhBaGharn))
             Text = Text.Replace(DorraTia.Language.StandardText("«شماره سفارش»"), .Number.ToString)
