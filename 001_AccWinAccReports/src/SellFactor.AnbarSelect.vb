@@ -15,6 +15,7 @@ Partial Public Class SellFactor
             ' Finally block whatever the outcome.
             If OpenConn() Then cmd.Transaction = LockTrans
 
+            Dim SelectForm As SellFactorAnbarSelect = Nothing
             Try
                 Dim OrderTitle As String = String.Empty
                 Dim OrderRow As dsAccounts.AccListRow = SharedData.FindAccListRow(OrderTotalID, OrderControlID, OrderDetailID1, OrderDetailID2, True, False)
@@ -32,7 +33,7 @@ Partial Public Class SellFactor
                             " left outer join " & _
                             " ( select WareOrderID, Sum(Request) as Request from" & _
                             " ( Select WareOrderID, Sum(Request)*" & SharedData.AppConfig.Company.SellFactor.UnitMultiply & " as Request FROM AccSellFactor WITH(NOLOCK) where WareOrderID>0 and (ControlA=1 OR ControlB=1) GROUP BY WareOrderID " & _
-                            " union" & _
+                            " union all" & _
                             " select WareOrderID, SUM(TrucksWeight) as Request from ViwAccSellFactorTrucks  WITH(NOLOCK) where WareOrderID>0 and ControlC=1 GROUP BY WareOrderID " & _
                             " ) t GROUP BY WareOrderID) as Sell " & _
                             " on Sell.WareOrderID=Ware.ID left outer join " & _
@@ -48,7 +49,7 @@ Partial Public Class SellFactor
                 Dim OrderInx As Integer = 0, AnbarOrderInx As Integer
                 Dim Tonaj As Decimal
                 Dim Remainder As Decimal
-                Dim SelectForm As New SellFactorAnbarSelect
+                SelectForm = New SellFactorAnbarSelect
 
                 Try
                     Dim intColumn As Integer = 0
@@ -97,8 +98,8 @@ Partial Public Class SellFactor
                             intColumn += 1
                             ' These columns come from the left join to Accwarehouse and are null
                             ' when the warehouse row is missing.
-                            keyID = IIf(Reader.IsDBNull(intColumn), String.Empty, Reader(intColumn)) : intColumn += 1
-                            RecordDate = IIf(Reader.IsDBNull(intColumn), String.Empty, Reader(intColumn))
+                            keyID = IIf(Reader.IsDBNull(intColumn), 0, Reader(intColumn)) : intColumn += 1
+                            RecordDate = IIf(Reader.IsDBNull(intColumn), Now.Date, Reader(intColumn))
 
                             ' Remaining tonnage is the permit tonnage less the SFSarak percentage,
                             ' minus what earlier invoices and truck loads have used. For example,
@@ -219,6 +220,7 @@ Partial Public Class SellFactor
                     End If
                 End If
             Finally
+                If SelectForm IsNot Nothing Then SelectForm.Dispose()
                 CloseConn()
             End Try
         End Using
@@ -242,7 +244,7 @@ Partial Public Class SellFactor
                     " left outer join " & _
                     " ( Select WareOrderID, Sum(Request) As Request from" & _
                     " ( Select WareOrderID, Sum(Request)*" & SharedData.AppConfig.Company.SellFactor.UnitMultiply & " As Request FROM AccSellFactor With(NOLOCK) where WareOrderID>0 And (ControlA=1 Or ControlB=1) GROUP BY WareOrderID " & _
-                    " union" & _
+                    " union all" & _
                     " Select WareOrderID, SUM(TrucksWeight) As Request from ViwAccSellFactorTrucks  With(NOLOCK) where WareOrderID>0 And ControlC=1 GROUP BY WareOrderID " & _
                     " ) t GROUP BY WareOrderID) As Sell " & _
                     " On Sell.WareOrderID=Ware.ID left outer join " & _
