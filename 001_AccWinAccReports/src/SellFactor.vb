@@ -116,7 +116,7 @@ Partial Public Class SellFactor
             myCMD.CommandTimeout = myCMD.Connection.ConnectionTimeout
             If OpenConn() Then myCMD.Transaction = LockTrans
             Try
-                Dim myReader = myCMD.ExecuteReader(CommandBehavior.SingleResult)
+                Using myReader = myCMD.ExecuteReader(CommandBehavior.SingleResult)
                 If myReader.Read Then
                     TruckNo = myReader.GetString(1)
                     OrderDate = myReader.GetDateTime(2)
@@ -132,6 +132,7 @@ Partial Public Class SellFactor
                 End If
                 myReader.Close()
                 Return False
+                End Using
             Finally
                 Me.CloseConn()
             End Try
@@ -143,7 +144,7 @@ Partial Public Class SellFactor
             myCMD.CommandTimeout = myCMD.Connection.ConnectionTimeout
             If OpenConn() Then myCMD.Transaction = LockTrans
             Try
-                Dim myReader = myCMD.ExecuteReader(CommandBehavior.SingleResult)
+                Using myReader = myCMD.ExecuteReader(CommandBehavior.SingleResult)
                 If myReader.Read Then
                     TruckNo = myReader.GetString(1)
                     OrderDate = myReader.GetDateTime(2)
@@ -159,6 +160,7 @@ Partial Public Class SellFactor
                 End If
                 myReader.Close()
                 Return False
+                End Using
             Finally
                 Me.CloseConn()
             End Try
@@ -288,7 +290,7 @@ Partial Public Class SellFactor
 
         Using myCMD As New SqlCommand(String.Empty, myConnection)
             myCMD.CommandTimeout = myCMD.Connection.ConnectionTimeout
-            Me.OpenConn()
+            If OpenConn() Then myCMD.Transaction = LockTrans
             Try
                 ds.AccSellFactorTrucks.Clear()
                 ds.AccSellFactor.Clear()
@@ -419,7 +421,9 @@ Partial Public Class SellFactor
                 If OpenConn() Then myCMD.Transaction = LockTrans
                 Try
                     myCMD.CommandText = "SELECT " & FieldName & " FROM " & TableName & " WITH(NOLOCK) WHERE ID=" & ID
-                    Return CStr(myCMD.ExecuteScalar)
+                    Dim valObj As Object = myCMD.ExecuteScalar
+                    If valObj Is DBNull.Value Then Return Nothing
+                    Return CStr(valObj)
                 Finally
                     Me.CloseConn()
                 End Try
