@@ -74,7 +74,7 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
             Report.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.PaperA4
             Report.PrintOptions.PaperOrientation = PaperOrientation.Landscape
         ElseIf Options.Paper = PrinterOptions.PaperType.Letter Then
-            Report.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.PaperA3
+            Report.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.PaperLetter
             Report.PrintOptions.PaperOrientation = PaperOrientation.Portrait
         Else
             Report.PrintOptions.PaperSize = CrystalDecisions.Shared.PaperSize.PaperA4
@@ -95,11 +95,13 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
             ' For "[Weight] DESC" the tokens are "[WEIGHT]" and "DESC". WEIGHT fills slot 0 and i
             ' becomes 1, then DESC turns slot i-1 = 0 to descending. A name the table lacks is
             ' skipped and i does not advance.
-            sortDatas = AccDt.DefaultView.Sort.ToUpper.Split(" "c)
+            sortDatas = AccDt.DefaultView.Sort.ToUpper.Split(New Char() {" "c, ","c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim lastFound As Boolean = False
 
             For Each sortData As String In sortDatas
-                If sortData = "DESC" Then
-                    Report.DataDefinition.SortFields(i - 1).SortDirection = SortDirection.DescendingOrder
+                If sortData = "ASC" Then
+                ElseIf sortData = "DESC" Then
+                    If lastFound Then Report.DataDefinition.SortFields(i - 1).SortDirection = SortDirection.DescendingOrder
                 Else
                     If sortData.StartsWith("[") Then
                         sortData = sortData.Substring(1)
@@ -108,6 +110,7 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
                         sortData = sortData.Substring(0, sortData.Length - 1)
                     End If
                     sf = Report.Database.Tables(0).Fields(sortData)
+                    lastFound = sf IsNot Nothing
                     If sf IsNot Nothing Then
                         Report.DataDefinition.SortFields(i).Field = sf
                         i = i + 1
@@ -198,6 +201,9 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
                 SetPrintStatus()
             Catch ex As Exception
                 azExceptionShow.Show(ex, "توجه", "با توجه به خطای پیش آمده، این چاپ منظور نشد")
+            Finally
+                Report.Close()
+                Report.Dispose()
             End Try
         Else
             CrystalReportViewer2.ReportSource = Report
@@ -263,7 +269,7 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
                 Case PrintRange.SomePages
             End Select
             Try
-                sender1.PrintToPrinter(docPrintSettings.Copies, docPrintSettings.Collate, docPrintSettings.FromPage, docPrintSettings.ToPage)
+                sender1.PrintToPrinter(docPrintSettings.Copies, docPrintSettings.Collate, p1, p2)
                 SetPrintStatus()
             Catch ex As Exception
                 azExceptionShow.Show(ex, "توجه", "با توجه به خطای پیش آمده، این چاپ منظور نشد")
@@ -278,6 +284,7 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
     ''' </summary>
     Private Function SetPrintStatus() As Boolean
         Try
+            Dim allSet As Boolean = True
             Using SF As New SellFactor
 
                 ' Walks DefaultView, so only rows visible in the current view are marked. Each row
@@ -308,14 +315,19 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
                         If Not SF.SetPrintFlag(.TrucksID) Then
                             DorraTia.DalsaTor.Show("وضعیت چاپ خودرو شماره " & .TruckNo & " اصلاح نشد." & vbNewLine & vbNewLine & _
                                             "سفارش حاوی این خودرو در حال اصلاح توسط كاربر دیگری است.", "دقت نمایید")
+                            allSet = False
 
                         End If
 
                     End With
                 Next
             End Using
-            DorraTia.DalsaTor.Show("چاپ با موفقیت انجام گرفت." & vbNewLine & _
+            If allSet Then
+                DorraTia.DalsaTor.Show("چاپ با موفقیت انجام گرفت." & vbNewLine & _
                                    "وضعیت چاپ كلیه خودروهای این گزارش مقداردهی گردید.", "توجه")
+            Else
+                DorraTia.DalsaTor.Show("چاپ با موفقیت انجام گرفت.", "توجه")
+            End If
             Return True
         Catch ex As Exception
             azExceptionShow.Show(ex, "توجه", "با توجه به خطای پیش آمده، این چاپ منظور نشد")

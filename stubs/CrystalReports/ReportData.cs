@@ -76,7 +76,7 @@ namespace CrystalDecisions.CrystalReports.Engine
                 document.PrinterSettings.Copies = (short)Math.Max(1, copies);
                 document.PrinterSettings.Collate = collate;
                 document.DefaultPageSettings.Landscape = options.PaperOrientation == PaperOrientation.Landscape;
-                PaperKind kind = options.PaperSize == Shared.PaperSize.PaperA3 ? PaperKind.A3 : PaperKind.A4;
+                PaperKind kind = options.PaperSize == Shared.PaperSize.PaperA3 ? PaperKind.A3 : options.PaperSize == Shared.PaperSize.PaperLetter ? PaperKind.Letter : PaperKind.A4;
                 foreach (System.Drawing.Printing.PaperSize size in document.PrinterSettings.PaperSizes)
                     if (size.Kind == kind) { document.DefaultPageSettings.PaperSize = size; break; }
                 PageMargins m = options.PageMargins;

@@ -1,7 +1,7 @@
 // Stand-in for the Crystal Reports runtime: the CrystalDecisions.Shared types the tree names.
 namespace CrystalDecisions.Shared
 {
-    public enum PaperSize { PaperA4, PaperA3 }
+    public enum PaperSize { PaperA4, PaperA3, PaperLetter }
     public enum PaperOrientation { Portrait, Landscape }
     public enum SortDirection { AscendingOrder, DescendingOrder }
 
