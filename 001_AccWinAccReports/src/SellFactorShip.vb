@@ -94,7 +94,7 @@ Public Class SellFactorShip
         If (OpenConn()) Then Command.Transaction = LockTrans
 
         Try
-            Dim Reader As SqlDataReader = Command.ExecuteReader(CommandBehavior.SingleRow)
+            Using Reader As SqlDataReader = Command.ExecuteReader(CommandBehavior.SingleRow)
             If Reader.Read Then
                 If Reader.IsDBNull(1) Then
                     SumWeigh = Nothing
@@ -111,6 +111,7 @@ Public Class SellFactorShip
                 SumWeigh = Nothing
                 Return Nothing
             End If
+            End Using
         Finally
             CloseConn()
         End Try
@@ -145,10 +146,10 @@ Public Class SellFactorShip
         AccTools.SharedData.SetConnection(AccTools.SharedData.daSellFactorShip, Me.myConnection)
         Try
             AccTools.SharedData.daSellFactorShip.Update(ds.AccSellFactorShip)
+            If LockTrans IsNot Nothing Then LockTrans.Commit()
         Finally
             AccTools.SharedData.SetConnection(AccTools.SharedData.daSellFactorShip)
             If LockTrans IsNot Nothing Then
-                LockTrans.Commit()
                 LockTrans.Dispose()
                 LockTrans = Nothing
             End If
@@ -355,6 +356,7 @@ Public Class SellFactorShip
             End If
             SetShipInfoKalaName(ds.AccSellFactorShip)
         Finally
+            If Not (TransIsMyOwn AndAlso Lock) Then CloseConn()
         End Try
 
     End Sub
@@ -371,7 +373,7 @@ Public Class SellFactorShip
         If (OpenConn()) Then Command.Transaction = Me.LockTrans
 
         Try
-            Command.CommandText = "SELECT (Ship.VaznCottage-Ord.SumRequest) as CottageRem FROM AccSellFactorShip as Ship WITH(NOLOCK)" & _
+            Command.CommandText = "SELECT (Ship.VaznCottage-ISNULL(Ord.SumRequest, 0)) as CottageRem FROM AccSellFactorShip as Ship WITH(NOLOCK)" & _
                               " left outer join (select Cottage, Sum(Request) as SumRequest from dbo.AccSellFactor WITH(NOLOCK) where not Cottage is null group by Cottage) as Ord" & _
                                                 " on  Ship.Cottage = Ord.Cottage " & _
                               "WHERE ship.Cottage=@Cottage"
@@ -383,6 +385,7 @@ Public Class SellFactorShip
                 Return CDec(Result)
             End If
         Finally
+            CloseConn()
         End Try
     End Function
 #End Region
