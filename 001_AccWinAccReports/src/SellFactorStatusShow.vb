@@ -29,12 +29,12 @@ Public Class SellFactorStatusShow
     End Sub
 
     ''' <summary>
-    ''' The current index is clamped to the view count, and the select and detail buttons are
+    ''' The current index is clamped to the last row of the view, and the select and detail buttons are
     ''' enabled only while a current row exists.
     ''' </summary>
     Private Sub grdMain_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles grdMain.Paint
         If dtMain.DefaultView.Count > 0 AndAlso grdMain.CurrentRowIndex >= 0 Then
-            If grdMain.CurrentRowIndex > dtMain.DefaultView.Count Then grdMain.CurrentRowIndex = dtMain.DefaultView.Count
+            If grdMain.CurrentRowIndex >= dtMain.DefaultView.Count Then grdMain.CurrentRowIndex = dtMain.DefaultView.Count - 1
             btnSelect.Enabled = True
             btnDetail.Enabled = True
         Else
@@ -180,7 +180,7 @@ Public Class SellFactorStatusShow
 
         ' The upper date carries a fixed late time of day so that orders dated on the last day are
         ' not cut off at midnight. Style 111 matches the yyyy/MM/dd text.
-        Filter &= String.Format(" AND OrderDate >=  Convert(datetime,'{0}', 111) AND OrderDate <= Convert(datetime,'{1}', 111)", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+        Filter &= String.Format(" AND OrderDate >=  Convert(datetime,'{0}', 111) AND OrderDate <= Convert(datetime,'{1}', 111)", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23\:59\:59.997", System.Globalization.CultureInfo.InvariantCulture))
 
         Filter &= " AND Number >= " & txtDocFrom.Value & " AND Number <=" & txtDocTo.Value
 
