@@ -26,6 +26,7 @@ Public Class WareTagPrint
         RPT.SetDataSource(DT)
 
         Dim i As Integer = 0
+        Dim PrevMatched As Boolean = False
         ' Copies the table's DataView sort onto the report's sort fields. For "[Code] DESC, Title"
         ' the tokens become CODE, DESC and TITLE. DESC turns the field set just before it to
         ' descending.
@@ -41,15 +42,16 @@ Public Class WareTagPrint
                 If s.ToUpper = "DOCDATEPER" Then s = "DocDate"
 
                 If s = "DESC" Then
-                    ' A DESC with no field before it points at index -1, and the error is ignored.
+                    ' A DESC with no report field just before it is ignored.
                     Try
-                        RPT.DataDefinition.SortFields.Item(i - 1).SortDirection = SortDirection.DescendingOrder
+                        If PrevMatched Then RPT.DataDefinition.SortFields.Item(i - 1).SortDirection = SortDirection.DescendingOrder
                     Catch ex As Exception
 
                     End Try
                 Else
                     Dim F As FieldDefinition
                     F = RPT.Database.Tables(0).Fields.Item(s)
+                    PrevMatched = F IsNot Nothing
                     If Not F Is Nothing Then
                         Try
                             RPT.DataDefinition.SortFields.Item(i).Field = F
@@ -58,7 +60,7 @@ Public Class WareTagPrint
                             i += 1
 
                         Catch ex As Exception
-                            i -= 1
+                            Exit For
                         End Try
                     End If
                 End If
