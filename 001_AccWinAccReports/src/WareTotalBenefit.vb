@@ -139,16 +139,16 @@ Public Class WareTotalBenefit
 				OnCmd.CommandText = String.Format("select RequestUnit,  UnitName, OrderTotalID as TotalID, OrderControlID as ControlID, OrderDetailID1 as DetailID1, OrderDetailID2 as DetailID2,
 				   Sum(Request) as Request, CASE WHEN Sum(Request)<>0 THEN Sum(NetPrice*Request)/Sum(Request) ELSE 0 END NetPrice, Sum(TotalPrice) as TotalPrice, Sum(NetPrice*Request) as ComputedTotalPrice 
 				   from dbo.ViwAccWareHouse with(nolock) 
-				   where FormType in (0,2) and Date BETWEEN Convert(datetime,'{0}', 111) AND Convert(datetime,'{1}', 111)
+				   where FormType in (0,2) and Date >= Convert(datetime,'{0}', 111) AND Date < Convert(datetime,'{1}', 111)
 				   group by RequestUnit, UnitName, OrderTotalID, OrderControlID, OrderDetailID1, OrderDetailID2 ",
-				   Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), Me.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+				   Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), Me.txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
 				DAp.Fill(Me.dsoTemp.WareInValues)
 
 				' Here We Fill WareOut Values From Factor
 				OnCmd.CommandText = "select RequestUnit,  UnitName, OrderTotalID as TotalID, OrderControlID as ControlID, OrderDetailID1 as DetailID1, OrderDetailID2 as DetailID2, 
 				   Sum(Request) as Request, CASE WHEN Sum(Request)<>0 THEN Sum(NetPrice*Request)/Sum(Request) ELSE 0 END as NetPrice, Sum(CASE WHEN Type in (1,4) THEN TotalPrice+Avarez-Discont+Maliat ELSE -(TotalPrice+Avarez-Discont+Maliat) END) as TotalPrice, Sum(CASE WHEN Type in (1,4) THEN (NetPrice*Request+Avarez-Discont+Maliat) ELSE -(NetPrice*Request+Avarez-Discont+Maliat) END) as ComputedTotalPrice 
 				   From dbo.ViwAccFactor with(nolock) 
-				   Where Type In (" & CInt(AccTypes.FactorType.Factor) & "," & CInt(AccTypes.FactorType.FactorReturn) & $") And Date BETWEEN Convert(datetime,'{ txtDateFrom.DateValue.GeorgianValue.ToString(Common.DateFormat) }', 111) AND Convert(datetime,'{ txtDateTo.DateValue.GeorgianValue.ToString(Common.DateFormatTo) }', 111)"
+				   Where Type In (" & CInt(AccTypes.FactorType.Factor) & "," & CInt(AccTypes.FactorType.FactorReturn) & $") And Date >= Convert(datetime,'{ txtDateFrom.DateValue.GeorgianValue.ToString(Common.DateFormat, System.Globalization.CultureInfo.InvariantCulture) }', 111) AND Date < Convert(datetime,'{ txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString(Common.DateFormat, System.Globalization.CultureInfo.InvariantCulture) }', 111)"
 				' Unless sales without a warehouse issue (فروش بدون حواله) are included, only
 				' factors whose WareOutID points at an existing warehouse record are counted.
 				If Not Me.cbIncludeNonOutput.Checked Then
@@ -181,15 +181,15 @@ Public Class WareTotalBenefit
 						OnCmd.CommandText = String.Format("select RequestUnit,  UnitName, OrderTotalID as TotalID, OrderControlID as ControlID, OrderDetailID1 as DetailID1, OrderDetailID2 as DetailID2, 
 				   Sum(Request) as Request, CASE WHEN Sum(Request)<>0 THEN Sum(NetPrice*Request)/Sum(Request) ELSE 0 END as NetPrice, Sum(TotalPrice) as TotalPrice, Sum(NetPrice*Request) as ComputedTotalPrice 
 				   from dbo.ViwAccWareHouse with(nolock)
-				   where FormType in (0,2,13,120,4,6,7,9) and Date BETWEEN Convert(datetime,'{0}', 111) AND Convert(datetime,'{1}', 111)
-				   group by RequestUnit, UnitName, OrderTotalID, OrderControlID, OrderDetailID1, OrderDetailID2 ", Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), Me.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+				   where FormType in (0,2,13,120,4,6,7,9) and Date >= Convert(datetime,'{0}', 111) AND Date < Convert(datetime,'{1}', 111)
+				   group by RequestUnit, UnitName, OrderTotalID, OrderControlID, OrderDetailID1, OrderDetailID2 ", Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), Me.txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
 						DAp.Fill(Me.dsoTemp.WareInValues)
 
 						' Here We Fill WareOut Values
 						OnCmd.CommandText = String.Format("select RequestUnit,  UnitName, OrderTotalID as TotalID, OrderControlID as ControlID, OrderDetailID1 as DetailID1, OrderDetailID2 as DetailID2, 
 				    Sum(Request) as Request, CASE WHEN Sum(Request)<>0 THEN Sum(NetPrice*Request)/Sum(Request) ELSE 0 END as NetPrice, Sum(TotalPrice) as TotalPrice, Sum(NetPrice*Request) as ComputedTotalPrice 
 						From dbo.ViwAccWareHouse with(nolock) 
-				    Where Not FormType In (0,2,13,120,4,6,7,9) And Date BETWEEN Convert(datetime,'{0}', 111) AND Convert(datetime,'{1}',111) ", Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), Me.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+				    Where Not FormType In (0,2,13,120,4,6,7,9) And Date >= Convert(datetime,'{0}', 111) AND Date < Convert(datetime,'{1}',111) ", Me.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), Me.txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
 						If Me.cbIncludeDocumented.Checked Then
 							OnCmd.CommandText += " AND DocItemID<>0 and DocItemID in (Select Id from AccDocItem)"
 						End If
@@ -334,7 +334,7 @@ Public Class WareTotalBenefit
 		Dim DebitIteamCount As Integer = 0
 		Dim SumBuy As Decimal = 0
 		Dim SumSell As Decimal = 0
-		Dim TotalCount As Int64 = 0
+		Dim TotalCount As Decimal = 0
 
 		For Each dr As DataGridViewRow In grdMain.Rows
 			Dim eRow As AccWinData.dsTemp.WareTotalBenefitRow
@@ -378,10 +378,26 @@ Public Class WareTotalBenefit
 		Dim SearchT1 As String = DorraTia.Language.StandardText(Me.txtSearch.Text.Trim(), True, False)
 		Dim SearchT2 As String = DorraTia.Language.StandardText(Me.txtSearch.Text.Trim(), True, True)
 		Filter = String.Format(" Title like '%{0}%' OR Title like '%{1}%'
-			 OR Code like '%{2}%' ", Replace(SearchT1, "'", "''"), Replace(SearchT2, "'", "''"), Replace(Me.txtSearch.Text.Trim, "'", "''"))
+			 OR Code like '%{2}%' ", EscapeLike(SearchT1), EscapeLike(SearchT2), EscapeLike(Me.txtSearch.Text.Trim))
 
 		WareTotalBenefitBindingSource.Filter = Filter
+		btnRefresh.Enabled = True
 	End Sub
+
+	Private Shared Function EscapeLike(ByVal s As String) As String
+		Dim sb As New System.Text.StringBuilder()
+		For Each c As Char In s
+			Select Case c
+				Case "*"c, "%"c, "["c, "]"c
+					sb.Append("[").Append(c).Append("]")
+				Case "'"c
+					sb.Append("''")
+				Case Else
+					sb.Append(c)
+			End Select
+		Next
+		Return sb.ToString()
+	End Function
 
 	Private Sub WareTotalBenefit_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 		Me.WindowState = FormWindowState.Maximized
@@ -396,6 +412,7 @@ Public Class WareTotalBenefit
 		End If
 		' Here We Set Last Values Selected
 
+		If Me.frmWareBookPanel Is Nothing OrElse Me.frmWareBookPanel.IsDisposed Then Me.frmWareBookPanel = New WarehousePanel
 		With Me.frmWareBookPanel
 			.acAccount.SetSelected(curRow.TotalID, curRow.ControlID, curRow.DetailID1, curRow.DetailID2)
 
@@ -473,6 +490,7 @@ Public Class WareTotalBenefit
 		If curRow Is Nothing Then Return
 		' Here We Set Last Values Selected
 
+		If Me.frmLedgerPanel Is Nothing OrElse Me.frmLedgerPanel.IsDisposed Then Me.frmLedgerPanel = New LedgerPanel
 		With Me.frmLedgerPanel
 			.acAccount.SetSelected(curRow.TotalID, curRow.ControlID, curRow.DetailID1, curRow.DetailID2)
 			With curRow
