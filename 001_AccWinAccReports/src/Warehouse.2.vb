@@ -223,8 +223,8 @@ Partial Public Class Warehouse
         Try
             ' One line is produced for each warehouse document linked to the factor, each
             ' ending in vbCr. The result is an empty string when none exist. CloseConnection
-            ' closes the connection together with the reader.
-            Dim Dr As SqlClient.SqlDataReader = myCommand.ExecuteReader(CommandBehavior.CloseConnection)
+            ' is left to CloseConn, so closing the reader keeps the connection open.
+            Dim Dr As SqlClient.SqlDataReader = myCommand.ExecuteReader()
             Dim str As String = String.Empty
             Dim i As Integer = 0
             While Dr.Read
@@ -507,7 +507,7 @@ Partial Public Class Warehouse
     Public Function GetLastNextPrice(Order As dsAccounts.AccListRow, ByRef Unit As Integer) As Decimal
         ' Only details whose header has InOROut = 0 are considered. When none match, Unit is
         ' set to 0 and 0 is returned.
-        Dim myCommand As New SqlClient.SqlCommand("SELECT TOP 1 * FROM AccWarehouseDetails With(NOLOCK) WHERE WarehouseID In (Select id from AccWarehouse where InOROut=0) And OrderTotalID=" & Order.TotalID & " And OrderControlID=" & Order.ControlID & " And OrderDetailID1=" & Order.DetailID1 & " And OrderDetailID2=" & Order.DetailID2, Connection)
+        Dim myCommand As New SqlClient.SqlCommand("SELECT TOP 1 * FROM AccWarehouseDetails With(NOLOCK) WHERE WarehouseID In (Select id from AccWarehouse where InOROut=0) And OrderTotalID=" & Order.TotalID & " And OrderControlID=" & Order.ControlID & " And OrderDetailID1=" & Order.DetailID1 & " And OrderDetailID2=" & Order.DetailID2 & " ORDER BY ID DESC", Connection)
         myCommand.CommandTimeout = Connection.ConnectionTimeout
         Using dt As New dsDoc.AccWarehouseDetailsDataTable
             If OpenConn() Then myCommand.Transaction = LockTrans
