@@ -111,9 +111,9 @@ Partial Public Class Warehouse
             ds.AccWarehouseDetails.Clear()
             ds.AccWarehouse.Clear()
             ' The yyyy/MM/dd text matches SQL Server style 111, so the conversion does not
-            ' depend on the server's language. The lower bound uses >, so rows dated exactly
-            ' DateFrom are not loaded here.
-            Comm.CommandText = String.Format("Select * FROM AccWarehouse With(NOLOCK) where [Date] > Convert(datetime, '{0}', 111) AND [Date] <= Convert(datetime, '{1}', 111) ", DateFrom.ToString("yyyy/MM/dd"), DateTo.ToString("yyyy/MM/dd"))
+            ' depend on the server's language. The lower bound uses >=, so rows dated exactly
+            ' DateFrom are loaded too.
+            Comm.CommandText = String.Format("Select * FROM AccWarehouse With(NOLOCK) where [Date] >= Convert(datetime, '{0}', 111) AND [Date] <= Convert(datetime, '{1}', 111) ", DateFrom.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), DateTo.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
             If WarehouseNumbers.Trim.Length > 0 Then Comm.CommandText &= String.Format(" AND WarehouseNo in ({0})", AddWarehouseNumberParameters(Comm, WarehouseNumbers))
             ' Type 1 keeps InOrOut 0 and 1000, and Type 2 keeps 1 and 1001. Any other Type
             ' adds no filter, so both directions are loaded.
@@ -145,7 +145,7 @@ Partial Public Class Warehouse
             ds.EnforceConstraints = False
             ds.AccWarehouseDetails.Clear()
             ds.AccWarehouse.Clear()
-            Comm.CommandText = String.Format("SELECT * FROM AccWarehouse WITH(NOLOCK) where [Date] >= Convert(datetime, '{0}', 111) AND [Date] <= Convert(datetime, '{1}', 111) ", DateFrom.ToString("yyyy/MM/dd"), DateTo.ToString("yyyy/MM/dd"))
+            Comm.CommandText = String.Format("SELECT * FROM AccWarehouse WITH(NOLOCK) where [Date] >= Convert(datetime, '{0}', 111) AND [Date] <= Convert(datetime, '{1}', 111) ", DateFrom.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), DateTo.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
             ' Here the WarehouseNumbers values are matched against WarehouseID, not against
             ' WarehouseNo as in FillByDate.
             If WarehouseNumbers.Trim.Length > 0 Then Comm.CommandText &= String.Format(" AND WarehouseID in ({0})", AddWarehouseNumberParameters(Comm, WarehouseNumbers))
@@ -184,7 +184,7 @@ Partial Public Class Warehouse
             ds.EnforceConstraints = False
             ds.AccWarehouseDetails.Clear()
             ds.AccWarehouse.Clear()
-            Comm.CommandText = "SELECT * FROM AccWarehouse WITH(NOLOCK) where [Date] >= Convert(datetime, '" & DateFrom.ToString("yyyy/MM/dd") & "', 111) AND [Date] <= Convert(datetime, '" & DateTo.ToString("yyyy/MM/dd") & "', 111) "
+            Comm.CommandText = "SELECT * FROM AccWarehouse WITH(NOLOCK) where [Date] >= Convert(datetime, '" & DateFrom.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND [Date] <= Convert(datetime, '" & DateTo.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) "
             If WarehouseNumbers.Trim.Length > 0 Then Comm.CommandText &= " AND WarehouseID in (" & AddWarehouseNumberParameters(Comm, WarehouseNumbers) & ")"
             ' This is the exact complement of the "not InOrOut in" filter in
             ' FillByDateOutputs.
@@ -273,6 +273,7 @@ Partial Public Class Warehouse
             LogFile.WriteLine("Warehouse, Number, FormType, Code, DocNumber, NetPrice, NewNetPrice")
         End If
 
+        Try
         'اصلاح حواله ها
         ds.AccWarehouse.DefaultView.Sort = "Date"
         ' Headers are walked in date order, so each average is computed in time order. The
@@ -319,7 +320,9 @@ Partial Public Class Warehouse
             Next
             If Progress IsNot Nothing Then SetProgressValue(Progress, Progress.Value1 + 1)
         Next
-        LogFile.Close()
+        Finally
+            LogFile.Close()
+        End Try
         If Progress IsNot Nothing Then Progress.Visible = False
         Return Changed
     End Function
