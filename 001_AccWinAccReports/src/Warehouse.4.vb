@@ -55,6 +55,7 @@ Partial Public Class Warehouse
             outfile = New System.IO.StreamWriter(path, True)
             outfile.WriteLine("Warehouse, Number, FormType, Code, DocNumber, NetPrice, NewNetPrice")
         End If
+        Try
         adptTemp.Connection = SharedData.MainConnection
         adptTemp.Fill(dsTemp.AccWareProductTree)
         ds.AccWarehouse.DefaultView.Sort = "Date"
@@ -128,7 +129,9 @@ Partial Public Class Warehouse
             Next
             If Progress IsNot Nothing Then SetProgressValue(Progress, Progress.Value1 + 1)
         Next
-        outfile.Close()
+        Finally
+            outfile.Close()
+        End Try
         If Progress IsNot Nothing Then Progress.Visible = False
         Return n
     End Function
@@ -160,7 +163,7 @@ Partial Public Class Warehouse
                 ds.AccWarehouse.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
                 cmd.CommandText = "SELECT * FROM AccWarehouseDetails WITH(NOLOCK) WHERE ID=0 OR WarehouseID = " & ID
                 ds.AccWarehouseDetails.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
-                cmd.CommandText = "SELECT * FROM AccWarehouseDelivery WITH(NOLOCK) WHERE FLAGS=0 and ID=0 OR WareDetailsID in (SELECT ID FROM AccWarehouseDetails WITH(NOLOCK) WHERE ID=0 OR WarehouseID = " & ID & ")"
+                cmd.CommandText = "SELECT * FROM AccWarehouseDelivery WITH(NOLOCK) WHERE ID=0 OR (FLAGS=0 AND WareDetailsID in (SELECT ID FROM AccWarehouseDetails WITH(NOLOCK) WHERE ID=0 OR WarehouseID = " & ID & "))"
                 ds.AccWarehouseDelivery.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
                 cmd.CommandText = "SELECT * FROM ViwAccWarehouseDetails WITH(NOLOCK) WHERE ID=0 OR WarehouseID = " & ID
                 ds.ViwAccWarehouseDetails.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
@@ -331,9 +334,9 @@ Partial Public Class Warehouse
             cmd.CommandText = "SELECT ID, TotalID, ControlID, DetailID1, DetailID2, Unit, Count1, Count2, Count3, WarehouseID, ExistCount, Title, Date, UpdateDate, Updater, DatePer, Description, Code, UnitName FROM ViwWareCount WITH(NOLOCK) WHERE ID=0 OR WarehouseID=" & WarehouseID
             ds.ViwWareCount.Load(cmd.ExecuteReader, LoadOption.OverwriteChanges)
 
-            If TransIsMyOwn AndAlso ds.WareCount.DefaultView.Count > 0 Then
+            If Lock AndAlso TransIsMyOwn AndAlso ds.WareCount.DefaultView.Count > 0 Then
                 Try
-                    cmd.CommandText = "Update WareCount SET Description=Description+' ' WHERE ID= " & ds.WareCount(0).ID
+                    cmd.CommandText = "Update WareCount SET Description=CASE WHEN RIGHT(Description,1)=' ' THEN RTRIM(Description) ELSE Description+' ' END WHERE ID= " & ds.WareCount(0).ID
                     cmd.ExecuteNonQuery()
                 Finally
                 End Try
