@@ -446,9 +446,9 @@ Partial Public Class Warehouse
         Dim CloseCon As Boolean
         If SharedData.MainConnection.State <> ConnectionState.Open Then
             SharedData.MainConnection.Open()
-            CloseCon = False
-        Else
             CloseCon = True
+        Else
+            CloseCon = False
         End If
 
         Dim ds As New AccWinData.dsDoc
@@ -484,7 +484,7 @@ Partial Public Class Warehouse
         Catch ex As Exception
             azExceptionShow.Show(ex, "", "در خواندن اطلاعات رسیدها، خطای پیش بینی نشده بوجود آمد.")
         Finally
-            SharedData.MainConnection.Close()
+            If CloseCon Then SharedData.MainConnection.Close()
         End Try
         Return Nothing
     End Function
@@ -504,9 +504,9 @@ Partial Public Class Warehouse
         Dim CloseCon As Boolean
         If SharedData.MainConnection.State <> ConnectionState.Open Then
             SharedData.MainConnection.Open()
-            CloseCon = False
-        Else
             CloseCon = True
+        Else
+            CloseCon = False
         End If
 
         Try
@@ -517,7 +517,7 @@ Partial Public Class Warehouse
         Catch ex As Exception
             azExceptionShow.Show(ex, "", "در خواندن اطلاعات رسیدها، خطای پیش بینی نشده بوجود آمد.")
         Finally
-            SharedData.MainConnection.Close()
+            If CloseCon Then SharedData.MainConnection.Close()
         End Try
         Return False
     End Function
@@ -545,9 +545,9 @@ Partial Public Class Warehouse
         Dim CloseCon As Boolean
         If SharedData.MainConnection.State <> ConnectionState.Open Then
             SharedData.MainConnection.Open()
-            CloseCon = False
-        Else
             CloseCon = True
+        Else
+            CloseCon = False
         End If
 
         Dim tbl As New AccWinData.dsDoc.AccWarehouseDeliveryDataTable
@@ -565,7 +565,7 @@ Partial Public Class Warehouse
         Catch ex As Exception
             azExceptionShow.Show(ex, "", "در خواندن اطلاعات، خطای پیش بینی نشده بوجود آمد.")
         Finally
-            SharedData.MainConnection.Close()
+            If CloseCon Then SharedData.MainConnection.Close()
         End Try
         Return Nothing
     End Function
@@ -577,7 +577,7 @@ Partial Public Class Warehouse
     Public Sub FillWarehouseList(ByVal cb As ComboBox, ByVal ac As AccWinData.dsAccounts.AccListRow)
         Dim SelectedIndex As Integer = cb.SelectedIndex
         Dim fs = Common.NumberFormat(SharedData.AppConfig.Warehouse.Decimals)
-        If SelectedIndex < 0 Then SelectedIndex = SharedData.AppConfig.Factor.WarehouseNo
+        If SelectedIndex < 0 Then SelectedIndex = SharedData.AppConfig.Factor.WarehouseNo - 1
         cb.Items.Clear()
         Dim MaxWare = SharedData.AppConfig.Warehouse.MaxWarehouseCount
         For i As Integer = 1 To MaxWare
