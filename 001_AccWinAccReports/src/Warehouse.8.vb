@@ -233,6 +233,7 @@ Partial Public Class Warehouse
             "begin                                           " & vbCrLf &
             "SET @ErrNums=@ErrNums+CHAR(13)+LTRIM(Str(@@ROWCOUNT))+':'+LTRIM(Str(@Number))" & vbCrLf &
             "Set @NErr=@NErr+1" & vbCrLf &
+            "Set @TotalPriceOut=@TotalPrice" & vbCrLf &
             "--print Str(@@ROWCOUNT)" & vbCrLf &
             "--print '********* ROWCOUNT Error!! *********" & vbTab & "@@ROWCOUNT=' + Str(@@ROWCOUNT)+'" & vbTab & "@ID='+Str(@ID) +'" & vbTab & "@Number='+ Str(@Number) + '" & vbTab & "@Date='+CONVERT(varchar, @Date, 101)+'" & vbTab & "OrderTitle='+@OrderTitle+ 'Reques='+Str(@Request)+'" & vbTab & "TotalPrice'+Str(@TotalPrice)" & vbCrLf &
             "End" & vbCrLf &
@@ -281,9 +282,14 @@ Partial Public Class Warehouse
         myCommand.Parameters.AddWithValue("@ProductName", ProductName)
         If OpenConn() Then myCommand.Transaction = LockTrans
         Try
-            ' ExecuteScalar returns the first column of the first result set. Normally that is the
-            ' summary text selected at the end of the script.
-            Dim result As Object = myCommand.ExecuteScalar()
+            ' The first column of the last result set is taken. That is the summary text selected
+            ' at the end of the script.
+            Dim result As Object = Nothing
+            Using reader As SqlDataReader = myCommand.ExecuteReader()
+                Do
+                    If reader.FieldCount > 0 AndAlso reader.Read() Then result = reader.GetValue(0)
+                Loop While reader.NextResult()
+            End Using
             If result Is Nothing OrElse result Is DBNull.Value Then Return "وضعیت پیش بینی نشده"
             Return CStr(result)
         Finally
