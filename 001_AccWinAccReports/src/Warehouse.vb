@@ -36,6 +36,10 @@ Partial Public Class Warehouse
     Private Shared WareFormNames As String() = New String() {
        "رسید انبار", "حواله انبار", "موجودی اول دوره", "برگشت از خرید", "برگشت از مصرف", "امانی ما نزد دیگران", "برگشت از امانی ما نزد دیگران", "امانی دیگران نزد ما", "برگشت از امانی دیگران نزد ما", "دریافت از تولید", "برگشت به تولید", "حواله فروش", "انتقال بین انبارها", "برگشت فروش", "", "", "", "", "", "", ""}
 
+    Private Shared Function IsDefaultWareName(WareName As String, i As Integer) As Boolean
+        Return WareName = String.Format("({0})", i) OrElse WareName = String.Format("(انبار {0})", i) OrElse WareName = i.ToString
+    End Function
+
     Public Shared ReadOnly Property WareNumber(WareName As String) As Long
         Get
             WareName = WareName.Trim
@@ -44,11 +48,11 @@ Partial Public Class Warehouse
             For i As Integer = 0 To AppConfig.Warehouse.MaxWarehouseCount
                 If AppConfig.Warehouse.WareNames(i).Trim = WareName Then
                     Return i
-                ElseIf AppConfig.Warehouse.WareNames(i).Trim = String.Format("({0})", i) Then
+                ElseIf AppConfig.Warehouse.WareNames(i).Trim = String.Format("({0})", i) AndAlso IsDefaultWareName(WareName, i) Then
                     Return i
-                ElseIf AppConfig.Warehouse.WareNames(i).Trim = String.Format("(انبار {0})", i) Then
+                ElseIf AppConfig.Warehouse.WareNames(i).Trim = String.Format("(انبار {0})", i) AndAlso IsDefaultWareName(WareName, i) Then
                     Return i
-                ElseIf AppConfig.Warehouse.WareNames(i).Trim = i.ToString Then
+                ElseIf AppConfig.Warehouse.WareNames(i).Trim = i.ToString AndAlso IsDefaultWareName(WareName, i) Then
                     Return i
                 End If
             Next
@@ -231,9 +235,9 @@ Partial Public Class Warehouse
     End Function
 
     Public Function GetCount(ByRef SumValues As Decimal, Optional ByVal WhereStr As String = Nothing) As Integer
-        ' CAST to DECIMAL without a precision gives decimal(18,0), so SumValues holds a whole
-        ' number. Count(*) always yields one row, and Sum is NULL when no row matches.
-        Dim mySelectCommand As New SqlCommand("SELECT Count(*) as Total, CAST(Sum(Request) as DECIMAL) as SumValues FROM AccWarehouseDetails WITH(NOLOCK)", Connection)
+        ' SumValues keeps the quantities' decimals. Count(*) always yields one row, and Sum is
+        ' NULL when no row matches.
+        Dim mySelectCommand As New SqlCommand("SELECT Count(*) as Total, Sum(Request) as SumValues FROM AccWarehouseDetails WITH(NOLOCK)", Connection)
         mySelectCommand.CommandTimeout = Connection.ConnectionTimeout
 
         ' WhereStr is appended as raw SQL text after " Where ".
@@ -242,15 +246,16 @@ Partial Public Class Warehouse
         If OpenConn() Then mySelectCommand.Transaction = LockTrans
 
         Try
-            Dim myReader As SqlDataReader = mySelectCommand.ExecuteReader(CommandBehavior.SingleRow)
-            If myReader.Read Then
-                If myReader.IsDBNull(1) Then SumValues = 0 Else SumValues = myReader.GetDecimal(1)
-                If myReader.IsDBNull(0) Then
-                    Return 0
-                Else
-                    Return myReader.GetInt32(0)
+            Using myReader As SqlDataReader = mySelectCommand.ExecuteReader(CommandBehavior.SingleRow)
+                If myReader.Read Then
+                    If myReader.IsDBNull(1) Then SumValues = 0 Else SumValues = Convert.ToDecimal(myReader.GetValue(1))
+                    If myReader.IsDBNull(0) Then
+                        Return 0
+                    Else
+                        Return myReader.GetInt32(0)
+                    End If
                 End If
-            End If
+            End Using
             SumValues = 0
             Return 0
         Finally
@@ -264,15 +269,14 @@ Partial Public Class Warehouse
     End Function
 
     Public Function GetCount(ByRef SumValues As Decimal, ByVal TheDate As Date) As Integer
-        ' In a .NET custom format, "/" is the culture's date separator and the digits follow the
-        ' culture's calendar. Style 111 therefore parses this only when the current culture is
-        ' Gregorian with "/" as separator. Equality matches only rows stored at midnight.
-        Return GetCount(SumValues, "[Date]=Convert(datetime, '" & TheDate.ToString("yyyy/MM/dd") & "', 111)")
+        ' The date is written in the invariant culture, so style 111 reads it whatever the
+        ' current culture is. Equality matches only rows stored at midnight.
+        Return GetCount(SumValues, "[Date]=Convert(datetime, '" & TheDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
 
     Public Function GetCountUpto(ByRef SumValues As Decimal, ByVal TheDate As Date) As Integer
-        ' The same culture rule applies here. Rows later than midnight on TheDate are left out.
-        Return GetCount(SumValues, "[Date]<=Convert(datetime, '" & TheDate.ToString("yyyy/MM/dd") & "', 111)")
+        ' Rows later than midnight on TheDate are left out.
+        Return GetCount(SumValues, "[Date]<=Convert(datetime, '" & TheDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)")
     End Function
 
     Public Sub FindByID(ByVal ID As Long, ByVal ds As dsDoc)
@@ -309,7 +313,7 @@ Partial Public Class Warehouse
         ' second takes the forms in it minus the first, and the third adds the forms that name the
         ' warehouse as target. For example, 50 in, 20 out and 5 moved in give 50 - 20 + 5 = 35.
         ' Forms with InOrOut of 1000 or more never count.
-        Dim sqlCmd As Object = String.Format(" WarehouseID in (Select ID from dbo.AccWarehouse WITH(NOLOCK) where InOrOut < 1000 and (not InOrOut in {0}) and [Date] <= Convert(datetime, '{1}', 111)", WareTypeInputs, UptoDate.ToString("yyyy/MM/dd"))
+        Dim sqlCmd As Object = String.Format(" WarehouseID in (Select ID from dbo.AccWarehouse WITH(NOLOCK) where InOrOut < 1000 and (not InOrOut in {0}) and [Date] <= Convert(datetime, '{1}', 111)", WareTypeInputs, UptoDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
         If WarehouseNo > 0 Then sqlCmd &= String.Format(" AND WarehouseID={0}", WarehouseNo)
         If ac.TotalID > 0 Then sqlCmd &= String.Format(" AND OrderTotalID={0}", ac.TotalID)
         If ac.ControlID > 0 Then sqlCmd &= String.Format(" AND OrderControlID={0}", ac.ControlID)
@@ -347,9 +351,13 @@ Partial Public Class Warehouse
             End If
 
             myCommand.CommandText = myCommand.CommandText.Replace(String.Format("InOrOut in {0}", WareTypeInputs), String.Format("not InOrOut in {0}", WareTypeInputs))
-            ' This only changes the text when WarehouseNo > 0 has added the WarehouseID filter.
-            ' "WarehouseID in" has no "=" and is left alone.
-            myCommand.CommandText = myCommand.CommandText.Replace("WarehouseID=", "WarehouseIDTo=")
+            ' When WarehouseNo > 0 has added the WarehouseID filter, it becomes a WarehouseIDTo filter.
+            ' "WarehouseID in" has no "=" and is left alone. For all warehouses, any target counts.
+            If WarehouseNo > 0 Then
+                myCommand.CommandText = myCommand.CommandText.Replace("WarehouseID=", "WarehouseIDTo=")
+            Else
+                myCommand.CommandText = myCommand.CommandText.Insert(myCommand.CommandText.Length - 1, " AND WarehouseIDTo>0")
+            End If
 
             v = myCommand.ExecuteScalar
             If v Is Nothing OrElse v Is DBNull.Value Then
@@ -370,8 +378,9 @@ Partial Public Class Warehouse
         If Conn Is Nothing Then Conn = SharedData.MainConnection
         ' Sums TotalPrice for one form type with no date limit, and returns 0 when nothing
         ' matches.
-        Dim sqlCmd As Object = String.Format(" WarehouseID in (Select ID from dbo.AccWarehouse WITH(NOLOCK) where InOrOut={0:D})", FormType)
+        Dim sqlCmd As Object = String.Format(" WarehouseID in (Select ID from dbo.AccWarehouse WITH(NOLOCK) where InOrOut={0:D}", FormType)
         If WarehouseNo > 0 Then sqlCmd &= String.Format(" AND WarehouseID={0}", WarehouseNo)
+        sqlCmd &= ")"
         If ac.TotalID > 0 Then sqlCmd &= String.Format(" AND OrderTotalID={0}", ac.TotalID)
         If ac.ControlID > 0 Then sqlCmd &= String.Format(" AND OrderControlID={0}", ac.ControlID)
         If ac.DetailID1 > 0 Then sqlCmd &= String.Format(" AND OrderDetailID1={0}", ac.DetailID1)
