@@ -151,7 +151,7 @@ Public Class Warehouse8ColBalancePanel
         docs.cbMultiLine.Enabled = True
         docs.gbPrintRegion.Enabled = False
 
-        If docs.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+        If docs.ShowDialog() <> Windows.Forms.DialogResult.OK Then docs.Dispose() : Exit Sub
 
         p = New Warehouse8ColBalancePrint
 
@@ -201,6 +201,7 @@ Public Class Warehouse8ColBalancePanel
         ' The printed rows are ordered by account code.
         ds.AccWarehouse8ColBalance.DefaultView.Sort = "AccCode"
         p.ShowReport(Title, ds.AccWarehouse8ColBalance, StartDate, EndDate, WareName, CodeName, docs, Me.MdiParent)
+        docs.Dispose()
     End Sub
 
     Private Sub miShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miShow.Click
@@ -265,9 +266,9 @@ Public Class Warehouse8ColBalancePanel
 
         ' Both dates are sent in every mode, and @ByDate tells the procedure which range applies.
         daAccWarehouse8ColBalance.SelectCommand.Parameters("@StartDate").Value = txtDateFrom.DateValue.GeorgianValue
-        ' End of the date range is the chosen day plus 20 hours less 0.1 s: 72000 - 0.1 = 71999.9
-        ' s, so 2007/01/25 00:00 becomes 2007/01/25 19:59:59.9.
-        daAccWarehouse8ColBalance.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(60 * 60 * 20 - 0.1)
+        ' End of the date range is the chosen day plus 24 hours less 0.1 s: 86400 - 0.1 = 86399.9
+        ' s, so 2007/01/25 00:00 becomes 2007/01/25 23:59:59.9.
+        daAccWarehouse8ColBalance.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(60 * 60 * 24 - 0.1)
         ' The Else branch serves date mode as well as document mode, so in date mode the document
         ' range is sent too.
         If Me.rbByNum.Checked Then
@@ -399,7 +400,9 @@ Public Class Warehouse8ColBalancePanel
             For Each r As dsReports2.AccWarehouse8ColBalanceRow In ds.AccWarehouse8ColBalance
                 ' Strips the total account's code plus three more characters. With total code
                 ' "11", "11001234" (8 > 2 + 3) shows as "234". Shorter codes show in full.
-                If r.AccCode.Trim <> TotalAcc.Code AndAlso r.AccCode.StartsWith(TotalAcc.Code) AndAlso r.AccCode.Length > TotalAcc.Code.Length + 3 Then
+                If r.IsAccCodeNull Then
+                    r.ShowCode = "«یافت نشد»"
+                ElseIf r.AccCode.Trim <> TotalAcc.Code AndAlso r.AccCode.StartsWith(TotalAcc.Code) AndAlso r.AccCode.Length > TotalAcc.Code.Length + 3 Then
                     r.ShowCode = r.AccCode.Substring(TotalAcc.Code.Length + 3)
                 Else
                     r.ShowCode = r.AccCode
@@ -407,7 +410,7 @@ Public Class Warehouse8ColBalancePanel
             Next
         Else
             For Each r As dsReports2.AccWarehouse8ColBalanceRow In ds.AccWarehouse8ColBalance
-                ' Only this path checks for a null code and shows a placeholder for it.
+                ' A null code shows a placeholder.
                 If r.IsAccCodeNull Then
                     r.ShowCode = "«یافت نشد»"
                 Else
