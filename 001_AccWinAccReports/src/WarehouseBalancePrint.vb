@@ -56,6 +56,7 @@ Public Class WarehouseBalancePrint
             Dim GroupsArr() As String = AccDt.DefaultView.Sort.ToUpper.Split(" ")
             Dim temp As String
             Dim i As Integer = 0
+            Dim PrevMatched As Boolean = False
             For Each temp In GroupsArr
                 If temp.StartsWith(",") Then
                     temp = temp.Substring(1)
@@ -74,24 +75,25 @@ Public Class WarehouseBalancePrint
                     temp = "DocDate"
                 End If
                 ' DESC follows its column name, so it applies to the sort field set just before
-                ' it. When no field precedes it, index -1 throws and the error is ignored.
+                ' it. When that column is not a report field, or none precedes it, it is skipped.
                 If temp = "DESC" Then
                     Try
-                        myDoc.DataDefinition.SortFields(i - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                        If PrevMatched Then myDoc.DataDefinition.SortFields(i - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
                     Catch ex As Exception
 
                     End Try
                 Else
                     Dim F As CrystalDecisions.CrystalReports.Engine.FieldDefinition
                     F = myDoc.Database.Tables(0).Fields(temp)
+                    PrevMatched = F IsNot Nothing
                     If Not F Is Nothing Then
                         Try
                             myDoc.DataDefinition.SortFields(i).Field = F
-                            ' i counts the sort fields assigned so far, which is where the next
+                            ' i counts the sort columns met so far, which is where the next
                             ' one goes.
                             i += 1
                         Catch ex As Exception
-                            i -= 1
+                            i += 1
                         End Try
                     End If
                 End If
@@ -187,6 +189,8 @@ Public Class WarehouseBalancePrint
                 ToPage = Options.txtPageTo.Value
             End If
             myDoc.PrintToPrinter(1, False, FromPage, ToPage)
+            myDoc.Close()
+            myDoc.Dispose()
         Else
             CrystalReportViewer2.ReportSource = myDoc
             ' Gives the viewer the same record filter the printed report uses.
@@ -202,8 +206,8 @@ Public Class WarehouseBalancePrint
     End Sub
 
     Private Sub TheFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        ' The report is released only when the preview closes; direct printing never shows this
-        ' form.
+        ' The previewed report is released when the preview closes; direct printing releases its
+        ' report itself and never shows this form.
         CrystalReportViewer2.ReportSource.Close()
         CrystalReportViewer2.ReportSource.Dispose()
     End Sub
