@@ -36,6 +36,7 @@ Public Class WarehouseInOutPrint
         TheRep.SetDataSource(_DT)
         Dim pd As New DorraTia.PersianDate
         Dim sortIndex As Integer = 0
+        Dim lastApplied As Boolean = False
         If _DT.DefaultView.Sort.Trim <> String.Empty Then
             ' The sort string is split on spaces, so a token may still carry a comma or bracket,
             ' e.g. "[DocNo]," or ",[Amount]"; those are stripped below.
@@ -62,16 +63,20 @@ Public Class WarehouseInOutPrint
                 ' DESC follows its column name, so it sets the direction of the sort field filled
                 ' just before it.
                 If sd = "DESC" Then
-                    TheRep.DataDefinition.SortFields(sortIndex - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                    If lastApplied Then
+                        TheRep.DataDefinition.SortFields(sortIndex - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                    End If
                 Else
+                    lastApplied = False
                     ' Tokens that match no report field are skipped and do not use up a sort slot.
                     Dim fldDef As FieldDefinition = TheRep.Database.Tables(0).Fields(sd)
                     If fldDef IsNot Nothing Then
                         Try
                             TheRep.DataDefinition.SortFields(sortIndex).Field = fldDef
                             sortIndex += 1
+                            lastApplied = True
                         Catch ex As Exception
-                            sortIndex -= 1
+                            ' No sort slot is left for this field, so it is not sorted.
                         End Try
                     End If
                 End If
@@ -141,6 +146,8 @@ Public Class WarehouseInOutPrint
             ' Prints one uncollated copy straight to the printer. The form is never shown on this
             ' path.
             TheRep.PrintToPrinter(1, False, PageFrom, PageTo)
+            TheRep.Close()
+            TheRep.Dispose()
         Else
             CrystalReportViewer2.ReportSource = TheRep
             ' The viewer gets its own copy of the selection formula.
