@@ -7,9 +7,9 @@ Partial Public Class WarehouseInOutShow
 
     Private Sub grdMain_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles grdMain.Paint
         ' Print, Select and Show Document are usable only while the view has rows and a current
-        ' row exists. The row index is clamped to the view count.
+        ' row exists. The row index is clamped to the last row of the view.
         If dsMain.ViwAccWarehouse.DefaultView.Count > 0 AndAlso (Not grdMain.CurrentRowIndex < 0) Then
-            If grdMain.CurrentRowIndex > dsMain.ViwAccWarehouse.DefaultView().Count Then grdMain.CurrentRowIndex = dsMain.ViwAccWarehouse.DefaultView().Count
+            If grdMain.CurrentRowIndex >= dsMain.ViwAccWarehouse.DefaultView().Count Then grdMain.CurrentRowIndex = dsMain.ViwAccWarehouse.DefaultView().Count - 1
             btnPrint.Enabled = True
             btnSelect.Enabled = True : btnShowDoc.Enabled = True
         Else
@@ -243,9 +243,9 @@ Partial Public Class WarehouseInOutShow
                                                              SharedData.AppConfig.Global.ChangeDigitShapes)
                 If .txtDescription.Text.Trim <> "" Then
                     If .cbSearchFromStart.Checked Then
-                        strFilter &= " AND Description like N'" & .txtDescription.Text.Replace("'", "''") & "%'"
+                        strFilter &= " AND Description like '" & EscapeLike(.txtDescription.Text).Replace("'", "''") & "%'"
                     Else
-                        strFilter &= " AND Description like N'%" & .txtDescription.Text.Replace("'", "''") & "%'"
+                        strFilter &= " AND Description like '%" & EscapeLike(.txtDescription.Text).Replace("'", "''") & "%'"
                     End If
                 End If
                 If .cbByNumber.Checked Then
@@ -298,7 +298,7 @@ Partial Public Class WarehouseInOutShow
             Else
                 .rbPrintAll.IsChecked = True
             End If
-            If Not .ShowDialog() = DialogResult.OK Then Exit Sub
+            If Not .ShowDialog() = DialogResult.OK Then PrInfo.Dispose() : Exit Sub
         End With
         Dim Prn As New WarehouseInOutPrint
         With _WarehouseForm
@@ -316,6 +316,7 @@ Partial Public Class WarehouseInOutShow
                 dsMain.ViwAccWarehouse.DefaultView.Sort = "Date, Number, InOrOut"
             End If
             Prn.ShowReport(Title, dsMain.ViwAccWarehouse, from, [to], PrInfo, Me.MdiParent)
+            PrInfo.Dispose()
         End With
     End Sub
 
@@ -379,9 +380,9 @@ Partial Public Class WarehouseInOutShow
         If txtSearch.Text.Trim <> "" Then
             ' The text is normalized both with the flag off and with it on, and each column is
             ' tested against both forms, so a match in either form counts.
-            Dim SearchPStr As String = Language.StandardText(txtSearch.Text.Trim, , False).Replace("'", "''")
-            Dim SearchXStr As String = Language.StandardText(txtSearch.Text.Trim, , True).Replace("'", "''")
-            Dim SearchText As String = txtSearch.Text.Trim.Replace("'", "''")
+            Dim SearchPStr As String = EscapeLike(Language.StandardText(txtSearch.Text.Trim, , False)).Replace("'", "''")
+            Dim SearchXStr As String = EscapeLike(Language.StandardText(txtSearch.Text.Trim, , True)).Replace("'", "''")
+            Dim SearchText As String = EscapeLike(txtSearch.Text.Trim).Replace("'", "''")
 
             ' Numeric columns are converted to strings and matched by prefix. Text columns, Code
             ' and DatePer are matched anywhere. DatePer is also tried with the parts around "/"
@@ -416,6 +417,18 @@ Partial Public Class WarehouseInOutShow
             dsMain.ViwAccWarehouse.DefaultView.RowFilter = String.Empty
         End If
     End Sub
+
+    Friend Shared Function EscapeLike(ByVal s As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In s
+            If c = "*"c OrElse c = "%"c OrElse c = "["c OrElse c = "]"c Then
+                sb.Append("["c).Append(c).Append("]"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 
 #End Region
 
