@@ -8,8 +8,8 @@ Public Class WarehouseInOutSummaryShow
 
     Private Sub grdMain_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles grdMain.Paint
         If Me.dsMain.ViwAccWarehouse.DefaultView.Count > 0 AndAlso grdMain.CurrentRowIndex >= 0 Then
-            If grdMain.CurrentRowIndex > Me.dsMain.ViwAccWarehouse.DefaultView.Count Then
-                grdMain.CurrentRowIndex = Me.dsMain.ViwAccWarehouse.DefaultView.Count
+            If grdMain.CurrentRowIndex >= Me.dsMain.ViwAccWarehouse.DefaultView.Count Then
+                grdMain.CurrentRowIndex = Me.dsMain.ViwAccWarehouse.DefaultView.Count - 1
             End If
             btnPrint.Enabled = True : btnSelect.Enabled = True : btnShowDoc.Enabled = True
         Else
@@ -235,16 +235,16 @@ Public Class WarehouseInOutSummaryShow
                 .txtDescription.Text = DorraTia.Language.StandardText(.txtDescription.Text.Trim, True, AccTools.SharedData.AppConfig.Global.ChangeDigitShapes)
                 If .txtDescription.Text.Trim() <> "" Then
                     If .cbSearchFromStart.Checked Then
-                        sSelString &= " AND Description like N'" & .txtDescription.Text.Replace("'", "''") & "%'"
+                        sSelString &= " AND Description like '" & WarehouseInOutShow.EscapeLike(.txtDescription.Text).Replace("'", "''") & "%'"
                     Else
-                        sSelString &= " AND Description like N'%" & .txtDescription.Text.Replace("'", "''") & "%'"
+                        sSelString &= " AND Description like '%" & WarehouseInOutShow.EscapeLike(.txtDescription.Text).Replace("'", "''") & "%'"
                     End If
                 End If
                 If .cbByNumber.Checked Then
                     sSelString &= " AND Number >= " & CType(.txtNumFrom.Value, String) & " AND Number <= " & CType(.txtNumTo.Value, String)
                 End If
                 If .cbByDate.Checked Then
-                    sSelString &= " AND Date >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111) AND Date <=  Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                    sSelString &= " AND Date >= #" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "# AND Date <= #" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59:59", System.Globalization.CultureInfo.InvariantCulture) & "#"
                 End If
                 If .cbByRequest.Checked Then
                     sSelString &= " AND ((RequestIn >= " & .txtRequestFrom.Value & " AND RequestIn <= " & .txtRequestTo.Value
@@ -282,7 +282,7 @@ Public Class WarehouseInOutSummaryShow
             Else
                 .rbPrintAll.IsChecked = True
             End If
-            If .ShowDialog() <> DialogResult.OK Then Exit Sub
+            If .ShowDialog() <> DialogResult.OK Then frmOptions.Dispose() : Exit Sub
         End With
 
         Dim frm As New WarehouseInOutPrint
@@ -304,6 +304,7 @@ Public Class WarehouseInOutSummaryShow
                 Me.dsMain.ViwAccWarehouse.DefaultView.Sort = "Number"
             End If
             frm.ShowReport(sTitle, Me.dsMain.ViwAccWarehouse, sFrom1, sTo1, frmOptions, MyBase.MdiParent)
+            frmOptions.Dispose()
 
         End With
 
