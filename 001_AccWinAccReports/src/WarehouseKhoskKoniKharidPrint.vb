@@ -48,6 +48,7 @@ Public Class WarehouseKhoskKoniKharidPrint
 
         '---- SORTING
         Dim FieldIndex As Integer = 0
+        Dim PrevMatched As Boolean = False
         ' Example: the view sort "[Name] ASC, [DocDatePer] DESC" is uppercased and split on spaces
         ' into "[NAME]", "ASC,", "[DOCDATEPER]" and "DESC". Stripping the commas and brackets then
         ' leaves NAME, ASC, DOCDATEPER and DESC.
@@ -62,15 +63,16 @@ Public Class WarehouseKhoskKoniKharidPrint
                 ' The persian date column is sorted through the underlying DocDate field of the
                 ' report.
                 If FieldName.ToUpper = "DOCDATEPER" Then FieldName = "DocDate"
-                ' DESC applies to the sort field assigned just before it. If it comes first, index
-                ' -1 throws and the error is ignored.
+                ' DESC applies to the sort field assigned just before it. If it comes first, or
+                ' after a name the report lacks, it is ignored.
                 If FieldName = "DESC" Then
                     Try
-                        rptCrysReports.DataDefinition.SortFields.Item(FieldIndex - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                        If PrevMatched Then rptCrysReports.DataDefinition.SortFields.Item(FieldIndex - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
                     Catch ex As Exception
                     End Try
                 Else
                     Field = rptCrysReports.Database.Tables(0).Fields(FieldName)
+                    PrevMatched = Field IsNot Nothing
                     If Not Field Is Nothing Then
                         Try
                             ' Only sort slots already defined in the report can be filled. A
@@ -78,7 +80,7 @@ Public Class WarehouseKhoskKoniKharidPrint
                             rptCrysReports.DataDefinition.SortFields.Item(FieldIndex).Field = Field
                             FieldIndex += 1
                         Catch ex As Exception
-                            FieldIndex -= 1
+                            Exit For
                         End Try
                     End If
                 End If
@@ -157,6 +159,8 @@ Public Class WarehouseKhoskKoniKharidPrint
             ' On this path the form is never shown, so the preview buttons and the closed handler
             ' do not run.
             rptCrysReports.PrintToPrinter(1, False, PageFrom, PageTo)
+            rptCrysReports.Close()
+            rptCrysReports.Dispose()
         Else
             '-------------PREVIEW
             '----------------------
@@ -213,7 +217,7 @@ Public Class WarehouseKhoskKoniKharidPrint
                 ' Print errors are shown to the user rather than passed up, so the preview stays
                 ' open.
                 Try
-                    rpt.PrintToPrinter(.Copies, .Collate, .FromPage, .ToPage)
+                    rpt.PrintToPrinter(.Copies, .Collate, FPage, TPage)
                 Catch ex As Exception
                     DorraTia.azExceptionShow.Show(ex, "", "")
                 End Try
