@@ -39,6 +39,7 @@ Public Class WarehouseMarkazHazinehPrint
 
         Dim i As Integer = 0
         Dim Nullable As Boolean
+        Dim lastFound As Boolean = False
 
         ' Tokens come from splitting the view's sort string on spaces. For example, "[DocDatePer]
         ' DESC, [Code]" gives "[DOCDATEPER]", "DESC," and "[CODE]". Brackets and commas are
@@ -54,12 +55,13 @@ Public Class WarehouseMarkazHazinehPrint
                 If FN.ToUpper = "DOCDATEPER" Then FN = "DocDate"
                 If FN = "DESC" Then
                     ' DESC has no field of its own and changes the sort field filled just before
-                    ' it, at index i - 1.
-                    theReport.DataDefinition.SortFields(i - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                    ' it, at index i - 1, only when the name just before it matched a field.
+                    If lastFound Then theReport.DataDefinition.SortFields(i - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
                 Else
                     ' A name with no matching report field is passed over without moving i, so the
                     ' next found field takes that sort slot.
                     Dim fld As CrystalDecisions.CrystalReports.Engine.FieldDefinition = theReport.Database.Tables(0).Fields.Item(FN)
+                    lastFound = fld IsNot Nothing
                     If fld IsNot Nothing Then
                         theReport.DataDefinition.SortFields(i).Field = fld
                         i += 1
@@ -136,7 +138,12 @@ Public Class WarehouseMarkazHazinehPrint
                 Frm = Convert.ToInt32(_Options.txtPageFrom.Value)
                 Too = Convert.ToInt32(_Options.txtPageTo.Value)
             End If
-            theReport.PrintToPrinter(1, False, Frm, Too)
+            Try
+                theReport.PrintToPrinter(1, False, Frm, Too)
+            Finally
+                theReport.Close()
+                theReport.Dispose()
+            End Try
         Else
             CrystalReportViewer2.ReportSource = theReport
             ' The viewer gets the same filter so its preview matches the chosen selection.
