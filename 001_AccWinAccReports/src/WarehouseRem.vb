@@ -174,7 +174,7 @@ Public Class WarehouseRem
         ' Warehouse names are filled in only when a warehouse filter is set. This matches when
         ' dgcWarehouseName is shown in RefreshList.
         If txtWarehouse.Text.Trim.Length > 0 AndAlso txtWarehouse.Text.Trim <> "0" Then
-            For Each r As dsReports2.ViwAccWarehouseRemRow In dsMain.ViwAccWarehouseRem
+            For Each r As dsReports2.ViwAccWarehouseRemRow In ds.ViwAccWarehouseRem
                 r.WarehouseName = Warehouse.WareNames(r.WarehouseNo)
             Next
         End If
@@ -257,15 +257,15 @@ Public Class WarehouseRem
             dsMain.ViwAccWarehouseRem.DefaultView.RowFilter = String.Empty
         Else
             Dim str1, Str2 As String
-            str1 = Language.StandardText(txtSearch.Text.Trim, True, False).Replace("'", "''")
-            Str2 = Language.StandardText(txtSearch.Text.Trim, True, True).Replace("'", "''")
+            str1 = WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, False)).Replace("'", "''")
+            Str2 = WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, True)).Replace("'", "''")
             ' Quotes are doubled for the DataView expression. Numeric columns are matched as text
             ' prefixes, so "12" matches 120 but not 312.
             Cmd = "OrderTitle like '%" & Str2 & "%' OR " & _
                     "OrderTitle like '%" & str1 & "%' OR " & _
-                    "Convert(DeliveryValue, 'System.String') like '" & txtSearch.Text.Trim.Replace("'", "''") & "%'  OR " & _
-                    "Convert(Request, 'System.String') like '" & txtSearch.Text.Trim.Replace("'", "''") & "%'  OR " & _
-                    "Convert(RequestRem, 'System.String') like '" & txtSearch.Text.Trim.Replace("'", "''") & "%' "
+                    "Convert(DeliveryValue, 'System.String') like '" & WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''") & "%'  OR " & _
+                    "Convert(Request, 'System.String') like '" & WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''") & "%'  OR " & _
+                    "Convert(RequestRem, 'System.String') like '" & WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''") & "%' "
             dsMain.ViwAccWarehouseRem.DefaultView.RowFilter = Cmd
         End If
     End Sub
