@@ -14,8 +14,8 @@ Public Class WarehouseRem2
         ' Select is enabled only when there are rows and a current row. The index is held within
         ' the row count.
         If dsMain.ViwAccWarehouseRem.DefaultView.Count > 0 AndAlso Not Me.grdMain.CurrentRowIndex < 0 Then
-            If grdMain.CurrentRowIndex > dsMain.ViwAccWarehouseRem.DefaultView.Count Then
-                grdMain.CurrentRowIndex = dsMain.ViwAccWarehouseRem.DefaultView.Count
+            If grdMain.CurrentRowIndex >= dsMain.ViwAccWarehouseRem.DefaultView.Count Then
+                grdMain.CurrentRowIndex = dsMain.ViwAccWarehouseRem.DefaultView.Count - 1
             End If
             btnSelect.Enabled = True
         Else
@@ -66,7 +66,7 @@ Public Class WarehouseRem2
 
         ' dgcRequest starts visible, so this first click hides the four detail columns and the
         ' form opens in summary view.
-        btnShowAll.PerformClick()
+        btnShowAll_Click(btnShowAll, EventArgs.Empty)
 
         pnlUp.BackColor = AccToolsSettings.ReportBackColor
         pnlDown.BackColor = AccToolsSettings.ReportBackColor
@@ -164,6 +164,7 @@ Public Class WarehouseRem2
             ' Spaces are removed, "و" is treated like a comma, and only all-digit pieces are kept,
             ' e.g. "1, 3و5" gives "1,3,5".
             Dim wareNos As String = String.Join(",", txtWarehouse.Text.Replace(" ", "").Replace("و", ",").Split(","c).Where(Function(w) w.Length > 0 AndAlso w.All(Function(c) c >= "0"c AndAlso c <= "9"c)))
+            If wareNos.Length = 0 Then wareNos = "NULL"
             ViwAccWarehouseRem2.SelectCommand.CommandText &= " WarehouseNo in (" & wareNos & ")"
         End If
 
@@ -276,9 +277,9 @@ Public Class WarehouseRem2
         If txtSearch.Text.Trim <> "" Then
             ' Single quotes are doubled for the RowFilter literal. The title is matched anywhere
             ' in both text forms; the numeric columns are matched as a string prefix.
-            Dim fNameP As String = Replace(Language.StandardText(txtSearch.Text.Trim, True, False), "'", "''")
-            Dim fNameA As String = Replace(Language.StandardText(txtSearch.Text.Trim, True, True), "'", "''")
-            Dim fText As String = Replace(txtSearch.Text.Trim, "'", "''")
+            Dim fNameP As String = Replace(WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, False)), "'", "''")
+            Dim fNameA As String = Replace(WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, True)), "'", "''")
+            Dim fText As String = Replace(WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim), "'", "''")
 
             Dim strFilter = "OrderTitle like '%" & fNameA &
                             "%' OR OrderTitle like '%" & fNameP &
