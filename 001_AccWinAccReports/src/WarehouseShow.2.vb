@@ -7,7 +7,7 @@ Partial Public Class WarehouseShow
 
     Private Sub grdMain_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles grdMain.Paint
         If dsMain.ViwAccWarehouse.DefaultView.Count > 0 AndAlso grdMain.CurrentRowIndex >= 0 Then
-            If grdMain.CurrentRowIndex > dsMain.ViwAccWarehouse.DefaultView.Count Then grdMain.CurrentRowIndex = dsMain.ViwAccWarehouse.DefaultView.Count
+            If grdMain.CurrentRowIndex >= dsMain.ViwAccWarehouse.DefaultView.Count Then grdMain.CurrentRowIndex = dsMain.ViwAccWarehouse.DefaultView.Count - 1
             btnPrint.Enabled = True
             btnSelect.Enabled = True
             btnShowDoc.Enabled = True
@@ -94,7 +94,7 @@ Partial Public Class WarehouseShow
             i += 1
         End While
 
-        LastNumber = Math.Min(grdMain.DisplayedRowCount(False), (dsMain.ViwAccWarehouse.Count - 1))
+        LastNumber = Math.Min(grdMain.DisplayedRowCount(False), (dsMain.ViwAccWarehouse.DefaultView.Count - 1))
         Dim TmpSum1 As Long = 0
         Dim TmpSum2 As Long = 0
         For i = 0 To CInt(LastNumber)
