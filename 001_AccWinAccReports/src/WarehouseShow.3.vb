@@ -311,7 +311,7 @@ Partial Public Class WarehouseShow
                 If .txtDescription.Text.Trim <> "" Then
                     ' Single quotes are doubled so the text stays inside the filter's string
                     ' literal.
-                    Dim SearchText As String = .txtDescription.Text.Replace("'", "''")
+                    Dim SearchText As String = WarehouseInOutShow.EscapeLike(.txtDescription.Text).Replace("'", "''")
                     If .cbSearchFromStart.Checked Then
                         Filter &= " AND (Description like '" & SearchText & "%' or PersonTitle like '" & SearchText & "%'" & " or DetailDescription like '" & SearchText & "%')"
                     Else
@@ -365,7 +365,7 @@ Partial Public Class WarehouseShow
                 .rbPrintAll.IsChecked = True
             End If
 
-            If .ShowDialog <> DialogResult.OK Then Return
+            If .ShowDialog <> DialogResult.OK Then Options.Dispose() : Return
         End With
 
         Dim prn As New WarehousePrint
@@ -400,6 +400,7 @@ Partial Public Class WarehouseShow
                 DsMain.ViwAccWarehouse.DefaultView.Sort = "Date, IsInOrOut, Number, ID"
             End If
             prn.ShowReport(ReportTitle, DsMain.ViwAccWarehouse, FromDate, ToDate, AccountTitle, AccountCode, Options, Me.MdiParent, _WarehouseForm.cbCountOnly.Checked, 1)
+            Options.Dispose()
         End With
     End Sub
 
