@@ -32,13 +32,27 @@ Partial Public Class WarehouseShow
         My.Settings.Save()
     End Sub
 
+    Private Shared Function EscapeLike(value As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            ElseIf c = "'"c Then
+                sb.Append("''")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString
+    End Function
+
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
         ' Whitespace-only text clears the filter instead of matching everything through empty
         ' patterns.
         If txtSearch.Text.Trim <> "" Then
             ' Quotes are doubled so the text stays inside the RowFilter string literal.
-            Dim S = Replace(txtSearch.StandardText, "'", "''"), Sd = Replace(txtSearch.StandardTextAndDigit, "'", "''")
-            Dim T = Replace(txtSearch.Text.Trim, "'", "''")
+            Dim S = EscapeLike(txtSearch.StandardText), Sd = EscapeLike(txtSearch.StandardTextAndDigit)
+            Dim T = EscapeLike(txtSearch.Text.Trim)
             ' Text columns match anywhere. The numeric columns are converted to strings and
             ' match only as a prefix.
             dsMain.ViwAccWarehouse.DefaultView.RowFilter = "Description like '%" & Sd & "%' OR " &
@@ -61,7 +75,7 @@ Partial Public Class WarehouseShow
                 "Convert(NetPrice, 'System.String') like '" & T & "%'  OR " &
                 "Convert(Number, 'System.String') like '" & T & "%'  OR " &
                 "DatePer like '%" & T & "%' OR " &
-                "DatePer like '%" & Replace(Common.StrRevBySeparator(txtSearch.Text.Trim, "/"), "'", "''") & "%'"
+                "DatePer like '%" & EscapeLike(Common.StrRevBySeparator(txtSearch.Text.Trim, "/")) & "%'"
         Else
             dsMain.ViwAccWarehouse.DefaultView.RowFilter = String.Empty
         End If
@@ -86,6 +100,7 @@ Partial Public Class WarehouseShow
                 .rbPrintAll.IsChecked = True
             End If
             If .ShowDialog <> Windows.Forms.DialogResult.OK Then
+                pOption.Dispose()
                 Exit Sub
             End If
         End With
@@ -96,7 +111,7 @@ Partial Public Class WarehouseShow
             Dim Title As String = "دفتــر كـــالا"
             ' Index 0 keeps the generic ledger title.
             If .cbWarehouse.SelectedIndex > 0 Then
-                Title = " انبار" & _WarehouseForm.cbWarehouse.SelectedText
+                Title = " انبار" & _WarehouseForm.cbWarehouse.Text
             End If
 
 
@@ -130,6 +145,7 @@ Partial Public Class WarehouseShow
             End If
 
             RDoc.ShowReport(Title, dsMain.ViwAccWarehouse, DateFrom, DateTo, AccTitle, AccCode, pOption, MdiParent, _WarehouseForm.cbCountOnly.Checked, 2)
+            pOption.Dispose()
         End With
 
     End Sub
