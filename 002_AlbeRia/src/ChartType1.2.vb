@@ -19,10 +19,10 @@ Partial Public Class ChartType1
         If Not IsNumeric(miLegendShadowDistValue.Text) Then
             If miLegendShadowDistValue.Text.Trim.Length > 0 Then DalsaTor.Show(MsgNumber)
         Else
-            If Long.Parse(miLegendShadowDistValue.Text) > 100 Then
+            If CDbl(miLegendShadowDistValue.Text) > 100 Then
                 DalsaTor.Show(Msg100)
             Else
-                Chart1.Legends(0).ShadowOffset = CInt(Long.Parse(miLegendShadowDistValue.Text))
+                Chart1.Legends(0).ShadowOffset = CInt(CDbl(miLegendShadowDistValue.Text))
             End If
         End If
     End Sub
@@ -43,7 +43,8 @@ Partial Public Class ChartType1
                                                                                                          miLegendBorderTypeSolid.Click, _
                                                                                                          miLegendBorderTypeDash.Click, _
                                                                                                          miLegendBorderTypeDashDot.Click, _
-                                                                                                         miLegendBorderTypeDashDotDot.Click
+                                                                                                         miLegendBorderTypeDashDotDot.Click, _
+                                                                                                         miLegendBorderTypeDot.Click
         If sender Is miLegendBorderTypeNotSet Then
             Chart1.Legends(0).BorderDashStyle = ChartDashStyle.NotSet
         Else
@@ -120,10 +121,10 @@ Partial Public Class ChartType1
             If miLegendBorderWidthValue.Text.Trim.Length > 0 Then DalsaTor.Show(MsgNumber)
         Else
             ' The border width has its own upper limit of 20, separate from Msg100.
-            If Long.Parse(miLegendBorderWidthValue.Text) > 20 Then
+            If CDbl(miLegendBorderWidthValue.Text) > 20 Then
                 DalsaTor.Show("حداکثر 20 قابل قبول است")
             Else
-                Chart1.Legends(0).BorderWidth = CInt(Long.Parse(miLegendBorderWidthValue.Text))
+                Chart1.Legends(0).BorderWidth = CInt(CDbl(miLegendBorderWidthValue.Text))
             End If
         End If
     End Sub
@@ -170,6 +171,7 @@ Partial Public Class ChartType1
         txt3DInclination.Value = Chart1.ChartAreas(0).Area3DStyle.Inclination
         txt3DPointDepth.Value = Chart1.ChartAreas(0).Area3DStyle.PointDepth
         txt3DPointGap.Value = Chart1.ChartAreas(0).Area3DStyle.PointGapDepth
+        Dim rightAngle As Boolean = Chart1.ChartAreas(0).Area3DStyle.IsRightAngleAxes
         txt3DPerspective.Value = Chart1.ChartAreas(0).Area3DStyle.Perspective
         txt3DRotation.Value = Chart1.ChartAreas(0).Area3DStyle.Rotation
         txt3DWallWidth.Value = Chart1.ChartAreas(0).Area3DStyle.WallWidth
@@ -181,8 +183,8 @@ Partial Public Class ChartType1
             Case LightStyle.Realistic
                 rb3DLightStyleRealistic.Checked = True
         End Select
-        ' Read after the perspective is loaded, because a perspective change unchecks this box.
-        cb3DRightAngle.Checked = Chart1.ChartAreas(0).Area3DStyle.IsRightAngleAxes
+        ' Set after the perspective is loaded, because a perspective change unchecks this box.
+        cb3DRightAngle.Checked = rightAngle
 
         ' The snapshot is taken after the controls are filled, so Tag holds the values the chart
         ' had when the panel opened.
@@ -192,7 +194,9 @@ Partial Public Class ChartType1
         txt3DPerspective.Tag = txt3DPerspective.Value
         txt3DRotation.Tag = txt3DRotation.Value
         txt3DWallWidth.Tag = txt3DWallWidth.Value
-        ' For light style, only the Realistic button's state is kept.
+        ' For light style, each button's state is kept.
+        rb3DLightStyleNone.Tag = rb3DLightStyleNone.Checked
+        rb3DLightStyleSimple.Tag = rb3DLightStyleSimple.Checked
         rb3DLightStyleRealistic.Tag = rb3DLightStyleRealistic.Checked
         cb3DRightAngle.Tag = cb3DRightAngle.Checked
     End Sub
@@ -267,6 +271,8 @@ Partial Public Class ChartType1
             txt3DPerspective.Value = CDec(txt3DPerspective.Tag)
             txt3DRotation.Value = CDec(txt3DRotation.Tag)
             txt3DWallWidth.Value = CDec(txt3DWallWidth.Tag)
+            rb3DLightStyleNone.Checked = CBool(rb3DLightStyleNone.Tag)
+            rb3DLightStyleSimple.Checked = CBool(rb3DLightStyleSimple.Tag)
             rb3DLightStyleRealistic.Checked = CBool(rb3DLightStyleRealistic.Tag)
             ' Set after the perspective, which would otherwise uncheck it again.
             cb3DRightAngle.Checked = CBool(cb3DRightAngle.Tag)
@@ -336,6 +342,6 @@ Partial Public Class ChartType1
     End Sub
 
     Private Sub btnSeriesChartType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeriesChartType.Click
-        cmChartType.Show(btnSeriesChartType.PointToScreen(btnSeriesChartType.Location))
+        cmChartType.Show(btnSeriesChartType.PointToScreen(Drawing.Point.Empty))
     End Sub
 End Class

@@ -266,20 +266,20 @@ Partial Public Class ChartType1
         ' The same limits as the legend's border width.
         If Not IsNumeric(miTitleBorderWidthValue.Text) Then
             If miTitleBorderWidthValue.Text.Trim.Length > 0 Then DalsaTor.Show(MsgNumber)
-        ElseIf Long.Parse(miTitleBorderWidthValue.Text) > 20 Then
+        ElseIf CDbl(miTitleBorderWidthValue.Text) > 20 Then
             DalsaTor.Show("حداکثر 20 قابل قبول است")
         Else
-            Chart1.Titles(0).BorderWidth = CInt(Long.Parse(miTitleBorderWidthValue.Text))
+            Chart1.Titles(0).BorderWidth = CInt(CDbl(miTitleBorderWidthValue.Text))
         End If
     End Sub
 
     Private Sub miTitleShadowDistValue_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miTitleShadowDistValue.TextChanged
         If Not IsNumeric(miTitleShadowDistValue.Text) Then
             If miTitleShadowDistValue.Text.Trim.Length > 0 Then DalsaTor.Show(MsgNumber)
-        ElseIf Long.Parse(miTitleShadowDistValue.Text) > 100 Then
+        ElseIf CDbl(miTitleShadowDistValue.Text) > 100 Then
             DalsaTor.Show(Msg100)
         Else
-            Chart1.Titles(0).ShadowOffset = CInt(Long.Parse(miTitleShadowDistValue.Text))
+            Chart1.Titles(0).ShadowOffset = CInt(CDbl(miTitleShadowDistValue.Text))
         End If
     End Sub
 
