@@ -137,4 +137,26 @@ Public Class LedgerTests
         Assert.Equal({"2 30 0 واريز به بانك", "2 0 30 واريز به بانك"}, Lines(Show))
         Assert.Equal({30D, 30D}, {Value(Show, "lblDebitSum"), Value(Show, "lblCreditSum")})
     End Sub
+
+    ''' <summary>
+    ''' With the sales invoices folded (تركیب فاکتورهای فروش), the general ledger of the cash box
+    ''' folds only lines of one voucher: both vouchers' invoice lines carry RelationID 1, which is
+    ''' numbered per voucher, and each keeps its own amount.
+    ''' </summary>
+    <Fact>
+    Public Sub GeneralLedgerFoldsInvoiceLinesOfOneVoucherOnly()
+        Using Cmd As New SqlCommand("UPDATE AccDocItem SET RelationID = 1, Description = @Desc", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Desc", "فاكتور فروش")
+            Cmd.Connection.Open()
+            Cmd.ExecuteNonQuery()
+            Cmd.Connection.Close()
+        End Using
+        SharedData.AppConfig.Factor.FactorName = "فاكتور فروش"
+        Dim Panel As New LedgerPanel
+        Panel.Show(AccTypes.BookType.TotalBook)
+        Panel.acAccount.SelectedRow = Cash
+        Part(Of Object)(Panel, "cbColapseFactors").IsChecked = True
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Assert.Equal({"1 100 0 فاكتور فروش", "2 0 30 فاكتور فروش"}, Lines(Application.OpenForms.OfType(Of LedgerShow).Single))
+    End Sub
 End Class
