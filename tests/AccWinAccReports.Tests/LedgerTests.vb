@@ -159,4 +159,28 @@ Public Class LedgerTests
         Part(Of Button)(Panel, "btnShow").PerformClick()
         Assert.Equal({"1 100 0 فاكتور فروش", "2 0 30 فاكتور فروش"}, Lines(Application.OpenForms.OfType(Of LedgerShow).Single))
     End Sub
+
+    ''' <summary>
+    ''' The electronic ledger summed per day (به تفکیک روز) at the total level gives every row of one
+    ''' day one number, though a third voucher on the first day puts its own voucher number on some
+    ''' of that day's rows.
+    ''' </summary>
+    <Fact>
+    Public Sub ElectronicLedgerPerDayNumbersEachDayOnce()
+        Using Cmd As New SqlCommand("DECLARE @H bigint; INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (3, '2024-03-21', 1); SET @H = SCOPE_IDENTITY();" &
+                                    "INSERT INTO AccDocItem (HeaderID, TotalID, ControlID, Debit, Credit, Description, ShowOrder) VALUES (@H, @Bank, 0, 5, 0, N'واريز', 1), (@H, @Cash, @Rial, 0, 5, N'واريز', 2)", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Cash", Selected(0))
+            Cmd.Parameters.AddWithValue("@Rial", Selected(1))
+            Cmd.Parameters.AddWithValue("@Bank", Selected(2))
+            Cmd.Connection.Open()
+            Cmd.ExecuteNonQuery()
+            Cmd.Connection.Close()
+        End Using
+        Dim Show As New LedgerElectronic
+        Show.Show()
+        Part(Of Object)(Show, "cbBriefByAcoount").SelectedIndex = 3
+        Part(Of Object)(Show, "cbBriefByDate").SelectedIndex = 2
+        Part(Of Button)(Show, "btnReload").PerformClick()
+        Assert.Equal({"1", "1", "1", "1", "2", "2"}, Lines(Show).Select(Function(l) l.Split(" "c)(0)))
+    End Sub
 End Class
