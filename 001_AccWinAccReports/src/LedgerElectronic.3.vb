@@ -75,12 +75,12 @@ Partial Public Class LedgerElectronic
 
     ''' <summary>
     ''' Filter picks entries before the start date, for the opening balance. Filter1 picks entries
-    ''' within the range. Dates are compared as yyyy/MM/dd strings. A time is added to the end date
-    ''' so entries later on the last day are included. Always returns True.
+    ''' within the range. Dates are compared as yyyy/MM/dd strings. The range ends before the day
+    ''' after the end date, so entries later on the last day are included. Always returns True.
     ''' </summary>
     Public Function ComputeLedgerFilter(ByRef Filter1 As String, ByRef Filter As String) As Boolean
         Filter = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate < '{0}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"))
-        Filter1 = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate between '{0}' AND '{1}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99"))
+        Filter1 = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate >= '{0}' AND DocDate < '{1}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd"))
         Return True
     End Function
 

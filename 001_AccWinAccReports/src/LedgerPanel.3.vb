@@ -263,7 +263,7 @@ Partial Public Class LedgerPanel
         ' the same conditions minus the range. Convert style 111 parses the yyyy/MM/dd text.
         If rbByDate.IsChecked Then
             Filter = Filter1 & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
-            Filter1 &= " AND DocDate >=  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111) AND DocDate <= Convert(datetime,'" & txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+            Filter1 &= " AND DocDate >=  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111) AND DocDate < Convert(datetime,'" & txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd") & "', 111)"
         ElseIf rbByDocNo.IsChecked Then
             Filter = Filter1 & " AND Number < " & txtDocFrom.Value
             Filter1 &= " AND Number >= " & txtDocFrom.Value & " AND Number <=" & txtDocTo.Value
