@@ -245,10 +245,10 @@ Partial Public Class LedgerShow
             fs.ShowDialog(cri.SysName, cri.AccTitle, s, cri.Description)
         Else
             Dim fs As New ShowDocItem
-            If Me.ParentForm IsNot Nothing Then
-                fs.Left = Me.Left + Me.ParentForm.DesktopLocation.X
-            End If
             fs.Left = Me.Left + 30
+            If Me.ParentForm IsNot Nothing Then
+                fs.Left += Me.ParentForm.DesktopLocation.X
+            End If
             fs.Width = Me.Width - 30
             fs.Top = Me.PointToScreen(New Point(1, grdMainNoAutoSize.GetCellDisplayRectangle(0, grdMainNoAutoSize.CurrentRowIndex, True).Top)).Y
 
