@@ -180,4 +180,28 @@ Public Class CostCenterAndDocPrintTests
             IO.File.Delete(File)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The sales invoice list (فهرست فاکتورها، فاکتور فروش) shows a return (برگشتی) of 100 with a 10
+    ''' percent freight as paid -110: the return and its freight both taken off.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoiceListTakesOffAReturnsPercentFreight()
+        Using Cmd As New SqlCommand("INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID, Haml, HamlIsPercent, TaxIns) VALUES (1, 1, @Today, @Cash, 10, 1, 4);" &
+                                    "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (SCOPE_IDENTITY(), @Bank, 1, 100, 100);", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Today", Today)
+            Cmd.Parameters.AddWithValue("@Cash", Selected(0))
+            Cmd.Parameters.AddWithValue("@Bank", Selected(1))
+            Cmd.Connection.Open()
+            Cmd.ExecuteNonQuery()
+            Cmd.Connection.Close()
+        End Using
+        Using Main As New AccWin.MainForm
+            AccWin.Startup.LoadData()
+            Main.Show()
+            Dim List = Main.Child(New FactorList)
+            List.Show(AccTypes.FactorType.Factor)
+            Assert.Equal({"1 -100 -110"}, Rows(Part(Of DataGridView)(List, "grdMain"), "Number", "TotalPrice", "PaiedPrice"))
+        End Using
+    End Sub
 End Class
