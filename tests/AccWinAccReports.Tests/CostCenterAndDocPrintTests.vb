@@ -204,4 +204,34 @@ Public Class CostCenterAndDocPrintTests
             Assert.Equal({"1 -100 -110"}, Rows(Part(Of DataGridView)(List, "grdMain"), "Number", "TotalPrice", "PaiedPrice"))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The sales invoice list, its boxes sent with success (ارسال شده‌ها موفق) and not sent (ارسال نشده‌ها)
+    ''' ticked and sent with failure (ارسال شده ناموفق یا منتظر) not, lists both the invoice sent with success and the one never sent.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoiceListShowsTheSentAndTheNotSentInvoices()
+        Using Cmd As New SqlCommand("INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID, UID, TaxUID) VALUES (1, 1, @Today, @Cash, @UID, N'A1');" &
+                                    "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (SCOPE_IDENTITY(), @Bank, 1, 100, 100);" &
+                                    "INSERT INTO AccFactor ([Type], Number, [Date], PersonTotalID) VALUES (1, 2, @Today, @Cash);" &
+                                    "INSERT INTO AccFactorDetail (FactorID, OrderTotalID, Request, NetPrice, TotalPrice) VALUES (SCOPE_IDENTITY(), @Bank, 1, 50, 50);" &
+                                    "INSERT INTO TaxResults (UID, ReferenceNumber, Status) VALUES (@UID, N'R1', N' SUCCESS');", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Today", Today)
+            Cmd.Parameters.AddWithValue("@Cash", Selected(0))
+            Cmd.Parameters.AddWithValue("@Bank", Selected(1))
+            Cmd.Parameters.AddWithValue("@UID", Guid.NewGuid)
+            Cmd.Connection.Open()
+            Cmd.ExecuteNonQuery()
+            Cmd.Connection.Close()
+        End Using
+        Using Main As New AccWin.MainForm
+            AccWin.Startup.LoadData()
+            Main.Show()
+            Dim List = Main.Child(New FactorList)
+            List.Show(AccTypes.FactorType.Factor)
+            Part(Of Telerik.WinControls.UI.RadCheckBox)(List, "cbTaxSendFailed").Checked = False
+            Part(Of Telerik.WinControls.UI.RadButton)(List, "btnRefresh").PerformClick()
+            Assert.Equal({"1 100", "2 50"}, Rows(Part(Of DataGridView)(List, "grdMain"), "Number", "TotalPrice"))
+        End Using
+    End Sub
 End Class
