@@ -102,7 +102,7 @@ Public Class POSData
 
 
     Public Function GetCount(ByRef SumValues As Decimal, Optional ByVal WhereStr As String = Nothing) As Integer
-        Dim myCmd As New SqlCommand("SELECT Count(*) as Total, CAST(Sum(Request) as DECIMAL) as SumValues FROM POSDetail WITH(NOLOCK)", Me.myConnection)
+        Dim myCmd As New SqlCommand("SELECT Count(*) as Total, Sum(Request) as SumValues FROM POSDetail WITH(NOLOCK)", Me.myConnection)
         myCmd.CommandTimeout = myCmd.Connection.ConnectionTimeout
         Dim myRow As SqlDataReader
 
@@ -120,7 +120,7 @@ Public Class POSData
                 If myRow.IsDBNull(1) Then
                     SumValues = 0
                 Else
-                    SumValues = myRow.GetDecimal(1)
+                    SumValues = Convert.ToDecimal(myRow.GetValue(1))
                 End If
 
                 If myRow.IsDBNull(0) Then
