@@ -321,18 +321,18 @@ Partial Public Class SellFactor
                             Doc.Debit = Math.Round(tr.AccSellFactorRow.AvarezSeller * tr.Weigh * tr.AccSellFactorRow.BuyPrice / 100, AccTools.SharedData.AppConfig.Company.Decimals)
                         End If
                         Doc.Credit = 0
-                        If AccTools.SharedData.AppConfig.Company.SellFactor.CCBuyerDoc <> 2 Then
+                        If AccTools.SharedData.AppConfig.Company.SellFactor.CCSellerDoc <> 1 Then
                             If AccTools.SharedData.AppConfig.Company.SellFactor.CreateCostCenter Then
                                 Doc.CostCenter = FindCostCenter(tr.AccSellFactorRow.BuyType, tr.AccSellFactorRow.BuyTime)
                             Else
-                                Doc.CostCenter = .BuyerCostCenter
+                                Doc.CostCenter = .SellerCostCenter
                             End If
                         Else
                             Doc.CostCenter = 0
                         End If
 
-                        If AccTools.SharedData.AppConfig.Company.SellFactor.PrjBuyerDoc <> 2 Then
-                            Doc.Project = .BuyerProject
+                        If AccTools.SharedData.AppConfig.Company.SellFactor.PrjSellerDoc <> 1 Then
+                            Doc.Project = .SellerProject
                         Else
                             Doc.Project = 0
                         End If
