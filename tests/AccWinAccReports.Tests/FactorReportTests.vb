@@ -78,6 +78,34 @@ Public Class FactorReportTests
     End Sub
 
     ''' <summary>
+    ''' The invoice report printed in the grid's order (مطابق جدول), as it opens sorted by date,
+    ''' return and number, previews yesterday's return before today's two invoices.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoiceReportPrintsInTheGridsOrder()
+        Dim Panel As New FactorPanel
+        Panel.Show()
+        Part(Of CheckBox)(Panel, "cbUseFactors").Checked = True
+        Part(Of CheckBox)(Panel, "cbUseReturns").Checked = True
+        Part(Of AccDateFull)(Panel, "txtDateFrom").GeorgianValue = Today.AddDays(-1)
+        Part(Of AccDateFull)(Panel, "txtDateTo").GeorgianValue = Today
+        Part(Of Button)(Panel, "btnAll").PerformClick()
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Dim Report = Application.OpenForms.OfType(Of FactorReport).Single
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Dlg In Application.OpenForms.OfType(Of PrinterOptions).ToList
+                                        Dlg.rbSortAsGrid.IsChecked = True
+                                        CType(Dlg.Controls.Find("btnOk", True)(0), Button).PerformClick()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Part(Of Button)(Report, "btnPrint").PerformClick()
+        Answer.Stop()
+        Assert.Equal({"3", "1", "1", "2"}, Rows(ReportGrid(Application.OpenForms.OfType(Of FactorReportPrint).Single, "CrystalReportViewer2"), "Number"))
+    End Sub
+
+    ''' <summary>
     ''' The sales invoice list (فهرست فاکتورها، فاکتور فروش), opened in the main window as its menu
     ''' opens it, shows today's two invoices with their buyers and totals, and its current invoice
     ''' opens in the invoice print window and is drawn there, all with no error shown.
