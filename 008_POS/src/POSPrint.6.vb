@@ -514,7 +514,7 @@ Partial Public Class POSPrint
     ''' </summary>
     Private Function FontToStr(fnt As Font) As String
 
-        Return fnt.Name & ";" & fnt.Size.ToString & ";" & fnt.Style.ToString & ";" &
+        Return fnt.Name & ";" & fnt.Size.ToString & ";" & If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & ";" &
                            fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
 
     End Function

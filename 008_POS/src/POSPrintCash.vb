@@ -1198,7 +1198,7 @@ XCheck:
         Return True
     End Function
     Private Function FontToStr(fnt As Font) As String
-        Return fnt.Name & ";" & fnt.Size.ToString & ";" & fnt.Style.ToString & ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
+        Return fnt.Name & ";" & fnt.Size.ToString & ";" & If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
     End Function
 
     ''' <summary>

@@ -1484,7 +1484,7 @@ Public Class POSPrintCashList
     ''' </summary>
     Private Function FontToStr(fnt As Font) As String
         Return fnt.Name & ";" & fnt.Size.ToString() & ";" &
-                fnt.Style.ToString() & ";" & fnt.Unit.ToString() & ";" &
+                If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & ";" & fnt.Unit.ToString() & ";" &
                 fnt.GdiCharSet.ToString()
     End Function
     ''' <summary>

@@ -1476,7 +1476,7 @@ Public Class POSPrintList
     ''' </summary>
     Private Function FontToStr(ByVal fnt As Font) As String
         Return fnt.Name & ";" & fnt.Size.ToString & ";" & _
-            fnt.Style.ToString & ";" & _
+            If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & ";" & _
             fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
     End Function
 

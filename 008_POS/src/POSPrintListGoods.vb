@@ -1431,7 +1431,7 @@ Public Class POSPrintListGoods
     ''' the title font gives "B Titr;18;Bold;Point;1".
     ''' </summary>
     Private Function FontToStr(fnt As Font) As String
-        Return fnt.Name & ";" & fnt.Size.ToString & ";" & fnt.Style.ToString & ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
+        Return fnt.Name & ";" & fnt.Size.ToString & ";" & If(fnt.Style.ToString.Contains(","), CInt(fnt.Style).ToString, fnt.Style.ToString) & ";" & fnt.Unit.ToString & ";" & fnt.GdiCharSet.ToString
     End Function
     ''' <summary>
     ''' CSng and CByte parse with the current culture, and the style and unit are parsed by enum
