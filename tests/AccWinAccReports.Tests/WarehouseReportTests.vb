@@ -108,4 +108,40 @@ Public Class WarehouseReportTests
             Show.Dispose()
         Next
     End Sub
+
+    ''' <summary>
+    ''' The search (جستجو) of the receipts list, by a word of the receipt's description, selects
+    ''' the receipt's lines.
+    ''' </summary>
+    <Fact>
+    Public Sub InOutSearchByDescriptionSelectsTheReceipt()
+        Using Cmd As New SqlCommand("UPDATE AccWarehouse SET Description = N'cash buy' WHERE Number = 1", PublicValues.GetConnection())
+            Cmd.Connection.Open() : Cmd.ExecuteNonQuery() : Cmd.Connection.Close()
+        End Using
+        Dim Panel As New WarehouseInOutPanel
+        Panel.Show()
+        Part(Of Button)(Panel, "btnShow").PerformClick()
+        Dim Show = Application.OpenForms.OfType(Of WarehouseInOutShow).Single
+        Dim Answer As New Timer With {.Interval = 100}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Dlg In Application.OpenForms.OfType(Of WarehouseSearch).ToList
+                                        Part(Of TextBox)(Dlg, "txtDescription").Text = "cash"
+                                        Part(Of Button)(Dlg, "btnShow").PerformClick()
+                                    Next
+                                End Sub
+        Answer.Start()
+        Part(Of Object)(Show, "btnSearch").PerformClick()
+        Answer.Stop()
+        Assert.Equal({"31", "32"}, From r In Part(Of DataGridView)(Show, "grdMain").Rows.Cast(Of DataGridViewRow)
+                                   Let v = CType(r.DataBoundItem, DataRowView) Where CBool(v("Selected")) Select CStr(v("Code")))
+    End Sub
+
+    ''' <summary>
+    ''' The remainder of the screw over all warehouses, up to today, is what came in less what went
+    ''' out (10 - 4 = 6), as no form moves it between warehouses.
+    ''' </summary>
+    <Fact>
+    Public Sub RemainderOfAllWarehousesIsInLessOut()
+        Assert.Equal(6D, Warehouse.GetRemainder(Screw, Today, 0))
+    End Sub
 End Class
