@@ -46,6 +46,13 @@ Public Class WarehouseReportTests
         Return Names.Select(Function(n) Part(Of DorraTia.AccRialLabel)(Show, n).Value).ToArray
     End Function
 
+    ''' <summary>Changes the company's data as a user's earlier entry would have.</summary>
+    Private Shared Sub Execute(ByVal Sql As String)
+        Using Cmd As New SqlCommand(Sql, PublicValues.GetConnection())
+            Cmd.Connection.Open() : Cmd.ExecuteNonQuery() : Cmd.Connection.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The goods book (گزارش انبار) of the screw lists its receipt and issue with the running
     ''' remainder, and at its last line shows the sums in (10) and out (4), the remainder (6) and
@@ -115,9 +122,7 @@ Public Class WarehouseReportTests
     ''' </summary>
     <Fact>
     Public Sub InOutSearchByDescriptionSelectsTheReceipt()
-        Using Cmd As New SqlCommand("UPDATE AccWarehouse SET Description = N'cash buy' WHERE Number = 1", PublicValues.GetConnection())
-            Cmd.Connection.Open() : Cmd.ExecuteNonQuery() : Cmd.Connection.Close()
-        End Using
+        Execute("UPDATE AccWarehouse SET Description = N'cash buy' WHERE Number = 1")
         Dim Panel As New WarehouseInOutPanel
         Panel.Show()
         Part(Of Button)(Panel, "btnShow").PerformClick()
@@ -143,5 +148,19 @@ Public Class WarehouseReportTests
     <Fact>
     Public Sub RemainderOfAllWarehousesIsInLessOut()
         Assert.Equal(6D, Warehouse.GetRemainder(Screw, Today, 0))
+    End Sub
+
+    ''' <summary>
+    ''' The goods' benefit (سود کالاها) by warehouse issues, from yesterday's receipt on, counts the
+    ''' goods given out: 2.5 screws and 1 nut.
+    ''' </summary>
+    <Fact>
+    Public Sub BenefitCountsTheGoodsGivenOut()
+        Execute("UPDATE AccWarehouseDetails SET Request = 2.5, TotalPrice = 300 WHERE Request = 4")
+        Dim Show As New WareTotalBenefit
+        Show.Show(WareTotalBenefit.SellPriceType.WareOut)
+        Part(Of Object)(Show, "txtDateFrom").DateValue = New DorraTia.PersianDate(Today.AddDays(-1))
+        Part(Of Object)(Show, "btnRefresh").PerformClick()
+        Assert.Equal(3.5D, Part(Of DorraTia.AccRialLabel)(Show, "lblCountSum").Value)
     End Sub
 End Class
