@@ -18,13 +18,14 @@ Partial Public Class DocsShow
     End Sub
 
     ''' <summary>
-    ''' Doubles each single quote so a quote typed by the user stays inside the RowFilter string
-    ''' literal instead of closing it, e.g. O'Neil becomes O''Neil. Nothing is returned unchanged
-    ''' and concatenates as an empty string.
+    ''' Brackets the LIKE wildcards * and % and the brackets themselves, and doubles each single
+    ''' quote so a quote typed by the user stays inside the RowFilter string literal instead of
+    ''' closing it, e.g. O'Neil becomes O''Neil. Nothing is returned unchanged and concatenates as
+    ''' an empty string.
     ''' </summary>
     Private Shared Function EscapeFilterValue(ByVal value As String) As String
         If value Is Nothing Then Return value
-        Return value.Replace("'", "''")
+        Return WarehouseInOutShow.EscapeLike(value).Replace("'", "''")
     End Function
 
     ''' <summary>
