@@ -71,8 +71,8 @@ Public Class ChequeReport
             If PanelForm.rbDateRange.IsChecked Then
                 ' SQL Server convert style 111 reads yyyy/mm/dd, which matches the format
                 ' passed to ToString.
-                filter2 = " ChequeDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)" &
-                    " AND ChequeDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                filter2 = " ChequeDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" &
+                    " AND ChequeDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
             Else
                 filter2 = " 1=1 "
             End If
@@ -288,8 +288,8 @@ Public Class ChequeReport
             Dim filter2 As String = String.Empty
             Dim filter3 As String = String.Empty
             If .rbDateRange.IsChecked Then
-                filter2 = " ChequeDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)" &
-                    " AND ChequeDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                filter2 = " ChequeDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" &
+                    " AND ChequeDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
             Else
                 filter2 = " 1=1 "
             End If
@@ -472,8 +472,8 @@ Public Class ChequeReport
                 fil = "Type=2"
             End If
             If PanelForm.rbDateRange.IsChecked Then
-                fil &= " AND FormDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)" &
-                    " AND FormDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                fil &= " AND FormDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" &
+                    " AND FormDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
             End If
 
             Dim fcc = "CostCenter is null OR  CostCenter > -1"
@@ -607,8 +607,8 @@ Public Class ChequeReport
                 fil = "Type=2"
             End If
             If PanelForm.rbDateRange.IsChecked Then
-                fil &= " AND FormDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)" &
-                    " AND FormDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99") & "', 111)"
+                fil &= " AND FormDate >=  Convert(datetime,'" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" &
+                    " AND FormDate <= Convert(datetime,'" & .txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd 23:59.99", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
             End If
 
             Dim fcc = "CostCenter is null OR  CostCenter > -1"
