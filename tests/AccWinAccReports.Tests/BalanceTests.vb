@@ -29,4 +29,27 @@ Public Class BalanceTests
             End Using
         End Using
     End Sub
+
+    ''' <summary>A balance by date up to today holds a voucher written late today (21:30) in its totals.</summary>
+    <Fact>
+    Public Sub BalanceByDateHoldsTheLastDaysLateVoucher()
+        Using Cmd As New SqlCommand("DECLARE @H bigint; INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (2, @Late, 1); SET @H = SCOPE_IDENTITY();" &
+                                    "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT @H, ID, CASE Code WHEN '11' THEN 50 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 50 END FROM AccTotal", PublicValues.GetConnection())
+            Cmd.Parameters.AddWithValue("@Late", Today.AddHours(21.5))
+            Cmd.Connection.Open()
+            Cmd.ExecuteNonQuery()
+            Cmd.Connection.Close()
+        End Using
+        Using Panel As New BalancePanel
+            Panel.Show(AccTypes.BookType.BkTarazKol)
+            CType(Panel.Controls.Find("rbByDate", True)(0), Object).IsChecked = True
+            CType(Panel.Controls.Find("txtDateTo", True)(0), Object).DateValue = New DorraTia.PersianDate(Today)
+            CType(Panel.Controls.Find("btnShow", True)(0), Object).PerformClick()
+            Using Show = Application.OpenForms.OfType(Of BalanceShow).Single
+                Dim Grid = CType(Show.Controls.Find("grdMainNoAutoSize", True)(0), DataGridView)
+                Dim Cash = Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)).Single(Function(r) CStr(r("AccCode")).Trim = "11")
+                Assert.Equal(150D, CDec(Cash("Debit")))
+            End Using
+        End Using
+    End Sub
 End Class
