@@ -30,9 +30,11 @@ Public Class BalanceTests
         End Using
     End Sub
 
-    ''' <summary>A balance by date up to today holds a voucher written late today (21:30) in its totals.</summary>
-    <Fact>
-    Public Sub BalanceByDateHoldsTheLastDaysLateVoucher()
+    ''' <summary>
+    ''' The balance panel set by date up to today (as a picked date: midnight), after a voucher
+    ''' (11 debit 50, 21 credit 50) written late today, at 21:30.
+    ''' </summary>
+    Private Shared Function PanelWithLateVoucher() As BalancePanel
         Using Cmd As New SqlCommand("DECLARE @H bigint; INSERT INTO AccDocHeader (Number, DocDate, Flags) VALUES (2, @Late, 1); SET @H = SCOPE_IDENTITY();" &
                                     "INSERT INTO AccDocItem (HeaderID, TotalID, Debit, Credit) SELECT @H, ID, CASE Code WHEN '11' THEN 50 ELSE 0 END, CASE Code WHEN '11' THEN 0 ELSE 50 END FROM AccTotal", PublicValues.GetConnection())
             Cmd.Parameters.AddWithValue("@Late", Today.AddHours(21.5))
@@ -40,16 +42,35 @@ Public Class BalanceTests
             Cmd.ExecuteNonQuery()
             Cmd.Connection.Close()
         End Using
-        Using Panel As New BalancePanel
-            Panel.Show(AccTypes.BookType.BkTarazKol)
-            CType(Panel.Controls.Find("rbByDate", True)(0), Object).IsChecked = True
-            CType(Panel.Controls.Find("txtDateTo", True)(0), Object).DateValue = New DorraTia.PersianDate(Today)
+        Dim Panel As New BalancePanel
+        Panel.Show(AccTypes.BookType.BkTarazKol)
+        CType(Panel.Controls.Find("rbByDate", True)(0), Object).IsChecked = True
+        CType(Panel.Controls.Find("txtDateTo", True)(0), Object).DateValue = New DorraTia.PersianDate(Today)
+        Return Panel
+    End Function
+
+    ''' <summary>The cash account's row of a balance list: both vouchers' debits, 100 and the late 50.</summary>
+    Private Shared Function CashDebit(ByVal Grid As DataGridView) As Decimal
+        Return CDec(Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)).Single(Function(r) CStr(r("AccCode")).Trim = "11")("Debit"))
+    End Function
+
+    ''' <summary>Shown by date up to today, the balance holds the voucher written late today.</summary>
+    <Fact>
+    Public Sub BalanceByDateHoldsTheLastDaysLateVoucher()
+        Using Panel = PanelWithLateVoucher()
             CType(Panel.Controls.Find("btnShow", True)(0), Object).PerformClick()
             Using Show = Application.OpenForms.OfType(Of BalanceShow).Single
-                Dim Grid = CType(Show.Controls.Find("grdMainNoAutoSize", True)(0), DataGridView)
-                Dim Cash = Grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CType(r.DataBoundItem, DataRowView)).Single(Function(r) CStr(r("AccCode")).Trim = "11")
-                Assert.Equal(150D, CDec(Cash("Debit")))
+                Assert.Equal(150D, CashDebit(CType(Show.Controls.Find("grdMainNoAutoSize", True)(0), DataGridView)))
             End Using
+        End Using
+    End Sub
+
+    ''' <summary>Printed from its panel by date up to today, the balance holds the voucher written late today.</summary>
+    <Fact>
+    Public Sub PrintedBalanceByDateHoldsTheLastDaysLateVoucher()
+        Using Panel = PanelWithLateVoucher()
+            AnsweringPrintOptions(Sub() CType(Panel.Controls.Find("btnPrint", True)(0), Object).PerformClick())
+            Assert.Equal(150D, CashDebit(ReportGrid(Application.OpenForms.OfType(Of BalancePrint).Single, "CrystalReportViewer")))
         End Using
     End Sub
 End Class
