@@ -155,13 +155,13 @@ Public Class BalanceCostCenterPanel
         ' Dates and document numbers are always both sent. @ByDate decides which pair the
         ' procedures use.
         Me.daBalanceCostCenterReport.SelectCommand.Parameters("@StartDate").Value = txtDateFrom.DateValue.GeorgianValue
-        ' The end bound is the chosen day plus 71999.9 seconds. For a 00:00 date this gives
-        ' 19:59:59.9 on the same day. Anything stamped later that day falls outside the range.
-        Me.daBalanceCostCenterReport.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(71999.9)
+        ' The end bound is the chosen day plus 86399.9 seconds. For a 00:00 date this gives
+        ' 23:59:59.9 on the same day, so everything stamped that day falls inside the range.
+        Me.daBalanceCostCenterReport.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(86399.9)
         Me.daBalanceCostCenterReport.SelectCommand.Parameters("@StartNum").Value = txtDocFrom.Value
         Me.daBalanceCostCenterReport.SelectCommand.Parameters("@EndNum").Value = txtDocTo.Value
         Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@StartDate").Value = txtDateFrom.DateValue.GeorgianValue
-        Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(71999.9)
+        Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@EndDate").Value = txtDateTo.DateValue.GeorgianValue.AddSeconds(86399.9)
         Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@StartNum").Value = txtDocFrom.Value
         Me.daBalanceCostCenterReportInitial.SelectCommand.Parameters("@EndNum").Value = txtDocTo.Value
         If cbPermanent.Checked Then
