@@ -24,6 +24,7 @@ Public Class Warehouse8ColBalancePrint
         ReportObj.SetDataSource(AccDt)
 
         Dim I As Integer = 0
+        Dim PrevMatched As Boolean = False
         If AccDt.DefaultView.Sort.Trim <> String.Empty Then
             Dim Fld As CrystalDecisions.CrystalReports.Engine.FieldDefinition
             ' The sort text is split on spaces, so each column name and each ASC/DESC keyword
@@ -39,14 +40,15 @@ Public Class Warehouse8ColBalancePrint
                 If Part = "DESC" Then
                     Try
                         ' DESC applies to the field placed just before it, at I - 1. A DESC with
-                        ' no preceding field is ignored by the empty catch.
-                        ReportObj.DataDefinition.SortFields(I - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                        ' no preceding report field is ignored.
+                        If PrevMatched Then ReportObj.DataDefinition.SortFields(I - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
                     Catch ex As Exception
                     End Try
                 Else
                     ' Names are looked up in upper case. A name with no matching report field is
                     ' skipped, so it takes no sort slot.
                     Fld = ReportObj.Database.Tables(0).Fields(Part)
+                    PrevMatched = Fld IsNot Nothing
                     If Fld IsNot Nothing Then
                         Try
                             ReportObj.DataDefinition.SortFields(I).Field = Fld
