@@ -18,6 +18,7 @@ Public Class PhoneBookPrint
 
         CurrentReport.SetDataSource(dt)
         Dim SortIndex As Integer = 0
+        Dim PrevMatched As Boolean = False
         Dim SortFieldArr As String()
         ' Without the grid option, or when the grid has no sort, the report sorts by Title alone.
         If Options.rbSortAsGrid.IsChecked AndAlso dt.DefaultView.Sort.Trim <> String.Empty Then
@@ -39,12 +40,13 @@ Public Class PhoneBookPrint
             ' DataView.Sort puts DESC after its field, so it sets the direction of the sort field
             ' assigned just before.
             If fld = "DESC" Then
-                CurrentReport.DataDefinition.SortFields(SortIndex - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
+                If PrevMatched Then CurrentReport.DataDefinition.SortFields(SortIndex - 1).SortDirection = CrystalDecisions.Shared.SortDirection.DescendingOrder
             Else
                 Dim fld1 As CrystalDecisions.CrystalReports.Engine.FieldDefinition
                 ' Only fields of the first report table can be matched. A name that returns
                 ' Nothing is skipped and does not use up a sort slot.
                 fld1 = CurrentReport.Database.Tables(0).Fields(fld)
+                PrevMatched = fld1 IsNot Nothing
                 If fld1 IsNot Nothing Then
                     CurrentReport.DataDefinition.SortFields(SortIndex).Field = fld1
                     SortIndex += 1
