@@ -54,7 +54,7 @@ Public Class Warehouse8ColBalancePrint
                             ReportObj.DataDefinition.SortFields(I).Field = Fld
                             I += 1
                         Catch ex As Exception
-                            I -= 1
+                            Exit For
                         End Try
                     End If
                 End If
