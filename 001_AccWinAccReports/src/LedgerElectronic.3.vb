@@ -79,8 +79,8 @@ Partial Public Class LedgerElectronic
     ''' after the end date, so entries later on the last day are included. Always returns True.
     ''' </summary>
     Public Function ComputeLedgerFilter(ByRef Filter1 As String, ByRef Filter As String) As Boolean
-        Filter = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate < '{0}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"))
-        Filter1 = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate >= '{0}' AND DocDate < '{1}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd"), txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd"))
+        Filter = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate < '{0}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
+        Filter1 = String.Format("NOT TotalID is null AND ID>0 and Flags <> 0 AND DocDate >= '{0}' AND DocDate < '{1}'", txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture), txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture))
         Return True
     End Function
 
