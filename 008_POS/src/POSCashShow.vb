@@ -14,8 +14,8 @@ Public Class POSCashShow
             Dim Criteria As String = "1=1"
             If Not PanelForm Is Nothing Then
                 If PanelForm.rbByDate.Checked Then _
-                    Criteria = Criteria & " AND CashDate >=  Convert(datetime,'" & PanelForm.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111) " &
-                        " AND CashDate <= Convert(datetime,'" & PanelForm.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+                    Criteria = Criteria & " AND CashDate >=  Convert(datetime,'" & PanelForm.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) " &
+                        " AND CashDate <= Convert(datetime,'" & PanelForm.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
 
                 If PanelForm.cbCashNames.Text.Trim.Length > 0 Then _
                 Criteria = Criteria & " AND CashName = N'" & Replace(PanelForm.cbCashNames.Text.Trim, "'", "''") & "'"

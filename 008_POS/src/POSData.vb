@@ -181,12 +181,12 @@ Public Class POSData
 
     'Overload: Get Total Count On Specified Date And SumValue
     Public Function GetCount(ByRef SumValues As Decimal, ByVal TheDate As Date) As Integer
-        Return GetCount(SumValues, "[Date]= Convert(datetime,'" + TheDate.ToString("yyyy/MM/dd") + "', 111)")
+        Return GetCount(SumValues, "[Date]= Convert(datetime,'" + TheDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) + "', 111)")
     End Function
 
     'Overload: Get Total Count Upto Specified Date And SumValue
     Public Function GetCountUpto(ByRef SumValues As Decimal, ByVal TheDate As Date) As Integer
-        Return GetCount(SumValues, "[Date]<= Convert(datetime,'" + TheDate.ToString("yyyy/MM/dd") + "', 111)")
+        Return GetCount(SumValues, "[Date]<= Convert(datetime,'" + TheDate.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) + "', 111)")
     End Function
     Public Sub FindByID(ByVal ID As Long, ByVal ds As dsPOS)
         Dim myCmd As New SqlCommand("", Me.Connection)
@@ -867,7 +867,7 @@ Public Class POSData
             ds.POSDetail.Clear()
             ds.POSMain.Clear()
 
-            myCmd.CommandText = "SELECT * FROM POSMain WITH(NOLOCK) where [Date] >  Convert(datetime,'" + DateFrom.ToString("yyyy/MM/dd") + "', 111) AND [Date] <=  Convert(datetime,'" + DateTo.ToString("yyyy/MM/dd") + "', 111) "
+            myCmd.CommandText = "SELECT * FROM POSMain WITH(NOLOCK) where [Date] >  Convert(datetime,'" + DateFrom.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) + "', 111) AND [Date] <=  Convert(datetime,'" + DateTo.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) + "', 111) "
 
             If POSNumbers.Trim.Length > 0 Then
                 myCmd.CommandText &= " AND POSNo in (" & POSNumbers & ")"

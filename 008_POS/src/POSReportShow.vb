@@ -29,7 +29,7 @@ Public Class POSReportShow
                 ' zero or less.
                 If _PanelForm.cbNewOnly.Checked Then Filter &= " AND ((CashIDPay is null and CashIDPos is null and CashIDCredit is null) or (CashIDPay <= 0 and CashIDPos <= 0 and CashIDCredit <= 0))"
                 ' Dates are sent as yyyy/MM/dd, which SQL Server style 111 reads back.
-                If _PanelForm.rbByDate.Checked Then Filter &= " AND CashDate >=  Convert(datetime,'" & _PanelForm.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111) AND CashDate <= Convert(datetime,'" & _PanelForm.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
+                If _PanelForm.rbByDate.Checked Then Filter &= " AND CashDate >=  Convert(datetime,'" & _PanelForm.txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND CashDate <= Convert(datetime,'" & _PanelForm.txtDateTo.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
                 If _PanelForm.rbByDocNo.Checked Then Filter &= " AND Number >= " & CType(_PanelForm.txtDocFrom.Value, String) & " AND Number <=" & CType(_PanelForm.txtDocTo.Value, String)
                 If _PanelForm.cbCashNames.Text.Trim.Length > 0 Then Filter &= " AND CashName = N'" & _PanelForm.cbCashNames.Text.Trim.Replace("'", "''") & "'"
             Else
