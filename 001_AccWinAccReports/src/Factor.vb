@@ -1532,28 +1532,6 @@ Public Class Factor
         End Try
     End Function
 
-    Private Shared Function ExecuteIdentitySQL(ByVal SQLCmd As String) As Object
-        Dim cmd As New SqlCommand(SQLCmd & "; SELECT SCOPE_IDENTITY()", SharedData.MainConnection)
-        cmd.CommandTimeout = cmd.Connection.ConnectionTimeout
-        Dim OpenConnection As Boolean = False
-        If SharedData.MainConnection.State = ConnectionState.Closed Then
-            SharedData.MainConnection.Open()
-            OpenConnection = True
-        End If
-        Try
-            Dim res As Object = cmd.ExecuteScalar
-            If res Is DBNull.Value Then Return Nothing
-            Return res
-        Catch ex As Exception
-            ReportErrors(ex, "", True)
-            Return Nothing
-        Finally
-            If OpenConnection Then
-                SharedData.MainConnection.Close()
-            End If
-        End Try
-    End Function
-
     Public Shared Function DeleteDocs(ByVal FactorFrom As Long, ByVal FactorTo As Long, ByVal Types As String) As Integer
         Dim res As Integer = ExecuteSQL("delete AccDocItem where RelationTable in (12,13) and RelationTableID in (Select ID from AccFactorDetail where FactorID in (Select ID from AccFactor where Type in (" & Types & ") AND Number Between " & FactorFrom & " and " & FactorTo & " ))")
         ExecuteSQL("update AccFactorDetail set DocItemID=0,DocItemRelationID=0 where (DocItemID<>0 or DocItemRelationID<>0) and FactorID in (Select ID from AccFactor where Type in (" & Types & ") AND Number Between " & FactorFrom & " and " & FactorTo & " )")
@@ -1646,8 +1624,8 @@ Public Class Factor
                      "" & .Setm.ToString & "," & .CapNaghdi.ToString & "," & .InspNesieh.ToString & "," & .TvopPaiedTax.ToString & "," & .Tax17.ToString & ",'" & SqlText(.Cdcn) & "'," & .Cdcd.ToString & "," & .Tonw.ToString & "," & .Torv.ToString & "," & .Tocv.ToString & "," & _
                      "'" & .UID.ToString & "','" & SqlText(.ReferenceNumber.ToString) & "',Convert(datetime, '" & Date.Now.ToString("yyyy/MM/dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', 111)," & PublicValues.CurUser.ID & ")"
 
-                Dim HeaderLogID As Object = ExecuteIdentitySQL(QueryStr)
-                Dim UpdatedRows As Integer = IIf(HeaderLogID Is Nothing, 0, 1)
+                Dim HeaderLogID As Integer = ExecuteCountSQL(QueryStr & "; SELECT SCOPE_IDENTITY()")
+                Dim UpdatedRows As Integer = IIf(HeaderLogID = 0, 0, 1)
                 If UpdatedRows > 0 Then
                     Dim BodyRow As FactorBodyRow
                     For Each BodyRow In HeaderRow.GetFactorBodyRows

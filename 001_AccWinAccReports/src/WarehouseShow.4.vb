@@ -32,27 +32,13 @@ Partial Public Class WarehouseShow
         My.Settings.Save()
     End Sub
 
-    Private Shared Function EscapeLike(value As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In value
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            ElseIf c = "'"c Then
-                sb.Append("''")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString
-    End Function
-
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
         ' Whitespace-only text clears the filter instead of matching everything through empty
         ' patterns.
         If txtSearch.Text.Trim <> "" Then
             ' Quotes are doubled so the text stays inside the RowFilter string literal.
-            Dim S = EscapeLike(txtSearch.StandardText), Sd = EscapeLike(txtSearch.StandardTextAndDigit)
-            Dim T = EscapeLike(txtSearch.Text.Trim)
+            Dim S = WarehouseInOutShow.EscapeLike(txtSearch.StandardText).Replace("'", "''"), Sd = WarehouseInOutShow.EscapeLike(txtSearch.StandardTextAndDigit).Replace("'", "''")
+            Dim T = WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''")
             ' Text columns match anywhere. The numeric columns are converted to strings and
             ' match only as a prefix.
             dsMain.ViwAccWarehouse.DefaultView.RowFilter = "Description like '%" & Sd & "%' OR " &
@@ -75,7 +61,7 @@ Partial Public Class WarehouseShow
                 "Convert(NetPrice, 'System.String') like '" & T & "%'  OR " &
                 "Convert(Number, 'System.String') like '" & T & "%'  OR " &
                 "DatePer like '%" & T & "%' OR " &
-                "DatePer like '%" & EscapeLike(Common.StrRevBySeparator(txtSearch.Text.Trim, "/")) & "%'"
+                "DatePer like '%" & WarehouseInOutShow.EscapeLike(Common.StrRevBySeparator(txtSearch.Text.Trim, "/")).Replace("'", "''") & "%'"
         Else
             dsMain.ViwAccWarehouse.DefaultView.RowFilter = String.Empty
         End If
