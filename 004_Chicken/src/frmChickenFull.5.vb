@@ -149,7 +149,8 @@ Partial Public Class frmChickenFull
             If .RowState <> DataRowState.Unchanged AndAlso ModifyType = 0 Then ModifyType = 2
             ' DocHeaderID is assigned after ModifyType is settled, so it does not count as a
             ' change.
-            .DocHeaderID = DataObj.AddDocHeader(CInt(NumDocNumber.Value), dsMain)
+            Dim NewDocHeaderID As Long = DataObj.AddDocHeader(CInt(NumDocNumber.Value), dsMain)
+            If .DocHeaderID <> NewDocHeaderID Then .DocHeaderID = NewDocHeaderID
             If .BuyerPaid <> cbBuyerPaid.Checked Then .BuyerPaid = cbBuyerPaid.Checked
             If .SellerPaid <> cbSellerPaid.Checked Then .SellerPaid = cbSellerPaid.Checked
             If .IsPermanent <> cbIsPermanent.Checked Then .IsPermanent = cbIsPermanent.Checked
@@ -163,7 +164,7 @@ Partial Public Class frmChickenFull
             ModifyType = 3
             Return False
         End If
-        UpdateActiveRow(ModifyType)
+        If Not UpdateActiveRow(ModifyType) Then Return False
         With ActiveRow
             If cbCanceled.Checked AndAlso .CancelDate.ToString("yyyy/MM/dd") <> txtCancelDate.DateValue.GeorgianValue.ToString("yyyy/MM/dd") Then .CancelDate = CDate(txtCancelDate.DateValue.GeorgianValue.ToString("yyyy/MM/dd"))
 
@@ -234,7 +235,7 @@ Partial Public Class frmChickenFull
                         ' The new relation must exceed both the stored maximum and every relation
                         ' already on the header's rows in memory, including unsaved ones. For
                         ' example, a stored maximum of 5 and a local row with 7 give 8.
-                        .DocItemRelationID = DocObj.GetMaxRelationID(.DocItemID) + 1
+                        .DocItemRelationID = DocObj.GetMaxRelationID(drItem.HeaderID) + 1
                         For Each drItemi As dsChicken.AccDocItemRow In .AccDocItemRow.AccDocHeaderRow.GetAccDocItemRows
                             If .DocItemRelationID <= drItemi.RelationID Then .DocItemRelationID = drItemi.RelationID + 1
                         Next
@@ -264,8 +265,8 @@ Partial Public Class frmChickenFull
                 ' The same rule applies here: above the stored maximum and above every relation on
                 ' the header's rows in memory.
                 .DocItemRelationID = DocObj.GetMaxRelationID(.DocHeaderID) + 1
-                If Not .AccDocItemRow.AccDocHeaderRow Is Nothing Then
-                    For Each drItemi As dsChicken.AccDocItemRow In .AccDocItemRow.AccDocHeaderRow.GetAccDocItemRows
+                If Not dsMain.AccDocHeader.FindByID(.DocHeaderID) Is Nothing Then
+                    For Each drItemi As dsChicken.AccDocItemRow In dsMain.AccDocHeader.FindByID(.DocHeaderID).GetAccDocItemRows
                         If .DocItemRelationID <= drItemi.RelationID Then .DocItemRelationID = drItemi.RelationID + 1
                     Next
                 End If
@@ -280,7 +281,7 @@ Partial Public Class frmChickenFull
                 Else
                     ' The new line is appended after the header's existing lines, under the new
                     ' relation.
-                    drItem = dsMain.AccDocItem.AddAccDocItemRow(dsMain.AccDocHeader.FindByID(.DocHeaderID), 0, 0, 0, 0, 0, 0, "", .AccDocItemRow.AccDocHeaderRow.GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, 18, .ID, 0, "", 0, 0)
+                    drItem = dsMain.AccDocItem.AddAccDocItemRow(dsMain.AccDocHeader.FindByID(.DocHeaderID), 0, 0, 0, 0, 0, 0, "", dsMain.AccDocHeader.FindByID(.DocHeaderID).GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, 18, .ID, 0, "", 0, 0)
                 End If
                 .DocItemID = drItem.ID
             End If
