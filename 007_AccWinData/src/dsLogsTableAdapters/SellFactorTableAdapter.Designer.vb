@@ -282,7 +282,7 @@ Namespace dsLogsTableAdapters
                     Me.Adapter.SelectCommand.Connection.Open()
                 End If
                 ID = CInt(Adapter.SelectCommand.ExecuteScalar)
-                Return If(ID <> 0, True, False)
+                Return True
             Catch ex As Exception
                 Return False
             Finally
