@@ -213,7 +213,7 @@ Namespace dsLogsTableAdapters
             Try 
                 Me.Adapter.SelectCommand.CommandText = (Me.Adapter.SelectCommand.CommandText + (" WHERE " _
                             + (Filter + " Order By __$operation")))
-                If Distinct Then Me.Adapter.SelectCommand.CommandText = Me.Adapter.SelectCommand.CommandText.Replace("SELECT __$start_lsn, __$seqval,", "SELECT distinct")
+                If Distinct Then Me.Adapter.SelectCommand.CommandText = Me.Adapter.SelectCommand.CommandText.Replace("SELECT __$start_lsn,", "SELECT distinct")
                 Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
                 Return returnValue
             Finally
