@@ -88,6 +88,7 @@ Public Class POSCash
         txtCashAdd.Value = 0
         txtCashMissed.Value = 0
         txtCashOut.Value = 0
+        txtPayCredit.Value = 0
     End Sub
     Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click, miRefresh.Click
         RefreshValues()
@@ -99,7 +100,7 @@ Public Class POSCash
         ' refresh a full interval away. Without this, a tick could run RefreshValues and reset the
         ' entered amounts to zero while someone is typing.
         Timer1.Enabled = False
-        ' txtPayCredit is editable and never loaded by RefreshValues, so it counts only what the
+        ' txtPayCredit is editable and only cleared by RefreshValues, so it counts only what the
         ' user typed.
         txtPaySum.Value = txtPayCash.Value + txtPayPOS.Value + txtPayCredit.Value
         Timer1.Enabled = True
@@ -254,7 +255,7 @@ Public Class POSCash
         Me.Close()
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        If Me.IsAccessible Then
+        If Me.Visible Then
             Me.RefreshValues()
         End If
     End Sub
