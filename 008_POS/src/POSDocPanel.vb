@@ -6,14 +6,14 @@ Public Class POSDocPanel
 	Public Sub New()
 		InitializeComponent()
 
-		If Not txtDateTo.Mask = AccWin.AccTools.SharedData.AppConfig.Company.TarikhMask Then
-			NumDocNumber.Minimum = 0
-			' Value drops to 0 before Maximum is set, so a lower last number never leaves Value
-			' above Maximum. Each Value change also refreshes the item count.
-			NumDocNumber.Value = 0
-			NumDocNumber.Maximum = objPOS.GetDocLastNumber()
-			NumDocNumber.Value = NumDocNumber.Maximum
+		NumDocNumber.Minimum = 0
+		' Value drops to 0 before Maximum is set, so a lower last number never leaves Value
+		' above Maximum. Each Value change also refreshes the item count.
+		NumDocNumber.Value = 0
+		NumDocNumber.Maximum = objPOS.GetDocLastNumber()
+		NumDocNumber.Value = NumDocNumber.Maximum
 
+		If Not txtDateTo.Mask = AccWin.AccTools.SharedData.AppConfig.Company.TarikhMask Then
 			txtDateTo.IsShamsi = AccWin.AccTools.SharedData.AppConfig.Company.TarikhShamsi
 			txtDateTo.Mask = AccWin.AccTools.SharedData.AppConfig.Company.TarikhMask
 			txtDateFrom.IsShamsi = AccWin.AccTools.SharedData.AppConfig.Company.TarikhShamsi
