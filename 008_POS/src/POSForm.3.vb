@@ -82,7 +82,7 @@ Partial Public Class POSForm
         Me.btnSave.Enabled = Enable
         Me.btnPrint.Enabled = Enable
         Me.btnDeletePOS.Enabled = Enable
-        Me.btnNewCustomer.Enabled = True
+        Me.btnNewCustomer.Enabled = Enable AndAlso CBool(PublicValues.CurUser.Access.POS And AccTools.Security.AccessLev.AddPerson)
         Me.btnReturn.Enabled = Enable
         Me.btnUser.Enabled = Enable
     End Sub
@@ -457,7 +457,7 @@ Partial Public Class POSForm
                 Me.cbUnit.SelectedIndex = Me.cbUnit.FindStringExact(DetailRow.UnitName)
                 If Me.cbUnit.SelectedIndex < 0 Then Me.cbUnit.SelectedValue = AccTools.SharedData.AppConfig.Global.DefaultUnit
 
-                AccTools.SharedData.AppConfig.Global.DefaultUnit = Me.cbUnit.SelectedIndex
+                AccTools.SharedData.AppConfig.Global.DefaultUnit = Me.cbUnit.SelectedValue
 
                 Me.btnAdd.Text = "F9: ا&صلاح"
 
@@ -507,7 +507,7 @@ Partial Public Class POSForm
                 grdMainAutoResize.CurrentCell = grdMainAutoResize.Rows(dsoPOS.ViwPOSDetail.DefaultView.Count - 1).Cells(Me.grdMainAutoResize.FirstColumn)
             End If
 
-            Me.btnDelete.Enabled = CBool(PublicValues.CurUser.Access.Factor And AccTools.Security.AccessLev.Delete)
+            Me.btnDelete.Enabled = CBool(PublicValues.CurUser.Access.POS And AccTools.Security.AccessLev.Delete)
             Me.btnGoList.Enabled = True
         Else
             Me.btnDelete.Enabled = False
@@ -572,7 +572,7 @@ Partial Public Class POSForm
                 ' gives 12,750 - 750 + 750, so the result stays the same.
                 TmpHundred = CDbl(TmpDiscont) Mod 10 ^ AccTools.SharedData.AppConfig.POS.HundredValue
             Else  ' کنترل گذاشتن تخفيف براي 1000تومان (کنترل تو 1000 يا 2000  طرف گرد شود)
-                TmpHundred = Math.Round(TmpDiscont, -AccTools.SharedData.AppConfig.POS.HundredValue, MidpointRounding.ToEven)
+                TmpHundred = TmpDiscont - Math.Round(TmpDiscont / CDec(10 ^ AccTools.SharedData.AppConfig.POS.HundredValue), MidpointRounding.ToEven) * CDec(10 ^ AccTools.SharedData.AppConfig.POS.HundredValue)
             End If
             ' The old rounding is taken out and the new one added, so the manual discount is
             ' kept.
