@@ -130,15 +130,15 @@ Partial Public Class POSPrint
         ' path.
         DefinePOS = IsDefine
         _DirectPrint = DirectPrint
-        ' Neither path returns a value, so the function returns DialogResult.None here. Cancel
-        ' comes only from the early exits.
+        ' The dialog path returns the dialog's result; the direct print path returns
+        ' DialogResult.None. Cancel otherwise comes only from the early exits.
         If DirectPrint Then
             ' The form is never shown on this path, so its Load event does not fire. The handler
             ' is called by hand before the print click.
             POSPrint_Load(Nothing, Nothing)
             btnPrint.PerformClick()
         Else
-            MyBase.ShowDialog()
+            Return MyBase.ShowDialog()
         End If
     End Function
 
