@@ -249,10 +249,10 @@ Partial Public Class POSPrint
 
         NewPaper = PaperKind.Custom
 
-        ' PaperSize takes hundredths of an inch, so Paper.Width and Paper.Height are passed in
-        ' that unit here. The loop below swaps this size for the first Custom kind the printer
-        ' lists, so this one only stays when the printer lists none.
-        PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", Paper.Width, Paper.Height)
+        ' PaperSize takes hundredths of an inch, so Paper.Width and Paper.Height are converted
+        ' from millimetres to that unit here. The loop below swaps this size for the first Custom
+        ' kind the printer lists, so this one only stays when the printer lists none.
+        PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
         For Each def As PaperSize In PrintDialog1.PrinterSettings.PaperSizes
             If def.Kind = NewPaper Then
@@ -263,10 +263,10 @@ Partial Public Class POSPrint
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
         ' Right mirrors the left margin and bottom mirrors the top. Margins are also in hundredths
         ' of an inch.
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = ActivePOS.Margin.Top
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = ActivePOS.Margin.Top
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = CInt(ActivePOS.Margin.Top * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = CInt(ActivePOS.Margin.Top * 100 / 25.4)
         ' OrElse skips the dialog for direct printing. The dialog's settings prepared above are
         ' still copied, so both paths print with the same paper size and margins.
         If _DirectPrint OrElse PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -331,18 +331,18 @@ Partial Public Class POSPrint
             ' Copies the margin only to take its width. Y, X and Height are replaced next, so the
             ' fixed DetailLoc height set by the defaults is discarded.
             .DetailLoc = .Margin
-            .DetailLoc.Y = .SellerNameLoc.Bottom
+            .DetailLoc.Y = .TimeLoc.Bottom + 1
             .DetailLoc.X = 0
             .DetailLoc.Height = .Margin.Height - .DetailLoc.Top - .SummaryLoc.Height -
                                .PayableAlphabetLoc.Height - .DescriptionLoc.Height
             ' Caps the item area at the title row plus one row per item. For example, 3 items give
-            ' 7 + 3 * 7 = 28. The paper-derived height above (3276 - 30 - 21 - 2 - 2 = 3221 with
+            ' 7 + 3 * 7 = 28. The paper-derived height above (3276 - 43 - 21 - 2 - 2 = 3208 with
             ' LoadDefaults) only wins when the rows would overflow the paper.
             .DetailLoc.Height = Math.Min(.DetailLoc.Height,
                                         .DetailTitleHeight + MainRow.GetViwPOSDetailRows.Length * .ItemHeight)
 
             ' This is the gap between the summary and the end of the items, less one so a one-unit
-            ' space remains. With LoadDefaults and 3 items it is 65 - (30 + 28) - 1 = 6. A
+            ' space remains. With LoadDefaults and 3 items it is 65 - (43 + 28) - 1 = -7. A
             ' negative value moves the summary down when the items run past it.
             MoveUp = .SummaryLoc.Top - .DetailLoc.Bottom - 1
             MoveUpSummary(MoveUp)
@@ -385,9 +385,9 @@ Partial Public Class POSPrint
 
             ' Shrinks columns in order when they overflow the width: title first, then value,
             ' unit, net price and total price, each held to at least 5. For example, a TitleWidth
-            ' of 45 with the LoadDefaults widths gives 17 + 0 + 10 + 45 + 5 = 77 > 72, so
+            ' of 45 with the LoadDefaults widths gives 22 + 17 + 0 + 10 + 45 + 5 = 99 > 72, so
             ' TitleWidth becomes 72 - 22 - 17 - 0 - 10 - 5 = 18.
-            If .NetPriceWidth + .UnitWidth + .ValueWidth + .TitleWidth + 5 > .DetailLoc.Width Then
+            If .TotalPriceWidth + .NetPriceWidth + .UnitWidth + .ValueWidth + .TitleWidth + 5 > .DetailLoc.Width Then
                 .TitleWidth = .DetailLoc.Width - .TotalPriceWidth - .NetPriceWidth - .UnitWidth - .ValueWidth - 5
             End If
             If .TitleWidth < 5 Then
