@@ -121,7 +121,7 @@ Partial Public Class POSPrint
                     Exit Sub
             End If
 
-            DrawRectangle(gr, ActiveItem = ActiveItems.TitleItems, GetTitleRec())
+            DrawRectangle(gr, IsScreen AndAlso ActiveItem = ActiveItems.TitleItems, GetTitleRec())
 
             ' The table grows with the row count. For example, a title band of 8, an item height
             ' of 6 and 5 rows give a height of 38. This must come before MoveUpSummary, which is
@@ -233,7 +233,7 @@ Partial Public Class POSPrint
                 Dim Row = dr(Index - 1)
 
                 StrFormat.Alignment = StringAlignment.Near
-                rec.X = 0
+                rec.X = .DetailLoc.X
                 rec.Width = 0
 
                 PriceWidth = .DetailLoc.Width
@@ -313,7 +313,7 @@ Partial Public Class POSPrint
 
             ' The vertical separators run the full grown height of the table, including the title
             ' band.
-            rec.X = 0
+            rec.X = .DetailLoc.X
             rec.Width = 0
 
             rec.X = rec.Right
@@ -539,7 +539,11 @@ Partial Public Class POSPrint
         End If
 
         If r.Width > 0 Then
-            If IO.File.Exists(ImageFile) Then gr.DrawImage(Drawing.Image.FromFile(ImageFile), r.X, r.Y, r.Width, r.Height)
+            If IO.File.Exists(ImageFile) Then
+                Using img = Drawing.Image.FromFile(ImageFile)
+                    gr.DrawImage(img, r.X, r.Y, r.Width, r.Height)
+                End Using
+            End If
             If DefinePOS AndAlso IsActive Then
                 gr.DrawRectangle(ActivePen, r.X, r.Y, r.Width, r.Height)
             End If
