@@ -158,7 +158,7 @@ Partial Public Class POSPrint
         ElseIf My.Computer.Keyboard.CtrlKeyDown Then  'قرینه
             Dim tmpX As Integer = CInt(Loc.X - (e.Delta / 120))
             If tmpX >= 0 AndAlso tmpX < ActivePOS.Margin.Width Then : Loc.X = tmpX
-            Else : Loc.X = 0
+            Else : Loc.X = If(tmpX < 0, 0, ActivePOS.Margin.Width)
             End If
 
         ElseIf My.Computer.Keyboard.AltKeyDown Then  'ارتفاع
@@ -189,13 +189,13 @@ Partial Public Class POSPrint
             Dim NewVal As Integer = CInt(Loc - (e.Delta / 120))
             If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Width Then : Loc = NewVal
             Else
-                If e.Delta > 0 Then Loc = ActivePOS.Margin.Width Else Loc = 0
+                If e.Delta > 0 Then Loc = 0 Else Loc = ActivePOS.Margin.Width
             End If
         Else
             Dim NewVal As Integer = CInt(Loc - (e.Delta / 120))
             If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Height Then : Loc = NewVal
             Else
-                If e.Delta > 0 Then Loc = ActivePOS.Margin.Height Else Loc = 0
+                If e.Delta > 0 Then Loc = 0 Else Loc = ActivePOS.Margin.Height
             End If
         End If
         tspInfo.Text = Loc.ToString
