@@ -251,7 +251,7 @@ Partial Class POSPrint
 		Me.miFontLable.ImageTransparentColor = System.Drawing.Color.Fuchsia
 		Me.miFontLable.Name = "miFontLable"
 		Me.miFontLable.ShortcutKeyDisplayString = "ع+Ctrl"
-		Me.miFontLable.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.D1), System.Windows.Forms.Keys)
+		Me.miFontLable.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.U), System.Windows.Forms.Keys)
 		Me.miFontLable.Size = New System.Drawing.Size(316, 24)
 		Me.miFontLable.Text = "&عناوين مقادير"
 		'
