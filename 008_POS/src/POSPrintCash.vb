@@ -136,7 +136,7 @@ Public Class POSPrintCash
             POSPrintCash_Load(Nothing, Nothing)
             btnPrint.PerformClick()
         Else
-            MyBase.ShowDialog()
+            OkeCancel = MyBase.ShowDialog()
         End If
         Return OkeCancel
     End Function
@@ -227,7 +227,8 @@ Public Class POSPrintCash
         Dim PaperKind As PaperKind = PaperKind.Custom
         PaperKind = PaperKind.Custom
 
-        PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", Paper.Width, Paper.Height)
+        Paper.Height = ActivePOS.ValueLoc.Bottom + 3 + ActivePOS.Margin.Top
+        PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
 
         ' If the printer lists a size of kind Custom, the first such size replaces the one built
@@ -265,9 +266,9 @@ Public Class POSPrintCash
         pnlPaper.Width = CInt(Paper.Width * DPM * ZoomRatio + 2)
         pnlPaper.Height = CInt(Paper.Height * DPM * ZoomRatio)
 
-        ' A panel wider than the form is pinned to the top and skips horizontal centring.
+        ' A panel wider than the form is pinned to the left and skips horizontal centring.
         If pnlPaper.Width > ClientSize.Width Then
-            pnlPaper.Top = 0
+            pnlPaper.Left = 0
             GoTo XCheck
         End If
         ' Centred in pnlMain. With pnlMain 805 wide and a 304-pixel paper, Left is CInt(250.5) =
@@ -369,9 +370,8 @@ XCheck:
 
             ' On screen the paper is trimmed to end 3 mm below the amount field, then resized and
             ' drawn once more. The second pass finds the height equal and stops. With the
-            ' defaults, ValueLoc.Bottom 41 plus Margin.Top 4 plus 3 gives 48 mm. Printing never
-            ' trims, so the printed length is whatever height the last screen draw or the stored
-            ' layout left in Paper.
+            ' defaults, ValueLoc.Bottom 41 plus Margin.Top 4 plus 3 gives 48 mm. Printing does
+            ' not trim here; btnPrint sets the same height before printing.
             If IsScreen AndAlso Paper.Height <> .ValueLoc.Bottom + 3 + .Margin.Top Then
                 Paper.Height = .ValueLoc.Bottom + 3 + .Margin.Top
                 SetPictureSize()
@@ -446,7 +446,11 @@ XCheck:
 
         If R.Width > 0 Then
             ' A missing logo file draws nothing and is not an error.
-            If System.IO.File.Exists(ImageFile) Then gr.DrawImage(Image.FromFile(ImageFile), R.X, R.Y, R.Width, R.Height)
+            If System.IO.File.Exists(ImageFile) Then
+                Using Img As Image = Image.FromFile(ImageFile)
+                    gr.DrawImage(Img, R.X, R.Y, R.Width, R.Height)
+                End Using
+            End If
             If DefinePOS AndAlso IsActive Then gr.DrawRectangle(ActivePen, R.X, R.Y, R.Width, R.Height)
 
         Else
@@ -1090,7 +1094,7 @@ XCheck:
             Case 2 : miZoom200.Checked = True
             Case 0.5 : miZoom50.Checked = True
             Case 0.75 : miZoom75.Checked = True
-            Case 0.3 : miZoom30.Checked = True
+            Case 0.3F : miZoom30.Checked = True
             Case Else : txtZoom.BackColor = Color.FromName("Window")
         End Select
     End Sub
@@ -1122,10 +1126,12 @@ XCheck:
         Dim NewVal As String
         NewVal = txtZoom.Text.Trim
         ' Empty text means 100%, and one trailing '%' is dropped, so "150%" gives 1.5. Any other
-        ' non-numeric text makes Double.Parse throw.
+        ' non-numeric text, or a value of zero or less, is ignored.
         If NewVal.Length = 0 Then NewVal = "100"
         If NewVal.EndsWith("%") Then NewVal = NewVal.Substring(0, NewVal.Length - 1)
-        ZoomRatio = CType(Double.Parse(NewVal) / 100, Single)
+        Dim Ratio As Double
+        If Not Double.TryParse(NewVal, Ratio) OrElse Ratio <= 0 Then Return
+        ZoomRatio = CType(Ratio / 100, Single)
         SetZoomCheck()
         SetPictureSize()
         pnlPaper.Refresh()
