@@ -52,7 +52,7 @@ Public Class POSPrintList
             POSPrintList_Load(Nothing, Nothing)
             btnPrint.PerformClick()
         Else
-            MyBase.ShowDialog()
+            Return MyBase.ShowDialog()
         End If
     End Function
 
@@ -318,7 +318,7 @@ Public Class POSPrintList
             If .NumberWidth < 5 Then
                 .NumberWidth = 5
                 If .DateWidth + .PriceWidth + 10 > .DetailLoc.Width Then
-                    .DateWidth = .DetailLoc.Width - 10
+                    .DateWidth = .DetailLoc.Width - .PriceWidth - 10
                     If .PriceWidth + 15 > .DetailLoc.Width Then
                         .PriceWidth = .DetailLoc.Width - 15
                     End If
@@ -339,6 +339,7 @@ Public Class POSPrintList
         pcX = 0
         pcY = 0
 
+        MyPen.Dispose()
         MyPen = New Pen(Color.Black, 0.2)
         StrFormat.LineAlignment = StringAlignment.Center
         StrFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft
@@ -639,7 +640,11 @@ Public Class POSPrintList
         End If
 
         If ExRec.Width > 0 Then
-            If IO.File.Exists(ImageFile) = True Then gr.DrawImage(Image.FromFile(ImageFile), ExRec.X, ExRec.Y, ExRec.Width, ExRec.Height)
+            If IO.File.Exists(ImageFile) = True Then
+                Using img As Image = Image.FromFile(ImageFile)
+                    gr.DrawImage(img, ExRec.X, ExRec.Y, ExRec.Width, ExRec.Height)
+                End Using
+            End If
             If DefinePOS AndAlso IsActive Then gr.DrawRectangle(ActivePen, ExRec.X, ExRec.Y, ExRec.Width, ExRec.Height)
         ElseIf DefinePOS AndAlso IsActive Then
             gr.DrawLine(ActivePen, ExRec.X, ExRec.Y, ExRec.X, ExRec.Y + ExRec.Height)
@@ -851,7 +856,7 @@ Public Class POSPrintList
             val = Loc - (e.Delta / 120)
             If val >= 0 AndAlso val < ActivePOS.Margin.Width Then
                 Loc = val
-            ElseIf e.Delta > 0 Then
+            ElseIf val > 0 Then
                 Loc = ActivePOS.Margin.Width
             Else
                 Loc = 0
@@ -861,7 +866,7 @@ Public Class POSPrintList
             val = Loc - (e.Delta / 120)
             If val >= 0 AndAlso val < ActivePOS.Margin.Height Then
                 Loc = val
-            ElseIf e.Delta > 0 Then
+            ElseIf val > 0 Then
                 Loc = ActivePOS.Margin.Height
             Else
                 Loc = 0
@@ -1609,7 +1614,7 @@ Public Class POSPrintList
         pnlPaper.Height = CInt((Paper.Height * DPM) * ZoomRatio)
 
         If pnlPaper.Width > ClientSize.Width Then
-            pnlPaper.Top = 0
+            pnlPaper.Left = 0
         Else
             pnlPaper.Left = CInt((pnlMain.Width - pnlPaper.Width) / 2)
 
