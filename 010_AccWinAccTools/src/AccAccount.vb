@@ -530,6 +530,10 @@ Public Class AccAccount
         ' Text that no longer matches the selected title is resolved through the list. With no
         ' match the box is cleared, so an unresolved text never survives validation.
         If Text.Trim <> String.Empty AndAlso (SelectedRow Is Nothing OrElse CStr(SelectedRow!Title).Trim <> Text.Trim) Then
+            If frmAccSelect Is Nothing OrElse frmAccSelect.IsDisposed Then
+                frmAccSelect = New AccSelect
+                frmAccSelect.CodeType = _CodeType
+            End If
             SelectedRow = frmAccSelect.FindByText(Text)
             If SelectedRow IsNot Nothing Then
                 Text = CStr(SelectedRow!Title)
