@@ -255,7 +255,7 @@ Public Property AutohideButtons() As Boolean
         Dim row As DataRow = txtTitle.SetSelected(TotalID, ControlID, DetailID1, DetailID2)
         If row IsNot Nothing Then
             lblCode.Text = row("Code").trim
-            If lblRemaider.Visible Then
+            If swShowReminder Then
                 Try
                     ' Credit remainder is shown first. Only when it is zero does the debit
                     ' remainder replace it, and the marker in the label switches to match. Either
@@ -714,6 +714,7 @@ Public ReadOnly Property SelectedRowParent() As DataRow
 
     Private Sub btnShowList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnShowList.Click
         txtTitle.ShowAccForm(True)
+        miShowList.Checked = True
     End Sub
 
     ''' <summary>
@@ -850,7 +851,8 @@ Public ReadOnly Property SelectedRowParent() As DataRow
     ''' <summary>
     ''' Index 0 is full-account mode, and indexes 1 to 3 map to levels 12, 13 and 14. Level 11 is
     ''' never set from here. A selection is cleared when switching from full-account mode to a
-    ''' single level, or back from a level above 10. The old row has the other shape.
+    ''' single level, between single levels, or back from a level above 10. The old row has the
+    ''' other shape or comes from another table.
     ''' </summary>
     Private Sub cbSellectType_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbSellectType.SelectedIndexChanged
         If cbSellectType.Visible AndAlso cbSellectType.Enabled Then
@@ -861,7 +863,7 @@ Public ReadOnly Property SelectedRowParent() As DataRow
                 SelectionLevel = 0
             Else
                 Select Case SelectionLevel
-                    Case Is < 10
+                    Case Is < 10, Is <> cbSellectType.SelectedIndex + 11
                         SetSelected(0, 0, 0, 0)
                 End Select
                 If cbSellectType.SelectedIndex = 1 Then
