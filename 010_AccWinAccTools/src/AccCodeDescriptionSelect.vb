@@ -110,7 +110,7 @@ Public Class AccCodeDescriptionSelect
                 If InitialFilter.Trim.Length > 0 Then
                     ' The caller's filter, captured at Load, is kept by joining it with AND so
                     ' typing never widens the list beyond it.
-                    dsTemp.DefaultView.RowFilter = InitialFilter & " AND " & RowFilter
+                    dsTemp.DefaultView.RowFilter = "(" & InitialFilter & ") AND (" & RowFilter & ")"
                 Else
                     dsTemp.DefaultView.RowFilter = RowFilter
                 End If
@@ -145,7 +145,7 @@ Public Class AccCodeDescriptionSelect
                         grdMain.CurrentRowIndex = First
                         TR = CType(dsTemp.DefaultView.Item(First).Row, dsApplication.CodeDescriptionRow)
                     Else
-                        grdMain.CurrentRowIndex = 1
+                        grdMain.CurrentRowIndex = -1
                     End If
                 End If
 
@@ -153,7 +153,7 @@ Public Class AccCodeDescriptionSelect
                 ' so a keystroke that matches nothing is rejected. The TextChanged this raises
                 ' sees Text equal to Tag and does not search again.
                 If Rows.Length <= 0 OrElse grdMain.CurrentRowIndex = -1 Then
-                    Dim T As String = CType(txtTitle.Tag, String)
+                    Dim T As String = Convert.ToString(txtTitle.Tag)
                     If txtTitle.SelectionStart < T.Length Then txtTitle.SelectionStart = T.Length
                     If Not txtTitle.Text = T Then txtTitle.Text = T
                     DorraTia.Tools.MultiBeep()
