@@ -33,7 +33,7 @@ Partial Public Class AccCodeText
         _ChangingTextAlign = False
         ' Separator marks are only rewritten in right-aligned codes, meaning codes that start with
         ' a digit.
-        If Not _IChangingText AndAlso TextAlign = HorizontalAlignment.Right AndAlso Common.CodeSeparator.Length > 1 Then
+        If Not _IChangingText AndAlso TextAlign = HorizontalAlignment.Right AndAlso Common.CodeSeparator.Length > 2 Then
             _IChangingText = True
             Dim l As Integer = SelectionStart
             Dim dotIndx As Integer
@@ -59,7 +59,7 @@ Partial Public Class AccCodeText
                                     End If
                                 Else
                                     s = s.Substring(0, dotIndx)
-                                    If l > dotIndx Then l -= 2
+                                    If l > dotIndx Then l = dotIndx
                                 End If
                             ElseIf s(dotIndx + 1) = sepChars(2) Then
                                 s = s.Substring(0, dotIndx) & s.Substring(dotIndx + 2)
@@ -81,6 +81,7 @@ Partial Public Class AccCodeText
                     Case sepChars(1)
                         If s.Length > dotIndx + 1 AndAlso s(dotIndx + 1) = sepChars(2) Then
                             s = s.Substring(0, dotIndx) & s.Substring(dotIndx + 2)
+                            If l > dotIndx Then l = Math.Max(dotIndx, l - 2)
                         Else
                             If s.Length >= dotIndx + 2 Then
                                 s = s.Substring(0, dotIndx) & Common.CodeSeparator & s.Substring(dotIndx + 1)
@@ -101,8 +102,7 @@ Partial Public Class AccCodeText
             End While
             ' _IChangingText is still set, so this assignment does not run the rewrite again.
             Me.Text = s
-            ' The caret can drop below zero. With the caret at 1 and a two-mark fragment cut at
-            ' index 0, it becomes -1 and is not set.
+            ' The caret is only set when it is not negative.
             If l >= 0 Then Me.SelectionStart = l
             _IChangingText = False
         End If
