@@ -921,9 +921,9 @@ Partial Public Class AccConfigurationValues
 
         'Type SMS
         SaveValue(dTable, "SMS.UserName", , SMS.UserName) 'SMS.UserName
-        ' The SMS password is passed through EnCode like the e-mail password, and it is written on
-        ' every save. The SavePassword flag stored at 828 does not change what goes here.
-        SaveValue(dTable, "SMS.ePassword", , EnCode(SMS.Password)) 'SMS.ePassword
+        ' The SMS password is passed through EnCode like the e-mail password. When SavePassword is
+        ' False, the encoded empty string replaces any password stored earlier.
+        SaveValue(dTable, "SMS.ePassword", , If(SMS.SavePassword, EnCode(SMS.Password), EnCode(String.Empty))) 'SMS.ePassword
         SaveValue(dTable, "SMS.LineNumber", , SMS.LineNumber) 'SMS.LineNumber
         SaveValue(dTable, "SMS.TextTemplate", , SMS.TextTemplate) 'SMS.TextTemplate
         SaveValue(dTable, "SMS.TextLastMsg", , SMS.TextLastMsg) 'SMS.TextLastMsg
