@@ -77,7 +77,7 @@ Partial Public Class AccConfigurationValues
         End Property
         Public ReadOnly Property IsSetByString As Boolean
             Get
-                Return Not Me.IsSet
+                Return Me.IsSet
             End Get
         End Property
         Public Property StringValue As String
@@ -86,6 +86,7 @@ Partial Public Class AccConfigurationValues
             End Get
             Set(value As String)
                 Dim ids As String() = value.Split(CChar(","))
+                Me.Empty()
                 If ids.Length > 0 AndAlso IsNumeric(ids(0)) Then TotalID = CLng(ids(0))
                 If ids.Length > 1 AndAlso IsNumeric(ids(1)) Then ControlID = CLng(ids(1))
                 If ids.Length > 2 AndAlso IsNumeric(ids(2)) Then DetailID1 = CLng(ids(2))
@@ -152,15 +153,15 @@ Partial Public Class AccConfigurationValues
         End Property
         Public ReadOnly Property IsSetByString As Boolean
             Get
-                Return Not Me.IsSet
+                Return Me.IsSet
             End Get
         End Property
         Public Property StringValue As String
             Get
-                Dim TotalIDs As String() = Me.valTotalIDs.Split(CChar(","))
-                Dim ControlIDs As String() = Me.valControlIDs.Split(CChar(","))
-                Dim Detail1IDs As String() = Me.valDetail1IDs.Split(CChar(","))
-                Dim Detail2IDs As String() = Me.valDetail2IDs.Split(CChar(","))
+                Dim TotalIDs As String() = If(Me.valTotalIDs, String.Empty).Split(CChar(","))
+                Dim ControlIDs As String() = If(Me.valControlIDs, String.Empty).Split(CChar(","))
+                Dim Detail1IDs As String() = If(Me.valDetail1IDs, String.Empty).Split(CChar(","))
+                Dim Detail2IDs As String() = If(Me.valDetail2IDs, String.Empty).Split(CChar(","))
                 Dim Result As String = String.Empty
                 Dim Index As Integer = 0
                 For Each TotalID As String In TotalIDs
