@@ -355,7 +355,7 @@ Public Class AccDataGridViw
         For Each GridRow As DataGridViewRow In Me.Rows
             If ExportSeleted OrElse _
                 Not dt.Table.Columns.Contains("Selected") OrElse _
-                CBool(CType(GridRow.DataBoundItem, DataRowView).Item("Selected")) Then
+                (Not GridRow.IsNewRow AndAlso CBool(CType(GridRow.DataBoundItem, DataRowView).Item("Selected"))) Then
                 If GridRow.IsNewRow Then Continue For
                 Dim I As Integer = 0
                 For Each Cell As DataGridViewCell In GridRow.Cells
@@ -717,7 +717,7 @@ Public Class AccDataGridViw
     Protected Overrides Sub OnMouseMove(ByVal e As System.Windows.Forms.MouseEventArgs)
         If FirstDisplayedCell IsNot Nothing Then
             If Me.Rows.Count > 0 AndAlso Me.Columns(FirstDisplayedCell.ColumnIndex).DataPropertyName = "Selected" Then
-                Dim R As Rectangle = MyBase.GetCellDisplayRectangle(0, -1, True)
+                Dim R As Rectangle = MyBase.GetCellDisplayRectangle(FirstDisplayedCell.ColumnIndex, -1, True)
                 If (R.Left < e.Location.X AndAlso R.Right > e.Location.X AndAlso R.Top < e.Location.Y AndAlso R.Bottom > e.Location.Y) Then
                     DrawHeaderIcon(, True)
                     IsOverSellbox = True
@@ -758,7 +758,7 @@ Public Class AccDataGridViw
                 End If
                 ' The icon shows when the mouse is over it or when nothing is ticked. Otherwise
                 ' the ticked count is drawn.
-                If R.Contains(MousePosition.X, MousePosition.Y) OrElse Me.IsAnySelected = False Then
+                If R.Contains(Me.PointToClient(MousePosition)) OrElse Me.IsAnySelected = False Then
 
                     If Me.IsAnySelected AndAlso Me.IsAnyUnSelected Then
                         If Over Then
@@ -766,8 +766,7 @@ Public Class AccDataGridViw
                         Else
                             gr.DrawIcon(My.Resources.azSomeOk2, R)
                         End If
-                    End If
-                    If Not Me.IsAnyUnSelected Then
+                    ElseIf Not Me.IsAnyUnSelected Then
                         If Over Then
                             gr.DrawIcon(My.Resources.azOkOver, R)
                         Else
@@ -796,20 +795,20 @@ Public Class AccDataGridViw
                         ' to stay centred. The font is rebuilt only when its size differs.
                         If SC < 10 Then
                             If Not CountFont.Size = 17 Then _
-                                CountFont = New Font("Arial", 17, FontStyle.Regular, GraphicsUnit.Pixel)
+                                SetCountFont(17)
                         ElseIf SC < 100 Then
                             R.Y += 1
                             If Not CountFont.Size = 14 Then _
-                            CountFont = New Font("Arial", 14, FontStyle.Regular, GraphicsUnit.Pixel)
+                            SetCountFont(14)
                         ElseIf SC < 1000 Then
                             R.Y += 3
                             If Not CountFont.Size = 10 Then _
-                             CountFont = New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Pixel)
+                             SetCountFont(10)
 
                         Else
                             R.Y += 4
                             If Not CountFont.Size = 9 Then _
-                            CountFont = New Font("Arial", 9, FontStyle.Regular, GraphicsUnit.Pixel)
+                            SetCountFont(9)
 
                         End If
                         CountFormat.Alignment = StringAlignment.Far
@@ -832,6 +831,11 @@ Public Class AccDataGridViw
     ''' </summary>
     Private Shared CountFormat As New StringFormat(StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.FitBlackBox)
     Private Shared CountFont As New Font("Arial", 10, FontStyle.Regular, GraphicsUnit.Pixel)
+    Private Shared Sub SetCountFont(ByVal Size As Single)
+        Dim OldFont As Font = CountFont
+        CountFont = New Font("Arial", Size, FontStyle.Regular, GraphicsUnit.Pixel)
+        OldFont.Dispose()
+    End Sub
     Dim backColorCol As Integer
     Dim foreColorCol As Integer
     Dim ColorSearched As Boolean = False
@@ -969,7 +973,7 @@ Public Class AccDataGridViw
                     Dim TmpBackColor As Boolean = CType(Me.CurrentRow.DataBoundItem, DataRowView).Row.Table.Columns.Contains("BackColor")
                     For Each RV As DataRowView In DV
                         Prg.AddOne()
-                        If CBool(RV.Row("Selected")) Then
+                        If RV.Row("Selected") IsNot DBNull.Value AndAlso CBool(RV.Row("Selected")) Then
                             RV.Row("Selected") = False
                             If TmpBackColor Then RV.Item("BackColor") = DBNull.Value
                             RV.EndEdit()
@@ -1074,7 +1078,7 @@ Public Class AccDataGridViw
 
             Case Keys.Down
                 If ProcessNavigation AndAlso Me.MultiSelect = False Then
-                    If ke.Shift AndAlso CurrentRowIndex < Me.Rows.Count Then
+                    If ke.Shift AndAlso CurrentRowIndex < Me.Rows.Count - 5 Then
                         CurrentRowIndex += 5
                     Else
                         If Me.CurrentRowIndex < Me.Rows.Count - 1 Then
@@ -1222,7 +1226,7 @@ Public Class AccDataGridViw
         End If
     End Function
     Public Function MoveNext() As Integer
-        If Me.Rows.Count > CurrentRowIndex Then
+        If Me.Rows.Count - 1 > CurrentRowIndex Then
             CurrentRowIndex += 1
             Return CurrentRowIndex
         Else
@@ -1284,6 +1288,7 @@ Public Class AccDataGridViw
             Columns(e.ColumnIndex).ValueType = GetType(Double) OrElse _
             Columns(e.ColumnIndex).ValueType = GetType(UInteger) OrElse _
             Columns(e.ColumnIndex).ValueType = GetType(UShort) OrElse _
+            Columns(e.ColumnIndex).ValueType = GetType(Long) OrElse _
             Columns(e.ColumnIndex).ValueType = GetType(UInteger) OrElse _
             Columns(e.ColumnIndex).ValueType = GetType(Integer) Then
 
