@@ -6,6 +6,8 @@ Partial Public Class AccDate
             If Not components Is Nothing Then
                 components.Dispose()
             End If
+            _tooltip.Dispose()
+            _ErrorDisp.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
