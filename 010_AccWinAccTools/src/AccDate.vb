@@ -95,12 +95,13 @@ Partial Public Class AccDate
             Exit Sub
         End If
         ' A year outside 1300–1500 needs confirmation, and No is the default. On No, the error is
-        ' shown but e.Cancel stays False, and _Date keeps the new value while the text is not
-        ' reformatted.
+        ' shown and e.Cancel is set so focus stays, and _Date keeps the new value while the text is
+        ' not reformatted.
         If _Date.Year > 1500 OrElse _Date.Year < 1300 Then
             If DalsaTor.Show("سال " & _Date.Year & " وارد شده است." & vbCrLf & vbCrLf & "آيا صحيح است؟" _
                 , "احتمال ثبت اطلاعات اشتباه" _
                 , MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2) <> Windows.Forms.DialogResult.Yes Then
+                e.Cancel = True
                 _tooltip.SetToolTip(Me, "سال " & _Date.Year & " وارد شده است.")
                 _ErrorDisp.SetError(Me, "سال " & _Date.Year & " وارد شده است.")
                 _ErrorDisp.SetIconAlignment(Me, ErrorIconAlignment.MiddleLeft)
@@ -126,12 +127,13 @@ Partial Public Class AccDate
     End Sub
 
     Protected Overrides Sub OnGotFocus(ByVal e As System.EventArgs)
+        MyBase.OnGotFocus(e)
         If MyBase.Text.Trim = String.Empty OrElse MyBase.Text.Trim = "/  /" Then
             _Date = New PersianDate
             SetText()
             SelectAll()
         Else
-            If MyBase.Text.Trim = _Date.Value(True, , , "/") Then
+            If MyBase.Text.Trim = _Date.Value(IsShamsi, , Mask.Length = 8, "/") Then
                 SelectAll()
             End If
         End If
