@@ -219,7 +219,7 @@ Public Class AccDateFull
             End If
             ' If the popup would run below the working area, it is shown above the control
             ' instead.
-            If frmCalendar.Top + frmCalendar.Height > Screen.FromControl(Me).WorkingArea.Height Then
+            If frmCalendar.Top + frmCalendar.Height > Screen.FromControl(Me).WorkingArea.Bottom Then
                 frmCalendar.Top = pLoc.Y - frmCalendar.Height
             End If
 
@@ -249,7 +249,7 @@ Public Class AccDateFull
     ''' The popup closes when it loses activation, so clicking anywhere else dismisses it.
     ''' </summary>
     Private Sub frmCalendar_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles frmCalendar.Deactivate
-        If frmCalendar IsNot Nothing AndAlso Not frmCalendar.IsDisposed Then
+        If frmCalendar IsNot Nothing AndAlso Not frmCalendar.IsDisposed AndAlso Not (Control.MouseButtons = Windows.Forms.MouseButtons.Left AndAlso btnShowCalendar.RectangleToScreen(btnShowCalendar.ClientRectangle).Contains(Control.MousePosition)) Then
             frmCalendar.Close()
             frmCalendar.Dispose()
         End If
