@@ -126,7 +126,7 @@ Partial Public Class AccGetCodeDescription
         If e.Handled Then Exit Sub
         ' While the list is open, Home and End move the list selection instead of the caret. While
         ' it is closed, they open the list first.
-        If txtTitle.frmSelect.Visible Then
+        If txtTitle.frmSelect IsNot Nothing AndAlso txtTitle.frmSelect.Visible Then
             Select Case e.KeyCode
                 Case Keys.Home
                     txtTitle.frmSelect.Up()
