@@ -22,12 +22,15 @@ Public Class AccGetDescription
 
   ''' <summary>
   ''' The pop-up is a separate top-level form outside components, so disposing the container does
-  ''' not close it; it is only hidden after the base dispose.
+  ''' not close it; it is disposed here separately.
   ''' </summary>
   Protected Overrides Sub Dispose(ByVal disposing As Boolean)
     If disposing Then
       If components IsNot Nothing Then
         components.Dispose()
+      End If
+      If frmSelect IsNot Nothing Then
+        frmSelect.Dispose()
       End If
     End If
     MyBase.Dispose(disposing)
@@ -194,6 +197,11 @@ Public Class AccGetDescription
             If Text.Length > Location + 1 AndAlso Text(Location + 1) = SepC(2) Then
               'Second + Thired is not allowed, so we must neglect both of them
               Text = Text.Substring(0, Location) & Text.Substring(Location + 2)
+              If SelectionStart > Location + 1 Then
+                SelectionStart -= 2
+              ElseIf SelectionStart > Location Then
+                SelectionStart -= 1
+              End If
             Else
               'Second alone is not allowed, so we must convert second to first and add thired after it
               If Text.Length < Location + 2 Then
@@ -342,7 +350,7 @@ Public Class AccGetDescription
 
   Private Sub AccCodeText_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LostFocus
     ' The pop-up stays open while focus remains in the owner form or moves into the pop-up.
-    If Not Me.FindForm.ContainsFocus AndAlso Not frmSelect.ContainsFocus Then
+    If Not Me.FindForm.ContainsFocus AndAlso (frmSelect Is Nothing OrElse Not frmSelect.ContainsFocus) Then
       HideAccForm()
     End If
   End Sub
@@ -357,11 +365,14 @@ Public Class AccGetDescription
     ' The text must end as a row's title or empty: unmatched text is looked up on the pop-up,
     ' then replaced by the found title or cleared.
     If Text.Trim <> String.Empty AndAlso (SelectedRow Is Nothing OrElse CStr(SelectedRow.Item("Title")).Trim <> Text.Trim) Then
+      If (frmSelect Is Nothing) OrElse frmSelect.IsDisposed Then
+        frmSelect = New AccCodeDescriptionSelect(_DataSource)
+      End If
       SelectedRow = frmSelect.FindByText(Text)
       If SelectedRow IsNot Nothing Then
-        Text = CStr(SelectedRow.Item("Title"))
+        SetText(CStr(SelectedRow.Item("Title")))
       Else
-        Text = String.Empty
+        SetText(String.Empty)
       End If
     End If
   End Sub
