@@ -203,14 +203,13 @@ Public Class AccPersonInfo
             .CompanyType = CompanyType
             .GroupType = GroupType
             .OtherGroupType = CLng(cbOperation.SelectedValue)
-            ' Only positive ID parts are copied, so a zero part keeps whatever value the row
-            ' already held.
+            ' Only positive ID parts are copied, so a zero part is stored as null.
             If Not acVizitor.SelectedRow Is Nothing Then
                 With CType(acVizitor.SelectedRow, dsAccounts.AccListRow)
-                    If .TotalID > 0 Then ActiveRow.VizitorTotalID = .TotalID
-                    If .ControlID > 0 Then ActiveRow.VizitorControlID = .ControlID
-                    If .DetailID1 > 0 Then ActiveRow.VizitorDetailID1 = .DetailID1
-                    If .DetailID2 > 0 Then ActiveRow.VizitorDetailID2 = .DetailID2
+                    If .TotalID > 0 Then ActiveRow.VizitorTotalID = .TotalID Else ActiveRow.SetVizitorTotalIDNull()
+                    If .ControlID > 0 Then ActiveRow.VizitorControlID = .ControlID Else ActiveRow.SetVizitorControlIDNull()
+                    If .DetailID1 > 0 Then ActiveRow.VizitorDetailID1 = .DetailID1 Else ActiveRow.SetVizitorDetailID1Null()
+                    If .DetailID2 > 0 Then ActiveRow.VizitorDetailID2 = .DetailID2 Else ActiveRow.SetVizitorDetailID2Null()
                 End With
             Else
                 .SetVizitorTotalIDNull()
@@ -282,11 +281,12 @@ Public Class AccPersonInfo
             End If
             CompanyType = .CompanyType
             GroupType = .GroupType
-            ' Only VizitorTotalID is tested for null. All-zero IDs clear the marketer selection.
+            ' A null VizitorTotalID clears the marketer selection, and null lower parts are read
+            ' as 0. All-zero IDs clear the marketer selection.
             If .IsVizitorTotalIDNull Then
                 acVizitor.SetSelected(0, 0, 0, 0)
             Else
-                acVizitor.SetSelected(.VizitorTotalID, .VizitorControlID, .VizitorDetailID1, .VizitorDetailID2)
+                acVizitor.SetSelected(.VizitorTotalID, If(.IsNull("VizitorControlID"), 0, .VizitorControlID), If(.IsNull("VizitorDetailID1"), 0, .VizitorDetailID1), If(.IsNull("VizitorDetailID2"), 0, .VizitorDetailID2))
             End If
             ' A null percent is written back into the row as 0, so merely opening the dialog
             ' changes the row.
