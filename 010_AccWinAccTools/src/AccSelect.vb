@@ -315,7 +315,7 @@ Partial Public Class AccSelect
                 ' caret is moved past it. The box therefore never keeps text that found no
                 ' account.
                 If dra IsNot Nothing AndAlso (dra.Length <= 0 OrElse Me.grdMainNoAutoSize.CurrentRowIndex = -1) Then
-                    Dim tg As String = CStr(txtTitle.Tag)
+                    Dim tg As String = If(CStr(txtTitle.Tag), "")
                     If txtTitle.SelectionStart < tg.Length Then txtTitle.SelectionStart = tg.Length
                     If txtTitle.Text <> tg Then txtTitle.Text = tg
                     DorraTia.Tools.MultiBeep()
@@ -345,9 +345,9 @@ Partial Public Class AccSelect
         If Not Text = String.Empty Then
             strFilter = DorraTia.Language.MakeFilterString("TitleNoSpace", DorraTia.Language.StandardText(Text, True, SharedData.AppConfig.Global.ChangeDigitShapes), Not SharedData.AppConfig.AccList.SearchAnywhere, SharedData.AppConfig.Global.SearchSeparator, False)
             If SharedData.AppConfig.AccList.SearchAnywhere Then
-                strFilter &= " AND " & CodeCol & " like '%" & Text & "%'"
+                strFilter &= " AND " & CodeCol & " like '%" & EscapeLikeValue(Text) & "%'"
             Else
-                strFilter &= " AND " & CodeCol & " like '" & Text & "%'"
+                strFilter &= " AND " & CodeCol & " like '" & EscapeLikeValue(Text) & "%'"
             End If
 
 
@@ -363,6 +363,21 @@ Partial Public Class AccSelect
         Return Nothing
     End Function
 
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        Dim sb As New System.Text.StringBuilder(value.Length)
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("["c).Append(c).Append("]"c)
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString
+    End Function
 
     Public Sub Up()
         If Me.DesignMode Then Exit Sub
