@@ -62,7 +62,7 @@ Public Class AccWarehouseInfo
         _AccType = -1
         ' InitScreen fills the combo lists before ShowDialog raises Load. FillDataEntry then sets
         ' SelectedValue on combos that already have their items.
-        InitScreen(False)
+        InitScreen(Enabled)
         Return MyBase.ShowDialog()
     End Function
 
@@ -71,7 +71,7 @@ Public Class AccWarehouseInfo
         Me.lblCode.Text = AccCode
         _AccRow = Row
         _AccType = AccType
-        InitScreen(False)
+        InitScreen(Enabled)
         Return MyBase.ShowDialog()
     End Function
 
@@ -197,7 +197,7 @@ Public Class AccWarehouseInfo
             ActiveRow.SetControlIDNull()
             ActiveRow.SetDetailID1Null()
             ActiveRow.SetDetailID2Null()
-            SharedData.dsoAccounts.EnforceConstraints = False
+            SharedData.dsoAccounts.EnforceConstraints = True
             Return
         Else
             ' If several rows match this type and AccID, the last one in the view is edited.
@@ -326,13 +326,13 @@ Public Class AccWarehouseInfo
             If .IsRotubatPayehNull Then
                 .RotubatPayeh = CInt(SharedData.AppConfig.Warehouse.RotubatPayeh)
             End If
-            ' A null StandardFormula becomes True whenever the config holds any value, even False,
-            ' and False only when the config has none.
+            ' A null StandardFormula takes the configured value, and False when the config has
+            ' none.
             If .IsStandardFormulaNull Then
                 If Not SharedData.AppConfig.Warehouse.MohasebehStandard.HasValue Then
                     ActiveRow.StandardFormula = False
                 Else
-                    ActiveRow.StandardFormula = True
+                    ActiveRow.StandardFormula = SharedData.AppConfig.Warehouse.MohasebehStandard.Value
                 End If
             End If
             If .IsUseLocallRotubatSettingNull Then
