@@ -103,7 +103,7 @@ Private Sub me_KeyDown(sender As Object, _
     ctl = ActiveControl
     ' A focused SplitContainer reports itself as the active control. One level is unwrapped to
     ' reach the field inside it, and nested containers are not unwrapped further.
-    If (ctl.GetType() Is GetType(SplitContainer)) Then
+    If (ctl.GetType() Is GetType(SplitContainer)) AndAlso DirectCast(ActiveControl, SplitContainer).ActiveControl IsNot Nothing Then
         ctl = DirectCast(ActiveControl, SplitContainer).ActiveControl
     End If
 
@@ -131,20 +131,20 @@ Private Sub me_KeyDown(sender As Object, _
                 ' own cell movement.
                 If e.Modifiers <> Keys.Shift AndAlso Not StandardNavigation AndAlso Not ctl.GetType() Is GetType(DataGrid) AndAlso Not ctl.GetType() Is GetType(DataGridView) Then
                     ProcessTabKey(True)
-                    SelectAll(ctl)
+                    SelectAll(ActiveControl)
                     e.Handled = True
                 End If
             Case Keys.Up
                 If e.Modifiers <> Keys.Shift AndAlso Not StandardNavigation AndAlso Not ctl.GetType() Is GetType(DataGrid) AndAlso Not ctl.GetType() Is GetType(DataGridView) Then
                     ' Up moves to the previous tab stop; Down and Enter move to the next.
                     ProcessTabKey(False)
-                    SelectAll(ctl)
+                    SelectAll(ActiveControl)
                     e.Handled = True
                 End If
             Case Keys.Down
                 If e.Modifiers <> Keys.Shift AndAlso Not StandardNavigation AndAlso Not ctl.GetType() Is GetType(DataGrid) AndAlso Not ctl.GetType() Is GetType(DataGridView) Then
                     ProcessTabKey(True)
-                    SelectAll(ctl)
+                    SelectAll(ActiveControl)
                     e.Handled = True
                 End If
             Case Keys.Escape
