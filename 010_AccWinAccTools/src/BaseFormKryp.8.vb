@@ -94,7 +94,7 @@ Partial Public Class BaseFormKryp
         If InheritedOnKeyDown IsNot Nothing Then InheritedOnKeyDown(sender, e)
         Dim p_ActiveControl As Control = ActiveControl
         ' Only one level is unwrapped. A SplitContainer inside another is not.
-        If p_ActiveControl.GetType Is GetType(SplitContainer) Then p_ActiveControl = CType(ActiveControl, SplitContainer).ActiveControl
+        If p_ActiveControl.GetType Is GetType(SplitContainer) AndAlso CType(ActiveControl, SplitContainer).ActiveControl IsNot Nothing Then p_ActiveControl = CType(ActiveControl, SplitContainer).ActiveControl
 
         If Not e.Handled AndAlso p_ActiveControl.GetType Is GetType(AccAccountFull) Then CType(p_ActiveControl, AccAccountFull).AccAccount_KeyDown(sender, e)
 
@@ -126,7 +126,7 @@ Partial Public Class BaseFormKryp
                         ' grid classes are not excluded.
                         If p_ActiveControl.GetType IsNot GetType(DataGrid) AndAlso p_ActiveControl.GetType IsNot GetType(DataGridView) Then
                             ProcessTabKey(True)
-                            SelectAll(p_ActiveControl)
+                            SelectAll(ActiveControl)
                             e.Handled = True
                         End If
                     End If
@@ -137,7 +137,7 @@ Partial Public Class BaseFormKryp
                         If p_ActiveControl.GetType IsNot GetType(DataGrid) AndAlso p_ActiveControl.GetType IsNot GetType(DataGridView) Then
                             ' Up moves backward in tab order, while Enter and Down move forward.
                             ProcessTabKey(False)
-                            SelectAll(p_ActiveControl)
+                            SelectAll(ActiveControl)
                             e.Handled = True
                         End If
                     End If
@@ -147,7 +147,7 @@ Partial Public Class BaseFormKryp
                     If Not StandardNavigation Then
                         If p_ActiveControl.GetType IsNot GetType(DataGrid) AndAlso p_ActiveControl.GetType IsNot GetType(DataGridView) Then
                             ProcessTabKey(True)
-                            SelectAll(p_ActiveControl)
+                            SelectAll(ActiveControl)
                             e.Handled = True
                         End If
                     End If
