@@ -127,19 +127,19 @@ Public Class BaseFormRad
                             ' Enter behaviour.
                             If e.Modifiers <> Keys.Shift AndAlso Not StandardNavigation AndAlso Not ctl.GetType Is GetType(DataGrid) AndAlso Not ctl.GetType Is GetType(DataGridView) Then
                                 Me.ProcessTabKey(True)
-                                SelectAll(ctl)
+                                SelectAll(Me.ActiveControl)
                                 e.Handled = True
                             End If
                         Case Keys.Up
                             If e.Modifiers <> Keys.Shift AndAlso Not StandardNavigation AndAlso Not ctl.GetType Is GetType(DataGrid) AndAlso Not ctl.GetType Is GetType(DataGridView) Then
                                 Me.ProcessTabKey(False)
-                                SelectAll(ctl)
+                                SelectAll(Me.ActiveControl)
                                 e.Handled = True
                             End If
                         Case Keys.Down
                             If e.Modifiers <> Keys.Shift AndAlso Not StandardNavigation AndAlso Not ctl.GetType Is GetType(DataGrid) AndAlso Not ctl.GetType Is GetType(DataGridView) Then
                                 Me.ProcessTabKey(True)
-                                SelectAll(ctl)
+                                SelectAll(Me.ActiveControl)
                                 e.Handled = True
                             End If
                         ' Escape does not set e.Handled, so later handlers and the following
