@@ -131,7 +131,7 @@ Private Sub me_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.K
                     ' Grids keep Enter and the arrows for their own cell movement.
                     If p_ActiveControl.GetType IsNot GetType(DataGrid) AndAlso p_ActiveControl.GetType IsNot GetType(DataGridView) Then
                         ProcessTabKey(True)
-                        SelectAll(p_ActiveControl)
+                        SelectAll(ActiveControl)
                         e.Handled = True
                     End If
                 End If
@@ -142,7 +142,7 @@ Private Sub me_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.K
                     If p_ActiveControl.GetType IsNot GetType(DataGrid) AndAlso p_ActiveControl.GetType IsNot GetType(DataGridView) Then
                         ' Up moves backward in tab order, while Enter and Down move forward.
                         ProcessTabKey(False)
-                        SelectAll(p_ActiveControl)
+                        SelectAll(ActiveControl)
                         e.Handled = True
                     End If
                 End If
@@ -154,7 +154,7 @@ Private Sub me_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.K
                 If Not StandardNavigation Then
                     If p_ActiveControl.GetType IsNot GetType(DataGrid) AndAlso p_ActiveControl.GetType IsNot GetType(DataGridView) Then
                         ProcessTabKey(True)
-                        SelectAll(p_ActiveControl)
+                        SelectAll(ActiveControl)
                         e.Handled = True
                     End If
                 End If
