@@ -148,7 +148,8 @@ Public Class SecLog
             sw.Write(My.Computer.Info.OSPlatform)
             sw.Write(",")
             sw.Write(My.Computer.Info.OSVersion)
-            sw.Write(",")
+            ' MdiChildren and OwnedForms are left empty.
+            sw.Write(",,,")
             sw.Write(My.Computer.Info.AvailablePhysicalMemory)
             sw.Write(",")
             sw.Write(My.Computer.Info.AvailableVirtualMemory)
