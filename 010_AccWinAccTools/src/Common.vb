@@ -206,6 +206,7 @@ Public Class Common
         ' A missing value returns the fixed default given here, not an empty string. CreateSubKey
         ' opens the key, creating it when absent.
         Dim s As String = bsk.GetValue(Name, "Tellabex")
+        bsk.Close()
         Return s
     End Function
 
@@ -218,6 +219,7 @@ Public Class Common
         Dim bsk As RegistryKey = Registry.CurrentUser.CreateSubKey("Shared")
         ' The value is stored as REG_SZ.
         bsk.SetValue(Name, Value, RegistryValueKind.String)
+        bsk.Close()
     End Sub
 
     Public Shared Function TestSQLConnection() As Boolean
@@ -332,6 +334,7 @@ Public Class Common
             ReportErrors(ex)
         Finally
             WaitMessage.Hide()
+            If (Conn.State = ConnectionState.Open) Then Conn.Close()
         End Try
 
         If (Conn.State = ConnectionState.Open) Then Conn.Close()
@@ -490,8 +493,8 @@ Public Class Common
         If Conn.State <> ConnectionState.Open Then Conn.Open()
         Try
             Dim o = cmd.ExecuteScalar
-            If o Is DBNull.Value OrElse CInt(o) = 0 Then
-                cmd.CommandText = "exec sys.sp_cdc_enable_table @source_schema = N'dbo', @source_name = @Table, @role_name = N'cdc_admin', @capture_instance = @Table  , @supports_net_changes = 1;"
+            If o IsNot DBNull.Value AndAlso CInt(o) > 0 Then
+                cmd.CommandText = "exec sys.sp_cdc_disable_table @source_schema = N'dbo', @source_name = @Table, @capture_instance = @Table;"
                 cmd.ExecuteNonQuery()
             End If
 
@@ -511,6 +514,7 @@ Public Class Common
         Dim Cmd As New SqlCommand("", Conn)
         Cmd.CommandTimeout = Conn.ConnectionTimeout
         Conn.Open()
+        Dim DBConn As SqlConnection = Nothing
         Try
             Cmd.CommandText = "SELECT name FROM master.dbo.sysdatabases WHERE name = @DBName"
             Cmd.Parameters.AddWithValue("@DBName", If(DBName, ""))
@@ -535,7 +539,7 @@ Public Class Common
             Cmd.ExecuteNonQuery()
 
             ' The tables must exist before AfterDatabaseCreate runs on the new database.
-            Dim DBConn = PublicValues.GetConnection(DBName, 240)
+            DBConn = PublicValues.GetConnection(DBName, 240)
             WaitMessage.Show("ایجاد جداول اطلاعاتی", "")
             CreateNewDBTables(DBConn, DBName)
             ExecuteSQLScript(DBConn, My.Resources.AfterDatabaseCreate)
@@ -563,6 +567,7 @@ Public Class Common
         Finally
             Conn.Close()
             SqlConnection.ClearPool(Conn)
+            If DBConn IsNot Nothing Then DBConn.Close()
             WaitMessage.Hide()
         End Try
     End Sub
@@ -573,6 +578,7 @@ Public Class Common
         Dim cmd As New SqlCommand("", Conn)
         cmd.CommandTimeout = Conn.ConnectionTimeout
         Dim Script As IO.StreamReader = IO.File.OpenText(FileName)
+        Try
         ' The script always runs on a freshly reopened connection. A connection that was open on
         ' entry is closed first.
         If Conn.State = ConnectionState.Open Then Conn.Close()
@@ -595,11 +601,10 @@ Public Class Common
                         '3902 = Reset Identity که در صورت عدم وجود
                         If SqlE.Number <> 3728 AndAlso SqlE.Number <> 3902 Then
                             MessageBox.Show(SqlE.Message & vbCrLf & cmd.CommandText, FileName)
+                            ' Any other SqlException ends the run here, and later batches of the
+                            ' script are not executed. The two numbers above are passed over.
+                            Exit Do
                         End If
-                        ' Any SqlException ends the run here, including the two numbers above;
-                        ' those numbers only suppress the message box. Later batches of the script
-                        ' are not executed.
-                        Exit Do
                     Catch ex As Exception
                         azExceptionShow.Show(ex, "", cmd.CommandText)
                         ReportErrors(ex)
@@ -620,6 +625,7 @@ Public Class Common
             ' database after the script.
             SqlConnection.ClearPool(Conn)
         End If
+        Finally
         Script.Close()
         Try
             ' Attributes are reset to Normal first because File.Delete fails on a read-only file.
@@ -633,6 +639,7 @@ Public Class Common
         ' The script file is removed even when a batch failed. ExecuteSQLScript relies on this to
         ' clean up its temporary file.
         IO.File.Delete(FileName)
+        End Try
 
     End Sub
 
@@ -830,7 +837,7 @@ Public Class Common
             T = Desc.Substring(0, i)
             ' The date runs from after the separator to the first space found at least eight
             ' characters past the separator's start, or to the end when there is none.
-            Dim J As Integer = Desc.IndexOf(" ", i + 8)
+            Dim J As Integer = If(i + 8 <= Desc.Length, Desc.IndexOf(" ", i + 8), -1)
             If J < i Then J = Desc.Length
             D = Desc.Substring(i + 3, J - i - 3)
             ' The cheque number is the last space-separated word before the separator. Its leading
@@ -1196,8 +1203,8 @@ Public Class Common
                 If Not R0.ItemArray Is R.ItemArray Then
                     'تغییر یافته
                     For i As Integer = 1 To R.ItemArray.Length - 1
-                        If R0.ItemArray(i) IsNot R.ItemArray(i) Then
-                            R0.ItemArray(i) = R.ItemArray(i)
+                        If Not Object.Equals(R0(i), R(i)) Then
+                            R0(i) = R(i)
                         End If
                     Next
                 End If
@@ -1384,7 +1391,7 @@ Public Class Common
 
     Public Shared Function FindAccountByInfo(ByVal BaseAcoount As dsAccounts.AccListRow,
                                              ByVal IranCode As String) As dsAccounts.AccListRow
-        If IranCode.Length < 0 Then Return BaseAcoount
+        If IranCode.Length < 1 Then Return BaseAcoount
 
         Dim W As String = " IranCode='" & FilterText(IranCode) & "'"
         Dim Temp = SharedData.dsoAccounts.AccWarehouseInfo.Select(W)
@@ -2255,6 +2262,7 @@ Public Class Common
                     R.CommitteRef = NewRow.ID
                 Next
             Next
+            If ImpTotal Then SharedData.daTotal.Update(ds.AccTotal)
             If ImpControl Then
                 SharedData.daControl.Update(ds.AccControl)
                 For i As Integer = 0 To ds.AccControl.Count - 1
@@ -2376,7 +2384,7 @@ Public Class Common
                               "تعداد سطر خوانده شده:" & i & vbCrLf &
                               "تعداد سطر پیش بینی شده:" & RowCount & vbCrLf & vbCrLf &
                               "در حال خواندن اطلاعات جدول:" & tbl.TableName)
-                Return True
+                Return False
             End If
             TableName = InFile.ReadLine
             S = TableName.Split(",")
