@@ -18,13 +18,14 @@ Public Class Email
             Frm.BCC = ""
             Frm.Subject = Subject
             Frm.Body = Body
-            If Not Frm.ShowDialog() = DialogResult.OK Then Return False
+            If Not Frm.ShowDialog() = DialogResult.OK Then Frm.Dispose() : Return False
             ToEmail = Frm.To
             CC = Frm.CC
             BCC = Frm.BCC
             Subject = Frm.Subject
             Body = Frm.Body
         End If
+        Frm.Dispose()
         Dim fromMail As New MailAddress(SharedData.AppConfig.Email.EMail, SharedData.AppConfig.Email.Name)
 
         Dim credentials As New NetworkCredential(SharedData.AppConfig.Email.UserName, SharedData.AppConfig.Email.Password)
@@ -77,7 +78,7 @@ Public Class Email
                 msg.Attachments.Add(att)
             End If
             Client.Send(msg)
-            MailSent = False
+            MailSent = True
 
             Dim TF As New TimeMessage()
             If FileName <> "" Then
@@ -100,6 +101,8 @@ Public Class Email
             Common.ReportErrors(ex, "", True)
             DorraTia.azExceptionShow.Show(ex, "خطا", "خطا در ارسال پست الکترونیکی به :" & ToEmail)
             Return False
+        Finally
+            If att IsNot Nothing Then att.Dispose()
         End Try
         Return True
     End Function
