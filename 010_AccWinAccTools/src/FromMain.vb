@@ -460,12 +460,12 @@ Public Class FromMain
                 workComm.CommandText = "Select Count(*) from AccTotalControl WITH(NOLOCK) group by TotalID, ControlID having COUNT(*)>1"
                 createdDocCount = CInt(workComm.ExecuteScalar)
                 If createdDocCount > 0 Then
-                    ' The batch deletes one row per pass: the highest ID whose ControlID belongs
-                    ' to a repeated TotalID/ControlID pair. It stops once no pair repeats. sum
+                    ' The batch deletes one row per pass: the highest ID whose TotalID/ControlID
+                    ' pair is repeated. It stops once no pair repeats. sum
                     ' takes the value counted above rather than the rows the batch removed.
-                    workComm.CommandText = "while exists(select top 1 * from AccTotalControl WITH(NOLOCK) where ControlID in (select ControlID from AccTotalControl WITH(NOLOCK) " & _
+                    workComm.CommandText = "while exists(select top 1 * from AccTotalControl WITH(NOLOCK) where Str(TotalID)+'*'+Str(ControlID) in (select Str(TotalID)+'*'+Str(ControlID) from AccTotalControl WITH(NOLOCK) " & _
                 "group by TotalID, ControlID having COUNT(*)>1) order by id desc) " & _
-                "delete AccTotalControl where id in (select top 1 id from AccTotalControl WITH(NOLOCK) where ControlID in (select ControlID from " & _
+                "delete AccTotalControl where id in (select top 1 id from AccTotalControl WITH(NOLOCK) where Str(TotalID)+'*'+Str(ControlID) in (select Str(TotalID)+'*'+Str(ControlID) from " & _
                 "AccTotalControl WITH(NOLOCK) group by TotalID, ControlID having COUNT(*)>1) order by id desc)"
                     Dim SysEx As New EvaluateException("Auto Correct:" & createdDocCount.ToString & " Items - " & workComm.CommandText)
                     ReportErrors(SysEx)
@@ -1460,6 +1460,7 @@ Public Class FromMain
             End If
 
             If My.Computer.Keyboard.ShiftKeyDown Then ReportErrors(New Exception("CorrectErrors06: " & Now.ToLongDateString))
+            If LockTrans IsNot Nothing AndAlso LockTrans.Connection IsNot Nothing Then LockTrans.Commit()
             ' Written only when at least one row was changed.
             If sum > 0 Then SecLog.SaveLog("Automatic Correction of " & sum & " Records!",
                                            SecLog.JournalSectioID.jdDebug, SecLog.JournalType.jtWarning)
