@@ -174,7 +174,7 @@ Public Class PrinterOptions
 	''' Stored codes are 1 to 5, not the PaperType values: A4Portrait is 0 in the enum but saved as
 	''' 1.
 	''' </summary>
-	Private Sub rb_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbA4Portrait.CheckStateChanged, rbA4Landscape.CheckStateChanged, rbA3Portrait.CheckStateChanged
+	Private Sub rb_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbA4Portrait.CheckStateChanged, rbA4Landscape.CheckStateChanged, rbA3Portrait.CheckStateChanged, rbA5Portrait.CheckStateChanged, rbA5Landscape.CheckStateChanged
 		If rbA4Portrait.IsChecked Then
 			AccToolsSettings.ReportPaperOrient = 1
 		ElseIf rbA4Landscape.IsChecked Then
