@@ -15,7 +15,7 @@ Public Class QuickListTextbox
   End Sub
 
   ''' <summary>
-  ''' The list window is only hidden here, not disposed.
+  ''' The list window is hidden here and, when disposing, disposed.
   ''' </summary>
   Protected Overrides Sub Dispose(ByVal disposing As Boolean)
     If disposing Then
@@ -25,6 +25,9 @@ Public Class QuickListTextbox
     End If
     MyBase.Dispose(disposing)
     HideListForm()
+    If disposing AndAlso frmSelect IsNot Nothing Then
+      frmSelect.Dispose()
+    End If
   End Sub
 
   <System.Diagnostics.DebuggerStepThrough()> _
@@ -93,7 +96,7 @@ Public Class QuickListTextbox
 
   Private ShowSelection As Boolean = True
 
-  <ComponentModel.Category("Data"), ComponentModel.DefaultValue(5)> _
+  <ComponentModel.Category("Data"), ComponentModel.DefaultValue(True)> _
   Public Property ShowSelectionList() As Boolean
     Get
       Return ShowSelection
