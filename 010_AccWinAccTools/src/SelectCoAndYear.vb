@@ -25,6 +25,7 @@ Public Class SelectCoAndYear
     Private DBSQLUserValue As Boolean
     Private DBInfo As DatabaseInfo
     Private FirstPaint As Boolean = True
+    Private Refreshing As Boolean = False
     ''' <summary>
     ''' Type 1 counts SellFactor rows, 2 counts Factor rows, and any other value counts Warehouse
     ''' rows.
@@ -101,6 +102,10 @@ Public Class SelectCoAndYear
     Private Sub ReffreshList()
         Dim YearValue As Integer, ExecuteTime As Long
 
+        If Refreshing Then
+            Return
+        End If
+
         Dim MyDT As New dsApplication.DatabasesDataTable
 
         ExecuteTime = Now.Ticks
@@ -134,11 +139,14 @@ Public Class SelectCoAndYear
             DorraTia.azExceptionShow.Show(ex, "", "خطا در ارتباط با SQL Server")
             Return
         Finally
-            Me.Cursor = Cursors.Default
-            DorraTia.WaitMessage.Hide()
+            If Conx.State <> ConnectionState.Open Then
+                Me.Cursor = Cursors.Default
+                DorraTia.WaitMessage.Hide()
+            End If
         End Try
 
 
+        Refreshing = True
         pnlMain.Controls.Clear()
 
         Dim ButtonMargin As New Padding(3)
@@ -267,13 +275,14 @@ Public Class SelectCoAndYear
             Next
 
         Finally
+            Refreshing = False
             Conx.Close()
             ' This removes the pooled connections for this connection string, so none is reused
             ' later.
             SqlConnection.ClearPool(Conx)
+            Me.Cursor = Cursors.Default
+            DorraTia.WaitMessage.Hide()
         End Try
-
-        DorraTia.WaitMessage.Hide()
 
         If ButtonCount > 0 Then
             ' With 3 buttons the height is 135 + 4 * 38 = 287. It is capped at 550, and 300 is
@@ -285,8 +294,6 @@ Public Class SelectCoAndYear
         Else
             Me.Height = 300
         End If
-
-        Me.Cursor = Cursors.Default
 
     End Sub
 
@@ -325,6 +332,9 @@ Public Class SelectCoAndYear
     End Sub
 
     Private Sub btnSelectDBServer_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectDBServer.Click
+        If Refreshing Then
+            Return
+        End If
         Dim NexForm As New SelectDatasource
         NexForm.DBServer = DBServer
         NexForm.DBSQLPassword = DBPass
