@@ -189,7 +189,6 @@ Public Class SelectDatasource
 
     Private Sub txtServerType_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label2.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right AndAlso e.Clicks = 2 Then
-            Windows.Forms.Clipboard.SetText(DBSQLPassword)
         End If
     End Sub
 
