@@ -209,7 +209,7 @@ Public Class SharedData
     ''' </summary>
     Public Shared Function FindAccListRowTitle(ByVal Title As String, Optional ByVal SearchDB As Boolean = True) As AccWinData.dsAccounts.AccListRow
         If Title = String.Empty Then Return Nothing
-        Dim rows() As AccWinData.dsAccounts.AccListRow = dsoAccounts.AccList.Select("TitleNoSpace='" & DorraTia.Language.RemoveSpace(Title) & "'", "Title", DataViewRowState.CurrentRows)
+        Dim rows() As AccWinData.dsAccounts.AccListRow = dsoAccounts.AccList.Select("TitleNoSpace='" & DorraTia.Language.RemoveSpace(Title).Replace("'", "''") & "'", "Title", DataViewRowState.CurrentRows)
         If rows.Length > 0 Then
             If rows.Length > 1 Then DorraTia.DalsaTor.Show("اسم حساب «" & Title & "» تکراری است. ")
             Return rows(0)
@@ -363,6 +363,7 @@ Public Class SharedData
                 If r Is Nothing Then
 
                     ReportErrors(New NullReferenceException("خطاي داخلي: اطلاعات كمكي در FindAccListRow يافت نشد."), "", True)
+                    dsTemp.AccListTemp.Rows.Remove(rActTemp)
 
                 End If
             End If
@@ -568,7 +569,7 @@ Public Class SharedData
             End If
             If CodeControl.Length > 0 Then
                 strSelect = "Code='" & CodeControl & "'"
-                If TitleDetail1.Length > 0 Then strSelect &= " AND Title = '" & TitleControl & "'"
+                If TitleControl.Length > 0 Then strSelect &= " AND Title = '" & TitleControl & "'"
                 rowsControl = dsoAccounts.AccControl.Select(strSelect)
                 If rowsControl.Length < 1 Then
                     ' This looks for earlier renamed copies such as "Cash X1" and "Cash X2". It is
@@ -679,7 +680,7 @@ Public Class SharedData
 
             If CodeDetail2.Length > 0 Then
                 strSelect = "Code='" & CodeDetail2 & "'"
-                If TitleDetail1.Length > 0 Then strSelect &= " AND Title='" & TitleDetail2 & "'"
+                If TitleDetail2.Length > 0 Then strSelect &= " AND Title='" & TitleDetail2 & "'"
                 rowsDetail2 = dsoAccounts.AccDetail.Select(strSelect)
                 If rowsDetail2.Length <= 0 Then
                     If TitleDetail2.Length > 0 Then
