@@ -46,7 +46,9 @@ Public Class ShowDirectoryImage
                 PicMain.SizeMode = PictureBoxSizeMode.Zoom
 
             End If
+            Dim oldImg As Image = PicMain.Image
             PicMain.Image = objImg
+            If oldImg IsNot Nothing AndAlso oldImg IsNot objImg Then oldImg.Dispose()
             btnRotate90.Enabled = PicMain.Visible
             btnPrint.Enabled = PicMain.Visible
             Return True
@@ -136,6 +138,7 @@ Public Class ShowDirectoryImage
                 lv.Tag = 3
             End If
 
+            Try
             For Each dir As String In System.IO.Directory.GetDirectories(Path)
                 lv = lvImages.Items.Add(dir.Substring(dir.LastIndexOf("\") + 1))
                 lv.Tag = 1
@@ -150,6 +153,9 @@ Public Class ShowDirectoryImage
                 lv.SubItems.Add(objdate.Value(True, False, True, "-"))
                 lv.ToolTipText = (My.Computer.FileSystem.GetFileInfo(file).Length / 1024).ToString("N2") & "KB"
             Next
+            Catch ex As UnauthorizedAccessException
+                ' A folder that cannot be read is listed as far as it could be read.
+            End Try
         Else
             For Each dr As System.IO.DriveInfo In System.IO.DriveInfo.GetDrives()
                 If dr.IsReady Then
@@ -240,8 +246,7 @@ Public Class ShowDirectoryImage
         p.StartInfo.FileName = CurrentPath & "\" & lvImages.FocusedItem.Text
 
         Try
-            p.Start()
-            p.WaitForInputIdle()
+            If p.Start() Then p.WaitForInputIdle()
         Catch ex As Exception
             azExceptionShow.Show(ex, "", "بنا به دلايلي امكان نمايش فايل نيست." & vbNewLine & vbTab & "1- ممكن است فايل انتخاب شده، تصوير نباشد." & vbNewLine & "2- ممكن است برنامه مناسبي براي نمايش فايل وجود نداشته باشد ")
         End Try
@@ -319,8 +324,7 @@ Public Class ShowDirectoryImage
                Implements IComparer.Compare
 
 
-            ' Rows without a second column, such as the Go Up row, compare as equal to every other
-            ' row.
+            ' Rows without a second column, such as the Go Up row, sort before every other row.
             If CType(x, ListViewItem).SubItems.Count > 1 AndAlso CType(y, ListViewItem).SubItems.Count > 1 Then
 
                 If sorting = SortOrder.Ascending Then
@@ -329,7 +333,7 @@ Public Class ShowDirectoryImage
                     Return String.Compare(CType(y, ListViewItem).SubItems(col).Text, CType(x, ListViewItem).SubItems(col).Text)
                 End If
             Else
-                Return 0
+                Return (CType(x, ListViewItem).SubItems.Count > 1).CompareTo(CType(y, ListViewItem).SubItems.Count > 1)
             End If
         End Function
     End Class
