@@ -35,10 +35,9 @@ Public Class ShowImage
     ''' </summary>
     Public Shared Function LoadImage(ByRef ImageBytes() As Byte) As Image
         Try
-            Using ImageStream As MemoryStream = New MemoryStream(ImageBytes)
-                Return Image.FromStream(ImageStream)
-
-            End Using
+            ' The stream stays open for the lifetime of the image, as GDI+ reads from it later.
+            Dim ImageStream As MemoryStream = New MemoryStream(ImageBytes)
+            Return Image.FromStream(ImageStream)
         Catch ex As Exception
             Return Nothing
         End Try
@@ -157,9 +156,8 @@ Public Class ShowImage
         myprocess.StartInfo.RedirectStandardOutput = False
         myprocess.StartInfo.FileName = LoadedFile
         Try
-            myprocess.Start()
             ' This waits until the viewer accepts input so that AppActivate can reach it.
-            myprocess.WaitForInputIdle()
+            If myprocess.Start() Then myprocess.WaitForInputIdle()
         Catch ex As Exception
             azExceptionShow.Show(ex, "عدم امكان نمايش فايل انتخاب شده", "بنا به دلايلي امكان نمايش فايل نيست." & vbCrLf &
                                  vbTab & "1- ممكن است فايل انتخاب شده، تصوير نباشد." & vbCrLf &
@@ -173,6 +171,7 @@ Public Class ShowImage
         Catch ex As Exception
 
         End Try
+        myprocess.Dispose()
 
     End Sub
 
@@ -190,7 +189,11 @@ Public Class ShowImage
         Do
             Language.Keyboard = Language.Keyboards.Translation
             ' Cancel returns an empty string and leaves pic unchanged.
-            If OpenDialog.ShowDialog = DialogResult.Cancel Then Return ""
+            If OpenDialog.ShowDialog = DialogResult.Cancel Then
+                Language.Keyboard = Language.Keyboards.English
+                OpenDialog.Dispose()
+                Return ""
+            End If
             Language.Keyboard = Language.Keyboards.English
 
             ' The limit is in bytes, so a MaxSizeKB of 200 allows 204800. Files that are too large
@@ -199,9 +202,14 @@ Public Class ShowImage
                 DalsaTor.Show("اندازه فایل تصویر انتخابی نباید بیش از " & MaxSizeKB & "KB ‌باشد." & vbCr & vbCr & "فایل انتخاب شده " & (FileLen(OpenDialog.FileName) / 1024).ToString("#") & "KB ‌است.")
 
             Else
-                If pic.Image IsNot Nothing Then pic.Image.Dispose()
-                pic.Image = LoadImage(OpenDialog.FileName)
-                Exit Do
+                Dim NewImage As Image = LoadImage(OpenDialog.FileName)
+                If NewImage Is Nothing Then
+                    DalsaTor.Show("فايل داده شده تصوير نيست", "توجه")
+                Else
+                    If pic.Image IsNot Nothing Then pic.Image.Dispose()
+                    pic.Image = NewImage
+                    Exit Do
+                End If
             End If
 
         Loop
