@@ -58,9 +58,9 @@ Public Class azCalendar
         If IO.File.Exists(FileName) Then
             Dim sr As New IO.StreamReader(FileName, System.Text.Encoding.Unicode)
             Try
-                ' Each month's block starts with a header of "[0" plus the month number, e.g.
+                ' Each month's block starts with a header of the two-digit month number in brackets, e.g.
                 ' month 3 looks for "[03]".
-                Dim sSearch As String = "[0" & MonthNo & "]"
+                Dim sSearch As String = "[" & MonthNo.ToString("00") & "]"
                 While Not sr.EndOfStream
                     If sr.ReadLine = sSearch Then Exit While
                 End While
