@@ -17,8 +17,8 @@ Public Class azCalendarView
     End Property
 
     Private Sub RefreshNotes()
-        ' Both setters call this, and nothing is listed until Date is set.
-        If _ActiveDate Is Nothing Then Exit Sub
+        ' Both setters call this, and nothing is listed until Date and CalendarData are set.
+        If _ActiveDate Is Nothing OrElse dsoCalendar Is Nothing Then Exit Sub
 
         lbNotes.Items.Clear()
 
