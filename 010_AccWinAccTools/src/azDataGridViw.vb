@@ -337,8 +337,9 @@ Public Class azDataGridViw
             File.Delete(FilePath)
         Catch ex As Exception
             Common.ReportErrors(ex, "ClearSelected", True)
+        Finally
+            Me.UseWaitCursor = False
         End Try
-        Me.UseWaitCursor = False
     End Sub
     ''' <summary>
     ''' DoSaveSetting only stops writing; saved layouts are still read.
@@ -436,6 +437,7 @@ Public Class azDataGridViw
                 Catch ex As Exception
                     Continue For
                 End Try
+                If Row Is Nothing Then Continue For
                 If Row(SelectedField) Is DBNull.Value Then Row(SelectedField) = False
                 If Row(SelectedField) Then
                     result += 1
@@ -1017,7 +1019,7 @@ Public Class azDataGridViw
                 For Each Row As DataRow In TempDataAdapter.Rows
                     For Each Col As DataColumn In TempDataAdapter.Columns
                         If Col.DataType Is GetType(String) Then TextWriter.Write(""""c)
-                        TextWriter.Write(Row(Col).ToString())
+                        If Col.DataType Is GetType(String) Then TextWriter.Write(Row(Col).ToString().Replace("""", """""")) Else TextWriter.Write(Row(Col).ToString())
                         If Col.DataType Is GetType(String) Then TextWriter.Write(""""c)
                         If Col.Ordinal < TempDataAdapter.Columns.Count - 1 Then
                             TextWriter.Write(","c)
@@ -1147,6 +1149,7 @@ Public Class azDataGridViw
     ''' </summary>
     Public Sub SetSelectRowsColor()
         For Each row As DataGridViewRow In Rows
+            If row.DataBoundItem Is Nothing Then Continue For
             If CType(row.DataBoundItem, DataRowView).Row.IsNull(SelectedField) OrElse
               Not CBool(CType(row.DataBoundItem, DataRowView).Row(SelectedField)) Then
                 If row.DefaultCellStyle.BackColor <> Nothing Then row.DefaultCellStyle.BackColor = Nothing
@@ -1179,7 +1182,7 @@ Public Class azDataGridViw
         If Rows.Count <= 0 Then Return
         Dim OldValue As Boolean = False
         If Row.Table.Columns.Contains(SelectedField) Then
-            OldValue = Row(SelectedField)
+            If Not IsDBNull(Row(SelectedField)) Then OldValue = Row(SelectedField)
             If ForceTrue AndAlso OldValue Then
                 OldValue = False
             Else
@@ -1313,7 +1316,7 @@ Public Class azDataGridViw
     ''' <summary>
     ''' Draws the mark column header. While the pointer is on it, a state icon is drawn.
     ''' Otherwise it draws the count of marked rows, or repaints the plain header when nothing
-    ''' is marked. A Graphics it creates itself is disposed at the end of the drawing branch.
+    ''' is marked. A Graphics it creates itself is disposed at the end.
     ''' </summary>
     Public Sub DrawHeaderIcon(Optional gr As Graphics = Nothing, Optional Over As Boolean = False)
         If Rows.Count <= 0 Then Return
@@ -1351,8 +1354,7 @@ Public Class azDataGridViw
                         Else
                             gr.DrawIcon(My.Resources.azSomeOk2, rec)
                         End If
-                    End If
-                    If Not IsAnyUnSelected Then
+                    ElseIf Not IsAnyUnSelected Then
                         If Over Then
                             gr.DrawIcon(My.Resources.azOkOver, rec)
 
@@ -1408,12 +1410,11 @@ Public Class azDataGridViw
                         Invalidate(rec)
                     End If
                 End If
-                If Create Then
-                    gr.Dispose()
-                End If
             End If
         End If
-
+        If Create Then
+            gr.Dispose()
+        End If
     End Sub
     Dim SkipMyPaint As Boolean = False
     ''' <summary>
@@ -1554,6 +1555,7 @@ Public Class azDataGridViw
                 GenRowSelectedEvent = Temp
             Catch ex As Exception
             End Try
+            SetSelectRowsColor()
             If wm IsNot Nothing Then wm.Hide()
             If wm IsNot Nothing Then wm.Dispose()
             wm = Nothing
@@ -1584,12 +1586,12 @@ Public Class azDataGridViw
             End If
             Try
                 Dim EnabledBackColorField As Boolean =
-                   (CType(CurrentRow.DataBoundItem, DataRowView)).Row.Table.Columns.Contains("BackColor")
+                   dv.Table.Columns.Contains("BackColor")
                 Dim Tmp As Boolean = GenRowSelectedEvent
                 For Each drv As DataRowView In dv
                     If wm IsNot Nothing Then wm.AddOne()
                     ' Only rows currently marked are changed and committed.
-                    If CBool(drv.Row(SelectedField)) Then
+                    If Not IsDBNull(drv.Row(SelectedField)) AndAlso CBool(drv.Row(SelectedField)) Then
                         drv.Row(SelectedField) = False
                         If EnabledBackColorField Then drv("BackColor") = DBNull.Value
                         drv.EndEdit()
@@ -1743,7 +1745,7 @@ Public Class azDataGridViw
                 If ProcessNavigation Then
                     If Not MultiSelect Then
                         If ke.Shift AndAlso CurrentRowIndex < Rows.Count Then
-                            CurrentRowIndex += 5
+                            CurrentRowIndex = Math.Min(CurrentRowIndex + 5, Rows.Count - 1)
                         Else
                             If CurrentRowIndex < Rows.Count - 1 Then
                                 CurrentRowIndex += 1
@@ -1933,7 +1935,7 @@ Public Class azDataGridViw
         Return -1
     End Function
     Public Function MoveNext() As Integer
-        If Rows.Count > CurrentRowIndex Then
+        If Rows.Count - 1 > CurrentRowIndex Then
             CurrentRowIndex += 1
             Return CurrentRowIndex
         End If
