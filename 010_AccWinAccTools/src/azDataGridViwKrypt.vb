@@ -96,8 +96,8 @@ Partial Public Class azDataGridViwKrypt
             ' table has no tick column.
             If SelectedField = "" Then
                 FindSelectedField()
-                If SelectedField = "NONE" Then Return 0
             End If
+            If SelectedField = "NONE" Then Return 0
             For Each GRow As DataGridViewRow In Rows
                 Dim View As DataRowView = TryCast(GRow.DataBoundItem, DataRowView)
                 If CBool(View(SelectedField)) Then Count += 1
@@ -398,7 +398,11 @@ Partial Public Class azDataGridViwKrypt
                 Continue For
             End If
             For I As Integer = 0 To ColCount - 1
-                Values(I) = RowView(FieldNames(I))
+                If FieldNames(I) = "" Then
+                    Values(I) = DBNull.Value
+                Else
+                    Values(I) = RowView(FieldNames(I))
+                End If
             Next
             Table.Rows.Add(Values)
         Next
@@ -489,10 +493,11 @@ Partial Public Class azDataGridViwKrypt
                 Exporter.DataSource = Spire.DataExport.Common.ExportSource.DataTable
                 Exporter.DataTable = Table
                 Dim NumberDecimal, PercentDecimal, CurrencyDecimal As String
+                Dim Saved As Boolean = True
                 ' The current thread culture's decimal separators are forced to "." while the
                 ' file is written, then restored below. Exceptions from SaveToFile are caught
-                ' inside the Try, so the restore is reached and the method returns True even
-                ' when saving fails.
+                ' inside the Try, so the restore is reached. A failed save is shown and the
+                ' method returns False.
                 With System.Threading.Thread.CurrentThread.CurrentCulture.NumberFormat
                     NumberDecimal = .NumberDecimalSeparator
                     PercentDecimal = .PercentDecimalSeparator
@@ -505,6 +510,8 @@ Partial Public Class azDataGridViwKrypt
                     DorraTia.WaitMessage.Show("در حال ایجاد فایل " & vbCr & FileName, "")
                     Exporter.SaveToFile()
                 Catch ex As Exception
+                    Saved = False
+                    DorraTia.azExceptionShow.Show(ex, "", "")
                 Finally
                     DorraTia.WaitMessage.Hide()
                 End Try
@@ -513,7 +520,7 @@ Partial Public Class azDataGridViwKrypt
                     .PercentDecimalSeparator = PercentDecimal
                     .CurrencyDecimalSeparator = CurrencyDecimal
                 End With
-                Return True
+                Return Saved
             End If
         End If
     End Function
@@ -576,7 +583,7 @@ Partial Public Class azDataGridViwKrypt
     Public Function IsSelected(ByVal RowIndex As Integer) As Boolean
         Dim Row As DataRow = CType(Rows(RowIndex).DataBoundItem, DataRowView).Row
         If Row.Table.Columns.Contains(SelectedField) Then
-            Return CBool(Row("Selected"))
+            Return CBool(Row(SelectedField))
         Else
             Return False
         End If
@@ -667,7 +674,10 @@ Partial Public Class azDataGridViwKrypt
             Dim Found() As DataRow = Table.Select(Filter)
             If Found.Length > 0 Then
                 Dim GRow As DataGridViewRow = GridRow(Found(0))
-                If GRow IsNot Nothing Then CurrentCell = GRow.Cells(FirstColumn())
+                If GRow IsNot Nothing Then
+                    CurrentCell = GRow.Cells(FirstColumn())
+                    Result = Found.Length
+                End If
             End If
         End If
         Return Result
@@ -738,7 +748,7 @@ Partial Public Class azDataGridViwKrypt
     Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
         If FirstDisplayedCell IsNot Nothing Then
             If Rows.Count > 0 AndAlso Columns(FirstDisplayedCell.ColumnIndex).DataPropertyName = "Selected" Then
-                Dim Rect As Rectangle = GetCellDisplayRectangle(0, -1, True)
+                Dim Rect As Rectangle = GetCellDisplayRectangle(FirstDisplayedCell.ColumnIndex, -1, True)
                 ' IsOverSellbox records that the pointer was over the header icon. Leaving the
                 ' icon then redraws the normal state once, instead of on every mouse move.
                 If Rect.Left < e.Location.X AndAlso Rect.Right > e.Location.X AndAlso Rect.Top < e.Location.Y AndAlso Rect.Bottom > e.Location.Y Then
@@ -789,8 +799,7 @@ Partial Public Class azDataGridViwKrypt
                         Else
                             gr.DrawIcon(My.Resources.azSomeOk2, Rect)
                         End If
-                    End If
-                    If Not IsAnyUnSelected Then
+                    ElseIf Not IsAnyUnSelected Then
                         If Over Then
                             gr.DrawIcon(My.Resources.azOkOver, Rect)
                         Else
@@ -809,7 +818,7 @@ Partial Public Class azDataGridViwKrypt
                         Rect.X -= 3
                         Rect.Y -= 1
                         Rect.Width += 6
-                        Rect.Width += 2
+                        Rect.Height += 2
                         gr.FillRectangle(Brushes.WhiteSmoke, Rect)
                         gr.DrawRectangle(Pens.Black, Rect)
                         ' Fewer digits get a larger font: under 10 uses 17 px, under 100 uses
@@ -844,9 +853,9 @@ Partial Public Class azDataGridViwKrypt
                         Invalidate(Rect)
                     End If
                 End If
-                If Created Then gr.Dispose()
             End If
         End If
+        If Created Then gr.Dispose()
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal pe As PaintEventArgs)
@@ -977,12 +986,12 @@ Partial Public Class azDataGridViwKrypt
                 Progress.Refresh()
             End If
             Try
-                HasBackColor = CType(CurrentRow.DataBoundItem, DataRowView).Row.Table.Columns.Contains("BackColor")
+                HasBackColor = CType(Rows(0).DataBoundItem, DataRowView).Row.Table.Columns.Contains("BackColor")
                 ' Walks the DataView, so only rows passing its filter are unticked.
                 ' SetSelectRowsColor then recolours every grid row from the tick column.
                 For Each RowView As DataRowView In View
                     If Progress IsNot Nothing Then Progress.AddOne()
-                    If CBool(RowView.Row("Selected")) Then
+                    If Not RowView.Row.IsNull("Selected") AndAlso CBool(RowView.Row("Selected")) Then
                         RowView.Row("Selected") = False
                         If HasBackColor Then RowView("BackColor") = DBNull.Value
                         RowView.EndEdit()
@@ -1018,7 +1027,7 @@ Partial Public Class azDataGridViwKrypt
                 Progress.Maximum = Rows.Count
                 Progress.Refresh()
             End If
-            HasBackColor = CType(CurrentRow.DataBoundItem, DataRowView).Row.Table.Columns.Contains("BackColor")
+            HasBackColor = CType(Rows(0).DataBoundItem, DataRowView).Row.Table.Columns.Contains("BackColor")
             For Each RowView As DataRowView In View
                 If Progress IsNot Nothing Then Progress.AddOne()
                 ' A null tick counts as unticked and becomes True.
@@ -1233,7 +1242,7 @@ Partial Public Class azDataGridViwKrypt
     End Function
 
     Public Function MoveNext() As Integer
-        If Rows.Count > CurrentRowIndex Then
+        If Rows.Count - 1 > CurrentRowIndex Then
             CurrentRowIndex = CurrentRowIndex + 1
             Return CurrentRowIndex
         Else
