@@ -394,7 +394,7 @@ Public Class ucDocItems
 
     Public Property ScrollBars() As ScrollBars
         Get
-            Return CInt(txtDescription.WordWrap)
+            Return txtDescription.ScrollBars
         End Get
         Set(ByVal value As ScrollBars)
             txtDescription.ScrollBars = value
@@ -575,8 +575,9 @@ Public Class ucDocItems
         ' The picked title replaces the current selection, or is inserted at the caret when
         ' nothing is selected. For example, "abc" with "b" selected and the title "XY" gives
         ' "aXYc".
+        Dim selStart As Integer = txtDescription.SelectionStart
         txtDescription.Text = txtDescription.Text.Substring(0, txtDescription.SelectionStart) + e.Title + txtDescription.Text.Substring(txtDescription.SelectionStart + txtDescription.SelectionLength)
-        txtDescription.SelectionStart += e.Title.Length
+        txtDescription.SelectionStart = selStart + e.Title.Length
         txtDescription.SelectionLength = 0
         HideQLTBWForm()
     End Sub
@@ -595,10 +596,10 @@ Public Class ucDocItems
             x1 = tx.LastIndexOf(" ", i)
             x2 = tx.IndexOf(" ", j + 1)
             If x1 >= 0 AndAlso x2 > x1 Then
-                If Integer.TryParse(tx.Substring(x1, i - x1 + 1), y0) Then
-                    If Integer.TryParse(tx.Substring(i, j - i + 1), i1) Then
-                        If Integer.TryParse(tx.Substring(j, x2 - j + 1), i2) Then
-                            If y0 > 31 AndAlso i2 <= 31 Then tx = tx.Substring(0, x1) & y0 & "-" & i1 & "-" & i2 & tx.Substring(x2)
+                If Integer.TryParse(tx.Substring(x1 + 1, i - x1 - 1), y0) Then
+                    If Integer.TryParse(tx.Substring(i + 1, j - i - 1), i1) Then
+                        If Integer.TryParse(tx.Substring(j + 1, x2 - j - 1), i2) Then
+                            If y0 > 31 AndAlso i2 <= 31 Then tx = tx.Substring(0, x1 + 1) & i2 & "-" & i1 & "-" & y0 & tx.Substring(x2)
                         End If
                     End If
                 End If
@@ -617,10 +618,10 @@ Public Class ucDocItems
             x1 = tx.LastIndexOf(" ", i)
             x2 = tx.IndexOf(" ", j + 1)
             If x1 >= 0 AndAlso x2 > x1 Then
-                If Integer.TryParse(tx.Substring(x1, i - x1 + 1), y0) Then
-                    If Integer.TryParse(tx.Substring(i, j - i + 1), i1) Then
-                        If Integer.TryParse(tx.Substring(j, x2 - j + 1), i2) Then
-                            If y0 > 31 AndAlso i2 <= 31 Then tx = tx.Substring(0, x1) & y0 & "/" & i1 & "/" & i2 & tx.Substring(x2)
+                If Integer.TryParse(tx.Substring(x1 + 1, i - x1 - 1), y0) Then
+                    If Integer.TryParse(tx.Substring(i + 1, j - i - 1), i1) Then
+                        If Integer.TryParse(tx.Substring(j + 1, x2 - j - 1), i2) Then
+                            If y0 > 31 AndAlso i2 <= 31 Then tx = tx.Substring(0, x1 + 1) & i2 & "/" & i1 & "/" & y0 & tx.Substring(x2)
                         End If
                     End If
                 End If
@@ -633,6 +634,7 @@ Public Class ucDocItems
                 Exit While
             End If
         End While
+        txtDescription.Text = tx
 
     End Sub
 
