@@ -60,9 +60,9 @@ Public Class CreateNewDatabase
         ' 1403 give "Accounting 1403".
         Dim lvDBName As String = txtDBName.Text.Trim & " " & numYear.Value
         WaitMessage.Show("ايجاد بانك اطلاعاتي", "")
-        ' Collapses the doubled backslash when the chosen folder already ends with one, e.g. "D:\"
+        ' Avoids a doubled backslash when the chosen folder already ends with one, e.g. "D:\"
         ' gives "D:\Accounting 1403".
-        Common.CreateNewDB(lvDBName, (txtDataLoc.Text & "\" & lvDBName).Replace("\\", "\"), txtCoName.Text)
+        Common.CreateNewDB(lvDBName, txtDataLoc.Text.TrimEnd("\"c) & "\" & lvDBName, txtCoName.Text)
         WaitMessage.Hide()
         Me.Cursor = Cursors.Default
         Me.Close()
