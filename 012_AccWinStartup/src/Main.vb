@@ -81,10 +81,15 @@ Partial Public Class Main
                     AgentStarted = cmInstalledProgram.ExecuteScalar().ToString.StartsWith("Run")
                 Catch ex2 As Exception
                     Me.Cursor = Cursors.Default
-                    DalsaTor.Show("امکان اجرای برنامه وجود ندارد." & vbCrLf & "مشکلی در ارتباط با دیتابیس وجود دارد." & vbCrLf & vbCrLf & ex.Message, "عدم امکان ادامه")
-                    AccTools.Common.ReportErrors(ex, "", True)
+                    WaitMessage.Hide()
+                    DalsaTor.Show("امکان اجرای برنامه وجود ندارد." & vbCrLf & "مشکلی در ارتباط با دیتابیس وجود دارد." & vbCrLf & vbCrLf & ex2.Message, "عدم امکان ادامه")
+                    AccTools.Common.ReportErrors(ex2, "", True)
+                    Return
                 End Try
             End If
+        Finally
+            conInstalledProgram.Close()
+            cmInstalledProgram.Dispose()
         End Try
 
         Dim ComputerName As String = My.Settings.DataBaseServer.ToLower
@@ -195,7 +200,7 @@ Partial Public Class Main
                 DorraTia.Tools.ChangeApplicationSetting(Application.StartupPath & "\AccWinStartup.exe.config", "Rsvr", My.Settings.RSvr)
                 DorraTia.Tools.ChangeApplicationSetting(Application.StartupPath & "\AccWinStartup.exe.config", "RUsr", My.Settings.RUsr)
                 DorraTia.Tools.ChangeApplicationSetting(Application.StartupPath & "\AccWinStartup.exe.config", "RPass", My.Settings.RPass)
-                DorraTia.Tools.ChangeApplicationSetting(Application.StartupPath & "\AccWinStartup.exe.config", "RShow", My.Settings.RPass)
+                DorraTia.Tools.ChangeApplicationSetting(Application.StartupPath & "\AccWinStartup.exe.config", "RShow", My.Settings.RShow)
 
 
                 ' Only AccWin.exe.config receives the database name. Both config files must be
@@ -272,6 +277,7 @@ Partial Public Class Main
                 Dim cm As New SqlCommand("select COUNT(*) from [master].[sys].[sysprocesses] where dbid>0 and db_name(dbid)=@DbName AND program_name='AccWin'", con)
                 cm.Parameters.AddWithValue("@DbName", DirectCast(SelectedB.Tag, DatabaseInfo).Name)
                 cm.CommandTimeout = cm.Connection.ConnectionTimeout
+                Try
                 con.Open()
                 Dim OpenCount As Object = cm.ExecuteScalar()
                 If OpenCount Is DBNull.Value OrElse Not CInt(OpenCount) > 0 Then
@@ -307,6 +313,10 @@ Partial Public Class Main
                 Else
                     DalsaTor.Show("<B><RED>واحد انتخاب شده باز است.</RED></B>" & vbCr & vbCr & "<B>برای حذف همه باید از سیستم حسابداری خارج شوند.</B>", "امکان حذف نیست")
                 End If
+                Finally
+                    con.Close()
+                    Me.Cursor = Cursors.Default
+                End Try
                 Me.Cursor = Cursors.Default
             End If
         End If
@@ -369,7 +379,9 @@ Partial Public Class Main
         If sfrm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             AccTools.SharedData.CurDBServer = sfrm.DBServer
             AccTools.SharedData.CurDBPass = sfrm.DBSQLPassword
-            AccTools.SharedData.CurUseSQLUser = sfrm.DBSQLSA
+            ' Both the sa option and a named SQL user are SQL authentication; only the Windows
+            ' option gives an empty final user.
+            AccTools.SharedData.CurUseSQLUser = sfrm.DBSQLUserFinal <> ""
             AccTools.SharedData.CurDBUser = sfrm.DBSQLUser
 
             ReffreshList()
