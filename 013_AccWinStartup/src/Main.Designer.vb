@@ -389,7 +389,7 @@ Partial Class Main
 		'
 		'Main
 		'
-		Me.AcceptButton = Me.btnCancel
+		Me.AcceptButton = Nothing
 		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
 		Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(171, Byte), Integer), CType(CType(200, Byte), Integer), CType(CType(235, Byte), Integer))
