@@ -54,4 +54,33 @@ Public Class ChickenFullTests
             Assert.Equal("Qazvin", Part(Of TextBox)(f, "txtCity").Text)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Saving a shipment opened and left as it was keeps its update stamp empty.
+    ''' </summary>
+    <Fact>
+    Public Sub SavingAnUnchangedShipmentLeavesItsUpdateStamp()
+        Db.Run("DELETE FROM Chicken")
+        Dim AutoSave = GetType(frmChickenFull).GetField("_AutoSave", BindingFlags.Instance Or BindingFlags.NonPublic)
+        Using f As New frmChickenFull
+            f.Show()
+            Application.DoEvents()
+            AutoSave.SetValue(f, True)
+            ' Accounts the program knows, so the saved shipment shows them again when it is opened.
+            Part(Of AccAccountFull)(f, "acOrder").SelectedRow = Account(SharedData.dsoAccounts, 21)
+            Part(Of AccAccountFull)(f, "acSeller").SelectedRow = Account(SharedData.dsoAccounts, 22)
+            Part(Of AccAccountFull)(f, "acBuyer").SelectedRow = Account(SharedData.dsoAccounts, 23)
+            Part(Of DorraTia.AccNumber)(f, "txtRequest").Value = 100
+            Answered(Sub() Part(Of Button)(f, "btnSave").PerformClick())
+        End Using
+        Dim ID = Convert.ToInt64(Db.Table("SELECT ID FROM Chicken").Rows(0)(0))
+        Using f As New frmChickenFull
+            GetType(frmChickenFull).GetField("InitialID", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, ID)
+            f.Show()
+            Application.DoEvents()
+            AutoSave.SetValue(f, True)
+            Answered(Sub() Part(Of Button)(f, "btnSave").PerformClick())
+        End Using
+        Assert.Equal(0L, Convert.ToInt64(Db.Table("SELECT Updater FROM Chicken WHERE ID = " & ID).Rows(0)(0)))
+    End Sub
 End Class
