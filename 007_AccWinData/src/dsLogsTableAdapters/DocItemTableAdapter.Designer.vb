@@ -225,7 +225,7 @@ Namespace dsLogsTableAdapters
                     Me.Adapter.SelectCommand.Connection.Open
                 End If
                 Dim recCount As Integer = CType(Me.Adapter.SelectCommand.ExecuteScalar, Integer)
-                ReturnValue = (recCount > 0)
+                ReturnValue = True
             Catch ex As Exception
                 ReturnValue = false
             Finally

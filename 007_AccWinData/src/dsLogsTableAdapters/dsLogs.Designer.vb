@@ -231,7 +231,7 @@ Namespace dsLogsTableAdapters
                     Me.Adapter.SelectCommand.Connection.Open
                 End If
                 Dim returnValue As Integer = CInt(Me.Adapter.SelectCommand.ExecuteScalar)
-                Return (returnValue > 0)
+                Return True
             Catch e As Global.System.Exception
                 Return false
             Finally
@@ -500,7 +500,7 @@ Namespace dsLogsTableAdapters
                     Me.Adapter.SelectCommand.Connection.Open
                 End If
                 Dim returnValue As Integer = CInt(Me.Adapter.SelectCommand.ExecuteScalar)
-                Return (returnValue > 0)
+                Return True
             Catch e As Global.System.Exception
                 Return false
             Finally
