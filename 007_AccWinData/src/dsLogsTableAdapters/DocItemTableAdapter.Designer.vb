@@ -216,6 +216,7 @@ Namespace dsLogsTableAdapters
             If Me.Adapter.SelectCommand.Connection.ConnectionString = "" Then
                 InitConnection()
                 InitCommandCollection()
+                Me.Adapter.SelectCommand = Me.CommandCollection(0)
             End If
             Dim cmdText As String = Me.Adapter.SelectCommand.CommandText
             Try
