@@ -7314,9 +7314,9 @@ Partial Public Class dsReports2
             Me.tableAccSellFactorSummary = CType(Me.Table,AccSellFactorSummaryDataTable)
         End Sub
 
-        Public Property Number() As Integer
+        Public Property Number() As Long
             Get
-                Return CType(Me(Me.tableAccSellFactorSummary.NumberColumn),Integer)
+                Return CType(Me(Me.tableAccSellFactorSummary.NumberColumn),Long)
             End Get
             Set
                 Me(Me.tableAccSellFactorSummary.NumberColumn) = value
