@@ -768,7 +768,9 @@ Public Class Main
         If DatasourceForm.ShowDialog = Windows.Forms.DialogResult.OK Then
             AccWin.AccTools.SharedData.CurDBServer = DatasourceForm.DBServer
             AccWin.AccTools.SharedData.CurDBPass = DatasourceForm.DBSQLPassword
-            AccWin.AccTools.SharedData.CurUseSQLUser = DatasourceForm.DBSQLSA
+            ' Both the sa option and a named SQL user are SQL authentication; only the Windows
+            ' option gives an empty final user.
+            AccWin.AccTools.SharedData.CurUseSQLUser = DatasourceForm.DBSQLUserFinal <> ""
             AccWin.AccTools.SharedData.CurDBUser = DatasourceForm.DBSQLUser
             ReffreshList()
         End If
