@@ -91,4 +91,17 @@ Public Class MainTests
             File.Delete(Conf)
         End Try
     End Sub
+
+    ''' <summary>The server dialog, confirmed as it opens, keeps a SQL login other than sa.</summary>
+    <Fact>
+    Public Sub ServerDialogKeepsANamedSqlLogin()
+        Using D As New Dialogs, F = Open()
+            AccWin.AccTools.SharedData.CurUseSQLUser = True
+            AccWin.AccTools.SharedData.CurDBUser = "clerk"
+            D.Fill = Sub(C) CType(C.Controls.Find("btnOk", True)(0), RadButton).PerformClick()
+            CType(F.Controls.Find("btnSelectDBServer", True)(0), RadButton).PerformClick()
+            Assert.True(AccWin.AccTools.SharedData.CurUseSQLUser)
+            Assert.Equal("clerk", AccWin.AccTools.SharedData.CurDBUser)
+        End Using
+    End Sub
 End Class
