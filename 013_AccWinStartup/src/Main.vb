@@ -471,6 +471,9 @@ Public Class Main
                 End Try
             End If
 
+        Finally
+            Cn.Close()
+            QCOM.Dispose()
         End Try
         Dim DBS As String = My.Settings.DataBaseServer.ToLower
         Dim ServerName As String = "MSSQLSERVER"
