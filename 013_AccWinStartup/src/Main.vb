@@ -466,8 +466,10 @@ Public Class Main
                     AgentStarted = QCOM.ExecuteScalar().ToString.StartsWith("Run")
                 Catch ex2 As Exception
                     Cursor = Cursors.Default
-                    DorraTia.DalsaTor.Show("امکان اجرای برنامه وجود ندارد." & vbCrLf & "مشکلی در ارتباط با دیتابیس وجود دارد." & vbCrLf & vbCrLf & ex.Message, "عدم امکان ادامه")
-                    AccWin.AccTools.Common.ReportErrors(ex, "", True)
+                    DorraTia.WaitMessage.Hide()
+                    DorraTia.DalsaTor.Show("امکان اجرای برنامه وجود ندارد." & vbCrLf & "مشکلی در ارتباط با دیتابیس وجود دارد." & vbCrLf & vbCrLf & ex2.Message, "عدم امکان ادامه")
+                    AccWin.AccTools.Common.ReportErrors(ex2, "", True)
+                    Exit Sub
                 End Try
             End If
 
