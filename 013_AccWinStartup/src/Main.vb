@@ -662,6 +662,7 @@ Public Class Main
         Dim cmdMain As New SqlClient.SqlCommand("select COUNT(*) from [master].[sys].[sysprocesses] where dbid>0 and db_name(dbid)=@DbName AND program_name='AccWin'", cnMain)
         cmdMain.Parameters.AddWithValue("@DbName", CType(Btn.Tag, DatabaseInfo).Name)
         cmdMain.CommandTimeout = cmdMain.Connection.ConnectionTimeout
+        Try
         cnMain.Open()
 
         Dim R As Object = cmdMain.ExecuteScalar()
@@ -693,7 +694,10 @@ Public Class Main
         Else
             DorraTia.DalsaTor.Show("<B><RED>واحد انتخاب شده باز است.</RED></B>" & vbCr & vbCr & "<B>برای حذف همه باید از سیستم حسابداری خارج شوند.</B>", "امکان حذف نیست")
         End If
-        Cursor = Cursors.Default
+        Finally
+            cnMain.Close()
+            Cursor = Cursors.Default
+        End Try
     End Sub
 
     Private Sub Main_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
