@@ -99,7 +99,7 @@ Partial Public Class POSPrint
                 Case ActiveItems.SelectName
                     DrawLocation(.SellerNameLoc, dp)
                 Case ActiveItems.TotalPriceLine
-                    DrawLocation(.DetailLoc.Left, dp.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
+                    DrawLocation(.DetailLoc.Left + .TotalPriceWidth, dp.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
                 Case ActiveItems.UnitLine
                     DrawLocation(.DetailLoc.Left + .TotalPriceWidth + .NetPriceWidth + .UnitWidth, dp.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
                 Case ActiveItems.ValueLine
@@ -360,8 +360,11 @@ Partial Public Class POSPrint
         If X.EndsWith("%") Then
             X = X.Substring(0, X.Length - 1)
         End If
-        ' Double.Parse follows the current culture for the decimal separator.
-        ZoomRatio = CSng(Double.Parse(X) / 100)
+        ' Double.TryParse follows the current culture for the decimal separator. Text that is no
+        ' number, or a value of zero or less, is ignored.
+        Dim D As Double
+        If Not Double.TryParse(X, D) OrElse D <= 0 Then Exit Sub
+        ZoomRatio = CSng(D / 100)
         SetZoomCheck()
         SetPictureSize()
         pnlPaper.Refresh()
