@@ -112,7 +112,7 @@ Public Class POSPrintCashList
             POSPrintCashLis_Load(Nothing, Nothing)
             btnPrint.PerformClick()
         Else
-            MyBase.ShowDialog()
+            Return MyBase.ShowDialog()
         End If
 
     End Function
@@ -250,7 +250,8 @@ Public Class POSPrintCashList
         Dim ps As PaperKind = PaperKind.Custom
         ps = PaperKind.Custom
 
-        PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", Paper.Width, Paper.Height)
+        ' PaperSize takes hundredths of an inch, and Paper is in millimetres.
+        PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
 
         ' Change paper format as it is defined
@@ -303,7 +304,7 @@ Public Class POSPrintCashList
         pnlPaper.Height = Paper.Height * DPM * ZoomRatio
 
         If pnlPaper.Width > Me.ClientSize.Width Then
-            pnlPaper.Top = 0
+            pnlPaper.Left = 0
         Else
             pnlPaper.Left = (pnlMain.Width - pnlPaper.Width) / 2
             If pnlPaper.Left <> Math.Round((pnlMain.Width - pnlPaper.Width) / 2) Then
@@ -379,6 +380,7 @@ Public Class POSPrintCashList
         _IsScreen = IsScreen
         nText += 1
         Dim x, n As Integer
+        If MyPen IsNot Nothing Then MyPen.Dispose()
         MyPen = New Pen(Color.Black, 0.2)
         StrFormat.LineAlignment = StringAlignment.Center
         StrFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft Or StringFormatFlags.FitBlackBox '.NoClip
@@ -680,7 +682,9 @@ Public Class POSPrintCashList
 
             ' A missing logo file draws nothing and printing carries on.
             If File.Exists(ImageFile) Then
-                gr.DrawImage(Image.FromFile(ImageFile), rec.X, rec.Y, rec.Width, rec.Height)
+                Using img As Image = Image.FromFile(ImageFile)
+                    gr.DrawImage(img, rec.X, rec.Y, rec.Width, rec.Height)
+                End Using
             End If
 
             If DefinePOS AndAlso IsActive Then gr.DrawRectangle(ActivePen, rec.X, rec.Y, rec.Width, rec.Height)
@@ -844,7 +848,7 @@ Public Class POSPrintCashList
                 If t >= 0 AndAlso t < ActivePOS.Margin.Height Then
                     Loc.Height = t
                 Else
-                    Loc.X = 0
+                    If t > 0 Then Loc.Height = ActivePOS.Margin.Height Else Loc.Height = 0
                 End If
             End If
         Else
@@ -865,15 +869,15 @@ Public Class POSPrintCashList
             If t >= 0 AndAlso t < ActivePOS.Margin.Width Then
                 Loc = t
             Else
-                ' Out of range, the value goes to the bound on the side the wheel turned.
-                If e.Delta > 0 Then Loc = ActivePOS.Margin.Width Else Loc = 0
+                ' Out of range, the value stops at the bound it passed.
+                If t > 0 Then Loc = ActivePOS.Margin.Width Else Loc = 0
             End If
         Else
             Dim t As Integer = Loc - e.Delta / 120
             If t >= 0 AndAlso t < ActivePOS.Margin.Height Then
                 Loc = t
             Else
-                If e.Delta > 0 Then Loc = ActivePOS.Margin.Height Else Loc = 0
+                If t > 0 Then Loc = ActivePOS.Margin.Height Else Loc = 0
             End If
         End If
         tspInfo.Text = Loc.ToString()
@@ -1703,7 +1707,7 @@ Public Class POSPrintCashList
                     Else
                         Return 0
                     End If
-                Case "[PayPOS] DESC"
+                Case "[Value] DESC"
                     If param1.Value < param2.Value Then
                         Return 1
                     ElseIf param1.Value > param2.Value Then
