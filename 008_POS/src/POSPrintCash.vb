@@ -243,10 +243,10 @@ Public Class POSPrintCash
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
 
         ' Right repeats the left margin and Bottom repeats the top margin.
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = ActivePOS.Margin.Top
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = ActivePOS.Margin.Top
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = CInt(ActivePOS.Margin.Top * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = CInt(ActivePOS.Margin.Top * 100 / 25.4)
 
         ' OrElse short-circuits, so with direct printing the dialog is never shown and the
         ' settings prepared above are used as they are.

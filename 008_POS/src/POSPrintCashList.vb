@@ -265,10 +265,10 @@ Public Class POSPrintCashList
         ' Define the paper formats margins
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
         ' The right margin mirrors the left and the bottom mirrors the top.
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = ActivePOS.Margin.Top
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = ActivePOS.Margin.Top
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = CInt(ActivePOS.Margin.Top * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = CInt(ActivePOS.Margin.Top * 100 / 25.4)
 
         If _DirectPrint OrElse PrintDialog1.ShowDialog() = DialogResult.OK Then
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings

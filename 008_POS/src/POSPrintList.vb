@@ -244,7 +244,7 @@ Public Class POSPrintList
             .PrinterSettings.DefaultPageSettings.Landscape = False
             Dim kind As PaperKind = PaperKind.Custom
             kind = PaperKind.Custom
-            .PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", Paper.Width, Paper.Height)
+            .PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
             .PrinterSettings.DefaultPageSettings.Landscape = False
             Dim ps As PaperSize
             ' If the printer lists a Custom paper size, that size replaces the one built from
@@ -257,10 +257,10 @@ Public Class POSPrintList
             Next
 
             .PrinterSettings.DefaultPageSettings.Landscape = False
-            .PrinterSettings.DefaultPageSettings.Margins.Left = ActivePOS.Margin.Left
-            .PrinterSettings.DefaultPageSettings.Margins.Right = ActivePOS.Margin.Left
-            .PrinterSettings.DefaultPageSettings.Margins.Top = ActivePOS.Margin.Top
-            .PrinterSettings.DefaultPageSettings.Margins.Bottom = ActivePOS.Margin.Top
+            .PrinterSettings.DefaultPageSettings.Margins.Left = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+            .PrinterSettings.DefaultPageSettings.Margins.Right = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+            .PrinterSettings.DefaultPageSettings.Margins.Top = CInt(ActivePOS.Margin.Top * 100 / 25.4)
+            .PrinterSettings.DefaultPageSettings.Margins.Bottom = CInt(ActivePOS.Margin.Top * 100 / 25.4)
             ' Direct printing skips the dialog and uses the settings built above. Right and bottom
             ' margins copy left and top.
             If _DirectPrint OrElse .ShowDialog = System.Windows.Forms.DialogResult.OK Then

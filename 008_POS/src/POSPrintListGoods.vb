@@ -247,7 +247,7 @@ Public Class POSPrintListGoods
         Dim psKind As Printing.PaperKind = Printing.PaperKind.Custom
         psKind = Printing.PaperKind.Custom
         PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize _
-            = New Printing.PaperSize("Custom", Paper.Width, Paper.Height)
+            = New Printing.PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
         ' If the driver lists a Custom paper size, the first one replaces the size built above.
         For Each ps As Printing.PaperSize In PrintDialog1.PrinterSettings.PaperSizes
@@ -259,10 +259,10 @@ Public Class POSPrintListGoods
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
 
         ' Left and right margins both take Margin.Left; top and bottom both take Margin.Top.
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = ActivePOS.Margin.Left
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = ActivePOS.Margin.Top
-        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = ActivePOS.Margin.Top
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Left = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Right = CInt(ActivePOS.Margin.Left * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Top = CInt(ActivePOS.Margin.Top * 100 / 25.4)
+        PrintDialog1.PrinterSettings.DefaultPageSettings.Margins.Bottom = CInt(ActivePOS.Margin.Top * 100 / 25.4)
 
         ' _DirectPrint short-circuits, so the dialog is never shown in that case.
         If _DirectPrint OrElse PrintDialog1.ShowDialog() = DialogResult.OK Then
