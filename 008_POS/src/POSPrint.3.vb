@@ -251,7 +251,9 @@ Partial Public Class POSPrint
 
         ' PaperSize takes hundredths of an inch, so Paper.Width and Paper.Height are converted
         ' from millimetres to that unit here. The loop below swaps this size for the first Custom
-        ' kind the printer lists, so this one only stays when the printer lists none.
+        ' kind the printer lists, so this one only stays when the printer lists none. The paper
+        ' ends 3 mm below the end note, as the preview trims it.
+        Paper.Height = ActivePOS.NoteEndLoc.Bottom + 3 + ActivePOS.Margin.Top
         PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
         PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
         For Each def As PaperSize In PrintDialog1.PrinterSettings.PaperSizes
