@@ -1374,12 +1374,12 @@ Public Class POSPrintCashList
     Private Sub txtZoom_TextChanged(sender As Object, e As EventArgs) Handles txtZoom.TextChanged
 
         Dim t As String = txtZoom.Text.Trim()
-        ' Empty text means 100%. Text that does not parse, using the current culture, leaves the
-        ' zoom as it was.
+        ' Empty text means 100%. Text that does not parse, using the current culture, or a value
+        ' of zero or less, leaves the zoom as it was.
         If t.Length = 0 Then t = "100"
         If t.EndsWith("%") Then t = t.Substring(0, t.Length - 1)
         Dim percent As Double
-        If Not Double.TryParse(t, percent) Then Exit Sub
+        If Not Double.TryParse(t, percent) OrElse percent <= 0 Then Exit Sub
         ZoomRatio = percent / 100
         SetZoomCheck()
         SetPictureSize()

@@ -1359,8 +1359,8 @@ Public Class POSPrintList
     End Sub
 
     ''' <summary>
-    ''' Both "150" and "150%" are accepted, and empty text means 100. Text that is not a number
-    ''' makes Double.Parse throw here.
+    ''' Both "150" and "150%" are accepted, and empty text means 100. Text that is not a number,
+    ''' or a value of zero or less, is ignored.
     ''' </summary>
     Private Sub txtZoom_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtZoom.TextChanged
         Dim ZStr As String
@@ -1368,7 +1368,9 @@ Public Class POSPrintList
         If ZStr.Length = 0 Then ZStr = "100"
         If ZStr.EndsWith("%") Then ZStr = ZStr.Substring(0, ZStr.Length - 1)
 
-        ZoomRatio = Double.Parse(ZStr) / 100
+        Dim Ratio As Double
+        If Not Double.TryParse(ZStr, Ratio) OrElse Ratio <= 0 Then Return
+        ZoomRatio = Ratio / 100
         SetZoomCheck()
         SetPictureSize()
         pnlPaper.Refresh()

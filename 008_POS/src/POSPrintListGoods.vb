@@ -1332,8 +1332,8 @@ Public Class POSPrintListGoods
     End Sub
 
     ''' <summary>
-    ''' "%" is optional and empty text means 100, so "150%" gives 1.5. Double.Parse uses the current
-    ''' culture and throws on text that is not a number.
+    ''' "%" is optional and empty text means 100, so "150%" gives 1.5. Double.TryParse uses the
+    ''' current culture; text that is not a number, or a value of zero or less, is ignored.
     ''' </summary>
     Private Sub txtZoom_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtZoom.TextChanged
         Dim tmpStr As String = txtZoom.Text.Trim
@@ -1341,7 +1341,9 @@ Public Class POSPrintListGoods
         If tmpStr.EndsWith("%") Then
             tmpStr = tmpStr.Substring(0, tmpStr.Length - 1)
         End If
-        ZoomRatio = CSng(Double.Parse(tmpStr) / 100)
+        Dim Ratio As Double
+        If Not Double.TryParse(tmpStr, Ratio) OrElse Ratio <= 0 Then Return
+        ZoomRatio = CSng(Ratio / 100)
         SetZoomCheck()
         SetPictureSize()
         pnlPaper.Refresh()
