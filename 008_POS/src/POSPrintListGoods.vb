@@ -1304,7 +1304,7 @@ Public Class POSPrintListGoods
             Case 2 : miZoom200.Checked = True
             Case 0.5 : miZoom50.Checked = True
             Case 0.75 : miZoom75.Checked = True
-            Case 0.3 : miZoom30.Checked = True
+            Case 0.3F : miZoom30.Checked = True
             Case Else : txtZoom.BackColor = Color.FromName("Window")
         End Select
     End Sub
