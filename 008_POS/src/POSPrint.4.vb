@@ -25,6 +25,7 @@ Partial Public Class POSPrint
         XSpace = 0
         YSpace = 0
 
+        MyPen.Dispose()
         MyPen = New Pen(Color.Black, 0.2)
 
         StrFormat.LineAlignment = StringAlignment.Center

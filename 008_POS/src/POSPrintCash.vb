@@ -303,6 +303,7 @@ XCheck:
             Dim R As RectangleF, I As Integer, J As Integer
 
             I = 0 : J = 0
+            MyPen.Dispose()
             MyPen = New Pen(Color.Black, 0.2)
             StrFormat.LineAlignment = StringAlignment.Center
             StrFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft

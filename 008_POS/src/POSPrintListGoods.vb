@@ -362,6 +362,7 @@ Public Class POSPrintListGoods
         _IsScreen = IsScreen
         nText += 1
 
+        MyPen.Dispose()
         MyPen = New Pen(Color.Black, 0.2)
         StrFormat.LineAlignment = StringAlignment.Center
         StrFormat.FormatFlags = StringFormatFlags.DirectionRightToLeft
