@@ -628,7 +628,9 @@ Public Class POSPrintListGoods
         If R.Width > 0 Then
             ' A missing logo file draws nothing and is not an error.
             If IO.File.Exists(ImageFile) Then
-                gr.DrawImage(Image.FromFile(ImageFile), R.X, R.Y, R.Width, R.Height)
+                Using Img As Image = Image.FromFile(ImageFile)
+                    gr.DrawImage(Img, R.X, R.Y, R.Width, R.Height)
+                End Using
             End If
             If DefinePOS AndAlso IsActive Then
                 gr.DrawRectangle(ActivePen, R.X, R.Y, R.Width, R.Height)
