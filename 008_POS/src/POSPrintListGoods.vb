@@ -150,7 +150,7 @@ Public Class POSPrintListGoods
             POSPrintListGoods_Load(Nothing, Nothing)
             btnPrint.PerformClick()
         Else
-            MyBase.ShowDialog()
+            Return MyBase.ShowDialog()
         End If
     End Function
 
