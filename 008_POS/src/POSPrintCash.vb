@@ -660,9 +660,8 @@ XCheck:
             If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Width Then
                 Loc = NewVal
             Else
-                ' Out of range snaps to the edge in the wheel direction: the margin size for a
-                ' positive Delta, 0 otherwise.
-                If e.Delta > 0 Then
+                ' Out of range stops at the edge it passed: the margin size above it, 0 below.
+                If NewVal > 0 Then
                     Loc = ActivePOS.Margin.Width
                 Else
                     Loc = 0
@@ -674,7 +673,7 @@ XCheck:
             If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Height Then
                 Loc = NewVal
             Else
-                If e.Delta > 0 Then
+                If NewVal > 0 Then
                     Loc = ActivePOS.Margin.Height
                 Else
                     Loc = 0

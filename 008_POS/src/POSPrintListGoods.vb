@@ -821,7 +821,7 @@ Public Class POSPrintListGoods
     End Sub
     ''' <summary>
     ''' With Shift the range is 0 to Margin.Width, otherwise 0 to Margin.Height. Results outside it
-    ''' go to one bound, chosen by the sign of the wheel delta.
+    ''' stop at the bound they passed.
     ''' </summary>
     Private Sub MoveLocation(ByRef Loc As Integer, e As MouseEventArgs)
         If Not DefinePOS Then Return
@@ -830,7 +830,7 @@ Public Class POSPrintListGoods
             If tmpPoint >= 0 AndAlso tmpPoint < ActivePOS.Margin.Width Then
                 Loc = tmpPoint
             Else
-                If e.Delta > 0 Then
+                If tmpPoint > 0 Then
                     Loc = ActivePOS.Margin.Width
                 Else
                     Loc = 0
@@ -841,7 +841,7 @@ Public Class POSPrintListGoods
             If tmpPoint >= 0 AndAlso tmpPoint < ActivePOS.Margin.Height Then
                 Loc = tmpPoint
             Else
-                If e.Delta > 0 Then
+                If tmpPoint > 0 Then
                     Loc = ActivePOS.Margin.Height
                 Else
                     Loc = 0
