@@ -621,12 +621,12 @@ XCheck:
             End If
 
         ElseIf My.Computer.Keyboard.CtrlKeyDown Then
-            ' An X outside 0 to Margin.Width - 1 resets to 0.
+            ' An X outside 0 to Margin.Width - 1 stops at 0 or Margin.Width.
             Dim NewVal As Integer = CInt(Loc.X - e.Delta / 120)
             If NewVal >= 0 AndAlso NewVal < ActivePOS.Margin.Width Then
                 Loc.X = NewVal
             Else
-                Loc.X = 0
+                Loc.X = If(NewVal < 0, 0, ActivePOS.Margin.Width)
             End If
         ElseIf My.Computer.Keyboard.AltKeyDown Then
             If Resize Then

@@ -840,7 +840,7 @@ Public Class POSPrintCashList
             If t >= 0 AndAlso t < ActivePOS.Margin.Width Then
                 Loc.X = t
             Else
-                Loc.X = 0
+                Loc.X = If(t < 0, 0, ActivePOS.Margin.Width)
             End If
         ElseIf My.Computer.Keyboard.AltKeyDown Then  ' Height
             If Resize Then

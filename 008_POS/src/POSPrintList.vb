@@ -819,7 +819,7 @@ Public Class POSPrintList
             If val >= 0 AndAlso val < ActivePOS.Margin.Width Then
                 Loc.X = val
             Else
-                Loc.X = 0
+                Loc.X = If(val < 0, 0, ActivePOS.Margin.Width)
             End If
         ElseIf My.Computer.Keyboard.AltKeyDown Then
             If Resize Then

@@ -798,7 +798,7 @@ Public Class POSPrintListGoods
             If tmpPoint >= 0 AndAlso tmpPoint < ActivePOS.Margin.Width Then
                 Loc.X = tmpPoint
             Else
-                Loc.X = 0
+                Loc.X = If(tmpPoint < 0, 0, ActivePOS.Margin.Width)
             End If
         ElseIf My.Computer.Keyboard.AltKeyDown Then
             If Resize Then
