@@ -80,7 +80,7 @@ Partial Public Class POSForm
         Me.GroupBox2.Enabled = Enable
 
         Me.btnSave.Enabled = Enable
-        Me.btnPrint.Enabled = Enable
+        Me.btnPrint.Enabled = Enable AndAlso CBool(PublicValues.CurUser.Access.POS And AccTools.Security.AccessLev.Print)
         Me.btnDeletePOS.Enabled = Enable
         Me.btnNewCustomer.Enabled = Enable AndAlso CBool(PublicValues.CurUser.Access.POS And AccTools.Security.AccessLev.AddPerson)
         Me.btnReturn.Enabled = Enable
