@@ -102,6 +102,75 @@ Public Class POSShiftTests
     End Sub
 
     ''' <summary>
+    ''' A credit sale entered at the cash desk is posted once: after the end of the shift the
+    ''' credit box is back at zero, so ending the shift again records no second credit row.
+    ''' </summary>
+    <Fact>
+    Public Sub CreditOfAShiftIsRecordedOnce()
+        Sale("برنج", 4, 50000)
+        Using D As New Dialogs, Cash As New POSCash
+            Cash.Show()
+            Application.DoEvents()
+            POSTests.Part(Of DorraTia.AccNumber)(Cash, "txtPayCredit").Value = 5000
+            POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
+            POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
+        End Using
+        Assert.Equal({"5000"}, Db.Table("SELECT Value FROM POSCash WHERE Action = 2").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0")))
+    End Sub
+
+    ''' <summary>
+    ''' With the total rounded to the nearest thousand (HundredDiscont off, HundredValue 3), a sale
+    ''' of one rice (12,500) keeps the 500 rounded off as its discount and 12,000 as its cash.
+    ''' </summary>
+    <Fact>
+    Public Sub SaleRoundedToTheThousandKeepsTheDifferenceAsDiscount()
+        Dim Errors As New List(Of Exception)
+        Dim handler As Threading.ThreadExceptionEventHandler = Sub(s, e) Errors.Add(e.Exception)
+        AddHandler Application.ThreadException, handler
+        Dim Value = SharedData.AppConfig.POS.HundredValue, Discont = SharedData.AppConfig.POS.HundredDiscont
+        SharedData.AppConfig.POS.HundredValue = 3
+        SharedData.AppConfig.POS.HundredDiscont = False
+        Try
+            Using D As New Dialogs, Sale As New POSForm
+                AddHandler Sale.Shown, Sub()
+                                           POSTests.Part(Of TextBox)(Sale, "txtOrderCode").Text = "100011"
+                                           For Each Name In {"btnAdd", "btnSave", "btnEnd"}
+                                               POSTests.Part(Of Button)(Sale, Name).PerformClick()
+                                           Next
+                                       End Sub
+                Sale.ShowDialog()
+            End Using
+        Finally
+            SharedData.AppConfig.POS.HundredValue = Value
+            SharedData.AppConfig.POS.HundredDiscont = Discont
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.True(Errors.Count = 0, String.Join(vbLf, Errors))
+        Assert.Equal({"12000/500"}, Db.Table("SELECT PayCash, Discont FROM POSMain").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & "/" & CDec(r(1)).ToString("0")))
+    End Sub
+
+    ''' <summary>
+    ''' The POS voucher panel of a company whose dates take the date boxes' own mask (two-digit
+    ''' years) still opens on the last voucher, number 2.
+    ''' </summary>
+    <Fact>
+    Public Sub POSVoucherPanelOpensOnTheLastVoucher()
+        Dim Mask = SharedData.AppConfig.Company.TarikhMask
+        SharedData.AppConfig.Company.TarikhMask = "00/00/00"
+        Db.Run("INSERT INTO AccDocHeader (Number, DocDate) VALUES (2, GETDATE())")
+        Try
+            Using D As New Dialogs, Doc As New POSDocPanel
+                Doc.Show()
+                Application.DoEvents()
+                Assert.Equal(2D, POSTests.Part(Of NumericUpDown)(Doc, "NumDocNumber").Value)
+            End Using
+        Finally
+            SharedData.AppConfig.Company.TarikhMask = Mask
+            Db.Run("DELETE FROM AccDocHeader WHERE Number = 2")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The POS voucher (POSDocPanel) writes the lines of the drawer's cash rows as read from the
     ''' database: a withdrawal of 20,000 debits the withdrawal account and credits the cash.
     ''' </summary>
