@@ -330,10 +330,10 @@ Public Class AccAccount
                                     ' A trailing s(0)s(1) is what remains when the last character
                                     ' of a separator is deleted, so the whole separator is
                                     ' dropped. For example, "12" & s(0) & s(1) becomes "12" and
-                                    ' the caret moves back by 2.
+                                    ' a caret after it moves to the end.
                                     ThisText = ThisText.Substring(0, sepIndex)
                                     If CursorPos > sepIndex Then
-                                        CursorPos -= 2
+                                        CursorPos = sepIndex
                                     End If
                                 End If
                             ElseIf ThisText.Chars(sepIndex + 1) = s(2) Then 'Detail2
