@@ -358,6 +358,7 @@ Public Class AccAccount
                     Case s(1)
                         If ThisText.Length > sepIndex + 1 AndAlso ThisText.Chars(sepIndex + 1) = s(2) Then 'Detail2
                             ThisText = ThisText.Substring(0, sepIndex) & ThisText.Substring(sepIndex + 2)
+                            If CursorPos > sepIndex Then CursorPos = Math.Max(sepIndex, CursorPos - 2)
                         Else
                             If ThisText.Length >= sepIndex + 2 Then
                                 ' A lone s(1) is widened into the full separator, and a caret
