@@ -295,7 +295,7 @@ Public Class AccAccount
         _ChangingTextAlign = False
         ' Only text starting with a digit, and so aligned right, is treated as a code and
         ' reformatted. Titles are left as typed.
-        If Not _IChangingText AndAlso TextAlign = HorizontalAlignment.Right Then
+        If Not _IChangingText AndAlso TextAlign = HorizontalAlignment.Right AndAlso Common.CodeSeparator.Length > 2 Then
             _IChangingText = True
             Dim CursorPos As Integer
             CursorPos = SelectionStart
@@ -304,9 +304,8 @@ Public Class AccAccount
             sepIndex = ThisText.IndexOfAny(s)
             ' Each pass handles the separator fragment at sepIndex, and the next search starts
             ' from sepIndex again, so whatever character moves into that slot after a removal is
-            ' checked too. Only a complete separator is skipped, by three characters. This needs
-            ' Common.CodeSeparator to have at least three characters, because s(0), s(1) and s(2)
-            ' are indexed.
+            ' checked too. Only a complete separator is skipped, by three characters. s(0), s(1)
+            ' and s(2) are indexed, so a shorter Common.CodeSeparator skips this rewrite.
             Do While sepIndex >= 0
                 Select Case ThisText.Chars(sepIndex)
                     Case s(0)

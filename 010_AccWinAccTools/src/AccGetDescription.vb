@@ -132,12 +132,12 @@ Public Class AccGetDescription
     End If
     _ChangingTextAlign = False
     ' Only text starting with a digit is treated as a code and has its separators normalised.
-    If Not _IChangingText AndAlso Me.TextAlign = HorizontalAlignment.Right Then
+    If Not _IChangingText AndAlso Me.TextAlign = HorizontalAlignment.Right AndAlso Common.CodeSeparator.Length > 2 Then
       _IChangingText = True
       Dim SelectionStart As Int32 = MyBase.SelectionStart
       Dim Location As Int32
-      ' Common.CodeSeparator must have at least three characters, read here as first, second and
-      ' third.
+      ' Common.CodeSeparator is read here as first, second and third; a shorter one skips this
+      ' rewrite.
       Dim SepC() As Char = Common.CodeSeparator.ToCharArray
       Location = Text.IndexOfAny(SepC)
       ' The only kept form is the full three-character separator; every partial or stray piece
