@@ -167,7 +167,7 @@ Public Class AccGetDescription
                   'First + Second => can not find third, so must remove both
                   Text = Text.Substring(0, Location)
                   If SelectionStart > Location Then
-                    SelectionStart -= 2
+                    SelectionStart = Location
                   End If
                 End If
               ElseIf Text(Location + 1) = SepC(2) Then 'First + Thired => must remove both
