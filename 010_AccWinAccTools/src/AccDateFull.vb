@@ -214,7 +214,7 @@ Public Class AccDateFull
             ' The popup is placed to the left of the control. If that would go past the left
             ' screen edge, it is moved to the control's right side.
             frmCalendar.Left = pLoc.X - frmCalendar.Width
-            If frmCalendar.Left < 0 Then
+            If frmCalendar.Left < Screen.FromControl(Me).WorkingArea.Left Then
                 frmCalendar.Left = pLoc.X + Width
             End If
             ' If the popup would run below the working area, it is shown above the control
