@@ -56,6 +56,14 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
+    Public Sub AccountTakesOnlyTheIDsOfItsNewText()
+        Dim acc As New AccConfigurationValues.Account
+        acc.StringValue = "3,12,40,7"
+        acc.StringValue = "5"
+        Assert.Equal("5,0,0,0", acc.StringValue)
+    End Sub
+
+    <Fact>
     Public Sub ConnectionIsBuiltFromTheSharedSettings()
         SharedData.CurDBServer = "127.0.0.1"
         SharedData.CurDBUser = "sa"
@@ -134,5 +142,22 @@ Public Class SettingsReadTests
         ' A value that does not parse leaves the member as it was.
         Read(cfg, "Company.TarikhShamsi", "maybe")
         Assert.False(cfg.Company.TarikhShamsi)
+    End Sub
+End Class
+
+Public Class SmsSettingsTests
+    Implements IClassFixture(Of CompanyDatabase)
+
+    Public Sub New(Db As CompanyDatabase)
+        Db.Use()
+    End Sub
+
+    <Fact>
+    Public Sub SmsPasswordIsNotKeptWhenTheUserChoosesNotToSaveIt()
+        SharedData.AppConfig = New AccConfigurationValues
+        SharedData.AppConfig.SMS.SavePassword = False
+        SharedData.AppConfig.SMS.Password = "pw"
+        SharedData.AppConfig.Save(0)
+        Assert.Equal("", New AccConfigurationValues().SMS.Password)
     End Sub
 End Class
