@@ -8,6 +8,9 @@ Partial Class AccAccount
             If components IsNot Nothing Then
                 components.Dispose()
             End If
+            If frmAccSelect IsNot Nothing Then
+                frmAccSelect.Dispose()
+            End If
         End If
         MyBase.Dispose(disposing)
         If _ShowList Then
