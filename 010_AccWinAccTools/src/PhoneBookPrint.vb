@@ -54,9 +54,9 @@ Public Class PhoneBookPrint
             End If
         Next
 
-        ' Sort fields from the token count upward are disposed. The loop does nothing when the
-        ' report has no more sort fields than there are tokens.
-        For I As Integer = SortFieldArr.Length To CurrentReport.DataDefinition.SortFields.Count - 1
+        ' Sort fields from the number of assigned fields upward are disposed. The loop does nothing
+        ' when the report has no more sort fields than were assigned.
+        For I As Integer = SortIndex To CurrentReport.DataDefinition.SortFields.Count - 1
             CurrentReport.DataDefinition.SortFields(I).Dispose()
         Next
 
@@ -159,7 +159,9 @@ Public Class PhoneBookPrint
                 PageTo = Options.txtPageTo.Value
             End If
 
-            CurrentReport.PrintToPrinter(1, False, 1, -1)
+            CurrentReport.PrintToPrinter(1, False, PageFrom, PageTo)
+            CurrentReport.Close()
+            CurrentReport.Dispose()
         Else
             Me.CrystalReportViewer2.ReportSource = CurrentReport
             ' The viewer gets the same formula, so the preview shows the same records as the
