@@ -258,7 +258,7 @@ Public Class SharedData
 
     Public Shared Function FindCostCenterByTitle(ByVal Title As String) As Long
         Title = DorraTia.Language.StandardText(Title, , AppConfig.Global.ChangeDigitShapes)
-        Dim rows() As AccWinData.dsAccounts.AccDetailRow = dsoAccounts.AccDetail.Select("TitleNoSpace='" & Title & "' AND Type=21")
+        Dim rows() As AccWinData.dsAccounts.AccDetailRow = dsoAccounts.AccDetail.Select("TitleNoSpace='" & Title.Replace("'", "''") & "' AND Type=21")
         If rows.Length = 1 Then Return rows(0).ID Else Return 0
     End Function
 
@@ -301,7 +301,7 @@ Public Class SharedData
 
     Public Shared Function FindProjectByTitle(ByVal Title As String) As Long
         Title = DorraTia.Language.StandardText(Title)
-        Dim rows() As AccWinData.dsAccounts.AccDetailRow = dsoAccounts.AccDetail.Select("TitleNoSpace='" & Title & "' AND Type=22")
+        Dim rows() As AccWinData.dsAccounts.AccDetailRow = dsoAccounts.AccDetail.Select("TitleNoSpace='" & Title.Replace("'", "''") & "' AND Type=22")
         If rows.Length = 1 Then Return rows(0).ID Else Return 0
     End Function
 
