@@ -257,6 +257,7 @@ Public Class ShowDirectoryImage
         Catch ex As Exception
 
         End Try
+        p.Dispose()
 
     End Sub
 
