@@ -1635,7 +1635,7 @@ Public Class azDataGridViw
                 wm.Refresh()
             End If
             Dim EnabledBackColorField As Boolean =
-                 (CType(CurrentRow.DataBoundItem, DataRowView)).Row.Table.Columns.Contains("BackColor")
+                 dv.Table.Columns.Contains("BackColor")
             Me.SuspendLayout()
             Dim Tmp As Boolean = GenRowSelectedEvent
             Dim DS As Object = DataSource
