@@ -1212,8 +1212,12 @@ Public Class azDataGridViw
         Dim Rs As DataRow() = dt.Select(Filter)
         If Rs.Length > 0 Then
             Dim GR = GridRow(Rs(0))
-            If GR IsNot Nothing Then CurrentCell = GR.Cells(FirstColumn)
+            If GR IsNot Nothing Then
+                CurrentCell = GR.Cells(FirstColumn)
+                Return Rs.Length
+            End If
         End If
+        Return 0
     End Function
     ''' <summary>
     ''' Toggles the current row's mark. A null mark is first written as False, so it becomes
