@@ -100,6 +100,7 @@ Partial Public Class azDataGridViwKrypt
             If SelectedField = "NONE" Then Return 0
             For Each GRow As DataGridViewRow In Rows
                 Dim View As DataRowView = TryCast(GRow.DataBoundItem, DataRowView)
+                If View Is Nothing Then Continue For
                 If CBool(View(SelectedField)) Then Count += 1
             Next
             Return Count
