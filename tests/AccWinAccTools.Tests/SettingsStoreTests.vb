@@ -43,3 +43,31 @@ Public Class SettingsStoreTests
         Assert.Equal(CompanyDatabase.CompanyName, back.Company.Title)
     End Sub
 End Class
+
+''' <summary>The account list that SharedData keeps for every screen.</summary>
+Public Class SharedAccountListTests
+    Private Shared Function AddAccount() As AccWinData.dsAccounts.AccListRow
+        Dim R As AccWinData.dsAccounts.AccListRow = SharedData.dsoAccounts.AccList.NewAccListRow
+        R.TotalID = 1 : R.ControlID = 2 : R.DetailID1 = 3 : R.DetailID2 = 0
+        R("Code") = "10203" : R("CreditType") = 0
+        SharedData.dsoAccounts.AccList.AddAccListRow(R)
+        Return R
+    End Function
+
+    <Fact>
+    Public Sub AnAccountIsFoundAgainAfterTheListIsReloaded()
+        SharedData.FindAccListClearCash()
+        SharedData.dsoAccounts.AccList.Clear()
+        Try
+            Assert.Same(AddAccount(), SharedData.FindAccListRow(1, 2, 3, 0, False))
+            ' A reload gives the same account a new local number.
+            SharedData.dsoAccounts.AccList.Clear()
+            Dim Reloaded As AccWinData.dsAccounts.AccListRow = AddAccount()
+            Assert.Same(Reloaded, SharedData.FindAccListRow(1, 2, 3, 0, False))
+            Assert.Same(Reloaded, SharedData.FindAccListRow(1, 2, 3, 0, False))
+        Finally
+            SharedData.dsoAccounts.AccList.Clear()
+            SharedData.FindAccListClearCash()
+        End Try
+    End Sub
+End Class
