@@ -31,3 +31,34 @@ Public Class SelectCoAndYearTests
         End Using
     End Sub
 End Class
+
+''' <summary>The list and document-row controls that the screens are built from.</summary>
+Public Class ToolControlTests
+    <Fact>
+    Public Sub GridCountsMarksBesideTheNewRowAndStaysOnItsLastRow()
+        Dim T As New DataTable
+        T.Columns.Add("Selected", GetType(Boolean))
+        T.Columns.Add("Title", GetType(String))
+        T.Rows.Add(True, "a")
+        T.Rows.Add(False, "b")
+        Using F As New Form, Grid As New azDataGridViw With {.AllowUserToAddRows = True, .Dock = DockStyle.Fill}
+            F.Controls.Add(Grid)
+            Grid.DataSource = T
+            F.Show()
+            Assert.Equal(1, Grid.SelectedCount)
+            Grid.AllowUserToAddRows = False
+            Assert.Equal(1, Grid.MoveNext())
+            Assert.Equal(-1, Grid.MoveNext())
+            Assert.Equal(1, Grid.CurrentRowIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReverseDatesPutsTheYearLast()
+        Using Item As New ucDocItems
+            Item.txtDescription.Text = "paid 1399-05-12 and 1400/01/02 rent"
+            Item.txtDescription.ContextMenuStrip.Items("miReverceDates").PerformClick()
+            Assert.Equal("paid 12-5-1399 and 2/1/1400 rent", Item.txtDescription.Text)
+        End Using
+    End Sub
+End Class
