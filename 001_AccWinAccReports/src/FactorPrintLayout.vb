@@ -37,7 +37,7 @@ Friend Module FactorPrintLayout
         Dim Upright As New Size(Math.Min(Paper.Width, Paper.Height), Math.Max(Paper.Width, Paper.Height))
         Settings.DefaultPageSettings.Landscape = Paper.Width > Paper.Height AndAlso Kinds.ContainsKey(Upright)
         If Not Kinds.ContainsKey(Upright) Then
-            Settings.DefaultPageSettings.PaperSize = New PaperSize("Custom", Paper.Width, Paper.Height)
+            Settings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
             Exit Sub
         End If
         For Each item As PaperSize In Settings.PaperSizes

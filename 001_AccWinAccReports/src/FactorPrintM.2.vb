@@ -89,7 +89,7 @@ Partial Public Class FactorPrintM
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
     Else
       size = PaperKind.Custom
-      PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", Paper.Width, Paper.Height)
+      PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
     End If
 
