@@ -21,6 +21,7 @@ Public Class Main
     Private LastChangeScript As Integer = -1
     Private FirstPaint As Boolean = True
     Private FirstTime As Boolean = True
+    Private Refreshing As Boolean = False
     Private SortByName As Boolean = False
 
     ''' <summary>
@@ -29,6 +30,7 @@ Public Class Main
     ''' show an error and return True, leaving the old list in place.
     ''' </summary>
     Private Function ReffreshList() As Boolean
+        If Refreshing Then Return True
         FirstTime = True
         Dim DBList As New DataSet.DatabasesDataTable
 
@@ -68,11 +70,14 @@ Public Class Main
             AccWin.AccTools.Common.ReportErrors(ex, "", True)
             Return True
         Finally
-            Cursor = Cursors.Default
-            DorraTia.WaitMessage.Hide()
+            If cnMain.State <> ConnectionState.Open Then
+                Cursor = Cursors.Default
+                DorraTia.WaitMessage.Hide()
+            End If
         End Try
 
 
+        Refreshing = True
         ' The panel is cleared only after the connection test succeeds, so a failed refresh keeps
         ' the previous buttons.
         pnlMain.Controls.Clear()
@@ -323,10 +328,12 @@ Public Class Main
         Finally
             ' ClearPool discards the pooled connections for this connection string once the
             ' refresh is done.
+            Refreshing = False
             cnMain.Close()
             Data.SqlClient.SqlConnection.ClearPool(cnMain)
+            Cursor = Cursors.Default
+            DorraTia.WaitMessage.Hide()
         End Try
-        DorraTia.WaitMessage.Hide()
         DorraTia.WaitSpinner.Hide()
         If TotalDisplayedButtons > 0 Then
             ' The height fits the visible buttons and is clamped to 350..550. For example, 3
@@ -767,6 +774,7 @@ Public Class Main
     End Sub
 
     Private Sub btnSelectDBServer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectDBServer.Click
+        If Refreshing Then Return
         Dim DatasourceForm As New AccWin.AccTools.SelectDatasource
         DatasourceForm.DBServer = AccWin.AccTools.SharedData.CurDBServer
         DatasourceForm.DBSQLPassword = AccWin.AccTools.SharedData.CurDBPass
