@@ -98,7 +98,7 @@ Public Class BaseFormRad
                 End If
                 Dim ctl = Me.ActiveControl
                 ' Only one SplitContainer level is unwrapped; nested containers are not searched.
-                If ctl.GetType Is GetType(SplitContainer) Then ctl = CType(Me.ActiveControl, SplitContainer).ActiveControl
+                If ctl.GetType Is GetType(SplitContainer) AndAlso CType(Me.ActiveControl, SplitContainer).ActiveControl IsNot Nothing Then ctl = CType(Me.ActiveControl, SplitContainer).ActiveControl
                 If Not e.Handled Then
                     If ctl.GetType Is GetType(AccAccountFull) Then
                         Dim acc = CType(ctl, AccAccountFull)

@@ -100,7 +100,7 @@ Private Sub me_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.K
     If InheritedOnKeyDown IsNot Nothing Then InheritedOnKeyDown(sender, e)
     Dim p_ActiveControl As Control = ActiveControl
     ' Only one level is unwrapped. A SplitContainer inside another is not.
-    If p_ActiveControl.GetType Is GetType(SplitContainer) Then p_ActiveControl = CType(ActiveControl, SplitContainer).ActiveControl
+    If p_ActiveControl.GetType Is GetType(SplitContainer) AndAlso CType(ActiveControl, SplitContainer).ActiveControl IsNot Nothing Then p_ActiveControl = CType(ActiveControl, SplitContainer).ActiveControl
 
     If Not e.Handled AndAlso p_ActiveControl.GetType Is GetType(AccAccountFull) Then CType(p_ActiveControl, AccAccountFull).AccAccount_KeyDown(sender, e)
 
