@@ -862,7 +862,7 @@ Public Class Common
             Dim Day As Integer
             If Not Integer.TryParse([Out](2), Day) Then
                 ' A third field with trailing text is read from its first two characters.
-                If Not Integer.TryParse([Out](2).Substring(0, 2), Day) Then Return False
+                If [Out](2).Length < 2 OrElse Not Integer.TryParse([Out](2).Substring(0, 2), Day) Then Return False
             End If
 
             ' Day-first input is detected when the third field exceeds 31 and the first does not,
