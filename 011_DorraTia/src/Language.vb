@@ -117,11 +117,12 @@ Public Class Language
 
     ''' <summary>
     ''' Single quotes are doubled because the result is placed inside a quoted filter literal.
-    ''' Nothing gives an empty string.
+    ''' A quote that StandardText already wrote for a filter as [''] is first taken back to ['],
+    ''' so it stays one bracketed character. Nothing gives an empty string.
     ''' </summary>
     Private Shared Function QuoteLiteral(ByVal sValue As String) As String
         If sValue Is Nothing Then Return ""
-        Return sValue.Replace("'", "''")
+        Return sValue.Replace("['']", "[']").Replace("'", "''")
     End Function
 
     ''' <summary>
