@@ -81,4 +81,75 @@ Public Class PersonInfoTests
             List.Close()
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A person whose saved marketer is a total account, its lower ID parts empty, opens with that
+    ''' marketer shown.
+    ''' </summary>
+    <Fact>
+    Public Sub APersonWithATotalAccountAsMarketerOpensShowingIt()
+        Dim Total = Account(901)
+        Dim Person = SharedData.dsoAccounts.AccPersonInfo.NewAccPersonInfoRow
+        Person.Type = 2 : Person.AccID = 78 : Person.Name = "رضا" : Person.Code = "" : Person.Branch = ""
+        Person.InIran = True : Person.RealOrCompany = True : Person.CompanyType = 2 : Person.GroupType = 2
+        Person.VizitorTotalID = 901
+        Person.SetVizitorControlIDNull() : Person.SetVizitorDetailID1Null() : Person.SetVizitorDetailID2Null()
+        SharedData.dsoAccounts.AccPersonInfo.AddAccPersonInfoRow(Person)
+        Dim Shown As DataRow = Nothing, Opened As Boolean
+        Dim Closer As New Timer With {.Interval = 200}
+        AddHandler Closer.Tick, Sub()
+                                    For Each F As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If TypeOf F Is DorraTia.DalsaTor Then
+                                            F.Close()
+                                        ElseIf TypeOf F Is AccPersonInfo AndAlso F.Visible Then
+                                            Opened = True
+                                            Shown = CType(F.Controls.Find("acVizitor", True)(0), AccAccountFull).SelectedRow
+                                            F.Close()
+                                        End If
+                                    Next
+                                End Sub
+        Closer.Start()
+        Try
+            Using Dialog As New AccPersonInfo
+                Dialog.Show(78L, 2S, "رضا", "13-01-0002", False)
+            End Using
+        Finally
+            Closer.Dispose()
+        End Try
+        Assert.True(Opened)
+        Assert.Same(Total, Shown)
+    End Sub
+
+    ''' <summary>
+    ''' Text holding a quote or a star, as a user may type it into an account box, finds no account
+    ''' and raises no error.
+    ''' </summary>
+    <Fact>
+    Public Sub AccountLookupByTextWithAQuoteOrAStarFindsNothing()
+        Using List As New AccSelect
+            Assert.Null(List.FindByText("O'Neil"))
+            Assert.Null(List.FindByText("1*2"))
+        End Using
+    End Sub
+
+    ''' <summary>A total account of the shared list, with its AccTotal row.</summary>
+    Private Shared Function Account(TotalID As Long) As AccWinData.dsAccounts.AccListRow
+        With SharedData.dsoAccounts
+            Dim Row = Filled(.AccTotal.NewRow)
+            Row("ID") = TotalID : Row("Code") = CStr(TotalID)
+            .AccTotal.Rows.Add(Row)
+            Dim r = CType(Filled(.AccList.NewRow), AccWinData.dsAccounts.AccListRow)
+            r.TotalID = TotalID : r.Code = CStr(TotalID) : r.Title = "بازاریاب " & TotalID
+            .AccList.Rows.Add(r)
+            Return r
+        End With
+    End Function
+
+    Private Shared Function Filled(r As DataRow) As DataRow
+        For Each c As DataColumn In r.Table.Columns
+            If c.AutoIncrement OrElse c.Expression <> "" Then Continue For
+            r(c) = If(c.DataType Is GetType(String), CObj(""), If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(Date), CObj(Today), Convert.ChangeType(0, c.DataType))))
+        Next
+        Return r
+    End Function
 End Class
