@@ -68,4 +68,40 @@ Public Class CommonTests
         Assert.Equal(2, Common.ActualPrecision(1.25D, 4))
         Assert.Equal(0, Common.ActualPrecision(3D, 4))
     End Sub
+
+    <Fact>
+    Public Sub ChequeInfoIsNotFoundInAShortTextAfterTheSeparator()
+        SharedData.AppConfig = New AccConfigurationValues
+        Dim No As Long, ChequeDate As DorraTia.PersianDate = Nothing
+        Assert.False(Common.FindChequeInfoFromItemDescription("چک 5 / 1/2", No, ChequeDate))
+        Assert.False(Common.FindChequeInfoFromItemDescription("چک 5 / 1/2/x", No, ChequeDate))
+    End Sub
+
+    ''' <summary>
+    ''' A section of an accounts file with fewer rows than its header names is refused, with a
+    ''' notice, so the import stops before the existing accounts are deleted.
+    ''' </summary>
+    <Fact>
+    Public Sub AnImportSectionShorterThanItsHeaderIsRefused()
+        Dim Notices As Integer
+        Dim Closer As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler Closer.Tick, Sub()
+                                    For Each F In Windows.Forms.Application.OpenForms.OfType(Of DorraTia.DalsaTor).ToList
+                                        Notices += 1
+                                        F.Close()
+                                    Next
+                                End Sub
+        Closer.Start()
+        Try
+            Dim Committees As New DataTable("AccCommittee")
+            Committees.Columns.Add("ID", GetType(Long))
+            Committees.Columns.Add("Title", GetType(String))
+            Dim InFile As IO.TextReader = New IO.StringReader("AccCommittee,3" & vbCrLf & "ID,Title" & vbCrLf & "1,Board" & vbCrLf)
+            Assert.False(Common.ImportTable(False, InFile, Committees))
+            Assert.Equal(1, Committees.Rows.Count)
+        Finally
+            Closer.Dispose()
+        End Try
+        Assert.Equal(1, Notices)
+    End Sub
 End Class
