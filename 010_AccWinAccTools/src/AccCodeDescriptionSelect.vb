@@ -180,9 +180,9 @@ Public Class AccCodeDescriptionSelect
 
             If IsNumeric(Text.Substring(0, 1)) Then
                 If SharedData.AppConfig.AccList.SearchAnywhere Then
-                    Rows = CType(dsTemp.Select("Code like '%" & Text.Replace("'", "''") & "%'", "Code"), dsApplication.CodeDescriptionRow())
+                    Rows = CType(dsTemp.Select("Code like '%" & AccSelect.EscapeLikeValue(Text) & "%'", "Code"), dsApplication.CodeDescriptionRow())
                 Else
-                    Rows = CType(dsTemp.Select("Code like '" & Text.Replace("'", "''") & "%'", "Code"), dsApplication.CodeDescriptionRow())
+                    Rows = CType(dsTemp.Select("Code like '" & AccSelect.EscapeLikeValue(Text) & "%'", "Code"), dsApplication.CodeDescriptionRow())
                 End If
             Else
                 Rows = CType(dsTemp.Select(Language.MakeFilterString("TitleNoSpace", Language.StandardText(Text, True, SharedData.AppConfig.Global.ChangeDigitShapes), Not SharedData.AppConfig.AccList.SearchAnywhere, SharedData.AppConfig.Global.SearchSeparator, False), "TitleNoSpace"), dsApplication.CodeDescriptionRow())
