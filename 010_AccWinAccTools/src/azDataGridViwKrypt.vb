@@ -827,17 +827,17 @@ Partial Public Class azDataGridViwKrypt
                         ' offset grows as the font shrinks.
                         If Count < 10 Then
                             ' CountFont is Shared, so every grid uses one font object. It is
-                            ' replaced only when the needed size differs from the current one.
-                            If Not CountFont.Size = 17.0F Then CountFont = New Font("Arial", 17.0F, FontStyle.Regular, GraphicsUnit.Pixel)
+                            ' replaced, and the old one disposed, only when the needed size differs.
+                            If Not CountFont.Size = 17.0F Then CountFont.Dispose() : CountFont = New Font("Arial", 17.0F, FontStyle.Regular, GraphicsUnit.Pixel)
                         ElseIf Count < 100 Then
                             Rect.Y += 1
-                            If Not CountFont.Size = 14.0F Then CountFont = New Font("Arial", 14.0F, FontStyle.Regular, GraphicsUnit.Pixel)
+                            If Not CountFont.Size = 14.0F Then CountFont.Dispose() : CountFont = New Font("Arial", 14.0F, FontStyle.Regular, GraphicsUnit.Pixel)
                         ElseIf Count < 1000 Then
                             Rect.Y += 3
-                            If Not CountFont.Size = 10.0F Then CountFont = New Font("Arial", 10.0F, FontStyle.Regular, GraphicsUnit.Pixel)
+                            If Not CountFont.Size = 10.0F Then CountFont.Dispose() : CountFont = New Font("Arial", 10.0F, FontStyle.Regular, GraphicsUnit.Pixel)
                         Else
                             Rect.Y += 4
-                            If Not CountFont.Size = 8.0F Then CountFont = New Font("Arial", 8.0F, FontStyle.Regular, GraphicsUnit.Pixel)
+                            If Not CountFont.Size = 8.0F Then CountFont.Dispose() : CountFont = New Font("Arial", 8.0F, FontStyle.Regular, GraphicsUnit.Pixel)
                         End If
                         CountFormat.Alignment = StringAlignment.Far
                         gr.DrawString(SelectedCount.ToString(), CountFont, Brushes.Black, Rect, CountFormat)
@@ -1300,7 +1300,7 @@ Partial Public Class azDataGridViwKrypt
         Msg.Show(2, Message, FontSize)
         ' The failed cell is then overwritten. Numeric types get 0, DateTime gets today's
         ' date, Boolean gets 0, and anything else gets an empty string.
-        If Columns(e.ColumnIndex).ValueType = GetType(Decimal) OrElse Columns(e.ColumnIndex).ValueType = GetType(Integer) OrElse Columns(e.ColumnIndex).ValueType = GetType(Short) OrElse Columns(e.ColumnIndex).ValueType = GetType(Double) OrElse Columns(e.ColumnIndex).ValueType = GetType(UInteger) OrElse Columns(e.ColumnIndex).ValueType = GetType(UShort) OrElse Columns(e.ColumnIndex).ValueType = GetType(UInteger) OrElse Columns(e.ColumnIndex).ValueType = GetType(Integer) Then
+        If Columns(e.ColumnIndex).ValueType = GetType(Decimal) OrElse Columns(e.ColumnIndex).ValueType = GetType(Integer) OrElse Columns(e.ColumnIndex).ValueType = GetType(Short) OrElse Columns(e.ColumnIndex).ValueType = GetType(Double) OrElse Columns(e.ColumnIndex).ValueType = GetType(UInteger) OrElse Columns(e.ColumnIndex).ValueType = GetType(UShort) OrElse Columns(e.ColumnIndex).ValueType = GetType(Long) OrElse Columns(e.ColumnIndex).ValueType = GetType(UInteger) OrElse Columns(e.ColumnIndex).ValueType = GetType(Integer) Then
             Rows(e.RowIndex).Cells(e.ColumnIndex).Value = 0
         ElseIf Columns(e.ColumnIndex).ValueType = GetType(DateTime) Then
             Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Now.Date
