@@ -378,26 +378,11 @@ Public Class WareTotalBenefit
 		Dim SearchT1 As String = DorraTia.Language.StandardText(Me.txtSearch.Text.Trim(), True, False)
 		Dim SearchT2 As String = DorraTia.Language.StandardText(Me.txtSearch.Text.Trim(), True, True)
 		Filter = String.Format(" Title like '%{0}%' OR Title like '%{1}%'
-			 OR Code like '%{2}%' ", EscapeLike(SearchT1), EscapeLike(SearchT2), EscapeLike(Me.txtSearch.Text.Trim))
+			 OR Code like '%{2}%' ", AccSelect.EscapeLikeValue(SearchT1), AccSelect.EscapeLikeValue(SearchT2), AccSelect.EscapeLikeValue(Me.txtSearch.Text.Trim))
 
 		WareTotalBenefitBindingSource.Filter = Filter
 		btnRefresh.Enabled = True
 	End Sub
-
-	Private Shared Function EscapeLike(ByVal s As String) As String
-		Dim sb As New System.Text.StringBuilder()
-		For Each c As Char In s
-			Select Case c
-				Case "*"c, "%"c, "["c, "]"c
-					sb.Append("[").Append(c).Append("]")
-				Case "'"c
-					sb.Append("''")
-				Case Else
-					sb.Append(c)
-			End Select
-		Next
-		Return sb.ToString()
-	End Function
 
 	Private Sub WareTotalBenefit_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 		Me.WindowState = FormWindowState.Maximized

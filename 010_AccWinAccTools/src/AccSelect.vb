@@ -364,7 +364,7 @@ Partial Public Class AccSelect
     End Function
 
 
-    Friend Shared Function EscapeLikeValue(ByVal value As String) As String
+    Public Shared Function EscapeLikeValue(ByVal value As String) As String
         Dim sb As New System.Text.StringBuilder(value.Length)
         For Each c As Char In value
             Select Case c
