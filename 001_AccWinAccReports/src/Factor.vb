@@ -703,7 +703,7 @@ Public Class Factor
         End Try
     End Sub
     Public Function GetDocIDByNumber(ByVal Number As Long) As Long
-        SecLog.SaveLog("Document GetDocIDByNumber Number=" & Number, CType(0, SecLog.JournalSectioID), CType(0, SecLog.JournalType))
+        SecLog.SaveLog("Document GetDocIDByNumber Number=" & Number, SecLog.JournalSectioID.jdDebug, SecLog.JournalType.jtNormal)
         Dim com As New SqlCommand("SELECT ID FROM AccDocHeader WITH(NOLOCK) WHERE Number=" & Number, myConnection)
         com.CommandTimeout = com.Connection.ConnectionTimeout
         If OpenConn() Then com.Transaction = LockTrans

@@ -7,13 +7,13 @@ Partial Public Class FactorPrint
 
         ' For Tax Calculation
         '-----------------------------
-        Dim StringFormat = (ActiveFactor.PrintFormat = 0)
+        Dim StringFormat = (ActiveFactor.PrintFormat = PrintFormats.OldFormat)
         Dim PrintTax As Boolean
 
         If StringFormat Then
             PrintTax = AppConfig.Factor.UseNewTax
         Else
-            Dim BitmapFormat = (ActiveFactor.PrintFormat = 1 OrElse ActiveFactor.PrintFormat = 2 OrElse ActiveFactor.PrintFormat = 5)
+            Dim BitmapFormat = (ActiveFactor.PrintFormat = PrintFormats.BigRadif OrElse ActiveFactor.PrintFormat = PrintFormats.SmallRadif OrElse ActiveFactor.PrintFormat = PrintFormats.SmallRadifNoZowj)
             If BitmapFormat Then
                 PrintTax = False
             Else

@@ -38,7 +38,7 @@ Partial Public Class FactorPrint
         ' Formats 1 and 3 use the Yek layout, and only 3 shows the tax columns. Every other value
         ' uses Dovom: 4 and 6 show the tax columns, and 5 and 6 show row numbers. Any other Dovom
         ' value shows neither.
-        If ActiveFactor.PrintFormat = 0 Then
+        If ActiveFactor.PrintFormat = PrintFormats.OldFormat Then
             ShowUnit = SharedData.AppConfig.Factor.FactorFormat
             ShowZowj = SharedData.AppConfig.Factor.UseNewTax
             ShowValue = True

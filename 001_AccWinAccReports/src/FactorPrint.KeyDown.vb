@@ -32,7 +32,7 @@ Partial Public Class FactorPrint
 
         ' An ActiveItem of 0 means nothing is selected, so no key is taken. A key already marked
         ' handled is also left alone.
-        If Not DesignMode AndAlso ActiveItem <> 0 AndAlso Not e.Handled Then
+        If Not DesignMode AndAlso ActiveItem <> ActiveItems.None AndAlso Not e.Handled Then
             ' Only Ctrl on its own steps the selection. Ctrl with Shift or Alt falls through to
             ' the move branch below.
             If e.Modifiers = Keys.Control Then

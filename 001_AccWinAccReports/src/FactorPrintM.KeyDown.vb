@@ -19,9 +19,9 @@ Partial Public Class FactorPrintM
         ' PrintFormat 0 follows the UseNewTax setting, formats 1, 2 and 5 never show tax lines,
         ' and every other format always does. UseTax decides only which lines Ctrl+arrow passes
         ' over.
-        If ActiveFactor.PrintFormat = 0 Then
+        If ActiveFactor.PrintFormat = PrintFormatE.SarlovhaBeHameMaliatat Then
             UseTax = SharedData.AppConfig.Factor.UseNewTax
-        ElseIf ActiveFactor.PrintFormat = 1 OrElse ActiveFactor.PrintFormat = 2 OrElse ActiveFactor.PrintFormat = 5 Then
+        ElseIf ActiveFactor.PrintFormat = PrintFormatE.StandardeMotevaseteRiyal OrElse ActiveFactor.PrintFormat = PrintFormatE.StandardeArzeShKh OrElse ActiveFactor.PrintFormat = PrintFormatE.StandardA4 Then
             UseTax = False
         Else
             UseTax = True

@@ -48,7 +48,7 @@ Partial Public Class FactorPrintM
         MouseDownStart.Y = 0
         ' The start point is already cleared here, so a drag with nothing selected is dropped
         ' and not carried to the next release.
-        If DesignMode OrElse ActiveItem = 0 Then Exit Sub
+        If DesignMode OrElse ActiveItem = ActiveItems.None Then Exit Sub
 
         Select Case ActiveItem
             ' Selecting the buyer title block moves every buyer field and its label by the

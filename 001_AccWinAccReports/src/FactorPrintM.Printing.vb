@@ -217,9 +217,9 @@ Partial Public Class FactorPrintM
 
           ' Format 0 follows the UseNewTax setting. Formats 1, 2 and 5 never show the tax row, and
           ' all others always do.
-          If ActiveFactor.PrintFormat = 0 Then
+          If ActiveFactor.PrintFormat = PrintFormatE.SarlovhaBeHameMaliatat Then
             ShowTaxRow = SharedData.AppConfig.Factor.UseNewTax
-          ElseIf ActiveFactor.PrintFormat = 1 OrElse ActiveFactor.PrintFormat = 2 OrElse ActiveFactor.PrintFormat = 5 Then
+          ElseIf ActiveFactor.PrintFormat = PrintFormatE.StandardeMotevaseteRiyal OrElse ActiveFactor.PrintFormat = PrintFormatE.StandardeArzeShKh OrElse ActiveFactor.PrintFormat = PrintFormatE.StandardA4 Then
             ShowTaxRow = False
           Else
             ShowTaxRow = True
