@@ -38,7 +38,7 @@ Partial Public Class FactorList
         Dim SumTakhfif As Decimal = 0
         If dsoMain.AccFactor.DefaultView.Count > 0 AndAlso grdMain.CurrentRow IsNot Nothing AndAlso grdMain.CurrentRowIndex >= 0 Then
             lblTotalItem.Text = ((grdMain.CurrentRowIndex) + 1) & " از " & dsoMain.AccFactor.DefaultView.Count
-            Dim RowIndex As dsFactor.AccFactorRow = dsoMain.AccFactor.DefaultView(grdMain.CurrentRowIndex).Row
+            Dim CurrentFactorRow As dsFactor.AccFactorRow = dsoMain.AccFactor.DefaultView(grdMain.CurrentRowIndex).Row
             ' The totals run down the sorted view and stop after the current row, so they show the
             ' running sum up to the selection. The adjustment rules are the same as in FillList.
             For Each fRow As DataRowView In dsoMain.AccFactor.DefaultView
@@ -90,7 +90,7 @@ Partial Public Class FactorList
                     End Select
                 End If
 
-                If Row Is RowIndex Then Exit For
+                If Row Is CurrentFactorRow Then Exit For
             Next
 
         End If

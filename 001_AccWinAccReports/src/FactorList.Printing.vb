@@ -111,11 +111,11 @@ Partial Public Class FactorList
             Exit Sub
         End If
         Dim txt As String = txtSearch.Text.Trim.Replace("'", "''")
-        Dim str1 As String = Language.StandardText(txtSearch.Text.Trim, True, False).Replace("'", "''")
-        Dim str2 As String = Language.StandardText(txtSearch.Text.Trim, True, True).Replace("'", "''")
+        Dim TypedDigitsText As String = Language.StandardText(txtSearch.Text.Trim, True, False).Replace("'", "''")
+        Dim PersianDigitsText As String = Language.StandardText(txtSearch.Text.Trim, True, True).Replace("'", "''")
         Dim f As String = ""
         For Each Col As String In {"PersonName", "VizitorName", "Description", "SellTypeName"}
-            f &= $" OR {Col} LIKE '%{str1}%' OR {Col} LIKE '%{str2}%'"
+            f &= $" OR {Col} LIKE '%{TypedDigitsText}%' OR {Col} LIKE '%{PersianDigitsText}%'"
         Next
         dsoMain.AccFactor.DefaultView.RowFilter = $"Convert(Number, 'System.String') = '{txt}' OR Convert(UserNumber, 'System.String') = '{txt}'" &
             $" OR Convert(TotalPrice, 'System.String') LIKE '%{txt}%' OR DatePer LIKE '%{txt}%' OR Taxid LIKE '%{txt}%'" & f

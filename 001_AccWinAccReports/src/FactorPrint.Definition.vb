@@ -355,75 +355,75 @@ Partial Public Class FactorPrint
 
         ''' <summary>
         ''' Orders invoice rows by the column named in the row table's DefaultView.Sort. Only
-        ''' param1's table is read, so both rows are expected to come from the same table.
+        ''' x's table is read, so both rows are expected to come from the same table.
         ''' </summary>
-        Public Overrides Function Compare(ByVal param1 As ViwAccFactorDetailRow, ByVal param2 As ViwAccFactorDetailRow) As Integer
+        Public Overrides Function Compare(ByVal x As ViwAccFactorDetailRow, ByVal y As ViwAccFactorDetailRow) As Integer
             ' The sort text is matched exactly after trimming. The column must be in brackets, and
             ' only the plain form and the " DESC" form are recognised. Any other text, including
             ' an empty sort or a sort on several columns, falls to the Case Else branch.
-            Select Case DirectCast(param1, DataRow).Table.DefaultView.Sort.Trim
+            Select Case DirectCast(x, DataRow).Table.DefaultView.Sort.Trim
                 ' Ascending order: the smaller key comes first, and equal keys return 0. The
                 ' comparison operators on strings follow the project's Option Compare setting.
                 Case "[OrderTitle]"
-                    If param1.OrderTitle < param2.OrderTitle Then Return (-1)
-                    If param1.OrderTitle > param2.OrderTitle Then Return (1)
+                    If x.OrderTitle < y.OrderTitle Then Return (-1)
+                    If x.OrderTitle > y.OrderTitle Then Return (1)
                     Return (0)
                 ' Descending branches return the opposite signs of the ascending branch for the
                 ' same column.
                 Case "[OrderTitle] DESC"
-                    If param1.OrderTitle < param2.OrderTitle Then Return (1)
-                    If param1.OrderTitle > param2.OrderTitle Then Return (-1)
+                    If x.OrderTitle < y.OrderTitle Then Return (1)
+                    If x.OrderTitle > y.OrderTitle Then Return (-1)
                     Return (0)
                 Case "[OrderCode]"
-                    If param1.OrderCode < param2.OrderCode Then Return (-1)
-                    If param1.OrderCode > param2.OrderCode Then Return (1)
+                    If x.OrderCode < y.OrderCode Then Return (-1)
+                    If x.OrderCode > y.OrderCode Then Return (1)
                     Return (0)
                 Case "[OrderCode] DESC"
-                    If param1.OrderCode < param2.OrderCode Then Return (1)
-                    If param1.OrderCode > param2.OrderCode Then Return (-1)
+                    If x.OrderCode < y.OrderCode Then Return (1)
+                    If x.OrderCode > y.OrderCode Then Return (-1)
                     Return (0)
                 Case "[Request]"
-                    If param1.Request < param2.Request Then Return (-1)
-                    If param1.Request > param2.Request Then Return (1)
+                    If x.Request < y.Request Then Return (-1)
+                    If x.Request > y.Request Then Return (1)
                     Return (0)
                 Case "[Request] DESC"
-                    If param1.Request < param2.Request Then Return (1)
-                    If param1.Request > param2.Request Then Return (-1)
+                    If x.Request < y.Request Then Return (1)
+                    If x.Request > y.Request Then Return (-1)
                     Return (0)
                 Case "[UnitName]"
                     ' UnitName is compared as text, so the order follows character comparison, not
                     ' any numeric meaning.
-                    If param1.UnitName < param2.UnitName Then Return (-1)
-                    If param1.UnitName > param2.UnitName Then Return (1)
+                    If x.UnitName < y.UnitName Then Return (-1)
+                    If x.UnitName > y.UnitName Then Return (1)
                     Return (0)
                 Case "[UnitName] DESC"
-                    If param1.UnitName < param2.UnitName Then Return (1)
-                    If param1.UnitName > param2.UnitName Then Return (-1)
+                    If x.UnitName < y.UnitName Then Return (1)
+                    If x.UnitName > y.UnitName Then Return (-1)
                     Return (0)
                 Case "[NetPrice]"
-                    If param1.NetPrice < param2.NetPrice Then Return (-1)
-                    If param1.NetPrice > param2.NetPrice Then Return (1)
+                    If x.NetPrice < y.NetPrice Then Return (-1)
+                    If x.NetPrice > y.NetPrice Then Return (1)
                     Return (0)
                 Case "[NetPrice] DESC"
-                    If param1.NetPrice < param2.NetPrice Then Return (1)
-                    If param1.NetPrice > param2.NetPrice Then Return (-1)
+                    If x.NetPrice < y.NetPrice Then Return (1)
+                    If x.NetPrice > y.NetPrice Then Return (-1)
                     Return (0)
                 Case "[TotalPrice]"
-                    If param1.TotalPrice < param2.TotalPrice Then Return (-1)
-                    If param1.TotalPrice > param2.TotalPrice Then Return (1)
+                    If x.TotalPrice < y.TotalPrice Then Return (-1)
+                    If x.TotalPrice > y.TotalPrice Then Return (1)
                     Return (0)
                 Case "[TotalPrice] DESC"
-                    If param1.TotalPrice < param2.TotalPrice Then Return (1)
-                    If param1.TotalPrice > param2.TotalPrice Then Return (-1)
+                    If x.TotalPrice < y.TotalPrice Then Return (1)
+                    If x.TotalPrice > y.TotalPrice Then Return (-1)
                     Return (0)
                 ' Without a recognised sort, rows are ordered by ID, which keeps the result the
                 ' same from one call to the next. Rows with equal keys in the other branches
                 ' return 0. If this comparer is used with List(Of T).Sort, which is not stable,
                 ' tied rows may come out in any order.
                 Case Else
-                    If param1.ID < param2.ID Then
+                    If x.ID < y.ID Then
                         Return (-1)
-                    ElseIf param1.ID > param2.ID Then
+                    ElseIf x.ID > y.ID Then
                         Return (1)
                     Else
                         Return (0)

@@ -7,14 +7,14 @@ Partial Public Class FactorPrint
 
         ' For Tax Calculation
         '-----------------------------
-        Dim StringFormat = (ActiveFactor.PrintFormat = PrintFormats.OldFormat)
+        Dim IsOldFormat = (ActiveFactor.PrintFormat = PrintFormats.OldFormat)
         Dim PrintTax As Boolean
 
-        If StringFormat Then
+        If IsOldFormat Then
             PrintTax = AppConfig.Factor.UseNewTax
         Else
-            Dim BitmapFormat = (ActiveFactor.PrintFormat = PrintFormats.BigRadif OrElse ActiveFactor.PrintFormat = PrintFormats.SmallRadif OrElse ActiveFactor.PrintFormat = PrintFormats.SmallRadifNoZowj)
-            If BitmapFormat Then
+            Dim IsRadifFormat = (ActiveFactor.PrintFormat = PrintFormats.BigRadif OrElse ActiveFactor.PrintFormat = PrintFormats.SmallRadif OrElse ActiveFactor.PrintFormat = PrintFormats.SmallRadifNoZowj)
+            If IsRadifFormat Then
                 PrintTax = False
             Else
                 PrintTax = True

@@ -656,7 +656,7 @@ Partial Public Class FactorPrint
                 If X > .DescriptionWidth / 2 Then X = .DescriptionWidth / 2
             End If
 
-            Dim Sum, Avarez, Haml, DiscontTotal, Discont, TotalMaliatAvarez As Decimal
+            Dim Sum, Avarez, Haml, InvoiceDiscont, RowsDiscontTotal, TotalMaliatAvarez As Decimal
 
             Dim SumArz, MabalghParKhar, Bas, MablaghNakhales, TotalPrice, SumMaliat, SumDiscont, SumValue2, SumZowj As Decimal
             Dim SumRequest, SumNetPrice As Decimal
@@ -665,8 +665,8 @@ Partial Public Class FactorPrint
             Sum = 0
             Avarez = 0
             Haml = 0
-            DiscontTotal = 0
-            Discont = 0
+            InvoiceDiscont = 0
+            RowsDiscontTotal = 0
             SumArz = 0 : MabalghParKhar = 0 : Bas = 0 : SumMaliat = 0 : SumDiscont = 0 : MablaghNakhales = 0 : TotalPrice = 0 : TotalMaliatAvarez = 0 : SumValue2 = 0 : SumZowj = 0
             SumRequest = 0 : SumNetPrice = 0
             ' Totals run over every row of the invoice, not only the rows on this page, so every
@@ -707,7 +707,7 @@ Partial Public Class FactorPrint
                     If ShowZowj Then
                         TotalMaliatAvarez += .MaliatAvarez
                         SumDiscont += .Discont
-                        Discont += .DiscontTotal
+                        RowsDiscontTotal += .DiscontTotal
                         SumZowj += .GrandTotal
                         SumMaliat += .MaliatAvarez
                         SumArz += .DiscontTotal
@@ -1080,15 +1080,15 @@ Partial Public Class FactorPrint
             ' A percentage discount applies to the item total and is rounded by Math.Round on
             ' Decimal, which rounds halves to even. 3% of 1,250,000 gives 37,500.
             If MainRow.DiscontIsPercent Then
-                DiscontTotal += Math.Round((MainRow.Discont * Sum) / 100)
+                InvoiceDiscont += Math.Round((MainRow.Discont * Sum) / 100)
             Else
-                DiscontTotal += MainRow.Discont
+                InvoiceDiscont += MainRow.Discont
             End If
             If Not MainRow.IsAvarezIsPercentNull Then
                 If MainRow.AvarezIsPercent Then
                     ' With AvarezAfterDiscont, duties are charged on the total after the discount.
                     ' 9% of (1,000,000 − 50,000) gives 85,500.
-                    Avarez += Math.Round(((Sum - IIf(SharedData.AppConfig.Factor.AvarezAfterDiscont, DiscontTotal, 0)) * MainRow.Avarez) / 100)
+                    Avarez += Math.Round(((Sum - IIf(SharedData.AppConfig.Factor.AvarezAfterDiscont, InvoiceDiscont, 0)) * MainRow.Avarez) / 100)
                 Else
                     Avarez += MainRow.Avarez
 
@@ -1114,12 +1114,12 @@ Partial Public Class FactorPrint
             ' duties are not added again.
             If ShowZowj Then
 
-                TotalPrice = SumZowj - DiscontTotal + Haml - MabalghParKhar
+                TotalPrice = SumZowj - InvoiceDiscont + Haml - MabalghParKhar
             Else
 
 
                 ' For example, 1,000,000 − 50,000 + 85,500 + 20,000 − 100,000 gives 955,500.
-                TotalPrice = Sum - DiscontTotal + Avarez + Haml - MabalghParKhar
+                TotalPrice = Sum - InvoiceDiscont + Avarez + Haml - MabalghParKhar
             End If
             StrFormat.Alignment = StringAlignment.Near
 
@@ -1185,12 +1185,11 @@ Partial Public Class FactorPrint
                     Exit Sub
                 End If
                 ' DiscontLoc shows the invoice-level discount, while DiscontTotalLoc shows the sum
-                ' of the rows' discounted totals. The local names are crossed relative to the
-                ' fields they fill.
-                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.Discont, .SummaryDigitFont, .DiscontLoc, DiscontTotal.ToString("#,#0.##;(#,#0.##)"), .SummaryLoc) = False Then
+                ' of the rows' discounted totals.
+                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.Discont, .SummaryDigitFont, .DiscontLoc, InvoiceDiscont.ToString("#,#0.##;(#,#0.##)"), .SummaryLoc) = False Then
                     Exit Sub
                 End If
-                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.DiscontTotal, .SummaryDigitFont, .DiscontTotalLoc, Discont.ToString("#,#0.##;(#,#0.##)"), .SummaryLoc) = False Then
+                If DrawText(gr, IsScreen AndAlso Me.ActiveItem = ActiveItems.DiscontTotal, .SummaryDigitFont, .DiscontTotalLoc, RowsDiscontTotal.ToString("#,#0.##;(#,#0.##)"), .SummaryLoc) = False Then
                     Exit Sub
                 End If
 

@@ -251,13 +251,13 @@ Partial Public Class FactorPrint
                     Try
                         Using bmp = CType(Image.FromStream(ms), Bitmap)
                         Using trasparent As New Bitmap(bmp.Width, bmp.Height)
-                        For II As Integer = 0 To trasparent.Height - 1
-                            For y As Integer = 0 To trasparent.Width - 1
-                                Dim pixu As Color = bmp.GetPixel(y, II)
+                        For PixelY As Integer = 0 To trasparent.Height - 1
+                            For PixelX As Integer = 0 To trasparent.Width - 1
+                                Dim pixu As Color = bmp.GetPixel(PixelX, PixelY)
                                 ' Each pixel keeps its colour but takes the configured alpha in
-                                ' place of its own. II walks rows and y walks columns.
+                                ' place of its own.
                                 pixu = Color.FromArgb(AppConfig.Factor.WatermarkTransparency, CType(pixu.R, Integer), CType(pixu.G, Integer), CType(pixu.B, Integer))
-                                trasparent.SetPixel(y, II, pixu)
+                                trasparent.SetPixel(PixelX, PixelY, pixu)
                             Next
                         Next
                         gr.DrawImage(trasparent, RF.X, RF.Y, RF.Width, RF.Height)

@@ -403,23 +403,23 @@ Partial Public Class FactorPrint
         Dim zoomx As Double = pnlMain.ClientSize.Width / (Paper.Width * DPM)
         Dim zoomy As Double = pnlMain.ClientSize.Height / (Paper.Height * DPM)
 
-        Dim ZoomRatio As Double
+        Dim ZoomPercent As Double
         ' The smaller ratio is used so the whole page fits, and 62 from the example becomes 50
         ' below. A panel of zero size gives 0 and so also 50. If both paper sides are zero, the
         ' ratio is infinite and gives 200.
-        ZoomRatio = Math.Floor(Math.Min(100 * zoomx, 100 * zoomy))
+        ZoomPercent = Math.Floor(Math.Min(100 * zoomx, 100 * zoomy))
         ' Only three zooms are used. A fit above 80 and below 190 gives 100, and 80 or less gives
         ' 50. The test for 200 only ever sees values of 190 and up. A fit of 81 to 99 still gives
         ' 100, so the page is then larger than the panel.
-        If ZoomRatio > 80 AndAlso ZoomRatio < 190 Then
-            ZoomRatio = 100
-        ElseIf ZoomRatio > 180 Then
-            ZoomRatio = 200
+        If ZoomPercent > 80 AndAlso ZoomPercent < 190 Then
+            ZoomPercent = 100
+        ElseIf ZoomPercent > 180 Then
+            ZoomPercent = 200
         Else
-            ZoomRatio = 50
+            ZoomPercent = 50
         End If
 
-        Dim newText As String = ZoomRatio.ToString
+        Dim newText As String = ZoomPercent.ToString
         ' The box is written only when its text differs, so an unchanged zoom causes no text
         ' change.
         If txtZoom.Text <> newText Then txtZoom.Text = newText

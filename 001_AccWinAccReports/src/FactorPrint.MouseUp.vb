@@ -355,7 +355,7 @@ Partial Public Class FactorPrint
         SetLocations()
     End Sub
 
-    Private Sub نمایشكلصفحهToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles miFullPage.Click
+    Private Sub miFullPage_Click(sender As Object, e As EventArgs) Handles miFullPage.Click
         SetAutoZoomRatio()
     End Sub
 
@@ -376,8 +376,8 @@ Partial Public Class FactorPrint
         ' The shared field is reused: here it points at the clicked item, and during menu building
         ' at the item being added.
         miNewDef = CType(sender, ToolStripMenuItem)
-        Dim Index As Long = CType(miNewDef.Tag, Long)
-        FormDefinition = dsDefinition.FindByID(Index).Description.Trim
+        Dim DefinitionID As Long = CType(miNewDef.Tag, Long)
+        FormDefinition = dsDefinition.FindByID(DefinitionID).Description.Trim
         ApplyOptions()
         SetLocations()
     End Sub

@@ -214,11 +214,11 @@ Partial Public Class FactorPrintM
                         .DiscontWidth = 0
                     End If
 
-                    Dim temp = FactorRow.GetViwAccFactorDetailRows()
+                    Dim DetailRows = FactorRow.GetViwAccFactorDetailRows()
                     Dim Comparer As New RowComparer
                     ' The sort order fixes both the row numbers and which rows fall on each
                     ' page.
-                    Array.Sort(temp, Comparer)
+                    Array.Sort(DetailRows, Comparer)
 
                     gr.PageScale = ZoomRatio
                     If IsScreen Then
@@ -557,9 +557,9 @@ Partial Public Class FactorPrintM
                             If pcount < 0 Then pcount = 0
                             pcount *= Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
 
-                            If temp.Length - pcount < 0 Then pcount = temp.Length
+                            If DetailRows.Length - pcount < 0 Then pcount = DetailRows.Length
 
-                            .DetailLoc.Height = Math.Min(BottomMargin, .DetailTitleHeight + ((temp.Length - pcount) * .ItemHeight))
+                            .DetailLoc.Height = Math.Min(BottomMargin, .DetailTitleHeight + ((DetailRows.Length - pcount) * .ItemHeight))
                             If .DetailLoc.Height < 0 Then
                                 DorraTia.DalsaTor.Show(String.Format("Error On DetailLoc:{0:d}", .DetailLoc.Height))
                                 ' Exit For stops every remaining factor row, not just this
@@ -578,7 +578,7 @@ Partial Public Class FactorPrintM
                             ' for the totals line. A negative result is clamped to 0 so the
                             ' grid code below sees an empty table.
                             Dim pcount As Integer = (cbPageNumber.SelectedIndex - ForeColor) * Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
-                            .DetailLoc.Height = Math.Min(BottomMargin, .DetailTitleHeight + ((temp.Length - pcount + (If(UseNewTax, 1, 0))) * .ItemHeight))
+                            .DetailLoc.Height = Math.Min(BottomMargin, .DetailTitleHeight + ((DetailRows.Length - pcount + (If(UseNewTax, 1, 0))) * .ItemHeight))
                             If .DetailLoc.Height < 0 Then .DetailLoc.Height = 0
 
                             ' The argument is the gap left between the shortened table and the
@@ -586,7 +586,7 @@ Partial Public Class FactorPrintM
                             MoveUpSummary(.SummaryLoc.Top - .DetailLoc.Bottom)
                         End If
                     End If
-                    ' First 1-based position in temp for the selected page, counted from this
+                    ' First 1-based position in DetailRows for the selected page, counted from this
                     ' factor's own first page. A row slot is kept back for the totals line
                     ' when ShowSumAllPage is set. With BottomMargin 150, DetailTitleHeight 10,
                     ' ItemHeight 7, ShowSumAllPage on and page offset 1, (150 - 10 - 7) \ 7 =
@@ -599,13 +599,13 @@ Partial Public Class FactorPrintM
                     Dim RecordLastWidth As Integer
                     If SharedData.AppConfig.Factor.PrintAccCode Then
                         ' SectionRec does not move inside this loop, so it only ends when i
-                        ' passes temp.Length. It measures the code of every row from Start to
+                        ' passes DetailRows.Length. It measures the code of every row from Start to
                         ' the end of the factor, not only the rows on this page. i is then set
                         ' back, and the drawing loop restarts from Start.
                         While SectionRec.Bottom <= .DetailLoc.Bottom
-                            If i > temp.Length Then Exit While
-                            If temp(i - 1).IsOrderCodeNull = False Then
-                                Code = temp(i - 1).OrderCode
+                            If i > DetailRows.Length Then Exit While
+                            If DetailRows(i - 1).IsOrderCodeNull = False Then
+                                Code = DetailRows(i - 1).OrderCode
                                 ' PrintAccCode is used both as a flag (nonzero) and as a mode.
                                 ' Mode 1 keeps only the text from two characters after the
                                 ' last "-": "01-02- 345" has its last dash at index 5, so
@@ -642,7 +642,7 @@ Partial Public Class FactorPrintM
                     ' page, so each page's totals line and the summary show the full-factor
                     ' figures. Null Maliat, Avarez and Discont are written back as 0 on the
                     ' rows themselves.
-                    For Each row In temp
+                    For Each row In DetailRows
                         If row.IsMaliatNull Then row.Maliat = 0
                         If row.IsAvarezNull Then row.Avarez = 0
                         If row.IsDiscontNull Then row.Discont = 0
@@ -705,7 +705,7 @@ Partial Public Class FactorPrintM
                         ' the page. It is then forced into the bottom slot of DetailLoc. It
                         ' appears only under UseNewTax, and only on every page with
                         ' ShowSumAllPage or otherwise on this factor's last page.
-                        If i > temp.Length OrElse (SectionRec.Bottom > (.DetailLoc.Bottom - .ItemHeight) AndAlso SharedData.AppConfig.Factor.ShowSumAllPage) Then
+                        If i > DetailRows.Length OrElse (SectionRec.Bottom > (.DetailLoc.Bottom - .ItemHeight) AndAlso SharedData.AppConfig.Factor.ShowSumAllPage) Then
                             If SharedData.AppConfig.Factor.ShowSumAllPage OrElse BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
                                 If UseNewTax Then
                                     SectionRec.Y += .ItemHeight
@@ -752,9 +752,9 @@ Partial Public Class FactorPrintM
                             End If
                         End If
 
-                        If i > temp.Length Then Exit While
+                        If i > DetailRows.Length Then Exit While
 
-                        Dim row As AccWinData.dsFactor.ViwAccFactorDetailRow = temp(i - 1)
+                        Dim row As AccWinData.dsFactor.ViwAccFactorDetailRow = DetailRows(i - 1)
 
                         ' Even row positions get the alternate fill. The count follows i, so
                         ' the banding continues across pages.
@@ -1482,8 +1482,8 @@ Partial Public Class FactorPrintM
                                 If SharedData.AppConfig.Factor.Use2Unit AndAlso SharedData.AppConfig.Factor.UniqueUnit Then
                                     ' The unit header shows the first row's second-unit name,
                                     ' or a fixed caption when there is none.
-                                    If temp.Length > 0 AndAlso temp(0).IsUnit2NameNull = False Then
-                                        If DrawText(gr, False, .DetailTitleFont, SectionRec, temp(0).Unit2Name) = False Then Exit Sub
+                                    If DetailRows.Length > 0 AndAlso DetailRows(0).IsUnit2NameNull = False Then
+                                        If DrawText(gr, False, .DetailTitleFont, SectionRec, DetailRows(0).Unit2Name) = False Then Exit Sub
                                     Else
                                         If DrawText(gr, False, .DetailTitleFont, SectionRec, "واحد ۲") = False Then Exit Sub
                                     End If
@@ -1526,7 +1526,7 @@ Partial Public Class FactorPrintM
                             SectionRec.X = SectionRec.Right : SectionRec.Width = .ValueWidth
                             RecordLastWidth -= .ValueWidth
                             If SharedData.AppConfig.Factor.Use2Unit AndAlso SharedData.AppConfig.Factor.UniqueUnit Then
-                                If DrawText(gr, False, .DetailTitleFont, SectionRec, SharedData.AppConfig.Factor.ValueText & vbNewLine & "(" & If(temp.Length > 0, temp(0).UnitName, "") & ")") = False Then Exit Sub
+                                If DrawText(gr, False, .DetailTitleFont, SectionRec, SharedData.AppConfig.Factor.ValueText & vbNewLine & "(" & If(DetailRows.Length > 0, DetailRows(0).UnitName, "") & ")") = False Then Exit Sub
                             Else
                                 If DrawText(gr, False, .DetailTitleFont, SectionRec, SharedData.AppConfig.Factor.ValueText & IIf(SharedData.AppConfig.Factor.Use2Unit, vbNewLine & SharedData.AppConfig.Factor.ValueText & " 2", "")) = False Then Exit Sub
 
@@ -1570,13 +1570,13 @@ Partial Public Class FactorPrintM
                             If SharedData.AppConfig.Factor.PrintSum Then
                                 If SharedData.AppConfig.Factor.Use2Unit Then
                                     If SharedData.AppConfig.Factor.UniqueUnit Then
-                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & If(temp.Length > 0, temp(0).UnitName, "") & " معادل " & Value2Sum.ToString("#,#0.###;(#,#0.###);0") & " " & If(temp.Length > 0 AndAlso temp(0).IsUnit2NameNull = False, temp(0).Unit2Name, ""), .SummaryLoc) = False Then Exit Sub
+                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & If(DetailRows.Length > 0, DetailRows(0).UnitName, "") & " معادل " & Value2Sum.ToString("#,#0.###;(#,#0.###);0") & " " & If(DetailRows.Length > 0 AndAlso DetailRows(0).IsUnit2NameNull = False, DetailRows(0).Unit2Name, ""), .SummaryLoc) = False Then Exit Sub
                                     Else
                                         If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " معادل " & Value2Sum.ToString("#,#0.###;(#,#0.###);0"), .SummaryLoc) = False Then Exit Sub
                                     End If
                                 Else
                                     If SharedData.AppConfig.Factor.UniqueUnit Then
-                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & If(temp.Length > 0, temp(0).UnitName, ""), .SummaryLoc) = False Then Exit Sub
+                                        If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0") & " " & If(DetailRows.Length > 0, DetailRows(0).UnitName, ""), .SummaryLoc) = False Then Exit Sub
                                     Else
                                         If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.ValueSum, .ValueFont, .ValueSumLoc, "جمع: " & RequestTotal.ToString("#,#0.###;(#,#0.###);0"), .SummaryLoc) = False Then Exit Sub
                                     End If
@@ -1658,8 +1658,8 @@ Partial Public Class FactorPrintM
                                 QRText = QRText.Replace(DorraTia.Language.StandardText("«جمعمالیات»"), TotalMaliat)
                                 QRText = QRText.Replace(DorraTia.Language.StandardText("«شماره»"), FactorRow.Number)
                                 QRText = QRText.Replace(DorraTia.Language.StandardText("«جمعتخفیف»"), DiscontTotal)
-                                QRText = QRText.Replace(DorraTia.Language.StandardText("«تعداد»"), temp.Length)
-                                QRText = QRText.Replace(DorraTia.Language.StandardText("«تعدادبند»"), temp.Length)
+                                QRText = QRText.Replace(DorraTia.Language.StandardText("«تعداد»"), DetailRows.Length)
+                                QRText = QRText.Replace(DorraTia.Language.StandardText("«تعدادبند»"), DetailRows.Length)
 
                                 ' The QR date always uses "/" and the company's century
                                 ' setting, whatever the printed date looks like.
@@ -1668,8 +1668,8 @@ Partial Public Class FactorPrintM
                                 ' Item name and unit fee come from the first sorted row only.
                                 ' Without rows both stay empty or 0.
                                 Dim KalaName As String = "", fee As Decimal = 0
-                                If temp.Length > 0 Then
-                                    Dim row = temp(0)
+                                If DetailRows.Length > 0 Then
+                                    Dim row = DetailRows(0)
                                     fee = row.NetPrice
                                     Dim wh = SharedData.FindAccListRow(row.OrderTotalID, row.OrderControlID, row.OrderDetailID1, row.OrderDetailID2, False, False)
                                     If wh Is Nothing = False Then KalaName = wh.Title

@@ -232,14 +232,14 @@ Partial Public Class FactorPrintM
                         ' decodes and walks the whole image on every paint.
                         Dim MyImage As Bitmap = Drawing.Image.FromStream(ms)
                         Dim MyBitMp = New Bitmap(MyImage.Width, MyImage.Height)
-                        For x As Integer = 0 To MyBitMp.Height - 1
-                            For y As Integer = 0 To MyBitMp.Width - 1
+                        For PixelY As Integer = 0 To MyBitMp.Height - 1
+                            For PixelX As Integer = 0 To MyBitMp.Width - 1
 
-                                Dim pix As Color = MyImage.GetPixel(y, x)
+                                Dim pix As Color = MyImage.GetPixel(PixelX, PixelY)
                                 pix = Color.FromArgb(AccTools.SharedData.AppConfig.Factor.WatermarkTransparency,
                                                      pix.R, pix.G, pix.B)
 
-                                MyBitMp.SetPixel(y, x, pix)
+                                MyBitMp.SetPixel(PixelX, PixelY, pix)
                             Next
                         Next
 

@@ -419,7 +419,7 @@ Partial Public Class FactorPrintM
     ''' <summary>
     ''' This fits the whole page in the panel by recomputing the zoom ratio.
     ''' </summary>
-    Private Sub نمایشكلصفحهToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles miFullPage.Click
+    Private Sub miFullPage_Click(sender As Object, e As EventArgs) Handles miFullPage.Click
         SetAutoZoomRatio()
     End Sub
 

@@ -48,11 +48,11 @@ Public Class FactorReport
         Dim SumValue2 As Decimal = 0
 
         For Each FooterDRV As DataRowView In dtMain.DefaultView
-            Dim row1 As AccWinData.dsFactor.ViwAccFactorFactorDetailRow = DirectCast(FooterDRV.Row, AccWinData.dsFactor.ViwAccFactorFactorDetailRow)
-            TotalPrice = TotalPrice + row1.TotalPrice
-            Mean = Mean + row1.NetPrice
-            SumValue = SumValue + row1.Request
-            SumValue2 = SumValue2 + row1.Value2
+            Dim DetailRow As AccWinData.dsFactor.ViwAccFactorFactorDetailRow = DirectCast(FooterDRV.Row, AccWinData.dsFactor.ViwAccFactorFactorDetailRow)
+            TotalPrice = TotalPrice + DetailRow.TotalPrice
+            Mean = Mean + DetailRow.NetPrice
+            SumValue = SumValue + DetailRow.Request
+            SumValue2 = SumValue2 + DetailRow.Value2
             Count += 1
             If (FooterDRV Is Row) Then Exit For
         Next
@@ -404,21 +404,21 @@ Public Class FactorReport
             Dim txt As String = Replace(txtSearch.Text.Trim, "'", "''")
             ' Name-like columns are matched against two normalised spellings of the text, and
             ' numeric and code columns against the trimmed text as typed.
-            Dim str1 As String = WarehouseInOutShow.EscapeLike(Replace(Language.StandardText(txtSearch.Text.Trim, True, False), "'", "''"))
-            Dim str2 As String = WarehouseInOutShow.EscapeLike(Replace(Language.StandardText(txtSearch.Text.Trim, True, True), "'", "''"))
+            Dim TypedDigitsText As String = WarehouseInOutShow.EscapeLike(Replace(Language.StandardText(txtSearch.Text.Trim, True, False), "'", "''"))
+            Dim PersianDigitsText As String = WarehouseInOutShow.EscapeLike(Replace(Language.StandardText(txtSearch.Text.Trim, True, True), "'", "''"))
             Dim txtLike As String = WarehouseInOutShow.EscapeLike(txt)
             ' Number and UserNumber must match exactly, while the other fields match on a
             ' substring.
-            dtMain.DefaultView.RowFilter = "PersonName like '%" & str1 & "%' OR PersonName like '%" & str2 & "%' " & _
+            dtMain.DefaultView.RowFilter = "PersonName like '%" & TypedDigitsText & "%' OR PersonName like '%" & PersianDigitsText & "%' " & _
              " OR Convert(TotalPrice, 'System.String') like '%" & txtLike & "%' " & _
              " OR Convert(NetPrice, 'System.String') like '%" & txtLike & "%' " & _
              " OR Convert(Number, 'System.String') = '" & txt & "' " & _
              " OR Convert(Request, 'System.String') like '%" & txtLike & "%' " & _
              " OR DatePer like '%" & txtLike & "%' " & _
-             " OR VizitorName like '%" & str1 & "%' OR VizitorName like '%" & str2 & "%' " & _
-             " OR Description like '%" & str1 & "%' OR Description like '%" & str2 & "%' " & _
-             " OR SellTypeName like  '%" & str1 & "%' OR SellTypeName like '%" & str2 & "%' " & _
-             " OR OrderCode like '%" & txtLike & "%' OR OrderName like '%" & str1 & "%' OR OrderName like '%" & str2 & "%' " & _
+             " OR VizitorName like '%" & TypedDigitsText & "%' OR VizitorName like '%" & PersianDigitsText & "%' " & _
+             " OR Description like '%" & TypedDigitsText & "%' OR Description like '%" & PersianDigitsText & "%' " & _
+             " OR SellTypeName like  '%" & TypedDigitsText & "%' OR SellTypeName like '%" & PersianDigitsText & "%' " & _
+             " OR OrderCode like '%" & txtLike & "%' OR OrderName like '%" & TypedDigitsText & "%' OR OrderName like '%" & PersianDigitsText & "%' " & _
              " OR Convert(UserNumber, 'System.String') = '" & txt & "' "
         Else
             dtMain.DefaultView.RowFilter = String.Empty
