@@ -126,8 +126,7 @@ Public Class Factor
 
     Public Shared Function DeleteWares(ByVal FactorFrom As Long, ByVal FactorTo As Long, ByVal Types As String) As Integer
         DalsaTor.ShowUnderConstruction()
-        Dim res As Integer = ExecuteSQL("delete AccWarehouse where fromform = 1 and formid in (Select ID from AccFactorDetail where FactorID in (Select ID from AccFactor where Type in (" & Types & ") AND Number Between " & FactorFrom & " and " & FactorTo & " ))")
-        Return res
+        Return ExecuteSQL("delete AccWarehouse where fromform = 1 and formid in (Select ID from AccFactorDetail where FactorID in (Select ID from AccFactor where Type in (" & Types & ") AND Number Between " & FactorFrom & " and " & FactorTo & " ))")
     End Function
     Public Sub FindByID(ByVal ID As Long, ByVal ds As AccWinData.dsFactor)
         Dim com As New SqlCommand("", Connection)

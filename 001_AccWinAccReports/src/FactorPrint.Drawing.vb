@@ -343,14 +343,10 @@ Partial Public Class FactorPrint
     End Sub
 
     Sub FillSellBuyRectangle(objGraphics As Graphics, Loc As RectangleF)
-        Dim Rec As RectangleF
-        Rec = Loc
         objGraphics.FillRectangle(ActiveFactor.SellerBackground, Loc)
     End Sub
 
     Sub FillEvenRectangle(objGraphics As Graphics, Loc As RectangleF)
-        Dim Rec As RectangleF
-        Rec = Loc
         objGraphics.FillRectangle(ActiveFactor.EvenBackground, Loc)
     End Sub
 

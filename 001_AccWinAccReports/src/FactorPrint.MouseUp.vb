@@ -510,8 +510,7 @@ Partial Public Class FactorPrint
             ' The file holds exactly the FormDefinition text, which the load handler assigns back
             ' unchanged.
             Using sw As TextWriter = New StreamWriter(FilePath, False)
-                Dim st As String = FormDefinition
-                sw.Write(st)
+                sw.Write(FormDefinition)
                 sw.Close()
                 sw.Dispose()
             End Using

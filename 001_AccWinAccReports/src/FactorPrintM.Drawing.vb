@@ -258,15 +258,11 @@ Partial Public Class FactorPrintM
     End Function
 
     Public Sub FillSellBuyRectangle(objGraphics As Graphics, Loc As RectangleF)
-        Dim rec As New RectangleF
-        rec = Loc
         objGraphics.FillRectangle(ActiveFactor.SellerBackground, Loc)
 
 
     End Sub
     Public Sub FillEvenRectangle(objGraphics As Graphics, Loc As RectangleF)
-        Dim rec As New RectangleF
-        rec = Loc
         objGraphics.FillRectangle(ActiveFactor.EvenBackground, Loc)
 
 

@@ -555,8 +555,7 @@ Partial Public Class FactorPrintM
             ' The layout text is written as plain text in the platform's default UTF-8
             ' encoding, which load reads back the same way.
             Using w As TextWriter = New StreamWriter(FileName, False)
-                Dim X As String = FormDefinition
-                w.Write(X)
+                w.Write(FormDefinition)
                 w.Close()
                 w.Dispose()
             End Using
