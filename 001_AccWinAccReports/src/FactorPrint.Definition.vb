@@ -361,7 +361,7 @@ Partial Public Class FactorPrint
             ' The sort text is matched exactly after trimming. The column must be in brackets, and
             ' only the plain form and the " DESC" form are recognised. Any other text, including
             ' an empty sort or a sort on several columns, falls to the Case Else branch.
-            Select Case DirectCast(x, DataRow).Table.DefaultView.Sort.Trim
+            Select Case x.Table.DefaultView.Sort.Trim
                 ' Ascending order: the smaller key comes first, and equal keys return 0. The
                 ' comparison operators on strings follow the project's Option Compare setting.
                 Case "[OrderTitle]"

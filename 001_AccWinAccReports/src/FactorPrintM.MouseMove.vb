@@ -129,7 +129,7 @@ Partial Public Class FactorPrintM
                     ' Horizontal rules pass a y position, MoveTo.Y, False and the table's left and
                     ' right edges. Vertical dividers pass an x position, MoveTo.X, True and the
                     ' table's top and bottom edges.
-                    DrawLocation(CType(.DetailTitleHeight + .DetailLoc.Top, Integer), MoveTo.Y, False, .DetailLoc.Left, .DetailLoc.Right)
+                    DrawLocation(.DetailTitleHeight + .DetailLoc.Top, MoveTo.Y, False, .DetailLoc.Left, .DetailLoc.Right)
 
                 Case ActiveItems.Avarez
                     DrawLocation(.AvarezLoc, MoveTo)
@@ -155,7 +155,7 @@ Partial Public Class FactorPrintM
                 Case ActiveItems.ItemHeight
                     ' The first row's lower edge sits below the title band, at Top +
                     ' DetailTitleHeight + ItemHeight.
-                    DrawLocation(CType(.ItemHeight + .DetailLoc.Top + .DetailTitleHeight, Integer), MoveTo.Y, False, .DetailLoc.Left, .DetailLoc.Right)
+                    DrawLocation(.ItemHeight + .DetailLoc.Top + .DetailTitleHeight, MoveTo.Y, False, .DetailLoc.Left, .DetailLoc.Right)
                 Case ActiveItems.Logo
                     DrawLocation(.LogoLoc, MoveTo)
                 Case ActiveItems.Margin
@@ -264,16 +264,16 @@ Partial Public Class FactorPrintM
                 Case ActiveItems.SumLine
                     ' This line is measured from the summary box's left edge, not from the detail
                     ' table.
-                    DrawLocation(CType(.SumWidth + .SummaryLoc.Left, Integer), MoveTo.X, True, .SummaryLoc.Top, .SummaryLoc.Bottom)
+                    DrawLocation(.SumWidth + .SummaryLoc.Left, MoveTo.X, True, .SummaryLoc.Top, .SummaryLoc.Bottom)
                 Case ActiveItems.Summary
                     DrawLocation(.SummaryLoc, MoveTo)
                 Case ActiveItems.Title
                     DrawLocation(.TitleLoc, MoveTo)
 
                 Case ActiveItems.GrandTotalLine
-                    DrawLocation(CType(.DetailLoc.Left + .GrandTotalWidth, Integer), MoveTo.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
+                    DrawLocation(.DetailLoc.Left + .GrandTotalWidth, MoveTo.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
                 Case ActiveItems.MaliatAvarezLine
-                    DrawLocation(CType(.DetailLoc.Left + .GrandTotalWidth + .MaliatAvarezWidth, Integer), MoveTo.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
+                    DrawLocation(.DetailLoc.Left + .GrandTotalWidth + .MaliatAvarezWidth, MoveTo.X, True, .DetailLoc.Top, .DetailLoc.Bottom)
                 Case ActiveItems.DiscontTotalLine
                     DrawLocation(CType(.DetailLoc.Left +
                                        .GrandTotalWidth +
