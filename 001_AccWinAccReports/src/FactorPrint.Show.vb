@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 
 ''' <summary>
-''' The form's lost handlers, written after FactorPrintM's (load, print) and the default layouts.
+''' The form's load, print and show handlers, and the default layouts.
 ''' </summary>
 Partial Public Class FactorPrint
 
