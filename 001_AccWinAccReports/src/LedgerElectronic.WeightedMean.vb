@@ -1,5 +1,5 @@
 ''' <summary>
-''' The weighted mean and the export-end handler (EVENTS.md).
+''' The weighted mean and the export-end handler.
 ''' </summary>
 Partial Public Class LedgerElectronic
 

@@ -12,9 +12,8 @@ Partial Public Class LedgerShow
 
     ''' <summary>
     ''' The weighted mean (راس گیری) of the cheques and factors behind Rows, shown in a
-    ''' ChequeWeightedMean window; LedgerElectronic uses it too. The rows were the marked ones, and
-    ''' every row when none was marked: the unmarked branch had lost its loop body, so it now runs
-    ''' the same loop over all rows.
+    ''' ChequeWeightedMean window; LedgerElectronic uses it too. The rows are the marked ones, or
+    ''' every row when none is marked.
     ''' </summary>
     Friend Shared Sub ShowWeightedMean(ByVal Rows As DataRow(), ByVal MdiParent As Form)
         ' This is Static, so the date-type dialog and its choice survive between clicks. When
