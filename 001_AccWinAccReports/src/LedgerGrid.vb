@@ -13,7 +13,7 @@ Friend Module LedgerGrid
     ''' </summary>
     Sub GridPaint(ByVal Table As dsReports.AccDocumentGoodsDataTable, ByVal Grid As azDataGridViw, ByVal btnPrint As Telerik.WinControls.UI.RadButton,
                   ByVal btnSelect As Telerik.WinControls.UI.RadButton, ByVal btnShowDoc As Telerik.WinControls.UI.RadButton)
-        If Table.DefaultView.Count > 0 AndAlso CType(Grid, DataGridView).CurrentRow IsNot Nothing AndAlso Grid.CurrentRowIndex >= 0 Then
+        If Table.DefaultView.Count > 0 AndAlso Grid.CurrentRow IsNot Nothing AndAlso Grid.CurrentRowIndex >= 0 Then
             ' Keeps the current row index from running past the number of rows in the view.
             If Grid.CurrentRowIndex > Table.DefaultView.Count Then Grid.CurrentRowIndex = Table.DefaultView.Count
             btnSelect.Enabled = True
@@ -298,8 +298,8 @@ Friend Module LedgerGrid
         If sender Is Grid Then
             ' Double-clicks outside a cell, or on the Selected checkbox column, do not open the
             ' document. Calls from any other sender open it directly.
-            Dim ht As DataGridView.HitTestInfo = CType(Grid, DataGridView).HitTest(Grid.PointToClient(Control.MousePosition).X, Grid.PointToClient(Control.MousePosition).Y)
-            If ht.Type <> DataGridViewHitTestType.Cell OrElse CType(Grid, DataGridView).Columns(ht.ColumnIndex).DataPropertyName.ToLower = "selected" Then Return False
+            Dim ht As DataGridView.HitTestInfo = Grid.HitTest(Grid.PointToClient(Control.MousePosition).X, Grid.PointToClient(Control.MousePosition).Y)
+            If ht.Type <> DataGridViewHitTestType.Cell OrElse Grid.Columns(ht.ColumnIndex).DataPropertyName.ToLower = "selected" Then Return False
         End If
         Return True
     End Function

@@ -30,7 +30,7 @@ Partial Public Class LedgerShow
             If Not UseTotal Then
 
                 ' if Both Accounts is not Nothing and Type Is Normal
-                If .acAccountTo.SelectedRow IsNot Nothing AndAlso DirectCast(.rbTypeNormal, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+                If .acAccountTo.SelectedRow IsNot Nothing AndAlso .rbTypeNormal.IsChecked Then
                     dsoAcc.AccList.DefaultView.Sort = "Code"
                     ' Codes compare as text, so a range of '11' to '12' also takes '115' and
                     ' '1199'.
@@ -81,7 +81,7 @@ Partial Public Class LedgerShow
 
             Select Case .Type
                 Case AccTypes.BookType.Level1
-                    If DirectCast(.rbTypeNormal, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+                    If .rbTypeNormal.IsChecked Then
                         ' With more than one account picker, every picker with a selection is
                         ' ORed in and UseRow is not used. The (1=0) makes the group match
                         ' nothing when no picker has a selection.
@@ -117,7 +117,7 @@ Partial Public Class LedgerShow
                     End If
 
                 Case AccTypes.BookType.Level2
-                    If DirectCast(.rbTypeNormal, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+                    If .rbTypeNormal.IsChecked Then
                         If .AccForm.Count > 1 Then
                             Filter1 &= " AND (1=0"
                             For Each Ctr As Control In .AccForm.Controls
@@ -151,7 +151,7 @@ Partial Public Class LedgerShow
                     End If
 
                 Case AccTypes.BookType.Level3
-                    If DirectCast(.rbTypeNormal, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+                    If .rbTypeNormal.IsChecked Then
                         If .AccForm.Count > 1 Then
                             Filter1 &= " AND (1=0"
                             For Each Ctr As Control In .AccForm.Controls
@@ -182,7 +182,7 @@ Partial Public Class LedgerShow
                     End If
 
                 Case AccTypes.BookType.Level4
-                    If DirectCast(.rbTypeNormal, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+                    If .rbTypeNormal.IsChecked Then
                         If .AccForm.Count > 1 Then
                             Filter1 &= " AND (1=0"
                             For Each Ctr As Control In .AccForm.Controls
@@ -239,19 +239,19 @@ Partial Public Class LedgerShow
             If Not .cbInitial.IsChecked Then Filter1 &= " and Flags <> 2 "
             If Not .cbTerminator.IsChecked Then Filter1 &= " and Flags <> 3 "
             ' The indeterminate state adds no RelationID condition.
-            Select Case DirectCast(.cbFromForm, Telerik.WinControls.UI.RadToggleButton).CheckState
+            Select Case .cbFromForm.CheckState
                 Case Windows.Forms.CheckState.Checked : Filter1 &= " and RelationID <> 0"
                 Case Windows.Forms.CheckState.Unchecked : Filter1 &= " and RelationID = 0"
             End Select
 
-            If DirectCast(.rbByDate, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+            If .rbByDate.IsChecked Then
                 ' Filter is copied from Filter1 before the window is added, so the opening
                 ' balance keeps every other condition and takes only rows before the start
                 ' date. Style 111 reads the text as yyyy/mm/dd.
                 Filter = Filter1 & " AND DocDate < Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
                 Filter1 &= " AND DocDate >= Convert(datetime, '" & .txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)" & _
                            " AND DocDate < Convert(datetime, '" & .txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
-            ElseIf DirectCast(.rbByDocNo, Telerik.WinControls.UI.RadToggleButton).IsChecked Then
+            ElseIf .rbByDocNo.IsChecked Then
                 ' The same split applies by document number: the opening balance is every
                 ' Number below the From value.
                 Filter = Filter1 & " AND Number < " & .txtDocFrom.Value
