@@ -17,10 +17,10 @@ Partial Public Class Document
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
             If OpenConn() Then myCommand.Transaction = LockTrans
             Try
-                Dim obj As Object
-                obj = myCommand.ExecuteScalar()
-                If obj Is Nothing OrElse obj Is DBNull.Value Then Return -1
-                Return CLng(obj)
+                Dim Result As Object
+                Result = myCommand.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return -1
+                Return CLng(Result)
             Finally
                 CloseConn()
             End Try
@@ -34,15 +34,15 @@ Partial Public Class Document
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
             If OpenConn() Then myCommand.Transaction = LockTrans
             Try
-                Dim obj As Object
+                Dim Result As Object
                 ' If locked rows exist, It is true.
                 myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(READPAST) WHERE ID=" & ID
-                obj = myCommand.ExecuteScalar()
-                If obj Is Nothing OrElse obj Is DBNull.Value Then
+                Result = myCommand.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then
                     ' If exist (table has this ID) the lock status is true, else false.
                     myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(NOLOCK) WHERE ID=" & ID
-                    obj = myCommand.ExecuteScalar()
-                    If obj Is Nothing OrElse obj Is DBNull.Value Then
+                    Result = myCommand.ExecuteScalar()
+                    If Result Is Nothing OrElse Result Is DBNull.Value Then
                     Else
                         SecLog.SaveLog("Document IsLocked=True")
                         Return True
@@ -63,11 +63,11 @@ Partial Public Class Document
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
             If OpenConn() Then myCommand.Transaction = LockTrans
             Try
-                Dim obj As Object
+                Dim Result As Object
                 myCommand.CommandText = "SELECT IsPermanent FROM AccDocHeader WITH(READPAST) WHERE ID=" & ID
-                obj = myCommand.ExecuteScalar()
-                If obj Is Nothing OrElse obj Is DBNull.Value Then Return False
-                Return CShort(obj) = 0
+                Result = myCommand.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return False
+                Return CShort(Result) = 0
             Finally
                 CloseConn()
             End Try
@@ -80,20 +80,20 @@ Partial Public Class Document
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
             If OpenConn() Then myCommand.Transaction = LockTrans
             Try
-                Dim obj As Object
+                Dim Result As Object
                 ' If locked rows exist, It is true.
                 myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(READPAST) WHERE Number=" & Number
-                obj = myCommand.ExecuteScalar()
-                If obj IsNot Nothing Then
+                Result = myCommand.ExecuteScalar()
+                If Result IsNot Nothing Then
                     ' Double check for ID columns
-                    myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(READPAST) WHERE ID=" & obj
-                    obj = myCommand.ExecuteScalar()
+                    myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(READPAST) WHERE ID=" & Result
+                    Result = myCommand.ExecuteScalar()
                 End If
-                If obj Is Nothing OrElse obj Is DBNull.Value Then
+                If Result Is Nothing OrElse Result Is DBNull.Value Then
                     ' If exist (table has this Number) the lock status is true, else false.
                     myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(NOLOCK) WHERE Number=" & Number
-                    obj = myCommand.ExecuteScalar()
-                    If obj Is Nothing OrElse obj Is DBNull.Value Then
+                    Result = myCommand.ExecuteScalar()
+                    If Result Is Nothing OrElse Result Is DBNull.Value Then
                     Else
                         SecLog.SaveLog("Document IsLocked=True")
                         Return True
@@ -112,10 +112,10 @@ Partial Public Class Document
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
             If OpenConn() Then myCommand.Transaction = LockTrans
             Try
-                Dim obj As Object
+                Dim Result As Object
                 myCommand.CommandText = "SELECT ID FROM AccDocHeader WITH(NOLOCK) WHERE Number=" & Number
-                obj = myCommand.ExecuteScalar()
-                If obj Is Nothing OrElse obj Is DBNull.Value Then Return False
+                Result = myCommand.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return False
                 Return True
             Finally
                 CloseConn()

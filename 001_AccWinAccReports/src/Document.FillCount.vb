@@ -192,18 +192,18 @@ Partial Public Class Document
             If ds Is Nothing Then
                 ds = New dsDoc
             End If
-            Dim r2() As dsDoc.AccDocHeaderRow = ds.AccDocHeader.Select("Number=" & DocNum)
-            If r2.Length > 0 Then
-                Return r2(0).ID
+            Dim Existing() As dsDoc.AccDocHeaderRow = ds.AccDocHeader.Select("Number=" & DocNum)
+            If Existing.Length > 0 Then
+                Return Existing(0).ID
             End If
             If OpenConn() Then
                 c.Transaction = LockTrans
             End If
             Try
                 c.CommandText = "SELECT * FROM AccDocHeader WITH(NOLOCK) WHERE Number=" & DocNum
-                Dim c1 As Integer = ds.AccDocHeader.Count
+                Dim CountBefore As Integer = ds.AccDocHeader.Count
                 ds.AccDocHeader.Load(c.ExecuteReader(CommandBehavior.SingleRow), LoadOption.OverwriteChanges)
-                If ds.AccDocHeader.Count > c1 Then
+                If ds.AccDocHeader.Count > CountBefore Then
                     SecLog.SaveLog("Document AddDocHeader END Found" & DocNum)
                     Return ds.AccDocHeader(ds.AccDocHeader.Count - 1).ID
                 End If
@@ -219,7 +219,6 @@ Partial Public Class Document
         Using c As New SqlCommand("DeleteZeroDocs", myConnection)
             c.CommandTimeout = 2
             c.CommandType = CommandType.StoredProcedure
-            Dim i As Integer = 0
             Dim ToCommit As Boolean = False
 
             If TransIsMyOwn Then
@@ -264,7 +263,7 @@ Partial Public Class Document
     End Sub
 
     Public Shared Function DeleteEmptyDocs() As Integer
-        Dim i As Integer
+        Dim EmptyCount As Integer
         Dim myConnection As SqlConnection = PublicValues.GetConnection(240)
         Using c As New SqlCommand("select Count(ID) from AccDocHeader WITH(Readpast) where id in (select ID from AccDocHeader WITH(Readpast) where not id in (Select HeaderID from AccDocItem WITH(NOLOCK)))", myConnection)
             c.CommandTimeout = c.Connection.ConnectionTimeout
@@ -272,22 +271,22 @@ Partial Public Class Document
             myConnection.Open()
             Try
                 Try
-                    i = CType(c.ExecuteScalar, Integer)
-                    If i > 0 Then
+                    EmptyCount = CType(c.ExecuteScalar, Integer)
+                    If EmptyCount > 0 Then
                         c.CommandText = "delete AccDocAttach WITH(Readpast) where id in (select ID from AccDocHeader WITH(Readpast) where not id in (Select HeaderID from AccDocItem WITH(NOLOCK)))"
                         c.ExecuteScalar()
                         c.CommandText = "delete AccDocHeader WITH(Readpast) where id in (select ID from AccDocHeader WITH(Readpast) where not id in (Select HeaderID from AccDocItem WITH(NOLOCK)))"
                         c.ExecuteScalar()
                     End If
                 Catch
-                    i = 0
+                    EmptyCount = 0
                 End Try
             Finally
                 myConnection.Close()
                 myConnection.Dispose()
             End Try
         End Using
-        Return i
+        Return EmptyCount
     End Function
 
 #End Region

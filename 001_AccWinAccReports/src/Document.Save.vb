@@ -98,15 +98,15 @@ Partial Public Class Document
         If UnLock AndAlso CheckLock Then
             Dim DocNumbers As String = ""
             Dim DocNumbers2 As String = ""
-            Dim i As Integer = 0
+            Dim LockedCount As Integer = 0
             For Each DocHeaderO As dsDoc.AccDocHeaderRow In ds.AccDocHeader
                 If IsLockedID(DocHeaderO.ID) Then
-                    i += 1
+                    LockedCount += 1
                     DocNumbers &= DocHeaderO.Number & "</B></RED> و <RED><B>"
                     DocNumbers2 &= DocHeaderO.Number & " و "
                 End If
             Next
-            If i > 0 Then
+            If LockedCount > 0 Then
                 ' Cuts the trailing 11 characters, the separator " و <RED><B>", so the last number
                 ' keeps its closing "</B></RED>". The message below supplies the opening
                 ' "<RED><B>" for the first number. With numbers 7 and 9 the result reads
@@ -114,7 +114,7 @@ Partial Public Class Document
                 DocNumbers = DocNumbers.Substring(0, DocNumbers.Length - 11)
                 ' Cuts the trailing 3-character " و " separator from the plain-text list.
                 DocNumbers2 = DocNumbers2.Substring(0, DocNumbers2.Length - 3)
-                If i > 1 Then
+                If LockedCount > 1 Then
                     DocNumbers = "اشخاص دیگری در حال اصلاح اسناد <RED><B>" & DocNumbers & " هستند." & vbCrLf & vbCrLf & " برای ذخیره باید اسناد " & DocNumbers2 & " آزاد شوند."
                 Else
                     DocNumbers = "شخـص دیگری در حال اصلاح سند <RED><B>" & DocNumbers & " است." & vbCrLf & vbCrLf & "برای ذخیره باید سند " & DocNumbers2 & " آزاد شود."
@@ -173,8 +173,8 @@ Partial Public Class Document
         Common.SetDataAdapterTransaction(daChequeFree, LockTrans)
 
         Dim NewNumber As Long = -1
-        Dim x As Long = 0
-        Dim Number As Integer = 0
+        Dim AddedNumber As Long = 0
+        Dim ClashCount As Integer = 0
 
         Dim NewDocNo As Long = GetLastNumber()
 
@@ -182,15 +182,15 @@ Partial Public Class Document
             For i = 0 To ds.AccDocHeader.Count - 1
                 If ds.AccDocHeader(i).RowState = DataRowState.Added Then
                     If i < ds.AccDocHeader.Count AndAlso ds.AccDocHeader(i).RowState = DataRowState.Added Then
-                        x = ds.AccDocHeader(i).Number
+                        AddedNumber = ds.AccDocHeader(i).Number
                         ' A new header whose number already exists in the database gets the next
-                        ' free slot after NewDocNo, counting clashes in Number. With NewDocNo =
-                        ' 100, the first clash becomes 101 and the second 102. x keeps the last
-                        ' clashing original number, and the message below uses it only when Number
+                        ' free slot after NewDocNo, counting clashes in ClashCount. With NewDocNo =
+                        ' 100, the first clash becomes 101 and the second 102. AddedNumber keeps the last
+                        ' clashing original number, and the message below uses it only when ClashCount
                         ' is 1.
-                        If GetIDByNumber(x) > 0 Then
-                            Number += 1
-                            NewNumber = NewDocNo + Number
+                        If GetIDByNumber(AddedNumber) > 0 Then
+                            ClashCount += 1
+                            NewNumber = NewDocNo + ClashCount
                             Dim DocHeaders() As dsDoc.AccDocHeaderRow = ds.AccDocHeader.Select("Number=" & NewNumber)
                             ' If another header in this dataset already holds NewNumber, every
                             ' header at or above it moves up by one so numbers stay unique within
@@ -277,13 +277,13 @@ Partial Public Class Document
                 SecLog.SaveLog("Document Save Commited")
             End If
             If Not Deleted Then
-                If Number > 0 Then
-                    If Number = 1 Then
+                If ClashCount > 0 Then
+                    If ClashCount = 1 Then
                         SecLog.SaveLog("Document Save Duplicate number msg NewNumber=" & NewNumber)
-                        DalsaTor.Show("سند شماره " & x & " قبلاً ذخیره شده بود." & vbCrLf & vbCrLf & " سند جدید شما با شماره «" & NewNumber & "» ذخیره گردید.", "شماره تکراری", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        DalsaTor.Show("سند شماره " & AddedNumber & " قبلاً ذخیره شده بود." & vbCrLf & vbCrLf & " سند جدید شما با شماره «" & NewNumber & "» ذخیره گردید.", "شماره تکراری", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Else
-                        SecLog.SaveLog("Document Save Duplicate number msg NewNumberCount=" & Number)
-                        DalsaTor.Show("تعداد «" & Number & "» سند دارای شماره تکراری بودند، برای آن‌ها شماره جدید اختصاص یافت", "شماره تکراری", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        SecLog.SaveLog("Document Save Duplicate number msg NewNumberCount=" & ClashCount)
+                        DalsaTor.Show("تعداد «" & ClashCount & "» سند دارای شماره تکراری بودند، برای آن‌ها شماره جدید اختصاص یافت", "شماره تکراری", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End If
                 End If
             End If
@@ -350,12 +350,12 @@ Partial Public Class Document
             If OpenConn() Then Com.Transaction = LockTrans
 
             Try
-                Dim o As Object = Com.ExecuteScalar()
-                If o Is Nothing OrElse o Is DBNull.Value Then Return -1
-                Com.CommandText = "SELECT Count(*) FROM AccDocItem WITH(NOLOCK) WHERE HeaderID=" & o
-                o = Com.ExecuteScalar()
-                If o Is Nothing OrElse o Is DBNull.Value Then Return -1
-                Return o
+                Dim Result As Object = Com.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return -1
+                Com.CommandText = "SELECT Count(*) FROM AccDocItem WITH(NOLOCK) WHERE HeaderID=" & Result
+                Result = Com.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return -1
+                Return Result
             Finally
                 CloseConn()
             End Try
@@ -374,19 +374,19 @@ Partial Public Class Document
             If OpenConn() Then Com.Transaction = LockTrans
 
             Try
-                Dim i As Object
+                Dim Result As Object
                 Dim ItemCount As Integer
-                i = Com.ExecuteScalar()
-                If i Is Nothing OrElse i Is DBNull.Value Then
+                Result = Com.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then
                     ItemCount = 0
                 Else
-                    ItemCount = i
+                    ItemCount = Result
                 End If
 
                 Com.CommandText = "SELECT dbo.FARSI_DATE2(DocDate) as DocDatePer FROM AccDocHeader WITH(NOLOCK) WHERE Number = " & DocNumber
-                i = Com.ExecuteScalar()
-                If i Is Nothing OrElse i Is DBNull.Value Then Return "جدید"
-                Return i & " بند: " & ItemCount.ToString
+                Result = Com.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return "جدید"
+                Return Result & " بند: " & ItemCount.ToString
             Finally
                 CloseConn()
             End Try
@@ -402,9 +402,9 @@ Partial Public Class Document
             If OpenConn() Then Com.Transaction = LockTrans
 
             Try
-                Dim i As Object = Com.ExecuteScalar()
-                If i Is Nothing OrElse i Is DBNull.Value Then Return -1
-                Return i
+                Dim Result As Object = Com.ExecuteScalar()
+                If Result Is Nothing OrElse Result Is DBNull.Value Then Return -1
+                Return Result
             Finally
                 CloseConn()
             End Try
