@@ -178,13 +178,13 @@ Partial Public Class DocsShow
     ''' <summary>
     ''' Reloads the report, then returns focus to the grid so keyboard navigation continues there.
     ''' </summary>
-    Private Sub btnRepeat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReload.Click
+    Private Sub btnReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReload.Click
         LoadReport()
         grdMainNoAutoSize.Focus()
     End Sub
 
-    Private Sub miRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miReload.Click
-        btnRepeat_Click(sender, e)
+    Private Sub miReload_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miReload.Click
+        btnReload_Click(sender, e)
     End Sub
 
     ''' <summary>
