@@ -28,8 +28,8 @@ Partial Public Class LedgerElectronic
     Private Sub grdMain_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdMainNoAutoSize.Sorted
         ' Static, so it keeps the previous sort expression between Sorted events. The Shift
         ' handling in LedgerGrid.SortAndMark merges the new column with it.
-        Static Dim q As String = ""
-        LedgerGrid.SortAndMark(dsMain.AccDocumentGoods, lblShift, q, LastNumber)
+        Static Dim PrevSort As String = ""
+        LedgerGrid.SortAndMark(dsMain.AccDocumentGoods, lblShift, PrevSort, LastNumber)
     End Sub
 
     ''' <summary>

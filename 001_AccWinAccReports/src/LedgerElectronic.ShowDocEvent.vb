@@ -11,8 +11,8 @@ Partial Public Class LedgerElectronic
     Private Sub LedgerElectronic_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         ' A Static local keeps its value across calls for this form instance. It holds the
         ' largest sum already measured, starting at 0.
-        Static mx As Decimal
-        LedgerGrid.FitAmountLabels(Me, mx, lblTotalItem, Label20, Label21, Label22, Label23, lblDebitSum, lblCreditSum, lblDebitRem, lblCreditRem,
+        Static MaxSum As Decimal
+        LedgerGrid.FitAmountLabels(Me, MaxSum, lblTotalItem, Label20, Label21, Label22, Label23, lblDebitSum, lblCreditSum, lblDebitRem, lblCreditRem,
                                    lblSelDebitSum, lblSelCreditSum, lblSelDebitRem, lblSelCreditRem)
     End Sub
 

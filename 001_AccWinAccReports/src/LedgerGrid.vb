@@ -43,10 +43,10 @@ Friend Module LedgerGrid
     End Sub
 
     ''' <summary>
-    ''' The body of the grid's Sorted handler. q is the handler's Static, the previous sort
+    ''' The body of the grid's Sorted handler. PrevSort is the handler's Static, the previous sort
     ''' expression; LastNumber gets the index of the view's last row.
     ''' </summary>
-    Sub SortAndMark(ByVal Table As dsReports.AccDocumentGoodsDataTable, ByVal lblShift As Label, ByRef q As String, ByRef LastNumber As Long)
+    Sub SortAndMark(ByVal Table As dsReports.AccDocumentGoodsDataTable, ByVal lblShift As Label, ByRef PrevSort As String, ByRef LastNumber As Long)
         Dim dr As dsReports.AccDocumentGoodsRow
 
         ' Old highlights must be cleared first. Otherwise rows balanced under the previous order
@@ -56,43 +56,43 @@ Friend Module LedgerGrid
         Next
         If My.Computer.Keyboard.ShiftKeyDown Then
             'ثانوی هستیم: ابتدا مرتب شده است و شیفت نگه داشته می شود تا مجدد مرتب شود
-            If q <> "" Then 'آیا مرتب کردن اول هست؟اگر شرط صحیح نباشد، مرتب کردن اول است و صرفا مرتب شده و شیفت چک می شود اما لزومی ندارد دوباره خطی بر جدول کشیده شود
+            If PrevSort <> "" Then 'آیا مرتب کردن اول هست؟اگر شرط صحیح نباشد، مرتب کردن اول است و صرفا مرتب شده و شیفت چک می شود اما لزومی ندارد دوباره خطی بر جدول کشیده شود
                 'اگر سورت ستون قبلی با ستون فعلی یکی نباشد اصلا کار کند
-                If Table.DefaultView.Sort.IndexOf(q) < 0 Then
+                If Table.DefaultView.Sort.IndexOf(PrevSort) < 0 Then
                     ' The clicked column is already one of the keys. Its direction is flipped in
                     ' place instead of adding it again.
-                    If q.Contains(Table.DefaultView.Sort) Then
-                        If q.Contains(", " & Table.DefaultView.Sort & ",") Then
+                    If PrevSort.Contains(Table.DefaultView.Sort) Then
+                        If PrevSort.Contains(", " & Table.DefaultView.Sort & ",") Then
                             'ستون فعلی(دو ستون) با ستون فعلی جابجا شود
-                            Table.DefaultView.Sort = q.Replace(", " & Table.DefaultView.Sort & ",", " ," & Table.DefaultView.Sort & " DESC,")
-                        ElseIf q.Contains(", " & Table.DefaultView.Sort & " DESC,") Then
+                            Table.DefaultView.Sort = PrevSort.Replace(", " & Table.DefaultView.Sort & ",", " ," & Table.DefaultView.Sort & " DESC,")
+                        ElseIf PrevSort.Contains(", " & Table.DefaultView.Sort & " DESC,") Then
                             'ستون فعلی(دوستون) با ستون فعلی جابجا شود
-                            Table.DefaultView.Sort = q.Replace(", " & Table.DefaultView.Sort & " DESC,", ", " & Table.DefaultView.Sort & ",")
-                        ElseIf q.Contains(Table.DefaultView.Sort & ",") Then
+                            Table.DefaultView.Sort = PrevSort.Replace(", " & Table.DefaultView.Sort & " DESC,", ", " & Table.DefaultView.Sort & ",")
+                        ElseIf PrevSort.Contains(Table.DefaultView.Sort & ",") Then
                             'ستون فعلی با ستون فعلی جابجا شود
-                            Table.DefaultView.Sort = q.Replace(Table.DefaultView.Sort & ",", Table.DefaultView.Sort & " DESC,")
-                        ElseIf q.Contains(Table.DefaultView.Sort & " DESC,") Then
+                            Table.DefaultView.Sort = PrevSort.Replace(Table.DefaultView.Sort & ",", Table.DefaultView.Sort & " DESC,")
+                        ElseIf PrevSort.Contains(Table.DefaultView.Sort & " DESC,") Then
                             'ستون فعلی با ستون فعلی جابجا شود
-                            Table.DefaultView.Sort = q.Replace(Table.DefaultView.Sort & " DESC,", Table.DefaultView.Sort & ",")
-                        ElseIf q.EndsWith(", " & Table.DefaultView.Sort) Then
+                            Table.DefaultView.Sort = PrevSort.Replace(Table.DefaultView.Sort & " DESC,", Table.DefaultView.Sort & ",")
+                        ElseIf PrevSort.EndsWith(", " & Table.DefaultView.Sort) Then
                             ' The column is the last key, so it toggles between ascending and
                             ' DESC.
                             If Table.DefaultView.Sort.EndsWith(" DESC") Then
-                                Table.DefaultView.Sort = q.Replace(", " & Table.DefaultView.Sort, ", " & Table.DefaultView.Sort.Substring(0, Table.DefaultView.Sort.Length - 4))
+                                Table.DefaultView.Sort = PrevSort.Replace(", " & Table.DefaultView.Sort, ", " & Table.DefaultView.Sort.Substring(0, Table.DefaultView.Sort.Length - 4))
                             Else
-                                Table.DefaultView.Sort = q.Replace(", " & Table.DefaultView.Sort, ", " & Table.DefaultView.Sort & " DESC")
+                                Table.DefaultView.Sort = PrevSort.Replace(", " & Table.DefaultView.Sort, ", " & Table.DefaultView.Sort & " DESC")
                             End If
-                        ElseIf q.EndsWith(", " & Table.DefaultView.Sort & " DESC,") Then
+                        ElseIf PrevSort.EndsWith(", " & Table.DefaultView.Sort & " DESC,") Then
                             'ستون فعلی با ستون فعلی جابجا شود
-                            Table.DefaultView.Sort = q.Replace(", " & Table.DefaultView.Sort & " DESC,", ", " & Table.DefaultView.Sort)
+                            Table.DefaultView.Sort = PrevSort.Replace(", " & Table.DefaultView.Sort & " DESC,", ", " & Table.DefaultView.Sort)
                         End If
                     Else
                         ' With Ctrl, the clicked column becomes the primary key ahead of the
                         ' earlier keys. Without Ctrl, it is added as the lowest-priority key.
                         If My.Computer.Keyboard.CtrlKeyDown Then
-                            Table.DefaultView.Sort &= ", " & q
+                            Table.DefaultView.Sort &= ", " & PrevSort
                         Else
-                            Table.DefaultView.Sort = q & ", " & Table.DefaultView.Sort
+                            Table.DefaultView.Sort = PrevSort & ", " & Table.DefaultView.Sort
                         End If
                     End If
                 End If
@@ -104,8 +104,8 @@ Friend Module LedgerGrid
             lblShift.Visible = True
         End If
 
-        q = Table.DefaultView.Sort
-        ' [ItemID] is appended after q is saved, so q holds only the user's keys. ItemID is the
+        PrevSort = Table.DefaultView.Sort
+        ' [ItemID] is appended after PrevSort is saved, so PrevSort holds only the user's keys. ItemID is the
         ' final tie-breaker: rows with equal keys keep a fixed order, and the running-balance
         ' highlight does not change between identical sorts.
         If Table.DefaultView.Sort.IndexOf("[ItemID]") < 0 Then
@@ -212,9 +212,9 @@ Friend Module LedgerGrid
     End Sub
 
     ''' <summary>
-    ''' The body of the form's SizeChanged handler. Owner is the form; mx is the handler's Static.
+    ''' The body of the form's SizeChanged handler. Owner is the form; MaxSum is the handler's Static.
     ''' </summary>
-    Sub FitAmountLabels(ByVal Owner As Control, ByRef mx As Decimal, ByVal lblTotalItem As Label,
+    Sub FitAmountLabels(ByVal Owner As Control, ByRef MaxSum As Decimal, ByVal lblTotalItem As Label,
                         ByVal Label20 As Label, ByVal Label21 As Label, ByVal Label22 As Label, ByVal Label23 As Label,
                         ByVal lblDebitSum As DorraTia.AccRialLabel, ByVal lblCreditSum As DorraTia.AccRialLabel,
                         ByVal lblDebitRem As DorraTia.AccRialLabel, ByVal lblCreditRem As DorraTia.AccRialLabel,
@@ -244,7 +244,7 @@ Friend Module LedgerGrid
             lblSelCreditRem.Width = labelwidth
             ' Text is measured only when a sum exceeds every earlier value. The font is only ever
             ' made smaller here, never larger.
-            If lblDebitSum.Value > mx OrElse lblCreditSum.Value > mx Then
+            If lblDebitSum.Value > MaxSum OrElse lblCreditSum.Value > MaxSum Then
                 Using gr = Owner.CreateGraphics()
                     Dim s1 = gr.MeasureString(lblDebitSum.Text, lblDebitSum.Font)
                     ' Both sums are measured with the debit font because that one font is then
@@ -286,8 +286,8 @@ Friend Module LedgerGrid
             End If
             ' The maximum is recorded after measuring, so the next call compares against the
             ' values that now fit.
-            If lblDebitSum.Value > mx Then mx = lblDebitSum.Value
-            If lblCreditSum.Value > mx Then mx = lblCreditSum.Value
+            If lblDebitSum.Value > MaxSum Then MaxSum = lblDebitSum.Value
+            If lblCreditSum.Value > MaxSum Then MaxSum = lblCreditSum.Value
         End If
     End Sub
 

@@ -24,8 +24,8 @@ Partial Public Class LedgerShow
     Private Sub grdMain_Sorted(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdMainNoAutoSize.Sorted
         ' Static, so it keeps the previous sort expression between Sorted events. The Shift
         ' handling in LedgerGrid.SortAndMark merges the new column with it.
-        Static Dim q As String = ""
-        LedgerGrid.SortAndMark(dsMain.AccDocumentGoods, lblShift, q, LastNumber)
+        Static Dim PrevSort As String = ""
+        LedgerGrid.SortAndMark(dsMain.AccDocumentGoods, lblShift, PrevSort, LastNumber)
     End Sub
 
     Private Sub grdMainNoAutoSize_RowSelected(ByVal sender As Object, ByVal e As AccWin.AccTools.azDataGridViw.AccGridRowSelectedEvent) Handles grdMainNoAutoSize.RowSelected
@@ -62,8 +62,8 @@ Partial Public Class LedgerShow
     Private Sub LedgerShow_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         ' A Static local keeps its value across calls for this form instance. It holds the
         ' largest sum already measured, starting at 0.
-        Static mx As Decimal
-        LedgerGrid.FitAmountLabels(Me, mx, lblTotalItem, Label20, Label21, Label22, Label23, lblDebitSum, lblCreditSum, lblDebitRem, lblCreditRem,
+        Static MaxSum As Decimal
+        LedgerGrid.FitAmountLabels(Me, MaxSum, lblTotalItem, Label20, Label21, Label22, Label23, lblDebitSum, lblCreditSum, lblDebitRem, lblCreditRem,
                                    lblSelDebitSum, lblSelCreditSum, lblSelDebitRem, lblSelCreditRem)
     End Sub
 
