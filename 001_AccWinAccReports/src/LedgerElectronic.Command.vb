@@ -18,13 +18,13 @@ Partial Public Class LedgerElectronic
     Private Sub SetCommandStr(FilterFull As String, FilterBefore As String, Fields As String)
         ' Static keeps one instance for the life of the form. Only its fields are read, to compare
         ' against the combo box index.
-        Static v As New SelectSellFactorMeanDateType
+        Static DateTypes As New SelectSellFactorMeanDateType
         ' Each case fully replaces the command text before running, so nothing from an earlier
         ' grouping carries over.
         Select Case cbBriefByDate.SelectedIndex
             ' Groups are formed per DocDate, DocDatePer and Fields. Flags is kept in the group by,
             ' so rows with different Flags values on one day stay as separate rows.
-            Case v.WeekDate
+            Case DateTypes.WeekDate
                 ' Debit<>0 and Debit=0 rows are summed in separate halves, so one group never
                 ' mixes the two. UNION ALL keeps both halves even when their columns are equal.
                 If txtDocStart.Value = 0 Then
@@ -68,7 +68,7 @@ Partial Public Class LedgerElectronic
                         ) t", txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields)
             ' Flags 2 and 3 rows are grouped per day, and Flags 1 rows are grouped per week
             ' starting Saturday.
-            Case v.PersianDateType
+            Case DateTypes.PersianDateType
                 If txtDocStart.Value = 0 Then
                     ' This mirrors the six branches of the data query below, with the same Flags
                     ' split and the same week grouping. That keeps the count of groups before the
@@ -141,7 +141,7 @@ Partial Public Class LedgerElectronic
                         ) t", txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields)
             ' Flags 1 rows are grouped per Persian month from FARSI_DATE_MON. DocDate and
             ' DocDatePer are taken from the latest date in each group.
-            Case v.YearMonth
+            Case DateTypes.YearMonth
                 If txtDocStart.Value = 0 Then
                     ' MAX of the DENSE_RANK equals the count of distinct (DocDatePer, Flags)
                     ' pairs. That count does not depend on the sort direction, so it matches the
@@ -214,7 +214,7 @@ Partial Public Class LedgerElectronic
                         ) t", txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim.Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields, txtCommonDescription.Text.Trim().Replace("'", "''"), Fields, FilterFull, Fields)
             ' This is the same layout as the month case, with GetPersianSeason in place of
             ' FARSI_DATE_MON for Flags 1 rows.
-            Case v.SeasonYear
+            Case DateTypes.SeasonYear
                 If txtDocStart.Value = 0 Then
                     ' The count of rows before the filter uses the same season grouping as the
                     ' data query below. The starting number therefore continues on from the

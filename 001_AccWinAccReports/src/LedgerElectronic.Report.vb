@@ -65,8 +65,8 @@ Partial Public Class LedgerElectronic
         daDocumentGoods.SelectCommand.Connection = SharedData.MainConnection
 
         daDocumentGoods.SelectCommand.CommandTimeout = SharedData.MainConnection.ConnectionTimeout
-        Dim SummaryStr As String = daDocumentGoods.SelectCommand.CommandText
-        Dim daStateOfAffairsTmp As New DataTable
+        Dim SavedCommandText As String = daDocumentGoods.SelectCommand.CommandText
+        Dim SumTable As New DataTable
         Try
             dsMain.AccDocumentGoods.Clear()
             btnShowDoc.Enabled = True
@@ -101,51 +101,51 @@ Partial Public Class LedgerElectronic
                    UNION 
                    SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4
                    FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND {3}", FilterString, FilterString, FilterStringItem, FilterStringItem)
-            daDocumentGoods.Fill(daStateOfAffairsTmp)
+            daDocumentGoods.Fill(SumTable)
         Catch
             DorraTia.WaitSpinner.Hide()
             Cursor = Cursors.Default
             Throw
         Finally
-            daDocumentGoods.SelectCommand.CommandText = SummaryStr
+            daDocumentGoods.SelectCommand.CommandText = SavedCommandText
         End Try
         Dim Index As Integer
-        Dim VarType As Object
+        Dim SumKind As Object
         For Index = 0 To 3
-            VarType = daStateOfAffairsTmp.Rows(Index)(2)
-            If VarType = 1 Then 'Total
-                If daStateOfAffairsTmp.Rows(Index)(0) Is DBNull.Value Then
+            SumKind = SumTable.Rows(Index)(2)
+            If SumKind = 1 Then 'Total
+                If SumTable.Rows(Index)(0) Is DBNull.Value Then
                     lblCreditSum.Value = 0
                 Else
-                    lblCreditSum.Value = CType(daStateOfAffairsTmp.Rows(Index)(0), Decimal)
+                    lblCreditSum.Value = CType(SumTable.Rows(Index)(0), Decimal)
                 End If
-                If daStateOfAffairsTmp.Rows(Index)(1) Is DBNull.Value Then
+                If SumTable.Rows(Index)(1) Is DBNull.Value Then
                     lblCreditItem.Value = 0
                 Else
-                    lblCreditItem.Value = CType(daStateOfAffairsTmp.Rows(Index)(1), Decimal)
+                    lblCreditItem.Value = CType(SumTable.Rows(Index)(1), Decimal)
                 End If
-            ElseIf VarType = 2 Then 'Total
-                If daStateOfAffairsTmp.Rows(Index)(0) Is DBNull.Value Then
+            ElseIf SumKind = 2 Then 'Total
+                If SumTable.Rows(Index)(0) Is DBNull.Value Then
                     lblDebitSum.Value = 0
                 Else
-                    lblDebitSum.Value = CType(daStateOfAffairsTmp.Rows(Index)(0), Decimal)
+                    lblDebitSum.Value = CType(SumTable.Rows(Index)(0), Decimal)
                 End If
-                If daStateOfAffairsTmp.Rows(Index)(1) Is DBNull.Value Then
+                If SumTable.Rows(Index)(1) Is DBNull.Value Then
                     lblDebitItem.Value = 0
                 Else
-                    lblDebitItem.Value = CType(daStateOfAffairsTmp.Rows(Index)(1), Decimal)
+                    lblDebitItem.Value = CType(SumTable.Rows(Index)(1), Decimal)
                 End If
-            ElseIf VarType = 3 Then 'Credit-Prev
-                If daStateOfAffairsTmp.Rows(Index)(0) Is DBNull.Value Then
+            ElseIf SumKind = 3 Then 'Credit-Prev
+                If SumTable.Rows(Index)(0) Is DBNull.Value Then
                     SumCreditPrev = 0
                 Else
-                    SumCreditPrev = CType(daStateOfAffairsTmp.Rows(Index)(0), Decimal)
+                    SumCreditPrev = CType(SumTable.Rows(Index)(0), Decimal)
                 End If
-            ElseIf VarType = 4 Then 'Debit-Prev
-                If daStateOfAffairsTmp.Rows(Index)(0) Is DBNull.Value Then
+            ElseIf SumKind = 4 Then 'Debit-Prev
+                If SumTable.Rows(Index)(0) Is DBNull.Value Then
                     SumDebitPrev = 0
                 Else
-                    SumDebitPrev = CType(daStateOfAffairsTmp.Rows(Index)(0), Decimal)
+                    SumDebitPrev = CType(SumTable.Rows(Index)(0), Decimal)
                 End If
             End If
         Next
