@@ -285,25 +285,25 @@ Partial Public Class LedgerPanel
         End If
         acAccount.Select()
         acAccount.Focus()
-        Using dbo As New Document
+        Using Doc As New Document
             cbCurYear_CheckedChanged(Nothing, e)
             ' With no documents this only warns and still fills the defaults.
-            If dbo.GetCount("") <= 0 Then
+            If Doc.GetCount("") <= 0 Then
                 DalsaTor.Show("اطلاعات اسناد وجود ندارد، ابتدا اسناد را وارد نمایید", "توجه")
             End If
             Me.Cursor = Cursors.WaitCursor
             cbStandardBooks.IsChecked = AccTools.AccToolsSettings.StandardBooks
             ' A year-0 result from the stored first date falls back to a new PersianDate. This
             ' check must stay after the replacement.
-            If txtDateFrom.DateValue.Year <= 1385 Then txtDateFrom.DateValue = New PersianDate(dbo.GetFirstDate)
+            If txtDateFrom.DateValue.Year <= 1385 Then txtDateFrom.DateValue = New PersianDate(Doc.GetFirstDate)
             If txtDateFrom.DateValue.Year = 0 Then txtDateFrom.DateValue = New PersianDate
-            LastDocDate = dbo.GetLastDate
+            LastDocDate = Doc.GetLastDate
             If txtDateTo.DateValue.Year <= 1385 Then txtDateTo.DateValue = New PersianDate(LastDocDate)
             If txtDateTo.DateValue.Year = 0 Then txtDateTo.DateValue = New PersianDate
             ' The limits are set before the values so the values land inside them. The
             ' document-number range runs from 1 to the last stored number.
             txtDocFrom.Minimum = 1
-            txtDocFrom.Maximum = dbo.GetLastNumber
+            txtDocFrom.Maximum = Doc.GetLastNumber
             txtDocTo.Minimum = txtDocFrom.Minimum
             txtDocTo.Maximum = txtDocFrom.Maximum
             txtDocFrom.Value = txtDocFrom.Minimum
@@ -325,16 +325,16 @@ Partial Public Class LedgerPanel
         ' Runs on any rbByAll change, checked or not, and resets every range to the full span of
         ' the stored documents. txtDocFrom.Minimum keeps the value set at load.
         If sender Is rbByAll Then
-            Using dbo As New Document
-                txtDateFrom.DateValue = New PersianDate(dbo.GetFirstDate)
+            Using Doc As New Document
+                txtDateFrom.DateValue = New PersianDate(Doc.GetFirstDate)
                 If txtDateFrom.DateValue.Year = 0 Then
                     txtDateFrom.DateValue = New PersianDate
                 End If
-                txtDateTo.DateValue = New PersianDate(dbo.GetLastDate)
+                txtDateTo.DateValue = New PersianDate(Doc.GetLastDate)
                 If txtDateTo.DateValue.Year = 0 Then
                     txtDateTo.DateValue = New PersianDate
                 End If
-                txtDocFrom.Maximum = dbo.GetLastNumber
+                txtDocFrom.Maximum = Doc.GetLastNumber
                 txtDocTo.Minimum = txtDocFrom.Minimum
                 txtDocTo.Maximum = txtDocFrom.Maximum
                 txtDocFrom.Value = txtDocFrom.Minimum

@@ -33,7 +33,7 @@ Partial Public Class LedgerPanel
           ' Fills dsReport with this company's accounts. The brief branch looks up AccTotal rows
           ' from it.
           Accounts.LoadAccList(dsReport, Conn, False, False)
-          Dim CreditFilter As Boolean = False
+          Dim MoreAccounts As Boolean = False
 
           Do
             If Not ComputeLedgerFilter(dsReport, Filter, BreifDateFilter) Then
@@ -45,7 +45,7 @@ Partial Public Class LedgerPanel
 
             ' Read after each ComputeLedgerFilter call. While it is True, the same company is
             ' queried again with the next filter.
-            CreditFilter = DoNext
+            MoreAccounts = DoNext
             With daDocumentGoods.SelectCommand
               .Connection = Conn
               .CommandTimeout = Conn.ConnectionTimeout
@@ -206,7 +206,7 @@ Partial Public Class LedgerPanel
               Next
             End If
             '-----  SUM OF PRECIOUS PAGE END------
-          Loop While CreditFilter
+          Loop While MoreAccounts
         Catch ex As Exception
           AzExceptionShow.Show(ex, "", "")
         End Try

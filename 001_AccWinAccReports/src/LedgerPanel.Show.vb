@@ -118,17 +118,17 @@ Partial Public Class LedgerPanel
     End Sub
 
     Public Function ComputeLedgerFilter(ByRef Filter1 As String, ByRef Filter As String, AccountTo As AccConfigurationValues.Account, Account As AccConfigurationValues.Account) As Boolean
-        ' Flag and CheckIndex are Static, so they keep their values between calls. A caller walks
+        ' MoreAccounts and CheckIndex are Static, so they keep their values between calls. A caller walks
         ' an account range by calling again while this returns True, and each call builds filters
         ' for one account.
-        Static Flag As Boolean = False
+        Static MoreAccounts As Boolean = False
         Static CheckIndex As Integer
         Filter1 = " not TotalID is null "
         Filter = " not TotalID is null "
 
-        ' A call made while Flag is True skips rebuilding the view and goes on to the next row.
+        ' A call made while MoreAccounts is True skips rebuilding the view and goes on to the next row.
         ' The range is built only for a normal-type report with an end account chosen.
-        If Flag OrElse acAccount.SelectedRow Is Nothing OrElse acAccountTo.SelectedRow Is Nothing OrElse rbTypeNormal.IsChecked = False Then GoTo Ads2
+        If MoreAccounts OrElse acAccount.SelectedRow Is Nothing OrElse acAccountTo.SelectedRow Is Nothing OrElse rbTypeNormal.IsChecked = False Then GoTo Ads2
 
         ' Sorting by Code makes CheckIndex walk the accounts in code order. The range test
         ' compares codes as strings, so '100' falls between '10' and '20'.
@@ -148,10 +148,10 @@ Partial Public Class LedgerPanel
             Case BookType.DetailBook1
                 SharedData.dsoAccounts.AccList.DefaultView.RowFilter += " AND DetailID2>0"
         End Select
-        Flag = SharedData.dsoAccounts.AccList.DefaultView.Count > 0
+        MoreAccounts = SharedData.dsoAccounts.AccList.DefaultView.Count > 0
         CheckIndex = 0
 Ads2:
-        If Flag Then
+        If MoreAccounts Then
             UseRow = SharedData.dsoAccounts.AccList.DefaultView(CheckIndex).Row
             CheckIndex += 1
             If CheckIndex >= SharedData.dsoAccounts.AccList.DefaultView.Count Then
@@ -159,7 +159,7 @@ Ads2:
                 ' the last row. Otherwise other users of the view would keep seeing the filtered
                 ' range.
                 SharedData.dsoAccounts.AccList.DefaultView.RowFilter = String.Empty
-                Flag = False
+                MoreAccounts = False
             End If
         Else
             SharedData.dsoAccounts.AccList.DefaultView.RowFilter = String.Empty
@@ -346,7 +346,7 @@ Ads2:
             Filter = Filter1 & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
         End If
 
-        Return Flag
+        Return MoreAccounts
     End Function
 
 End Class

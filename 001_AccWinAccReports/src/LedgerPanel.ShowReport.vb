@@ -25,7 +25,7 @@ Partial Public Class LedgerPanel
         With New LedgerShow()
             AddHandler .ShowDocument, AddressOf frmLedgerShow_ShowDocument
             .MdiParent = Me.MdiParent
-            Dim UseDCheck As Boolean = False
+            Dim ShowFactorNum As Boolean = False
 
 
             ' The JournalFactorNumShow setting is read only for a journal without combined
@@ -34,18 +34,18 @@ Partial Public Class LedgerPanel
             If Type = AccTypes.BookType.Journal AndAlso Not AccToolsSettings.UseCombinedReports Then
                 Select Case SharedData.AppConfig.Global.JournalFactorNumShow
                     Case 1
-                        UseDCheck = False
+                        ShowFactorNum = False
                     Case 2
-                        UseDCheck = True
+                        ShowFactorNum = True
                     Case 3
                         Using fr As New LedgerSelectFactorType()
-                            UseDCheck = (fr.ShowDialog() = Windows.Forms.DialogResult.Yes)
+                            ShowFactorNum = (fr.ShowDialog() = Windows.Forms.DialogResult.Yes)
                         End Using
                 End Select
             End If
 
             ' _PreSelectItems is passed on unchanged to the report window.
-            .Show(Me, UseDCheck, _PreSelectItems)
+            .Show(Me, ShowFactorNum, _PreSelectItems)
         End With
     End Sub
 
@@ -66,9 +66,9 @@ Partial Public Class LedgerPanel
     Public Function ComputeLedgerFilter(ByRef FilterFull As String, ByRef FilterBefore As String,
                                         ByRef FilterNoDate As String) As Boolean
 
-        ' Check2 and Idx are Static, so they survive between calls on this panel. Together
+        ' MoreAccounts and Idx are Static, so they survive between calls on this panel. Together
         ' they let repeated calls walk an account range one account per call.
-        Static Check2 As Boolean = False
+        Static MoreAccounts As Boolean = False
         Static Idx As Integer
 
         FilterFull = " not TotalID is null "
@@ -76,7 +76,7 @@ Partial Public Class LedgerPanel
         ' The range is only set up when no walk is in progress, and only in normal mode with
         ' both a start and an end account chosen. The shared AccList.DefaultView keeps this filter and sort
         ' between calls until the last account is taken.
-        If Check2 = False Then
+        If MoreAccounts = False Then
             If acAccountTo.SelectedRow IsNot Nothing AndAlso acAccount.SelectedRow IsNot Nothing AndAlso rbTypeNormal.IsChecked Then
                 SharedData.dsoAccounts.AccList.DefaultView.Sort = "Code"
                 ' Codes are compared as text, not numbers. For example, "10" sorts before "9",
@@ -98,20 +98,20 @@ Partial Public Class LedgerPanel
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
 
                 End Select
-                ' If no account falls in the range, Check2 stays False and the single selected
+                ' If no account falls in the range, MoreAccounts stays False and the single selected
                 ' account is used below.
-                Check2 = SharedData.dsoAccounts.AccList.DefaultView.Count > 0
+                MoreAccounts = SharedData.dsoAccounts.AccList.DefaultView.Count > 0
                 Idx = 0
             End If
         End If
-        If Check2 Then
+        If MoreAccounts Then
             UseRow = SharedData.dsoAccounts.AccList.DefaultView(Idx).Row
             Idx += 1
             ' After the last account, the view filter is cleared and the walk resets. This is
             ' why the call that hands out the last account returns False.
             If Idx >= SharedData.dsoAccounts.AccList.DefaultView.Count Then
                 SharedData.dsoAccounts.AccList.DefaultView.RowFilter = String.Empty
-                Check2 = False
+                MoreAccounts = False
             End If
         Else
             SharedData.dsoAccounts.AccList.DefaultView.RowFilter = String.Empty
@@ -384,7 +384,7 @@ Partial Public Class LedgerPanel
             ' cut at the From date.
             FilterBefore = FilterFull & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
         End If
-        Return Check2
+        Return MoreAccounts
     End Function
 
     ''' <summary>
