@@ -58,8 +58,7 @@ Partial Public Class LedgerPanel
 
             Try
               If rbDetailed.IsChecked Then
-                Dim M As SqlCommand = daDocumentGoods.SelectCommand
-                M.CommandText &= " Where " & Filter
+                daDocumentGoods.SelectCommand.CommandText &= " Where " & Filter
 
               ElseIf rbBrief.IsChecked Then
 
