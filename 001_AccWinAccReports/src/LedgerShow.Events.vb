@@ -47,11 +47,11 @@ Partial Public Class LedgerShow
                 ' Count" label. Example: if the current row is the 5th in the view, the label
                 ' reads 5 of Count.
                 Dim i As Integer = 0
-                Dim l As AccDocumentGoodsRow = Nothing
+                Dim PrevRow As AccDocumentGoodsRow = Nothing
                 For Each r As DataRowView In dsMain.AccDocumentGoods.DefaultView
                     i += 1
                     Dim Row As AccDocumentGoodsRow = r.Row
-                    ' Skipped rows add nothing to the sums. They also never become l, so the
+                    ' Skipped rows add nothing to the sums. They also never become PrevRow, so the
                     ' factor gap test compares only rows that were counted.
                     If Row.RowState = DataRowState.Detached OrElse (Not Row.IsBackColorNull AndAlso Row.BackColor = Color.MistyRose.ToArgb) Then  'رنگهایی که مجموع سرجمع را خراب میکند/ مثل آیتمهایی که مبلغشون در محاسبات نقش ندارد
                         If Row Is ActiveDataRow Then Exit For
@@ -66,25 +66,25 @@ Partial Public Class LedgerShow
                     ' sorted by FactorNum. Any other case falls through to the zero-balance
                     ' colouring.
                     If _LedgerForm IsNot Nothing AndAlso _ShowFactorNum AndAlso _LedgerForm.Type = AccTypes.BookType.Shop AndAlso dsMain.AccDocumentGoods.DefaultView.Sort.StartsWith("[FactorNum]") Then
-                        If l IsNot Nothing Then
+                        If PrevRow IsNot Nothing Then
                             ' A sort of "[FactorNum] DESC" also starts with "[FactorNum]", so
                             ' direction has to be checked here.
                             If Not dsMain.AccDocumentGoods.DefaultView.Sort.StartsWith("[FactorNum] DESC") Then
                                 ' Ascending: the previous number must equal this one or be one
                                 ' less. Example: 7 then 9 makes both rows red; 7 then 8, or 7 then
                                 ' 7, does not. A previous number of 0 is never tested.
-                                If Not l.IsFactorNumNull AndAlso Not Row.IsFactorNumNull AndAlso l.FactorNum <> 0 AndAlso l.FactorNum <> Row.FactorNum - 1 AndAlso l.FactorNum <> Row.FactorNum Then 'در فاکتور 0 یعنی هدر فاکتور و به ان کاری نداریم
+                                If Not PrevRow.IsFactorNumNull AndAlso Not Row.IsFactorNumNull AndAlso PrevRow.FactorNum <> 0 AndAlso PrevRow.FactorNum <> Row.FactorNum - 1 AndAlso PrevRow.FactorNum <> Row.FactorNum Then 'در فاکتور 0 یعنی هدر فاکتور و به ان کاری نداریم
                                     Row.ForeColor = Color.Red.ToArgb
-                                    l.ForeColor = Color.Red.ToArgb
+                                    PrevRow.ForeColor = Color.Red.ToArgb
                                 End If
                             Else
-                                If Not l.IsFactorNumNull AndAlso Not Row.IsFactorNumNull Then
+                                If Not PrevRow.IsFactorNumNull AndAlso Not Row.IsFactorNumNull Then
                                     ' Descending: the previous number must equal this one or be
                                     ' one more. Example: 9 then 7 makes both rows red. A current
                                     ' number of 0 is never tested.
-                                    If Row.FactorNum <> 0 AndAlso l.FactorNum <> Row.FactorNum + 1 AndAlso l.FactorNum <> Row.FactorNum Then 'در فاکتور 0 یعنی هدر فاکتور و به ان کاری نداریم
+                                    If Row.FactorNum <> 0 AndAlso PrevRow.FactorNum <> Row.FactorNum + 1 AndAlso PrevRow.FactorNum <> Row.FactorNum Then 'در فاکتور 0 یعنی هدر فاکتور و به ان کاری نداریم
                                         Row.ForeColor = Color.Red.ToArgb
-                                        l.ForeColor = Color.Red.ToArgb
+                                        PrevRow.ForeColor = Color.Red.ToArgb
                                     End If
                                 End If
                             End If
@@ -102,7 +102,7 @@ Partial Public Class LedgerShow
                     If Row Is ActiveDataRow Then
                         Exit For
                     End If
-                    l = Row
+                    PrevRow = Row
                 Next
                 ' Previous-page sums are added after the loop, so they do not affect the red
                 ' marking. They are added only to the main sums, never to the First sums.

@@ -16,8 +16,8 @@ Partial Public Class LedgerShow
     Public Function ComputeLedgerFilter(ByVal dsoAcc As AccWinData.dsAccounts, ByRef Filter1 As String, ByRef Filter As String) As Boolean
         ' These statics keep the range position between calls on this instance, so one range
         ' walk must finish before another range starts.
-        Static UseTotal As Boolean = False
-        Static _Ledger As Integer
+        Static MoreAccounts As Boolean = False
+        Static AccIndex As Integer
         ComputeLedgerFilter = True
 
         ' Both filters start with a clause that is always present, so every later condition
@@ -27,7 +27,7 @@ Partial Public Class LedgerShow
 
         With _LedgerForm
 
-            If Not UseTotal Then
+            If Not MoreAccounts Then
 
                 ' if Both Accounts is not Nothing and Type Is Normal
                 If .acAccountTo.SelectedRow IsNot Nothing AndAlso .rbTypeNormal.IsChecked Then
@@ -44,26 +44,26 @@ Partial Public Class LedgerShow
                         Case AccTypes.BookType.Level3 : dsoAcc.AccList.DefaultView.RowFilter &= " AND DetailID1>0 AND DetailID2=0"
                         Case AccTypes.BookType.Level4 : dsoAcc.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
                     End Select
-                    ' An empty range leaves UseTotal False, so the code below falls back to
+                    ' An empty range leaves MoreAccounts False, so the code below falls back to
                     ' the From account alone.
-                    UseTotal = dsoAcc.AccList.DefaultView.Count > 0
-                    _Ledger = 0
+                    MoreAccounts = dsoAcc.AccList.DefaultView.Count > 0
+                    AccIndex = 0
                 End If
-                ComputeLedgerFilter = UseTotal
+                ComputeLedgerFilter = MoreAccounts
             End If
 
-            If UseTotal Then
-                ' _Ledger is the position of the next account in the view, which is sorted by
+            If MoreAccounts Then
+                ' AccIndex is the position of the next account in the view, which is sorted by
                 ' Code so accounts come in code order.
-                UseRow = dsoAcc.AccList.DefaultView(_Ledger).Row
-                _Ledger += 1
-                ' After the last row the view filter is cleared and UseTotal reset, so the
+                UseRow = dsoAcc.AccList.DefaultView(AccIndex).Row
+                AccIndex += 1
+                ' After the last row the view filter is cleared and MoreAccounts reset, so the
                 ' next call starts a fresh range from the current pickers.
-                If _Ledger >= dsoAcc.AccList.DefaultView.Count Then
+                If AccIndex >= dsoAcc.AccList.DefaultView.Count Then
                     dsoAcc.AccList.DefaultView.RowFilter = String.Empty
-                    UseTotal = False
+                    MoreAccounts = False
                 End If
-                ComputeLedgerFilter = UseTotal
+                ComputeLedgerFilter = MoreAccounts
 
             Else
                 ' Reached when no range is chosen, the type is not Normal, or the range is
