@@ -127,11 +127,11 @@ Public Class DocPrint
         ' Swaps the left and right margins. For example, left 720 and right 360 become left 360
         ' and right 720.
         If SharedData.AppConfig.Global.LeftMargin Then
-            Dim Left As PageMargins
+            Dim Swapped As PageMargins
             With rpt.PrintOptions.PageMargins
-                Left = New PageMargins(.rightMargin, .topMargin, .leftMargin, .bottomMargin)
+                Swapped = New PageMargins(.rightMargin, .topMargin, .leftMargin, .bottomMargin)
             End With
-            rpt.PrintOptions.ApplyPageMargins(Left)
+            rpt.PrintOptions.ApplyPageMargins(Swapped)
         End If
 
         If Options.rbPrintOn.IsChecked Then
@@ -172,14 +172,14 @@ Public Class DocPrint
         CrystalReportViewer.ReportSource.Dispose()
     End Sub
 
-    Private Sub rptCrysAccList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DocPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SharedData.SetHelpFile("Report\PrintPreview.htm")
 
         AccWin.AccTools.CrystalReport.SetReport(CrystalReportViewer, "سند حسابداری")
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub CrystalReportViewer1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CrystalReportViewer.Click
+    Private Sub CrystalReportViewer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CrystalReportViewer.Click
         AccWin.AccTools.CrystalReport.SetToolbar(CrystalReportViewer)
     End Sub
 
@@ -190,7 +190,7 @@ Public Class DocPrint
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' ReportSource is set only on the preview path, which is the only path that shows this
         ' button.
-        Dim c1 As ReportClass = DirectCast(CrystalReportViewer.ReportSource, ReportClass)
+        Dim rpt As ReportClass = DirectCast(CrystalReportViewer.ReportSource, ReportClass)
 
         PrintDialog1.AllowCurrentPage = False
         PrintDialog1.AllowPrintToFile = False
@@ -199,7 +199,7 @@ Public Class DocPrint
         PrintDialog1.UseEXDialog = True
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             With PrintDialog1.PrinterSettings
-                c1.PrintOptions.PrinterName = .PrinterName
+                rpt.PrintOptions.PrinterName = .PrinterName
                 Dim iFrom As Integer = .FromPage
                 Dim iTo As Integer = .ToPage
                 Select Case .PrintRange
@@ -214,7 +214,7 @@ Public Class DocPrint
                 End Select
 
                 Try
-                    c1.PrintToPrinter(.Copies, .Collate, iFrom, iTo)
+                    rpt.PrintToPrinter(.Copies, .Collate, iFrom, iTo)
                 Catch ex As Exception
                     ' A print failure is reported, and the preview stays open.
                     azExceptionShow.Show(ex, "", "")
