@@ -34,7 +34,7 @@ Public Class DocPrintPanel
         InitialDocNumber = DocNumber
         MyBase.Show()
     End Sub
-    Private Sub Ledger_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DocPrintPanel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Me.DesignMode Then Exit Sub
         Using DocDB As New Document
             ' This only warns the user. Loading continues, and the ranges are built from whatever
@@ -104,7 +104,7 @@ Public Class DocPrintPanel
         ' Cancelling the options dialog stops here, before any query runs.
         If PrintOptionsFrm.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
 
-        Dim DocPrintDB As New DocPrint
+        Dim PrintForm As New DocPrint
         Dim Region As String = ""
 
         If Me.rbByAll.Checked Then
@@ -310,7 +310,7 @@ Public Class DocPrintPanel
                     If bsRowNew.DocDatePer.Length = 10 Then bsRowNew.DocDatePer = bsRowNew.DocDatePer.Substring(2)
                 Next
             End If
-            DocPrintDB.ShowReport(dtNew, PrintOptionsFrm, Me.MdiParent, Me.cbPrintUserNumber.Checked)
+            PrintForm.ShowReport(dtNew, PrintOptionsFrm, Me.MdiParent, Me.cbPrintUserNumber.Checked)
         Else
             ' The as-is layout builds no subtotals. Every row is marked as a total and printed in
             ' fill order.
@@ -319,7 +319,7 @@ Public Class DocPrintPanel
                 bsRow.IsTotal = True
                 If Me.cbPrintUserNumberAsNumber.Checked Then bsRow.Number = bsRow.UserNumber
             Next
-            DocPrintDB.ShowReport(dt, PrintOptionsFrm, Me.MdiParent, Me.cbPrintUserNumber.Checked)
+            PrintForm.ShowReport(dt, PrintOptionsFrm, Me.MdiParent, Me.cbPrintUserNumber.Checked)
         End If
     End Sub
 
