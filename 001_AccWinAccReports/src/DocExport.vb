@@ -23,7 +23,7 @@ Public Class DocExport
         InitialDocNumber = DocNumber
         Return MyBase.ShowDialog()
     End Function
-    Private Sub Ledger_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DocExport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not Me.DesignMode Then
             ' An empty or one-character path is replaced with DocFiles.ACDF in "My AccDocs", and
             ' that folder is created first so the later write can find it.
@@ -144,7 +144,7 @@ Public Class DocExport
         DorraTia.DalsaTor.Show("ذخیره شد", "پایان عملیات")
         Me.Close()
     End Sub
-    Private Sub miPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miExport.Click
+    Private Sub miExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miExport.Click
         ' The F10 menu item runs the same export.
         btnExport_Click(sender, e)
     End Sub
