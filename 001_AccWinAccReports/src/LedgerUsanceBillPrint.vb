@@ -216,7 +216,7 @@ Public Class LedgerUsanceBillPrint
 
     End Sub
 
-    Private Sub rptCrysAccList_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LedgerUsanceBillPrint_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SharedData.SetHelpFile("Report\PrintPreview.htm")
         CrystalReport.SetReport(Me.CrystalReportViewer, "سود")
 
@@ -227,7 +227,7 @@ Public Class LedgerUsanceBillPrint
     End Sub
 
 
-    Private Sub CrystalReportViewer1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CrystalReportViewer.Click
+    Private Sub CrystalReportViewer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CrystalReportViewer.Click
         CrystalReport.SetToolbar(CrystalReportViewer)
     End Sub
 
