@@ -548,7 +548,7 @@ Partial Public Class dsReports
             Me.TableName = "AccDocumentGoods"
             Me.BeginInit
             Me.InitClass
-            ' The slice's IsDebit, Code and Mil formulas: the ledgers sort and describe lines by them.
+            ' Sets the IsDebit, Code and Mil formulas, by which the ledgers sort and describe lines.
             Me.InitExpressions
             Me.EndInit
         End Sub
