@@ -237,7 +237,7 @@ Namespace dsLogsTableAdapters
                 If (Me.Adapter.SelectCommand.Connection.State = System.Data.ConnectionState.Closed) Then
                     Me.Adapter.SelectCommand.Connection.Open
                 End If
-                Dim recCount As Integer = CType(Me.Adapter.SelectCommand.ExecuteScalar,Integer)
+                Dim firstID As Integer = CType(Me.Adapter.SelectCommand.ExecuteScalar,Integer)
                 ReturnValue = True
             Catch ex As Exception
                 ReturnValue = false
@@ -463,7 +463,7 @@ Namespace dsLogsTableAdapters
                 If (Me.Adapter.SelectCommand.Connection.State = System.Data.ConnectionState.Closed) Then
                     Me.Adapter.SelectCommand.Connection.Open
                 End If
-                Dim recCount As Integer = CType(Me.Adapter.SelectCommand.ExecuteScalar, Integer)
+                Dim firstID As Integer = CType(Me.Adapter.SelectCommand.ExecuteScalar, Integer)
                 ReturnValue = True
             Catch ex As Exception
                 ReturnValue = false
