@@ -224,7 +224,7 @@ Partial Public Class frmChicken
                 Next
                 Dim Added As New List(Of AccDocItemRow)
                 For Each G As AccDocItemRow In Generated
-                    Added.Add(dsMain.AccDocItem.AddAccDocItemRow(Header, 0, 0, 0, 0, 0, 0, "", Header.GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, 18, .ID, False, "", 0, 0))
+                    Added.Add(dsMain.AccDocItem.AddAccDocItemRow(Header, 0, 0, 0, 0, 0, 0, "", Header.GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, Document.RelatedObjectType.Chikcen, .ID, False, "", 0, 0))
                 Next
                 Lines = Added.ToArray
             End If

@@ -281,7 +281,7 @@ Partial Public Class frmChickenFull
                 Else
                     ' The new line is appended after the header's existing lines, under the new
                     ' relation.
-                    drItem = dsMain.AccDocItem.AddAccDocItemRow(dsMain.AccDocHeader.FindByID(.DocHeaderID), 0, 0, 0, 0, 0, 0, "", dsMain.AccDocHeader.FindByID(.DocHeaderID).GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, 18, .ID, 0, "", 0, 0)
+                    drItem = dsMain.AccDocItem.AddAccDocItemRow(dsMain.AccDocHeader.FindByID(.DocHeaderID), 0, 0, 0, 0, 0, 0, "", dsMain.AccDocHeader.FindByID(.DocHeaderID).GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, AccWin.AccReports.Document.RelatedObjectType.Chikcen, .ID, 0, "", 0, 0)
                 End If
                 .DocItemID = drItem.ID
             End If
@@ -329,7 +329,7 @@ Partial Public Class frmChickenFull
                 End While
             ElseIf NewRelation > 0 Then
                 For Counter As Integer = 1 To NewRelation
-                    dsMain.AccDocItem.AddAccDocItemRow(dsMain.AccDocHeader.FindByID(.DocHeaderID), 0, 0, 0, 0, 0, 0, "", .AccDocItemRow.AccDocHeaderRow.GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, 18, .ID, 0, "", 0, 0)
+                    dsMain.AccDocItem.AddAccDocItemRow(dsMain.AccDocHeader.FindByID(.DocHeaderID), 0, 0, 0, 0, 0, 0, "", .AccDocItemRow.AccDocHeaderRow.GetAccDocItemRows.Length + 1, .DocItemRelationID, Now, CurUser.ID, AccWin.AccReports.Document.RelatedObjectType.Chikcen, .ID, 0, "", 0, 0)
                 Next
             End If
             ModifyArticleDetailed(ActiveRow, NumDoc)
