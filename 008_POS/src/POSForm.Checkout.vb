@@ -71,9 +71,9 @@ Partial Public Class POSForm
     End Sub
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click, miPrint.Click
-        Dim ID As Integer
+        Dim ModifyType As Integer
         ' Prints only after the sale was saved, so the printout matches stored data.
-        If SavePOS(ID) Then
+        If SavePOS(ModifyType) Then
             SaveToDB()
             ' The save gave a new sale its ID: the lines are shown under it again.
             cbShowReturned_CheckedChanged(Nothing, Nothing)
@@ -583,8 +583,8 @@ Partial Public Class POSForm
         Dim LastNumber As Integer = lblPrevNum.Value
         ' Only a sale with items is saved and becomes the new previous one.
         If lblCount.Value > 0 Then
-            Dim ID As Integer
-            If SavePOS(ID) Then
+            Dim ModifyType As Integer
+            If SavePOS(ModifyType) Then
                 SaveToDB()
                 lblPrevNum.Value = txtNumber.Value
                 lblPrevCount.Value = lblCount.Value

@@ -112,9 +112,9 @@ Partial Public Class POSForm
         ' copy before asking. Answering No keeps the current receipt. If validation fails
         ' because there are no lines, no question is asked.
         If ActiveRow IsNot Nothing AndAlso ActiveRow.RowState = DataRowState.Unchanged Then
-            Dim ModifyTyp As Integer
-            If SavePOS(ModifyTyp) Then
-                If ModifyTyp > 0 Then
+            Dim ModifyType As Integer
+            If SavePOS(ModifyType) Then
+                If ModifyType > 0 Then
                     ActiveRow.RejectChanges()
                     If DalsaTor.Show(FormName & " در حال ويرايش، ذخيره نشده است." & vbCrLf & vbCrLf & "آيا مي‌خواهيد تغييرات از بين بروند؟!", "خطر از بين رفتن تغييرات", MessageBoxButtons.YesNo) <> DialogResult.Yes Then
                         Return False
@@ -665,8 +665,8 @@ Partial Public Class POSForm
     ''' receipt with a new blank one.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click, miSave.Click
-        Dim ModiType As Integer
-        If SavePOS(ModiType) Then
+        Dim ModifyType As Integer
+        If SavePOS(ModifyType) Then
             SaveToDB()
             Dim DocPrint As New POSPrint
             DocPrint.ShowDialog(ActiveRow, False, True)
