@@ -350,15 +350,15 @@ Partial Public Class POSPrint
             If Not SharedData.AppConfig.POS.PrintPayAsRial Then
                 Payable /= 10
             End If
-            Dim Bhas = Payable.ToString("#,#0.##;(#,#0.##)").Replace(",", "/")
+            Dim PayableText = Payable.ToString("#,#0.##;(#,#0.##)").Replace(",", "/")
             If SharedData.AppConfig.POS.PrintPayAsType Then
                 If SharedData.AppConfig.POS.PrintPayAsRial Then
-                    Bhas &= " " & SharedData.AppConfig.Company.PriceUnit
+                    PayableText &= " " & SharedData.AppConfig.Company.PriceUnit
                 Else
-                    Bhas &= " تومان"
+                    PayableText &= " تومان"
                 End If
             End If
-            If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.Payable, .PayableDigitFont, .PayableLoc, Bhas, .SummaryLoc) Then Exit Sub
+            If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.Payable, .PayableDigitFont, .PayableLoc, PayableText, .SummaryLoc) Then Exit Sub
 
             StrFormat.LineAlignment = StringAlignment.Center
 
@@ -370,16 +370,16 @@ Partial Public Class POSPrint
             If Not SharedData.AppConfig.POS.PrintPayLetterAsRial Then
                 Payable /= 10
             End If
-            Bhas = DorraTia.Tools.Num2Alphabet(Payable)
+            PayableText = DorraTia.Tools.Num2Alphabet(Payable)
             If SharedData.AppConfig.POS.PrintPayLetterAsType Then
                 If SharedData.AppConfig.POS.PrintPayLetterAsRial Then
-                    Bhas &= " " & SharedData.AppConfig.Company.PriceUnit
+                    PayableText &= " " & SharedData.AppConfig.Company.PriceUnit
                 Else
-                    Bhas &= " تومان"
+                    PayableText &= " تومان"
                 End If
             End If
             If Not DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.PayableAlphabet, .PayableAlphabetFont, .PayableAlphabetLoc,
-                   Bhas) _
+                   PayableText) _
             Then _
                 Exit Sub
 
@@ -478,12 +478,12 @@ Partial Public Class POSPrint
 
         If Loc.Height <= 2 AndAlso Not _IsScreen Then Return True
 
-        Dim SbrShcol As SolidBrush = Brsh
+        Dim TextBrush As SolidBrush = Brsh
 
         ' AndAlso binds first: the test reads as collapsed height, or outside a non-empty
         ' Container.
         If Loc.Height <= 2 OrElse Container.Width <> 0 AndAlso Not Loc.IntersectsWith(Container) Then
-            If _IsScreen Then SbrShcol = GrayBrsh Else Return True
+            If _IsScreen Then TextBrush = GrayBrsh Else Return True
         End If
 
         ' On screen an empty value shows a placeholder so the field can still be found; on paper
@@ -507,7 +507,7 @@ Partial Public Class POSPrint
             ' A scaled font is made for each call and disposed right after drawing.
             Dim f As New Font(ItemFont.FontFamily, ItemFont.Size * ZoomRatio, ItemFont.Style, ItemFont.Unit, ItemFont.GdiCharSet)
 
-            Common.DrawMillimetreText(gr, Text, f, SbrShcol, r, StrFormat, _IsScreen)
+            Common.DrawMillimetreText(gr, Text, f, TextBrush, r, StrFormat, _IsScreen)
             f.Dispose()
             If DefinePOS AndAlso IsActive Then
                 gr.DrawRectangle(ActivePen, r.X, r.Y, r.Width, r.Height)
