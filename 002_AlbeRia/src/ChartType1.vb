@@ -16,8 +16,6 @@ Partial Public Class ChartType1
     Friend WithEvents miLegendBorderWidth As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents miLegendBorderWidthValue As System.Windows.Forms.ToolStripTextBox
 
-    Private i As Integer
-
     ''' <summary>
     ''' A Dim at class level is private to the class. This field is an instance field, so each
     ''' ChartType1 on a form keeps its own copy.
