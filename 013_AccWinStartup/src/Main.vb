@@ -407,7 +407,7 @@ Public Class Main
         Try
             ' If the runtime rejects this combination, each fallback below drops the newest
             ' protocol, and the step that failed is reported.
-            System.Net.ServicePointManager.SecurityProtocol = CType(12288 Or 3072 Or 768 Or 192 Or 48, SecurityProtocolType)
+            System.Net.ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls13 Or SecurityProtocolType.Tls12 Or SecurityProtocolType.Tls11 Or SecurityProtocolType.Tls Or SecurityProtocolType.Ssl3
         Catch ex As Exception
             AccWin.AccTools.Common.ReportErrors(ex, "Tls13", True)
             Try
