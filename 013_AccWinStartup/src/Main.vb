@@ -764,12 +764,12 @@ Public Class Main
     Private Sub btnRefresh_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         ' The old index is kept when it still exists after the refresh, otherwise the last
         ' (largest) year is selected.
-        Dim T As Integer = cbYears.SelectedIndex
+        Dim OldIndex As Integer = cbYears.SelectedIndex
         ReffreshList()
-        If cbYears.Items.Count <= T Then
+        If cbYears.Items.Count <= OldIndex Then
             cbYears.SelectedIndex = cbYears.Items.Count - 1
         Else
-            cbYears.SelectedIndex = T
+            cbYears.SelectedIndex = OldIndex
         End If
     End Sub
 

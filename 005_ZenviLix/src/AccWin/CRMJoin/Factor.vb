@@ -334,9 +334,9 @@ Public Class Factor
 						' A term row for the item adds its own shift on top of any cheque or
 						' sell-factor shift. Only the first matching row is used. TimeType 1 means
 						' months, 0 means days, and any other value leaves the date as it is.
-						Dim rows4() As AccWinData.dsDoc.AccSelAndBuyForm1Row = ds3.AccSelAndBuyForm1.Select("DocItemID=" & .ItemID)
-						If rows4.Length > 0 Then
-							With rows4(0)
+						Dim TermRows() As AccWinData.dsDoc.AccSelAndBuyForm1Row = ds3.AccSelAndBuyForm1.Select("DocItemID=" & .ItemID)
+						If TermRows.Length > 0 Then
+							With TermRows(0)
 								If .TimeType = 1 Then
 									DocDate = DocDate.AddMonths(.Time)
 								ElseIf .TimeType = 0 Then
