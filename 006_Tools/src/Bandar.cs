@@ -79,8 +79,7 @@ namespace Tools
                 // Kept as assigned but read as Base64 of its UTF-8 bytes, e.g. "ab" reads as
                 // "YWI=". Repeated reads never double-encode. A null value makes this getter
                 // throw.
-                var plainTextBytes = System.Text.Encoding.UTF8.GetBytes(webUserPass);
-                return System.Convert.ToBase64String(plainTextBytes);
+                return System.Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(webUserPass));
             }
             set
             {
@@ -268,8 +267,7 @@ namespace Tools
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
-                var content = new StringContent(Data.ToString(), null, "application/json");
-                request.Content = content;
+                request.Content = new StringContent(Data.ToString(), null, "application/json");
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
                 string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 if(Debug)
@@ -351,8 +349,7 @@ namespace Tools
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
-                var content = new StringContent(Data.ToString(), null, "application/json");
-                request.Content = content;
+                request.Content = new StringContent(Data.ToString(), null, "application/json");
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
                 string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 var dt = JsonConvert.DeserializeObject<DataTable>(reply);
@@ -393,8 +390,7 @@ namespace Tools
                 request.Headers.Add("accept", "text/plain");
                 request.Headers.Add(@"AuthUser", AuthUser);
                 request.Headers.Add(@"AuthenticationX365", Authentication);
-                var content = new StringContent(Data.ToString(), null, "application/json");
-                request.Content = content;
+                request.Content = new StringContent(Data.ToString(), null, "application/json");
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
                 string reply = response.Content.ReadAsStringAsync().GetAwaiter().GetResult();
                 var dt = JsonConvert.DeserializeObject<DataTable>(reply);
@@ -425,8 +421,7 @@ namespace Tools
                 request.Headers.Add("webUserName", WebUserName);
                 // The getter sends the password Base64-encoded, not as stored.
                 request.Headers.Add("webUserPass", WebUserPass);
-                var content = new StringContent("{ \r\n\"companyCode\": \""+CompanyCode+"\",\r\n\"date1\":\"" + fromDate + "\",\r\n\"date2\":\"" + toDate + "\",\r\n\"reportName\": \""+reportName+"\"\r\n}", null, "application/json");
-                request.Content = content;
+                request.Content = new StringContent("{ \r\n\"companyCode\": \""+CompanyCode+"\",\r\n\"date1\":\"" + fromDate + "\",\r\n\"date2\":\"" + toDate + "\",\r\n\"reportName\": \""+reportName+"\"\r\n}", null, "application/json");
                 var response = client.SendAsync(request).GetAwaiter().GetResult();
                 // Unlike the other calls, a non-success status throws here and ends in a null
                 // result.

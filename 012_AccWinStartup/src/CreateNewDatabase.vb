@@ -3,8 +3,7 @@ Imports AccWin.AccTools
 
 Public Class CreateNewDatabase
     Private Sub CreateNewDatabase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim pdate As DorraTia.PersianDate = New PersianDate
-        numYear.Value = pdate.Year
+        numYear.Value = (New PersianDate).Year
 
         txtDataLoc.Text = My.Application.Info.DirectoryPath + "\Data"
     End Sub
