@@ -130,6 +130,6 @@ Public Class ChickenTests
                                 End Sub
             Assert.Equal(DialogResult.OK, f.ShowDialog())
         End Using
-        Assert.Equal(2.75D, CDec(New AccConfigurationValues().Chicken.BaseWeight))
+        Assert.Equal(2.75D, New AccConfigurationValues().Chicken.BaseWeight)
     End Sub
 End Class
