@@ -5,20 +5,20 @@ Partial Public Class AccConfigurationValues
 
     ''' <summary>
     ''' Writes every shared setting held by this object into the AppSetting rows whose UserID is 0.
-    ''' Each SaveValue call changes only the in-memory table filled at 19, and the database sees
-    ''' nothing until the single Update at 869. An exception anywhere before 869 therefore leaves
+    ''' Each SaveValue call changes only the in-memory table filled by Fill, and the database sees
+    ''' nothing until the single Update at the end. An exception anywhere before it therefore leaves
     ''' the stored settings as they were. The calls use fixed argument positions: text in the
     ''' fourth, a second value such as an image or bytes in the fifth, date-like values in the sixth
     ''' and numeric values in the seventh.
     ''' </summary>
     Sub Save(Optional ByVal UserID As Long = 0)
 
-        ' The connection is used only through the adapter's select command. Fill at 19 and Update
-        ' at 869 open and close it as needed.
+        ' The connection is used only through the adapter's select command. Fill and Update
+        ' open and close it as needed.
         Dim Con As SqlConnection = PublicValues.GetConnection(240)
         ' Only rows with UserID = 0 are loaded, so the rows SaveValue finds in dTable are the
-        ' shared ones. Per-user rows in the same table are not read by this save, and Update at
-        ' 869 has nothing of theirs to send. The NOLOCK hint lets this read run without taking
+        ' shared ones. Per-user rows in the same table are not read by this save, and the Update at
+        ' the end has nothing of theirs to send. The NOLOCK hint lets this read run without taking
         ' shared locks, so it does not wait behind other sessions writing to AppSetting.
         Dim Sql As String = "Select * from AppSetting WITH(NOLOCK) where UserID=0"
         Dim dAdap As New SqlDataAdapter()
@@ -26,11 +26,11 @@ Partial Public Class AccConfigurationValues
         dAdap.SelectCommand = New SqlCommand(Sql, Con)
         ' When Update runs, the command builder derives the INSERT, UPDATE and DELETE statements
         ' from this SELECT. It needs a single-table query whose result includes a primary key or
-        ' unique column, and it must stay attached to dAdap until 869. Turning the query into a
+        ' unique column, and it must stay attached to dAdap until the Update. Turning the query into a
         ' join, or dropping the key column from it, stops it from building the write commands.
         Dim cBuilder As New SqlCommandBuilder(dAdap)
         ' Fill opens the connection if it is closed and closes it again afterwards, leaving it as
-        ' it found it. The same holds for Update at 869.
+        ' it found it. The same holds for Update.
         dAdap.Fill(dTable)
 
         ' Plain text values go in the fourth argument, and the third is left empty. The key text
@@ -50,16 +50,16 @@ Partial Public Class AccConfigurationValues
         SaveValue(dTable, "Company.ShomSabt", , Company.ShomSabt) 'تنظيمات مربوط به اطلاعات شرکت
         SaveValue(dTable, "Company.PriceUnit", , Company.PriceUnit) 'تنظيمات مربوط به اطلاعات شرکت
         ' Numeric settings such as this flag value go in the seventh argument instead of the text
-        ' slot. Company.BalanceTolerance at 40, SellFactor.Price2Code at 58 and the Global,
+        ' slot. Company.BalanceTolerance, SellFactor.Price2Code and the Global,
         ' Warehouse and Factor flags use the same position.
         SaveValue(dTable, "Company.FlagsValue", , , , , Company.FlagsValue) 'تنظيمات مربوط به اطلاعات شرکت
         SaveValue(dTable, "Company.TarikhShamsi", , Company.TarikhShamsi.ToString()) 'تنظيمات مربوط به اطلاعات شرکت
-        ' TarikhBaGharn is used as a Boolean at 37, so ToString stores it as "True" or "False".
+        ' TarikhBaGharn is a Boolean, so ToString stores it as "True" or "False".
         ' Every Boolean passed through ToString in this method is stored as one of those two
         ' words.
         SaveValue(dTable, "Company.TarikhBaGharn", , Company.TarikhBaGharn.ToString()) 'تنظيمات مربوط به اطلاعات شرکت
         ' TarikhMask is not stored. It is recomputed from TarikhBaGharn on every save, so the
-        ' in-memory mask follows the flag written at 36. True gives "0000/00/00" (ten characters,
+        ' in-memory mask follows the flag written above. True gives "0000/00/00" (ten characters,
         ' four digits in the first group), and False gives "00/00/00" (eight characters). This
         ' line touches no row of dTable.
         Company.TarikhMask = If(Company.TarikhBaGharn, "0000/00/00", "00/00/00")  'تنظيمات مربوط به اطلاعات شرکت
@@ -187,8 +187,8 @@ Partial Public Class AccConfigurationValues
         SaveValue(dTable, "Company.SellFactor.DescAvarezBuyerMain", , Company.SellFactor.DescAvarezBuyerMain) 'تنظيمات مربوط به اطلاعات شرکت
         SaveValue(dTable, "Company.SellFactor.DescAvarezSellerMain", , Company.SellFactor.DescAvarezSellerMain) 'تنظيمات مربوط به اطلاعات شرکت
         ' The sign's file name goes in the text slot and the sign itself in the fifth argument,
-        ' under one key. Sign1 and Sign2 at 157 and 158 use the same pair of positions, as do the
-        ' invoice logo, header, watermark and sign files at 561 to 565.
+        ' under one key. Sign1 and Sign2 below use the same pair of positions, as do the
+        ' invoice logo, header, watermark and sign files of Factor.
         SaveValue(dTable, "Company.SellFactor.Sign", , Company.SellFactor.SignFile, Company.SellFactor.Sign) 'تنظيمات مربوط به اطلاعات شرکت
         SaveValue(dTable, "Company.SellFactor.UseSign1", , Company.SellFactor.UseSign1.ToString()) 'تنظيمات مربوط به اطلاعات شرکت
         SaveValue(dTable, "Company.SellFactor.UseSign2", , Company.SellFactor.UseSign2.ToString()) 'تنظيمات مربوط به اطلاعات شرکت
@@ -407,8 +407,8 @@ Partial Public Class AccConfigurationValues
         ' stored as an empty string. SearchSeparator must not be Nothing here, or the Trim call
         ' throws and nothing is written.
         SaveValue(dTable, "Global.SearchSeparator", , [Global].SearchSeparator.Trim()) 'SearchSeparator
-        ' LastBackup is passed in the sixth argument. SMS.SendTime at 835 and the lock dates at
-        ' 848 to 857 use the same position, not the text slot.
+        ' LastBackup is passed in the sixth argument. SMS.SendTime and the lock dates
+        ' further down use the same position, not the text slot.
         SaveValue(dTable, "Global.LastBackup", , , , [Global].LastBackup) 'LastBackup
         SaveValue(dTable, "Global.LastUsedChangeScript", , [Global].LastUsedChangeScript.ToString()) 'LastUsedChangeScript
         SaveValue(dTable, "Global.DayiTaskRefresh", , [Global].DayiTaskRefresh.ToString()) 'DayiTaskRefresh
@@ -560,7 +560,7 @@ Partial Public Class AccConfigurationValues
         SaveValue(dTable, "Warehouse.UseCode", , Warehouse.UseCode.ToString()) 'Warehouse UseCode
         SaveValue(dTable, "Warehouse.ShowAccList", , Warehouse.ShowAccList.ToString()) 'Warehouse ShowAccList
         SaveValue(dTable, "Warehouse.UseSerialNumbers", , Warehouse.UseSerialNumbers.ToString()) 'Warehouse UseSerialNumbers
-        ' SerialsLen goes in the seventh argument, like SerialRightNumverLen at 522.
+        ' SerialsLen goes in the seventh argument, like SerialRightNumverLen below.
         SaveValue(dTable, "Warehouse.SerialsLen", , , , , Warehouse.SerialsLen) 'Warehouse SerialsLen
         SaveValue(dTable, "Warehouse.UseLastOrder", , Warehouse.UseLastOrder.ToString()) 'Warehouse UseLastOrder
         SaveValue(dTable, "Warehouse.ProductWarehouse", , Warehouse.ProductWarehouse.ToString()) 'Warehouse ProductWarehouse
@@ -761,9 +761,9 @@ Partial Public Class AccConfigurationValues
         ' the encoded characters of the key.
         Dim UTF8 As New System.Text.UTF8Encoding
         ' The tax private key goes in as bytes in the fifth argument, the position that carries
-        ' images at 152 and 561, not in the text slot used by the tax fields around it.
+        ' the sign and logo images, not in the text slot used by the tax fields around it.
         ' GetBytes(String) throws ArgumentNullException when TaxPrivateKey is Nothing. That would
-        ' end the save before 869, so nothing is written. The text comes back only if the bytes
+        ' end the save before the Update, so nothing is written. The text comes back only if the bytes
         ' are decoded as UTF-8.
         SaveValue(dTable, "Factor.TaxPrivateKey", , , UTF8.GetBytes(Factor.TaxPrivateKey)) 'Factor WatermarkSize
         ' TaxUnit goes in the seventh argument, while the other tax fields above are stored as
@@ -938,7 +938,7 @@ Partial Public Class AccConfigurationValues
         SaveValue(dTable, "SMS.SendPersons", , SMS.SendPersons) 'SMS.SendPersons
         SaveValue(dTable, "SMS.SendCompany", , SMS.SendCompany) 'SMS.SendCompany
 
-        ' SendTime is saved in the sixth argument, the same position as LastBackup at 347; a time
+        ' SendTime is saved in the sixth argument, the same position as LastBackup; a time
         ' that is not set goes in as NullDate.
         SaveValue(dTable, "SMS.SendTime", , , , SMS.SendTime.GetValueOrDefault) 'SMS.SendTime
         SaveValue(dTable, "SMS.SendShanbeh", , SMS.SendShanbeh) 'SMS.SendShanbeh
@@ -977,14 +977,14 @@ Partial Public Class AccConfigurationValues
             ' Holding Shift during the save writes dTable to temp\temp.xml under the application
             ' folder. This happens before Update, so the file shows the values about to be sent.
             ' An existing file of that name is overwritten. WriteXml does not create the temp
-            ' folder, and if it is missing a DirectoryNotFoundException ends the save before 869.
+            ' folder, and if it is missing a DirectoryNotFoundException ends the save before the Update.
             dTable.WriteXml(Application.StartupPath & "\temp\temp.xml")
         End If
         ' Sends every added, changed or deleted row of dTable in one call, one command per row,
-        ' using the commands built by cBuilder at 18. Rows that SaveValue left unchanged produce
+        ' using the commands built by cBuilder. Rows that SaveValue left unchanged produce
         ' no command. No transaction is opened here. If a row fails, Update stops with an
         ' exception on that row by default. Rows already sent stay written, and the rows after it
-        ' are not sent. The generated UPDATE compares the values read at 19, so a row that another
+        ' are not sent. The generated UPDATE compares the values read by Fill, so a row that another
         ' client changed since then makes Update raise a DBConcurrencyException.
         dAdap.Update(dTable)
 
