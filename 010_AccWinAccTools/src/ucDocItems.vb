@@ -13,8 +13,7 @@ Public Class ucDocItems
     Public Overloads Function Contains(ByVal control As Control) As Boolean
         ' Returns True for this control's own children and also for the direct children of
         ' pnlMain.
-        Dim r As Boolean = MyBase.Contains(control) OrElse pnlMain.Controls.Contains(control)
-        Return r
+        Return MyBase.Contains(control) OrElse pnlMain.Controls.Contains(control)
     End Function
 
     <System.ComponentModel.Category("Action")>

@@ -49,8 +49,7 @@ Public Class SearchBox
     ''' </summary>
     Public ReadOnly Property StandardText() As String
         Get
-            Dim OutputText As String = Language.StandardText(Text.Trim, True, False)
-            Return OutputText
+            Return Language.StandardText(Text.Trim, True, False)
         End Get
     End Property
 
@@ -59,8 +58,7 @@ Public Class SearchBox
     ''' </summary>
     Public ReadOnly Property StandardTextAndDigit() As String
         Get
-            Dim OutputText As String = Language.StandardText(Text.Trim, True, True)
-            Return OutputText
+            Return Language.StandardText(Text.Trim, True, True)
         End Get
     End Property
 
