@@ -81,7 +81,7 @@ Partial Public Class AccDate
                         ' This adds the century of the current value to a two-digit year. With
                         ' 1402 and 85, the result is 1400 + 85 = 1485. It is skipped while Tag is
                         ' set, and TextChanged sets Tag during focused typing.
-                        strArr(0) = (CInt(DateValue.Year \ 100 * 100).ToString + Integer.Parse(strArr(0))).ToString
+                        strArr(0) = ((DateValue.Year \ 100 * 100).ToString + Integer.Parse(strArr(0))).ToString
                     End If
                 End If
             End If
