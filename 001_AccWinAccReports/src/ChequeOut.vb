@@ -48,7 +48,7 @@ Public Class ChequeOut
 
     ''' <summary>
     ''' The cheque books' titles (Description) in the standard letters and digits, as SellFactor
-    ''' writes them (SellFactor.16); the rows stay unchanged for a later save.
+    ''' writes them (SellFactor.StandardTexts); the rows stay unchanged for a later save.
     ''' </summary>
     Public Shared Sub SetChequeInfoTitle(ByVal Table As AccWinData.dsDoc.AccChequeInfoDataTable)
         For Each Row As AccWinData.dsDoc.AccChequeInfoRow In Table
