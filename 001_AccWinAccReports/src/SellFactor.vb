@@ -410,8 +410,7 @@ Partial Public Class SellFactor
 
     Public Shared Function DeleteDocs(ByVal FactorFrom As Long, ByVal FactorTo As Long) As Integer
         ExecuteSQL("Update AccSellFactorTrucks set DocItemID=0, DocItemRelationID=0 where DocItemID<>0 and SellFactorID in (Select ID from AccSellFactor WITH(NOLOCK) where Number Between " & FactorFrom & " and " & FactorTo & " )")
-        Dim R As Integer = ExecuteSQL("delete AccDocItem where RelationTable in (1,2,21) and RelationTableID in (Select ID from AccSellFactorTrucks WITH(NOLOCK) where SellFactorID in (Select ID from AccSellFactor WITH(NOLOCK) where Number Between " & FactorFrom & " and " & FactorTo & " ))")
-        Return R
+        Return ExecuteSQL("delete AccDocItem where RelationTable in (1,2,21) and RelationTableID in (Select ID from AccSellFactorTrucks WITH(NOLOCK) where SellFactorID in (Select ID from AccSellFactor WITH(NOLOCK) where Number Between " & FactorFrom & " and " & FactorTo & " ))")
     End Function
 
     Public Function FindValueByID(ByVal ID As Long, ByVal TableName As String, ByVal FieldName As String) As String
