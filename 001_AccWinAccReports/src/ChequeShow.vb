@@ -351,7 +351,7 @@ Public Class ChequeShow
                 End If
                 ' The title is built by text replacement, so it depends on the parent form's
                 ' caption containing these exact words.
-                lblTitle.Text = CType(_ChequeForm.Text, String).Replace("تهیه گزارش", "")
+                lblTitle.Text = _ChequeForm.Text.Replace("تهیه گزارش", "")
                 If _ChequeForm.rbShowCashed.IsChecked Then
                     lblTitle.Text = lblTitle.Text.Replace("دریافتنی", "دریافتنی(وصول شده)")
                     lblTitle.Text = lblTitle.Text.Replace("پرداختنی", "پرداختنی(وصول شده)")
@@ -519,7 +519,7 @@ Public Class ChequeShow
 
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        ChequeReport.DoPrint(dsMain, pnlSelectionSum.Visible, _ChequeForm, CType(_ChequeForm.Text, String).Replace("تهیه گزارش", "گزارش"))
+        ChequeReport.DoPrint(dsMain, pnlSelectionSum.Visible, _ChequeForm, _ChequeForm.Text.Replace("تهیه گزارش", "گزارش"))
     End Sub
     Private Sub miShowDoc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miShowDoc.Click
         btnShowDoc_Click(sender, e)

@@ -182,7 +182,7 @@ Partial Public Class SellFactor
                         RemTonaj = Remainder
                         Source = Mabda
                         ShomMojavez = Mojavez
-                        Days = CInt(SelectForm.Days)
+                        Days = SelectForm.Days
                         Reader.Close()
 
                         ' 1 means a permit was chosen. 3 means the dialog was cancelled or no
