@@ -91,7 +91,7 @@ Partial Public Class SellFactor
         MDRow.DetailID2 = OrderRow.BuyerDetailID2
         MDRow.Credit = 0
         MDRow.Debit = SellPrice
-        MDRow.Description = GenerateDocDescription(OrderRow, 2)
+        MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.BuyerPurchase)
         MDRow.RelationID = OrderRow.DocItemRelationID
         MDRow.HeaderID = 0
         MDRow.ShowOrder = 0
@@ -129,7 +129,7 @@ Partial Public Class SellFactor
         MDRow.DetailID2 = OrderRow.SellerDetailID2
         MDRow.Credit = BuyPrice
         MDRow.Debit = 0
-        MDRow.Description = GenerateDocDescription(OrderRow, 1)
+        MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.SellerSale)
         MDRow.RelationID = OrderRow.DocItemRelationID
         MDRow.HeaderID = 0
         MDRow.ShowOrder = 0
@@ -212,7 +212,7 @@ Partial Public Class SellFactor
                 MDRow.DetailID2 = currentBenefitAcc.DetailID2
                 MDRow.Credit = SellPrice - BuyPrice
                 MDRow.Debit = 0
-                MDRow.Description = GenerateDocDescription(OrderRow, 3)
+                MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.Profit)
                 Generate3Article.AddAccDocItemRow(MDRow)
             ElseIf SellPrice < BuyPrice Then
                 MDRow.TotalID = currentLossAcc.TotalID
@@ -221,7 +221,7 @@ Partial Public Class SellFactor
                 MDRow.DetailID2 = currentLossAcc.DetailID2
                 MDRow.Credit = 0
                 MDRow.Debit = BuyPrice - SellPrice
-                MDRow.Description = GenerateDocDescription(OrderRow, 4)
+                MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.Loss)
                 Generate3Article.AddAccDocItemRow(MDRow)
             Else
                 MDRow.Delete()
@@ -240,7 +240,7 @@ Partial Public Class SellFactor
             MDRow.DetailID2 = OrderRow.BuyerDetailID2
             MDRow.Credit = 0
             MDRow.Debit = OldSellPrice
-            MDRow.Description = GenerateDocDescription(OrderRow, 2)
+            MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.BuyerPurchase)
             MDRow.RelationID = OrderRow.DocItemRelationID
             MDRow.HeaderID = 0
             MDRow.ShowOrder = 0
@@ -272,7 +272,7 @@ Partial Public Class SellFactor
             MDRow.DetailID2 = OrderRow.SellerDetailID2
             MDRow.Credit = OldBuyPrice
             MDRow.Debit = 0
-            MDRow.Description = GenerateDocDescription(OrderRow, 1)
+            MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.SellerSale)
             MDRow.RelationID = OrderRow.DocItemRelationID
             MDRow.HeaderID = 0
             MDRow.ShowOrder = 0
@@ -352,7 +352,7 @@ Partial Public Class SellFactor
                     MDRow.DetailID2 = currentBenefitAcc.DetailID2
                     MDRow.Credit = OldSellPrice - OldBuyPrice
                     MDRow.Debit = 0
-                    MDRow.Description = GenerateDocDescription(OrderRow, 3)
+                    MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.Profit)
                     Generate3Article.AddAccDocItemRow(MDRow)
                 ElseIf OldSellPrice < OldBuyPrice Then
                     MDRow.TotalID = currentLossAcc.TotalID
@@ -361,7 +361,7 @@ Partial Public Class SellFactor
                     MDRow.DetailID2 = currentLossAcc.DetailID2
                     MDRow.Credit = 0
                     MDRow.Debit = OldBuyPrice - OldSellPrice
-                    MDRow.Description = GenerateDocDescription(OrderRow, 4)
+                    MDRow.Description = GenerateDocDescription(OrderRow, FactorPrices.Loss)
                     Generate3Article.AddAccDocItemRow(MDRow)
                 Else
                     MDRow.Delete()

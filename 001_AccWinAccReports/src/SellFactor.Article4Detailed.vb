@@ -88,7 +88,7 @@ Partial Public Class SellFactor
             ' Purchase side: debit the order account (or its matching sell account) and credit the
             ' seller.
             If GenBuy Then
-                Description = GenerateDocDescription(tr, 1)
+                Description = GenerateDocDescription(tr, FactorPrices.SellerSale)
                 Doc = Items.NewAccDocItemRow
                 Doc.TotalID = .OrderTotalID
                 Doc.ControlID = .OrderControlID
@@ -204,7 +204,7 @@ Partial Public Class SellFactor
                 ' the order account. The seller's second-price account is credited. Zero or
                 ' negative amounts post nothing.
                 If tBBuyPrice5 > 0 Then
-                    Description = GenerateDocDescription(tr, 8)
+                    Description = GenerateDocDescription(tr, FactorPrices.BuySide2)
                     Doc = Items.NewAccDocItemRow
                     ' With no loss account, this uses the same account selection as the first
                     ' purchase line.
@@ -306,7 +306,7 @@ Partial Public Class SellFactor
                 ' purchase side and is skipped when null or not positive.
                 If AccTools.SharedData.AppConfig.Company.SellFactor.Avarez Then
                     If Not tr.AccSellFactorRow.IsAvarezSellerNull AndAlso tr.AccSellFactorRow.AvarezSeller > 0 Then
-                        Description = GenerateDocDescription(tr, 11)
+                        Description = GenerateDocDescription(tr, FactorPrices.AvarezSeller)
                         Doc = Items.NewAccDocItemRow
                         Doc.TotalID = AccTools.SharedData.AppConfig.Global.AvarezSellerAccount.TotalID
                         Doc.ControlID = AccTools.SharedData.AppConfig.Global.AvarezSellerAccount.ControlID
@@ -400,7 +400,7 @@ Partial Public Class SellFactor
             ' Sale side: debit the buyer and credit the order account, or its goods account when
             ' the warehouse accounts are set. Cost centers here come from SellType and SellTime.
             If GenSell Then
-                Description = GenerateDocDescription(tr, 2)
+                Description = GenerateDocDescription(tr, FactorPrices.BuyerPurchase)
                 Doc = Items.NewAccDocItemRow
                 Doc.TotalID = .BuyerTotalID
                 Doc.ControlID = .BuyerControlID
@@ -491,7 +491,7 @@ Partial Public Class SellFactor
                 Items.AddAccDocItemRow(Doc)
 
                 If tProfirForIncommingGoods > 0 Then
-                    Description = GenerateDocDescription(tr, 7)
+                    Description = GenerateDocDescription(tr, FactorPrices.SellSideProfit)
                     Doc = Items.NewAccDocItemRow
                     Doc.TotalID = .BuyerTotalID
                     Doc.ControlID = .BuyerControlID
@@ -561,7 +561,7 @@ Partial Public Class SellFactor
                     ' This branch is reached only when no deferred-profit amount was posted, so
                     ' the two pairs never appear together for one truck. The credit goes to the
                     ' profit account when configured, otherwise to the order or goods account.
-                    Description = GenerateDocDescription(tr, 9)
+                    Description = GenerateDocDescription(tr, FactorPrices.SellSide2)
                     Doc = Items.NewAccDocItemRow
                     Doc.TotalID = .BuyerTotalID
                     Doc.ControlID = .BuyerControlID
@@ -718,7 +718,7 @@ Partial Public Class SellFactor
                 ' credits the global buyer levy account, on the sale side only.
                 If AccTools.SharedData.AppConfig.Company.SellFactor.Avarez Then
                     If Not tr.AccSellFactorRow.IsAvarezBuyerNull AndAlso tr.AccSellFactorRow.AvarezBuyer > 0 Then
-                        Description = GenerateDocDescription(tr, 10)
+                        Description = GenerateDocDescription(tr, FactorPrices.AvarezBuySide)
                         Doc = Items.NewAccDocItemRow
                         Doc.TotalID = .BuyerTotalID
                         Doc.ControlID = .BuyerControlID
