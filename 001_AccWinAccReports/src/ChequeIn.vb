@@ -328,7 +328,7 @@ Public Class ChequeIn
         End Try
     End Sub
 
-    Public Sub Fill(ByVal ds As dsDoc, Optional ByVal Status As AccTypes.ChequeStatus = 255, Optional ByVal Filter As String = "", Optional ByVal LoadDocs As Boolean = False, Optional ByVal Clear As Boolean = True)
+    Public Sub Fill(ByVal ds As dsDoc, Optional ByVal Status As AccTypes.ChequeStatus = AccTypes.ChequeStatus.All, Optional ByVal Filter As String = "", Optional ByVal LoadDocs As Boolean = False, Optional ByVal Clear As Boolean = True)
         Dim Cmd As New SqlCommand("", Connection)
         Cmd.CommandTimeout = Cmd.Connection.ConnectionTimeout
         If OpenConn() Then Cmd.Transaction = LockTrans
@@ -342,7 +342,7 @@ Public Class ChequeIn
                     ds.AccDocItem.Load(Cmd.ExecuteReader, LoadOption.OverwriteChanges)
                 End If
             End If
-            If Status = 255 Then
+            If Status = AccTypes.ChequeStatus.All Then
                 If Filter.Trim = String.Empty Then
                     ds.EnforceConstraints = False
                     'Fill ChequeIn
@@ -398,7 +398,7 @@ Public Class ChequeIn
         End Try
     End Sub
 
-    Public Sub FillChequeFree(ByVal ds As dsDoc, Optional ByVal Filter As String = "", Optional Status As AccTypes.ChequeStatus = 255)
+    Public Sub FillChequeFree(ByVal ds As dsDoc, Optional ByVal Filter As String = "", Optional Status As AccTypes.ChequeStatus = AccTypes.ChequeStatus.All)
         Dim Cmd As New SqlCommand("SELECT * FROM ViewChequeFreeReport WITH(NOLOCK) WHERE CashDocItemID=1", Connection)
         Cmd.CommandTimeout = Cmd.Connection.ConnectionTimeout
         If OpenConn() Then Cmd.Transaction = LockTrans
@@ -449,7 +449,7 @@ Public Class ChequeIn
                     newrow.SetForeColorNull()
                 End With
             End While
-            If Status = 255 Then
+            If Status = AccTypes.ChequeStatus.All Then
 
             End If
             Debug.Print("TimeFilled:" & (Now.Ticks - t).ToString)
