@@ -182,28 +182,28 @@ Public Class ChequeShow
                 End If
             Next
         Else
-            Dim tmp As dsReports.AccChequeReportRow = CType(e.Row, dsReports.AccChequeReportRow)
+            Dim ToggledRow As dsReports.AccChequeReportRow = CType(e.Row, dsReports.AccChequeReportRow)
             ' When Action is True the row's amount and count are subtracted, otherwise they are
             ' added. The incremental totals stay right only if each toggle is reported exactly
             ' once.
             If e.Action Then
-                lblSelValueSum.Value -= tmp.ChequeValue
+                lblSelValueSum.Value -= ToggledRow.ChequeValue
                 lblSelCount.Value -= 1
-                If tmp.Status <> 0 Then
-                    lblSelValueSumCashed.Value -= tmp.ChequeValue
+                If ToggledRow.Status <> 0 Then
+                    lblSelValueSumCashed.Value -= ToggledRow.ChequeValue
                     lblSelCountCashed.Value -= 1
                 Else
-                    lblSelValueSumUnCashed.Value -= tmp.ChequeValue
+                    lblSelValueSumUnCashed.Value -= ToggledRow.ChequeValue
                     lblSelCountUnCashed.Value -= 1
                 End If
             Else
-                lblSelValueSum.Value += tmp.ChequeValue
+                lblSelValueSum.Value += ToggledRow.ChequeValue
                 lblSelCount.Value += 1
-                If tmp.Status <> 0 Then
-                    lblSelValueSumCashed.Value += tmp.ChequeValue
+                If ToggledRow.Status <> 0 Then
+                    lblSelValueSumCashed.Value += ToggledRow.ChequeValue
                     lblSelCountCashed.Value += 1
                 Else
-                    lblSelValueSumUnCashed.Value += tmp.ChequeValue
+                    lblSelValueSumUnCashed.Value += ToggledRow.ChequeValue
                     lblSelCountUnCashed.Value += 1
                 End If
             End If
@@ -285,55 +285,55 @@ Public Class ChequeShow
             End If
 
             ChequeReport.FillData(dsMain, _ChequeForm)
-            Dim tmp As dsAccounts.AccTotalRow
-            Dim t2 As dsAccounts.AccControlRow
-            Dim t3 As dsAccounts.AccDetailRow
+            Dim FoundTotal As dsAccounts.AccTotalRow
+            Dim FoundControl As dsAccounts.AccControlRow
+            Dim FoundDetail As dsAccounts.AccDetailRow
             Dim PerDate As New PersianDate
             ' IDs of zero or less are skipped. Total, control and detail codes stay unset when the
             ' lookup fails. Cost center and project get a not-found marker instead.
             For Each r As dsReports.AccChequeReportRow In dsMain.AccChequeReport
                 If r.PersonTotalID > 0 Then
-                    tmp = dsoAccounts.AccTotal.FindByID(r.PersonTotalID)
-                    If tmp IsNot Nothing Then
-                        r.TotalCode = tmp.Code
-                        r.TotalTitle = tmp.Title
+                    FoundTotal = dsoAccounts.AccTotal.FindByID(r.PersonTotalID)
+                    If FoundTotal IsNot Nothing Then
+                        r.TotalCode = FoundTotal.Code
+                        r.TotalTitle = FoundTotal.Title
                     End If
                 End If
                 If r.PersonControlID > 0 Then
-                    t2 = dsoAccounts.AccControl.FindByID(r.PersonControlID)
-                    If t2 IsNot Nothing Then
-                        r.ControlCode = t2.Code
-                        r.ControlTitle = t2.Title
+                    FoundControl = dsoAccounts.AccControl.FindByID(r.PersonControlID)
+                    If FoundControl IsNot Nothing Then
+                        r.ControlCode = FoundControl.Code
+                        r.ControlTitle = FoundControl.Title
                     End If
                 End If
                 If r.PersonDetailID1 > 0 Then
-                    t3 = dsoAccounts.AccDetail.FindByID(r.PersonDetailID1)
-                    If t3 IsNot Nothing Then
-                        r.Detail1Code = t3.Code
-                        r.Detail1Title = t3.Title
+                    FoundDetail = dsoAccounts.AccDetail.FindByID(r.PersonDetailID1)
+                    If FoundDetail IsNot Nothing Then
+                        r.Detail1Code = FoundDetail.Code
+                        r.Detail1Title = FoundDetail.Title
                     End If
                 End If
                 If r.PersonDetailID2 > 0 Then
-                    t3 = dsoAccounts.AccDetail.FindByID(r.PersonDetailID2)
-                    If t3 IsNot Nothing Then
-                        r.Detail2Code = t3.Code
-                        r.Detail2Title = t3.Title
+                    FoundDetail = dsoAccounts.AccDetail.FindByID(r.PersonDetailID2)
+                    If FoundDetail IsNot Nothing Then
+                        r.Detail2Code = FoundDetail.Code
+                        r.Detail2Title = FoundDetail.Title
                     End If
                 End If
                 If r.CostCenter > 0 Then
-                    t3 = dsoAccounts.AccDetail.FindByID(r.CostCenter)
-                    If t3 Is Nothing Then
+                    FoundDetail = dsoAccounts.AccDetail.FindByID(r.CostCenter)
+                    If FoundDetail Is Nothing Then
                         r.CostCenterTitle = "*یافت نشد*"
                     Else
-                        r.CostCenterTitle = t3.Title
+                        r.CostCenterTitle = FoundDetail.Title
                     End If
                 End If
                 If r.Project > 0 Then
-                    t3 = dsoAccounts.AccDetail.FindByID(r.Project)
-                    If t3 Is Nothing Then
+                    FoundDetail = dsoAccounts.AccDetail.FindByID(r.Project)
+                    If FoundDetail Is Nothing Then
                         r.ProjectTitle = "*یافت نشد*"
                     Else
-                        r.ProjectTitle = t3.Title
+                        r.ProjectTitle = FoundDetail.Title
                     End If
                 End If
                 r.TypeText = r.Status
