@@ -245,8 +245,8 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
             CrystalReportViewer2.PrintReport()
             Exit Sub
         End If
-        Dim sender1 As CrystalDecisions.CrystalReports.Engine.ReportClass
-        sender1 = CrystalReportViewer2.ReportSource
+        Dim Report As CrystalDecisions.CrystalReports.Engine.ReportClass
+        Report = CrystalReportViewer2.ReportSource
 
         PrintDialog1.AllowCurrentPage = False
         PrintDialog1.AllowPrintToFile = False
@@ -256,7 +256,7 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
         PrintDialog1.UseEXDialog = True
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Dim docPrintSettings As PrinterSettings = PrintDialog1.PrinterSettings
-            sender1.PrintOptions.PrinterName = docPrintSettings.PrinterName
+            Report.PrintOptions.PrinterName = docPrintSettings.PrinterName
             Dim p1, p2 As Integer
             p1 = docPrintSettings.FromPage
             p2 = docPrintSettings.ToPage
@@ -269,7 +269,7 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
                 Case PrintRange.SomePages
             End Select
             Try
-                sender1.PrintToPrinter(docPrintSettings.Copies, docPrintSettings.Collate, p1, p2)
+                Report.PrintToPrinter(docPrintSettings.Copies, docPrintSettings.Collate, p1, p2)
                 SetPrintStatus()
             Catch ex As Exception
                 azExceptionShow.Show(ex, "توجه", "با توجه به خطای پیش آمده، این چاپ منظور نشد")
