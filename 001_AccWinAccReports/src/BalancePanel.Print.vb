@@ -99,19 +99,19 @@ Partial Public Class BalancePanel
             AccCode = String.Empty
         End If
 
-        ' Case 0 keeps the labels unprefixed. Any other value leaves Title empty.
+        ' BkTarazKol keeps the labels unprefixed. Any other value leaves Title empty.
         Select Case type
-            Case 0
+            Case AccTypes.BookType.BkTarazKol
                 Title = "تـــراز دفتـــر كـــــــــل"
-            Case 1
+            Case AccTypes.BookType.BkTarazMo
                 CustomTitle1 = "نـام حساب كــل:" & CustomTitle1
                 AccCode = "كـد حساب كــل:" & AccCode
                 Title = "تـــراز دفتـــر مـعـیـــــن"
-            Case 2
+            Case AccTypes.BookType.BkTarazTa
                 CustomTitle1 = "نـام حساب معین:" & CustomTitle1
                 AccCode = "كـد حساب معین:" & AccCode
                 Title = "تـــراز دفتـــر تفصیلـــی"
-            Case 3
+            Case AccTypes.BookType.BkTarazTaInTa
                 CustomTitle1 = "نـام حساب تفصیلی:" & CustomTitle1
                 AccCode = "كـد حساب تفصیلی:" & AccCode
                 Title = "تـراز دفتـر تفصیلی در تفصیلی"
@@ -225,12 +225,12 @@ Partial Public Class BalancePanel
                 ' A picked account, or level 0, which needs none, means a single query under
                 ' that parent. With no account at levels 1 to 3, the whole chart is walked
                 ' account by account below.
-                If _Type = 0 OrElse acAccount.SelectedRow IsNot Nothing Then
+                If _Type = AccTypes.BookType.BkTarazKol OrElse acAccount.SelectedRow IsNot Nothing Then
                     Select Case _Type
-                        Case 0
+                        Case AccTypes.BookType.BkTarazKol
                             daBalanceReport.SelectCommand.Parameters("@ParentCode").Value = String.Empty
                             daBalanceReportInitial.SelectCommand.Parameters("@ParentCode").Value = String.Empty
-                        Case 1
+                        Case AccTypes.BookType.BkTarazMo
                             daBalanceReport.SelectCommand.Parameters("@TotalID").Value = acAccount.SelectedRow("TotalID")
                             ' Both Replace calls strip the same two characters from the
                             ' account code before it becomes @ParentCode. Every ParentCode
@@ -239,14 +239,14 @@ Partial Public Class BalancePanel
                             daBalanceReport.SelectCommand.Parameters("@ParentCode").Value = acAccount.SelectedRow("Code").Replace("‪", "").Replace("‫", "")
                             daBalanceReportInitial.SelectCommand.Parameters("@TotalID").Value = acAccount.SelectedRow("TotalID")
                             daBalanceReportInitial.SelectCommand.Parameters("@ParentCode").Value = acAccount.SelectedRow("Code").Replace("‪", "").Replace("‫", "")
-                        Case 2
+                        Case AccTypes.BookType.BkTarazTa
                             daBalanceReport.SelectCommand.Parameters("@TotalID").Value = acAccount.SelectedRow("TotalID")
                             daBalanceReport.SelectCommand.Parameters("@ControlID").Value = acAccount.SelectedRow("ControlID")
                             daBalanceReport.SelectCommand.Parameters("@ParentCode").Value = acAccount.SelectedRow("Code").Replace("‪", "").Replace("‫", "")
                             daBalanceReportInitial.SelectCommand.Parameters("@TotalID").Value = acAccount.SelectedRow("TotalID")
                             daBalanceReportInitial.SelectCommand.Parameters("@ControlID").Value = acAccount.SelectedRow("ControlID")
                             daBalanceReportInitial.SelectCommand.Parameters("@ParentCode").Value = acAccount.SelectedRow("Code").Replace("‪", "").Replace("‫", "")
-                        Case 3
+                        Case AccTypes.BookType.BkTarazTaInTa
                             daBalanceReport.SelectCommand.Parameters("@TotalID").Value = acAccount.SelectedRow("TotalID")
                             daBalanceReport.SelectCommand.Parameters("@ControlID").Value = acAccount.SelectedRow("ControlID")
                             ' The detail ID comes from the DetailID1 column.
@@ -277,7 +277,7 @@ Partial Public Class BalancePanel
                         daBalanceReportInitial.Fill(qE)
                         BalanceShow.CombineTables(qS, qE)
                     End If
-                ElseIf _Type = 1 Then
+                ElseIf _Type = AccTypes.BookType.BkTarazMo Then
                     ' qCount is an Int16, so this level can number at most 32767 groups.
                     ' Groups are numbered in the order their total accounts appear in AccList.
                     Dim qCount As Int16 = 0
@@ -404,7 +404,7 @@ Partial Public Class BalancePanel
                             Next
                         End If
                     Next
-                ElseIf _Type = 2 Then
+                ElseIf _Type = AccTypes.BookType.BkTarazTa Then
                     ' At this level the main adapter first fills dtD with the top level. In
                     ' the loop below it adds each total account's children. Fill appends, so
                     ' dtD ends up holding both levels, and it is used only to look up heading
@@ -618,7 +618,7 @@ Partial Public Class BalancePanel
                             Next
                         End If
                     Next
-                ElseIf _Type = 3 Then
+                ElseIf _Type = AccTypes.BookType.BkTarazTaInTa Then
                     ' Level 3 layout: total, control and detail headings at Levels 1, 2 and 3,
                     ' and fetched children at Level 4.
                     qDepth = 4

@@ -206,7 +206,7 @@ Public Class WareTotalBenefit
 				' Only Type 4 accounts are reported. The checkboxes below drop whole levels:
 				' ControlID 0 is a total, DetailID1 0 a control, DetailID2 0 a detail1, anything
 				' else a detail2.
-				If dr.Type <> 4 Then Continue For
+				If dr.Type <> AccTypes.AccType.AccTypeWarehouse Then Continue For
 				If Not cbShowTotals.Checked AndAlso dr.ControlID = 0 Then Continue For
 				If Not cbShowControls.Checked AndAlso dr.ControlID <> 0 AndAlso dr.DetailID1 = 0 Then Continue For
 				If Not cbShowDetails1.Checked AndAlso dr.DetailID1 <> 0 AndAlso dr.DetailID2 = 0 Then Continue For

@@ -218,9 +218,9 @@ Partial Public Class Warehouse
                 Return WareFormNames(i)
             ElseIf Type < WareFormNames.Length Then
                 Return WareFormNames(Type)
-            ElseIf Type = 120 Then
+            ElseIf Type = AccTypes.WarehouseType.MoveTo Then
                 Return "حواله انتقال به"
-            ElseIf Type = 121 Then
+            ElseIf Type = AccTypes.WarehouseType.SellReturn Then
                 Return "برگشت از فروش"
             End If
             Return "فرم نامشخص"

@@ -14,7 +14,7 @@ Partial Public Class Warehouse
 
     Public Shared Function GetWareInfoSellPrice(ByVal Acc As dsAccounts.AccListRow, Optional ByRef Code As String = "", Optional ByRef Unit1 As Long = 0, Optional ByRef Unit2 As Long = 0, Optional ByRef Pakaging As Long = 0, Optional ByRef WareAddress As String = "", Optional ByRef Avarez As Decimal = 0) As Decimal
         If Acc Is Nothing Then Return 0
-        If Acc.Type <> 4 Then Return 0
+        If Acc.Type <> AccType.AccTypeWarehouse Then Return 0
         ' RowFilter is set on the table's shared DefaultView, so the filter stays on that view
         ' after return.
         Dim infoView As DataView = SharedData.dsoAccounts.AccWarehouseInfo.DefaultView
@@ -73,7 +73,7 @@ Partial Public Class Warehouse
 
     Public Shared Function GetWareInfoWarePrice(ByVal Acc As dsAccounts.AccListRow, Optional ByRef Code As String = "", Optional ByRef Unit1 As Long = 0, Optional ByRef Unit2 As Long = 0, Optional ByRef Pakaging As Long = 0, Optional ByRef WareAddress As String = "", Optional ByRef Avarez As Decimal = 0) As Decimal
         If Acc Is Nothing Then Return 0
-        If Acc.Type <> 4 Then Return 0
+        If Acc.Type <> AccType.AccTypeWarehouse Then Return 0
         Dim infoView As DataView = SharedData.dsoAccounts.AccWarehouseInfo.DefaultView
         If SharedData.AppConfig.[Global].UseUniqueWarehouseInfo Then
             Dim infoType As Integer

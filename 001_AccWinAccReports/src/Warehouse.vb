@@ -411,10 +411,10 @@ Partial Public Class Warehouse
     End Function
 
     Public Shared Function GetFirstValues(ByVal ac As dsAccounts.AccListRow, ByVal WarehouseNo As Long, Optional Conn As SqlConnection = Nothing) As Decimal
-        Return GetFormTypeValues(ac, WarehouseNo, 2, Conn)
+        Return GetFormTypeValues(ac, WarehouseNo, WarehouseType.Initial, Conn)
     End Function
     Public Shared Function GetInputValues(ByVal ac As dsAccounts.AccListRow, ByVal WarehouseNo As Long, Optional Conn As SqlConnection = Nothing) As Decimal
-        Return GetFormTypeValues(ac, WarehouseNo, 0, Conn)
+        Return GetFormTypeValues(ac, WarehouseNo, WarehouseType.Input, Conn)
     End Function
 
 
