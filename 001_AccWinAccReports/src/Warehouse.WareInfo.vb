@@ -424,13 +424,13 @@ Partial Public Class Warehouse
     Private Shared Function ExecuteSQL(ByVal SQLCmd As String) As Integer
         Using myCommand As New SqlCommand(SQLCmd, MainConnection)
             myCommand.CommandTimeout = myCommand.Connection.ConnectionTimeout
-            Dim ConnResult As Boolean = False
-            If MainConnection.State = ConnectionState.Closed Then MainConnection.Open() : ConnResult = True
+            Dim OpenedHere As Boolean = False
+            If MainConnection.State = ConnectionState.Closed Then MainConnection.Open() : OpenedHere = True
 
             Try
                 Return myCommand.ExecuteNonQuery()
             Finally
-                If ConnResult Then MainConnection.Close()
+                If OpenedHere Then MainConnection.Close()
             End Try
         End Using
     End Function

@@ -163,10 +163,10 @@ Partial Public Class Warehouse
         Dim Conn As SqlConnection = SharedData.MainConnection
         Dim cmd As SqlCommand = New SqlCommand("AccWarehouseGetInOut", Conn)
         cmd.CommandTimeout = Conn.ConnectionTimeout
-        Dim ConnIsOpen As Boolean = False
+        Dim OpenedHere As Boolean = False
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
-            ConnIsOpen = True
+            OpenedHere = True
         End If
         Dim rVal As Decimal = 0
         Try
@@ -227,7 +227,7 @@ Partial Public Class Warehouse
 
             reader.Close()
         Finally
-            If ConnIsOpen Then Conn.Close()
+            If OpenedHere Then Conn.Close()
         End Try
 
         Return rVal
@@ -322,10 +322,10 @@ Partial Public Class Warehouse
         sqlCmd &= ")"
         Dim myCommand As New SqlCommand(String.Format("Select COALESCE(Sum(Request),0) from dbo.AccWarehouseDetails WITH(NOLOCK) where {0}", sqlCmd), Conn)
         myCommand.CommandTimeout = Conn.ConnectionTimeout
-        Dim ConnIsOpen As Boolean = False
+        Dim OpenedHere As Boolean = False
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
-            ConnIsOpen = True
+            OpenedHere = True
         End If
         Dim rVal As Decimal
         Try
@@ -369,7 +369,7 @@ Partial Public Class Warehouse
             Return rVal
 
         Finally
-            If ConnIsOpen Then Conn.Close()
+            If OpenedHere Then Conn.Close()
         End Try
 
     End Function
@@ -387,10 +387,10 @@ Partial Public Class Warehouse
         If ac.DetailID2 > 0 Then sqlCmd &= String.Format(" AND OrderDetailID2={0}", ac.DetailID2)
         Dim myCommand As New SqlCommand(String.Format("Select COALESCE(Sum(TotalPrice),0) from dbo.AccWarehouseDetails WITH(NOLOCK) where {0}", sqlCmd), Conn)
         myCommand.CommandTimeout = Conn.ConnectionTimeout
-        Dim ConnIsOpen As Boolean = False
+        Dim OpenedHere As Boolean = False
         If Conn.State = ConnectionState.Closed Then
             Conn.Open()
-            ConnIsOpen = True
+            OpenedHere = True
         End If
         Dim rVal As Decimal
         Try
@@ -406,7 +406,7 @@ Partial Public Class Warehouse
             Return rVal
 
         Finally
-            If ConnIsOpen Then Conn.Close()
+            If OpenedHere Then Conn.Close()
         End Try
     End Function
 
