@@ -26,36 +26,36 @@ Partial Public Class WarehouseShow
             Else
                 pnlMsg.Visible = False
             End If
-            Dim TmpSum1 As Decimal = 0
-            Dim TmpSum2 As Decimal = 0
-            Dim TmpSum3 As Long = 0
-            Dim TmpSum4 As Decimal = 0
-            Dim TmpSum5 As Decimal = 0
+            Dim OutSum As Decimal = 0
+            Dim InSum As Decimal = 0
+            Dim RowsCounted As Long = 0
+            Dim RialInSum As Decimal = 0
+            Dim RialOutSum As Decimal = 0
             ' Running totals go from the first row of the DefaultView, in its current sort and
             ' filter order, up to and including the current row. For example, rows of in 50, out
             ' 30 and in 10 give In 60 and Out 30 at the third row.
             For Each dr As DataRowView In dsMain.ViwAccWarehouse.DefaultView
-                TmpSum3 = TmpSum3 + 1
+                RowsCounted = RowsCounted + 1
                 Dim Row As ViwAccWarehouseRow = CType(dr.Row, ViwAccWarehouseRow)
                 ' A row is counted by its RequestIn or RequestOut even when unit 2 quantities are
                 ' summed. A row with both values adds its TotalPrice to both the rial in and rial
                 ' out sums.
                 If Row.RequestIn <> 0 Then
                     If Me._WarehouseForm.cbUseUnit2.Checked Then
-                        TmpSum2 += Row.RequestIn2
+                        InSum += Row.RequestIn2
                     Else
-                        TmpSum2 += Row.RequestIn
+                        InSum += Row.RequestIn
                     End If
-                    TmpSum4 += Row.TotalPrice
+                    RialInSum += Row.TotalPrice
                 End If
 
                 If Row.RequestOut <> 0 Then
                     If Me._WarehouseForm.cbUseUnit2.Checked Then
-                        TmpSum1 += Row.RequestOut2
+                        OutSum += Row.RequestOut2
                     Else
-                        TmpSum1 += Row.RequestOut
+                        OutSum += Row.RequestOut
                     End If
-                    TmpSum5 += Row.TotalPrice
+                    RialOutSum += Row.TotalPrice
                 End If
 
                 ' The current row comes from this same view, so the loop always stops here after
@@ -63,23 +63,23 @@ Partial Public Class WarehouseShow
                 If Row Is CurRow Then Exit For
             Next
 
-            If TmpSum3 > LastNumber Then LastNumber = TmpSum3
+            If RowsCounted > LastNumber Then LastNumber = RowsCounted
 
-            lblRequestInSum.Value = TmpSum2 : lblRequestOutSum.Value = TmpSum1
-            lblRialRequestInSum.Value = TmpSum4 : lblRialRequestOutSum.Value = TmpSum5
+            lblRequestInSum.Value = InSum : lblRequestOutSum.Value = OutSum
+            lblRialRequestInSum.Value = RialInSum : lblRialRequestOutSum.Value = RialOutSum
 
             ' Only one remainder is nonzero. In 60 and out 30 shows InRem 30 and OutRem 0. Equal
             ' sums show 0 on both.
-            If TmpSum2 > TmpSum1 Then
-                lblRequestInRem.Value = TmpSum2 - TmpSum1 : lblRequestOutRem.Value = 0
+            If InSum > OutSum Then
+                lblRequestInRem.Value = InSum - OutSum : lblRequestOutRem.Value = 0
             Else
-                lblRequestInRem.Value = 0 : lblRequestOutRem.Value = TmpSum1 - TmpSum2
+                lblRequestInRem.Value = 0 : lblRequestOutRem.Value = OutSum - InSum
             End If
 
-            If TmpSum4 > TmpSum5 Then
-                lblRialRequestInRem.Value = TmpSum4 - TmpSum5 : lblRialRequestOutRem.Value = 0
+            If RialInSum > RialOutSum Then
+                lblRialRequestInRem.Value = RialInSum - RialOutSum : lblRialRequestOutRem.Value = 0
             Else
-                lblRialRequestInRem.Value = 0 : lblRialRequestOutRem.Value = TmpSum5 - TmpSum4
+                lblRialRequestInRem.Value = 0 : lblRialRequestOutRem.Value = RialOutSum - RialInSum
             End If
         End If
     End Sub
@@ -95,16 +95,16 @@ Partial Public Class WarehouseShow
         End While
 
         LastNumber = Math.Min(grdMain.DisplayedRowCount(False), (dsMain.ViwAccWarehouse.DefaultView.Count - 1))
-        Dim TmpSum1 As Long = 0
-        Dim TmpSum2 As Long = 0
+        Dim OutSum As Long = 0
+        Dim InSum As Long = 0
         For i = 0 To CInt(LastNumber)
             Dim Row As ViwAccWarehouseRow = CType(dsMain.ViwAccWarehouse.DefaultView(i).Row, ViwAccWarehouseRow)
             If Me._WarehouseForm.cbUseUnit2.Checked Then
-                TmpSum2 += Row.RequestIn2
-                TmpSum1 += Row.RequestOut2
+                InSum += Row.RequestIn2
+                OutSum += Row.RequestOut2
             Else
-                TmpSum2 += Row.RequestIn
-                TmpSum1 += Row.RequestOut
+                InSum += Row.RequestIn
+                OutSum += Row.RequestOut
             End If
         Next
     End Sub
