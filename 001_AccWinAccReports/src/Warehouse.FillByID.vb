@@ -104,16 +104,16 @@ Partial Public Class Warehouse
                                             End If
                                         End If
                                         ComputeNetPrice(accRow, WareRow._Date, outPrice, outPrice2, newNetPrice, SharedData.AppConfig.Warehouse.MeanType, WareRow.ID, WareRow.WarehouseID, ware.Request, Nothing)
-                                        Dim x As Decimal = Decimal.Round(newNetPrice, SharedData.AppConfig.Warehouse.Decimals)
+                                        Dim ComponentPrice As Decimal = Decimal.Round(newNetPrice, SharedData.AppConfig.Warehouse.Decimals)
 
-                                        tempPrice = tempPrice + (x * dblValue)
+                                        tempPrice = tempPrice + (ComponentPrice * dblValue)
                                     End If
                                 Next
                                 If tempPrice > Decimal.Zero Then
-                                    Dim newnetprice3 As Decimal = Decimal.Round(tempPrice / ware.Request, SharedData.AppConfig.Company.Decimals)
-                                    If ware.NetPrice <> newnetprice3 Then
+                                    Dim ProductNetPrice As Decimal = Decimal.Round(tempPrice / ware.Request, SharedData.AppConfig.Company.Decimals)
+                                    If ware.NetPrice <> ProductNetPrice Then
 
-                                        ware.NetPrice = newnetprice3
+                                        ware.NetPrice = ProductNetPrice
                                         n += 1
                                         Save(ds, False, True, False)
 
