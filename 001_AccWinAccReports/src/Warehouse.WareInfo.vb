@@ -455,7 +455,6 @@ Partial Public Class Warehouse
     ''' </summary>
     Public Shared Function DeleteDocs() As Integer
         ExecuteSQL("update AccWarehouseDetails set DocItemID=0 where DocItemID<>0")
-        Dim ret As Integer = ExecuteSQL("delete AccDocItem where RelationTable in (9,10,16,17)")
-        Return ret
+        Return ExecuteSQL("delete AccDocItem where RelationTable in (9,10,16,17)")
     End Function
 End Class
