@@ -250,7 +250,7 @@ Public Class BalancePrint
     Private PrintDialog1 As New PrintDialog
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' This is the report given to the viewer in ShowReport.
-        Dim obj As CrystalDecisions.CrystalReports.Engine.ReportClass = CrystalReportViewer.ReportSource
+        Dim ShownReport As CrystalDecisions.CrystalReports.Engine.ReportClass = CrystalReportViewer.ReportSource
 
         PrintDialog1.AllowCurrentPage = False
         PrintDialog1.AllowPrintToFile = False
@@ -261,7 +261,7 @@ Public Class BalancePrint
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             With PrintDialog1.PrinterSettings
 
-                obj.PrintOptions.PrinterName = .PrinterName
+                ShownReport.PrintOptions.PrinterName = .PrinterName
                 Dim fPage As Integer = .FromPage
                 Dim tPage As Integer = .ToPage
 
@@ -277,7 +277,7 @@ Public Class BalancePrint
                 End Select
 
                 Try
-                    obj.PrintToPrinter(.Copies, .Collate, fPage, tPage)
+                    ShownReport.PrintToPrinter(.Copies, .Collate, fPage, tPage)
 
                 Catch ex As Exception
                     DorraTia.azExceptionShow.Show(ex, "", "")
