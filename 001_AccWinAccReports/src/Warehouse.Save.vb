@@ -393,8 +393,8 @@ Partial Public Class Warehouse
     ''' </summary>
     Public Function GenerateDocDescription(MainRow As AccWinData.dsDoc.AccWarehouseRow, ByRef Totalprice As Decimal, Type As AccTypes.WarehouseType) As String
         Dim Buf As New Text.StringBuilder(10000)
-        Dim u = ""
-        Dim t = ""
+        Dim UnitName = ""
+        Dim OrderTitle = ""
         Dim ActualPrice As Decimal = 0
         Dim Number As Decimal = 0
 
@@ -404,19 +404,19 @@ Partial Public Class Warehouse
             Dim dr As AccWinData.dsDoc.ViwAccWarehouseDetailsRow = tr.GetViwAccWarehouseDetailsRows()(0)
             ' The unit and the title keep the first non-empty value seen and switch to the
             ' mixed marker at the first difference. An empty first value is passed over.
-            If u <> dr.UnitName Then
-                If u = String.Empty Then
-                    u = dr.UnitName
+            If UnitName <> dr.UnitName Then
+                If UnitName = String.Empty Then
+                    UnitName = dr.UnitName
                 Else
-                    u = "«واحدهای مختلف»"
+                    UnitName = "«واحدهای مختلف»"
                 End If
             End If
 
-            If t <> dr.OrderTitle Then
-                If t = String.Empty Then
-                    t = dr.OrderTitle
+            If OrderTitle <> dr.OrderTitle Then
+                If OrderTitle = String.Empty Then
+                    OrderTitle = dr.OrderTitle
                 Else
-                    t = "«کالاهای مختلف»"
+                    OrderTitle = "«کالاهای مختلف»"
                 End If
             End If
 
@@ -438,9 +438,9 @@ Partial Public Class Warehouse
         Buf.Append("بابت ")
         Buf.Append(Math.Round(Number, ActualPrecision(Number, AppConfig.Warehouse.Decimals)).ToString(Dec))
         Buf.Append(" ")
-        Buf.Append(u)
+        Buf.Append(UnitName)
         Buf.Append(" ")
-        Buf.Append(t)
+        Buf.Append(OrderTitle)
         Buf.Append(" فی ")
         ' With no detail rows, quantity and price print as 0 and the unit and title stay
         ' empty.
