@@ -1,4 +1,0 @@
-Partial Public Class BalanceShow
-    Inherits AccWin.AccTools.BaseFormRad
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmChickenFull
-    Inherits AccWin.AccTools.BaseForm
-
-End Class
