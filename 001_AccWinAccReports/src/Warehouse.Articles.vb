@@ -19,7 +19,7 @@ Partial Public Class Warehouse
       Dim DocDescription As String = GenerateDocDescription(tr, Type)
       Dim row As AccWinData.dsDoc.AccDocItemRow
       Dim Rs As AccWinData.dsDoc.AccDocItemDataTable
-      Dim tmpRow As AccWinData.dsAccounts.AccListRow
+      Dim OrderAcc As AccWinData.dsAccounts.AccListRow
 
       Rs = New AccWinData.dsDoc.AccDocItemDataTable
       row = Rs.NewAccDocItemRow
@@ -27,24 +27,24 @@ Partial Public Class Warehouse
       ' Input types other than reward points debit the goods account taken from the detail row's
       ' order account. Every other type is handled in the Else branch.
       If TypeIsInput(Type) AndAlso Type <> AccTypes.WarehouseType.Points_Reward Then
-         tmpRow = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
+         OrderAcc = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
          ' When UseTotalBuyForDoc is set, the result of the corresponding InGoods lookup replaces
          ' the list lookup. If that result is Nothing, the order account from the detail row is
          ' used as it stands.
          If AppConfig.Warehouse.UseTotalBuyForDoc Then
-            tmpRow = Common.GetCorespondAcc(Common.AccountType.InGoods, tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2)
+            OrderAcc = Common.GetCorespondAcc(Common.AccountType.InGoods, tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2)
          End If
 
-         If tmpRow Is Nothing Then
+         If OrderAcc Is Nothing Then
             row.TotalID = tr.OrderTotalID
             row.ControlID = tr.OrderControlID
             row.DetailID1 = tr.OrderDetailID1
             row.DetailID2 = tr.OrderDetailID2
          Else
-            row.TotalID = tmpRow.TotalID
-            row.ControlID = tmpRow.ControlID
-            row.DetailID1 = tmpRow.DetailID1
-            row.DetailID2 = tmpRow.DetailID2
+            row.TotalID = OrderAcc.TotalID
+            row.ControlID = OrderAcc.ControlID
+            row.DetailID1 = OrderAcc.DetailID1
+            row.DetailID2 = OrderAcc.DetailID2
          End If
       Else
          If Type = AccTypes.WarehouseType.OutWarehouseDocument OrElse Type = AccTypes.WarehouseType.Primary Then
@@ -52,18 +52,18 @@ Partial Public Class Warehouse
             ' a positive TotalID is configured. Otherwise the fixed out account is used, or the
             ' party when none is set.
             If AppConfig.Warehouse.UseTotalFinalForDoc AndAlso AppConfig.Warehouse.TotalAccountFinal.TotalID > 0 Then
-               tmpRow = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
-               tmpRow = Common.GetCorespondAcc(Common.AccountType.InOutDocument, tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2)
-               If tmpRow Is Nothing Then
+               OrderAcc = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
+               OrderAcc = Common.GetCorespondAcc(Common.AccountType.InOutDocument, tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2)
+               If OrderAcc Is Nothing Then
                   row.TotalID = tr.OrderTotalID
                   row.ControlID = tr.OrderControlID
                   row.DetailID1 = tr.OrderDetailID1
                   row.DetailID2 = tr.OrderDetailID2
                Else
-                  row.TotalID = tmpRow.TotalID
-                  row.ControlID = tmpRow.ControlID
-                  row.DetailID1 = tmpRow.DetailID1
-                  row.DetailID2 = tmpRow.DetailID2
+                  row.TotalID = OrderAcc.TotalID
+                  row.ControlID = OrderAcc.ControlID
+                  row.DetailID1 = OrderAcc.DetailID1
+                  row.DetailID2 = OrderAcc.DetailID2
                End If
 
             Else
@@ -82,20 +82,20 @@ Partial Public Class Warehouse
                End If
             End If
          Else
-            Dim tmp As AccWinData.dsAccounts.AccListRow
+            Dim FoundAcc As AccWinData.dsAccounts.AccListRow
             ' Reward points look up the order account and other types look up the party account.
             ' If the lookup finds nothing, both fall back to the party IDs held on the header.
             If Type = AccTypes.WarehouseType.Points_Reward Then
-               tmp = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
+               FoundAcc = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
             Else
-               tmp = SharedData.FindAccListRow(tr.AccWarehouseRow.PersonTotalID, tr.AccWarehouseRow.PersonControlID, tr.AccWarehouseRow.PersonDetailID1, tr.AccWarehouseRow.PersonDetailID2, True, False)
+               FoundAcc = SharedData.FindAccListRow(tr.AccWarehouseRow.PersonTotalID, tr.AccWarehouseRow.PersonControlID, tr.AccWarehouseRow.PersonDetailID1, tr.AccWarehouseRow.PersonDetailID2, True, False)
             End If
 
-            If Not tmp Is Nothing Then
-               row.TotalID = tmp.TotalID
-               row.ControlID = tmp.ControlID
-               row.DetailID1 = tmp.DetailID1
-               row.DetailID2 = tmp.DetailID2
+            If Not FoundAcc Is Nothing Then
+               row.TotalID = FoundAcc.TotalID
+               row.ControlID = FoundAcc.ControlID
+               row.DetailID1 = FoundAcc.DetailID1
+               row.DetailID2 = FoundAcc.DetailID2
             Else
                row.TotalID = tr.AccWarehouseRow.PersonTotalID
                row.ControlID = tr.AccWarehouseRow.PersonControlID
@@ -124,12 +124,12 @@ Partial Public Class Warehouse
       If TypeIsInput(Type) AndAlso Type <> AccTypes.WarehouseType.Points_Reward Then
          ' The fixed in account is read per warehouse, but it is used only for
          ' InWarehouseDocument. Other input types always credit the party.
-         Dim tmpRow1 As AccConfigurationValues.Account = AccConfigurationValues.GetFixedInAccount(CInt(tr.AccWarehouseRow.WarehouseID))
-         If Type = AccTypes.WarehouseType.InWarehouseDocument AndAlso tmpRow1.TotalID <> 0 Then
-            row.TotalID = tmpRow1.TotalID
-            row.ControlID = tmpRow1.ControlID
-            row.DetailID1 = tmpRow1.DetailID1
-            row.DetailID2 = tmpRow1.DetailID2
+         Dim FixedInAccount As AccConfigurationValues.Account = AccConfigurationValues.GetFixedInAccount(CInt(tr.AccWarehouseRow.WarehouseID))
+         If Type = AccTypes.WarehouseType.InWarehouseDocument AndAlso FixedInAccount.TotalID <> 0 Then
+            row.TotalID = FixedInAccount.TotalID
+            row.ControlID = FixedInAccount.ControlID
+            row.DetailID1 = FixedInAccount.DetailID1
+            row.DetailID2 = FixedInAccount.DetailID2
          Else
             row.TotalID = tr.AccWarehouseRow.PersonTotalID
             row.ControlID = tr.AccWarehouseRow.PersonControlID
@@ -139,23 +139,23 @@ Partial Public Class Warehouse
       Else
          ' For output types without reward points, the credit goes to the order account, using the
          ' list row when one is found.
-         Dim tmp As AccWinData.dsAccounts.AccListRow = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
+         Dim FoundAcc As AccWinData.dsAccounts.AccListRow = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
          If Type = AccTypes.WarehouseType.Points_Reward Then
             ' Reward points mirror the debit-side rules used for output documents above: the
             ' final-total mapping first, then the fixed out account, then the party.
             If AppConfig.Warehouse.UseTotalFinalForDoc AndAlso AppConfig.Warehouse.TotalAccountFinal.TotalID > 0 Then
-               tmp = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
-               tmp = Common.GetCorespondAcc(Common.AccountType.InOutDocument, tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2)
-               If tmp Is Nothing Then
+               FoundAcc = SharedData.FindAccListRow(tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2, True, False)
+               FoundAcc = Common.GetCorespondAcc(Common.AccountType.InOutDocument, tr.OrderTotalID, tr.OrderControlID, tr.OrderDetailID1, tr.OrderDetailID2)
+               If FoundAcc Is Nothing Then
                   row.TotalID = tr.OrderTotalID
                   row.ControlID = tr.OrderControlID
                   row.DetailID1 = tr.OrderDetailID1
                   row.DetailID2 = tr.OrderDetailID2
                Else
-                  row.TotalID = tmp.TotalID
-                  row.ControlID = tmp.ControlID
-                  row.DetailID1 = tmp.DetailID1
-                  row.DetailID2 = tmp.DetailID2
+                  row.TotalID = FoundAcc.TotalID
+                  row.ControlID = FoundAcc.ControlID
+                  row.DetailID1 = FoundAcc.DetailID1
+                  row.DetailID2 = FoundAcc.DetailID2
                End If
 
             Else
@@ -173,16 +173,16 @@ Partial Public Class Warehouse
             End If
 
          Else
-            If tmp Is Nothing Then
+            If FoundAcc Is Nothing Then
                row.TotalID = tr.OrderTotalID
                row.ControlID = tr.OrderControlID
                row.DetailID1 = tr.OrderDetailID1
                row.DetailID2 = tr.OrderDetailID2
             Else
-               row.TotalID = tmp.TotalID
-               row.ControlID = tmp.ControlID
-               row.DetailID1 = tmp.DetailID1
-               row.DetailID2 = tmp.DetailID2
+               row.TotalID = FoundAcc.TotalID
+               row.ControlID = FoundAcc.ControlID
+               row.DetailID1 = FoundAcc.DetailID1
+               row.DetailID2 = FoundAcc.DetailID2
             End If
          End If
       End If
@@ -218,19 +218,19 @@ Partial Public Class Warehouse
       Dim DocDescription As String = GenerateDocDescription(Row, Type, "بابت تخفیف ")
       Dim itemRow As AccWinData.dsDoc.AccDocItemRow
       Dim Rs As AccWinData.dsDoc.AccDocItemDataTable
-      Dim tmpRow As AccConfigurationValues.Account
+      Dim FixedInAccount As AccConfigurationValues.Account
 
       Rs = New AccWinData.dsDoc.AccDocItemDataTable
       itemRow = Rs.NewAccDocItemRow
       If TypeIsInput(Type) Then
-         tmpRow = AccConfigurationValues.GetFixedInAccount(CInt(Row.WarehouseID))
+         FixedInAccount = AccConfigurationValues.GetFixedInAccount(CInt(Row.WarehouseID))
          ' The fixed in account is used only for InWarehouseDocument and only when its TotalID is
          ' nonzero.
-         If Type = AccTypes.WarehouseType.InWarehouseDocument AndAlso tmpRow.TotalID <> 0 Then
-            itemRow.TotalID = tmpRow.TotalID
-            itemRow.ControlID = tmpRow.ControlID
-            itemRow.DetailID1 = tmpRow.DetailID1
-            itemRow.DetailID2 = tmpRow.DetailID2
+         If Type = AccTypes.WarehouseType.InWarehouseDocument AndAlso FixedInAccount.TotalID <> 0 Then
+            itemRow.TotalID = FixedInAccount.TotalID
+            itemRow.ControlID = FixedInAccount.ControlID
+            itemRow.DetailID1 = FixedInAccount.DetailID1
+            itemRow.DetailID2 = FixedInAccount.DetailID2
          Else
             itemRow.TotalID = Row.PersonTotalID
             itemRow.ControlID = Row.PersonControlID
@@ -305,7 +305,7 @@ Partial Public Class Warehouse
       Dim DocDescription As String = GenerateDocDescription(Row, Type, "بابت حمل و سایر هزینه‌ها ")
       Dim itemRow As AccWinData.dsDoc.AccDocItemRow
       Dim Rs As AccWinData.dsDoc.AccDocItemDataTable
-      Dim tmpRow As AccConfigurationValues.Account
+      Dim FixedInAccount As AccConfigurationValues.Account
       Rs = New AccWinData.dsDoc.AccDocItemDataTable
       itemRow = Rs.NewAccDocItemRow
 
@@ -319,12 +319,12 @@ Partial Public Class Warehouse
          itemRow.DetailID2 = Row.PersonDetailID2
       Else
          If TypeIsInput(Type) Then
-            tmpRow = AccConfigurationValues.GetFixedInAccount(CInt(Row.WarehouseID))
-            If Type = AccTypes.WarehouseType.InWarehouseDocument AndAlso tmpRow.TotalID <> 0 Then
-               itemRow.TotalID = tmpRow.TotalID
-               itemRow.ControlID = tmpRow.ControlID
-               itemRow.DetailID1 = tmpRow.DetailID1
-               itemRow.DetailID2 = tmpRow.DetailID2
+            FixedInAccount = AccConfigurationValues.GetFixedInAccount(CInt(Row.WarehouseID))
+            If Type = AccTypes.WarehouseType.InWarehouseDocument AndAlso FixedInAccount.TotalID <> 0 Then
+               itemRow.TotalID = FixedInAccount.TotalID
+               itemRow.ControlID = FixedInAccount.ControlID
+               itemRow.DetailID1 = FixedInAccount.DetailID1
+               itemRow.DetailID2 = FixedInAccount.DetailID2
             Else
                ' Flags 0 uses the party account. Any other value, apart from 4 which is handled
                ' above, uses the warehouse's fixed in account as read.
@@ -334,10 +334,10 @@ Partial Public Class Warehouse
                   itemRow.DetailID1 = Row.PersonDetailID1
                   itemRow.DetailID2 = Row.PersonDetailID2
                Else
-                  itemRow.TotalID = tmpRow.TotalID
-                  itemRow.ControlID = tmpRow.ControlID
-                  itemRow.DetailID1 = tmpRow.DetailID1
-                  itemRow.DetailID2 = tmpRow.DetailID2
+                  itemRow.TotalID = FixedInAccount.TotalID
+                  itemRow.ControlID = FixedInAccount.ControlID
+                  itemRow.DetailID1 = FixedInAccount.DetailID1
+                  itemRow.DetailID2 = FixedInAccount.DetailID2
                End If
 
             End If
