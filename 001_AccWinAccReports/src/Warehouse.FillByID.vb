@@ -85,28 +85,28 @@ Partial Public Class Warehouse
 
                                     Dim accRow As dsAccounts.AccListRow = SharedData.FindAccListRow(treeRow.TotalID, treeRow.ControlID, treeRow.DetailID1, treeRow.DetailID2, True, False)
                                     If accRow IsNot Nothing Then
-                                        Dim dblValue As Decimal = 0
-                                        Dim dblValue2 As Decimal = Decimal.Zero
+                                        Dim ComponentCount As Decimal = 0
+                                        Dim ComponentCount2 As Decimal = Decimal.Zero
                                         If treeRow.Type = 0 Then
-                                            dblValue = ware.Request * treeRow.Value
+                                            ComponentCount = ware.Request * treeRow.Value
                                         ElseIf treeRow.Type = 1 Then
-                                            dblValue = Math.Round(ware.Request * treeRow.Value / 100, SharedData.AppConfig.Warehouse.Decimals)
+                                            ComponentCount = Math.Round(ware.Request * treeRow.Value / 100, SharedData.AppConfig.Warehouse.Decimals)
                                         Else
-                                            dblValue = Math.Round(ware.Request * treeRow.Value / 1000, SharedData.AppConfig.Warehouse.Decimals)
+                                            ComponentCount = Math.Round(ware.Request * treeRow.Value / 1000, SharedData.AppConfig.Warehouse.Decimals)
                                         End If
                                         If SharedData.AppConfig.Warehouse.Use2Unit And ware.Value2 > 0 Then
                                             If treeRow.Type = 0 Then
-                                                dblValue2 = ware.Value2 * treeRow.Value
+                                                ComponentCount2 = ware.Value2 * treeRow.Value
                                             ElseIf treeRow.Type = 1 Then
-                                                dblValue2 = Math.Round(ware.Value2 * treeRow.Value / 100, SharedData.AppConfig.Warehouse.Decimals)
+                                                ComponentCount2 = Math.Round(ware.Value2 * treeRow.Value / 100, SharedData.AppConfig.Warehouse.Decimals)
                                             Else
-                                                dblValue2 = Math.Round(ware.Value2 * treeRow.Value / 1000, SharedData.AppConfig.Warehouse.Decimals)
+                                                ComponentCount2 = Math.Round(ware.Value2 * treeRow.Value / 1000, SharedData.AppConfig.Warehouse.Decimals)
                                             End If
                                         End If
                                         ComputeNetPrice(accRow, WareRow._Date, outPrice, outPrice2, newNetPrice, SharedData.AppConfig.Warehouse.MeanType, WareRow.ID, WareRow.WarehouseID, ware.Request, Nothing)
                                         Dim ComponentPrice As Decimal = Decimal.Round(newNetPrice, SharedData.AppConfig.Warehouse.Decimals)
 
-                                        tempPrice = tempPrice + (ComponentPrice * dblValue)
+                                        tempPrice = tempPrice + (ComponentPrice * ComponentCount)
                                     End If
                                 Next
                                 If tempPrice > Decimal.Zero Then
