@@ -48,7 +48,7 @@ Partial Public Class Warehouse
         SharedData.SetConnection(SharedData.daDocHeader, myConnection)
         SharedData.SetConnection(SharedData.daDocItem, myConnection)
 
-        Dim n As Long = -1
+        Dim SavedNumber As Long = -1
         ' Number is read only when not deleting, because reading a field of a row in the
         ' Deleted state throws.
         If Not Deleted Then NewNumber = ds.AccWarehouse.Item(0).Number
@@ -67,12 +67,12 @@ Partial Public Class Warehouse
                 If ds.AccWarehouse.Item(0).RowState = DataRowState.Added Then
                     ' A new voucher whose number already exists for the same InOROut and
                     ' WarehouseID gets GetLastNumber() + 1 instead. For example, a typed 120
-                    ' with a last number of 135 is saved as 136. Edited rows leave n at -1.
+                    ' with a last number of 135 is saved as 136. Edited rows leave SavedNumber at -1.
                     If GetIDByNumber(NewNumber, ds.AccWarehouse.Item(0).InOROut, ds.AccWarehouse.Item(0).WarehouseID) > 0 Then
-                        n = GetLastNumber() + 1
-                        ds.AccWarehouse.Item(0).Number = n
+                        SavedNumber = GetLastNumber() + 1
+                        ds.AccWarehouse.Item(0).Number = SavedNumber
                     Else
-                        n = NewNumber
+                        SavedNumber = NewNumber
                     End If
                 End If
 
@@ -109,13 +109,13 @@ Partial Public Class Warehouse
 
             If Not Deleted AndAlso Not Silent Then
                 Dim TimeMsg As New TimeMessage
-                ' n = NewNumber means the typed number was kept. n > 0 but different means it
-                ' was replaced. n = -1 (an edited voucher) shows nothing.
-                If n = NewNumber Then
+                ' SavedNumber = NewNumber means the typed number was kept. SavedNumber > 0 but
+                ' different means it was replaced. SavedNumber = -1 (an edited voucher) shows nothing.
+                If SavedNumber = NewNumber Then
                     TimeMsg.Show(AccToolsSettings.WaitMessageTime, "شماره جدید: <RED>" & NewNumber & "</RED>")
-                ElseIf n > 0 Then
+                ElseIf SavedNumber > 0 Then
                     TimeMsg.Show(AccToolsSettings.WaitMessageTime, "شماره " & NewNumber & " وجود داشت." & vbNewLine &
-                                       " شماره «<RED> " & n & "</RED> » ایجاد گردید.")
+                                       " شماره «<RED> " & SavedNumber & "</RED> » ایجاد گردید.")
                 End If
             End If
             Return True
