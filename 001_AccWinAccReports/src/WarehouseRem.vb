@@ -256,13 +256,13 @@ Public Class WarehouseRem
             ' The filter sits on DefaultView, so it stays in force across refreshes.
             dsMain.ViwAccWarehouseRem.DefaultView.RowFilter = String.Empty
         Else
-            Dim str1, Str2 As String
-            str1 = WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, False)).Replace("'", "''")
-            Str2 = WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, True)).Replace("'", "''")
+            Dim TypedDigitsText, PersianDigitsText As String
+            TypedDigitsText = WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, False)).Replace("'", "''")
+            PersianDigitsText = WarehouseInOutShow.EscapeLike(Language.StandardText(txtSearch.Text.Trim, True, True)).Replace("'", "''")
             ' Quotes are doubled for the DataView expression. Numeric columns are matched as text
             ' prefixes, so "12" matches 120 but not 312.
-            Cmd = "OrderTitle like '%" & Str2 & "%' OR " & _
-                    "OrderTitle like '%" & str1 & "%' OR " & _
+            Cmd = "OrderTitle like '%" & PersianDigitsText & "%' OR " & _
+                    "OrderTitle like '%" & TypedDigitsText & "%' OR " & _
                     "Convert(DeliveryValue, 'System.String') like '" & WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''") & "%'  OR " & _
                     "Convert(Request, 'System.String') like '" & WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''") & "%'  OR " & _
                     "Convert(RequestRem, 'System.String') like '" & WarehouseInOutShow.EscapeLike(txtSearch.Text.Trim).Replace("'", "''") & "%' "
