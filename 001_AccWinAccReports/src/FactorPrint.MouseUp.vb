@@ -38,10 +38,10 @@ Partial Public Class FactorPrint
         ' below.
         tspInfo.Text = "X:" & e.Location.X - MouseDownStart.X & "   Y:" & e.Location.Y - MouseDownStart.Y
         ' The delta is start minus end, so dragging right or down gives negative components.
-        Dim MousesLocation As New Point(CInt((MouseDownStart.X - e.Location.X) / DPM / ZoomRatio), CInt((MouseDownStart.Y - e.Location.Y) / DPM / ZoomRatio))
+        Dim Moved As New Point(CInt((MouseDownStart.X - e.Location.X) / DPM / ZoomRatio), CInt((MouseDownStart.Y - e.Location.Y) / DPM / ZoomRatio))
         ' Travel under half a layout unit rounds to zero. This returns before the press is
         ' cleared, so the drag stays pending. At zoom 1, a 1 pixel move is 0.26 and is ignored.
-        If MousesLocation.X = 0 AndAlso MousesLocation.Y = 0 Then Exit Sub
+        If Moved.X = 0 AndAlso Moved.Y = 0 Then Exit Sub
 
         ' Cleared only once a nonzero delta is known. A release that falls inside the rounding
         ' band keeps the original start point.
@@ -56,300 +56,300 @@ Partial Public Class FactorPrint
             ' Moves every buyer field and label together so they keep their spacing. The buyer
             ' signature is not in this group; only BuyerSign moves it.
             Case ActiveItems.Buyer
-                MoveLocation(ActiveFactor.BuyerLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerAddressLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerAddressLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerEmailLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerEmailLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerFaxLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerFaxLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerFinancialCodeLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerFinancialCodeLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerTelLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerTelLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerTitleLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerTitleLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerWebLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerWebLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerShenasLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerShenasLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerPostiLoc, MousesLocation)
-                MoveLocation(ActiveFactor.BuyerPostiLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerAddressLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerAddressLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerEmailLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerEmailLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerFaxLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerFaxLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerFinancialCodeLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerFinancialCodeLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerTelLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerTelLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerTitleLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerTitleLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerWebLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerWebLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerShenasLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerShenasLblLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerPostiLoc, Moved)
+                MoveLocation(ActiveFactor.BuyerPostiLblLoc, Moved)
             Case ActiveItems.BuyerAddress
-                MoveLocation(ActiveFactor.BuyerAddressLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerAddressLoc, Moved)
             Case ActiveItems.BuyerAddressLbl
-                MoveLocation(ActiveFactor.BuyerAddressLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerAddressLblLoc, Moved)
             Case ActiveItems.BuyerEmail
-                MoveLocation(ActiveFactor.BuyerEmailLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerEmailLoc, Moved)
             Case ActiveItems.BuyerEmailLbl
-                MoveLocation(ActiveFactor.BuyerEmailLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerEmailLblLoc, Moved)
             Case ActiveItems.BuyerFax
-                MoveLocation(ActiveFactor.BuyerFaxLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerFaxLoc, Moved)
             Case ActiveItems.BuyerFaxLbl
-                MoveLocation(ActiveFactor.BuyerFaxLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerFaxLblLoc, Moved)
             Case ActiveItems.BuyerFinancialCode
-                MoveLocation(ActiveFactor.BuyerFinancialCodeLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerFinancialCodeLoc, Moved)
             Case ActiveItems.BuyerFinancialCodeLbl
-                MoveLocation(ActiveFactor.BuyerFinancialCodeLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerFinancialCodeLblLoc, Moved)
             Case ActiveItems.BuyerSign
-                MoveLocation(ActiveFactor.BuyerSignLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerSignLoc, Moved)
             Case ActiveItems.BuyerTel
-                MoveLocation(ActiveFactor.BuyerTelLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerTelLoc, Moved)
             Case ActiveItems.BuyerTelLbl
-                MoveLocation(ActiveFactor.BuyerTelLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerTelLblLoc, Moved)
             Case ActiveItems.BuyerTitle
-                MoveLocation(ActiveFactor.BuyerTitleLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerTitleLoc, Moved)
             Case ActiveItems.BuyerTitleLbl
-                MoveLocation(ActiveFactor.BuyerTitleLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerTitleLblLoc, Moved)
             Case ActiveItems.BuyerWeb
-                MoveLocation(ActiveFactor.BuyerWebLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerWebLoc, Moved)
             Case ActiveItems.BuyerWebLbl
-                MoveLocation(ActiveFactor.BuyerWebLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerWebLblLoc, Moved)
             Case ActiveItems.BuyerShenas
-                MoveLocation(ActiveFactor.BuyerShenasLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerShenasLoc, Moved)
             Case ActiveItems.BuyerShenasLbl
-                MoveLocation(ActiveFactor.BuyerShenasLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerShenasLblLoc, Moved)
             Case ActiveItems.BuyerPosti
-                MoveLocation(ActiveFactor.BuyerPostiLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerPostiLoc, Moved)
             Case ActiveItems.BuyerPostiLbl
-                MoveLocation(ActiveFactor.BuyerPostiLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.BuyerPostiLblLoc, Moved)
             Case ActiveItems.DateOf
-                MoveLocation(ActiveFactor.DateLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DateLoc, Moved)
             Case ActiveItems.DateOfLbl
-                MoveLocation(ActiveFactor.DateLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DateLblLoc, Moved)
             Case ActiveItems.Description
-                MoveLocation(ActiveFactor.DescriptionLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DescriptionLoc, Moved)
             Case ActiveItems.DescriptionLbl
-                MoveLocation(ActiveFactor.DescriptionLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DescriptionLblLoc, Moved)
             Case ActiveItems.DescriptionLine
                 ' Column widths take only the X travel and heights only the Y travel; vertical
                 ' movement is ignored for a width.
-                MoveLocation(ActiveFactor.DescriptionWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.DescriptionWidth, Moved.X)
             Case ActiveItems.DetailTitleHeight
-                MoveLocation(ActiveFactor.DetailTitleHeight, MousesLocation.Y)
+                MoveLocation(ActiveFactor.DetailTitleHeight, Moved.Y)
             Case ActiveItems.Avarez
-                MoveLocation(ActiveFactor.AvarezLoc, MousesLocation)
+                MoveLocation(ActiveFactor.AvarezLoc, Moved)
             Case ActiveItems.AvarezLbl
-                MoveLocation(ActiveFactor.AvarezLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.AvarezLblLoc, Moved)
             Case ActiveItems.Haml
-                MoveLocation(ActiveFactor.HamlLoc, MousesLocation)
+                MoveLocation(ActiveFactor.HamlLoc, Moved)
             Case ActiveItems.HamlLbl
-                MoveLocation(ActiveFactor.HamlLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.HamlLblLoc, Moved)
             Case ActiveItems.PrePay
-                MoveLocation(ActiveFactor.PrePayLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PrePayLoc, Moved)
             Case ActiveItems.PrePayLbl
-                MoveLocation(ActiveFactor.PrePayLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PrePayLblLoc, Moved)
             Case ActiveItems.Discont
-                MoveLocation(ActiveFactor.DiscontLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DiscontLoc, Moved)
             Case ActiveItems.DiscontLbl
-                MoveLocation(ActiveFactor.DiscontLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DiscontLblLoc, Moved)
 
             Case ActiveItems.DiscontTotal
-                MoveLocation(ActiveFactor.DiscontTotalLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DiscontTotalLoc, Moved)
             Case ActiveItems.DiscontTotalLbl
-                MoveLocation(ActiveFactor.DiscontTotalLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DiscontTotalLblLoc, Moved)
 
             Case ActiveItems.ItemHeight
-                MoveLocation(ActiveFactor.ItemHeight, MousesLocation.Y)
+                MoveLocation(ActiveFactor.ItemHeight, Moved.Y)
 
             Case ActiveItems.Logo
-                MoveLocation(ActiveFactor.LogoLoc, MousesLocation)
+                MoveLocation(ActiveFactor.LogoLoc, Moved)
 
             Case ActiveItems.Margin
                 ' The margin takes both axes of the travel, unlike the widths.
-                MoveLocation(ActiveFactor.Margin, MousesLocation)
+                MoveLocation(ActiveFactor.Margin, Moved)
 
             Case ActiveItems.NetPriceLine
-                MoveLocation(ActiveFactor.NetPriceWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.NetPriceWidth, Moved.X)
 
             Case ActiveItems.ZowjKolLine
-                MoveLocation(ActiveFactor.ZowjKolWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.ZowjKolWidth, Moved.X)
 
             Case ActiveItems.ZowjInUnitLine
-                MoveLocation(ActiveFactor.ZowjInUnitLineWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.ZowjInUnitLineWidth, Moved.X)
 
             Case ActiveItems.WidthLine
-                MoveLocation(ActiveFactor.WidthWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.WidthWidth, Moved.X)
 
             Case ActiveItems.LenghtLine
-                MoveLocation(ActiveFactor.LenghtWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.LenghtWidth, Moved.X)
 
             Case ActiveItems.HeighLine
-                MoveLocation(ActiveFactor.HeighWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.HeighWidth, Moved.X)
 
             Case ActiveItems.Number
-                MoveLocation(ActiveFactor.NumberLoc, MousesLocation)
+                MoveLocation(ActiveFactor.NumberLoc, Moved)
             Case ActiveItems.NumberLbl
-                MoveLocation(ActiveFactor.NumberLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.NumberLblLoc, Moved)
 
 
             Case ActiveItems.TaxStatusLbl
-                MoveLocation(ActiveFactor.TaxStatusLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxStatusLblLoc, Moved)
             Case ActiveItems.TaxStatus
-                MoveLocation(ActiveFactor.TaxStatusLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxStatusLoc, Moved)
 
             Case ActiveItems.TaxidLbl
-                MoveLocation(ActiveFactor.TaxidLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxidLblLoc, Moved)
             Case ActiveItems.Taxid
-                MoveLocation(ActiveFactor.TaxidLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxidLoc, Moved)
 
             Case ActiveItems.IrTaxidLbl
-                MoveLocation(ActiveFactor.IrTaxidLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.IrTaxidLblLoc, Moved)
             Case ActiveItems.IrTaxid
-                MoveLocation(ActiveFactor.IrTaxidLoc, MousesLocation)
+                MoveLocation(ActiveFactor.IrTaxidLoc, Moved)
 
             Case ActiveItems.IrTaxNumLbl
-                MoveLocation(ActiveFactor.IrTaxNumLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.IrTaxNumLblLoc, Moved)
             Case ActiveItems.IrTaxNum
-                MoveLocation(ActiveFactor.IrTaxNumLoc, MousesLocation)
+                MoveLocation(ActiveFactor.IrTaxNumLoc, Moved)
 
             Case ActiveItems.TaxRefLbl
-                MoveLocation(ActiveFactor.TaxRefLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxRefLblLoc, Moved)
             Case ActiveItems.TaxRef
-                MoveLocation(ActiveFactor.TaxRefLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxRefLoc, Moved)
 
             Case ActiveItems.TaxFormTypeLbl
-                MoveLocation(ActiveFactor.TaxFormTypeLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxFormTypeLblLoc, Moved)
             Case ActiveItems.TaxFormType
-                MoveLocation(ActiveFactor.TaxFormTypeLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TaxFormTypeLoc, Moved)
             Case ActiveItems.TolidAzLbl
-                MoveLocation(ActiveFactor.TolidAzLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TolidAzLblLoc, Moved)
             Case ActiveItems.TolidAz
-                MoveLocation(ActiveFactor.TolidAzLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TolidAzLoc, Moved)
             Case ActiveItems.TolidLbl
-                MoveLocation(ActiveFactor.TolidLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TolidLblLoc, Moved)
             Case ActiveItems.Tolid
-                MoveLocation(ActiveFactor.TolidLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TolidLoc, Moved)
 
             Case ActiveItems.Payable
-                MoveLocation(ActiveFactor.PayableLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PayableLoc, Moved)
             Case ActiveItems.PayableAlphabet
-                MoveLocation(ActiveFactor.PayableAlphabetLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PayableAlphabetLoc, Moved)
             Case ActiveItems.PayableLbl
-                MoveLocation(ActiveFactor.PayableLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PayableLblLoc, Moved)
 
             ' Moves every seller field and label together. Unlike the buyer group, this includes
             ' the seller signature.
             Case ActiveItems.Seller
-                MoveLocation(ActiveFactor.SellerLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerAddressLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerAddressLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerEmailLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerEmailLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerFaxLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerFaxLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerFinancialCodeLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerFinancialCodeLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerSignLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerTelLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerTelLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerTitleLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerTitleLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerWebLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerWebLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerShenasLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerShenasLblLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerPostiLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellerPostiLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerLoc, Moved)
+                MoveLocation(ActiveFactor.SellerAddressLoc, Moved)
+                MoveLocation(ActiveFactor.SellerAddressLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerEmailLoc, Moved)
+                MoveLocation(ActiveFactor.SellerEmailLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerFaxLoc, Moved)
+                MoveLocation(ActiveFactor.SellerFaxLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerFinancialCodeLoc, Moved)
+                MoveLocation(ActiveFactor.SellerFinancialCodeLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerSignLoc, Moved)
+                MoveLocation(ActiveFactor.SellerTelLoc, Moved)
+                MoveLocation(ActiveFactor.SellerTelLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerTitleLoc, Moved)
+                MoveLocation(ActiveFactor.SellerTitleLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerWebLoc, Moved)
+                MoveLocation(ActiveFactor.SellerWebLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerShenasLoc, Moved)
+                MoveLocation(ActiveFactor.SellerShenasLblLoc, Moved)
+                MoveLocation(ActiveFactor.SellerPostiLoc, Moved)
+                MoveLocation(ActiveFactor.SellerPostiLblLoc, Moved)
             Case ActiveItems.SellerAddress
-                MoveLocation(ActiveFactor.SellerAddressLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerAddressLoc, Moved)
             Case ActiveItems.SellerAddressLbl
-                MoveLocation(ActiveFactor.SellerAddressLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerAddressLblLoc, Moved)
             Case ActiveItems.SellerEmail
-                MoveLocation(ActiveFactor.SellerEmailLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerEmailLoc, Moved)
             Case ActiveItems.SellerEmailLbl
-                MoveLocation(ActiveFactor.SellerEmailLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerEmailLblLoc, Moved)
             Case ActiveItems.SellerFax
-                MoveLocation(ActiveFactor.SellerFaxLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerFaxLoc, Moved)
             Case ActiveItems.SellerFaxLbl
-                MoveLocation(ActiveFactor.SellerFaxLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerFaxLblLoc, Moved)
             Case ActiveItems.SellerFinancialCode
-                MoveLocation(ActiveFactor.SellerFinancialCodeLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerFinancialCodeLoc, Moved)
             Case ActiveItems.SellerFinancialCodeLbl
-                MoveLocation(ActiveFactor.SellerFinancialCodeLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerFinancialCodeLblLoc, Moved)
             Case ActiveItems.SellerSign
-                MoveLocation(ActiveFactor.SellerSignLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerSignLoc, Moved)
             Case ActiveItems.SellerTel
-                MoveLocation(ActiveFactor.SellerTelLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerTelLoc, Moved)
             Case ActiveItems.SellerTelLbl
-                MoveLocation(ActiveFactor.SellerTelLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerTelLblLoc, Moved)
             Case ActiveItems.SellerTitlelbl
-                MoveLocation(ActiveFactor.SellerTitleLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerTitleLblLoc, Moved)
             Case ActiveItems.SellerTitle
-                MoveLocation(ActiveFactor.SellerTitleLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerTitleLoc, Moved)
             Case ActiveItems.SellerWeb
-                MoveLocation(ActiveFactor.SellerWebLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerWebLoc, Moved)
             Case ActiveItems.SellerWebLbl
-                MoveLocation(ActiveFactor.SellerWebLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerWebLblLoc, Moved)
             Case ActiveItems.SellerShenas
-                MoveLocation(ActiveFactor.SellerShenasLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerShenasLoc, Moved)
             Case ActiveItems.SellerShenasLbl
-                MoveLocation(ActiveFactor.SellerShenasLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerShenasLblLoc, Moved)
             Case ActiveItems.SellerPosti
-                MoveLocation(ActiveFactor.SellerPostiLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerPostiLoc, Moved)
             Case ActiveItems.SellerPostiLbl
-                MoveLocation(ActiveFactor.SellerPostiLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellerPostiLblLoc, Moved)
 
             Case ActiveItems.SellType
-                MoveLocation(ActiveFactor.SellTypeLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellTypeLoc, Moved)
             Case ActiveItems.ValueSum
-                MoveLocation(ActiveFactor.ValueSumLoc, MousesLocation)
+                MoveLocation(ActiveFactor.ValueSumLoc, Moved)
             Case ActiveItems.SellTypeLbl
-                MoveLocation(ActiveFactor.SellTypeLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SellTypeLblLoc, Moved)
             Case ActiveItems.Sum
-                MoveLocation(ActiveFactor.SumLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SumLoc, Moved)
             Case ActiveItems.SumLbl
-                MoveLocation(ActiveFactor.SumLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SumLblLoc, Moved)
             Case ActiveItems.SumLine
-                MoveLocation(ActiveFactor.SumWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.SumWidth, Moved.X)
             ' Moves the summary block with all its totals and labels so they keep their relative
             ' positions. PayableAlphabet and the total column widths are not in this group.
             Case ActiveItems.Summary
-                MoveLocation(ActiveFactor.SummaryLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SumLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SumLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.SummaryLoc, Moved)
+                MoveLocation(ActiveFactor.SumLoc, Moved)
+                MoveLocation(ActiveFactor.SumLblLoc, Moved)
 
-                MoveLocation(ActiveFactor.PayableLoc, MousesLocation)
-                MoveLocation(ActiveFactor.PayableLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PayableLoc, Moved)
+                MoveLocation(ActiveFactor.PayableLblLoc, Moved)
 
-                MoveLocation(ActiveFactor.AvarezLoc, MousesLocation)
-                MoveLocation(ActiveFactor.AvarezLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.AvarezLoc, Moved)
+                MoveLocation(ActiveFactor.AvarezLblLoc, Moved)
 
-                MoveLocation(ActiveFactor.HamlLoc, MousesLocation)
-                MoveLocation(ActiveFactor.HamlLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.HamlLoc, Moved)
+                MoveLocation(ActiveFactor.HamlLblLoc, Moved)
 
-                MoveLocation(ActiveFactor.PrePayLoc, MousesLocation)
-                MoveLocation(ActiveFactor.PrePayLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.PrePayLoc, Moved)
+                MoveLocation(ActiveFactor.PrePayLblLoc, Moved)
 
-                MoveLocation(ActiveFactor.DiscontLoc, MousesLocation)
-                MoveLocation(ActiveFactor.DiscontLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DiscontLoc, Moved)
+                MoveLocation(ActiveFactor.DiscontLblLoc, Moved)
 
 
-                MoveLocation(ActiveFactor.ValueSumLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellTypeLoc, MousesLocation)
-                MoveLocation(ActiveFactor.SellTypeLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.ValueSumLoc, Moved)
+                MoveLocation(ActiveFactor.SellTypeLoc, Moved)
+                MoveLocation(ActiveFactor.SellTypeLblLoc, Moved)
 
-                MoveLocation(ActiveFactor.DiscontTotalLoc, MousesLocation)
-                MoveLocation(ActiveFactor.DiscontTotalLblLoc, MousesLocation)
+                MoveLocation(ActiveFactor.DiscontTotalLoc, Moved)
+                MoveLocation(ActiveFactor.DiscontTotalLblLoc, Moved)
 
             Case ActiveItems.Title
-                MoveLocation(ActiveFactor.TitleLoc, MousesLocation)
+                MoveLocation(ActiveFactor.TitleLoc, Moved)
             Case ActiveItems.GrandTotalLine
-                MoveLocation(ActiveFactor.GrandTotalWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.GrandTotalWidth, Moved.X)
             Case ActiveItems.MaliatAvarezLine
-                MoveLocation(ActiveFactor.MaliatAvarezWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.MaliatAvarezWidth, Moved.X)
 
             Case ActiveItems.DiscontTotalLine
-                MoveLocation(ActiveFactor.DiscontTotalWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.DiscontTotalWidth, Moved.X)
             Case ActiveItems.DiscontLine
-                MoveLocation(ActiveFactor.DiscontWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.DiscontWidth, Moved.X)
 
             Case ActiveItems.TotalPriceLine
-                MoveLocation(ActiveFactor.TotalPriceWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.TotalPriceWidth, Moved.X)
             Case ActiveItems.UnitLine
-                MoveLocation(ActiveFactor.UnitWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.UnitWidth, Moved.X)
             Case ActiveItems.ValueLine
-                MoveLocation(ActiveFactor.ValueWidth, MousesLocation.X)
+                MoveLocation(ActiveFactor.ValueWidth, Moved.X)
         End Select
         ' Redraws from ActiveFactor after any change, or after none when no case matched.
         SetLocations()
