@@ -6,28 +6,28 @@ Partial Public Class FactorPrintM
     Inherits AccTools.BaseFormRad
 
     Private Sub SetAutoZoomRatio()
-        Dim mz1 As Double
-        Dim mz2 As Double
+        Dim FitZoom As Double
+        Dim HeightZoom As Double
         ' Fit-to-page takes the smaller of the width and height ratios, as a whole percent.
         ' Example: an 800x600 client area with 210x297 paper gives 800/793.7 = 100.8% and
         ' 600/1122.5 = 53.4%, floored to 53.
-        mz1 = pnlMain.ClientSize.Width / (Paper.Width * DPM)
-        mz2 = pnlMain.ClientSize.Height / (Paper.Height * DPM)
-        mz1 = Math.Floor(Math.Min(100 * mz1, 100 * mz2))
+        FitZoom = pnlMain.ClientSize.Width / (Paper.Width * DPM)
+        HeightZoom = pnlMain.ClientSize.Height / (Paper.Height * DPM)
+        FitZoom = Math.Floor(Math.Min(100 * FitZoom, 100 * HeightZoom))
 
         ' Snaps to three steps: above 80 and below 190 gives 100, 190 or more gives 200, and 80 or
         ' less gives 50. Values from 181 to 189 already match the first test, so the second test
         ' only takes effect from 190. The example's 53 becomes 50.
-        If mz1 > 80 AndAlso mz1 < 190 Then
-            mz1 = 100
-        ElseIf mz1 > 180 Then
-            mz1 = 200
+        If FitZoom > 80 AndAlso FitZoom < 190 Then
+            FitZoom = 100
+        ElseIf FitZoom > 180 Then
+            FitZoom = 200
         Else
-            mz1 = 50
+            FitZoom = 50
         End If
 
         Dim txt As String
-        txt = mz1.ToString
+        txt = FitZoom.ToString
 
         ' The value is written without "%", which txtZoom_TextChanged accepts. Writing only on
         ' change avoids a needless re-layout.
