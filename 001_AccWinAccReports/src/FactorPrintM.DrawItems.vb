@@ -77,14 +77,14 @@ Partial Public Class FactorPrintM
                         Fac.FindByID(facrow.ID, dsMain)
                         FactorRow = dsMain.AccFactor.FindByID(facrow.ID)
                     End If
-                    Dim BackColor = FactorRow.BackColor
-                    Dim ForeColor = FactorRow.ForeColor
+                    Dim PageCount = FactorRow.BackColor
+                    Dim FirstPage = FactorRow.ForeColor
                     ' A factor row is drawn only when the selected page index lies in
-                    ' [ForeColor, ForeColor + BackColor). With ForeColor 2 and BackColor 3 it
+                    ' [FirstPage, FirstPage + PageCount). With FirstPage 2 and PageCount 3 it
                     ' appears on indexes 2, 3 and 4. Index 4 is its last page, which the later
-                    ' checks "BackColor = SelectedIndex - ForeColor + 1" and EndPage detect.
-                    If (BackColor + ForeColor) <= cbPageNumber.SelectedIndex OrElse
-                        cbPageNumber.SelectedIndex < ForeColor Then
+                    ' checks "PageCount = SelectedIndex - FirstPage + 1" and EndPage detect.
+                    If (PageCount + FirstPage) <= cbPageNumber.SelectedIndex OrElse
+                        cbPageNumber.SelectedIndex < FirstPage Then
                         Continue For
                     End If
 
@@ -532,9 +532,9 @@ Partial Public Class FactorPrintM
                         tspHelp.Text = "وضعیت موجود غیر قابل قبول است. - در این وضعیت، كالاها غیر قابل چاپ هستند."
                         Exit Sub
                     End If
-                    ' EndPage is true on this factor's last page. With ForeColor 2 and
-                    ' BackColor 3 that is index 4.
-                    Dim EndPage As Boolean = cbPageNumber.SelectedIndex = BackColor + ForeColor - 1
+                    ' EndPage is true on this factor's last page. With FirstPage 2 and
+                    ' PageCount 3 that is index 4.
+                    Dim EndPage As Boolean = cbPageNumber.SelectedIndex = PageCount + FirstPage - 1
 
                     ' Height available from the top of the table to the bottom margin, less
                     ' one unit. With ShowSignAllPage the signature row is reserved on every
@@ -553,7 +553,7 @@ Partial Public Class FactorPrintM
                             ' can shrink to what is left. With 20 rows per page, page offset 1
                             ' and 25 rows, pcount = 20 and the height becomes title + 5 *
                             ' ItemHeight, capped at BottomMargin.
-                            Dim pcount As Integer = cbPageNumber.SelectedIndex - ForeColor
+                            Dim pcount As Integer = cbPageNumber.SelectedIndex - FirstPage
                             If pcount < 0 Then pcount = 0
                             pcount *= Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
 
@@ -574,10 +574,10 @@ Partial Public Class FactorPrintM
                             .DetailLoc.Height = DetailHeight
                         Else
                             ' Here pcount multiplies this factor's page offset, SelectedIndex
-                            ' less ForeColor. Under UseNewTax one extra row is added
+                            ' less FirstPage. Under UseNewTax one extra row is added
                             ' for the totals line. A negative result is clamped to 0 so the
                             ' grid code below sees an empty table.
-                            Dim pcount As Integer = (cbPageNumber.SelectedIndex - ForeColor) * Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
+                            Dim pcount As Integer = (cbPageNumber.SelectedIndex - FirstPage) * Math.Floor((BottomMargin - .DetailTitleHeight) / .ItemHeight)
                             .DetailLoc.Height = Math.Min(BottomMargin, .DetailTitleHeight + ((DetailRows.Length - pcount + (If(UseNewTax, 1, 0))) * .ItemHeight))
                             If .DetailLoc.Height < 0 Then .DetailLoc.Height = 0
 
@@ -591,7 +591,7 @@ Partial Public Class FactorPrintM
                     ' when ShowSumAllPage is set. With BottomMargin 150, DetailTitleHeight 10,
                     ' ItemHeight 7, ShowSumAllPage on and page offset 1, (150 - 10 - 7) \ 7 =
                     ' 19 rows per page, so i = 1 * 19 + 1 = 20.
-                    Dim i As Integer = (cbPageNumber.SelectedIndex - ForeColor) * Math.Floor((BottomMargin - .DetailTitleHeight - IIf(SharedData.AppConfig.Factor.ShowSumAllPage, .ItemHeight, 0)) / .ItemHeight) + 1
+                    Dim i As Integer = (cbPageNumber.SelectedIndex - FirstPage) * Math.Floor((BottomMargin - .DetailTitleHeight - IIf(SharedData.AppConfig.Factor.ShowSumAllPage, .ItemHeight, 0)) / .ItemHeight) + 1
                     Dim Start As Integer = i
 
                     Dim DescriptionWidth As Integer = 0
@@ -706,7 +706,7 @@ Partial Public Class FactorPrintM
                         ' appears only under UseNewTax, and only on every page with
                         ' ShowSumAllPage or otherwise on this factor's last page.
                         If i > DetailRows.Length OrElse (SectionRec.Bottom > (.DetailLoc.Bottom - .ItemHeight) AndAlso SharedData.AppConfig.Factor.ShowSumAllPage) Then
-                            If SharedData.AppConfig.Factor.ShowSumAllPage OrElse BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
+                            If SharedData.AppConfig.Factor.ShowSumAllPage OrElse PageCount = cbPageNumber.SelectedIndex - FirstPage + 1 Then
                                 If UseNewTax Then
                                     SectionRec.Y += .ItemHeight
                                     StrFormat.Alignment = StringAlignment.Near
@@ -1029,7 +1029,7 @@ Partial Public Class FactorPrintM
                         DrawLastRow = totalwred - Discont + Avarez + Maliat - PrePayment
                     End If
                     StrFormat.Alignment = StringAlignment.Near
-                    If BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
+                    If PageCount = cbPageNumber.SelectedIndex - FirstPage + 1 Then
 
                         SectionRec = .SellTypeLoc
                         ' The pay-type boxes are drawn only when they sit inside the summary,
@@ -1123,7 +1123,7 @@ Partial Public Class FactorPrintM
 
                     ' The page number appears only when the factor spans more than one page.
                     ' It sits at the bottom of the margin area, across its full width.
-                    If BackColor > 1 Then
+                    If PageCount > 1 Then
                         StrFormat.Alignment = StringAlignment.Far
                         SectionRec.X = 0
                         Dim PageNumberSize As SizeF = gr.MeasureString(String.Format("{0} {1}", cbPageNumber.SelectedItem, lblPageCount.Text), .DetailTextFont)
@@ -1205,7 +1205,7 @@ Partial Public Class FactorPrintM
                                 End If
                                 Line = SectionRec.Y
                                 SectionRec.Y += .ItemHeight
-                                If ((SharedData.AppConfig.Factor.ShowSumAllPage = False AndAlso BackColor <> cbPageNumber.SelectedIndex - ForeColor + 1)) OrElse UseNewTax = False Then
+                                If ((SharedData.AppConfig.Factor.ShowSumAllPage = False AndAlso PageCount <> cbPageNumber.SelectedIndex - FirstPage + 1)) OrElse UseNewTax = False Then
                                     Continue While
                                 End If
                                 If UseNewTax Then
@@ -1310,7 +1310,7 @@ Partial Public Class FactorPrintM
                             SectionRec.X = SectionRec.Right : SectionRec.Width = DescriptionWidth * ZoomRatio
                             DrawLine(gr, IsScreen AndAlso ActiveItem = ActiveItems.DescriptionLine, SectionRec.Right, .DetailLoc.Top, SectionRec.Right, Line)
                         End If
-                        If BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
+                        If PageCount = cbPageNumber.SelectedIndex - FirstPage + 1 Then
 
                             DrawRectangle(gr, IsScreen AndAlso ActiveItem = ActiveItems.Summary, .SummaryLoc)
 
@@ -1318,7 +1318,7 @@ Partial Public Class FactorPrintM
                             If (IsScreen AndAlso ActiveItem = ActiveItems.Payable) OrElse .PayableLoc.IntersectsWith(.SummaryLoc) Then DrawRectangle(gr, IsScreen AndAlso ActiveItem = ActiveItems.Payable, .PayableLoc)
 
                         End If
-                        If SharedData.AppConfig.Factor.ShowSignAllPage OrElse BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
+                        If SharedData.AppConfig.Factor.ShowSignAllPage OrElse PageCount = cbPageNumber.SelectedIndex - FirstPage + 1 Then
                             If SharedData.AppConfig.Factor.PrintSignBox OrElse (IsScreen AndAlso ActiveItem = ActiveItems.SellerSign) Then
                                 DrawRectangle(gr, IsScreen AndAlso ActiveItem = ActiveItems.SellerSign, .SellerSignLoc)
                             End If
@@ -1565,7 +1565,7 @@ Partial Public Class FactorPrintM
                         End If
 
                         StrFormat.Alignment = StringAlignment.Far
-                        If BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
+                        If PageCount = cbPageNumber.SelectedIndex - FirstPage + 1 Then
 
                             If SharedData.AppConfig.Factor.PrintSum Then
                                 If SharedData.AppConfig.Factor.Use2Unit Then
@@ -1629,7 +1629,7 @@ Partial Public Class FactorPrintM
                             If DrawText(gr, IsScreen AndAlso ActiveItem = ActiveItems.DescriptionLbl, .DescriptionLblFont, .DescriptionLblLoc, "توضیحات:") = False Then Exit Sub
                         End If
 
-                        If SharedData.AppConfig.Factor.ShowSignAllPage OrElse BackColor = cbPageNumber.SelectedIndex - ForeColor + 1 Then
+                        If SharedData.AppConfig.Factor.ShowSignAllPage OrElse PageCount = cbPageNumber.SelectedIndex - FirstPage + 1 Then
                             StrFormat.Alignment = StringAlignment.Center
                             StrFormat.LineAlignment = StringAlignment.Near
 
