@@ -67,28 +67,28 @@ Partial Public Class FactorPrintM
     PrintDialog1.PrinterSettings.MaximumPage = PageNumber
     PrintDialog1.PrinterSettings.ToPage = PageNumber
     PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
-    Dim size As PaperKind = PaperKind.A4
+    Dim ChosenKind As PaperKind = PaperKind.A4
 
 
     ' Paper is width by height in millimetres. Swapped dimensions mean landscape. A3 landscape
     ' (420 x 297) falls through to Custom.
     If Me.Paper.Width = 148 AndAlso Me.Paper.Height = 210 Then
-      size = PaperKind.A5
+      ChosenKind = PaperKind.A5
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
     ElseIf Me.Paper.Width = 210 AndAlso Me.Paper.Height = 148 Then
-      size = PaperKind.A5
+      ChosenKind = PaperKind.A5
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = True
     ElseIf Me.Paper.Width = 210 AndAlso Me.Paper.Height = 297 Then
-      size = PaperKind.A4
+      ChosenKind = PaperKind.A4
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
     ElseIf Me.Paper.Width = 297 AndAlso Me.Paper.Height = 210 Then
-      size = PaperKind.A4
+      ChosenKind = PaperKind.A4
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = True
     ElseIf Me.Paper.Width = 297 AndAlso Me.Paper.Height = 420 Then
-      size = PaperKind.A3
+      ChosenKind = PaperKind.A3
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
     Else
-      size = PaperKind.Custom
+      ChosenKind = PaperKind.Custom
       PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = New PaperSize("Custom", CInt(Paper.Width * 100 / 25.4), CInt(Paper.Height * 100 / 25.4))
       PrintDialog1.PrinterSettings.DefaultPageSettings.Landscape = False
     End If
@@ -97,7 +97,7 @@ Partial Public Class FactorPrintM
     ' This takes the first printer paper of the chosen kind. If the printer lists none, the paper
     ' size set earlier stays.
     For Each item As System.Drawing.Printing.PaperSize In PrintDialog1.PrinterSettings.PaperSizes
-      If item.Kind = size Then
+      If item.Kind = ChosenKind Then
         PrintDialog1.PrinterSettings.DefaultPageSettings.PaperSize = item
         Exit For
       End If
