@@ -408,49 +408,49 @@ Partial Public Class POSForm
         If Me.grdMainAutoResize.Focused Then
             DetailRow = GetSelectedDetail()
             If DetailRow IsNot Nothing Then
-                Dim TmpCode As String = DetailRow.Request.ToString
+                Dim QuantityText As String = DetailRow.Request.ToString
                 ' When the item code is longer than CodeLen, the quantity is left out of the
                 ' entry text.
                 If DetailRow.OrderCode.Trim.Length > AccTools.SharedData.AppConfig.POS.CodeLen Then
-                    TmpCode = ""
+                    QuantityText = ""
                 Else
                     ' Formats the quantity with FixedLen integer digits and ValueLen digits in
                     ' all, without the dot. Example with FixedLen 3, ValueLen 5: 12.345
                     ' becomes "012.345", then "01234". A quantity of 7 becomes "00700".
                     If AccTools.SharedData.AppConfig.POS.FixedDecimal Then
                         '212.34
-                        Dim DotLen As Integer = TmpCode.IndexOf(".")
-                        If DotLen < 0 Then DotLen = TmpCode.Length
+                        Dim DotLen As Integer = QuantityText.IndexOf(".")
+                        If DotLen < 0 Then DotLen = QuantityText.Length
 
                         If DotLen > AccTools.SharedData.AppConfig.POS.FixedLen Then
-                            DalsaTor.Show("طول قسمت صحيح مقدار «" & TmpCode & "» بيش از «" & AccTools.SharedData.AppConfig.POS.FixedLen & "» رقم است. ارقام از سمت چپ حذف شدند.")
+                            DalsaTor.Show("طول قسمت صحيح مقدار «" & QuantityText & "» بيش از «" & AccTools.SharedData.AppConfig.POS.FixedLen & "» رقم است. ارقام از سمت چپ حذف شدند.")
                             ' Only the rightmost FixedLen integer digits are kept.
-                            TmpCode = TmpCode.Substring(DotLen - AccTools.SharedData.AppConfig.POS.FixedLen)
+                            QuantityText = QuantityText.Substring(DotLen - AccTools.SharedData.AppConfig.POS.FixedLen)
                         ElseIf DotLen < AccTools.SharedData.AppConfig.POS.FixedLen Then
-                            TmpCode = Tools.Zeros(AccTools.SharedData.AppConfig.POS.FixedLen - DotLen) & TmpCode
+                            QuantityText = Tools.Zeros(AccTools.SharedData.AppConfig.POS.FixedLen - DotLen) & QuantityText
                         End If
                         DotLen = AccTools.SharedData.AppConfig.POS.FixedLen   ' Exit of fixed length from first part of decimal
 
-                        Dim Len As String = TmpCode.Length - DotLen - 1
+                        Dim Len As String = QuantityText.Length - DotLen - 1
                         If CDbl(Len) > AccTools.SharedData.AppConfig.POS.ValueLen - DotLen Then
                             Len = AccTools.SharedData.AppConfig.POS.ValueLen - DotLen
                         End If
                         ' No digits after the dot (Len -1), so the fraction part is filled
                         ' with zeros.
                         If CDbl(Len) <= 0 Then
-                            TmpCode = TmpCode.Substring(0, DotLen) & Tools.Zeros(AccTools.SharedData.AppConfig.POS.ValueLen - DotLen)
+                            QuantityText = QuantityText.Substring(0, DotLen) & Tools.Zeros(AccTools.SharedData.AppConfig.POS.ValueLen - DotLen)
                         Else
-                            TmpCode = TmpCode.Substring(0, DotLen) & TmpCode.Substring(DotLen + 1, CInt(Len))
+                            QuantityText = QuantityText.Substring(0, DotLen) & QuantityText.Substring(DotLen + 1, CInt(Len))
                         End If
-                        If TmpCode.Length > AccTools.SharedData.AppConfig.POS.ValueLen Then
+                        If QuantityText.Length > AccTools.SharedData.AppConfig.POS.ValueLen Then
                             DalsaTor.Show("طول عدد بيش از حداكثر تعداد ارقام پيش بيني شده است.")
-                            TmpCode = TmpCode.Substring(0, TmpCode.Length)
-                        ElseIf TmpCode.Length < AccTools.SharedData.AppConfig.POS.ValueLen Then
-                            TmpCode &= Tools.Zeros(AccTools.SharedData.AppConfig.POS.ValueLen - TmpCode.Length)
+                            QuantityText = QuantityText.Substring(0, QuantityText.Length)
+                        ElseIf QuantityText.Length < AccTools.SharedData.AppConfig.POS.ValueLen Then
+                            QuantityText &= Tools.Zeros(AccTools.SharedData.AppConfig.POS.ValueLen - QuantityText.Length)
                         End If
                     End If
                 End If
-                Me.txtOrderCode.Text = DetailRow.OrderCode & TmpCode
+                Me.txtOrderCode.Text = DetailRow.OrderCode & QuantityText
                 Me.acOrder.SetSelected(DetailRow.OrderTotalID, DetailRow.OrderControlID, DetailRow.OrderDetailID1, DetailRow.OrderDetailID2)
                 Me.txtNetPrice.Value = DetailRow.NetPrice
                 If DetailRow.IsUnitNameNull Then DetailRow.UnitName = "واحد"    ' جاهايي قرار ندارد به خاطر اشکال و يا عدم ارتباط پيدانشده است. پس در اينجا مقدار مناسب گرفته اند
