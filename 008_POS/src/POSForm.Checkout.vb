@@ -18,7 +18,6 @@ Partial Public Class POSForm
             While dsoPOS.ViwPOSDetail.DefaultView.Count > 0
                 AccWin.AccTools.Common.DeleteRow(dsoPOS.ViwPOSDetail.DefaultView(0).Row)
             End While
-            Dim DelID As Long = ActiveRow.ID
             AccWin.AccTools.Common.DeleteRow(ActiveRow)
             ' The deletions stay in the DataSet until this writes them out.
             SaveToDBDeleted()
