@@ -1312,11 +1312,9 @@ Public Class POSPrintList
     ''' to Case Else and only recolours the text box.
     ''' </summary>
     Private Sub SetZoomCheck()
-        Dim ZR As Single
         RemoveZoomCheck()
         txtZoom.BackColor = Color.AliceBlue
-        ZR = ZoomRatio
-        Select Case ZR
+        Select Case ZoomRatio
             Case 1
                 miZoom100.Checked = True
             Case 1.5
