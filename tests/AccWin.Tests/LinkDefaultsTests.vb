@@ -24,27 +24,8 @@ Public Class LinkDefaultsTests
             Cmd.ExecuteNonQuery()
             Cmd.Connection.Close()
         End Using
-        Dim Busy = BusyPoolThreads()
-        Startup.LoadData()
-        ' The start's repair pass (FromMain.CorrectErrors) runs on the thread pool and keeps the
-        ' company in use; it is let start and finish before the company is dropped.
-        Dim Started = False, Deadline = Now.AddSeconds(10)
-        While Now < Deadline
-            If BusyPoolThreads() > Busy Then
-                Started = True : Deadline = Now.AddSeconds(60)
-            ElseIf Started Then
-                Exit While
-            End If
-            Threading.Thread.Sleep(20)
-        End While
+        Company.LoadData()
     End Sub
-
-    Private Shared Function BusyPoolThreads() As Integer
-        Dim Max, Available, Io As Integer
-        Threading.ThreadPool.GetMaxThreads(Max, Io)
-        Threading.ThreadPool.GetAvailableThreads(Available, Io)
-        Return Max - Available
-    End Function
 
     <Fact>
     Public Sub PersonWithItsOwnColumnsLoads()

@@ -38,7 +38,7 @@ Public Class StartTests
             Cmd.ExecuteNonQuery()
             Cmd.Connection.Close()
         End Using
-        Startup.LoadData()
+        Company.LoadData()
         Assert.Equal(7, New AccConfigurationValues().Global.LastUsedChangeScript)
         Assert.Equal("صندوق مرکزی", Common.FindAccountByCode("11" & Common.CodeSeparator & "01").Title)
         Assert.NotNull(SharedData.daDocHeader.InsertCommand)
@@ -81,7 +81,7 @@ Public Class StartTests
         Using D As New Dialogs
             Startup.Prepare(New String() {})
             Startup.LogIn("مدير سيستم", "")
-            Startup.LoadData()
+            Company.LoadData()
             Dim ItemID As Long
             Using Cmd As New SqlCommand("INSERT INTO AccDocHeader (Number, DocDate) VALUES (@Number, GETDATE()); INSERT INTO AccDocItem (HeaderID, Debit) VALUES (SCOPE_IDENTITY(), 1); SELECT SCOPE_IDENTITY()", PublicValues.GetConnection())
                 Cmd.Parameters.AddWithValue("@Number", 5)
@@ -108,7 +108,7 @@ Public Class StartTests
         Using D As New Dialogs
             Startup.Prepare(New String() {})
             Assert.True(Startup.LogIn("مدير سيستم", ""))
-            Startup.LoadData()
+            Company.LoadData()
             Using F As New MainForm
                 F.Show()
                 F.Child(New AccReports.DocsShow).Show()
