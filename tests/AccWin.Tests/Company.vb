@@ -26,30 +26,12 @@ Public Class Company
         Common.CreateNewDB(Name, Path.Combine(Path.GetTempPath, Name), "شرکت آزمایشی")
     End Sub
 
-    ''' <summary>
-    ''' Startup.LoadData, as the start calls it after the login. The start's repair pass
-    ''' (FromMain.CorrectErrors), which it queues on the thread pool, is let start and finish, so it
-    ''' neither meets the rows a test adds next nor keeps the company in use when it is dropped. A
-    ''' work item queued after the pass runs once the pass has started.
-    ''' </summary>
+    ''' <summary>Startup.LoadData, as the start calls it after the login, its repair pass let finish.</summary>
     Public Shared Sub LoadData()
-        Dim Busy = BusyPoolThreads()
+        Dim Busy = RepairPass.BusyPoolThreads()
         Startup.LoadData()
-        Dim Started As New Threading.ManualResetEvent(False)
-        Threading.ThreadPool.QueueUserWorkItem(Sub() Started.Set())
-        Started.WaitOne(60000)
-        Dim Deadline = Now.AddSeconds(60)
-        While BusyPoolThreads() > Busy AndAlso Now < Deadline
-            Threading.Thread.Sleep(20)
-        End While
+        RepairPass.WaitFor(Busy)
     End Sub
-
-    Private Shared Function BusyPoolThreads() As Integer
-        Dim Max, Available, Io As Integer
-        Threading.ThreadPool.GetMaxThreads(Max, Io)
-        Threading.ThreadPool.GetAvailableThreads(Available, Io)
-        Return Max - Available
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ' The program keeps connections open (LockConnection, FromMain.CorrectErrors): they are

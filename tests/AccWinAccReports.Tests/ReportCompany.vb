@@ -18,7 +18,7 @@ Public MustInherit Class ReportCompany
     Protected ReadOnly Selected As Object()
     Protected ReadOnly User As AccIIdentity
     ''' <summary>The thread pool's busy threads before the test.</summary>
-    Private ReadOnly Busy As Integer = BusyPoolThreads()
+    Private ReadOnly Busy As Integer = RepairPass.BusyPoolThreads()
 
     Protected Sub New(ByVal Data As String, ByVal ParamArray Parameters() As SqlParameter)
         Using Cmd As New SqlCommand(Data, PublicValues.GetConnection())
@@ -52,28 +52,12 @@ Public MustInherit Class ReportCompany
         SharedData.dsoAccounts.AccList.Clear()
         SharedData.dsoAccounts.AccTotal.Clear()
         SharedData.FindAccListClearCash()
-        ' The start's repair pass (FromMain.CorrectErrors), which Startup.LoadData queues on the
-        ' thread pool, is let finish before the database is dropped: cut off, it would show its
-        ' error from the pool thread. A work item queued after it runs once it has started.
-        Dim Started As New Threading.ManualResetEvent(False)
-        Threading.ThreadPool.QueueUserWorkItem(Sub() Started.Set())
-        Started.WaitOne(60000)
-        Dim Deadline = Now.AddSeconds(60)
-        While BusyPoolThreads() > Busy AndAlso Now < Deadline
-            Threading.Thread.Sleep(20)
-        End While
+        RepairPass.WaitFor(Busy)
         Db.Dispose()
         ' The other tests build their forms with no database.
         SharedData.MainConnection = Nothing
         SharedData.AppConfig = Config
     End Sub
-
-    Private Shared Function BusyPoolThreads() As Integer
-        Dim Max, Available, Io As Integer
-        Threading.ThreadPool.GetMaxThreads(Max, Io)
-        Threading.ThreadPool.GetAvailableThreads(Available, Io)
-        Return Max - Available
-    End Function
 
     ''' <summary>A control of a form (Friend in the library; some have no Name).</summary>
     Protected Shared Function Part(Of T)(ByVal Owner As Object, ByVal Name As String) As T
