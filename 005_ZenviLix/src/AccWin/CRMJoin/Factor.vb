@@ -93,7 +93,7 @@ Public Class Factor
 			End If
 			' The connection is closed before delegating, because the callee opens its own.
 			DBCn.Close()
-			Return Remainder(ConnStr, TotalID, ControlID, DetailID1, DetailID2, ToDate, ToDate, ErrCode, Value1, Value2, Value3)
+			Return Remainder(ConnStr, TotalID, ControlID, DetailID1, DetailID2, ToDate, ErrCode, Value1, Value2, Value3)
 		Catch ex As Exception
 			ErrCode = 1000
 			Return Nothing
@@ -103,7 +103,8 @@ Public Class Factor
 	End Function
 	Public Shared Function Remainder(ByVal ConnStr As String, ByVal TotalID As Long, ByVal ControlID As Long, ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal ToDate As Date, ByRef ErrCode As Integer,
 									 ByRef Value1 As Decimal, ByRef Value2 As Decimal, ByRef Value3 As Decimal) As Decimal
-		Return Remainder(ConnStr, TotalID, ControlID, DetailID1, DetailID2, ToDate, ToDate, ErrCode, Value1, Value2, Value3)
+		' The balance to date counts from the first day SQL Server's datetime can hold.
+		Return Remainder(ConnStr, TotalID, ControlID, DetailID1, DetailID2, New Date(1753, 1, 1), ToDate, ErrCode, Value1, Value2, Value3)
 	End Function
 	''' <summary>
 	''' Returns Value1 + Value2 - Value3. Value1 is the shifted ledger balance, Value2 is credit
