@@ -33,6 +33,21 @@ Public Class OrdersTests
     End Sub
 
     <Fact>
+    Public Sub OrderUnderACultureWithDecimalCommaAndDayFirstKeepsPricesAndDate()
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim Err As Integer = -1
+            Dim ID = Order(Err, 0, "701", 3D)
+            Assert.Equal(0, Err)
+            Assert.Equal(2.5D, CDec(Db.Scalar("SELECT BuyPrice FROM AccSellFactor WHERE ID=" & ID)))
+            Assert.Equal(#3/10/2019#, CDate(Db.Scalar("SELECT OrderDate FROM AccSellFactor WHERE ID=" & ID)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UnknownBuyerOrMissingInvoiceWritesNothing()
         Dim Err As Integer
         Dim Count = Db.Scalar("SELECT COUNT(*) FROM AccSellFactor")
