@@ -26,6 +26,14 @@ Public Class RemainderTests
         Assert.Equal({300D, 6000D, 0D}, {V1, V2, V3})
         ' The balance to a later day still counts the postings and the sale of 1 May.
         Assert.Equal(6300D, Factor.Remainder(Db.ConnStr, "1-10-701", #6/1/2019#, Err, V1, V2, V3))
+        ' Under a day-first culture the sale of 1 May is still counted to 1 May.
+        Dim Culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Assert.Equal(6300D, Factor.Remainder(Db.ConnStr, "1-10-701", #5/1/2019#, Err, V1, V2, V3))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
 
         Assert.Equal(0D, Factor.Remainder(Db.ConnStr, "1-99-701", #5/1/2019#, Err, V1, V2, V3))
         Assert.Equal(3, Err)

@@ -129,13 +129,16 @@ Public Class Factor
 				UnitMultiply = CInt(CDec(Scalar))
 			End If
 			Value2 = 0
+			' The dates go in as parameters, so the current culture's date format cannot change them.
+			DBCmd.Parameters.AddWithValue("@FromDate", FromDate.Date)
+			DBCmd.Parameters.AddWithValue("@ToDate", ToDate.Date)
 			' Priced quantity is UnitMultiply * Request less the weight of trucks with no
 			' DocItemID. For example, multiplier 1000, Request 2, an unposted truck of 1500 and
 			' SellPrice 3 give 3 * (2000 - 1500) = 1500.
 			DBCmd.CommandText = "SELECT SUM(Factor.SellPrice * (" & UnitMultiply & " * Factor.Request - (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN COALESCE (Trucks.Weigh, 0) ELSE 0 END))) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
-			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.BuyerPaid Is null Or Factor.BuyerPaid = 1)) and Factor.OrderDate >= '" & FromDate.ToShortDateString & "' and Factor.OrderDate <= '" & ToDate.ToShortDateString & "' and (Factor.ControlA=1 or Factor.ControlB=1) and Factor.SellType=3"
+			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.BuyerPaid Is null Or Factor.BuyerPaid = 1)) and Factor.OrderDate >= @FromDate and Factor.OrderDate <= @ToDate and (Factor.ControlA=1 or Factor.ControlB=1) and Factor.SellType=3"
 			' An ID of 0 adds no filter, so a shorter code covers every account beneath that
 			' level.
 			If TotalID > 0 Then DBCmd.CommandText &= " AND Factor.BuyerTotalID=" & TotalID
@@ -153,7 +156,7 @@ Public Class Factor
 			DBCmd.CommandText = "SELECT SUM(Factor.SellPrice * (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN 0 ELSE COALESCE (Trucks.Weigh, 0) END)) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
-			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.BuyerPaid Is null Or Factor.BuyerPaid = 1)) and Factor.OrderDate >= '" & FromDate.ToShortDateString & "' and Factor.OrderDate <= '" & ToDate.ToShortDateString & "' and Factor.ControlC=1 and Factor.SellType=3"
+			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.BuyerPaid Is null Or Factor.BuyerPaid = 1)) and Factor.OrderDate >= @FromDate and Factor.OrderDate <= @ToDate and Factor.ControlC=1 and Factor.SellType=3"
 			If TotalID > 0 Then DBCmd.CommandText &= " AND Factor.BuyerTotalID=" & TotalID
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.BuyerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.BuyerDetailID1=" & DetailID1
@@ -172,7 +175,7 @@ Public Class Factor
 			DBCmd.CommandText = "SELECT SUM(Factor.BuyPrice * (" & UnitMultiply & " * Factor.Request - (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN COALESCE (Trucks.Weigh, 0) ELSE 0 END))) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
-			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= '" & FromDate.ToShortDateString & "'and Factor.OrderDate <= '" & ToDate.ToShortDateString & "' and (Factor.ControlA=1 or Factor.ControlB=1) and Factor.BuyType=3"
+			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= @FromDate and Factor.OrderDate <= @ToDate and (Factor.ControlA=1 or Factor.ControlB=1) and Factor.BuyType=3"
 			If TotalID > 0 Then DBCmd.CommandText &= " AND Factor.SellerTotalID=" & TotalID
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.SellerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID1=" & DetailID1
@@ -187,7 +190,7 @@ Public Class Factor
 			DBCmd.CommandText = "SELECT SUM(Factor.BuyPrice * (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN 0 ELSE COALESCE (Trucks.Weigh, 0) END)) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
-			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= '" & FromDate.ToShortDateString & "' and Factor.OrderDate <= '" & ToDate.ToShortDateString & "' and Factor.ControlC=1 and Factor.SellType=3"
+			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= @FromDate and Factor.OrderDate <= @ToDate and Factor.ControlC=1 and Factor.SellType=3"
 			If TotalID > 0 Then DBCmd.CommandText &= " AND Factor.SellerTotalID=" & TotalID
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.SellerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID1=" & DetailID1
