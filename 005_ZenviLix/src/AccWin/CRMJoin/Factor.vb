@@ -190,7 +190,7 @@ Public Class Factor
 			DBCmd.CommandText = "SELECT SUM(Factor.BuyPrice * (CASE WHEN COALESCE (Trucks.DocItemID, 0) = 0 THEN 0 ELSE COALESCE (Trucks.Weigh, 0) END)) AS Varizi " &
 			"FROM   dbo.AccSellFactor AS Factor WITH (NOLOCK) LEFT OUTER JOIN " &
 				   "dbo.AccSellFactorTrucks AS Trucks WITH (NOLOCK) ON Factor.ID = Trucks.SellFactorID " &
-			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= @FromDate and Factor.OrderDate <= @ToDate and Factor.ControlC=1 and Factor.SellType=3"
+			"WHERE(COALESCE(Trucks.Status, 0) = 0 And (Factor.SellerPaid Is null Or Factor.SellerPaid = 1)) and Factor.OrderDate >= @FromDate and Factor.OrderDate <= @ToDate and Factor.ControlC=1 and Factor.BuyType=3"
 			If TotalID > 0 Then DBCmd.CommandText &= " AND Factor.SellerTotalID=" & TotalID
 			If ControlID > 0 Then DBCmd.CommandText &= " AND Factor.SellerControlID=" & ControlID
 			If DetailID1 > 0 Then DBCmd.CommandText &= " AND Factor.SellerDetailID1=" & DetailID1
