@@ -486,7 +486,7 @@ Public Class POSData
 
     End Function
 
-    Public Function IsLocked(ByVal ID As Long) As Boolean
+    Public Function IsLocked(ByVal ID As Long, Optional ByVal Table As String = "POSMain") As Boolean
         Dim myCmd As New SqlCommand("", Me.Connection)
         myCmd.CommandTimeout = myCmd.Connection.ConnectionTimeout
         If OpenConn() Then
@@ -494,11 +494,11 @@ Public Class POSData
         End If
 
         Try
-            myCmd.CommandText = "SELECT ID FROM POSMain WITH(READPAST) WHERE ID=" & ID
+            myCmd.CommandText = "SELECT ID FROM " & Table & " WITH(READPAST) WHERE ID=" & ID
             Dim ob As Object
             ob = myCmd.ExecuteScalar
             If ob Is Nothing OrElse ob Is DBNull.Value Then
-                myCmd.CommandText = "SELECT ID FROM POSMain WITH(NOLOCK) WHERE ID=" & ID
+                myCmd.CommandText = "SELECT ID FROM " & Table & " WITH(NOLOCK) WHERE ID=" & ID
                 ob = myCmd.ExecuteScalar
 
                 If ob Is Nothing OrElse ob Is DBNull.Value Then
@@ -1787,7 +1787,7 @@ Public Class POSData
             Dim LockLevel As Integer = 0
             Dim DocRw As dsPOS.AccDocHeaderRow
             For Each DocRw In ds.AccDocHeader
-                If IsLocked(DocRw.ID) Then
+                If IsLocked(DocRw.ID, "AccDocHeader") Then
                     LockLevel += 1
                     st += DocRw.Number & "</B></RED> و <RED><B>"
 
