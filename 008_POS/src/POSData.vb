@@ -1693,6 +1693,25 @@ Public Class POSData
         Return GetDocHeaderLast("Number")
     End Function
 
+    Public Function GetDocIDByNumber(ByVal Number As Integer) As Long
+        Dim myCmd As New SqlCommand("SELECT ID FROM AccDocHeader WITH(NOLOCK) WHERE Number=@Number", Me.myConnection)
+        myCmd.Parameters.AddWithValue("@Number", Number)
+
+        If OpenConn() Then
+            myCmd.Transaction = LockTrans
+        End If
+
+        Try
+            Dim v As Object = myCmd.ExecuteScalar
+            If v Is Nothing OrElse v Is DBNull.Value Then Return -1
+
+            Return CType(v, Long)
+        Finally
+            CloseConn()
+        End Try
+
+    End Function
+
     Public Function GetDocHeaderLast(ByVal Field As String) As Object
         Return GetDocLast("AccDocHeader", Field)
     End Function
@@ -1853,8 +1872,8 @@ Public Class POSData
                 SharedData.daDocHeader.Update(ds.AccDocHeader)
             Else
                 If i < ds.AccDocHeader.Count AndAlso ds.AccDocHeader.Item(i).RowState = DataRowState.Added Then
-                    If GetIDByNumber(CurDocumentNumber) > 0 Then 'Means Saved before For same Number
-                        NewDocumentNumber = GetLastNumber() + 1
+                    If GetDocIDByNumber(CurDocumentNumber) > 0 Then 'Means Saved before For same Number
+                        NewDocumentNumber = GetDocLastNumber() + 1
                         ds.AccDocHeader.Item(i).Number = NewDocumentNumber
                     End If
 

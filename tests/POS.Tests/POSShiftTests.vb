@@ -188,6 +188,22 @@ Public Class POSShiftTests
     End Sub
 
     ''' <summary>
+    ''' A new voucher saved under a number another voucher has (1) takes the next voucher number.
+    ''' </summary>
+    <Fact>
+    Public Sub NewVoucherUnderATakenNumberTakesTheNextOne()
+        Dim ds As New dsPOS
+        Dim h = ds.AccDocHeader.NewAccDocHeaderRow
+        h.Number = 1 : h.UserNumber = 1 : h.DocDate = Today
+        ds.AccDocHeader.AddAccDocHeaderRow(h)
+        Using D As New Dialogs, Data As New POSData
+            Assert.True(Data.DocSave(ds, False, True))
+        End Using
+        Db.Run("DELETE FROM AccDocHeader WHERE ID = " & h.ID)
+        Assert.Equal(2L, h.Number)
+    End Sub
+
+    ''' <summary>
     ''' The temporary print (F4) of a sale shows the receipt with each line's title, quantity and
     ''' amount written in its cells; Save (F2) then ends the sale, which becomes the previous one.
     ''' </summary>
