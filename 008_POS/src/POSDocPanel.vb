@@ -25,6 +25,7 @@ Public Class POSDocPanel
 	Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
 		Dim CNFDates As String
 		CNFDates = ""
+		If rbByDate.Checked Then CNFDates = "CashDate >= Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111) AND CashDate < Convert(datetime,'" & txtDateTo.DateValue.GeorgianValue.AddDays(1).ToString("yyyy/MM/dd", System.Globalization.CultureInfo.InvariantCulture) & "', 111)"
 
 		objPOS.FillCash(dsoPOS, CNFDates)
 		For Each Row As dsPOS.POSCashRow In dsoPOS.POSCash

@@ -181,8 +181,25 @@ Public Class POSShiftTests
             Doc.Show()
             Application.DoEvents()
             Assert.Equal(1D, POSTests.Part(Of NumericUpDown)(Doc, "NumDocNumber").Value)
+            Doc.rbByAll.Checked = True
             Doc.btnStart.PerformClick()
             Assert.Empty(D.Seen)
+        End Using
+        Assert.Equal({"برداشت: 20000/0", "صندوق: 0/20000"}, Lines("فروشگاه: بابت برداشت"))
+    End Sub
+
+    ''' <summary>
+    ''' By date, the POS voucher takes only the cash rows of the chosen days (today), not a
+    ''' withdrawal of last year.
+    ''' </summary>
+    <Fact>
+    Public Sub POSVoucherByDateTakesOnlyTheCashRowsOfTheRange()
+        Db.Run("INSERT INTO POSCash (Action, CashDate, CashName, Value, UpdateDate, Inserter, Updater) VALUES (5, DATEADD(year, -1, GETDATE()), N'يك', 7000, GETDATE(), 1, 0), (5, GETDATE(), N'يك', 20000, GETDATE(), 1, 0)")
+        Using D As New Dialogs, Doc As New POSDocPanel
+            Doc.txtDateFrom.GeorgianValue = Today
+            Doc.txtDateTo.GeorgianValue = Today
+            Doc.Show()
+            Doc.btnStart.PerformClick()
         End Using
         Assert.Equal({"برداشت: 20000/0", "صندوق: 0/20000"}, Lines("فروشگاه: بابت برداشت"))
     End Sub
