@@ -576,7 +576,7 @@ Partial Public Class POSForm
         btnAdd.PerformClick()
     End Sub
 
-    Private Sub btnShowPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowPrev.Click, miShowPrev.Click
+    Private Sub btnShowPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowPrev.Click
         ' The previous number is read before it is overwritten, so the load below opens the sale
         ' that was previous before this one.
         Dim LastNumber As Integer = lblPrevNum.Value

@@ -78,6 +78,30 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
+    ''' The menu's show-previous (F12) on a sale with a line saves it and opens the sale saved
+    ''' before it, as its button does.
+    ''' </summary>
+    <Fact>
+    Public Sub ShowPreviousFromTheMenuOpensThePreviousSale()
+        Dim First, Shown As Decimal
+        Using Answer As New Dialogs, Sale As New POSForm
+            AddHandler Sale.Shown, Sub()
+                                       Sale.Controls.Find("txtOrderCode", True)(0).Text = "100013"
+                                       CType(Sale.Controls.Find("btnAdd", True)(0), Button).PerformClick()
+                                       CType(Sale.Controls.Find("btnSave", True)(0), Button).PerformClick()
+                                       First = POSTests.Part(Of DorraTia.AccRialLabel)(Sale, "lblPrevNum").Value
+                                       Sale.Controls.Find("txtOrderCode", True)(0).Text = "100012"
+                                       CType(Sale.Controls.Find("btnAdd", True)(0), Button).PerformClick()
+                                       POSTests.Part(Of ToolStripMenuItem)(Sale, "miShowPrev").PerformClick()
+                                       Shown = POSTests.Part(Of DorraTia.AccNumber)(Sale, "txtNumber").Value
+                                       CType(Sale.Controls.Find("btnEnd", True)(0), Button).PerformClick()
+                                   End Sub
+            Sale.ShowDialog()
+        End Using
+        Assert.Equal(First, Shown)
+    End Sub
+
+    ''' <summary>
     ''' The cash desk's printouts, printed straight as their screens print them (POSCash's cash
     ''' print, a Shift-click on the sales and cash lists' print, the goods list), hold their
     ''' amounts: the drawer's balance, a sale's cash, a cash action's value, a good's title and price.
