@@ -294,6 +294,8 @@ Partial Public Class POSForm
             btnNewCustomer.PerformClick()
             Handled = True
         ElseIf txtOrderCode.Text = "F9" Then
+            ' The box is emptied first, so the add does not meet F9 again.
+            txtOrderCode.Text = ""
             btnAdd.PerformClick()
             Handled = True
         ElseIf txtOrderCode.Text = "F10" Then

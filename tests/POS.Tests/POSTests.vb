@@ -194,4 +194,23 @@ Public Class POSTests
         Assert.Equal({3D, 12500D, 37500D}, {CDec(Line("Request")), CDec(Line("NetPrice")), CDec(Line("TotalPrice"))})
         Assert.Equal(0, Db.Table("SELECT ID FROM AccDocHeader WHERE ID > 0").Rows.Count)
     End Sub
+
+    ''' <summary>
+    ''' F9 typed in the code box and added works as the F9 key on an empty box: nothing is added,
+    ''' the box is emptied and the sale goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub TypedF9AddsNothing()
+        Dim Left As String = Nothing
+        Using Answer As New Dialogs, Sale As New POSForm
+            AddHandler Sale.Shown, Sub()
+                                       Part(Of TextBox)(Sale, "txtOrderCode").Text = "F9"
+                                       Part(Of Button)(Sale, "btnAdd").PerformClick()
+                                       Left = Part(Of TextBox)(Sale, "txtOrderCode").Text
+                                       Part(Of Button)(Sale, "btnEnd").PerformClick()
+                                   End Sub
+            Sale.ShowDialog()
+        End Using
+        Assert.Equal("", Left)
+    End Sub
 End Class
