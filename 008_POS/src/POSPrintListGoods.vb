@@ -349,7 +349,7 @@ Public Class POSPrintListGoods
             If .CodeWidth < 5 Then
                 .CodeWidth = 5
                 If .TitleWidth + .NetPriceWidth + 10 > .DetailLoc.Width Then
-                    .TitleWidth = .DetailLoc.Width - 10
+                    .TitleWidth = .DetailLoc.Width - .NetPriceWidth - 10
                     If .NetPriceWidth + 15 > .DetailLoc.Width Then
                         .NetPriceWidth = .DetailLoc.Width - 15
                     End If

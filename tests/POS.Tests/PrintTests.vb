@@ -133,6 +133,24 @@ Public Class PrintTests
     End Sub
 
     ''' <summary>
+    ''' The goods list's code column shrunk below 5 mm, beside a 20 mm price and a description that
+    ''' fills the 72 mm block, is put back to 5 mm and the description gives way: the columns stay
+    ''' in the block.
+    ''' </summary>
+    <Fact>
+    Public Sub GoodsListColumnsStayInTheBlock()
+        Const Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        Using Print As New POSPrintListGoods
+            Dim Field = GetType(POSPrintListGoods).GetField("ActivePOS", Flags)
+            Field.SetValue(Print, New POSPrintListGoods.DefinitionType With {.Margin = New Drawing.Rectangle(4, 4, 72, 3276), .NetPriceWidth = 20, .TitleWidth = 47, .CodeWidth = 3})
+            GetType(POSPrintListGoods).GetMethod("CalculateDetailRec", Flags).Invoke(Print, Nothing)
+            Dim Layout = CType(Field.GetValue(Print), POSPrintListGoods.DefinitionType)
+            Assert.Equal(5, Layout.CodeWidth)
+            Assert.InRange(Layout.NetPriceWidth + Layout.TitleWidth + Layout.CodeWidth, 0, 72)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' The sales invoice printed straight from the invoice list, alone (FactorPrint) and with the
     ''' marked ones (FactorPrintM), comes out whole on its landscape A4 page: the buyer at its right
     ''' edge, the good's line and the sum.
