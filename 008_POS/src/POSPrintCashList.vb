@@ -365,7 +365,7 @@ Public Class POSPrintCashList
             If .DateWidth < 5 Then
                 .DateWidth = 5
                 If .ActionWidth + .PriceWidth + 10 > .DetailLoc.Width Then
-                    .ActionWidth = .DetailLoc.Width - 10
+                    .ActionWidth = .DetailLoc.Width - .PriceWidth - 10
                     If .PriceWidth + 15 > .DetailLoc.Width Then
                         .PriceWidth = .DetailLoc.Width - 15
                     End If

@@ -135,10 +135,10 @@ Public Class PrintTests
     ''' <summary>
     ''' The goods list's code column shrunk below 5 mm, beside a 20 mm price and a description that
     ''' fills the 72 mm block, is put back to 5 mm and the description gives way: the columns stay
-    ''' in the block.
+    ''' in the block. The cash list's date column does the same.
     ''' </summary>
     <Fact>
-    Public Sub GoodsListColumnsStayInTheBlock()
+    Public Sub ListColumnsStayInTheBlock()
         Const Flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
         Using Print As New POSPrintListGoods
             Dim Field = GetType(POSPrintListGoods).GetField("ActivePOS", Flags)
@@ -147,6 +147,16 @@ Public Class PrintTests
             Dim Layout = CType(Field.GetValue(Print), POSPrintListGoods.DefinitionType)
             Assert.Equal(5, Layout.CodeWidth)
             Assert.InRange(Layout.NetPriceWidth + Layout.TitleWidth + Layout.CodeWidth, 0, 72)
+        End Using
+        ' The cash list's date column, the same way beside its price and action columns.
+        Using Print As New POSPrintCashList
+            Dim Field = GetType(POSPrintCashList).GetField("ActivePOS", Flags)
+            GetType(POSPrintCashList).GetField("dt", Flags).SetValue(Print, New dsPOS.POSCashDataTable)
+            Field.SetValue(Print, New POSPrintCashList.DefinitionType With {.Margin = New Drawing.Rectangle(4, 4, 72, 3276), .PriceWidth = 20, .ActionWidth = 47, .DateWidth = 3})
+            GetType(POSPrintCashList).GetMethod("CalculateDetailRec", Flags).Invoke(Print, Nothing)
+            Dim Layout = CType(Field.GetValue(Print), POSPrintCashList.DefinitionType)
+            Assert.Equal(5, Layout.DateWidth)
+            Assert.InRange(Layout.PriceWidth + Layout.ActionWidth + Layout.DateWidth, 0, 72)
         End Using
     End Sub
 
