@@ -234,7 +234,7 @@ Public Class BalanceCostCenterPanel
         End Select
         ' sender is late-bound here. When printing starts from BalanceCostCenterShow, the print
         ' region is offered, and a visible selection-sum panel preselects "print selected".
-        If sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
+        If TypeOf sender Is Control AndAlso sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
             frm.gbPrintRegion.Enabled = True
             If CType(sender.FindForm, BalanceCostCenterShow).pnlSelectionSum.Visible Then
                 frm.rbPrintSelected.IsChecked = True
@@ -279,7 +279,7 @@ Public Class BalanceCostCenterPanel
         Dim dsInitialUnSel As New dsReports.AccBalanceReportDataTable
         FillBalance(dsMain)
         dsMain.DefaultView.Sort = "AccCode"
-        If sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
+        If TypeOf sender Is Control AndAlso sender.FindForm.GetType Is GetType(BalanceCostCenterShow) Then
             If CType(sender.FindForm, BalanceCostCenterShow).grdMainNoAutoSize.IsAnySelected Then
                 ' Selections made on the show form are copied over by AccCode. One match marks the
                 ' row. No match shows an error. Several matches warn that the code is duplicated

@@ -96,6 +96,18 @@ Public Class CostCenterAndDocPrintTests
     End Sub
 
     ''' <summary>
+    ''' The cost-center balance printed from its menu item (F11), its print options answered with
+    ''' OK, opens the report of its cost centers as the print button does.
+    ''' </summary>
+    <Fact>
+    Public Sub CostCenterBalancePrintsFromItsMenu()
+        Dim Panel As New BalanceCostCenterPanel(True)
+        Panel.Show()
+        AnsweringPrintOptions(AddressOf Part(Of MenuItem)(Panel, "miPrint").PerformClick)
+        Assert.Equal({"101", "102"}, Rows(ReportGrid(Application.OpenForms.OfType(Of BalancePrint).Single, "CrystalReportViewer"), "AccCode"))
+    End Sub
+
+    ''' <summary>
     ''' The voucher print (چاپ اسناد), debit and credit lines ticked and its print options answered
     ''' with OK, opens the report of every voucher: per voucher each account's subtotal row (the
     ''' bank's two lines summed), then its lines, the account's code and title filled in.
