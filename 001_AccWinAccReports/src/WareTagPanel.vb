@@ -97,7 +97,7 @@ Public Class WareTagPanel
             wareName = dr.Code
             ' Drops the group code plus two more characters. For a 3-character group code, the
             ' first 5 characters are removed.
-            If HesabKol IsNot Nothing Then wareName = wareName.Substring(HesabKol.Code.Length + 2)
+            If HesabKol IsNot Nothing AndAlso wareName.Length > HesabKol.Code.Length + 2 Then wareName = wareName.Substring(HesabKol.Code.Length + 2)
             With dr
                 Dim ro As dsReports2.ViwWareCountRow
                 ro = ds.ViwWareCount.AddViwWareCountRow(.TotalID, .ControlID, .DetailID1, .DetailID2, u, 0, 0, 0, _
