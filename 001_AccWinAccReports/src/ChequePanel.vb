@@ -249,7 +249,7 @@ Public Class ChequePanel
         Dim ds As New AccWinData.dsReports
         ChequeReport.FillData(ds, Me)
         Dim ReportTitle As String
-        ReportTitle = CStr(IIf(Me.ChequeOut, "اسناد پرداختنی", "اسناد دریافتنی"))
+        ReportTitle = Me.Text.Replace("تهیه گزارش", "گزارش")
         ChequeReport.DoPrint(ds, False, Me, ReportTitle)
     End Sub
 

@@ -92,6 +92,20 @@ Public Class ChequeTests
     End Sub
 
     ''' <summary>
+    ''' Received and paid cheques chosen together, the panel's print (چاپ) titles its report with
+    ''' both, as the panel's own title names them.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintTitleNamesBothDirections()
+        Dim Panel As New ChequePanel
+        Panel.Show(True, True, False, False, False, False)
+        AnsweringPrintOptions(AddressOf Panel.btnPrint.PerformClick)
+        Dim Found As New List(Of Control) From {Application.OpenForms.OfType(Of ChequePrint).Single}, i As Integer
+        While i < Found.Count : Found.AddRange(Found(i).Controls.Cast(Of Control)) : i += 1 : End While
+        Assert.Contains("Title: گزارش اسناد  اسناد دریافتنی/پرداختنی", Found.OfType(Of TextBox).SelectMany(Function(t) t.Lines))
+    End Sub
+
+    ''' <summary>
     ''' The list's weighted-mean button (راس گیری) opens the weighted mean of the received cheques:
     ''' its base date is the day on which their value-weighted days come to zero, within half a
     ''' day: 2024-04-10, where 500 x 9 + 300 x 0 - 200 x 21 = 300 over 1000 gives a mean of 0.3.
