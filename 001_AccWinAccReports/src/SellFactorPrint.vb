@@ -146,8 +146,6 @@ ByVal RepType As SellFactorReportType, ByVal Description As String, ByVal Letter
             Report.SetParameterValue("Note", "توجه: واحدها به «" & UnitName & "» است ")
         End If
 
-        Report.SetParameterValue("Note", "توجه: واحدها به كیلوگرم است ")
-
         ' The truck and detail layouts take no Type parameter.
         If RepType = SellFactorReportType.FactorTrucksse OrElse RepType = SellFactorReportType.SellFactorDetail Then
         Else

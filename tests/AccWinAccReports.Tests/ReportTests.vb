@@ -27,6 +27,17 @@ Public Class ReportTests
         Assert.Empty(failures)
     End Sub
 
+    ''' <summary>A sales invoice report whose goods are all in one unit (عدد) notes that unit.</summary>
+    <Fact>
+    Public Sub SellFactorReportNotesItsUnit()
+        Using Print As New SellFactorPrint
+            Print.ShowReport("", New DataTable, New PrinterOptions, "عدد", 0, False, "", AccTypes.SellFactorReportType.List, "", "")
+            Dim Found As New List(Of Control) From {Print}, i As Integer
+            While i < Found.Count : Found.AddRange(Found(i).Controls.Cast(Of Control)) : i += 1 : End While
+            Assert.Contains("Note: توجه: واحدها به «عدد» است ", Found.OfType(Of TextBox).SelectMany(Function(t) t.Lines))
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("IR820540102680020817909002", 5)>
     <InlineData(" ir820540102680020817909002 ", 5)>
