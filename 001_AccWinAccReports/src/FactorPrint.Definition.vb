@@ -57,7 +57,7 @@ Partial Public Class FactorPrint
         ''' set.
         ''' </summary>
         ShowBuyer = ShowBuyerName Or ShowBuyerFinancialCode Or ShowBuyerAddress Or  ShowBuyerTel Or ShowBuyerFax Or ShowBuyerEmail Or ShowBuyerWeb Or ShowBuyerShenas Or ShowBuyerPosti
-        ShowCode = 2 ^ 24
+        ShowCode = 2 ^ 1
         ShowUnit2 = 2 ^ 25
         ShowAlphabetRial = 2 ^ 26
     End Enum

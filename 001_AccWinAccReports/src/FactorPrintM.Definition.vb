@@ -415,7 +415,7 @@ Partial Public Class FactorPrintM
 
 
 
-        ShowCode = 16777216
+        ShowCode = 2
         ShowUnit2 = 33554432
         ShowAlphabetRial = 67108864
     End Enum
