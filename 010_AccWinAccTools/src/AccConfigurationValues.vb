@@ -66,8 +66,17 @@ Partial Public Class AccConfigurationValues
         Return p.DecryptData(Value)
     End Function
 #Region "Warehouse"
+    ''' <summary>
+    ''' The fixed in account whose FixedInWare setting names this warehouse; an empty account when
+    ''' none does.
+    ''' </summary>
     Public Shared Function GetFixedInAccount(WareNum As Integer) As Account
-        Return SharedData.AppConfig.Warehouse.FixedInAccount1
+        With SharedData.AppConfig.Warehouse
+            If WareNum = .FixedInWare1 Then Return .FixedInAccount1
+            If WareNum = .FixedInWare2 Then Return .FixedInAccount2
+            If WareNum = .FixedInWare3 Then Return .FixedInAccount3
+        End With
+        Return Nothing
     End Function
 #End Region
 

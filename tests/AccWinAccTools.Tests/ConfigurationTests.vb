@@ -89,6 +89,17 @@ Public Class ConfigurationTests
         Assert.EndsWith("\Acc.mdf", b.AttachDBFilename)
         SharedData.CurDBFilename = ""
     End Sub
+
+    <Fact>
+    Public Sub EachWarehouseGetsTheFixedInAccountSetForIt()
+        SharedData.AppConfig = New AccConfigurationValues
+        With SharedData.AppConfig.Warehouse
+            .FixedInWare1 = 1 : .FixedInAccount1.StringValue = "3"
+            .FixedInWare2 = 2 : .FixedInAccount2.StringValue = "5"
+        End With
+        Assert.Equal(3L, AccConfigurationValues.GetFixedInAccount(1).TotalID)
+        Assert.Equal(5L, AccConfigurationValues.GetFixedInAccount(2).TotalID)
+    End Sub
 End Class
 
 Public Class SettingsReadTests
