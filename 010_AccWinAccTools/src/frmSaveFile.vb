@@ -111,6 +111,17 @@ Public Class frmSaveFile
         lvFiles.ListViewItemSorter = New ListViewItemComparer(e.Column, sortAscending)
     End Sub
     Private Function CanSaveFile() As Boolean
+        If ValidateNames AndAlso txtName.Text.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
+            MessageBox.Show("نام فایل نامعتبر است!", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End If
+
+        ' DefaultExt is appended as is, so it needs its dot: "report" with ".txt" gives
+        ' "report.txt". This runs before the checks below, which therefore see the name as saved.
+        If AddExtension AndAlso Not Path.HasExtension(txtName.Text) AndAlso Not String.IsNullOrEmpty(DefaultExt) Then
+            txtName.Text &= DefaultExt
+        End If
+
         ' With no node selected, the name is taken relative to InitialDirectory.
         Dim selectedPath As String = If(tvFolders.SelectedNode?.Tag?.ToString(), InitialDirectory)
         Dim fullPath As String = Path.Combine(selectedPath, txtName.Text)
@@ -125,17 +136,6 @@ Public Class frmSaveFile
             If result = DialogResult.No Then
                 Return False
             End If
-        End If
-
-        If ValidateNames AndAlso txtName.Text.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
-            MessageBox.Show("نام فایل نامعتبر است!", "خطا", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Return False
-        End If
-
-        ' DefaultExt is appended as is, so it needs its dot: "report" with ".txt" gives
-        ' "report.txt". This runs after the checks above, which therefore see the name as typed.
-        If AddExtension AndAlso Not Path.HasExtension(txtName.Text) AndAlso Not String.IsNullOrEmpty(DefaultExt) Then
-            txtName.Text &= DefaultExt
         End If
 
         Return True

@@ -50,6 +50,27 @@ Public Class FormTests
         Assert.Empty(failures)
     End Sub
 
+    <Fact>
+    Public Sub SaveDialogAsksBeforeOverwritingTheNameWithItsDefaultExtension()
+        Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath, "SaveFile" & Process.GetCurrentProcess.Id)).FullName
+        IO.File.WriteAllText(IO.Path.Combine(dir, "report.txt"), "data")
+        Dim asked As Boolean = False
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                        If f.Modal Then asked = True : f.Close()
+                                    Next
+                                End Sub
+        Using d As New frmSaveFile With {.InitialDirectory = dir, .DefaultExt = ".txt"}
+            GetType(frmSaveFile).GetField("txtName", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d).Text = "report"
+            closer.Start()
+            GetType(frmSaveFile).GetMethod("CanSaveFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(d, Nothing)
+            closer.Stop()
+        End Using
+        IO.Directory.Delete(dir, True)
+        Assert.True(asked)
+    End Sub
+
     ''' <summary>Creates a form as its callers do.</summary>
     Private Shared Function Create(t As Type) As Form
         If t Is GetType(AccCodeDescriptionSelect) Then Return New AccCodeDescriptionSelect(New AccWinData.dsApplication.CodeDescriptionDataTable)
