@@ -369,6 +369,11 @@ Partial Public Class SellFactor
                         rowSecUser.UserName = Tn
                     End If
                 Next
+                Using da As New SqlDataAdapter("SELECT * FROM SecUser", cn)
+                    Using cb As New SqlCommandBuilder(da)
+                        da.Update(dsN.SecUser)
+                    End Using
+                End Using
             Finally
                 ' The connection is closed even when the load throws.
                 cn.Close()

@@ -7,7 +7,7 @@ Imports AccWin.AccReports
 ''' Sales orders of a company database made on the stand-in. Goods 31 has a permit (مجوز) "7" of
 ''' 100 in warehouse form 1 of today, drawn on by order 1 (requested 10, ControlA) and order 2
 ''' (ControlC, two trucks of 4 and 6). Cottage "C1" of a ship weighs 500 and has no orders. A
-''' national card is named "مهدی" in the Persian letters.
+''' national card and a user are named "مهدی" in the Persian letters.
 ''' </summary>
 Public Class SellFactorTests
     Inherits ReportCompany
@@ -24,6 +24,7 @@ Public Class SellFactorTests
             "INSERT INTO AccSellFactorTrucks (SellFactorID, Weigh) VALUES (@F, 4), (@F, 6);" &
             "INSERT INTO AccSellFactorShip (Cottage, VaznCottage) VALUES (N'C1', 500);" &
             "INSERT INTO MelliCards (Name, NameNoSpace) VALUES (N'مهدی', N'مهدی');" &
+            "INSERT INTO SecUser (UserName, Name, Family) VALUES (N'مهدی', N'مهدی', N'مهدی');" &
             "SELECT @X, @P", New SqlParameter("@Today", Today))
         Goods = Account(CLng(Selected(0)), 0, "31", "گندم", 4)
         SharedData.AppConfig.Company.SellFactor.UnitMultiply = 1
@@ -59,6 +60,17 @@ Public Class SellFactorTests
         Using Cmd As New SqlCommand("SELECT Name + N' ' + NameNoSpace FROM MelliCards", PublicValues.GetConnection())
             Cmd.Connection.Open()
             Assert.Equal("مهدي مهدي", CStr(Cmd.ExecuteScalar))
+            Cmd.Connection.Close()
+        End Using
+    End Sub
+
+    ''' <summary>The users' names are saved in the standard letters.</summary>
+    <Fact>
+    Public Sub UserNamesAreSavedStandard()
+        SellFactor.UserStandardTexts()
+        Using Cmd As New SqlCommand("SELECT UserName + N' ' + Name + N' ' + Family FROM SecUser WHERE Family <> N''", PublicValues.GetConnection())
+            Cmd.Connection.Open()
+            Assert.Equal("مهدي مهدي مهدي", CStr(Cmd.ExecuteScalar))
             Cmd.Connection.Close()
         End Using
     End Sub
