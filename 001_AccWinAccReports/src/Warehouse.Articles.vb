@@ -523,11 +523,6 @@ Partial Public Class Warehouse
       itemRow.Project = Row.Project
       Rs.AddAccDocItemRow(itemRow)
 
-      itemRow.TotalID = AppConfig.Warehouse.HamlAccount.TotalID
-      itemRow.ControlID = AppConfig.Warehouse.HamlAccount.ControlID
-      itemRow.DetailID1 = AppConfig.Warehouse.HamlAccount.DetailID1
-      itemRow.DetailID2 = AppConfig.Warehouse.HamlAccount.DetailID2
-
       Return Rs
 
    End Function
@@ -605,9 +600,9 @@ Partial Public Class Warehouse
          DocDescription = GenerateDocDescription(Row, Type, "بابت مالیات و عوارض ")
 
          For Each tr As AccWinData.dsDoc.AccWarehouseDetailsRow In Row.GetAccWarehouseDetailsRows
-            ' This total covers every detail row's Maliat without the null or positive filter used
-            ' for the credit lines below.
-            CreditVal += tr.Maliat
+            ' This total covers the same rows as the credit lines below: null, zero or negative
+            ' tax amounts are left out.
+            If Not tr.IsMaliatNull AndAlso tr.Maliat > 0 Then CreditVal += tr.Maliat
          Next
 
          itemRow = Rs.NewAccDocItemRow

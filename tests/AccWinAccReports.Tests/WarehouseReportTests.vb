@@ -163,4 +163,39 @@ Public Class WarehouseReportTests
         Part(Of Object)(Show, "btnRefresh").PerformClick()
         Assert.Equal(3.5D, Part(Of DorraTia.AccRialLabel)(Show, "lblCountSum").Value)
     End Sub
+
+    ''' <summary>A form of today in memory, whose detail lines carry the given freight (Haml) or tax (Maliat).</summary>
+    Private Shared Function WareForm(ByVal Column As String, ParamArray Amounts As Object()) As AccWinData.dsDoc.AccWarehouseRow
+        Dim ds As New AccWinData.dsDoc With {.EnforceConstraints = False}
+        Dim w = ds.AccWarehouse.NewAccWarehouseRow
+        w._Date = Today : w.WarehouseID = 1 : w.CostCenter = 0 : w.Project = 0
+        ds.AccWarehouse.AddAccWarehouseRow(w)
+        For Each a In Amounts
+            Dim d = ds.AccWarehouseDetails.NewAccWarehouseDetailsRow
+            d.WarehouseID = w.ID : d(Column) = a
+            ds.AccWarehouseDetails.AddAccWarehouseDetailsRow(d)
+        Next
+        Return w
+    End Function
+
+    ''' <summary>The freight's credit line goes to the account the form names for it.</summary>
+    <Fact>
+    Public Sub FreightCreditTakesTheFormsAccount()
+        Dim w = WareForm("Haml", 50D)
+        w.HamlAndOther = 50 : w.HamlDocCreditTotalID = 7
+        Using Ware As New Warehouse
+            Assert.Equal(7L, Ware.GenerateHamlArticle2(w, AccTypes.WarehouseType.PurchaseFactor, 0).Single(Function(r) r.Credit > 0).TotalID)
+        End Using
+    End Sub
+
+    ''' <summary>The tax lines of an issue with a line of no tax balance: 100 debit, 100 credit.</summary>
+    <Fact>
+    Public Sub IssueTaxLinesBalance()
+        Using Ware As New Warehouse
+            Dim w = WareForm("Maliat", 100D, DBNull.Value)
+            w.MaliatDocCreditTotalID = 9
+            Dim Rs = Ware.GenerateMaliatArticle(w, AccTypes.WarehouseType.OutWarehouseDocument, 0)
+            Assert.Equal({100D, 100D}, {Rs.Sum(Function(r) r.Debit), Rs.Sum(Function(r) r.Credit)})
+        End Using
+    End Sub
 End Class
