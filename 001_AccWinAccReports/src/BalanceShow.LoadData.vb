@@ -612,8 +612,8 @@ Partial Public Class BalanceShow
             Dim i As Integer = 0
 
             ' Duplicate codes are merged only if they sit next to each other, so this relies
-            ' on the AccCode sort set just above. Credit and Debit are summed and the
-            ' remainders recomputed; FirstDebit and FirstCredit keep the first row's values.
+            ' on the AccCode sort set just above. Credit, Debit, FirstDebit and FirstCredit are
+            ' summed and the remainders recomputed from the opening and period figures.
             ' Removing row2 shrinks the view, so count is lowered to keep i + 1 inside it.
             Do While i < count
                 Dim row As AccBalanceReportRow = dsMain.AccBalanceReport.DefaultView(i).Row
@@ -621,13 +621,15 @@ Partial Public Class BalanceShow
                 If row.AccCode.Trim = row2.AccCode.Trim Then
                     row.Credit += row2.Credit
                     row.Debit += row2.Debit
+                    row.FirstDebit += row2.FirstDebit
+                    row.FirstCredit += row2.FirstCredit
                     ' Worked example: Debit 500 and Credit 300 give RemDebit 200 and RemCredit
                     ' 0. Equal totals take the Else branch and leave both remainders at 0.
-                    If row.Credit > row.Debit Then
-                        row.RemCredit = row.Credit - row.Debit
+                    If row.Credit + row.FirstCredit > row.Debit + row.FirstDebit Then
+                        row.RemCredit = row.Credit + row.FirstCredit - row.Debit - row.FirstDebit
                         row.RemDebit = 0
                     Else
-                        row.RemDebit = row.Debit - row.Credit
+                        row.RemDebit = row.Debit + row.FirstDebit - row.Credit - row.FirstCredit
                         row.RemCredit = 0
                     End If
                     dsMain.AccBalanceReport.RemoveAccBalanceReportRow(row2)
