@@ -116,7 +116,7 @@ Partial Public Class ChartType1
         End If
     End Sub
 
-    Private Sub miLegendBorderWidthValue_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub miLegendBorderWidthValue_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miLegendBorderWidthValue.TextChanged
         If Not IsNumeric(miLegendBorderWidthValue.Text) Then
             If miLegendBorderWidthValue.Text.Trim.Length > 0 Then DalsaTor.Show(MsgNumber)
         Else

@@ -83,4 +83,20 @@ Public Class ChartType1Tests
             Assert.Equal("Costs 1397", c.Title)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub WidthAndShadowBoxesTakeADecimalValue()
+        Dim c As New ChartType1
+        Using f = Host(c)
+            Dim Chart = Find(Of Chart)(c, "Chart1")
+            DirectCast(MenuItem(c, "miLegendBorderWidthValue"), ToolStripTextBox).Text = "2.6"
+            Assert.Equal(3, Chart.Legends(0).BorderWidth)
+            DirectCast(MenuItem(c, "miTitleBorderWidthValue"), ToolStripTextBox).Text = "2.6"
+            Assert.Equal(3, Chart.Titles(0).BorderWidth)
+            DirectCast(MenuItem(c, "miLegendShadowDistValue"), ToolStripTextBox).Text = "7.2"
+            Assert.Equal(7, Chart.Legends(0).ShadowOffset)
+            DirectCast(MenuItem(c, "miTitleShadowDistValue"), ToolStripTextBox).Text = "7.2"
+            Assert.Equal(7, Chart.Titles(0).ShadowOffset)
+        End Using
+    End Sub
 End Class
