@@ -59,17 +59,17 @@ Public Class Orders
         Try
             Conn.Open()
             ' The overload takes this second argument as the ControlID whose details are searched.
-            OrderDetailID1 = Tools.FindAccListRow(Conn, OrderCode, OrderTotalID)
+            OrderDetailID1 = Tools.FindAccListRow(Conn, OrderCode, OrderControlID)
             If OrderDetailID1 <= 0L Then
                 ErrCode = 1002
                 Return OrderID
             End If
-            SellerDetailID1 = Tools.FindAccListRow(Conn, SellerCode, SellerTotalID)
+            SellerDetailID1 = Tools.FindAccListRow(Conn, SellerCode, SellerControlID)
             If SellerDetailID1 <= 0L Then
                 ErrCode = 1003
                 Return OrderID
             End If
-            BuyerDetailID1 = Tools.FindAccListRow(Conn, BuyerCode, BuyerTotalID)
+            BuyerDetailID1 = Tools.FindAccListRow(Conn, BuyerCode, BuyerControlID)
             If BuyerDetailID1 <= 0L Then
                 ErrCode = 1004
                 Return OrderID
