@@ -74,13 +74,16 @@ Public Class Orders
                 ErrCode = 1004
                 Return OrderID
             End If
-            ' A failed lookup returns -1, so the sum is 0. An empty table gives number 1.
-            Dim SellFactorNumber As Long = Tools.GetLasSellFactorNumber(Conn) + 1L
+            ' A failed lookup returns -1, so the sum is 0. An empty table gives number 1. The number is
+            ' read in the transaction that writes the invoice, so a second order waits for it.
+            Dim Tran As SqlTransaction = Conn.BeginTransaction()
+            Command.Transaction = Tran
+            Dim SellFactorNumber As Long = Tools.GetLasSellFactorNumber(Conn, Tran) + 1L
             If SellFactorNumber = 0L Then
                 ErrCode = 1005
                 Return OrderID
             End If
-            Dim SellFactorUnit As Long = Tools.GetSellFactorRequestUnit(Conn)
+            Dim SellFactorUnit As Long = Tools.GetSellFactorRequestUnit(Conn, Tran)
             ' Only zero is rejected here.
             If SellFactorUnit = 0L Then
                 ErrCode = 1006
@@ -117,6 +120,7 @@ Public Class Orders
                     ' its original values. The computed number and unit are used only on insert.
                     Command.CommandText = "update AccSellFactor set" & " OrderDate=@OrderDate" & ", OrderTotalID=" & OrderTotalID & ", OrderControlID=" & OrderControlID & ", OrderDetailID1=" & OrderDetailID1 & ", OrderDetailID2=0" & ", Type=0" & ", Source=@Source" & ", BuyerTotalID=" & BuyerTotalID & ", BuyerControlID=" & BuyerControlID & ", BuyerDetailID1=" & BuyerDetailID1 & ", BuyerDetailID2=0" & ", SellerTotalID=" & SellerTotalID & ", SellerControlID=" & SellerControlID & ", SellerDetailID1=" & SellerDetailID1 & ", SellerDetailID2=0" & ", Request=@Request" & ", RequestText=@RequestText" & ", ControlA=1" & ", ControlB=0" & ", ControlC=0" & ", ControlD=0" & ", SellType=" & SellType & ", SellTime=" & SellTime & ", SellPrice=@SellPrice" & ", BuyType=" & BuyType & ", BuyTime=" & BuyTime & ", BuyPrice=@BuyPrice" & ", City=@City, Destination=@Destination, Address=@Address" & ", Description=@Description" & ", Trailer=" & IIf(Trailer, 1, 0) & ", MelliCode=@MelliCode" & ", Tel=@Tel" & ", PostalCode=@PostalCode" & " Where ID = " & OrderID
                     Command.ExecuteNonQuery()
+                    Tran.Commit()
                 Else
                     Command.CommandText = "insert into AccSellFactor" &
                         "(Number, OrderDate, OrderTotalID, OrderControlID, OrderDetailID1, OrderDetailID2, Type, Source, BuyerTotalID, BuyerControlID, BuyerDetailID1, BuyerDetailID2, SellerTotalID, SellerControlID, SellerDetailID1, SellerDetailID2" &
@@ -126,6 +130,7 @@ Public Class Orders
                         ", 0, 0, 1, 0, 0, 1, @MelliCode, @Tel, 0, 0, GetDate(), 0" &
                         ", '', 0, GetDate(), 0, 0, 0, 0, @PostalCode, '', 0, '', 0, 0, GetDate(), 0, GetDate()); select SCOPE_IDENTITY()"
                     Scalar = Command.ExecuteScalar()
+                    Tran.Commit()
                     If Scalar Is DBNull.Value Then
                         ErrCode = 1008
                         Return OrderID

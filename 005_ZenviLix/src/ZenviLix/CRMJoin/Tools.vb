@@ -76,13 +76,13 @@ Public Class Tools
     ''' Returns the highest existing invoice number, or -1 on error. An empty table makes
     ''' ExecuteScalar return Nothing, which converts to 0, the same as a null Number.
     ''' </summary>
-    Public Shared Function GetLasSellFactorNumber(ByRef Conn As SqlConnection) As Long
-        Dim Command As SqlCommand = New SqlCommand("", Conn)
+    Public Shared Function GetLasSellFactorNumber(ByRef Conn As SqlConnection, Optional ByVal Tran As SqlTransaction = Nothing) As Long
+        Dim Command As SqlCommand = New SqlCommand("", Conn, Tran)
         Command.CommandTimeout = Command.Connection.ConnectionTimeout
         Try
-            ' With nolock the read does not wait on locks, so rows from uncommitted transactions
-            ' are counted.
-            Command.CommandText = "select top 1 Number from AccSellFactor with(nolock) order by Number desc"
+            ' The locks are held until the caller's transaction ends, so another order waits here
+            ' and then reads the number this one wrote.
+            Command.CommandText = "select top 1 Number from AccSellFactor with(updlock, holdlock) order by Number desc"
             Dim Val = Command.ExecuteScalar()
             If Val Is DBNull.Value Then
                 Return 0L
@@ -99,8 +99,8 @@ Public Class Tools
     ''' <summary>
     ''' Reads the request unit setting. A null or missing row gives 0 and an error gives -1.
     ''' </summary>
-    Public Shared Function GetSellFactorRequestUnit(ByRef Conn As SqlConnection) As Long
-        Dim Command As SqlCommand = New SqlCommand("", Conn)
+    Public Shared Function GetSellFactorRequestUnit(ByRef Conn As SqlConnection, Optional ByVal Tran As SqlTransaction = Nothing) As Long
+        Dim Command As SqlCommand = New SqlCommand("", Conn, Tran)
         Command.CommandTimeout = Command.Connection.ConnectionTimeout
         Try
             Command.CommandText = "select TheValue  from AppSetting where Name = 'Company.SellFactor.Unit'"
