@@ -57,4 +57,12 @@ Public Class OrdersTests
         Assert.Equal(1001, Err)
         Assert.Equal(Count, Db.Scalar("SELECT COUNT(*) FROM AccSellFactor"))
     End Sub
+
+    <Fact>
+    Public Sub ACodeWhoseControlIsMissingIsNotFound()
+        Using Conn As New SqlClient.SqlConnection(Db.ConnStr)
+            Conn.Open()
+            Assert.False(CRMJoin.Tools.FindAccListRow(Conn, "1-99", 0, 0, 0, 0))
+        End Using
+    End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class Tools
                                           ByRef DetailID1 As Long,
                                           ByRef DetailID2 As Long) As Boolean
         ' "10-20-30" gives three parts and sets TotalID, ControlID and DetailID1, leaving
-        ' DetailID2 as passed. A two-part code sets only TotalID.
+        ' DetailID2 as passed. A two-part code sets TotalID and ControlID.
         Dim CodeParts() As String = Code.Split("-"c)
         Dim Command As SqlCommand = New SqlCommand("", Conn)
         Command.CommandTimeout = Command.Connection.ConnectionTimeout
@@ -30,7 +30,7 @@ Public Class Tools
                 Else
                     ' The scalar converts implicitly to Long.
                     TotalID = Val
-                    If CodeParts.Length > 2 Then
+                    If CodeParts.Length > 1 Then
                         ' The parent ID is inlined as a number read from the database. Only the
                         ' code text goes in as a parameter.
                         Command.CommandText = "select ID from AccControl where ID in (select ControlID from AccTotalControl where TotalID=" & TotalID & ") and Code=@ControlCode"
