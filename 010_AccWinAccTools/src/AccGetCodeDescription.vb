@@ -279,6 +279,13 @@ Partial Public Class AccGetCodeDescription
     ''' code is typed.
     ''' </summary>
     Private Sub lblCode_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles lblCode.Validating
+        ' The selection lives on the pop-up, so it is made here if the list was never opened. A
+        ' typed code drops the earlier row first, because a code that finds no row leaves it as
+        ' it was.
+        If (txtTitle.frmSelect Is Nothing) OrElse txtTitle.frmSelect.IsDisposed Then
+            txtTitle.frmSelect = New AccCodeDescriptionSelect(txtTitle.DataSource)
+        End If
+        If lblCode.Text.Trim <> String.Empty Then txtTitle.SelectedRow = Nothing
         txtTitle.SetSelectedRow(lblCode.Text.Trim)
         If txtTitle.SelectedRow Is Nothing Then
             e.Cancel = True

@@ -97,4 +97,27 @@ Public Class AccControlTests
             End Using
         Next
     End Sub
+
+    ''' <summary>
+    ''' Leaving the code box takes a known code before the list was ever opened; an unknown code
+    ''' drops the earlier account and keeps focus there.
+    ''' </summary>
+    <Fact>
+    Public Sub CodeBoxTakesKnownCodesAndRefusesUnknownOnes()
+        Using Host As New Form, Box As New AccGetCodeDescription
+            Box.txtTitle.DataSource = Codes()
+            Host.Controls.Add(Box)
+            Host.Show()
+            Dim LeaveCode = Function(Code As String) As Boolean
+                                Dim e As New CancelEventArgs
+                                Box.lblCode.Text = Code
+                                GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Box.lblCode, {e})
+                                Return e.Cancel
+                            End Function
+            Assert.False(LeaveCode("20"))
+            Assert.Equal("b", Box.SelectedRow("Title"))
+            Assert.True(LeaveCode("99"))
+            Assert.Null(Box.SelectedRow)
+        End Using
+    End Sub
 End Class
