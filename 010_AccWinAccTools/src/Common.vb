@@ -2167,58 +2167,58 @@ Public Class Common
 
             WaitMessage.Show("حذف اطلاعات حساب‌های موجود", "")
 
-            ' Existing rows of every account table are deleted whatever the Imp flags say. Link
-            ' and info tables go first, then the main tables, and each identity is reseeded
-            ' afterwards.
-            If SharedData.dsoAccounts.AccPersonInfo.Count > 0 Then
+            ' Existing rows of an account table are deleted only when its Imp flags say it is
+            ' saved again below. Link and info tables go first, then the main tables, and each
+            ' identity is reseeded afterwards.
+            If ImpPersonInfo AndAlso SharedData.dsoAccounts.AccPersonInfo.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccPersonInfo)
                 SharedData.daPersonInfo.Update(SharedData.dsoAccounts.AccPersonInfo)
                 ResetTableSEED(SharedData.dsoAccounts.AccPersonInfo.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccWarehouseInfo.Count > 0 Then
+            If ImpWarehouseInfo AndAlso SharedData.dsoAccounts.AccWarehouseInfo.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccWarehouseInfo)
                 SharedData.daWarehouseInfo.Update(SharedData.dsoAccounts.AccWarehouseInfo)
                 ResetTableSEED(SharedData.dsoAccounts.AccWarehouseInfo.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccTotalControl.Count > 0 Then
+            If ImpTotal AndAlso ImpControl AndAlso SharedData.dsoAccounts.AccTotalControl.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccTotalControl)
                 SharedData.daTotalControl.Update(SharedData.dsoAccounts.AccTotalControl)
                 ResetTableSEED(SharedData.dsoAccounts.AccTotalControl.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccControlDetail.Count > 0 Then
+            If ImpControl AndAlso ImpDetail AndAlso SharedData.dsoAccounts.AccControlDetail.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccControlDetail)
                 SharedData.daControlDetail.Update(SharedData.dsoAccounts.AccControlDetail)
                 ResetTableSEED(SharedData.dsoAccounts.AccControlDetail.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccDetailDetail.Count > 0 Then
+            If ImpDetail AndAlso SharedData.dsoAccounts.AccDetailDetail.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccDetailDetail)
                 SharedData.daDetailDetail.Update(SharedData.dsoAccounts.AccDetailDetail)
                 ResetTableSEED(SharedData.dsoAccounts.AccDetailDetail.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccTotal.Count > 0 Then
+            If ImpTotal AndAlso SharedData.dsoAccounts.AccTotal.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccTotal)
                 SharedData.daTotal.Update(SharedData.dsoAccounts.AccTotal)
                 ResetTableSEED(SharedData.dsoAccounts.AccTotal.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccControl.Count > 0 Then
+            If ImpControl AndAlso SharedData.dsoAccounts.AccControl.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccControl)
                 SharedData.daControl.Update(SharedData.dsoAccounts.AccControl)
                 ResetTableSEED(SharedData.dsoAccounts.AccControl.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccDetail.Count > 0 Then
+            If ImpDetail AndAlso SharedData.dsoAccounts.AccDetail.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccDetail)
                 SharedData.daDetail.Update(SharedData.dsoAccounts.AccDetail)
                 ResetTableSEED(SharedData.dsoAccounts.AccDetail.TableName)
             End If
 
-            If SharedData.dsoAccounts.AccCommittee.Count > 0 Then
+            If ImpCommittee AndAlso SharedData.dsoAccounts.AccCommittee.Count > 0 Then
                 DeleteTable(SharedData.dsoAccounts.AccCommittee)
                 SharedData.daCommittee.Update(SharedData.dsoAccounts.AccCommittee)
                 ResetTableSEED(SharedData.dsoAccounts.AccCommittee.TableName)

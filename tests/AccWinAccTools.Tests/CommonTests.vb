@@ -104,4 +104,27 @@ Public Class CommonTests
         End Try
         Assert.Equal(1, Notices)
     End Sub
+
+    ''' <summary>
+    ''' Importing person info only leaves the existing accounts in place.
+    ''' </summary>
+    <Fact>
+    Public Sub ImportingPersonInfoOnlyKeepsTheAccounts()
+        Using Db As New CompanyDatabase, Cmd As New SqlClient.SqlCommand("INSERT INTO AccTotal (Code, Title) VALUES ('1', 'Cash')", SharedData.MainConnection)
+            SharedData.MainConnection.Open()
+            Cmd.ExecuteNonQuery()
+            SharedData.MainConnection.Close()
+            SharedData.dsoAccounts.Clear()
+            SharedData.daTotal = New SqlClient.SqlDataAdapter("SELECT * FROM AccTotal", SharedData.MainConnection)
+            SharedData.daPersonInfo = New SqlClient.SqlDataAdapter("SELECT * FROM AccPersonInfo", SharedData.MainConnection)
+            Dim Builders = {New SqlClient.SqlCommandBuilder(SharedData.daTotal), New SqlClient.SqlCommandBuilder(SharedData.daPersonInfo)}
+            SharedData.daTotal.Fill(SharedData.dsoAccounts.AccTotal)
+            Dim FileName = IO.Path.GetTempFileName
+            IO.File.WriteAllText(FileName, String.Concat({"AccCommittee", "AccTotal", "AccControl", "AccDetail", "AccTotalControl", "AccControlDetail", "AccDetailDetail", "AccPersonInfo", "AccWarehouseInfo"}.Select(Function(T) T & ",0" & vbCrLf & vbCrLf)), System.Text.Encoding.Unicode)
+            Assert.True(Common.ImportAccounts(FileName, False, False, False, False, True, False))
+            Dim Kept As New DataTable
+            SharedData.daTotal.Fill(Kept)
+            Assert.Equal(1, Kept.Rows.Count)
+        End Using
+    End Sub
 End Class
