@@ -153,7 +153,7 @@ Partial Public Class POSForm
                     ' Drops the remainder, so 12,345 becomes 12,000.
                     Payable -= (Payable Mod 10 ^ SharedData.AppConfig.POS.HundredValue)
                 Else
-                    Payable = Payable - Math.Round(Payable, -SharedData.AppConfig.POS.HundredValue, MidpointRounding.ToEven)
+                    Payable = Math.Round(Payable / CDec(10 ^ SharedData.AppConfig.POS.HundredValue), MidpointRounding.ToEven) * CDec(10 ^ SharedData.AppConfig.POS.HundredValue)
                 End If
                 ' The discount takes up the difference, so total minus discount equals the rounded
                 ' payable. Total 12,345 with no discount gets a discount of 345.
