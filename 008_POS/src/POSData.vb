@@ -1448,13 +1448,12 @@ Public Class POSData
                         Return False
                     End If
 
-                    DocSave(ds, False, True)
-                    Return True
+                    Return DocSave(ds, False, True)
 
                 Catch ex As Exception
                     Common.ReportErrors(ex, "", True)
                     azExceptionShow.Show(ex, "", "")
-                    Return True
+                    Return False
                 End Try
 
 
@@ -1523,13 +1522,12 @@ Public Class POSData
                         DocSave(ds, False, True)
                         Return False
                     End If
-                    DocSave(ds, False, True)
-                    Return True
+                    Return DocSave(ds, False, True)
 
                 Catch ex As Exception
                     Common.ReportErrors(ex, "", True)
                     azExceptionShow.Show(ex, "", "")
-                    Return True
+                    Return False
                 End Try
 
 
@@ -1656,13 +1654,12 @@ Public Class POSData
                     End With
             End Select
 
-            DocSave(ds, False, True)
-            Return True
+            Return DocSave(ds, False, True)
 
         Catch ex As Exception
             Common.ReportErrors(ex, "", True)
             azExceptionShow.Show(ex, "", "")
-            Return True
+            Return False
         End Try
     End Function
 

@@ -102,6 +102,21 @@ Public Class POSShiftTests
     End Sub
 
     ''' <summary>
+    ''' The shift's voucher of a sale of a good this program's account lists don't hold fails, and
+    ''' says so: it is not reported as made.
+    ''' </summary>
+    <Theory, InlineData(AccConfigurationValues.WarehouseDocGenerationTypes.Detailed), InlineData(AccConfigurationValues.WarehouseDocGenerationTypes.Grouped)>
+    Public Sub ShiftVoucherThatFailsIsNotReportedAsMade(Kind As AccConfigurationValues.WarehouseDocGenerationTypes)
+        Acc("چاي") = New AccConfigurationValues.Account With {.TotalID = Acc("برنج").TotalID, .ControlID = 999}
+        Sale("چاي", 1, 1000)
+        Using D As New Dialogs, Data As New POSData
+            Dim ds As New dsPOS
+            Data.FillForCash(ds)
+            Assert.False(Data.CreateArticle(Kind, 1, ds))
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A credit sale entered at the cash desk is posted once: after the end of the shift the
     ''' credit box is back at zero, so ending the shift again records no second credit row.
     ''' </summary>
