@@ -1422,9 +1422,9 @@ Public Class POSData
                     If PayCash + Paypos + PayDiscont <> PaymentSellBuy Then
                         PayDiscont = PaymentSellBuy - PayCash - Paypos
                     End If
-                    If PayDiscont > 0 Then
+                    If PayDiscont <> 0 Then
                         With SharedData.AppConfig.POS.DiscontAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, IIf(PayDiscont > 0, 0, PayDiscont), IIf(PayDiscont > 0, PayDiscont, 0), ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, IIf(PayDiscont > 0, 0, -PayDiscont), IIf(PayDiscont > 0, PayDiscont, 0), ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If
@@ -1496,9 +1496,9 @@ Public Class POSData
                         Paycredit += mainrw.Discont
                     Next
 
-                    If Paycredit > 0 Then
+                    If Paycredit <> 0 Then
                         With SharedData.AppConfig.POS.DiscontAccount
-                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, 0, Paycredit, ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
+                            DocItemRow = ds.AccDocItem.AddAccDocItemRow(ds.AccDocHeader.FindByID(DocHeaderID), .TotalID, .ControlID, .DetailID1, .DetailID2, IIf(Paycredit > 0, 0, -Paycredit), IIf(Paycredit > 0, Paycredit, 0), ItemDescription, GetDocItemCount(DocNum) + 1, DocItemRow.RelationID, Now(), PublicValues.CurUser.ID, 0, 14, 0, 0)
                         End With
 
                     End If

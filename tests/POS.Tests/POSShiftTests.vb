@@ -102,6 +102,27 @@ Public Class POSShiftTests
     End Sub
 
     ''' <summary>
+    ''' A sale rounded up to the thousand (66,600 paid as 67,000, a discount of -400) credits the
+    ''' 400 to the discount account, so the shift's voucher balances.
+    ''' </summary>
+    <Theory, InlineData(AccConfigurationValues.WarehouseDocGenerationTypes.Detailed), InlineData(AccConfigurationValues.WarehouseDocGenerationTypes.Grouped)>
+    Public Sub SaleRoundedUpCreditsTheDiscountAccount(Kind As AccConfigurationValues.WarehouseDocGenerationTypes)
+        Sale("برنج", 1, 12500, "روغن", 1, 54100)
+        Db.Run("UPDATE POSMain SET PayCash = 67000, Discont = -400")
+        SharedData.AppConfig.POS.DocGeneration = Kind
+        Try
+            Using D As New Dialogs, Cash As New POSCash
+                Cash.Show()
+                Application.DoEvents()
+                POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
+            End Using
+        Finally
+            SharedData.AppConfig.POS.DocGeneration = AccConfigurationValues.WarehouseDocGenerationTypes.Detailed
+        End Try
+        Assert.Equal({"برنج: 0/12500", "تخفيف: 0/400", "روغن: 0/54100", "صندوق: 67000/0"}, Lines("فروشگاه: بابت فروش صندوق"))
+    End Sub
+
+    ''' <summary>
     ''' The shift's voucher of a sale of a good this program's account lists don't hold fails, and
     ''' says so: it is not reported as made.
     ''' </summary>
