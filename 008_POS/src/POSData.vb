@@ -1378,6 +1378,8 @@ Public Class POSData
                     Next
                     For Each drv As DataRowView In ds.POSDetail.DefaultView
                         Dim dr As dsPOS.POSDetailRow = drv.Row
+                        ' A returned line (Status 1) is no part of the sale: the sales screen leaves it out of its sums.
+                        If dr.Status = 1 Then Continue For
                         PaymentSellBuy += dr.TotalPrice
                         Dim RelationID As Integer = GetMaxRelationID(DocHeaderID) + 1
                         Dim r() As dsPOS.AccDocItemRow
@@ -1471,6 +1473,7 @@ Public Class POSData
                     Dim mainrw As dsPOS.POSMainRow
                     For Each drv As DataRowView In ds.POSDetail.DefaultView
                         Dim dr As dsPOS.POSDetailRow = drv.Row
+                        If dr.Status = 1 Then Continue For
                         If Not dr.POSMainRow.IsDocHeaderIDNull Then
                             dr.POSMainRow.SetDocHeaderIDNull()
 

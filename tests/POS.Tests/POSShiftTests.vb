@@ -101,6 +101,21 @@ Public Class POSShiftTests
         Assert.Equal({"برنج: 0/75000", "تخفيف: 300/0", "روغن: 0/162300", "صندوق: 237000/0"}, Lines("فروشگاه: بابت فروش صندوق"))
     End Sub
 
+    ''' <summary>Ends the drawer's shift at the cash desk, vouchers made by Kind, Credit typed as sold on credit.</summary>
+    Private Sub EndShift(Kind As AccConfigurationValues.WarehouseDocGenerationTypes, Optional Credit As Decimal = 0)
+        SharedData.AppConfig.POS.DocGeneration = Kind
+        Try
+            Using D As New Dialogs, Cash As New POSCash
+                Cash.Show()
+                Application.DoEvents()
+                POSTests.Part(Of DorraTia.AccNumber)(Cash, "txtPayCredit").Value = Credit
+                POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
+            End Using
+        Finally
+            SharedData.AppConfig.POS.DocGeneration = AccConfigurationValues.WarehouseDocGenerationTypes.Detailed
+        End Try
+    End Sub
+
     ''' <summary>
     ''' A sale rounded up to the thousand (66,600 paid as 67,000, a discount of -400) credits the
     ''' 400 to the discount account, so the shift's voucher balances.
@@ -109,17 +124,20 @@ Public Class POSShiftTests
     Public Sub SaleRoundedUpCreditsTheDiscountAccount(Kind As AccConfigurationValues.WarehouseDocGenerationTypes)
         Sale("برنج", 1, 12500, "روغن", 1, 54100)
         Db.Run("UPDATE POSMain SET PayCash = 67000, Discont = -400")
-        SharedData.AppConfig.POS.DocGeneration = Kind
-        Try
-            Using D As New Dialogs, Cash As New POSCash
-                Cash.Show()
-                Application.DoEvents()
-                POSTests.Part(Of Button)(Cash, "btnEndShift").PerformClick()
-            End Using
-        Finally
-            SharedData.AppConfig.POS.DocGeneration = AccConfigurationValues.WarehouseDocGenerationTypes.Detailed
-        End Try
+        EndShift(Kind)
         Assert.Equal({"برنج: 0/12500", "تخفيف: 0/400", "روغن: 0/54100", "صندوق: 67000/0"}, Lines("فروشگاه: بابت فروش صندوق"))
+    End Sub
+
+    ''' <summary>
+    ''' A line marked returned (the oil) is no part of the sale: the shift's voucher credits only
+    ''' the rice, against the cash and the discount paid for it.
+    ''' </summary>
+    <Theory, InlineData(AccConfigurationValues.WarehouseDocGenerationTypes.Detailed), InlineData(AccConfigurationValues.WarehouseDocGenerationTypes.Grouped)>
+    Public Sub ReturnedLineIsLeftOutOfTheShiftVoucher(Kind As AccConfigurationValues.WarehouseDocGenerationTypes)
+        Sale("برنج", 4, 50000, "روغن", 3, 162300)
+        Db.Run("UPDATE POSDetail SET Status = 1 WHERE TotalPrice = 162300; UPDATE POSMain SET PayCash = 49700")
+        EndShift(Kind)
+        Assert.Equal({"برنج: 0/50000", "تخفيف: 300/0", "صندوق: 49700/0"}, Lines("فروشگاه: بابت فروش صندوق"))
     End Sub
 
     ''' <summary>
