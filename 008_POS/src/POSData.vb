@@ -1623,7 +1623,7 @@ Public Class POSData
                     End With
 
                 Case POSCash.CashTypes.PayCredit
-                    If SharedData.AppConfig.POS.CashAccount.TotalID = 0 Then
+                    If SharedData.AppConfig.POS.BankAccount.TotalID = 0 Then
                         DalsaTor.Show("لطفاً در بخش «كليات» تنظيمات سيستم فروش فروشگاهي <RED>«حساب فروش اعتباري(بانك)»</RED> را مشخص نماييد!")
                         Return False
                     End If

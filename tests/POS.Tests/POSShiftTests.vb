@@ -141,6 +141,17 @@ Public Class POSShiftTests
     End Sub
 
     ''' <summary>
+    ''' With a voucher per cash row, a credit sale is not posted while the credit sale (bank)
+    ''' account is unset: no line without an account.
+    ''' </summary>
+    <Fact>
+    Public Sub CreditSaleWaitsForTheBankAccount()
+        Sale("برنج", 4, 50000)
+        EndShift(AccConfigurationValues.WarehouseDocGenerationTypes.PerDocItem, 5000)
+        Assert.Empty(Db.Table("SELECT ID FROM AccDocItem WHERE TotalID = 0 AND Description LIKE N'فروشگاه%'").Rows)
+    End Sub
+
+    ''' <summary>
     ''' The shift's voucher of a sale of a good this program's account lists don't hold fails, and
     ''' says so: it is not reported as made.
     ''' </summary>
