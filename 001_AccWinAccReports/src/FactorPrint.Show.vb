@@ -25,7 +25,7 @@ Partial Public Class FactorPrint
         Else
             LoadDefalts(1)
         End If
-        If Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1) <> Color.Transparent Then BackColor = Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1)
+        If Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1).A <> Color.Transparent.A Then BackColor = Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1)
         ApplyOptions()
         SetPictureSize()
         SetAutoZoomRatio()

@@ -38,7 +38,7 @@ Partial Public Class FactorPrintM
     Else
       LoadDefalts(1)
     End If
-    If System.Drawing.Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1) <> Color.Transparent Then
+    If System.Drawing.Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1).A <> Color.Transparent.A Then
       Me.BackColor = System.Drawing.Color.FromArgb(SharedData.AppConfig.Visuals.Background.Color1)
     End If
     Me.WindowState = FormWindowState.Maximized

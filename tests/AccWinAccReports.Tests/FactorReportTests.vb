@@ -135,6 +135,29 @@ Public Class FactorReportTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' With a transparent window colour stored in the settings, both invoice print windows load
+    ''' with no error.
+    ''' </summary>
+    <Fact>
+    Public Sub InvoicePrintWindowsLoadWithATransparentWindowColour()
+        AccWin.Startup.LoadData()
+        SharedData.AppConfig.Visuals.Background.Color1 = Drawing.Color.Transparent.ToArgb
+        Dim Invoice As New AccWinData.dsFactor, Errors As New List(Of Exception)
+        Using DB As New Factor
+            DB.FindByID(DB.GetIDByNumber(1, AccTypes.FactorType.Factor), Invoice)
+        End Using
+        Dim Handler As Threading.ThreadExceptionEventHandler = Sub(s, e) Errors.Add(e.Exception)
+        AddHandler Application.ThreadException, Handler
+        Try
+            Call New FactorPrint().Show(Invoice.AccFactor(0).ID, AccTypes.FactorType.Factor, False)
+            Call New FactorPrintM().Show({Invoice.AccFactor(0)}, AccTypes.FactorType.Factor, False)
+        Finally
+            RemoveHandler Application.ThreadException, Handler
+        End Try
+        Assert.Empty(Errors)
+    End Sub
+
     ''' <summary>Opens the goods profit report as the menu does and shows today's figures.</summary>
     Private Shared Function Profit(ByVal Kind As WareTotalBenefit.SellPriceType) As WareTotalBenefit
         Dim Form As New WareTotalBenefit
