@@ -326,9 +326,10 @@ Partial Public Class Warehouse
     End Function
 
     ''' <summary>
-    ''' Loads a document's header and items into ds. When this instance owns its transaction and
-    ''' Lock is set, any earlier transaction is rolled back and a new ReadCommitted one is started
-    ''' on a freshly opened connection, so later reads and writes here share it.
+    ''' Loads a document's header and items, and the warehouse forms they come from, into ds. When
+    ''' this instance owns its transaction and Lock is set, any earlier transaction is rolled back
+    ''' and a new ReadCommitted one is started on a freshly opened connection, so later reads and
+    ''' writes here share it.
     ''' </summary>
     Public Sub FillByDocID(ByVal DocID As Long, ByVal ds As dsDoc, ByVal Lock As Boolean, Optional ByVal CloseConnection As Boolean = False)
         Dim myCommand As New SqlCommand("", Connection)
@@ -360,10 +361,15 @@ Partial Public Class Warehouse
                 ds.AccDocHeader.Load(myCommand.ExecuteReader(), LoadOption.OverwriteChanges)
                 myCommand.CommandText = "SELECT * FROM AccDocItem WITH(NOLOCK) WHERE HeaderID = " & DocID
                 ds.AccDocItem.Load(myCommand.ExecuteReader(), LoadOption.OverwriteChanges)
+                ' The warehouse forms the document was made from; with Lock the first is touched below.
+                myCommand.CommandText = "SELECT * FROM AccWarehouse WITH(NOLOCK) WHERE ID IN (SELECT WarehouseID FROM AccWarehouseDetails WITH(NOLOCK) WHERE DocHeaderID = @DocID OR ID IN (SELECT RelationTableID FROM AccDocItem WITH(NOLOCK) WHERE RelationTable=" & CInt(Document.RelatedObjectType.Warehouse) & " AND HeaderID = @DocID))"
+                myCommand.Parameters.AddWithValue("@DocID", DocID)
+                ds.AccWarehouse.Load(myCommand.ExecuteReader(), LoadOption.OverwriteChanges)
+                myCommand.Parameters.Clear()
 
                 Common.SetDataAdapterTransaction(daWarehouse, LockTrans)
                 SharedData.SetConnection(daWarehouse, myConnection)
-                If TransIsMyOwn AndAlso ds.AccWarehouse.DefaultView.Count > 0 Then
+                If Lock AndAlso TransIsMyOwn AndAlso ds.AccWarehouse.DefaultView.Count > 0 Then
                     Try
                         ' Toggling a trailing space marks the row as changed, so Update writes it
                         ' back inside LockTrans. Adding and then trimming on alternate loads keeps

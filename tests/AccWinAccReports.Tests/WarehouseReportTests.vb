@@ -164,6 +164,23 @@ Public Class WarehouseReportTests
         Assert.Equal(3.5D, Part(Of DorraTia.AccRialLabel)(Show, "lblCountSum").Value)
     End Sub
 
+    ''' <summary>
+    ''' Voucher 7, made from receipt 1, loaded with its lock: the receipt's row is written inside
+    ''' the lock's transaction.
+    ''' </summary>
+    <Fact>
+    Public Sub LockedVoucherLocksItsReceipt()
+        Execute("INSERT INTO AccDocHeader (Number, DocDate) VALUES (7, GETDATE());" &
+                "UPDATE AccWarehouseDetails SET DocHeaderID = (SELECT ID FROM AccDocHeader WHERE Number = 7) WHERE Request = 10;" &
+                "UPDATE AccWarehouse SET Description = N'cash buy' WHERE Number = 1")
+        Using Ware As New Warehouse
+            Ware.FillByDocID(Ware.GetDocIDByNumber(7), New AccWinData.dsDoc, True)
+            Using Cmd As New SqlCommand("SELECT Description FROM AccWarehouse WHERE Number = 1", Ware.Connection, Ware.Transaction)
+                Assert.Equal("cash buy ", Cmd.ExecuteScalar())
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>A form of today in memory, whose detail lines carry the given freight (Haml) or tax (Maliat).</summary>
     Private Shared Function WareForm(ByVal Column As String, ParamArray Amounts As Object()) As AccWinData.dsDoc.AccWarehouseRow
         Dim ds As New AccWinData.dsDoc With {.EnforceConstraints = False}
