@@ -18,7 +18,7 @@ Public MustInherit Class ReportCompany
     Protected ReadOnly Selected As Object()
     Protected ReadOnly User As AccIIdentity
     ''' <summary>The thread pool's busy threads before the test.</summary>
-    Private ReadOnly Busy As Integer = RepairPass.BusyPoolThreads()
+    Protected ReadOnly Busy As Integer = RepairPass.BusyPoolThreads()
 
     Protected Sub New(ByVal Data As String, ByVal ParamArray Parameters() As SqlParameter)
         Using Cmd As New SqlCommand(Data, PublicValues.GetConnection())

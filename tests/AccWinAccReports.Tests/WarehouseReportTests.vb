@@ -170,6 +170,8 @@ Public Class WarehouseReportTests
     ''' </summary>
     <Fact>
     Public Sub LockedVoucherLocksItsReceipt()
+        ' The start's repair pass drops a voucher with no lines, so it is let finish first.
+        RepairPass.WaitFor(Busy)
         Execute("INSERT INTO AccDocHeader (Number, DocDate) VALUES (7, GETDATE());" &
                 "UPDATE AccWarehouseDetails SET DocHeaderID = (SELECT ID FROM AccDocHeader WHERE Number = 7) WHERE Request = 10;" &
                 "UPDATE AccWarehouse SET Description = N'cash buy' WHERE Number = 1")
